@@ -1,0 +1,37 @@
+Public Class frmNotFound
+    Public UPCCode As String
+    ''' <summary>
+    ''' Read by the caller after closing; only the Add Anyway button sets it, and that button starts
+    ''' hidden.
+    ''' </summary>
+    Public addanyway As Boolean = False
+
+    Private Sub cmdEcit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEcit.Click
+        Me.Close()
+    End Sub
+
+    Private Sub cmdadditem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdadditem.Click
+        Dim y As New frmInventoryInput
+        y.InventoryBindingSource.AddNew()
+        y.setdefaults()
+        ' The code comes from the invoice form's item box, not from UPCCode.
+        y.txtUPCCode.Text = frmInvoiceClassic.txtItemNumber.Text
+        y.txtUPCCode.Focus()
+        y.ShowDialog()
+        ' Closes once the inventory dialog returns, whatever its result.
+        Me.Close()
+    End Sub
+
+    Private Sub frmNotFound_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        lblUPC.Text = UPCCode
+    End Sub
+
+    Private Sub cmdoverride_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdoverride.Click
+        addanyway = True
+        Me.Close()
+    End Sub
+
+    Private Sub frmNotFound_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        cmdEcit.Focus()
+    End Sub
+End Class

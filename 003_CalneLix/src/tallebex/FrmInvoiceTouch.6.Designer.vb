@@ -1,0 +1,77 @@
+Namespace tallebex
+Partial Class FrmInvoiceTouch
+    Inherits DevComponents.DotNetBar.Metro.MetroAppForm
+
+    Friend WithEvents txtTax As C1.Win.C1Input.C1NumericEdit
+    Friend WithEvents C1FlexGrid1 As C1.Win.C1FlexGrid.C1FlexGrid
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents C1Report1 As C1.C1Report.C1Report
+    Friend WithEvents TimerClock As System.Windows.Forms.Timer
+    Friend WithEvents ContextMenuAddCustomer As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents C1DockingTab1 As C1.Win.C1Command.C1DockingTab
+    Friend WithEvents DockButton As C1.Win.C1Command.C1DockingTabPage
+    Friend WithEvents DockSubMenu As C1.Win.C1Command.C1DockingTabPage
+    Friend WithEvents Panel10 As System.Windows.Forms.Panel
+    Friend WithEvents panelSubMenu As System.Windows.Forms.Panel
+    Friend WithEvents Panel11 As System.Windows.Forms.Panel
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Panel13 As System.Windows.Forms.Panel
+    Friend WithEvents C1DockingTab2 As C1.Win.C1Command.C1DockingTab
+    Friend WithEvents DockClassic As C1.Win.C1Command.C1DockingTabPage
+    Friend WithEvents SerialPort1 As System.IO.Ports.SerialPort
+    Friend WithEvents C1DockingTabPage1 As C1.Win.C1Command.C1DockingTabPage
+    Friend WithEvents TouchKeyboard1 As DevComponents.DotNetBar.Keyboard.TouchKeyboard
+    Friend WithEvents TouchKeyboard2 As DevComponents.DotNetBar.Keyboard.TouchKeyboard
+    Friend WithEvents TimerAveryScale As System.Windows.Forms.Timer
+    Friend WithEvents SerialPortAveryScale As System.IO.Ports.SerialPort
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Private WithEvents panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Public WithEvents lblHeaderCustomer As System.Windows.Forms.Label
+    Friend WithEvents txtInvoiceNumber As System.Windows.Forms.Label
+    Friend WithEvents lblUserName As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents lblDateTime As System.Windows.Forms.Label
+    Friend WithEvents txtOrderNumber As System.Windows.Forms.Label
+    Friend WithEvents C1Sizer3 As C1.Win.C1Sizer.C1Sizer
+    Friend WithEvents cmdGiftCard As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdDiscount As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdRecall As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdHold As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdCancel As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdMenu As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdTender As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents txtTotal As System.Windows.Forms.TextBox
+    Public WithEvents txtSubTotal As C1.Win.C1Input.C1NumericEdit
+    Friend WithEvents cmdNote As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents txtItemNumber As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtQuantity As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents cmdClearSearchInv As System.Windows.Forms.PictureBox
+    Friend WithEvents lbl111201 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents txtSearchInvoice As DevComponents.DotNetBar.Controls.TextBoxX
+    Public WithEvents StyleManagerAmbient1 As DevComponents.DotNetBar.StyleManagerAmbient
+    Friend WithEvents RadialMenu1 As DevComponents.DotNetBar.RadialMenu
+    Friend WithEvents RadialHere As DevComponents.DotNetBar.RadialMenuItem
+    Friend WithEvents RadialToGo As DevComponents.DotNetBar.RadialMenuItem
+    Friend WithEvents RadialDriveThru As DevComponents.DotNetBar.RadialMenuItem
+    Friend WithEvents RadialPhone As DevComponents.DotNetBar.RadialMenuItem
+    Friend WithEvents RadialOverRideKitchen As DevComponents.DotNetBar.RadialMenuItem
+    Friend WithEvents RadialDone As DevComponents.DotNetBar.RadialMenuItem
+    Friend WithEvents C1DockingTab3 As C1.Win.C1Command.C1DockingTab
+    Friend WithEvents C1DockingTabMain As C1.Win.C1Command.C1DockingTabPage
+    Friend WithEvents C1DockingTabMenu As C1.Win.C1Command.C1DockingTabPage
+    Friend WithEvents TileControl1 As DevExpress.XtraEditors.TileControl
+    Friend WithEvents TileGroup2 As DevExpress.XtraEditors.TileGroup
+    Friend WithEvents cmdNoSale As DevExpress.XtraEditors.TileItem
+    Friend WithEvents cmdPrintLastInv As DevExpress.XtraEditors.TileItem
+    Friend WithEvents cmdTimeClock As DevExpress.XtraEditors.TileItem
+    Friend WithEvents cmdElectronicJournal As DevExpress.XtraEditors.TileItem
+End Class
+End Namespace

@@ -1,0 +1,83 @@
+Namespace tallebex
+Partial Class frmInvoiceClassic
+    Inherits DevComponents.DotNetBar.Metro.MetroAppForm
+
+    Friend WithEvents C1DockingTab1 As C1.Win.C1Command.C1DockingTab
+    Friend WithEvents DockClassic As C1.Win.C1Command.C1DockingTabPage
+    Private WithEvents panelInvoiceClassic As System.Windows.Forms.Panel
+    Friend WithEvents C1FlexGrid1 As C1.Win.C1FlexGrid.C1FlexGrid
+    Public WithEvents flexGridInvoice As C1.Win.C1FlexGrid.C1FlexGrid
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents txtItemQty As C1.Win.C1Input.C1NumericEdit
+    Friend WithEvents txtCRVQty As C1.Win.C1Input.C1NumericEdit
+    Friend WithEvents txtTax As C1.Win.C1Input.C1NumericEdit
+    Public WithEvents txtSubTotal As C1.Win.C1Input.C1NumericEdit
+    Friend WithEvents DockButton As C1.Win.C1Command.C1DockingTabPage
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Panel11 As System.Windows.Forms.Panel
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents lbl111201 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents ContextEditgrid As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents contextEditItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WICEndorseTableAdapter As CalneLix.POSDataSetTableAdapters.WICEndorseTableAdapter
+    Friend WithEvents BindingSourceWIC As System.Windows.Forms.BindingSource
+    Friend WithEvents POSDataSet As CalneLix.POSDataSet
+    Friend WithEvents SalesRepsTableAdapter As CalneLix.POSDataSetTableAdapters.SalesRepsTableAdapter
+    Friend WithEvents SalesRepsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TimerClock As System.Windows.Forms.Timer
+    Friend WithEvents C1Report1 As C1.C1Report.C1Report
+    Friend WithEvents SerialPort1 As System.IO.Ports.SerialPort
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents DockMenu As C1.Win.C1Command.C1DockingTabPage
+    Friend WithEvents TimerOPOS As System.Windows.Forms.Timer
+    Friend WithEvents txtTotal As System.Windows.Forms.TextBox
+    Friend WithEvents PoleDisplay As System.IO.Ports.SerialPort
+    Friend WithEvents SerialPortAveryScale As System.IO.Ports.SerialPort
+    Friend WithEvents TimerAveryScale As System.Windows.Forms.Timer
+    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents PanelTotals As System.Windows.Forms.Panel
+    Friend WithEvents txtTaxRate1 As C1.Win.C1Input.C1NumericEdit
+    Friend WithEvents txtTaxRate4 As C1.Win.C1Input.C1NumericEdit
+    Private WithEvents txtOrderNumber As C1.Win.C1Input.C1TextBox
+    Friend WithEvents txtTaxRate2 As C1.Win.C1Input.C1NumericEdit
+    Friend WithEvents txtTaxRate3 As C1.Win.C1Input.C1NumericEdit
+    Friend WithEvents txtFoodStampAmount As C1.Win.C1Input.C1NumericEdit
+    Friend WithEvents txtFoodStampExempt As C1.Win.C1Input.C1NumericEdit
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents C1DockingTabHybrid As C1.Win.C1Command.C1DockingTabPage
+    Friend WithEvents PanelKeys As System.Windows.Forms.Panel
+    Friend WithEvents cmdTouch_9 As System.Windows.Forms.Button
+    Friend WithEvents cmdTouch_10 As System.Windows.Forms.Button
+    Friend WithEvents cmdTouch_11 As System.Windows.Forms.Button
+    Friend WithEvents cmdTouch_12 As System.Windows.Forms.Button
+    Friend WithEvents cmdTouch_3 As System.Windows.Forms.Button
+    Friend WithEvents cmdTouch_4 As System.Windows.Forms.Button
+    Friend WithEvents cmdTouch_5 As System.Windows.Forms.Button
+    Friend WithEvents cmdTouch_6 As System.Windows.Forms.Button
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Public WithEvents lblWICMode As System.Windows.Forms.Label
+    Friend WithEvents C1Sizer1 As C1.Win.C1Sizer.C1Sizer
+    Friend WithEvents cmdGiftCard As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdPause As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdDiscount As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdRecall As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdHold As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdPriceCheck As DevComponents.DotNetBar.ButtonX
+
+End Class
+End Namespace

@@ -1,0 +1,86 @@
+Namespace tallebex
+Partial Class frmInvoiceClassic
+    Inherits DevComponents.DotNetBar.Metro.MetroAppForm
+
+    Friend WithEvents C1DockingTabToshiba As C1.Win.C1Command.C1DockingTabPage
+    Friend WithEvents PanelTotalsToshiba As System.Windows.Forms.Panel
+    Friend WithEvents C1DockingTab2 As C1.Win.C1Command.C1DockingTab
+    Friend WithEvents DockToshiba1 As C1.Win.C1Command.C1DockingTabPage
+    Friend WithEvents cmdToshiba_8 As System.Windows.Forms.Button
+    Friend WithEvents cmdToshiba_7 As System.Windows.Forms.Button
+    Friend WithEvents cmdToshiba_6 As System.Windows.Forms.Button
+    Friend WithEvents cmdToshiba_5 As System.Windows.Forms.Button
+    Friend WithEvents cmdToshiba_4 As System.Windows.Forms.Button
+    Friend WithEvents cmdToshiba_3 As System.Windows.Forms.Button
+    Friend WithEvents cmdToshiba_2 As System.Windows.Forms.Button
+    Friend WithEvents cmdToshiba_1 As System.Windows.Forms.Button
+    Friend WithEvents DockToshiba2 As C1.Win.C1Command.C1DockingTabPage
+    Friend WithEvents cmdToshiba_16 As System.Windows.Forms.Button
+    Friend WithEvents cmdToshiba_15 As System.Windows.Forms.Button
+    Friend WithEvents cmdToshiba_14 As System.Windows.Forms.Button
+    Friend WithEvents cmdToshiba_13 As System.Windows.Forms.Button
+    Friend WithEvents cmdToshiba_12 As System.Windows.Forms.Button
+    Friend WithEvents cmdToshiba_11 As System.Windows.Forms.Button
+    Friend WithEvents cmdToshiba_10 As System.Windows.Forms.Button
+    Friend WithEvents cmdToshiba_9 As System.Windows.Forms.Button
+    Friend WithEvents DockToshiba3 As C1.Win.C1Command.C1DockingTabPage
+    Friend WithEvents cmdToshiba_24 As System.Windows.Forms.Button
+    Friend WithEvents cmdToshiba_23 As System.Windows.Forms.Button
+    Friend WithEvents cmdToshiba_22 As System.Windows.Forms.Button
+    Friend WithEvents cmdToshiba_21 As System.Windows.Forms.Button
+    Friend WithEvents cmdToshiba_20 As System.Windows.Forms.Button
+    Friend WithEvents cmdToshiba_19 As System.Windows.Forms.Button
+    Friend WithEvents cmdToshiba_18 As System.Windows.Forms.Button
+    Friend WithEvents cmdToshiba_17 As System.Windows.Forms.Button
+    Friend WithEvents PanelTopToshiba As System.Windows.Forms.Panel
+    Friend WithEvents PanelGridToshuba As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxX3 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents TextBoxX2 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxX1 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents btn00 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btn7 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btn4 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btn1 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdClear As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btn0 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btn8 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btn5 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btn2 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btn9 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btn6 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btn3 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents PanelGridHybrid As System.Windows.Forms.Panel
+    Friend WithEvents PanelTopHybrid As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxX4 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents TextBoxX5 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxX6 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents PictureBox8 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox9 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents PanelTotalHybrid As System.Windows.Forms.Panel
+    Public WithEvents cmdTouch_Spare1 As MetroFramework.Controls.MetroButton
+    Public WithEvents cmdTouch_Spare2 As MetroFramework.Controls.MetroButton
+    Public WithEvents cmdWicMode As MetroFramework.Controls.MetroButton
+    Public WithEvents cmdTouch_Enter As MetroFramework.Controls.MetroButton
+    Public WithEvents cmdTouch As MetroFramework.Controls.MetroButton
+    Friend WithEvents C1Sizer2 As C1.Win.C1Sizer.C1Sizer
+    Friend WithEvents cmdTouch_8 As System.Windows.Forms.Button
+    Friend WithEvents cmdTouch_2 As System.Windows.Forms.Button
+    Friend WithEvents C1SizerLight1 As C1.Win.C1Sizer.C1SizerLight
+    Friend WithEvents cmdTouch_7 As System.Windows.Forms.Button
+    Friend WithEvents cmdTouch_1 As System.Windows.Forms.Button
+    Friend WithEvents cmdTouch_19 As System.Windows.Forms.Button
+    Friend WithEvents cmdTouch_13 As System.Windows.Forms.Button
+    Friend WithEvents cmdTouch_20 As System.Windows.Forms.Button
+
+End Class
+End Namespace

@@ -1,0 +1,42 @@
+Imports C1.Win.C1FlexGrid
+Public Class ucCheckFile
+    Public mainform As MainScreen
+    Private xy As New ErrorMsg
+
+    Public Sub Shown()
+        Try
+            Windows.Forms.Control.CheckForIllegalCrossThreadCalls = False
+            BackgroundWorker1.RunWorkerAsync()
+        Catch ex As Exception
+            xy.ShowError(ex.Message, "Software Error")
+        End Try
+        
+
+    End Sub
+
+    Private Sub UserControl11_Click(sender As Object, e As EventArgs) Handles UserControl11.Click
+        mainform.returntomain()
+    End Sub
+
+    Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
+        Me.Checks1TableAdapter.Fill(Me.POSDataSet.Checks1)
+
+    End Sub
+
+    Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        ' This runs even when Fill throws, so the waiting form still closes.
+        mainform.closeWaitingForm()
+    End Sub
+
+    Private Sub cmdsave_Click(sender As Object, e As EventArgs) Handles cmdsave.Click
+        ' Commit the cell still being edited into its row first, or Update would miss that last
+        ' change.
+        Checks1BindingSource.EndEdit()
+        Checks1TableAdapter.Update(Me.POSDataSet.Checks1)
+        ' ClearBeforeFill is True, so this reload replaces the rows instead of doubling them.
+        Me.Checks1TableAdapter.Fill(Me.POSDataSet.Checks1)
+        xy.ShowToast("Updated successfully", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
+    End Sub
+
+   
+End Class

@@ -1,0 +1,74 @@
+Partial Class ucCustomers
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents C1TrueDBGrid1 As C1.Win.C1TrueDBGrid.C1TrueDBGrid
+    Friend WithEvents C1DockingTab1 As C1.Win.C1Command.C1DockingTab
+    Friend WithEvents TabCusomers As C1.Win.C1Command.C1DockingTabPage
+    Friend WithEvents GridCustomers As C1.Win.C1TrueDBGrid.C1TrueDBGrid
+    Friend WithEvents POSDataSet As Global.CalneLix.POSDataSet
+    Friend WithEvents CustomersBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents CustomersTableAdapter As Global.CalneLix.POSDataSetTableAdapters.CustomersTableAdapter
+    Friend WithEvents TabHistory As C1.Win.C1Command.C1DockingTabPage
+    Friend WithEvents TabReports As C1.Win.C1Command.C1DockingTabPage
+
+    Friend WithEvents TabShipping As C1.Win.C1Command.C1DockingTabPage
+    Friend WithEvents C1InputPanel1 As C1.Win.C1InputPanel.C1InputPanel
+    Friend WithEvents hdrShipPay As C1.Win.C1InputPanel.InputGroupHeader
+    Friend WithEvents lblShipPaymentOne As C1.Win.C1InputPanel.InputLabel
+    Friend WithEvents txtShipPaymentOne As C1.Win.C1InputPanel.InputTextBox
+    Friend WithEvents lblShipPaymentTwo As C1.Win.C1InputPanel.InputLabel
+    Friend WithEvents txtShipPaymentTwo As C1.Win.C1InputPanel.InputTextBox
+    Friend WithEvents lblShipPaymentThree As C1.Win.C1InputPanel.InputLabel
+    Friend WithEvents txtShipPaymentThree As C1.Win.C1InputPanel.InputTextBox
+    Friend WithEvents lblShipPaymentFour As C1.Win.C1InputPanel.InputLabel
+    Friend WithEvents txtShipPaymentFour As C1.Win.C1InputPanel.InputTextBox
+    Friend WithEvents lblShipPaymentFive As C1.Win.C1InputPanel.InputLabel
+    Friend WithEvents txtShipPaymentFive As C1.Win.C1InputPanel.InputTextBox
+    Friend WithEvents lblPaymentOne As C1.Win.C1InputPanel.InputLabel
+    Friend WithEvents txtPaymentOne As C1.Win.C1InputPanel.InputTextBox
+    Friend WithEvents lblPaymentTwo As C1.Win.C1InputPanel.InputLabel
+    Friend WithEvents txtPaymentTwo As C1.Win.C1InputPanel.InputTextBox
+    Friend WithEvents lblPaymentThree As C1.Win.C1InputPanel.InputLabel
+    Friend WithEvents txtPaymentThree As C1.Win.C1InputPanel.InputTextBox
+    Friend WithEvents lblPaymentFour As C1.Win.C1InputPanel.InputLabel
+    Friend WithEvents txtPaymentFour As C1.Win.C1InputPanel.InputTextBox
+    Friend WithEvents lblPaymentFive As C1.Win.C1InputPanel.InputLabel
+    Friend WithEvents txtPaymentFive As C1.Win.C1InputPanel.InputTextBox
+    Friend WithEvents InputGroupHeader1 As C1.Win.C1InputPanel.InputGroupHeader
+    Friend WithEvents Panel9 As System.Windows.Forms.Panel
+    Friend WithEvents UserControl11 As MetroButtonsMoe.UserControl1
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents C1Ribbon1 As C1.Win.C1Ribbon.C1Ribbon
+    Friend WithEvents RibbonApplicationMenu1 As C1.Win.C1Ribbon.RibbonApplicationMenu
+    Friend WithEvents RibbonConfigToolBar1 As C1.Win.C1Ribbon.RibbonConfigToolBar
+    Friend WithEvents RibbonQat1 As C1.Win.C1Ribbon.RibbonQat
+    Friend WithEvents RibbonTabCustomer As C1.Win.C1Ribbon.RibbonTab
+    Friend WithEvents RibbonGroup1 As C1.Win.C1Ribbon.RibbonGroup
+    Friend WithEvents cmdAddCustomer As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents cmdEditCustomer As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents RibbonTabHistory As C1.Win.C1Ribbon.RibbonTab
+    Friend WithEvents RibbonTerms As C1.Win.C1Ribbon.RibbonTab
+    Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents rbtnZoom As C1.Win.C1Ribbon.RibbonMenu
+    Friend WithEvents rbtnZoomFitToWindow As C1.Win.C1Ribbon.RibbonToggleButton
+    Friend WithEvents ribbonSeparator10 As C1.Win.C1Ribbon.RibbonSeparator
+    Friend WithEvents rbtnZoom10 As C1.Win.C1Ribbon.RibbonToggleButton
+    Friend WithEvents rbtnZoom25 As C1.Win.C1Ribbon.RibbonToggleButton
+    Friend WithEvents rbtnZoom50 As C1.Win.C1Ribbon.RibbonToggleButton
+    Friend WithEvents rbtnZoom75 As C1.Win.C1Ribbon.RibbonToggleButton
+    Friend WithEvents rbtnZoom100 As C1.Win.C1Ribbon.RibbonToggleButton
+    Friend WithEvents rbtnZoom125 As C1.Win.C1Ribbon.RibbonToggleButton
+    Friend WithEvents rbtnZoom150 As C1.Win.C1Ribbon.RibbonToggleButton
+    Friend WithEvents rbtnZoom200 As C1.Win.C1Ribbon.RibbonToggleButton
+    Friend WithEvents rbtnZoom500 As C1.Win.C1Ribbon.RibbonToggleButton
+    Private WithEvents radialMenu1 As DevComponents.DotNetBar.RadialMenu
+    Friend WithEvents RadialEditCustomer As DevComponents.DotNetBar.RadialMenuItem
+    Friend WithEvents RadialCustHistory As DevComponents.DotNetBar.RadialMenuItem
+    Friend WithEvents RadialClose As DevComponents.DotNetBar.RadialMenuItem
+    Friend WithEvents RibbonGroup2 As C1.Win.C1Ribbon.RibbonGroup
+    Friend WithEvents cmReturn As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents GridHistory As C1.Win.C1TrueDBGrid.C1TrueDBGrid
+    Friend WithEvents CustomerHistoryBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents CustomerHistoryTableAdapter As Global.CalneLix.POSDataSetTableAdapters.CustomerHistoryTableAdapter
+
+End Class

@@ -1,0 +1,57 @@
+Partial Class ucReceiving
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents rbtnZoomMorePages As C1.Win.C1Ribbon.RibbonMenu
+    Friend WithEvents rbtnZoomFourPages As C1.Win.C1Ribbon.RibbonToggleButton
+    Friend WithEvents rbtnZoomEightPages As C1.Win.C1Ribbon.RibbonToggleButton
+    Friend WithEvents rbtnZoomTwelvePages As C1.Win.C1Ribbon.RibbonToggleButton
+    Friend WithEvents rbtnZoom1 As C1.Win.C1Ribbon.RibbonMenu
+    Friend WithEvents rbtnZoomFitToWindow1 As C1.Win.C1Ribbon.RibbonToggleButton
+    Friend WithEvents ribbonSeparator101 As C1.Win.C1Ribbon.RibbonSeparator
+    Friend WithEvents rbtnZoom101 As C1.Win.C1Ribbon.RibbonToggleButton
+    Friend WithEvents rbtnZoom251 As C1.Win.C1Ribbon.RibbonToggleButton
+    Friend WithEvents rbtnZoom501 As C1.Win.C1Ribbon.RibbonToggleButton
+    Friend WithEvents rbtnZoom751 As C1.Win.C1Ribbon.RibbonToggleButton
+    Friend WithEvents rbtnZoom1001 As C1.Win.C1Ribbon.RibbonToggleButton
+    Friend WithEvents rbtnZoom1251 As C1.Win.C1Ribbon.RibbonToggleButton
+    Friend WithEvents rbtnZoom1501 As C1.Win.C1Ribbon.RibbonToggleButton
+    Friend WithEvents rbtnZoom2001 As C1.Win.C1Ribbon.RibbonToggleButton
+    Friend WithEvents rbtnZoom5001 As C1.Win.C1Ribbon.RibbonToggleButton
+    Friend WithEvents rgNavigation As C1.Win.C1Ribbon.RibbonGroup
+    Friend WithEvents ribbonToolBar3 As C1.Win.C1Ribbon.RibbonToolBar
+    Friend WithEvents rbtnFirstPage As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rbtnPreviousPage As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rebPageNo As C1.Win.C1Ribbon.RibbonTextBox
+    Friend WithEvents rlblPageCount As C1.Win.C1Ribbon.RibbonLabel
+    Friend WithEvents rbtnNextPage As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rbtnLastPage As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents ribbonToolBar4 As C1.Win.C1Ribbon.RibbonToolBar
+    Friend WithEvents rgPreviewTools As C1.Win.C1Ribbon.RibbonGroup
+    Friend WithEvents rbtnHandTool As C1.Win.C1Ribbon.RibbonToggleButton
+    Friend WithEvents rbtnTextSelectTool As C1.Win.C1Ribbon.RibbonToggleButton
+    Friend WithEvents rbtnPreviewFind As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rgExport As C1.Win.C1Ribbon.RibbonGroup
+    Friend WithEvents rbtnExportPdf As C1.Win.C1Ribbon.RibbonSplitButton
+    Friend WithEvents rbtnExportPdf2 As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rbtnExportPdfEmbedFonts As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rbtnExportHtml As C1.Win.C1Ribbon.RibbonSplitButton
+    Friend WithEvents rbtnExportHtml2 As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rbtnExportHtmlPaged As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rbtnExportHtmlDrillDown As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rbtnExportXls As C1.Win.C1Ribbon.RibbonSplitButton
+    Friend WithEvents rbtnExportXls2 As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rbtnExportXlsx As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rbtnExportRtf As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rbtnExportText As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rmExportMore As C1.Win.C1Ribbon.RibbonMenu
+    Friend WithEvents rbtnExportTIFF As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rbtnExportRtfLabels As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rbtnExportToTextSinglePage As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rbtnExportCompressedMetafile As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rgClosePreview As C1.Win.C1Ribbon.RibbonGroup
+    Friend WithEvents rbtnReturnToSearch As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents cmdDelete As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdReceive As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdRemove As DevComponents.DotNetBar.ButtonX
+End Class
