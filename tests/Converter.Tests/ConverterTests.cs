@@ -1,0 +1,19 @@
+using Xunit;
+
+namespace Converter.Tests
+{
+    public class ConverterTests
+    {
+        [Fact]
+        public void TextToHexDecodesHexPairsIntoCharacters()
+        {
+            Assert.Equal("Sig1", Converter.TextToHex("53 69 67 31"));
+        }
+
+        [Fact]
+        public void HexToTextEncodesCharactersAsLowercaseCodes()
+        {
+            Assert.Equal("53 69 a 67 ", Converter.HexToText("Si\ng"));
+        }
+    }
+}
