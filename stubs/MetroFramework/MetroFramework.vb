@@ -1,0 +1,1 @@
+' Stand-in for MetroFramework (MetroFramework, MetroFramework.Controls), which can't be had here: only the members the project calls or its designer files set.
