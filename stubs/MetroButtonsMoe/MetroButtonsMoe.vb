@@ -119,7 +119,11 @@ Namespace MetroButtonsMoe
                     Case "NavLast" : _source.MoveLast()
                 End Select
             End If
+            Dim count As Integer = If(_source Is Nothing, 0, _source.Count)
             RaiseEvent UC_Button1Click(sender, e)
+            ' Mono's BindingSource.AddNew leaves the position where it was, so a row that the
+            ' handler added is made the current one here, as the callers expect.
+            If _source IsNot Nothing AndAlso _source.Count > count Then _source.Position = _source.Count - 1
         End Sub
     End Class
 

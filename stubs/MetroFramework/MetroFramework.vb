@@ -199,9 +199,9 @@ Namespace MetroFramework.Controls
         Inherits CheckBox
 
         Private _theme As MetroThemeStyle
+        Private _style As MetroColorStyle
         Private _displayStatus As Boolean = True
 
-        Public Property Style As MetroColorStyle
         Public Property UseStyleColors As Boolean
         Public Property CustomBackground As Boolean
         Public Property FontSize As MetroLinkSize
@@ -209,9 +209,21 @@ Namespace MetroFramework.Controls
 
         Public Sub New()
             Appearance = System.Windows.Forms.Appearance.Button
+            FlatStyle = System.Windows.Forms.FlatStyle.Flat
             TextAlign = ContentAlignment.MiddleCenter
             Text = "Off"
+            Style = MetroColorStyle.Default
         End Sub
+
+        Public Property Style As MetroColorStyle
+            Get
+                Return _style
+            End Get
+            Set(ByVal value As MetroColorStyle)
+                _style = value
+                FlatAppearance.CheckedBackColor = StyleColor(value)
+            End Set
+        End Property
 
         Public Property Theme As MetroThemeStyle
             Get
@@ -230,13 +242,12 @@ Namespace MetroFramework.Controls
             End Get
             Set(ByVal value As Boolean)
                 _displayStatus = value
-                OnCheckedChanged(EventArgs.Empty)
+                If value Then Text = If(Checked, "On", "Off")
             End Set
         End Property
 
         Protected Overrides Sub OnCheckedChanged(ByVal e As EventArgs)
             If _displayStatus Then Text = If(Checked, "On", "Off")
-            FlatAppearance.CheckedBackColor = StyleColor(Style)
             MyBase.OnCheckedChanged(e)
         End Sub
     End Class
