@@ -635,7 +635,12 @@ Namespace C1.Win.C1InputPanel
                 strip.Items.Add(b)
                 If kind = InputNavigatorButton.MovePrevious Then strip.Items.Add(_position)
             Next
-            Size = New Size(420, 25)
+            Size = New Size(strip.PreferredSize.Width, 25)
+        End Sub
+
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            Width = Editor.PreferredSize.Width + 4
         End Sub
 
         Public Property DataSource As Object

@@ -103,7 +103,7 @@ Namespace C1.Win.C1Preview
             Set(value As Object)
                 _document = value
                 Dim report = TryCast(value, Global.C1.C1Report.C1Report)
-                PageTexts = If(report Is Nothing OrElse DesignMode, New List(Of String()), report.GetPages())
+                PageTexts = If(report Is Nothing OrElse DesignMode, New List(Of String()), report.RenderPages())
                 _startPage = 0
                 ShowPages()
             End Set

@@ -143,7 +143,6 @@ Namespace C1.C1Report
 
         Private Sub ReadReport(report As XElement, all As List(Of XElement))
             _reportName = CStr(report.Element("Name"))
-            _pages = Nothing
             Dim source = report.Element("DataSource")
             DataSource.ConnectionString = If(CStr(source?.Element("ConnectionString")), "")
             DataSource.RecordSource = If(CStr(source?.Element("RecordSource")), "")
@@ -246,8 +245,9 @@ Namespace C1.C1Report
             Return table
         End Function
 
-        Friend Function GetPages() As List(Of String())
-            If _pages Is Nothing Then Render()
+        ' Rendered afresh, so the pages show the data source and field values as they are now.
+        Friend Function RenderPages() As List(Of String())
+            Render()
             Return _pages
         End Function
 
@@ -261,7 +261,7 @@ Namespace C1.C1Report
 
         Private Sub Document_BeginPrint(sender As Object, e As PrintEventArgs) Handles _document.BeginPrint
             _document.DefaultPageSettings.Landscape = Layout.Orientation = OrientationEnum.Landscape
-            GetPages()
+            RenderPages()
             _printPage = 0
         End Sub
 
@@ -293,7 +293,7 @@ Namespace C1.C1Report
 
         ''' <summary>Writes the rendered pages in the given format: text, HTML, PDF, RTF, an Excel XML workbook, or an image.</summary>
         Public Sub RenderToFile(fileName As String, format As FileFormatEnum)
-            Dim pages = GetPages()
+            Dim pages = RenderPages()
             Dim lines = pages.SelectMany(Function(p) p).ToList()
             Select Case format
                 Case FileFormatEnum.HTML To FileFormatEnum.XHTML
