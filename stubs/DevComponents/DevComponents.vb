@@ -498,6 +498,7 @@ Namespace DevComponents.DotNetBar
 
         ''' <summary>Places every visible item: items flow left to right and wrap; each container starts a new row.</summary>
         Friend Sub LayoutItems()
+            If Not IsHandleCreated Then Return
             _laidOut.Clear()
             Dim sp As Integer = ItemSpacing
             Dim x As Integer = sp, y As Integer = sp, rowH As Integer = 0
@@ -541,7 +542,7 @@ Namespace DevComponents.DotNetBar
         End Sub
         Protected Overrides Sub OnResize(ByVal e As EventArgs)
             MyBase.OnResize(e)
-            If IsHandleCreated Then LayoutItems()
+            LayoutItems()
         End Sub
         Protected Overrides Sub OnHandleCreated(ByVal e As EventArgs)
             MyBase.OnHandleCreated(e)
