@@ -1,6 +1,6 @@
 ' Stand-in for DevComponents DotNetBar's DevComponents.DotNetBar.Keyboard namespace (KeyboardControl, TouchKeyboard,
 ' LinearKeyboardLayout, renderer and colour table): only the members the project calls or its designer files set.
-' The on-screen keyboard types into the focused control of its form.
+' The on-screen keyboard types into the focused control of its form (or, floating, into the control it serves).
 Imports System.ComponentModel
 
 Namespace DevComponents.DotNetBar.Keyboard
@@ -36,7 +36,7 @@ Namespace DevComponents.DotNetBar.Keyboard
     End Class
 
     ''' <summary>One key: caption, what it types (text or {KEY}), size in tenths of a key and the layout it switches to.</summary>
-    Public Class Key
+    Friend Class Key
         Friend Caption As String
         Friend Info As String
         Friend Bounds As Rectangle
@@ -109,6 +109,8 @@ Namespace DevComponents.DotNetBar.Keyboard
             SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.UserPaint Or ControlStyles.AllPaintingInWmPaint, True)
             TabStop = False
         End Sub
+        ''' <summary>Set by a touch keyboard: the control its keys go to.</summary>
+        Friend Target As Control
         Public Property ColorTable As New VirtualKeyboardColorTable
         Public Property Renderer As Renderer
         Public Property IsTopBarVisible As Boolean = True
@@ -182,7 +184,7 @@ Namespace DevComponents.DotNetBar.Keyboard
         End Sub
         ''' <summary>Gives the focused control of the form the key as if typed: key down, character, key up.</summary>
         Private Sub Deliver(ByVal key As Keys, ByVal ch As Char)
-            Dim target As Control = FindForm()
+            Dim target As Control = If(Me.Target, FindForm())
             While TypeOf target Is ContainerControl AndAlso DirectCast(target, ContainerControl).ActiveControl IsNot Nothing
                 target = DirectCast(target, ContainerControl).ActiveControl
             End While
@@ -194,10 +196,10 @@ Namespace DevComponents.DotNetBar.Keyboard
         End Sub
     End Class
 
-    ''' <summary>Touch keyboard for attached controls; it keeps its settings and its keyboard control but shows no window here.</summary>
+    ''' <summary>Touch keyboard: while an attached control has the focus, its keyboard floats at FloatingLocation and types into that control.</summary>
     Public Class TouchKeyboard
         Inherits Component
-        Private ReadOnly _attached As New Dictionary(Of Control, TouchKeyboardStyle)
+        Private _form As FloatingForm
         Public ReadOnly Property KeyboardControl As New KeyboardControl
         Public Property FloatingLocation As Point
         Public Property FloatingSize As Size
@@ -205,8 +207,38 @@ Namespace DevComponents.DotNetBar.Keyboard
         Public Property Size As Size
         Public Property Text As String
         Public Sub SetShowTouchKeyboard(ByVal c As Control, ByVal style As TouchKeyboardStyle)
-            If c IsNot Nothing Then _attached(c) = style
+            If c Is Nothing Then Return
+            AddHandler c.Enter, Sub() ShowFor(c)
+            AddHandler c.Leave, Sub() If _form IsNot Nothing AndAlso Not _form.ContainsFocus Then _form.Hide()
         End Sub
+        Private Sub ShowFor(ByVal c As Control)
+            If _form Is Nothing OrElse _form.IsDisposed Then
+                _form = New FloatingForm
+                KeyboardControl.Dock = DockStyle.Fill
+                _form.Controls.Add(KeyboardControl)
+            End If
+            KeyboardControl.Target = c
+            _form.Bounds = New Rectangle(FloatingLocation, If(FloatingSize.IsEmpty, New Size(312, 363), FloatingSize))
+            If Not _form.Visible Then _form.Show(c.FindForm())
+        End Sub
+        Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+            If disposing AndAlso _form IsNot Nothing Then _form.Dispose()
+            MyBase.Dispose(disposing)
+        End Sub
+        Private Class FloatingForm
+            Inherits Form
+            Public Sub New()
+                FormBorderStyle = FormBorderStyle.None
+                ShowInTaskbar = False
+                StartPosition = FormStartPosition.Manual
+                TopMost = True
+            End Sub
+            Protected Overrides ReadOnly Property ShowWithoutActivation As Boolean
+                Get
+                    Return True
+                End Get
+            End Property
+        End Class
     End Class
 
 End Namespace
