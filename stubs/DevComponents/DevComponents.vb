@@ -271,17 +271,13 @@ Namespace DevComponents.DotNetBar
         End Sub
     End Class
 
-    ''' <summary>Ambient style manager: the project only switches its settings per control; nothing to restyle here.</summary>
+    ''' <summary>Ambient style manager: the controls here keep their own colours, so there is no style to pass on.</summary>
     Public Class StyleManagerAmbient
         Inherits Component
-        Private ReadOnly _settings As New Dictionary(Of Control, eAmbientSettings)
-        Public Sub New()
-        End Sub
         Public Sub New(ByVal container As IContainer)
             If container IsNot Nothing Then container.Add(Me)
         End Sub
         Public Sub SetEnableAmbientSettings(ByVal c As Control, ByVal settings As eAmbientSettings)
-            If c IsNot Nothing Then _settings(c) = settings
         End Sub
     End Class
 
