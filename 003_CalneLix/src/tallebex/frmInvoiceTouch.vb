@@ -186,7 +186,7 @@ Partial Public Class FrmInvoiceTouch
     ''' CashDrawer needs the same Open, Claim and enable sequence as the printers before OpenDrawer
     ''' can be called.
     ''' </summary>
-    Public myCashDrawer As CashDrawer
+    Public myCashDrawer As Microsoft.PointOfService.CashDrawer
     Private explorer As PosExplorer
     Dim GotScaleWeight As Boolean
     Dim GotScaleWeightUPCNumber As String
