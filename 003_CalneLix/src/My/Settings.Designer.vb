@@ -19,7 +19,7 @@ Namespace My
     Private Shared addedHandlerLockObject As New Object
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)> _
-    Private Sub MySettingsSaving(ByVal sender As Global.System.Object, ByVal e As Global.System.ComponentModel.CancelEventArgs)
+    Private Shared Sub MySettingsSaving(ByVal sender As Global.System.Object, ByVal e As Global.System.ComponentModel.CancelEventArgs)
         If My.Application.SaveMySettingsOnExit Then
             My.Settings.Save()
         End If
