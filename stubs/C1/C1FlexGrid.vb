@@ -495,6 +495,7 @@ Namespace C1.Win.C1FlexGrid
             Set(value As Boolean)
                 Dim c = GridColumn
                 If c Is Nothing Then _grid.RowHeadersVisible = value Else c.Visible = value
+                _grid.ExtendLast()
             End Set
         End Property
 
@@ -947,13 +948,10 @@ Namespace C1.Win.C1FlexGrid
             Return result
         End Function
 
-        Private Sub ExtendLast()
-            Dim last As DataGridViewColumn = Nothing
-            For Each c As DataGridViewColumn In MyBase.Columns
-                If c.Visible Then last = c
-                If c.AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill Then c.AutoSizeMode = DataGridViewAutoSizeColumnMode.NotSet
-            Next
-            If _extendLastCol AndAlso last IsNot Nothing Then last.AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
+        Private ReadOnly _filler As New C1TrueDBGrid.LastColumnFiller
+
+        Friend Sub ExtendLast()
+            If _extendLastCol Then _filler.Fill(Me, VerticalScrollBar.Visible)
         End Sub
 
         Protected Overrides Sub OnDataBindingComplete(e As DataGridViewBindingCompleteEventArgs)
@@ -963,6 +961,21 @@ Namespace C1.Win.C1FlexGrid
 
         Protected Overrides Sub OnColumnAdded(e As DataGridViewColumnEventArgs)
             MyBase.OnColumnAdded(e)
+            ExtendLast()
+        End Sub
+
+        Protected Overrides Sub OnColumnStateChanged(e As DataGridViewColumnStateChangedEventArgs)
+            MyBase.OnColumnStateChanged(e)
+            ExtendLast()
+        End Sub
+
+        Protected Overrides Sub OnColumnWidthChanged(e As DataGridViewColumnEventArgs)
+            MyBase.OnColumnWidthChanged(e)
+            ExtendLast()
+        End Sub
+
+        Protected Overrides Sub OnResize(e As EventArgs)
+            MyBase.OnResize(e)
             ExtendLast()
         End Sub
     End Class

@@ -227,6 +227,10 @@ Namespace C1.Win.C1Input
 
         Private _formatType As FormatTypeEnum = FormatTypeEnum.ShortDate
 
+        Public Sub New()
+            Format = DateTimePickerFormat.Short
+        End Sub
+
         Public ReadOnly Property DisplayFormat As New FormatInfo
         Public ReadOnly Property EditFormat As New FormatInfo
         Public ReadOnly Property Calendar As New DropDownStyleInfo

@@ -91,8 +91,14 @@ Namespace C1.Win.C1List
         End Sub
 
         Private Function Props() As PropertyDescriptorCollection
-            If _owner.DataSource Is Nothing Then Return New PropertyDescriptorCollection(Nothing)
-            Return ListBindingHelper.GetListItemProperties(_owner.DataSource, "", Nothing)
+            Dim src = _owner.DataSource
+            Dim ls = TryCast(src, IListSource)
+            If ls IsNot Nothing Then src = ls.GetList()
+            Dim tl = TryCast(src, ITypedList)
+            If tl IsNot Nothing Then Return tl.GetItemProperties(Nothing)
+            Dim l = TryCast(src, IList)
+            If l IsNot Nothing AndAlso l.Count > 0 Then Return TypeDescriptor.GetProperties(l(0))
+            Return New PropertyDescriptorCollection(Nothing)
         End Function
 
         Public ReadOnly Property Count As Integer
@@ -243,6 +249,17 @@ Namespace C1.Win.C1List
         Public Property ExtendRightColumn As Boolean
         Public Property AllowColSelect As Boolean
         Public Property VisualStyle As VisualStyle
+
+        ''' <summary>A list that picks several rows starts with none picked.</summary>
+        Protected Overrides Sub OnDataSourceChanged(e As EventArgs)
+            MyBase.OnDataSourceChanged(e)
+            If _selectionMode <> SelectionModeEnum.One Then ClearSelected()
+        End Sub
+
+        Protected Overrides Sub OnBindingContextChanged(e As EventArgs)
+            MyBase.OnBindingContextChanged(e)
+            If _selectionMode <> SelectionModeEnum.One Then ClearSelected()
+        End Sub
 
         Public ReadOnly Property ListCount As Integer
             Get

@@ -270,17 +270,29 @@ Namespace C1.Win.C1TrueDBGrid
             End Set
         End Property
 
-        Private Sub ExtendLast()
-            Dim last As DataGridViewColumn = Nothing
-            For Each c As DataGridViewColumn In MyBase.Columns
-                If c.Visible Then last = c
-                If c.AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill Then c.AutoSizeMode = DataGridViewAutoSizeColumnMode.NotSet
-            Next
-            If _extendRight AndAlso last IsNot Nothing Then last.AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
+        Private ReadOnly _filler As New LastColumnFiller
+
+        Friend Sub ExtendLast()
+            If _extendRight Then _filler.Fill(Me, VerticalScrollBar.Visible)
         End Sub
 
         Protected Overrides Sub OnColumnAdded(e As DataGridViewColumnEventArgs)
             MyBase.OnColumnAdded(e)
+            ExtendLast()
+        End Sub
+
+        Protected Overrides Sub OnColumnStateChanged(e As DataGridViewColumnStateChangedEventArgs)
+            MyBase.OnColumnStateChanged(e)
+            ExtendLast()
+        End Sub
+
+        Protected Overrides Sub OnColumnWidthChanged(e As DataGridViewColumnEventArgs)
+            MyBase.OnColumnWidthChanged(e)
+            ExtendLast()
+        End Sub
+
+        Protected Overrides Sub OnResize(e As EventArgs)
+            MyBase.OnResize(e)
             ExtendLast()
         End Sub
 
@@ -454,6 +466,38 @@ Namespace C1.Win.C1TrueDBGrid
                 Return New C1DataColumnCollection(Me)
             End Get
         End Property
+    End Class
+
+    ''' <summary>Widens the last visible column over the free width of a grid; a column that stops being the last gets its width back.</summary>
+    Friend Class LastColumnFiller
+        Private _busy As Boolean
+        Private _col As DataGridViewColumn
+        Private _width As Integer
+
+        Public Sub Fill(grid As DataGridView, vScroll As Boolean)
+            If _busy Then Return
+            Dim last As DataGridViewColumn = Nothing
+            For Each c As DataGridViewColumn In grid.Columns
+                If c.Visible AndAlso (last Is Nothing OrElse c.DisplayIndex > last.DisplayIndex) Then last = c
+            Next
+            _busy = True
+            If last IsNot _col Then
+                If _col IsNot Nothing AndAlso _col.DataGridView Is grid Then _col.Width = _width
+                _col = last
+                If last IsNot Nothing Then _width = last.Width
+            End If
+            _busy = False
+            If last Is Nothing Then Return
+            Dim used = If(grid.RowHeadersVisible, grid.RowHeadersWidth, 0) + If(vScroll, SystemInformation.VerticalScrollBarWidth, 0) + If(grid.BorderStyle = BorderStyle.None, 0, 4)
+            For Each c As DataGridViewColumn In grid.Columns
+                If c.Visible AndAlso c IsNot last Then used += c.Width
+            Next
+            Dim w = Math.Max(grid.ClientSize.Width - used, _width)
+            If w = last.Width Then Return
+            _busy = True
+            last.Width = w
+            _busy = False
+        End Sub
     End Class
 
     ''' <summary>The data grid.</summary>
@@ -839,6 +883,7 @@ Namespace C1.Win.C1TrueDBGrid
             End Get
             Set(value As Boolean)
                 Column.Visible = value
+                _grid.ExtendLast()
             End Set
         End Property
 
@@ -848,6 +893,7 @@ Namespace C1.Win.C1TrueDBGrid
             End Get
             Set(value As Integer)
                 Column.Width = Math.Max(value, Column.MinimumWidth)
+                _grid.ExtendLast()
             End Set
         End Property
 
