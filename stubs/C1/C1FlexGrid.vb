@@ -667,8 +667,12 @@ Namespace C1.Win.C1FlexGrid
             End Set
         End Property
 
+        ' Rows asked for while the grid has no columns yet; they are made with the first column.
+        Private _pendingRows As Integer
+
         Friend ReadOnly Property DataRowCount As Integer
             Get
+                If MyBase.Columns.Count = 0 AndAlso DataSource Is Nothing Then Return _pendingRows
                 Return MyBase.Rows.Count - If(AllowUserToAddRows AndAlso MyBase.Rows.Count > 0, 1, 0)
             End Get
         End Property
@@ -686,7 +690,10 @@ Namespace C1.Win.C1FlexGrid
                 End While
                 Return
             End If
-            If MyBase.Columns.Count = 0 AndAlso n > 0 Then Return
+            If MyBase.Columns.Count = 0 Then
+                _pendingRows = n
+                Return
+            End If
             If n < MyBase.Rows.Count Then
                 While MyBase.Rows.Count > n
                     MyBase.Rows.RemoveAt(MyBase.Rows.Count - 1)
@@ -698,6 +705,10 @@ Namespace C1.Win.C1FlexGrid
 
         Friend Sub RemoveDataRow(i As Integer)
             If i < 0 OrElse i >= DataRowCount Then Throw New ArgumentOutOfRangeException("index")
+            If MyBase.Columns.Count = 0 AndAlso DataSource Is Nothing Then
+                _pendingRows -= 1
+                Return
+            End If
             Dim drv = TryCast(MyBase.Rows(i).DataBoundItem, DataRowView)
             If drv IsNot Nothing Then drv.Delete() Else MyBase.Rows.RemoveAt(i)
         End Sub
@@ -741,22 +752,22 @@ Namespace C1.Win.C1FlexGrid
             End Set
         End Property
 
-        ''' <summary>Cell by column name. In an unbound grid a name not yet there adds the column.</summary>
+        ''' <summary>Cell by column name. An unbound grid without the column (its layout not given) adds it.</summary>
         Default Public Shadows Property Item(row As Integer, colName As String) As Object
             Get
-                Dim c = FindColumn(colName)
-                If c Is Nothing Then Throw New ArgumentException("No such column: " & colName)
-                Return Me(row, c.Index + Cols.Fixed)
+                Return Me(row, NamedColumn(colName).Index + Cols.Fixed)
             End Get
             Set(value As Object)
-                Dim c = FindColumn(colName)
-                If c Is Nothing Then
-                    If DataSource IsNot Nothing Then Throw New ArgumentException("No such column: " & colName)
-                    c = AddColumn(colName, colName)
-                End If
-                Me(row, c.Index + Cols.Fixed) = value
+                Me(row, NamedColumn(colName).Index + Cols.Fixed) = value
             End Set
         End Property
+
+        Private Function NamedColumn(colName As String) As DataGridViewColumn
+            Dim c = FindColumn(colName)
+            If c IsNot Nothing Then Return c
+            If DataSource IsNot Nothing Then Throw New ArgumentException("No such column: " & colName)
+            Return AddColumn(colName, colName)
+        End Function
 
         ''' <summary>Current flex row (-1 when none).</summary>
         <Browsable(False)> Public Property Row As Integer
@@ -961,6 +972,11 @@ Namespace C1.Win.C1FlexGrid
 
         Protected Overrides Sub OnColumnAdded(e As DataGridViewColumnEventArgs)
             MyBase.OnColumnAdded(e)
+            If _pendingRows > 0 AndAlso MyBase.Columns.Count = 1 AndAlso DataSource Is Nothing Then
+                Dim n = _pendingRows
+                _pendingRows = 0
+                MyBase.Rows.Add(n)
+            End If
             ExtendLast()
         End Sub
 

@@ -343,6 +343,7 @@ Namespace C1.Win.C1TrueDBGrid
         End Function
 
         Friend Function GetValue(row As Integer, col As DataGridViewColumn, field As String) As Object
+            If row < 0 OrElse row >= MyBase.Rows.Count Then Throw New IndexOutOfRangeException("No row " & row)
             Dim item = BoundItem(row)
             Dim drv = TryCast(item, DataRowView)
             If drv IsNot Nothing Then
