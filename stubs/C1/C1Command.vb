@@ -64,7 +64,7 @@ Namespace C1.Win.C1Command
         Public Property TabsCanFocus As Boolean = True
         Public Property CaptionText As String = ""
 
-        Public Shadows Property Indent As Integer
+        Public Property Indent As Integer
 
         ''' <summary>False hides the tab headers: the pages fill the control and are switched by code.</summary>
         Public Property ShowTabs As Boolean

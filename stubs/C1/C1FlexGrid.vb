@@ -618,7 +618,7 @@ Namespace C1.Win.C1FlexGrid
         Public Property HighLight As HighLightEnum = HighLightEnum.Always
         Public Property ShowSortPosition As ShowSortPositionEnum = ShowSortPositionEnum.Auto
         Public Property AllowResizing As AllowResizingEnum = AllowResizingEnum.Columns
-        Public Property ClipboardCopyMode As ClipboardCopyModeEnum
+        Public Shadows Property ClipboardCopyMode As ClipboardCopyModeEnum
         Public Property AllowMerging As AllowMergingEnum
         Public Property DropMode As DropModeEnum
         Public Property AllowFiltering As Boolean
