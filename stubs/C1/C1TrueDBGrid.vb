@@ -314,9 +314,9 @@ Namespace C1.Win.C1TrueDBGrid
                         If Not _table.Columns.Contains(name) Then _table.Columns.Add(name, GetType(Object))
                         c.DataPropertyName = name
                     Next
-                    AutoGenerateColumns = False
-                    MyBase.DataSource = _table
                 End If
+                AutoGenerateColumns = False
+                MyBase.DataSource = _table
                 Return _table
             End If
             Dim list = ListBindingHelper.GetList(src, DataMember)
@@ -326,6 +326,12 @@ Namespace C1.Win.C1TrueDBGrid
             If dv IsNot Nothing Then Return dv.Table
             Return TryCast(list, DataTable)
         End Function
+
+        Friend ReadOnly Property OwnTable As DataTable
+            Get
+                Return _table
+            End Get
+        End Property
 
         Friend Function BoundItem(row As Integer) As Object
             If row < 0 OrElse row >= MyBase.Rows.Count Then Return Nothing
@@ -621,10 +627,14 @@ Namespace C1.Win.C1TrueDBGrid
             Return Table().NewRow()
         End Function
 
-        ''' <summary>Without arguments the grid leaves its data source and keeps an empty table of its own with the same columns.</summary>
+        ''' <summary>Without arguments: a bound grid binds to its data source again (rows and columns stay); an unbound grid
+        ''' starts over with no rows.</summary>
         Public Sub SetDataBinding()
-            If DataSource IsNot Nothing Then MyBase.DataSource = Nothing
-            Table().Rows.Clear()
+            If DataSource Is Nothing OrElse DataSource Is OwnTable Then
+                Table().Rows.Clear()
+            Else
+                Refresh()
+            End If
         End Sub
 
         Public Sub SetDataBinding(dataSource As Object, dataMember As String)
