@@ -4,7 +4,7 @@
 #   ./build.sh start PROGRAM   build, then start CalneLix, DualScreen or updater under Mono (and Xvfb when no display)
 set -euo pipefail
 cd "$(dirname "$0")"
-export MONO_IOMAP=all DOTNET_CLI_TELEMETRY_OPTOUT=1 DOTNET_NOLOGO=1
+export MONO_IOMAP=all LANG=en_US.UTF-8 DOTNET_CLI_TELEMETRY_OPTOUT=1 DOTNET_NOLOGO=1
 
 install() {
   local need=()
