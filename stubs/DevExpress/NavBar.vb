@@ -231,7 +231,7 @@ Namespace DevExpress.XtraNavBar
                     Using b As New SolidBrush(Color.FromArgb(64, 64, 64))
                         g.FillRectangle(b, r)
                     End Using
-                    TextRenderer.DrawText(g, If(grp.Expanded, "▾ ", "▸ ") & grp.Caption, New Font(Font, FontStyle.Bold), Rectangle.Inflate(r, -8, 0), Color.White, TextFormatFlags.VerticalCenter)
+                    TextRenderer.DrawText(g, If(grp.Expanded, "▾ ", "▸ ") & grp.Caption, New Font(Font, FontStyle.Bold), Rectangle.Inflate(r, -8, 0), Color.White, TextFormatFlags.VerticalCenter Or TextFormatFlags.NoPrefix)
                 Else
                     Dim it = CType(kv.Key, NavBarItemLink).Item
                     Dim x = r.X + 12
@@ -240,7 +240,7 @@ Namespace DevExpress.XtraNavBar
                         x += 22
                     End If
                     TextRenderer.DrawText(g, it.Caption, If(it.Appearance.Font, Font), New Rectangle(x, r.Y, r.Right - x, r.Height),
-                                          If(it.Enabled, Color.FromArgb(0, 84, 166), SystemColors.GrayText), TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis)
+                                          If(it.Enabled, Color.FromArgb(0, 84, 166), SystemColors.GrayText), TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis Or TextFormatFlags.NoPrefix)
                 End If
             Next
         End Sub

@@ -215,7 +215,7 @@ Namespace DevExpress.XtraEditors
 
         Private Sub tick_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tick.Tick
             ticks += 1
-            If seen <> version OrElse ticks Mod 10 = 0 Then
+            If seen <> version OrElse (ticks Mod 10 = 0 AndAlso layoutRects.Any(Function(kv) kv.Key.Frames.Count > 1)) Then
                 seen = version
                 Invalidate()
             End If
@@ -300,13 +300,13 @@ Namespace DevExpress.XtraEditors
             g.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias
             Dim textColor = If(AppearanceText.ForeColor.IsEmpty, ForeColor, AppearanceText.ForeColor)
             If ShowText AndAlso Text <> "" Then
-                TextRenderer.DrawText(g, Text, If(AppearanceText.Font, Font), New Point(Gap * 3, Gap), textColor)
+                TextRenderer.DrawText(g, Text, If(AppearanceText.Font, Font), New Point(Gap * 3, Gap), textColor, TextFormatFlags.NoPrefix)
             End If
             If ShowGroupText Then
                 Dim groupFont = If(AppearanceGroupText.Font, New Font(Font.FontFamily, 12))
                 Dim groupColor = If(AppearanceGroupText.ForeColor.IsEmpty, textColor, AppearanceGroupText.ForeColor)
                 For Each kv In groupStarts
-                    TextRenderer.DrawText(g, kv.Key.Text, groupFont, New Point(kv.Value, Gap * 2 + TitleHeight()), groupColor)
+                    TextRenderer.DrawText(g, kv.Key.Text, groupFont, New Point(kv.Value, Gap * 2 + TitleHeight()), groupColor, TextFormatFlags.NoPrefix)
                 Next
             End If
             For Each kv In layoutRects
@@ -384,10 +384,10 @@ Namespace DevExpress.XtraEditors
             If text.IndexOf("<b>", StringComparison.OrdinalIgnoreCase) >= 0 Then style = FontStyle.Bold
             Dim plain = Regex.Replace(text, "<[^>]*>", "").Trim
             Using f As New Font(Font.FontFamily, size, style)
-                Dim sz = TextRenderer.MeasureText(plain, f)
+                Dim sz = TextRenderer.MeasureText(plain, f, Drawing.Size.Empty, TextFormatFlags.NoPrefix)
                 sz.Width = Math.Min(sz.Width, box.Width)
                 Dim at = Place(box, sz, If(textAlign = TileItemContentAlignment.Default, TileItemContentAlignment.BottomLeft, textAlign))
-                TextRenderer.DrawText(g, plain, f, at, fore, TextFormatFlags.EndEllipsis Or TextFormatFlags.NoPadding)
+                TextRenderer.DrawText(g, plain, f, at, fore, TextFormatFlags.EndEllipsis Or TextFormatFlags.NoPadding Or TextFormatFlags.NoPrefix)
             End Using
         End Sub
 

@@ -180,7 +180,7 @@ Namespace DevExpress.XtraSplashScreen
         End Sub
 
         Public Sub ShowWaitForm()
-            If shown IsNot Nothing AndAlso Not shown.IsDisposed Then Throw New InvalidOperationException("The wait form is already shown.")
+            If shown IsNot Nothing AndAlso Not shown.IsDisposed Then Return
             shown = CType(Activator.CreateInstance(formType), Form)
             If parent IsNot Nothing AndAlso parent.Visible Then
                 shown.StartPosition = FormStartPosition.Manual
