@@ -53,9 +53,9 @@ Partial Public NotInheritable Class dbConnection
         CloseSqlConn()
     End Sub
 
-    Public Shared Sub SaveServiceDigonstics(ByVal ServiceID As String, ByVal Diagnostic As String, ByVal Other As String, ByVal DiagDate As DateTime, ByVal UserID As String)
-        Dim strSQL As String = "INSERT INTO ServiceDeptDiagnostic (ServiceID, Diagnostic, Other, DateTime, UserID) VALUES (@ServiceID, @Diagnostic, @Other, @DateTime, @UserID)"
-        SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, strSQL, NewTextParameter("@ServiceID", ServiceID), NewTextParameter("@Diagnostic", Diagnostic), NewTextParameter("@Other", Other), New SqlParameter("@DateTime", DiagDate), NewTextParameter("@UserID", UserID))
+    Public Shared Sub SaveServiceDigonstics(ByVal ServiceID As String, ByVal DiagCode As String, ByVal Other As String, ByVal DiagDate As DateTime, ByVal UserID As String)
+        Dim strSQL As String = "INSERT INTO ServiceDeptDiagnostic (ServiceID, DiagCode, Other, DateTime, UserID) VALUES (@ServiceID, @DiagCode, @Other, @DateTime, @UserID)"
+        SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, strSQL, NewTextParameter("@ServiceID", ServiceID), NewTextParameter("@DiagCode", DiagCode), NewTextParameter("@Other", Other), New SqlParameter("@DateTime", DiagDate), NewTextParameter("@UserID", UserID))
         CloseSqlConn()
     End Sub
 
