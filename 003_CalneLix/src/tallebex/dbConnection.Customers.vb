@@ -22,14 +22,14 @@ Partial Public NotInheritable Class dbConnection
     End Function
 
     Public Shared Function GetZipCodeDetails(ByVal Zip As String) As DataTable
-        Return SqlHelper.ExecuteDataset(SqlConn, CommandType.Text, "SELECT * FROM US_Zip_Codes WHERE zip = @zip", NewTextParameter("@zip", Zip)).Tables(0)
+        Return SqlHelper.ExecuteDataset(SqlConn, CommandType.Text, "SELECT * FROM US_Zip_Codes WHERE ZipCode = @zip", NewTextParameter("@zip", Zip)).Tables(0)
     End Function
 
     ''' <summary>
     ''' A special price of an item for the customer until EndDate.
     ''' </summary>
     Public Shared Sub AddBuyDown(ByVal CustomerID As String, ByVal UPCCode As String, ByVal ItemDescription As String, ByVal Price As Double, ByVal EndDate As DateTime)
-        Dim strSQL As String = "INSERT INTO BuyDown (CustomerID, UPCCode, ItemDescription, Price, EndDate) VALUES (@CustomerID, @UPCCode, @ItemDescription, @Price, @EndDate)"
+        Dim strSQL As String = "INSERT INTO BuyDown (CustomerID, UPCCode, ItemDescription, Amount, Date) VALUES (@CustomerID, @UPCCode, @ItemDescription, @Price, @EndDate)"
         SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, strSQL, NewTextParameter("@CustomerID", CustomerID), NewTextParameter("@UPCCode", UPCCode), NewTextParameter("@ItemDescription", ItemDescription), New SqlParameter("@Price", Price), New SqlParameter("@EndDate", EndDate))
         CloseSqlConn()
     End Sub
@@ -44,7 +44,7 @@ Partial Public NotInheritable Class dbConnection
     ''' parameters.
     ''' </summary>
     Public Shared Sub InsertAuthPurcahser(ByVal CustomerID As String, ByVal Name As String, ByVal Notes As String, ByVal Inactive As Integer)
-        Dim strSQL As String = "INSERT INTO AuthPurchaser (CustomerID, Name, Notes, Inactive) VALUES (@CustomerID, @Name, @Notes, @Inactive)"
+        Dim strSQL As String = "INSERT INTO AuthPurchaser (CustomerID, AuthorizedPurcahser, Notes, Inactive) VALUES (@CustomerID, @Name, @Notes, @Inactive)"
         SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, strSQL, NewTextParameter("@CustomerID", CustomerID), NewTextParameter("@Name", If(Name, "").Replace("''", "'")), NewTextParameter("@Notes", If(Notes, "").Replace("''", "'")), New SqlParameter("@Inactive", Inactive))
         CloseSqlConn()
     End Sub
@@ -54,7 +54,7 @@ Partial Public NotInheritable Class dbConnection
     ''' parameters.
     ''' </summary>
     Public Shared Sub InsertPONumber(ByVal CustID As String, ByVal PONumber As String, ByVal Amount As String, ByVal Notes As String)
-        Dim strSQL As String = "INSERT INTO PONumbers (CustID, PONumber, Amount, Notes, DateCreated) VALUES (@CustID, @PONumber, @Amount, @Notes, GETDATE())"
+        Dim strSQL As String = "INSERT INTO PONumbers (CustomerID, PONumber, Amount, Notes) VALUES (@CustID, @PONumber, @Amount, @Notes)"
         SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, strSQL, NewTextParameter("@CustID", CustID), NewTextParameter("@PONumber", If(PONumber, "").Replace("''", "'")), New SqlParameter("@Amount", Val(If(Amount, "").Replace("''", "'"))), NewTextParameter("@Notes", If(Notes, "").Replace("''", "'")))
         CloseSqlConn()
     End Sub

@@ -51,7 +51,7 @@ Partial Public NotInheritable Class dbConnection
     End Function
 
     Public Shared Sub AddItemToDandHOrder(ByVal OrderID As String, ByVal OrderItemID As String, ByVal Qty As Double, ByVal NewCost As Double, ByVal CurrentCost As Double, ByVal CurrentPrice As Double, ByVal NewPrice As Double)
-        Dim strSQL As String = "INSERT INTO DandHOrder (OrderID, OrderItemID, Qty, NewCost, CurrentCost, CurrentPrice, NewPrice) VALUES (@OrderID, @OrderItemID, @Qty, @NewCost, @CurrentCost, @CurrentPrice, @NewPrice)"
+        Dim strSQL As String = "INSERT INTO DandHOrder (OrderID, OrderItemID, Qty, Cost, OldCost, CurrentPrice, NewPrice) VALUES (@OrderID, @OrderItemID, @Qty, @NewCost, @CurrentCost, @CurrentPrice, @NewPrice)"
         SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, strSQL, NewTextParameter("@OrderID", OrderID), NewTextParameter("@OrderItemID", OrderItemID), New SqlParameter("@Qty", Qty), New SqlParameter("@NewCost", NewCost), _
             New SqlParameter("@CurrentCost", CurrentCost), New SqlParameter("@CurrentPrice", CurrentPrice), New SqlParameter("@NewPrice", NewPrice))
         CloseSqlConn()

@@ -89,7 +89,7 @@ Partial Public NotInheritable Class dbConnection
     End Sub
 
     Public Shared Sub AddPriceChangeHistory(ByVal UPCCode As String, ByVal Price As Double, ByVal Cost As Double, ByVal PriceLevel As String, ByVal DateChanged As DateTime, ByVal UserID As String)
-        InventoryNonQuery("INSERT INTO PriceChangeHistory (UPCCode, Price, Cost, PriceLevel, DateChanged, UserID) VALUES (@UPCCode, @Price, @Cost, @PriceLevel, @DateChanged, @UserID)", _
+        InventoryNonQuery("INSERT INTO PriceChangeHistory (UPCCode, Price, Cost, PriceLevel, Date, UserID) VALUES (@UPCCode, @Price, @Cost, @PriceLevel, @DateChanged, @UserID)", _
             NewTextParameter("@UPCCode", UPCCode), New SqlParameter("@Price", Price), New SqlParameter("@Cost", Cost), NewTextParameter("@PriceLevel", PriceLevel), New SqlParameter("@DateChanged", DateChanged), NewTextParameter("@UserID", UserID))
     End Sub
 
@@ -183,31 +183,31 @@ Partial Public NotInheritable Class dbConnection
         Return InventoryTable("SELECT Inventory.*, CaseSku.Qty FROM CaseSku INNER JOIN Inventory ON CaseSku.UPCCode = Inventory.UPCCode WHERE CaseSku.CaseUPCCode = @CaseUPCCode", NewTextParameter("@CaseUPCCode", CaseUPCCode))
     End Function
 
-    Public Shared Sub AddKitEntry(ByVal MainUPCCode As String, ByVal UPCCode As String, ByVal Qty As String, ByVal DateAdded As DateTime, ByVal Serial As String)
-        InventoryNonQuery("INSERT INTO Kit (MainUPCCode, UPCCode, Qty, DateAdded, Serial) VALUES (@MainUPCCode, @UPCCode, @Qty, @DateAdded, @Serial)", _
-            NewTextParameter("@MainUPCCode", MainUPCCode), NewTextParameter("@UPCCode", UPCCode), New SqlParameter("@Qty", Val(Qty)), New SqlParameter("@DateAdded", DateAdded), NewTextParameter("@Serial", Serial))
+    Public Shared Sub AddKitEntry(ByVal MainUPCCode As String, ByVal UPCCode As String, ByVal Description As String, ByVal DateAdded As DateTime, ByVal Serial As String)
+        InventoryNonQuery("INSERT INTO Kits (MainUPCCode, UPCCODE, Description, DateAdded, Serial) VALUES (@MainUPCCode, @UPCCode, @Description, @DateAdded, @Serial)", _
+            NewTextParameter("@MainUPCCode", MainUPCCode), NewTextParameter("@UPCCode", UPCCode), NewTextParameter("@Description", Description), New SqlParameter("@DateAdded", DateAdded), NewTextParameter("@Serial", Serial))
     End Sub
 
     Public Shared Sub DeleteKitEntry(ByVal MainUPCCode As String, ByVal UPCCode As String)
-        InventoryNonQuery("DELETE FROM Kit WHERE MainUPCCode = @MainUPCCode AND UPCCode = @UPCCode", NewTextParameter("@MainUPCCode", MainUPCCode), NewTextParameter("@UPCCode", UPCCode))
+        InventoryNonQuery("DELETE FROM Kits WHERE MainUPCCode = @MainUPCCode AND UPCCODE = @UPCCode", NewTextParameter("@MainUPCCode", MainUPCCode), NewTextParameter("@UPCCode", UPCCode))
     End Sub
 
     ''' <summary>
     ''' The serial numbers set on the parts of a kit.
     ''' </summary>
     Public Shared Function GetSerialForKit(ByVal MainUPCCode As String) As DataTable
-        Return InventoryTable("SELECT Serial FROM Kit WHERE MainUPCCode = @MainUPCCode AND Serial <> ''", NewTextParameter("@MainUPCCode", MainUPCCode))
+        Return InventoryTable("SELECT Serial FROM Kits WHERE MainUPCCode = @MainUPCCode AND Serial <> ''", NewTextParameter("@MainUPCCode", MainUPCCode))
     End Function
 
     Public Shared Sub AddSerial(ByVal UPCCode As String, ByVal Serial As String, ByVal DateAdded As DateTime)
-        InventoryNonQuery("INSERT INTO Serial (UPCCode, Serial, DateAdded, Sold) VALUES (@UPCCode, @Serial, @DateAdded, 0)", NewTextParameter("@UPCCode", UPCCode), NewTextParameter("@Serial", Serial), New SqlParameter("@DateAdded", DateAdded))
+        InventoryNonQuery("INSERT INTO Serial (UPCCode, SerialID, DateAdded, Sold) VALUES (@UPCCode, @Serial, @DateAdded, 0)", NewTextParameter("@UPCCode", UPCCode), NewTextParameter("@Serial", Serial), New SqlParameter("@DateAdded", DateAdded))
     End Sub
 
     ''' <summary>
     ''' Marks the serial number sold; returns how many rows carried it (0 = unknown serial).
     ''' </summary>
     Public Shared Function UpdateSerialInfo(ByVal Serial As String, ByVal DateSold As DateTime) As Integer
-        Return InventoryNonQuery("UPDATE Serial SET Sold = 1, DateSold = @DateSold WHERE Serial = @Serial", New SqlParameter("@DateSold", DateSold), NewTextParameter("@Serial", Serial))
+        Return InventoryNonQuery("UPDATE Serial SET Sold = 1, DateSold = @DateSold WHERE SerialID = @Serial", New SqlParameter("@DateSold", DateSold), NewTextParameter("@Serial", Serial))
     End Function
 
     Public Shared Function IsSerialized(ByVal UPCCode As String) As Boolean

@@ -28,7 +28,7 @@ Partial Public NotInheritable Class dbConnection
     ''' The account number of the check that paid the invoice, or an empty string.
     ''' </summary>
     Public Shared Function GetCheckAccount(ByVal InvoiceID As String) As String
-        Dim strSQL As String = "SELECT TOP 1 AccountNumber FROM Checks WHERE InvoiceID = @InvoiceID ORDER BY ID DESC"
+        Dim strSQL As String = "SELECT TOP 1 Account FROM Checks WHERE InvoiceID = @InvoiceID ORDER BY ID DESC"
         Dim ds As DataSet = SqlHelper.ExecuteDataset(SqlConn, CommandType.Text, strSQL, NewTextParameter("@InvoiceID", InvoiceID))
         If ds.Tables(0).Rows.Count > 0 Then Return ds.Tables(0).Rows(0)(0).ToString
         Return String.Empty

@@ -17,16 +17,16 @@ Partial Public NotInheritable Class dbConnection
     ''' Starts a new receiving record and returns its ID.
     ''' </summary>
     Public Shared Function GetReceivedID() As Integer
-        Return NewID("INSERT INTO Receiving (DateReceived, RecordStatus) VALUES (GETDATE(), 0)")
+        Return NewID("INSERT INTO Receiving (ReceivedDate, RecordStatus) VALUES (GETDATE(), 0)")
     End Function
 
     ''' <summary>
     ''' The open receiving record of the vendor's purchase order, started when there is none.
     ''' </summary>
     Public Shared Function GetReceivedIDPO(ByVal VendorID As String, ByVal PONumber As String) As Integer
-        Dim dt As DataTable = SqlHelper.ExecuteDataset(SqlConn, CommandType.Text, "SELECT IDReceived FROM Receiving WHERE VendorID = @VendorID AND PONumber = @PONumber AND RecordStatus = 0", NewTextParameter("@VendorID", VendorID), NewTextParameter("@PONumber", PONumber)).Tables(0)
+        Dim dt As DataTable = SqlHelper.ExecuteDataset(SqlConn, CommandType.Text, "SELECT IDReceived FROM Receiving WHERE VendorID = @VendorID AND PO = @PONumber AND RecordStatus = 0", NewTextParameter("@VendorID", VendorID), NewTextParameter("@PONumber", PONumber)).Tables(0)
         If dt.Rows.Count > 0 Then Return CInt(dt.Rows(0)(0))
-        Return NewID("INSERT INTO Receiving (DateReceived, VendorID, PONumber, RecordStatus) VALUES (GETDATE(), @VendorID, @PONumber, 0)", NewTextParameter("@VendorID", VendorID), NewTextParameter("@PONumber", PONumber))
+        Return NewID("INSERT INTO Receiving (ReceivedDate, VendorID, PO, RecordStatus) VALUES (GETDATE(), @VendorID, @PONumber, 0)", NewTextParameter("@VendorID", VendorID), NewTextParameter("@PONumber", PONumber))
     End Function
 
     ''' <summary>
@@ -65,7 +65,7 @@ Partial Public NotInheritable Class dbConnection
     ''' Writes the receiving header; RecordStatus 1 = received into stock, 0 = saved only.
     ''' </summary>
     Public Shared Sub UpdateReceiving(ByVal IDReceived As String, ByVal DateReceived As DateTime, ByVal PONumber As String, ByVal RecordStatus As Integer, ByVal Qty As String, ByVal Price As Double, ByVal Cost As Double, ByVal Cost2 As Double, ByVal UserID As String, ByVal VendorName As String, ByVal BOL As String, ByVal Carrier As String, ByVal BOLDate As String)
-        Dim strSQL As String = "UPDATE Receiving SET DateReceived = @DateReceived, PONumber = @PONumber, RecordStatus = @RecordStatus, QTY = @QTY, Price = @Price, Cost = @Cost, Cost2 = @Cost2, UserID = @UserID, VendorName = @VendorName, BOL = @BOL, Carrier = @Carrier, BOLDate = @BOLDate WHERE IDReceived = @IDReceived"
+        Dim strSQL As String = "UPDATE Receiving SET ReceivedDate = @DateReceived, PO = @PONumber, RecordStatus = @RecordStatus, ItemQty = @QTY, Total = @Price, Cost = @Cost, Cost2 = @Cost2, UserID = @UserID, VendorName = @VendorName, BOL = @BOL, Carrier = @Carrier, BOLDate = @BOLDate WHERE IDReceived = @IDReceived"
         SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, strSQL, New SqlParameter("@DateReceived", DateReceived), NewTextParameter("@PONumber", PONumber), New SqlParameter("@RecordStatus", RecordStatus), New SqlParameter("@QTY", Val(Qty)), _
             New SqlParameter("@Price", Price), New SqlParameter("@Cost", Cost), New SqlParameter("@Cost2", Cost2), NewTextParameter("@UserID", UserID), NewTextParameter("@VendorName", VendorName), NewTextParameter("@BOL", BOL), _
             NewTextParameter("@Carrier", Carrier), NewTextParameter("@BOLDate", BOLDate), NewTextParameter("@IDReceived", IDReceived))
@@ -118,7 +118,7 @@ Partial Public NotInheritable Class dbConnection
     ''' Writes the purchase order's totals when it is saved.
     ''' </summary>
     Public Shared Sub UpdatePO(ByVal OrderID As String, ByVal UserID As String, ByVal OrderDate As DateTime, ByVal SubTotal As Double, ByVal Tax As Double, ByVal Total As Double, ByVal VendorID As String, ByVal ItemQty As Double, ByVal Comments As String, ByVal PONumber As String)
-        Dim strSQL As String = "UPDATE PurchaseOrder SET UserID = @UserID, OrderDate = @OrderDate, OrderSubTotal = @SubTotal, OrderTax = @Tax, OrderTotal = @Total, VendorID = @VendorID, ItemQty = @ItemQty, Comments = @Comments, PONumber = @PONumber WHERE InvoiceID = @OrderID"
+        Dim strSQL As String = "UPDATE PurchaseOrder SET UserID = @UserID, OrderDate = @OrderDate, OrderSubTotal = @SubTotal, OrderTax = @Tax, OrderTotal = @Total, VendorID = @VendorID, ItemQty = @ItemQty, Comments = @Comments, PO = @PONumber WHERE InvoiceID = @OrderID"
         SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, strSQL, OrderParameters(OrderID, UserID, OrderDate, SubTotal, Tax, Total, "@VendorID", VendorID, ItemQty, Comments, PONumber))
         CloseSqlConn()
     End Sub

@@ -99,12 +99,13 @@ Partial Public NotInheritable Class dbConnection
     End Function
 
     ''' <summary>
-    ''' Puts a house-account sale on the customer's bill.
+    ''' Puts a house-account sale on the customer's bill. PONumber, Notes and AmountPaid (the
+    ''' register passes none yet) have no column in BillingInvoices.
     ''' </summary>
     Public Shared Sub AddBillingInvoice(ByVal CustID As Integer, ByVal OrderID As String, ByVal PONumber As String, ByVal Amount As Double, ByVal CreatedDate As DateTime, ByVal DueDate As DateTime, ByVal DaysLate As String, ByVal PaidInFull As Integer, ByVal Notes As String, ByVal Status As String, ByVal AmountPaid As Double)
-        Dim strSQL As String = "INSERT INTO BillingInvoices (CustID, OrderID, PONumber, Amount, CreatedDate, DueDate, DaysLate, PaidInFull, Notes, [status], AmountPaid) VALUES (@CustID, @OrderID, @PONumber, @Amount, @CreatedDate, @DueDate, @DaysLate, @PaidInFull, @Notes, @Status, @AmountPaid)"
-        SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, strSQL, New SqlParameter("@CustID", CustID), NewTextParameter("@OrderID", OrderID), NewTextParameter("@PONumber", PONumber), New SqlParameter("@Amount", Amount), New SqlParameter("@CreatedDate", CreatedDate), _
-            New SqlParameter("@DueDate", DueDate), NewTextParameter("@DaysLate", DaysLate), New SqlParameter("@PaidInFull", PaidInFull), NewTextParameter("@Notes", Notes), NewTextParameter("@Status", Status), New SqlParameter("@AmountPaid", AmountPaid))
+        Dim strSQL As String = "INSERT INTO BillingInvoices (CustID, OrderID, Amount, CreatedDate, DueDate, DaysLate, PaidInFull, [status]) VALUES (@CustID, @OrderID, @Amount, @CreatedDate, @DueDate, @DaysLate, @PaidInFull, @Status)"
+        SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, strSQL, New SqlParameter("@CustID", CustID), NewTextParameter("@OrderID", OrderID), New SqlParameter("@Amount", Amount), New SqlParameter("@CreatedDate", CreatedDate), _
+            New SqlParameter("@DueDate", DueDate), NewTextParameter("@DaysLate", DaysLate), New SqlParameter("@PaidInFull", PaidInFull), NewTextParameter("@Status", Status))
         CloseSqlConn()
     End Sub
 

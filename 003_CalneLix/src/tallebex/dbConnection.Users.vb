@@ -100,12 +100,12 @@ Partial Public NotInheritable Class dbConnection
     ''' Status 1 = a user is signed in at the register, 0 = signed out or paused.
     ''' </summary>
     Public Shared Sub UpdateRegisterStatus(ByVal Status As Integer, ByVal TerminalId As String)
-        SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, "UPDATE Terminal SET Status = @Status WHERE TerminalId = @TerminalId", New SqlParameter("@Status", Status), NewTextParameter("@TerminalId", TerminalId))
+        SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, "UPDATE Terminal SET Online = @Status WHERE ID = @TerminalId", New SqlParameter("@Status", Status), NewTextParameter("@TerminalId", TerminalId))
         CloseSqlConn()
     End Sub
 
     Public Shared Function GetTerminals() As DataTable
-        Return SqlHelper.ExecuteDataset(SqlConn, CommandType.Text, "SELECT TerminalId, TerminalName, IPAddress FROM Terminal ORDER BY TerminalId").Tables(0)
+        Return SqlHelper.ExecuteDataset(SqlConn, CommandType.Text, "SELECT ID AS TerminalId, TerminalName, IPAddress FROM Terminal ORDER BY ID").Tables(0)
     End Function
 
     ''' <summary>
@@ -116,9 +116,9 @@ Partial Public NotInheritable Class dbConnection
     Public Shared Sub UpdateTerminalWithIP(ByVal TerminalId As Integer, ByVal IPAddress As String, ByVal Active As Integer, ByVal TerminalName As String)
         Dim name As String = If(TerminalName, String.Empty).Replace("''", "'")
         Dim pars As SqlParameter() = {New SqlParameter("@TerminalId", TerminalId), NewTextParameter("@IPAddress", IPAddress), New SqlParameter("@Active", Active), NewTextParameter("@TerminalName", name)}
-        If SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, "UPDATE Terminal SET IPAddress = @IPAddress, Active = @Active, TerminalName = @TerminalName WHERE TerminalId = @TerminalId", pars) = 0 Then
+        If SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, "UPDATE Terminal SET IPAddress = @IPAddress, Online = @Active, TerminalName = @TerminalName WHERE ID = @TerminalId", pars) = 0 Then
             pars = {New SqlParameter("@TerminalId", TerminalId), NewTextParameter("@IPAddress", IPAddress), New SqlParameter("@Active", Active), NewTextParameter("@TerminalName", name)}
-            SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, "INSERT INTO Terminal (TerminalId, TerminalName, IPAddress, Active, Status, HasMessage) VALUES (@TerminalId, @TerminalName, @IPAddress, @Active, 0, 0)", pars)
+            SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, "SET IDENTITY_INSERT Terminal ON; INSERT INTO Terminal (ID, TerminalName, IPAddress, Online) VALUES (@TerminalId, @TerminalName, @IPAddress, @Active); SET IDENTITY_INSERT Terminal OFF", pars)
         End If
         CloseSqlConn()
     End Sub
@@ -127,18 +127,17 @@ Partial Public NotInheritable Class dbConnection
     ''' The newest message waiting for the terminal, or an empty string.
     ''' </summary>
     Public Shared Function GetTerminalMessage(ByVal TerminalId As String) As String
-        Dim strSQL As String = "SELECT TOP 1 Message FROM TerminalMessage WHERE TerminalId = @TerminalId ORDER BY ID DESC"
+        Dim strSQL As String = "SELECT TOP 1 Message FROM TerminalMessage WHERE Terminal = @TerminalId ORDER BY ID DESC"
         Dim ds As DataSet = SqlHelper.ExecuteDataset(SqlConn, CommandType.Text, strSQL, NewTextParameter("@TerminalId", TerminalId))
         If ds.Tables(0).Rows.Count > 0 Then Return ds.Tables(0).Rows(0)(0).ToString
         Return String.Empty
     End Function
 
     ''' <summary>
-    ''' Removes the terminal's messages once they were shown, and clears its message flag.
+    ''' Removes the terminal's messages once they were shown.
     ''' </summary>
     Public Shared Sub DeleteTerminalMessage(ByVal TerminalId As String)
-        SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, "DELETE FROM TerminalMessage WHERE TerminalId = @TerminalId", NewTextParameter("@TerminalId", TerminalId))
-        SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, "UPDATE Terminal SET HasMessage = 0 WHERE TerminalId = @TerminalId", NewTextParameter("@TerminalId", TerminalId))
+        SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, "DELETE FROM TerminalMessage WHERE Terminal = @TerminalId", NewTextParameter("@TerminalId", TerminalId))
         CloseSqlConn()
     End Sub
 
@@ -152,16 +151,16 @@ Partial Public NotInheritable Class dbConnection
     ''' parameter.
     ''' </summary>
     Public Shared Sub InsertTerminalMessage(ByVal TerminalId As String, ByVal Message As String)
-        Dim strSQL As String = "INSERT INTO TerminalMessage (TerminalId, Message, DateTime) VALUES (@TerminalId, @Message, GETDATE())"
+        Dim strSQL As String = "INSERT INTO TerminalMessage (Terminal, Message, Shown) VALUES (@TerminalId, @Message, 1)"
         SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, strSQL, NewTextParameter("@TerminalId", TerminalId), NewTextParameter("@Message", If(Message, String.Empty).Replace("''", "'")))
         CloseSqlConn()
     End Sub
 
     ''' <summary>
-    ''' Flags the terminal so it shows its message at the next sign-in.
+    ''' Marks the terminal's messages as waiting to be shown.
     ''' </summary>
     Public Shared Sub UpdateTerminalMessage(ByVal TerminalId As String)
-        SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, "UPDATE Terminal SET HasMessage = 1 WHERE TerminalId = @TerminalId", NewTextParameter("@TerminalId", TerminalId))
+        SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, "UPDATE TerminalMessage SET Shown = 0 WHERE Terminal = @TerminalId", NewTextParameter("@TerminalId", TerminalId))
         CloseSqlConn()
     End Sub
 

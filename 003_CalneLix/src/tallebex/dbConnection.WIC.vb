@@ -71,7 +71,7 @@ Partial Public NotInheritable Class dbConnection
     ''' Queues a WIC check serial number for upload.
     ''' </summary>
     Public Shared Sub InsertToWICFTP(ByVal SerialNumber As String)
-        SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, "INSERT INTO WICFTP (SerialNumber, DateAdded, Uploaded) VALUES (@SerialNumber, GETDATE(), 0)", NewTextParameter("@SerialNumber", SerialNumber))
+        SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, "INSERT INTO WICFTP (SerialNumber, DateAdded, Sent) VALUES (@SerialNumber, GETDATE(), 0)", NewTextParameter("@SerialNumber", SerialNumber))
         CloseSqlConn()
     End Sub
 
@@ -84,7 +84,7 @@ Partial Public NotInheritable Class dbConnection
     ''' Marks the serial number uploaded.
     ''' </summary>
     Public Shared Sub UpdateWICFTP(ByVal Id As Integer)
-        SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, "UPDATE WICFTP SET Uploaded = 1, DateUploaded = GETDATE() WHERE Id = @Id", New SqlParameter("@Id", Id))
+        SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, "UPDATE WICFTP SET Sent = 1 WHERE Id = @Id", New SqlParameter("@Id", Id))
         CloseSqlConn()
     End Sub
 

@@ -38,7 +38,7 @@ Partial Public NotInheritable Class dbConnection
     ''' Writes the work order's totals when it is saved.
     ''' </summary>
     Public Shared Sub UpdateWorkOrder(ByVal OrderID As String, ByVal UserID As String, ByVal OrderDate As DateTime, ByVal SubTotal As Double, ByVal Tax As Double, ByVal Total As Double, ByVal CustomerID As String, ByVal ItemQty As Double, ByVal Comments As String, ByVal PONumber As String)
-        Dim strSQL As String = "UPDATE WorkOrder SET UserID = @UserID, OrderDate = @OrderDate, OrderSubTotal = @SubTotal, OrderTax = @Tax, OrderTotal = @Total, CustomerID = @CustomerID, ItemQty = @ItemQty, Comments = @Comments, PONumber = @PONumber WHERE InvoiceID = @OrderID"
+        Dim strSQL As String = "UPDATE WorkOrder SET UserID = @UserID, OrderDate = @OrderDate, OrderSubTotal = @SubTotal, OrderTax = @Tax, OrderTotal = @Total, CustomerID = @CustomerID, ItemQty = @ItemQty, Comments = @Comments, PO = @PONumber WHERE InvoiceID = @OrderID"
         SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, strSQL, OrderParameters(OrderID, UserID, OrderDate, SubTotal, Tax, Total, "@CustomerID", CustomerID, ItemQty, Comments, PONumber))
         CloseSqlConn()
     End Sub
