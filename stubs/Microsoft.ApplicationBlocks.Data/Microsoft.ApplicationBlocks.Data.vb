@@ -1,1 +1,123 @@
 ' Stand-in for the Microsoft Data Access Application Block (SqlHelper), doing the work through System.Data.SqlClient: only the members the project calls or its designer files set.
+Imports System.Data.SqlClient
+
+Namespace Microsoft.ApplicationBlocks.Data
+
+    ''' <summary>Runs one command on a connection string, an open or closed connection, or a transaction.</summary>
+    Public NotInheritable Class SqlHelper
+        Private Sub New()
+        End Sub
+
+        Public Shared Function ExecuteNonQuery(connectionString As String, commandType As CommandType, commandText As String, ParamArray commandParameters As SqlParameter()) As Integer
+            Using connection As New SqlConnection(connectionString)
+                Return ExecuteNonQuery(connection, commandType, commandText, commandParameters)
+            End Using
+        End Function
+
+        Public Shared Function ExecuteNonQuery(connection As SqlConnection, commandType As CommandType, commandText As String, ParamArray commandParameters As SqlParameter()) As Integer
+            Return Run(connection, Nothing, commandType, commandText, commandParameters, Function(cmd) cmd.ExecuteNonQuery())
+        End Function
+
+        Public Shared Function ExecuteNonQuery(transaction As SqlTransaction, commandType As CommandType, commandText As String, ParamArray commandParameters As SqlParameter()) As Integer
+            Return Run(transaction.Connection, transaction, commandType, commandText, commandParameters, Function(cmd) cmd.ExecuteNonQuery())
+        End Function
+
+        Public Shared Function ExecuteDataset(connectionString As String, commandType As CommandType, commandText As String, ParamArray commandParameters As SqlParameter()) As DataSet
+            Using connection As New SqlConnection(connectionString)
+                Return ExecuteDataset(connection, commandType, commandText, commandParameters)
+            End Using
+        End Function
+
+        Public Shared Function ExecuteDataset(connection As SqlConnection, commandType As CommandType, commandText As String, ParamArray commandParameters As SqlParameter()) As DataSet
+            Return Run(connection, Nothing, commandType, commandText, commandParameters, AddressOf Fill)
+        End Function
+
+        Public Shared Function ExecuteDataset(transaction As SqlTransaction, commandType As CommandType, commandText As String, ParamArray commandParameters As SqlParameter()) As DataSet
+            Return Run(transaction.Connection, transaction, commandType, commandText, commandParameters, AddressOf Fill)
+        End Function
+
+        Public Shared Function ExecuteScalar(connectionString As String, commandType As CommandType, commandText As String, ParamArray commandParameters As SqlParameter()) As Object
+            Using connection As New SqlConnection(connectionString)
+                Return ExecuteScalar(connection, commandType, commandText, commandParameters)
+            End Using
+        End Function
+
+        Public Shared Function ExecuteScalar(connection As SqlConnection, commandType As CommandType, commandText As String, ParamArray commandParameters As SqlParameter()) As Object
+            Return Run(connection, Nothing, commandType, commandText, commandParameters, Function(cmd) cmd.ExecuteScalar())
+        End Function
+
+        Public Shared Function ExecuteScalar(transaction As SqlTransaction, commandType As CommandType, commandText As String, ParamArray commandParameters As SqlParameter()) As Object
+            Return Run(transaction.Connection, transaction, commandType, commandText, commandParameters, Function(cmd) cmd.ExecuteScalar())
+        End Function
+
+        ''' <summary>The reader owns the connection it opened: closing the reader closes it.</summary>
+        Public Shared Function ExecuteReader(connectionString As String, commandType As CommandType, commandText As String, ParamArray commandParameters As SqlParameter()) As SqlDataReader
+            Dim connection As New SqlConnection(connectionString)
+            Try
+                Return ExecuteReader(connection, commandType, commandText, commandParameters)
+            Catch
+                connection.Dispose()
+                Throw
+            End Try
+        End Function
+
+        Public Shared Function ExecuteReader(connection As SqlConnection, commandType As CommandType, commandText As String, ParamArray commandParameters As SqlParameter()) As SqlDataReader
+            Dim opened = connection.State <> ConnectionState.Open
+            If opened Then connection.Open()
+            Try
+                Using cmd = Prepare(connection, Nothing, commandType, commandText, commandParameters)
+                    Dim reader = cmd.ExecuteReader(If(opened, CommandBehavior.CloseConnection, CommandBehavior.Default))
+                    cmd.Parameters.Clear()
+                    Return reader
+                End Using
+            Catch
+                If opened Then connection.Close()
+                Throw
+            End Try
+        End Function
+
+        Public Shared Function ExecuteReader(transaction As SqlTransaction, commandType As CommandType, commandText As String, ParamArray commandParameters As SqlParameter()) As SqlDataReader
+            Using cmd = Prepare(transaction.Connection, transaction, commandType, commandText, commandParameters)
+                Dim reader = cmd.ExecuteReader()
+                cmd.Parameters.Clear()
+                Return reader
+            End Using
+        End Function
+
+        Private Shared Function Fill(cmd As SqlCommand) As DataSet
+            Dim ds As New DataSet
+            Using adapter As New SqlDataAdapter(cmd)
+                adapter.Fill(ds)
+            End Using
+            Return ds
+        End Function
+
+        ''' <summary>Opens a closed connection for the one command and closes it again afterwards.</summary>
+        Private Shared Function Run(Of T)(connection As SqlConnection, transaction As SqlTransaction, commandType As CommandType, commandText As String, commandParameters As SqlParameter(), work As Func(Of SqlCommand, T)) As T
+            Dim opened = connection.State <> ConnectionState.Open
+            If opened Then connection.Open()
+            Try
+                Using cmd = Prepare(connection, transaction, commandType, commandText, commandParameters)
+                    Dim result = work(cmd)
+                    cmd.Parameters.Clear()
+                    Return result
+                End Using
+            Finally
+                If opened Then connection.Close()
+            End Try
+        End Function
+
+        ''' <summary>A command with its parameters; a parameter left Nothing is sent as NULL.</summary>
+        Private Shared Function Prepare(connection As SqlConnection, transaction As SqlTransaction, commandType As CommandType, commandText As String, commandParameters As SqlParameter()) As SqlCommand
+            Dim cmd As New SqlCommand(commandText, connection, transaction) With {.CommandType = commandType}
+            If commandParameters IsNot Nothing Then
+                For Each p In commandParameters
+                    If p Is Nothing Then Continue For
+                    If p.Value Is Nothing AndAlso (p.Direction = ParameterDirection.Input OrElse p.Direction = ParameterDirection.InputOutput) Then p.Value = DBNull.Value
+                    cmd.Parameters.Add(p)
+                Next
+            End If
+            Return cmd
+        End Function
+    End Class
+End Namespace
