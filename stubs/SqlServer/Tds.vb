@@ -472,7 +472,7 @@ Friend Class TokenWriter
             Case "real" : Bytes(BitConverter.GetBytes(CSng(v)))
             Case "money", "smallmoney"
                 Dim units = CLng(Math.Round(CDec(v) * 10000D))
-                If c.Size = 4 Then Int(CInt(units)) Else Int(CInt(units >> 32)) : Int(CInt(units And &HFFFFFFFFL))
+                If c.Size = 4 Then Int(CInt(units)) Else Int(CInt(units >> 32)) : Bytes(BitConverter.GetBytes(CUInt(units And &HFFFFFFFFL)))
             Case "decimal"
                 Dim d = Decimal.Round(CDec(v), c.Scale)
                 Dim bits = Decimal.GetBits(Decimal.Truncate(Math.Abs(d) * CDec(10 ^ c.Scale)))

@@ -228,7 +228,7 @@ Friend Class Translator
                     Return i
                 End If
                 If u = "SET" Then sawSet = True
-                If u = "VALUES" OrElse u = "SELECT" Then sawRows = True
+                If u = "VALUES" OrElse u = "SELECT" OrElse (first = "WITH" AndAlso StartWords.Contains(u)) Then sawRows = True
             End If
             prev = x
         Next
@@ -236,10 +236,12 @@ Friend Class Translator
     End Function
 
     Private Shared Function Continues(first As String, u As String, prev As Token, sawSet As Boolean, sawRows As Boolean) As Boolean
-        If prev.Is("ON", "DELETE", "UPDATE") Then Return True ' ON DELETE, ON UPDATE, ON DELETE SET NULL
+        If (prev.Is("ON") AndAlso (u = "DELETE" OrElse u = "UPDATE")) OrElse (prev.Is("DELETE", "UPDATE") AndAlso u = "SET") Then Return True ' ON DELETE SET NULL
+        If first = "WITH" AndAlso Not sawRows AndAlso {"SELECT", "INSERT", "UPDATE", "DELETE"}.Contains(u) Then Return True ' the statement after a CTE
         Select Case u
             Case "SELECT" : Return prev.Is("UNION", "ALL", "EXCEPT", "INTERSECT", "AS") OrElse (first = "INSERT" AndAlso Not sawRows)
             Case "SET" : Return first = "UPDATE" AndAlso Not sawSet
+            Case "IF" : Return prev.Is("TABLE", "VIEW", "INDEX", "DATABASE") ' DROP TABLE IF EXISTS
         End Select
         Return False
     End Function
