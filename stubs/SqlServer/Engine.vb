@@ -48,14 +48,18 @@ Public Class Engine
     Private Shared _lastTransaction As Long
     Private ReadOnly _folder As String
     Private ReadOnly _loginDatabase As String
+    Private ReadOnly _scripts As String
     Private _db As SqliteConnection
     Private _schema As Dictionary(Of String, List(Of String())) ' table: {column, declared type, "1" for the identity}
+    Private _textColumns As HashSet(Of String)
     Private _transaction As Long
     Public ReadOnly Property Database As String
     Public ReadOnly Property TranCount As Integer
 
-    Public Sub New(folder As String, database As String)
+    ''' <summary>A new database runs the scripts named after it in the scripts folder (POS.sql, POS.*.sql), in name order.</summary>
+    Public Sub New(folder As String, database As String, scripts As String)
         _folder = folder
+        _scripts = scripts
         _loginDatabase = database
         Open(database)
     End Sub
@@ -65,13 +69,19 @@ Public Class Engine
         If database = "" OrElse database.IndexOfAny(Path.GetInvalidFileNameChars()) >= 0 OrElse database.StartsWith(".") Then
             Throw New SqlServerError(911, "Database '" & database & "' does not exist.")
         End If
-        Dim db As New SqliteConnection("Data Source=" & Path.Combine(_folder, database & ".db"))
+        Dim file = Path.Combine(_folder, database & ".db")
+        Dim isNew = Not IO.File.Exists(file)
+        Dim db As New SqliteConnection("Data Source=" & file)
         db.Open()
         If _db IsNot Nothing Then _db.Dispose()
         _db = db
         _Database = database
         _schema = Nothing
         Exec("PRAGMA busy_timeout = 10000")
+        If Not isNew OrElse _scripts Is Nothing OrElse Not Directory.Exists(_scripts) Then Return
+        For Each script In Directory.GetFiles(_scripts, database & ".sql").Concat(Directory.GetFiles(_scripts, database & ".*.sql")).OrderBy(Function(f) f, StringComparer.Ordinal)
+            Execute(IO.File.ReadAllText(script), Nothing)
+        Next
     End Sub
 
     Public Sub Close()
@@ -400,14 +410,16 @@ Public Class Engine
             result(CStr(table(0))) = Query("PRAGMA table_info(""" & CStr(table(0)).Replace("""", """""") & """)", Nothing).Rows.Select(
                 Function(c) New String() {CStr(c(1)), CStr(c(2)), If(auto AndAlso CLng(c(5)) = 1 AndAlso CStr(c(2)).ToUpperInvariant() = "INTEGER", "1", "")}).ToList()
         Next
+        Dim columns = result.Values.SelectMany(Function(cols) cols).GroupBy(Function(c) c(0), StringComparer.OrdinalIgnoreCase)
+        _textColumns = New HashSet(Of String)(columns.Where(Function(g) g.All(Function(c) If(MapType(c(1)), New Column("", 0)).Kind = "nvarchar")).Select(Function(g) g.Key), StringComparer.OrdinalIgnoreCase)
         _schema = result
         Return result
     End Function
 
     ''' <summary>True when a column of that name holds text in some table and numbers in none (for "+" between strings).</summary>
     Public Function IsTextColumn(name As String) As Boolean
-        Dim kinds = Schema().Values.SelectMany(Function(cols) cols).Where(Function(c) c(0).Equals(name, StringComparison.OrdinalIgnoreCase)).Select(Function(c) If(MapType(c(1)), New Column("", 0)).Kind).ToList()
-        Return kinds.Count > 0 AndAlso kinds.All(Function(k) k = "nvarchar")
+        Schema()
+        Return _textColumns.Contains(name)
     End Function
 
     ''' <summary>The columns of a table other than its identity column; Nothing when it has none.</summary>

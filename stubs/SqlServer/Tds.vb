@@ -10,10 +10,12 @@ Public Class Server
     Private ReadOnly _listener As TcpListener
     Public ReadOnly Property Folder As String
     Public ReadOnly Property Port As Integer
+    Private ReadOnly _scripts As String
 
-    ''' <summary>Starts listening; port 0 takes a free port (see Port).</summary>
-    Public Sub New(port As Integer, folder As String)
+    ''' <summary>Starts listening; port 0 takes a free port (see Port). A new database runs its scripts from the scripts folder.</summary>
+    Public Sub New(port As Integer, folder As String, Optional scripts As String = Nothing)
         Me.Folder = Path.GetFullPath(folder)
+        _scripts = scripts
         Directory.CreateDirectory(Me.Folder)
         _listener = New TcpListener(IPAddress.Loopback, port)
         _listener.Start()
@@ -25,7 +27,7 @@ Public Class Server
     Private Sub AcceptLoop()
         Try
             Do
-                Dim session As New TdsSession(_listener.AcceptTcpClient(), Folder)
+                Dim session As New TdsSession(_listener.AcceptTcpClient(), Folder, _scripts)
                 Dim t As New Thread(AddressOf session.Run) With {.IsBackground = True}
                 t.Start()
             Loop
@@ -47,14 +49,16 @@ Friend Class TdsSession
     Private ReadOnly _client As TcpClient
     Private ReadOnly _stream As Stream
     Private ReadOnly _folder As String
+    Private ReadOnly _scripts As String
     Private ReadOnly _spid As Integer = Interlocked.Increment(_lastSpid)
     Private _packetSize As Integer = 4096
     Private _engine As Engine
 
-    Public Sub New(client As TcpClient, folder As String)
+    Public Sub New(client As TcpClient, folder As String, scripts As String)
         _client = client
         _stream = client.GetStream()
         _folder = folder
+        _scripts = scripts
     End Sub
 
     Public Sub Run()
@@ -68,15 +72,23 @@ Friend Class TdsSession
                     _engine.Reset()
                     w.EnvChange(18, New Byte() {}, New Byte() {})
                 End If
-                Select Case type
-                    Case &H12 : PreLogin(w)
-                    Case &H10 : Login(msg, w)
-                    Case 1 : Batch(msg, w)
-                    Case 3 : Rpc(msg, w)
-                    Case &HE : TransactionRequest(msg, w)
-                    Case 6 : w.Done(&HFD, &H20, 0, 0)
-                    Case Else : Exit Do
-                End Select
+                Try
+                    Select Case type
+                        Case &H12 : PreLogin(w)
+                        Case &H10 : Login(msg, w)
+                        Case 1 : Batch(msg, w)
+                        Case 3 : Rpc(msg, w)
+                        Case &HE : TransactionRequest(msg, w)
+                        Case 6 : w.Done(&HFD, &H20, 0, 0)
+                        Case Else : Exit Do
+                    End Select
+                Catch ex As Exception When Not TypeOf ex Is IOException
+                    ' A request the stand-in cannot serve is answered as an error; the connection stays.
+                    Console.Error.WriteLine("TDS request failed: " & ex.ToString())
+                    w = New TokenWriter
+                    w.ErrorToken(If(type = &H10, 4060, 50000), If(type = &H10, "Cannot open the database requested by the login: " & ex.Message, ex.Message))
+                    w.Done(&HFD, 2, 0, 0)
+                End Try
                 Send(w.ToArray())
             Loop
         Catch ex As IOException
@@ -147,7 +159,7 @@ Friend Class TdsSession
         Dim text = Function(at As Integer) Encoding.Unicode.GetString(msg, BitConverter.ToUInt16(msg, at), BitConverter.ToUInt16(msg, at + 2) * 2)
         _packetSize = Math.Max(512, Math.Min(32767, BitConverter.ToInt32(msg, 8)))
         Dim database = text(68)
-        _engine = New Engine(_folder, If(database = "", "master", database))
+        _engine = New Engine(_folder, If(database = "", "master", database), _scripts)
         w.EnvChange(1, _engine.Database, "master")
         w.EnvChange(7, Collation, New Byte() {})
         w.EnvChange(2, "us_english", "")

@@ -330,10 +330,10 @@ Friend Class Translator
         Select Case t.Kind
             Case TokKind.Space : Return New Piece(" ", t, False)
             Case TokKind.Name : Return New Piece(Q(t.Text), t, _engine.IsTextColumn(t.Text))
-            Case TokKind.Str : Return New Piece(Lit(NormalizeDate(t.Text)), t, True)
+            Case TokKind.Str : Return New Piece(Lit(NormalizeDate(t.Text)), t, Not IsNumber(t.Text))
             Case TokKind.Param
                 Dim key = _params.Keys.FirstOrDefault(Function(k) k.Equals(t.Text, StringComparison.OrdinalIgnoreCase))
-                Return New Piece(If(key, t.Text), t, key IsNot Nothing AndAlso TypeOf _params(key) Is String)
+                Return New Piece(If(key, t.Text), t, key IsNot Nothing AndAlso TypeOf _params(key) Is String AndAlso Not IsNumber(CStr(_params(key))))
             Case TokKind.Word
                 Select Case t.Upper
                     Case "@@IDENTITY" : Return New Piece("last_insert_rowid()", t, False)
@@ -349,6 +349,11 @@ Friend Class Translator
                 Return New Piece(t.Text, t, Not Keywords.Contains(t.Upper) AndAlso _engine.IsTextColumn(t.Text))
         End Select
         Return New Piece(t.Text, t, False)
+    End Function
+
+    ''' <summary>A text that SQL Server turns into a number next to a numeric operand ("5.25" in Balance + '5.25').</summary>
+    Private Shared Function IsNumber(s As String) As Boolean
+        Return Regex.IsMatch(s, "^\s*[-+]?\d+(\.\d*)?\s*$")
     End Function
 
     ''' <summary>Dates written as M/d/yyyy or yyyy-MM-dd become the stored form yyyy-MM-dd HH:mm:ss, so they compare as text.</summary>
