@@ -212,6 +212,8 @@ Public Class Engine
                 o.ErrorNumber = 515 : o.ErrorText = "Cannot insert the value NULL (" & text & ")."
             ElseIf text.Contains("already exists") Then
                 o.ErrorNumber = 2714 : o.ErrorText = "There is already an object with that name (" & text & ")."
+            ElseIf text.Contains("Insufficient parameters") Then
+                o.ErrorNumber = 137 : o.ErrorText = "Must declare the scalar variable (" & text & ")."
             ElseIf text.Contains("syntax error") Then
                 o.ErrorNumber = 102 : o.ErrorText = "Incorrect syntax (" & text & ")."
             End If
@@ -260,6 +262,8 @@ Public Class Engine
                     c.Name = If(Regex.IsMatch(names(i), "[()'+*/|=<>-]|^[\d.]+$"), "", names(i))
                     For Each row In rows
                         row(i) = ToKind(row(i), c)
+                        ' SQLite keeps longer values than declared; those go as max types.
+                        If (TypeOf row(i) Is String AndAlso CStr(row(i)).Length > 4000) OrElse (TypeOf row(i) Is Byte() AndAlso CType(row(i), Byte()).Length > 8000) Then c.Size = -1
                     Next
                     columns.Add(c)
                 Next
