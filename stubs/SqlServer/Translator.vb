@@ -437,10 +437,9 @@ Friend Class Translator
         Return name & "(" & inner & ")"
     End Function
 
+    ''' <summary>The table or column named by a literal such as N'[dbo].[KDS]'.</summary>
     Private Function BareName(r As Integer()) As String
-        Dim s = Raw(r).Trim("'"c)
-        If _t(r(0)).Kind = TokKind.Str Then s = _t(NextSig(_t, r(0), r(1))).Text
-        s = s.Replace("[", "").Replace("]", "")
+        Dim s = Raw(r).Replace("[", "").Replace("]", "")
         Return s.Substring(s.LastIndexOf("."c) + 1)
     End Function
 
