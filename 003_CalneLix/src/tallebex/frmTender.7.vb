@@ -294,7 +294,7 @@ Partial Public Class frmTender
         Try
             If (C1Report1.IsBusy = True) Then
                 Text += (" ***Warning**  Report busy rendering")
-                Me.dbConnection.InsertIntoPrinted(InvoiceNumber, GetSetting("TALLEBEX_NET", "Receipt Printers", "Printer14", "") & "Report Was Still Rendering", 1, Date.Now, Skipped)
+                dbConnection.InsertIntoPrinted(InvoiceNumber, GetSetting("TALLEBEX_NET", "Receipt Printers", "Printer14", "") & "Report Was Still Rendering", 1, Date.Now, Skipped)
 
                 Print_CashReceipt2 = True
                 TimerDelayReceipt.Start()
