@@ -56,6 +56,10 @@ Namespace System.Data.SqlServerCe
             Return New SqlCeDataReader(Inner.ExecuteReader())
         End Function
 
+        Public Function ExecuteNonQuery() As Integer
+            Return Inner.ExecuteNonQuery()
+        End Function
+
         Public Sub Dispose() Implements IDisposable.Dispose
             Inner.Dispose()
         End Sub
