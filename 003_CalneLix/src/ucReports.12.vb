@@ -38,8 +38,8 @@ Partial Public Class ucReports
 
                 showonlyFilter()
                 FilterOpen = True
-                SelectedButton = PLUListDeptNoPrice
-                lblReportName.Text = "Report Filter - " & SelectedButton.Text.Trim
+                b = PLUListDeptNoPrice
+                lblReportName.Text = "Report Filter - " & b.Text.Trim
 
             Else
                 ' FilterOpen is cleared before the cancel check, so a cancelled filter also ends
@@ -89,8 +89,8 @@ Partial Public Class ucReports
 
                 showonlyFilter()
                 FilterOpen = True
-                SelectedButton = PLUListDeptAlphaBarcode
-                lblReportName.Text = "Report Filter - " & SelectedButton.Text.Trim
+                b = PLUListDeptAlphaBarcode
+                lblReportName.Text = "Report Filter - " & b.Text.Trim
 
             Else
                 FilterOpen = False
@@ -136,8 +136,8 @@ Partial Public Class ucReports
 
                 showonlyFilter()
                 FilterOpen = True
-                SelectedButton = PLUbyIntervalComparative
-                lblReportName.Text = "Report Filter - " & SelectedButton.Text.Trim
+                b = PLUbyIntervalComparative
+                lblReportName.Text = "Report Filter - " & b.Text.Trim
 
             Else
                 FilterOpen = False
@@ -184,8 +184,8 @@ Partial Public Class ucReports
                 grpDeptFilter.Visible = True
                 showonlyFilter()
                 FilterOpen = True
-                SelectedButton = PriceListLevel1
-                lblReportName.Text = "Report Filter - " & SelectedButton.Text.Trim
+                b = PriceListLevel1
+                lblReportName.Text = "Report Filter - " & b.Text.Trim
 
             Else
                 FilterOpen = False

@@ -62,7 +62,7 @@ Partial Public Class ucReports
 
     Public LoadGraphs As Boolean = False
 
-    Private series1 As New DevExpress.XtraCharts.Series("Series 1", DevExpress.XtraCharts.ViewType.Bar)
+    Private series1 As New DevExpress.XtraCharts.Series("Series 1", DevExpress.XtraCharts.ViewType.Doughnut)
     Private series2 As New DevExpress.XtraCharts.Series("Series 2", DevExpress.XtraCharts.ViewType.Bar)
     ''' <summary>
     ''' The names given to each series are the text shown in the chart legend; this pair are line

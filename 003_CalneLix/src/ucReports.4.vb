@@ -53,8 +53,8 @@ Partial Public Class ucReports
 
                 showonlyFilter()
                 FilterOpen = True
-                mnuFilterPanelRight = custList
-                lblReportName.Text = "Report Filter - " & mnuFilterPanelRight.Text.Trim()
+                b = custList
+                lblReportName.Text = "Report Filter - " & b.Text.Trim()
 
             Else
                 ' FilterOpen is cleared before the cancel check so that, after a cancel, the next
@@ -99,8 +99,8 @@ Partial Public Class ucReports
                 grpDates.Visible = True
                 showonlyFilter()
                 FilterOpen = True
-                mnuFilterPanelRight = custsalesbyCustomer
-                lblReportName.Text = "Report Filter - " & mnuFilterPanelRight.Text.Trim()
+                b = custsalesbyCustomer
+                lblReportName.Text = "Report Filter - " & b.Text.Trim()
 
             Else
                 FilterOpen = False
@@ -153,7 +153,7 @@ Partial Public Class ucReports
                 grpDeptFilter.Visible = True
                 showonlyFilter()
                 FilterOpen = True
-                mnuFilterPanelRight = custTotalSalesBYDept
+                b = custTotalSalesBYDept
 
             Else
                 FilterOpen = False
@@ -206,8 +206,8 @@ Partial Public Class ucReports
 
                 showonlyFilter()
                 FilterOpen = True
-                mnuFilterPanelLeft = custPoints
-                lblReportName.Text = "Report Filter - " & mnuFilterPanelLeft.Text.Trim()
+                SB = custPoints
+                lblReportName.Text = "Report Filter - " & SB.Text.Trim()
 
             Else
                 FilterOpen = False
@@ -246,8 +246,8 @@ Partial Public Class ucReports
                 grpDates.Visible = True
                 showonlyFilter()
                 FilterOpen = True
-                mnuFilterPanelLeft = finanTaxSum
-                lblReportName.Text = "Report Filter - " & mnuFilterPanelLeft.Text.Trim()
+                SB = finanTaxSum
+                lblReportName.Text = "Report Filter - " & SB.Text.Trim()
 
             Else
                 FilterOpen = False
@@ -296,8 +296,8 @@ Partial Public Class ucReports
                 grpDates.Visible = True
                 showonlyFilter()
                 FilterOpen = True
-                mnuFilterPanelRight = FinanFinancialReport
-                lblReportName.Text = "Report Filter - " & mnuFilterPanelRight.Text.Trim()
+                b = FinanFinancialReport
+                lblReportName.Text = "Report Filter - " & b.Text.Trim()
 
             Else
                 FilterOpen = False

@@ -29,7 +29,7 @@ Partial Public Class ucReports
                 End If
                 ' The second argument is the report's name inside the XML file and must match it
                 ' exactly. A missing file or name throws, and the Catch below reports it.
-                C1Report1.Load(GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\QualaTiaPOS Corp\Reports\Lists.xml", "CustomerList")
+                C1Report1.Load(GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\DraleVik Corp\Reports\Lists.xml", "CustomerList")
 
 
                 grpCustfilter.Visible = True
@@ -80,7 +80,7 @@ Partial Public Class ucReports
                     ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
                     Return
                 End If
-                C1Report1.Load(GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\QualaTiaPOS Corp\Reports\Lists.xml", "KitsList")
+                C1Report1.Load(GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\DraleVik Corp\Reports\Lists.xml", "KitsList")
                 grpUPCFilter.Visible = True
                 grpDeptFilter.Visible = True
                 showonlyFilter()
@@ -121,7 +121,7 @@ Partial Public Class ucReports
                     ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
                     Return
                 End If
-                C1Report1.Load(GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\QualaTiaPOS Corp\Reports\Lists.xml", "NonInventory")
+                C1Report1.Load(GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\DraleVik Corp\Reports\Lists.xml", "NonInventory")
                 grpUPCFilter.Visible = True
                 grpDeptFilter.Visible = True
                 showonlyFilter()
@@ -159,7 +159,7 @@ Partial Public Class ucReports
                     Return
                 End If
 
-                C1Report1.Load(GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\QualaTiaPOS Corp\Reports\Lists.xml", "Modifer")
+                C1Report1.Load(GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\DraleVik Corp\Reports\Lists.xml", "Modifer")
                 grpUPCFilter.Visible = True
                 grpDeptFilter.Visible = True
                 showonlyFilter()
@@ -198,7 +198,7 @@ Partial Public Class ucReports
                 ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
                 Return
             End If
-            C1Report1.Load(GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\QualaTiaPOS Corp\Reports\DepartmentReports.xml", "DepartmentList")
+            C1Report1.Load(GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\DraleVik Corp\Reports\DepartmentReports.xml", "DepartmentList")
 
             C1Report1.DataSource.ConnectionString = GetConnectionStringreport()
             C1Report1.DataSource.CommandTimeOut = 99999999
@@ -216,7 +216,7 @@ Partial Public Class ucReports
                 Return
             End If
             ' Same single-click path as the department list, with no filter and no label fields.
-            C1Report1.Load(GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\QualaTiaPOS Corp\Reports\Lists.xml", "VendorList")
+            C1Report1.Load(GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\DraleVik Corp\Reports\Lists.xml", "VendorList")
 
             C1Report1.DataSource.ConnectionString = GetConnectionStringreport()
             C1Report1.DataSource.CommandTimeOut = 99999999
@@ -234,7 +234,7 @@ Partial Public Class ucReports
                     Return
                 End If
 
-                C1Report1.Load(GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\QualaTiaPOS Corp\Reports\Lists.xml", "ItemsBySupplier")
+                C1Report1.Load(GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\DraleVik Corp\Reports\Lists.xml", "ItemsBySupplier")
                 grpDeptFilter.Visible = True
                 grpUPCFilter.Visible = True
                 showonlyFilter()
@@ -279,7 +279,7 @@ Partial Public Class ucReports
                     ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
                     Return
                 End If
-                C1Report1.Load(GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\QualaTiaPOS Corp\Reports\Lists.xml", "PLUList")
+                C1Report1.Load(GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\DraleVik Corp\Reports\Lists.xml", "PLUList")
                 grpUPCFilter.Visible = True
                 grpDeptFilter.Visible = True
                 showonlyFilter()
@@ -316,7 +316,7 @@ Partial Public Class ucReports
                     ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
                     Return
                 End If
-                C1Report1.Load(GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\QualaTiaPOS Corp\Reports\Lists.xml", "MixMatch")
+                C1Report1.Load(GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\DraleVik Corp\Reports\Lists.xml", "MixMatch")
 
                 grpUPCFilter.Visible = True
                 grpDeptFilter.Visible = True
@@ -353,7 +353,7 @@ Partial Public Class ucReports
                     ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
                     Return
                 End If
-                C1Report1.Load(GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\QualaTiaPOS Corp\Reports\Lists.xml", "Matrix")
+                C1Report1.Load(GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\DraleVik Corp\Reports\Lists.xml", "Matrix")
 
                 grpUPCFilter.Visible = True
                 grpDeptFilter.Visible = True
@@ -390,7 +390,7 @@ Partial Public Class ucReports
                     ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
                     Return
                 End If
-                C1Report1.Load(GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\QualaTiaPOS Corp\Reports\Lists.xml", "SerializedUNSold")
+                C1Report1.Load(GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\DraleVik Corp\Reports\Lists.xml", "SerializedUNSold")
 
                 grpUPCFilter.Visible = True
                 grpDeptFilter.Visible = True
@@ -440,7 +440,7 @@ Partial Public Class ucReports
                         ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
                         Return
                     End If
-                    C1Report1.Load(GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\QualaTiaPOS Corp\Reports\PLUReports.xml", "BestSeller")
+                    C1Report1.Load(GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\DraleVik Corp\Reports\PLUReports.xml", "BestSeller")
 
                     grpDates.Visible = True
                     grpUPCFilter.Visible = True
@@ -493,7 +493,7 @@ Partial Public Class ucReports
                     ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
                     Return
                 End If
-                C1Report1.Load(GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\QualaTiaPOS Corp\Reports\PLUReports.xml", "PriceList")
+                C1Report1.Load(GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\DraleVik Corp\Reports\PLUReports.xml", "PriceList")
                 grpUPCFilter.Visible = True
                 grpDeptFilter.Visible = True
                 showonlyFilter()
@@ -530,7 +530,7 @@ Partial Public Class ucReports
                     ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
                     Return
                 End If
-                C1Report1.Load(GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\QualaTiaPOS Corp\Reports\PLUReports.xml", "ZeroMovement")
+                C1Report1.Load(GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\DraleVik Corp\Reports\PLUReports.xml", "ZeroMovement")
                 grpUPCFilter.Visible = True
                 grpDeptFilter.Visible = True
                 showonlyFilter()
@@ -566,7 +566,7 @@ Partial Public Class ucReports
                     ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
                     Return
                 End If
-                C1Report1.Load(GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\QualaTiaPOS Corp\Reports\PLUReports.xml", "PLUList")
+                C1Report1.Load(GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\DraleVik Corp\Reports\PLUReports.xml", "PLUList")
                 grpUPCFilter.Visible = True
                 grpDeptFilter.Visible = True
                 showonlyFilter()
@@ -601,7 +601,7 @@ Partial Public Class ucReports
                     ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
                     Return
                 End If
-                C1Report1.Load(GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\QualaTiaPOS Corp\Reports\PLUReports.xml", "PLUSalesByInterval")
+                C1Report1.Load(GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\DraleVik Corp\Reports\PLUReports.xml", "PLUSalesByInterval")
                 grpDates.Visible = True
                 grpUPCFilter.Visible = True
                 grpDeptFilter.Visible = True
@@ -657,7 +657,7 @@ Partial Public Class ucReports
                         ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
                         Return
                     End If
-                    C1Report1.Load(GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\QualaTiaPOS Corp\Reports\PLUReports.xml", "ReceivedOrder")
+                    C1Report1.Load(GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\DraleVik Corp\Reports\PLUReports.xml", "ReceivedOrder")
                     grpDates.Visible = True
                     grpUPCFilter.Visible = True
                     grpDeptFilter.Visible = True
@@ -715,7 +715,7 @@ Partial Public Class ucReports
                         ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
                         Return
                     End If
-                    C1Report1.Load(GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\QualaTiaPOS Corp\Reports\PLUReports.xml", "ReceivedNotOrder")
+                    C1Report1.Load(GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\DraleVik Corp\Reports\PLUReports.xml", "ReceivedNotOrder")
                     grpDates.Visible = True
                     grpUPCFilter.Visible = True
                     grpDeptFilter.Visible = True

@@ -79,7 +79,7 @@ Partial Public Class ucReports
 
                     SaveSetting("TALLEBEX_NET", "Register Setup", "ShoppingCart", "True")
 
-                    x = New StreamWriter(System.Environment.GetFolderPath(Environment.SpecialFolder.Personal) & "\QualaTiaPOS Corp\MSA\" & C1DateEdit1.Text.ToString.Replace("/", "") & "TO" & C1DateEdit2.Text.ToString.Replace("/", "") & ".txt", False)
+                    x = New StreamWriter(System.Environment.GetFolderPath(Environment.SpecialFolder.Personal) & "\DraleVik Corp\MSA\" & C1DateEdit1.Text.ToString.Replace("/", "") & "TO" & C1DateEdit2.Text.ToString.Replace("/", "") & ".txt", False)
 
                     'Get StoreInfo
                     cust = dbConnection.GetHID
@@ -260,7 +260,7 @@ Partial Public Class ucReports
                         CheckSaved.Dispose()
                         CheckSaved = Nothing
                     Else
-                        Shell("notepad " & System.Environment.GetFolderPath(Environment.SpecialFolder.Personal) & "\QualaTiaPOS Corp\MSA\" & C1DateEdit1.Text.ToString.Replace("/", "") & "TO" & C1DateEdit2.Text.ToString.Replace("/", "") & ".txt", AppWinStyle.NormalFocus)
+                        Shell("notepad " & System.Environment.GetFolderPath(Environment.SpecialFolder.Personal) & "\DraleVik Corp\MSA\" & C1DateEdit1.Text.ToString.Replace("/", "") & "TO" & C1DateEdit2.Text.ToString.Replace("/", "") & ".txt", AppWinStyle.NormalFocus)
                         CheckSaved.Dispose()
                         CheckSaved = Nothing
                     End If
@@ -395,12 +395,6 @@ Partial Public Class ucReports
         Return fieldValue.ToString
     End Function
 
-    Private Class tempItem
-        Public UnitPrice As Double
-        Public Qty As Integer
-        Public UPC As String
-    End Class
-
     ''' <summary>
     ''' Follows the same two-pass flow as the MSA file. Only licensed version 1 is blocked here.
     ''' </summary>
@@ -425,7 +419,7 @@ Partial Public Class ucReports
 
                 ' The definition is reloaded on every first pass. This restores the "?"
                 ' placeholder that the second pass replaces.
-                C1Report1.Load(System.Environment.GetFolderPath(Environment.SpecialFolder.Personal) & "\QualaTiaPOS Corp\Reports\DepartmentReports.xml", "DepartmentDetailedSales")
+                C1Report1.Load(System.Environment.GetFolderPath(Environment.SpecialFolder.Personal) & "\DraleVik Corp\Reports\DepartmentReports.xml", "DepartmentDetailedSales")
 
                 grpDates.Visible = True
                 grpDeptFilter.Visible = True
@@ -474,7 +468,7 @@ Partial Public Class ucReports
                     Exit Sub
                 End If
 
-                C1Report1.Load(System.Environment.GetFolderPath(Environment.SpecialFolder.Personal) & "\QualaTiaPOS Corp\Reports\InventoryReports.xml", "StockValue")
+                C1Report1.Load(System.Environment.GetFolderPath(Environment.SpecialFolder.Personal) & "\DraleVik Corp\Reports\InventoryReports.xml", "StockValue")
 
                 grpDeptFilter.Visible = True
                 showonlyFilter()

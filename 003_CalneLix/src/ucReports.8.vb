@@ -30,8 +30,8 @@ Partial Public Class ucReports
                     grpDates.Visible = True
                     showonlyFilter()
                     FilterOpen = True
-                    SelectReport = TryCast(ShiftReport, Button)
-                    lblReportName.Text = "Report Filter - " & SelectReport.Text.Trim
+                    b = ShiftReport
+                    lblReportName.Text = "Report Filter - " & b.Text.Trim
                 End If
             Else
                 ' FilterOpen is cleared before the cancel check, so a cancelled filter leaves the
@@ -127,8 +127,8 @@ Partial Public Class ucReports
                     grpDates.Visible = True
                     showonlyFilter()
                     FilterOpen = True
-                    SelectReport = TryCast(CloseDay, Button)
-                    lblReportName.Text = "Report Filter - " & SelectReport.Text.Trim
+                    b = CloseDay
+                    lblReportName.Text = "Report Filter - " & b.Text.Trim
 
                 End If
             Else
@@ -205,7 +205,7 @@ Partial Public Class ucReports
                     grpDeptFilter.Visible = True
                     showonlyFilter()
                     FilterOpen = True
-                    SB = TryCast(listStandardinventory, Button)
+                    SB = listStandardinventory
                     lblReportName.Text = "Report Filter - " & SB.Text.Trim
                 End If
             Else
@@ -241,7 +241,7 @@ Partial Public Class ucReports
                     grpDates.Visible = True
                     showonlyFilter()
                     FilterOpen = True
-                    SB = TryCast(custActivitySum, Button)
+                    SB = custActivitySum
                     lblReportName.Text = "Report Filter - " & SB.Text.Trim
                 End If
             Else
@@ -283,7 +283,7 @@ Partial Public Class ucReports
                     grpCatFilter.Visible = True
                     showonlyFilter()
                     FilterOpen = True
-                    SB = TryCast(custsalesbyPLU, Button)
+                    SB = custsalesbyPLU
                     lblReportName.Text = "Report Filter - " & SB.Text.Trim
                 End If
             Else
@@ -329,8 +329,8 @@ Partial Public Class ucReports
                     grpUser.Visible = True
                     showonlyFilter()
                     FilterOpen = True
-                    SelectReport = TryCast(FinanOperationPaiddrop1, Button)
-                    lblReportName.Text = "Report Filter - " & SelectReport.Text.Trim
+                    b = FinanOperationPaiddrop1
+                    lblReportName.Text = "Report Filter - " & b.Text.Trim
                 End If
             Else
                 FilterOpen = False
@@ -379,8 +379,8 @@ Partial Public Class ucReports
                 grpDates.Visible = True
                 showonlyFilter()
                 FilterOpen = True
-                SelectReport = TryCast(WIC, Button)
-                lblReportName.Text = "Report Filter - " & SelectReport.Text.Trim
+                b = WIC
+                lblReportName.Text = "Report Filter - " & b.Text.Trim
 
             Else
                 FilterOpen = False
@@ -462,8 +462,8 @@ Partial Public Class ucReports
                     grpDates.Visible = True
                     showonlyFilter()
                     FilterOpen = True
-                    SelectReport = TryCast(FinanDailybyDay, Button)
-                    lblReportName.Text = "Report Filter - " & SelectReport.Text.Trim
+                    b = FinanDailybyDay
+                    lblReportName.Text = "Report Filter - " & b.Text.Trim
                 End If
             Else
                 FilterOpen = False
@@ -501,8 +501,8 @@ Partial Public Class ucReports
                     grpDates.Visible = True
                     showonlyFilter()
                     FilterOpen = True
-                    SelectReport = TryCast(FinanControlReport, Button)
-                    lblReportName.Text = "Report Filter - " & SelectReport.Text.Trim
+                    b = FinanControlReport
+                    lblReportName.Text = "Report Filter - " & b.Text.Trim
                 End If
             Else
                 FilterOpen = False
@@ -549,8 +549,8 @@ Partial Public Class ucReports
 
                     showonlyFilter()
                     FilterOpen = True
-                    SelectReport = TryCast(inventoryOrderFrom, Button)
-                    lblReportName.Text = "Report Filter - " & SelectReport.Text.Trim
+                    b = inventoryOrderFrom
+                    lblReportName.Text = "Report Filter - " & b.Text.Trim
                 End If
             Else
                 FilterOpen = False
@@ -592,8 +592,8 @@ Partial Public Class ucReports
                     grpDates.Visible = True
                     showonlyFilter()
                     FilterOpen = True
-                    SelectReport = TryCast(InvoiceProfit, Button)
-                    lblReportName.Text = "Report Filter - " & SelectReport.Text.Trim
+                    b = InvoiceProfit
+                    lblReportName.Text = "Report Filter - " & b.Text.Trim
                 End If
             Else
                 FilterOpen = False

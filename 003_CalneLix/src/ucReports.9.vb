@@ -35,8 +35,8 @@ Partial Public Class ucReports
                         grpDeptFilter.Visible = True
                         showonlyFilter()
                         FilterOpen = True
-                        objP = RandomWeightSales
-                        lblReportName.Text = "Report Filter - " & objP.Text.Trim
+                        b = RandomWeightSales
+                        lblReportName.Text = "Report Filter - " & b.Text.Trim
                     End If
                 Else
                     FilterOpen = False
@@ -79,8 +79,8 @@ Partial Public Class ucReports
                         grpDates.Visible = True
                         showonlyFilter()
                         FilterOpen = True
-                        objP = hourlysales
-                        lblReportName.Text = "Report Filter - " & objP.Text.Trim
+                        b = hourlysales
+                        lblReportName.Text = "Report Filter - " & b.Text.Trim
                     End If
                 Else
                     FilterOpen = False
@@ -123,8 +123,8 @@ Partial Public Class ucReports
                         grpUser.Visible = True
                         showonlyFilter()
                         FilterOpen = True
-                        objP = CloseDay1
-                        lblReportName.Text = "Report Filter - " & objP.Text.Trim
+                        b = CloseDay1
+                        lblReportName.Text = "Report Filter - " & b.Text.Trim
                     End If
                 Else
                     FilterOpen = False
@@ -163,8 +163,8 @@ Partial Public Class ucReports
                     grpUser.Visible = True
                     showonlyFilter()
                     FilterOpen = True
-                    objP = Returns
-                    lblReportName.Text = "Report Filter - " & objP.Text.Trim
+                    b = Returns
+                    lblReportName.Text = "Report Filter - " & b.Text.Trim
                 End If
             Else
                 FilterOpen = False
@@ -221,8 +221,8 @@ Partial Public Class ucReports
                     grpDeptFilter.Visible = True
                     showonlyFilter()
                     FilterOpen = True
-                    objP = PriceCHange
-                    lblReportName.Text = "Report Filter - " & objP.Text.Trim
+                    b = PriceCHange
+                    lblReportName.Text = "Report Filter - " & b.Text.Trim
                 End If
             Else
                 FilterOpen = False
@@ -266,8 +266,8 @@ Partial Public Class ucReports
                         grpDates.Visible = True
                         showonlyFilter()
                         FilterOpen = True
-                        objP = BillingReceived
-                        lblReportName.Text = "Report Filter - " & objP.Text.Trim
+                        b = BillingReceived
+                        lblReportName.Text = "Report Filter - " & b.Text.Trim
                     End If
                 Else
                     FilterOpen = False
@@ -301,9 +301,9 @@ Partial Public Class ucReports
 
                     grpCustomerCity.Visible = True
                     FilterOpen = True
-                    objP = custList1
+                    b = custList1
                     showonlyFilter()
-                    lblReportName.Text = "Report Filter - " & objP.Text.Trim
+                    lblReportName.Text = "Report Filter - " & b.Text.Trim
                 End If
             Else
                 If CancelReport = True Then
@@ -341,8 +341,8 @@ Partial Public Class ucReports
                         grpDates.Visible = True
                         showonlyFilter()
                         FilterOpen = True
-                        objP = InvoiceByDate
-                        lblReportName.Text = "Report Filter - " & objP.Text.Trim
+                        b = InvoiceByDate
+                        lblReportName.Text = "Report Filter - " & b.Text.Trim
                     End If
                 Else
                     FilterOpen = False
@@ -434,8 +434,8 @@ Partial Public Class ucReports
                         grpDates.Visible = True
                         showonlyFilter()
                         FilterOpen = True
-                        objP = Discount
-                        lblReportName.Text = "Report Filter - " & objP.Text.Trim
+                        b = Discount
+                        lblReportName.Text = "Report Filter - " & b.Text.Trim
                     End If
                 Else
                     FilterOpen = False
@@ -471,8 +471,8 @@ Partial Public Class ucReports
                     grpUser.Visible = True
                     showonlyFilter()
                     FilterOpen = True
-                    objP = Canceled
-                    lblReportName.Text = "Report Filter - " & objP.Text.Trim
+                    b = Canceled
+                    lblReportName.Text = "Report Filter - " & b.Text.Trim
                 End If
             Else
                 FilterOpen = False
@@ -509,8 +509,8 @@ Partial Public Class ucReports
                     grpUser.Visible = True
                     showonlyFilter()
                     FilterOpen = True
-                    objP = Removeditems
-                    lblReportName.Text = "Report Filter - " & objP.Text.Trim
+                    b = Removeditems
+                    lblReportName.Text = "Report Filter - " & b.Text.Trim
                 End If
             Else
                 FilterOpen = False

@@ -1,7 +1,6 @@
 Imports C1.Win.C1FlexGrid
 Imports System.Data.SqlClient
 
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class ucReports
     Inherits System.Windows.Forms.UserControl
 

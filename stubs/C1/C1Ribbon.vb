@@ -53,6 +53,11 @@ Namespace C1.Win.C1Ribbon
             End If
         End Sub
 
+        ''' <summary>Raises Click, as a click on the item does.</summary>
+        Protected Overridable Sub OnClick(e As EventArgs)
+            RaiseEvent Click(Me, e)
+        End Sub
+
         Public Property Name As String
             Get
                 Return View.Name

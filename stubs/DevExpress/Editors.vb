@@ -283,6 +283,9 @@ Namespace DevExpress.XtraEditors
         Inherits DateTimePicker
         Implements ISupportInitialize
         Public ReadOnly Property Properties As New Repository.RepositoryItemDateEdit
+        Public Sub New()
+            Format = DateTimePickerFormat.Short
+        End Sub
         Public Property DateTime As Date
             Get
                 Return Value
