@@ -135,7 +135,8 @@ CREATE TABLE [CanceledInvoices] (
     [OrderTotal] money NULL,
     [OrderTime] datetime NULL,
     [CustomerID] int NULL,
-    [ItemQty] int NULL
+    [ItemQty] int NULL,
+    [OrderDateTime] datetime NULL
 )
 GO
 
@@ -187,7 +188,31 @@ CREATE TABLE [Invoices] (
     [PCCHARGE_Response] nvarchar(255) NULL,
     [PCCHARGE_Reference] nvarchar(255) NULL,
     [PCCHARGE_TroutID] nvarchar(255) NULL,
-    [OrderStatus] nvarchar(255) NULL
+    [OrderStatus] nvarchar(255) NULL,
+    [TaxRate1] money NULL,
+    [TaxRate3] money NULL,
+    [TaxRate4] money NULL,
+    [TerminalID] nvarchar(255) NULL,
+    [SalesRep] nvarchar(255) NULL,
+    [Return] bit NULL DEFAULT (0),
+    [ReturnAmount] money NULL,
+    [BalanceDue] money NULL,
+    [PONumber] nvarchar(255) NULL,
+    [ReturnCash] money NULL,
+    [ReturnCredit] money NULL,
+    [ReturnDebit] money NULL,
+    [ReturnCheck] money NULL,
+    [ReturnFoodStamp] money NULL,
+    [ReturnHouseAccount] money NULL,
+    [ReturnAmountTax] money NULL,
+    [ReturnGiftCard] money NULL,
+    [WICAmount] money NULL,
+    [CashBack] money NULL,
+    [EBTCash] money NULL,
+    [ControlCounter] int NULL,
+    [EndTransactionHeader] nvarchar(255) NULL,
+    [FoodStampTax] money NULL,
+    [Signature] varbinary(max) NULL
 )
 GO
 
@@ -227,7 +252,13 @@ CREATE TABLE [InvoiceDetails] (
     [DeptID] nvarchar(255) NULL,
     [PriceLevel] nvarchar(255) NULL,
     [ReturnItem] bit NULL DEFAULT (0),
-    [PriceAdjusted] money NULL
+    [PriceAdjusted] money NULL,
+    [TaxRate1] money NULL,
+    [TaxRate2] money NULL,
+    [TaxRate3] money NULL,
+    [TaxRate4] money NULL,
+    [Cost] money NULL,
+    [ItemDescription] nvarchar(255) NULL
 )
 GO
 
@@ -605,7 +636,8 @@ CREATE TABLE [MercuryBatch] (
     [DebitPurchaseCount] nvarchar(255) NULL,
     [DebitPurchaseAmount] money NULL,
     [DebitReturnAmount] money NULL,
-    [DebitReturnCount] nvarchar(255) NULL
+    [DebitReturnCount] nvarchar(255) NULL,
+    [Summary] bit NULL DEFAULT (0)
 )
 GO
 
@@ -665,7 +697,8 @@ CREATE TABLE [Receiving_Items] (
     [Price] money NULL,
     [Cost] money NULL,
     [Cost2] money NULL,
-    [AvgCost] money NULL
+    [AvgCost] money NULL,
+    [OldQty] decimal(18,4) NULL
 )
 GO
 
@@ -1123,7 +1156,8 @@ CREATE TABLE [US_Zip_Codes] (
     [ZipCode] nvarchar(10) NOT NULL PRIMARY KEY,
     [City] nvarchar(100) NULL,
     [State] nvarchar(50) NULL,
-    [County] nvarchar(100) NULL
+    [County] nvarchar(100) NULL,
+    [AreaCode] nvarchar(255) NULL
 )
 GO
 
@@ -1181,7 +1215,8 @@ CREATE TABLE [Checks] (
     [Amount] money NULL,
     [Routing] nvarchar(50) NULL,
     [Account] nvarchar(50) NULL,
-    [Cleared] bit NULL DEFAULT (0)
+    [Cleared] bit NULL DEFAULT (0),
+    [InvoiceID] nvarchar(255) NULL
 )
 GO
 
@@ -1317,7 +1352,14 @@ CREATE TABLE [Receiving] (
     [PO] nvarchar(50) NULL,
     [POInvoiceID] int NULL,
     [ItemQty] float NULL,
-    [Total] money NULL
+    [Total] money NULL,
+    [RecordStatus] nvarchar(255) NULL,
+    [Cost] money NULL,
+    [Cost2] money NULL,
+    [VendorName] nvarchar(255) NULL,
+    [BOL] nvarchar(255) NULL,
+    [Carrier] nvarchar(255) NULL,
+    [BOLDate] datetime NULL
 )
 GO
 
@@ -1340,7 +1382,8 @@ CREATE TABLE [Serial] (
     [UPCCode] nvarchar(50) NULL,
     [SerialID] nvarchar(100) NULL,
     [DateAdded] datetime NULL,
-    [Sold] bit NULL DEFAULT (0)
+    [Sold] bit NULL DEFAULT (0),
+    [DateSold] datetime NULL
 )
 GO
 
