@@ -31,12 +31,15 @@ runtests() {
   local runner passed=0 failed=0 rc=0
   runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
   mkdir -p TestResults
+  # Tests write settings, documents and registry under HOME: give them a fresh one.
+  local home; home=$(mktemp -d)
   for dll in tests/*/bin/Debug/*.Tests.dll; do
     local name; name=$(basename "$dll" .dll)
-    mono "$runner" "$dll" -noshadow -xml "TestResults/$name.xml" || rc=1
+    HOME=$home mono "$runner" "$dll" -noshadow -xml "TestResults/$name.xml" || rc=1
     read -r p f < <(python3 -c "import sys,xml.etree.ElementTree as E;a=E.parse(sys.argv[1]).getroot().find('assembly');print(a.get('passed'),int(a.get('failed'))+int(a.get('errors')))" "TestResults/$name.xml")
     passed=$((passed + p)); failed=$((failed + f))
   done
+  rm -rf "$home"
   echo "tests: $passed passed, $failed failed"
   return $rc
 }
