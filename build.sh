@@ -51,7 +51,7 @@ case "${1:-test}" in
     case "${2:-CalneLix}" in
       CalneLix) exec mono 003_CalneLix/src/bin/Debug/CalneLix.exe ;;
       DualScreen) exec mono 002_DualScreen/src/bin/Debug/DualScreen.exe ;;
-      updater) shift 2; exec mono 004_updater/src/bin/Debug/updater.exe "$@" ;;
+      updater) shift 2; exec mono 003_CalneLix/src/bin/Debug/updater.exe "$@" ;;
       *) echo "unknown program: $2" >&2; exit 2 ;;
     esac ;;
   *) echo "usage: ./build.sh [test | start CalneLix|DualScreen|updater]" >&2; exit 2 ;;
