@@ -1,0 +1,237 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class ucElectronicJournal
+    Inherits System.Windows.Forms.UserControl
+
+    'UserControl overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.C1TrueDBGrid1 = New C1.Win.C1TrueDBGrid.C1TrueDBGrid()
+        Me.ElectronicJournalBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.POSDataSet = New CalneLix.POSDataSet()
+        Me.ElectronicJournalTableAdapter = New CalneLix.POSDataSetTableAdapters.ElectronicJournalTableAdapter()
+        Me.Panel9 = New System.Windows.Forms.Panel()
+        Me.UserControl11 = New MetroButtonsMoe.UserControl1()
+        Me.Label49 = New System.Windows.Forms.Label()
+        Me.Panel10 = New System.Windows.Forms.Panel()
+        Me.cmdSearch = New DevComponents.DotNetBar.ButtonX()
+        Me.txtInvoiceID = New MetroFramework.Controls.MetroTextBox()
+        Me.lblInvoiceID = New System.Windows.Forms.Label()
+        Me.dtTo = New System.Windows.Forms.DateTimePicker()
+        Me.lblTo = New System.Windows.Forms.Label()
+        Me.dtFrom = New System.Windows.Forms.DateTimePicker()
+        Me.lblFrom = New System.Windows.Forms.Label()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        CType(Me.C1TrueDBGrid1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ElectronicJournalBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.POSDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Panel9.SuspendLayout()
+        Me.Panel10.SuspendLayout()
+        Me.Panel1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'C1TrueDBGrid1
+        '
+        Me.C1TrueDBGrid1.AlternatingRows = True
+        Me.C1TrueDBGrid1.DataSource = Me.ElectronicJournalBindingSource
+        Me.C1TrueDBGrid1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.C1TrueDBGrid1.ExtendRightColumn = True
+        Me.C1TrueDBGrid1.FilterBar = True
+        Me.C1TrueDBGrid1.Location = New System.Drawing.Point(0, 0)
+        Me.C1TrueDBGrid1.Name = "C1TrueDBGrid1"
+        Me.C1TrueDBGrid1.RowHeight = 35
+        Me.C1TrueDBGrid1.Size = New System.Drawing.Size(945, 553)
+        Me.C1TrueDBGrid1.TabIndex = 13
+        Me.C1TrueDBGrid1.Text = "C1TrueDBGrid1"
+        '
+        'ElectronicJournalBindingSource
+        '
+        Me.ElectronicJournalBindingSource.DataMember = "ElectronicJournal"
+        Me.ElectronicJournalBindingSource.DataSource = Me.POSDataSet
+        '
+        'POSDataSet
+        '
+        Me.POSDataSet.DataSetName = "POSDataSet"
+        Me.POSDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'ElectronicJournalTableAdapter
+        '
+        Me.ElectronicJournalTableAdapter.ClearBeforeFill = True
+        '
+        'Panel9
+        '
+        Me.Panel9.BackColor = System.Drawing.Color.FromArgb(CType(CType(10, Byte), Integer), CType(CType(85, Byte), Integer), CType(CType(190, Byte), Integer))
+        Me.Panel9.Controls.Add(Me.UserControl11)
+        Me.Panel9.Controls.Add(Me.Label49)
+        Me.Panel9.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel9.ForeColor = System.Drawing.Color.Black
+        Me.Panel9.Location = New System.Drawing.Point(0, 0)
+        Me.Panel9.Name = "Panel9"
+        Me.Panel9.Size = New System.Drawing.Size(958, 93)
+        Me.Panel9.TabIndex = 14
+        '
+        'UserControl11
+        '
+        Me.UserControl11.BackColor = System.Drawing.Color.Transparent
+        Me.UserControl11.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.UserControl11.Location = New System.Drawing.Point(17, 23)
+        Me.UserControl11.Margin = New System.Windows.Forms.Padding(4)
+        Me.UserControl11.Name = "UserControl11"
+        Me.UserControl11.Size = New System.Drawing.Size(45, 41)
+        Me.UserControl11.TabIndex = 3
+        '
+        'Label49
+        '
+        Me.Label49.AutoSize = True
+        Me.Label49.BackColor = System.Drawing.Color.Transparent
+        Me.Label49.Font = New System.Drawing.Font("Segoe UI", 25.0!)
+        Me.Label49.ForeColor = System.Drawing.Color.White
+        Me.Label49.Location = New System.Drawing.Point(68, 23)
+        Me.Label49.Name = "Label49"
+        Me.Label49.Size = New System.Drawing.Size(330, 46)
+        Me.Label49.TabIndex = 2
+        Me.Label49.Text = "Electronic Journal"
+        '
+        'Panel10
+        '
+        Me.Panel10.BackColor = System.Drawing.Color.White
+        Me.Panel10.Controls.Add(Me.cmdSearch)
+        Me.Panel10.Controls.Add(Me.txtInvoiceID)
+        Me.Panel10.Controls.Add(Me.lblInvoiceID)
+        Me.Panel10.Controls.Add(Me.dtTo)
+        Me.Panel10.Controls.Add(Me.lblTo)
+        Me.Panel10.Controls.Add(Me.dtFrom)
+        Me.Panel10.Controls.Add(Me.lblFrom)
+        Me.Panel10.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel10.Location = New System.Drawing.Point(0, 93)
+        Me.Panel10.Name = "Panel10"
+        Me.Panel10.Size = New System.Drawing.Size(958, 45)
+        Me.Panel10.TabIndex = 15
+        '
+        'lblFrom
+        '
+        Me.lblFrom.AutoSize = True
+        Me.lblFrom.Location = New System.Drawing.Point(10, 16)
+        Me.lblFrom.Name = "lblFrom"
+        Me.lblFrom.Size = New System.Drawing.Size(30, 13)
+        Me.lblFrom.TabIndex = 0
+        Me.lblFrom.Text = "From"
+        '
+        'dtFrom
+        '
+        Me.dtFrom.Format = System.Windows.Forms.DateTimePickerFormat.Short
+        Me.dtFrom.Location = New System.Drawing.Point(50, 12)
+        Me.dtFrom.Name = "dtFrom"
+        Me.dtFrom.Size = New System.Drawing.Size(110, 20)
+        Me.dtFrom.TabIndex = 1
+        '
+        'lblTo
+        '
+        Me.lblTo.AutoSize = True
+        Me.lblTo.Location = New System.Drawing.Point(172, 16)
+        Me.lblTo.Name = "lblTo"
+        Me.lblTo.Size = New System.Drawing.Size(20, 13)
+        Me.lblTo.TabIndex = 2
+        Me.lblTo.Text = "To"
+        '
+        'dtTo
+        '
+        Me.dtTo.Format = System.Windows.Forms.DateTimePickerFormat.Short
+        Me.dtTo.Location = New System.Drawing.Point(200, 12)
+        Me.dtTo.Name = "dtTo"
+        Me.dtTo.Size = New System.Drawing.Size(110, 20)
+        Me.dtTo.TabIndex = 3
+        '
+        'lblInvoiceID
+        '
+        Me.lblInvoiceID.AutoSize = True
+        Me.lblInvoiceID.Location = New System.Drawing.Point(325, 16)
+        Me.lblInvoiceID.Name = "lblInvoiceID"
+        Me.lblInvoiceID.Size = New System.Drawing.Size(52, 13)
+        Me.lblInvoiceID.TabIndex = 4
+        Me.lblInvoiceID.Text = "Invoice #"
+        '
+        'txtInvoiceID
+        '
+        Me.txtInvoiceID.Location = New System.Drawing.Point(385, 12)
+        Me.txtInvoiceID.Name = "txtInvoiceID"
+        Me.txtInvoiceID.Size = New System.Drawing.Size(110, 23)
+        Me.txtInvoiceID.TabIndex = 5
+        '
+        'cmdSearch
+        '
+        Me.cmdSearch.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.cmdSearch.ColorTable = DevComponents.DotNetBar.eButtonColor.Flat
+        Me.cmdSearch.Location = New System.Drawing.Point(510, 0)
+        Me.cmdSearch.Name = "cmdSearch"
+        Me.cmdSearch.Size = New System.Drawing.Size(113, 45)
+        Me.cmdSearch.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.cmdSearch.TabIndex = 6
+        Me.cmdSearch.Text = "Search"
+        '
+        'Panel1
+        '
+        Me.Panel1.Controls.Add(Me.C1TrueDBGrid1)
+        Me.Panel1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Panel1.Location = New System.Drawing.Point(0, 138)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Padding = New System.Windows.Forms.Padding(0, 0, 13, 0)
+        Me.Panel1.Size = New System.Drawing.Size(958, 553)
+        Me.Panel1.TabIndex = 16
+        '
+        'ucElectronicJournal
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.White
+        Me.Controls.Add(Me.Panel1)
+        Me.Controls.Add(Me.Panel10)
+        Me.Controls.Add(Me.Panel9)
+        Me.Name = "ucElectronicJournal"
+        Me.Size = New System.Drawing.Size(958, 691)
+        CType(Me.C1TrueDBGrid1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ElectronicJournalBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.POSDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Panel9.ResumeLayout(False)
+        Me.Panel9.PerformLayout()
+        Me.Panel10.ResumeLayout(False)
+        Me.Panel10.PerformLayout()
+        Me.Panel1.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents C1TrueDBGrid1 As C1.Win.C1TrueDBGrid.C1TrueDBGrid
+    Friend WithEvents ElectronicJournalBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents POSDataSet As CalneLix.POSDataSet
+    Friend WithEvents ElectronicJournalTableAdapter As CalneLix.POSDataSetTableAdapters.ElectronicJournalTableAdapter
+    Friend WithEvents Panel9 As System.Windows.Forms.Panel
+    Friend WithEvents UserControl11 As MetroButtonsMoe.UserControl1
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents Panel10 As System.Windows.Forms.Panel
+    Friend WithEvents cmdSearch As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents txtInvoiceID As MetroFramework.Controls.MetroTextBox
+    Friend WithEvents lblInvoiceID As System.Windows.Forms.Label
+    Friend WithEvents dtTo As System.Windows.Forms.DateTimePicker
+    Friend WithEvents lblTo As System.Windows.Forms.Label
+    Friend WithEvents dtFrom As System.Windows.Forms.DateTimePicker
+    Friend WithEvents lblFrom As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+
+End Class
