@@ -24,6 +24,14 @@ Partial Public Class ucBilling
         InitializeComponent()
     End Sub
 
+    Public Sub Shown()
+        Try
+            mainform.closeWaitingForm()
+        Catch ex As Exception
+            xy.ShowError(ex.Message, "Software Error")
+        End Try
+    End Sub
+
     'UserControl overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
