@@ -17,6 +17,13 @@ Partial Public Class ucServiceDept
     Private WithEvents cmdAddSave As MetroFramework.Controls.MetroButton
     Private WithEvents cmdUnSave As MetroFramework.Controls.MetroButton
 
+    Public Sub Shown()
+        Try
+            BackgroundWorker1.RunWorkerAsync()
+        Catch ex As Exception
+            xy.ShowError(ex.Message, "Software Error")
+        End Try
+    End Sub
 
     ''' <summary>
     ''' Matches the EventHandler signature, so it can be attached to any standard event. The sender
