@@ -12,7 +12,7 @@ Class MPxmlParse
     ''' Gives the text between the first "&lt;name&gt;" and the next "&lt;/name&gt;". A missing tag,
     ''' any error, or a name starting with "&lt;" gives "".
     ''' </summary>
-    Default Public ReadOnly Property token(ByVal tokenname As String) As String
+    Default Public ReadOnly Property Item(ByVal tokenname As String) As String
         Get
             Dim i, e As Short
             Dim t As String
@@ -32,7 +32,7 @@ Class MPxmlParse
                     ' "</name>" is one character longer than "<name>", so i lands on the first
                     ' content character. For "<A>5</A>", i = 4 and e = 5, giving "5".
                     i = i + Len(t) - 1
-                    token = Mid(x, i, e - i)
+                    Item = Mid(x, i, e - i)
                 End If
             Else
                 Return ""

@@ -449,7 +449,7 @@ Public Class MPxmlTransaction
     ''' Default indexed property. It sets a 5 second connect timeout before sending the server list
     ''' and overwrites response.
     ''' </summary>
-    Default Public ReadOnly Property configurePmtServers(ByVal serverlist As String) As Short
+    Default Public ReadOnly Property Item(ByVal serverlist As String) As Short
         Get
             Dim xmlResponse As MPxmlParse
             xmlResponse = New MPxmlParse
@@ -460,9 +460,9 @@ Public Class MPxmlTransaction
                 Dim transactionAmount As String = xmlResponse("TextResponse")
                 ' On success, TextResponse is converted to Short, so it must be numeric and within
                 ' Short range. Any other status returns 0.
-                configurePmtServers = transactionAmount
+                Item = transactionAmount
             Else
-                configurePmtServers = 0
+                Item = 0
             End If
         End Get
     End Property

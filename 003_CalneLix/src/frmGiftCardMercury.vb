@@ -165,9 +165,9 @@ trytransaction:
         Me.Cursor = Cursors.WaitCursor
         ' Timer counts seconds since midnight. A start of 100.25 and an end of 102.75 show
         ' "Elapsed: 2.50".
-        wait = Timer
+        wait = DateAndTime.Timer
         t.ProcessTransaction()
-        finished = Timer
+        finished = DateAndTime.Timer
         Me.Cursor = Cursors.Default
         p = New MPxmlParse
         p.xml = t.response
@@ -323,7 +323,7 @@ errhandler:
         On Error GoTo Err_Renamed
         Me.Cursor = Cursors.WaitCursor
         ' A count of 0 only warns the user. The form stays open.
-        i = t.GetFastestServers(Loyaltyserverlist)
+        i = t.Item(Loyaltyserverlist)
         If i = 0 Then
             MsgBox("No Processing Servers found. Check your Internet Connection")
         Else
@@ -397,9 +397,9 @@ Err_Renamed:
 
         Status.Text = "Processing Card..."
         Me.Cursor = Cursors.WaitCursor
-        wait = Timer
+        wait = DateAndTime.Timer
         t.ProcessTransaction()
-        finished = Timer
+        finished = DateAndTime.Timer
         Me.Cursor = Cursors.Default
         p = New MPxmlParse
         p.xml = t.response

@@ -1,4 +1,5 @@
 Imports System.Data.SqlClient
+Imports Microsoft.ApplicationBlocks.Data
 Imports System.Threading
 Imports EpsonStatusAPI
 Imports C1.Win.C1TrueDBGrid
@@ -45,5 +46,131 @@ Partial Public Class ucServiceDept
         ObjectDataEdit_Leave(sender, e)
     End Sub
 
+    ''' <summary>
+    ''' The label add-in (DymoLabels) is not set up on this screen, so the edited label text stays
+    ''' in the box.
+    ''' </summary>
+    Private Sub ObjectDataEdit_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    End Sub
+
+    ''' <summary>
+    ''' Prints the service order of the selected ticket.
+    ''' </summary>
+    Private Sub PrintSO()
+        cmdPrint17_Click(Nothing, Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' Loads the invoices saved against the selected customer's service tickets.
+    ''' </summary>
+    Private Sub updateinvoicegrids()
+        POSDataSet.ServiceDeptInvoices.Clear()
+        Dim da As New SqlDataAdapter("SELECT ServiceDept.ID, ServiceDept.InvoiceID, ServiceDept.CustID, Invoices.OrderDate, Invoices.OrderTotal FROM ServiceDept INNER JOIN Invoices ON ServiceDept.InvoiceID = Invoices.InvoiceID WHERE ServiceDept.CustID = @CustID", My.Settings.POSConnectionString)
+        da.SelectCommand.Parameters.AddWithValue("@CustID", Val(lblCustID.Text))
+        da.Fill(POSDataSet.ServiceDeptInvoices)
+    End Sub
+
+    Private Sub cmdNewServiceTicketMain_Click(sender As System.Object, e As System.EventArgs) Handles cmdNewServiceTicketMain.Click
+        lblServiceID.Text = String.Empty
+        txtCustID.Text = String.Empty
+        txtCustName.Text = String.Empty
+        txtCustPhone.Text = String.Empty
+        txtMake.Text = String.Empty
+        txtModel.Text = String.Empty
+        txtSerial.Text = String.Empty
+        txtPass1.Text = String.Empty
+        txtPass2.Text = String.Empty
+        txtSerivceNotes.Text = String.Empty
+        RibbonTab2.Selected = True
+        RibbonTab2_Select_1(sender, e)
+    End Sub
+
+    Private Sub cmdSearchCust_Click(sender As System.Object, e As System.EventArgs) Handles cmdSearchCust.Click
+        C1DockingTabSlideSearch.Show()
+        PanelSide.Parent = C1DockingTabPage2
+        PanelSide.BringToFront()
+        TimerSignInForm.Start()
+        txtWildCard.Focus()
+        _SearchCustClosedTicket = False
+    End Sub
+
+    Private Sub cmdAddNewCustomer_Click(sender As System.Object, e As System.EventArgs) Handles cmdAddNewCustomer.Click
+        C1DockingTabSlideNewCustomer.Show()
+        PanelSide.Parent = C1DockingTabPage2
+        PanelSide.BringToFront()
+        TimerSignInForm.Start()
+        txtAddFirstName.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' Saves the ticket of the customer in txtCustID and shows its number in lblServiceID.
+    ''' </summary>
+    Private Sub cmdSaveServiceTicket_Click(sender As System.Object, e As System.EventArgs) Handles cmdSaveServiceTicket.Click
+        Try
+            If txtCustID.Text.Trim = String.Empty Then
+                xy.ShowError("You must select a Customer", "DraleVik")
+                Exit Sub
+            End If
+            Dim strSQL As String = "INSERT INTO ServiceDept (Closed, Completed, CreatedDate, CustID, UserID, DeleteFiles, PowerSupply, Warranty, AntiVirus, Operational, SoftwareError, Conflicts, BackupFiles, CustomerRepaired, Password1, Password2, SystemMake, SystemModel, SystemSerialTag, TicketNotes, PickUpDate) " & _
+                "VALUES (0, 0, GETDATE(), @CustID, @UserID, @DeleteFiles, @PowerSupply, @Warranty, @AntiVirus, @Operational, @SoftwareError, @Conflicts, @BackupFiles, @CustomerRepaired, @Password1, @Password2, @SystemMake, @SystemModel, @SystemSerialTag, @TicketNotes, @PickUpDate); SELECT SCOPE_IDENTITY()"
+            Dim id As Object = SqlHelper.ExecuteScalar(My.Settings.POSConnectionString, CommandType.Text, strSQL, _
+                New SqlParameter("@CustID", CInt(txtCustID.Text.Trim)), New SqlParameter("@UserID", CInt(Val(My.Settings.RegisterSetup_LastUserID))), _
+                New SqlParameter("@DeleteFiles", chkDeleteAll.Checked.ToString), New SqlParameter("@PowerSupply", chkPower.Checked.ToString), _
+                New SqlParameter("@Warranty", chkWarranty.Checked.ToString), New SqlParameter("@AntiVirus", chkAntiVirus.Checked.ToString), _
+                New SqlParameter("@Operational", chkOperational.Checked.ToString), New SqlParameter("@SoftwareError", chkSoftwareError.Checked.ToString), _
+                New SqlParameter("@Conflicts", chkConflicts.Checked.ToString), New SqlParameter("@BackupFiles", chkBackup.Checked.ToString), _
+                New SqlParameter("@CustomerRepaired", chkCustWorkedon.Checked.ToString), New SqlParameter("@Password1", txtPass1.Text.Trim), _
+                New SqlParameter("@Password2", txtPass2.Text.Trim), New SqlParameter("@SystemMake", txtMake.Text.Trim), _
+                New SqlParameter("@SystemModel", txtModel.Text.Trim), New SqlParameter("@SystemSerialTag", txtSerial.Text.Trim), _
+                New SqlParameter("@TicketNotes", txtSerivceNotes.Text.Trim), New SqlParameter("@PickUpDate", txtPickupDate.SelectionStart))
+            lblServiceID.Text = CInt(id).ToString
+            lblCustID.Text = txtCustID.Text.Trim
+            lblCustomerName.Text = txtCustName.Text.Trim
+            lblCustPhone.Text = txtCustPhone.Text.Trim
+            ServiceDeptTableAdapter.Fill(POSDataSet.ServiceDept)
+            If xy.f("Would you Like to Print Service Order?", "DraleVik") Then
+                PrintSO()
+            End If
+        Catch ex As Exception
+            xy.ShowError(ex.Message, "Software Error")
+        End Try
+    End Sub
+
+    Private Sub cmdNewDiagCode_Click(sender As System.Object, e As System.EventArgs) Handles cmdNewDiagCode.Click
+        Dim code As String = InputBox("Enter the new diagnostic code", "New Diagnostic Code").Trim
+        If code = String.Empty Then
+            Exit Sub
+        End If
+        SqlHelper.ExecuteNonQuery(My.Settings.POSConnectionString, CommandType.Text, "INSERT INTO ServiceDeptDiagCodes (Diagnostic) VALUES (@Diagnostic)", New SqlParameter("@Diagnostic", code))
+        ServiceDeptDiagCodesTableAdapter.Fill(POSDataSet.ServiceDeptDiagCodes)
+    End Sub
+
+    Private Sub cmdCreateChecklst_Click(sender As System.Object, e As System.EventArgs) Handles cmdCreateChecklst.Click
+        If lblServiceID.Text = String.Empty Then
+            xy.ShowError("You must select a Service Ticket", "DraleVik")
+            Exit Sub
+        End If
+        Dim row As DataRowView = CType(ServiceDeptCheckListBindingSource.AddNew(), DataRowView)
+        row("ServiceID") = lblServiceID.Text.Trim
+    End Sub
+
+    ''' <summary>
+    ''' Saves the check list and closes the ticket.
+    ''' </summary>
+    Private Sub cmdSaveCheckList_Click(sender As System.Object, e As System.EventArgs) Handles cmdSaveCheckList.Click
+        Try
+            ServiceDeptCheckListBindingSource.EndEdit()
+            ServiceDeptCheckListTableAdapter.Update(POSDataSet.ServiceDeptCheckList)
+            SqlHelper.ExecuteNonQuery(My.Settings.POSConnectionString, CommandType.Text, "UPDATE ServiceDept SET Closed = 1 WHERE ID = @ID", New SqlParameter("@ID", CInt(lblServiceID.Text.Trim)))
+            ServiceDeptTableAdapter.Fill(POSDataSet.ServiceDept)
+        Catch ex As Exception
+            xy.ShowError(ex.Message, "Software Error")
+        End Try
+    End Sub
+
+    Private Sub cmdCancelCheckList_Click(sender As System.Object, e As System.EventArgs) Handles cmdCancelCheckList.Click
+        ServiceDeptCheckListBindingSource.CancelEdit()
+        POSDataSet.ServiceDeptCheckList.RejectChanges()
+    End Sub
 
 End Class

@@ -7,6 +7,10 @@ Partial Public Class ucWorkOrder
     Private WithEvents MetroLabel7 As MetroFramework.Controls.MetroLabel
     Private WithEvents MetroLabel6 As MetroFramework.Controls.MetroLabel
 
+    Private Sub ShowError(ByVal ErrorMessage As String, ByVal header As String)
+        xy.ShowError(ErrorMessage, header)
+    End Sub
+
     Public Sub Shown()
         Try
             C1DockingTab2.ShowTabs = False

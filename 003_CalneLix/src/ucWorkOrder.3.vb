@@ -1,3 +1,4 @@
+Imports CalneLix.tallebex
 Imports DevComponents.Editors.ComboItem
 Imports DevComponents.DotNetBar
 Imports C1.Win.C1Input

@@ -33,10 +33,9 @@ Partial Public Class ucWorkOrder
     Public ReturntoPOS As Boolean = False
     Dim xy As New ErrorMsg
     ''' <summary>
-    ''' The delegate takes the printer name as its only argument. mydelegate stays Nothing until an
-    ''' instance is assigned, so invoking it earlier throws NullReferenceException.
+    ''' mydelegate stays Nothing until an instance is assigned, so invoking it earlier throws
+    ''' NullReferenceException.
     ''' </summary>
-    Private Delegate Sub printreport1(ByVal strprintername As String)
     Dim mydelegate As printreport1
     ''' <summary>
     ''' receiveid and CustomerID have no initializer, so they start as Nothing, unlike OrderID,
