@@ -109,13 +109,15 @@ Namespace DevExpress.XtraEditors.Repository
 
     Public Class ImageComboBoxItemCollection
         Inherits ComboBox.ObjectCollection
+        Private ReadOnly owner As ComboBox
         Public Sub New(ByVal owner As ComboBox)
             MyBase.New(owner)
+            Me.owner = owner
         End Sub
-        ''' <summary>Adds every value of the enum type.</summary>
+        ''' <summary>Adds every value of the enum type to the editor's list.</summary>
         Public Sub AddEnum(ByVal enumType As Type)
             For Each v In [Enum].GetValues(enumType)
-                Add(v)
+                owner.Items.Add(v)
             Next
         End Sub
     End Class
