@@ -173,7 +173,7 @@ Public Class frmBatchSettle
         Try
             Dim servernumber As Integer
             Dim mp As New MPxmlTransaction
-            servernumber = mp.server_index(Gserverlist)
+            servernumber = mp(Gserverlist)
             mp.clear()
 
             mp.merchant = Gmerchantnumber
@@ -241,7 +241,7 @@ Public Class frmBatchSettle
         Dim mp As New MPxmlTransaction
         Try
             Dim servernumber As Integer
-            servernumber = mp.server_index(Gserverlist)
+            servernumber = mp(Gserverlist)
             mp.merchant = Gmerchantnumber
             mp.terminalid = Trim("")
             mp.clear()

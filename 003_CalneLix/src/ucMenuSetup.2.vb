@@ -5,7 +5,7 @@ Partial Public Class ucMenuSetup
     Inherits System.Windows.Forms.UserControl
 
     Private Sub UserControl11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UserControl11.Click
-        returntomain()
+        mainform.returntomain()
     End Sub
 
     Public Sub Shown()
@@ -46,10 +46,10 @@ Partial Public Class ucMenuSetup
             cmboTileColor.ValueMember = "ColorValue"
             cmboTileColor.DisplayMember = "Name"
 
-            Call closeWaitingForm()
+            Call mainform.closeWaitingForm()
 
         Catch ex As Exception
-            ShowError(ex.Message(), "Software Error")
+            xy.ShowError(ex.Message(), "Software Error")
         End Try
     End Sub
 
@@ -87,10 +87,10 @@ Partial Public Class ucMenuSetup
         My.Settings.TouchServe_Setup_PageRow = txtPageRow.Text
         My.Settings.TouchServe_Setup_PageColumn = txtPageColumn.Text
         My.Settings.Save()
-        ShowToast("Touch Serve Settings Updated", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
+        xy.ShowToast("Touch Serve Settings Updated", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
 
         'FOR PAGE BUTTONS
-        Call ShowWaitingForm()
+        Call mainform.ShowWaitingForm()
 
         strRegister = My.Settings.RegisterSetupTerminalNumber
 
@@ -160,13 +160,13 @@ Partial Public Class ucMenuSetup
             C1DockingTabMenu.Show()
 
 
-            Call closeWaitingForm()
+            Call mainform.closeWaitingForm()
 
             ShowPanel(0)
             Me.Panel1.BringToFront()
 
         Catch ex As Exception
-            ShowError(ex.Message(), "Software Error")
+            xy.ShowError(ex.Message(), "Software Error")
         End Try
     End Sub
 

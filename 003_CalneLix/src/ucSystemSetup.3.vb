@@ -116,7 +116,7 @@ Partial Public Class ucSystemSetup
         End Try
 
     End Sub
-    Private Sub cmdupdate1_Click(sender As Object, e As EventArgs)
+    Private Sub cmdupdate1_Click(sender As Object, e As EventArgs) Handles cmdtaxupdate.Click
 
         TaxInfoBindingSource.EndEdit()
         Me.TaxInfoTableAdapter.Update(POSDataSet.TaxInfo)

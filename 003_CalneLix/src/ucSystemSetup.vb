@@ -83,5 +83,5 @@ Partial Public Class ucSystemSetup
     ''' NullReferenceException.
     ''' </summary>
     Public mainform As MainScreen
-    Dim xy As ErrorMsg
+    Dim xy As New ErrorMsg
 End Class

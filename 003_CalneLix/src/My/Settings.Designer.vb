@@ -54,22 +54,28 @@ Namespace My
             End Get
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("")>  _
-        Public ReadOnly Property BackDPPath() As String
+        Public Property BackDPPath() As String
             Get
                 Return CType(Me("BackDPPath"),String)
             End Get
+            Set
+                Me("BackDPPath") = value
+            End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("")>  _
-        Public ReadOnly Property BackDPPath2() As String
+        Public Property BackDPPath2() As String
             Get
                 Return CType(Me("BackDPPath2"),String)
             End Get
+            Set
+                Me("BackDPPath2") = value
+            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
@@ -84,13 +90,16 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
-        Public ReadOnly Property BackUPEnable() As Boolean
+        Public Property BackUPEnable() As Boolean
             Get
                 Return CType(Me("BackUPEnable"),Boolean)
             End Get
+            Set
+                Me("BackUPEnable") = value
+            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
@@ -319,13 +328,16 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("")>  _
-        Public ReadOnly Property COMPortScale() As String
+        Public Property COMPortScale() As String
             Get
                 Return CType(Me("COMPortScale"),String)
             End Get
+            Set
+                Me("COMPortScale") = value
+            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
@@ -412,40 +424,52 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
-        Public ReadOnly Property Dual_UseImageSlideShow() As Boolean
+        Public Property Dual_UseImageSlideShow() As Boolean
             Get
                 Return CType(Me("Dual_UseImageSlideShow"),Boolean)
             End Get
+            Set
+                Me("Dual_UseImageSlideShow") = value
+            End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
-        Public ReadOnly Property Dual_UseItemImage() As Boolean
+        Public Property Dual_UseItemImage() As Boolean
             Get
                 Return CType(Me("Dual_UseItemImage"),Boolean)
             End Get
+            Set
+                Me("Dual_UseItemImage") = value
+            End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
-        Public ReadOnly Property Dual_UseWeather() As Boolean
+        Public Property Dual_UseWeather() As Boolean
             Get
                 Return CType(Me("Dual_UseWeather"),Boolean)
             End Get
+            Set
+                Me("Dual_UseWeather") = value
+            End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("")>  _
-        Public ReadOnly Property DualScreenComments() As String
+        Public Property DualScreenComments() As String
             Get
                 Return CType(Me("DualScreenComments"),String)
             End Get
+            Set
+                Me("DualScreenComments") = value
+            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
@@ -613,13 +637,16 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
-        Public ReadOnly Property KB500Keyboard() As Boolean
+        Public Property KB500Keyboard() As Boolean
             Get
                 Return CType(Me("KB500Keyboard"),Boolean)
             End Get
+            Set
+                Me("KB500Keyboard") = value
+            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
@@ -769,13 +796,16 @@ Namespace My
             End Get
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("")>  _
-        Public ReadOnly Property LogicControlComPort() As String
+        Public Property LogicControlComPort() As String
             Get
                 Return CType(Me("LogicControlComPort"),String)
             End Get
+            Set
+                Me("LogicControlComPort") = value
+            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
@@ -898,13 +928,16 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("")>  _
-        Public ReadOnly Property MMFDrawerID() As String
+        Public Property MMFDrawerID() As String
             Get
                 Return CType(Me("MMFDrawerID"),String)
             End Get
+            Set
+                Me("MMFDrawerID") = value
+            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
@@ -1027,13 +1060,16 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("")>  _
-        Public ReadOnly Property PoleDisplayPort() As String
+        Public Property PoleDisplayPort() As String
             Get
                 Return CType(Me("PoleDisplayPort"),String)
             End Get
+            Set
+                Me("PoleDisplayPort") = value
+            End Set
         End Property
 
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
@@ -1813,13 +1849,16 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("")>  _
-        Public ReadOnly Property RegisterSetup_ScannerScaleCom() As String
+        Public Property RegisterSetup_ScannerScaleCom() As String
             Get
                 Return CType(Me("RegisterSetup_ScannerScaleCom"),String)
             End Get
+            Set
+                Me("RegisterSetup_ScannerScaleCom") = value
+            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
@@ -1966,13 +2005,16 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
-        Public ReadOnly Property RegisterSetupDualMonitorNumber() As Integer
+        Public Property RegisterSetupDualMonitorNumber() As Integer
             Get
                 Return CType(Me("RegisterSetupDualMonitorNumber"),Integer)
             End Get
+            Set
+                Me("RegisterSetupDualMonitorNumber") = value
+            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
@@ -2755,22 +2797,28 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
-        Public ReadOnly Property UseBematech() As Boolean
+        Public Property UseBematech() As Boolean
             Get
                 Return CType(Me("UseBematech"),Boolean)
             End Get
+            Set
+                Me("UseBematech") = value
+            End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
-        Public ReadOnly Property USECOMPortScale() As Boolean
+        Public Property USECOMPortScale() As Boolean
             Get
                 Return CType(Me("USECOMPortScale"),Boolean)
             End Get
+            Set
+                Me("USECOMPortScale") = value
+            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
@@ -2869,13 +2917,16 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
-        Public ReadOnly Property UsePoleDisplay() As Boolean
+        Public Property UsePoleDisplay() As Boolean
             Get
                 Return CType(Me("UsePoleDisplay"),Boolean)
             End Get
+            Set
+                Me("UsePoleDisplay") = value
+            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
@@ -2938,13 +2989,16 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
-        Public ReadOnly Property UseSmallDualScreen() As Boolean
+        Public Property UseSmallDualScreen() As Boolean
             Get
                 Return CType(Me("UseSmallDualScreen"),Boolean)
             End Get
+            Set
+                Me("UseSmallDualScreen") = value
+            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
