@@ -58,7 +58,9 @@ CREATE TABLE [BillingInvoices] (
     [DaysLate] int NULL,
     [PaidInFull] bit NULL DEFAULT (0),
     [status] nvarchar(50) NULL,
-    [CustID] int NULL
+    [CustID] int NULL,
+    [Notes] nvarchar(255) NULL,
+    [Reminder] nvarchar(255) NULL
 )
 GO
 
