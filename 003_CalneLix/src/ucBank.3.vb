@@ -45,14 +45,14 @@ Partial Class ucBank
         Cash = dt.Compute("Sum(Cash)", "")
         Change = dt.Compute("Sum(Change)", "")
         CashBack = dt.Compute("Sum(CashBack)", "")
-        If Cash <> 0 Then
+        If Not IsDBNull(Cash) AndAlso Cash <> 0 Then
             Dim deno As Object
             ' Change is added as stored, not subtracted, so its sign in the tender data decides
             ' the effect.
             deno = Cash + Change
             TodayCashBalance = Format(TodayCashBalance + deno, "0.00")
         End If
-        If CashBack <> 0 Then
+        If Not IsDBNull(CashBack) AndAlso CashBack <> 0 Then
             TodayCashBalance = Format(TodayCashBalance - CashBack, "0.00")
         End If
 

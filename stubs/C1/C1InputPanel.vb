@@ -91,12 +91,16 @@ Namespace C1.Win.C1InputPanel
             AddHandler editor.TextChanged, Sub(s, e) OnTextChanged(e)
         End Sub
 
+        ''' <summary>Text set by code reaches the bound row as typed text does once the box is left.</summary>
         Public Overrides Property Text As String
             Get
                 Return Editor.Text
             End Get
             Set(value As String)
                 Editor.Text = value
+                For Each b As Binding In DataBindings
+                    If b.PropertyName = "BoundValue" AndAlso b.IsBinding Then b.WriteValue()
+                Next
             End Set
         End Property
 

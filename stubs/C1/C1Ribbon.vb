@@ -386,9 +386,10 @@ Namespace C1.Win.C1Ribbon
         Public Event DropDown As EventHandler
 
         Public Sub New()
-            MyBase.New(New ComboBox() With {.Width = 100})
+            MyBase.New(New ComboBox() With {.Width = 100, .DisplayMember = "Text"})
             Dim combo = DirectCast(Editor, ComboBox)
-            _items = New RibbonItemCollection(Sub(i, item) combo.Items.Insert(Math.Min(i, combo.Items.Count), item.Text))
+            ' The item itself goes in the list, so a caption set after Items.Add still shows.
+            _items = New RibbonItemCollection(Sub(i, item) combo.Items.Insert(Math.Min(i, combo.Items.Count), item))
             AddHandler combo.SelectedIndexChanged, Sub(s, e) RaiseEvent SelectedIndexChanged(Me, e)
             AddHandler combo.DropDown, Sub(s, e) RaiseEvent DropDown(Me, e)
         End Sub
