@@ -415,7 +415,7 @@ Namespace C1.Win.C1InputPanel
         End Property
 
         Public Overrides Function ToString() As String
-            Return Text
+            Return If(Text, String.Empty)
         End Function
     End Class
 
