@@ -22,7 +22,10 @@ build() { dotnet build CalneLix.sln -v q -nologo -clp:NoSummary; }
 display() {
   if [ -z "${DISPLAY:-}" ]; then
     export DISPLAY=:99
-    pgrep -f "Xvfb :99" >/dev/null || { Xvfb :99 -screen 0 1366x768x24 >/dev/null 2>&1 & sleep 1; }
+    if ! pgrep -f "Xvfb :99" >/dev/null; then
+      Xvfb :99 -screen 0 1366x768x24 >/dev/null 2>&1 &
+      for _ in $(seq 50); do [ -e /tmp/.X11-unix/X99 ] && break; sleep 0.1; done
+    fi
   fi
 }
 
