@@ -14,8 +14,7 @@ Public Class frmNotFound
         Dim y As New frmInventoryInput
         y.InventoryBindingSource.AddNew()
         y.setdefaults()
-        ' The code comes from the invoice form's item box, not from UPCCode.
-        y.txtUPCCode.Text = frmInvoiceClassic.txtItemNumber.Text
+        y.txtUPCCode.Text = UPCCode
         y.txtUPCCode.Focus()
         y.ShowDialog()
         ' Closes once the inventory dialog returns, whatever its result.

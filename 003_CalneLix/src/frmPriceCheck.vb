@@ -1,5 +1,6 @@
 Public Class frmPriceCheck
      Public customerpricelevel As String
+    Public classic As tallebex.frmInvoiceClassic
     Dim scanner As OposScanner_CCO.OPOSScannerClass = Nothing
     Dim xy As New ErrorMsg
     Private Sub frmPriceCheck_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
@@ -23,7 +24,7 @@ Public Class frmPriceCheck
     End Sub
     Private Sub searchitem(upc As String)
         Dim customerid As Integer
-        If Not Integer.TryParse(frmInvoiceClassic.lblCustomerID.Text, customerid) Then
+        If Not Integer.TryParse(classic.lblCustomerID.Text, customerid) Then
             customerid = 1
         End If
         Dim item = tallebex.dbConnection.GetInvoiceItem(upc.Trim, customerpricelevel)
@@ -75,6 +76,21 @@ Public Class frmPriceCheck
         End Try
 
 
+    End Sub
+    ''' <summary>
+    ''' Opens the OPOS scanner so a scanned code is looked up through Scanner_DataEvent.
+    ''' </summary>
+    Private Sub scannerOn()
+        Try
+            scanner = New OposScanner_CCO.OPOSScannerClass
+            AddHandler scanner.DataEvent, AddressOf Scanner_DataEvent
+            scanner.Open(My.Settings.RegisterSetup_ScannerScaleCom)
+            scanner.ClaimDevice(1000)
+            scanner.DeviceEnabled = True
+            scanner.DataEventEnabled = True
+        Catch ex As Exception
+            xy.ShowError(ex.Message, "Software Error")
+        End Try
     End Sub
     Private Sub ScanerClose()
         Try

@@ -7,6 +7,16 @@ Namespace OposScanner_CCO
         Public Property DeviceEnabled As Boolean
         Public Property DataEventEnabled As Boolean
         Public ReadOnly Property ScanDataLabel As String = ""
+        ''' <summary>Raised with the status of each label read; a scanner here reads none.</summary>
+        Public Event DataEvent(ByVal Status As Integer)
+
+        Public Function Open(ByVal DeviceName As String) As Integer
+            Return 0
+        End Function
+
+        Public Function ClaimDevice(ByVal Timeout As Integer) As Integer
+            Return 0
+        End Function
 
         Public Function ReleaseDevice() As Integer
             DeviceEnabled = False

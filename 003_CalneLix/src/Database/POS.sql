@@ -258,7 +258,8 @@ CREATE TABLE [InvoiceDetails] (
     [TaxRate3] money NULL,
     [TaxRate4] money NULL,
     [Cost] money NULL,
-    [ItemDescription] nvarchar(255) NULL
+    [ItemDescription] nvarchar(255) NULL,
+    [ReasonCode] nvarchar(50) NULL
 )
 GO
 

@@ -266,6 +266,7 @@ Namespace tallebex
                                 ' Flagged as not mixed so that a later check can still group these
                                 ' units.
                                 flexGridInvoice(flexGridInvoice.Rows.Count - 1, "mix") = False
+                                dbConnection.UpdateInvoiceDetailUnitPriceQTY(trancsNew, originalPrice, itemQuantity)
 
                                 ' Scrolls the grid so the appended row comes into view.
                                 flexGridInvoice.TopRow = flexGridInvoice.Rows.Count - 1

@@ -39,7 +39,7 @@ Partial Public Class frmTender
         panelopos.Visible = False
     End Sub
 
-    Private Sub cmdPrintLast_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles cmdPrintLast.LinkClicked
+    Friend Sub cmdPrintLast_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles cmdPrintLast.LinkClicked
 
 
         If My.Settings.UseOPOS = False Then

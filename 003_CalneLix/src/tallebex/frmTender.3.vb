@@ -91,7 +91,7 @@ Partial Public Class frmTender
                     Dim securityMessage As String = String.Empty
                     ' securityMessage is passed to CheckSecurity and then shown by the override
                     ' dialog.
-                    If (Not CheckSecurity(61, My.Settings.RegisterSetup_LastUserPassword, True, securityMessage, My.Settings.RegisterSetup_LastUserID)) Then
+                    If (Not dbConnection.CheckSecurity(61, My.Settings.RegisterSetup_LastUserPassword, True, securityMessage, My.Settings.RegisterSetup_LastUserID)) Then
                         Dim overrideForm As New frmSecurityOverride()
                         overrideForm.SecurityMessage = securityMessage
                         overrideForm.FormId = 61

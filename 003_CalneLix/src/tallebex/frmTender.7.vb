@@ -601,7 +601,7 @@ Partial Public Class frmTender
     ''' <summary>
     ''' The no-sale is recorded against the last user before the drawer opens.
     ''' </summary>
-    Private Sub cmdDrawer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDrawer.LinkClicked
+    Friend Sub cmdDrawer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDrawer.LinkClicked
         Try
             dbConnection.NoSale(My.Settings.RegisterSetup_LastUserID)
             opendrawer()
