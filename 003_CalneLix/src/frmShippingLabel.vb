@@ -2,41 +2,54 @@ Imports System.Data.SqlClient
 Imports Microsoft.ApplicationBlocks.Data
 
 ''' <summary>
-''' Prints the ship-to address of the invoice's customer on the shipping-label printer.
+''' Prints a shipping label with the ship-to address of the invoice's customer.
 ''' </summary>
 Public Class frmShippingLabel
-    Inherits System.Windows.Forms.Form
-
     Public CustID As Integer
     Public InvoiceID As String
+    Dim xy As New ErrorMsg
 
-    Private ReadOnly txtLabel As New TextBox With {.Dock = DockStyle.Fill, .Multiline = True, .Font = New Font("Arial", 14.0!)}
-    Private WithEvents cmdPrint As New Button With {.Text = "Print", .Dock = DockStyle.Bottom}
-    Private WithEvents PrintDocument1 As New Printing.PrintDocument
-
-    Public Sub New()
-        Me.Text = "Shipping Label"
-        Me.StartPosition = FormStartPosition.CenterParent
-        Me.ClientSize = New Size(380, 240)
-        Controls.Add(txtLabel)
-        Controls.Add(cmdPrint)
+    Private Sub frmShippingLabel_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Try
+            Dim strSQL As String = "SELECT CompanyName, NameShip, AttentionShip, StreetShip, CityShip, StateShip, ZipCodeShip FROM Customers WHERE CustomerID = @CustID"
+            Dim ds As DataSet = SqlHelper.ExecuteDataset(tallebex.dbConnection.SqlConn, CommandType.Text, strSQL, New SqlParameter("@CustID", CustID))
+            If ds.Tables(0).Rows.Count = 0 Then
+                txtLabel.Text = String.Empty
+            Else
+                Dim r As DataRow = ds.Tables(0).Rows(0)
+                Dim name As String = If(r("NameShip").ToString <> String.Empty, r("NameShip").ToString, r("CompanyName").ToString)
+                txtLabel.Text = name & vbCrLf
+                If r("AttentionShip").ToString <> String.Empty Then txtLabel.Text &= "Attn: " & r("AttentionShip").ToString & vbCrLf
+                txtLabel.Text &= r("StreetShip").ToString & vbCrLf & r("CityShip").ToString & ", " & r("StateShip").ToString & " " & r("ZipCodeShip").ToString
+            End If
+            lblInvoice.Text = "Invoice #: " & InvoiceID
+        Catch ex As Exception
+            xy.ShowError(ex.Message, "Software Error")
+        End Try
     End Sub
 
-    Private Sub frmShippingLabel_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim dt As DataTable = SqlHelper.ExecuteDataset(tallebex.dbConnection.SqlConn, CommandType.Text, "SELECT CompanyName, StreetShip, CityShip, StateShip, ZipCodeShip FROM Customers WHERE CustomerID = @CustomerID", New SqlParameter("@CustomerID", CustID)).Tables(0)
-        If dt.Rows.Count > 0 Then
-            Dim c As DataRow = dt.Rows(0)
-            txtLabel.Text = c("CompanyName").ToString & vbCrLf & c("StreetShip").ToString & vbCrLf & c("CityShip").ToString & ", " & c("StateShip").ToString & " " & c("ZipCodeShip").ToString & vbCrLf & vbCrLf & "Invoice # " & InvoiceID
-        End If
+    Private Sub cmdPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrint.Click
+        Try
+            PrintDocument1.Print()
+            Me.Close()
+        Catch ex As Exception
+            xy.ShowError(ex.Message, "Printer Error")
+        End Try
     End Sub
 
-    Private Sub cmdPrint_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdPrint.Click
-        PrintDocument1.PrinterSettings.PrinterName = My.Settings.PrinterSetupPrinter19
-        PrintDocument1.Print()
+    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        Dim x As Single = e.MarginBounds.Left
+        Dim y As Single = e.MarginBounds.Top
+        Using small As New Font("Arial", 9), large As New Font("Arial", 16, FontStyle.Bold)
+            e.Graphics.DrawString("SHIP TO:", small, Brushes.Black, x, y)
+            y += small.GetHeight(e.Graphics) * 2
+            e.Graphics.DrawString(txtLabel.Text, large, Brushes.Black, x, y)
+            y += large.GetHeight(e.Graphics) * (txtLabel.Lines.Length + 1)
+            e.Graphics.DrawString(lblInvoice.Text, small, Brushes.Black, x, y)
+        End Using
+    End Sub
+
+    Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
         Me.Close()
-    End Sub
-
-    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        e.Graphics.DrawString(txtLabel.Text, txtLabel.Font, Brushes.Black, e.MarginBounds.Location)
     End Sub
 End Class
