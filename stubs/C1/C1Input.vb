@@ -85,6 +85,8 @@ Namespace C1.Win.C1Input
         Private _formatType As FormatTypeEnum = FormatTypeEnum.DefaultFormat
 
         Public Sub New()
+            ' Like the real edit, it can sit transparent on a panel.
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
             DisplayFormat.Changed = AddressOf ShowValue
             EditFormat.Changed = AddressOf ShowValue
         End Sub

@@ -384,6 +384,12 @@ Partial Public Class frmInvoiceClassic
                 loadkeybaord()
                 C1DockingTab1.SelectedTab = If(My.Settings.RegisterSetup_ClassicV2, C1DockingTabHybrid, DockClassic)
             End If
+            ' The Hybrid and Toshiba pages show the invoice grid and totals beside their keys.
+            If My.Settings.RegisterSetup_ClassicV3 Then
+                PanelGridToshuba.Controls.Add(panelInvoiceClassic)
+            ElseIf My.Settings.RegisterSetup_ClassicV2 Then
+                PanelGridHybrid.Controls.Add(panelInvoiceClassic)
+            End If
             TimerClock.Start()
             NewSale()
         Catch ex As Exception

@@ -494,15 +494,16 @@ Partial Public Class frmTender
                 If Kictchen3Skipped = False And Kictchen3Skipped2 = True Then
                     MsgBox("Kitchen3 Receipt Skipped. Please Verify Printer and reprint Ticket")
                 End If
-                If CashSkipped = False And CashSkipped2 = True Then
-                    MsgBox("Cash Receipt Skipped. Please Verify Printer and reprint Ticket")
-                End If
                 If My.Settings.ReceiptSetup_UseReport15 Then
                     Drinks()
                 End If
             End If
             ' Receipts print on every path, after any kitchen tickets.
             CashReceipt()
+            ' CashReceipt clears CashSkipped2, so the check comes after it.
+            If CashSkipped = False And CashSkipped2 = True Then
+                MsgBox("Cash Receipt Skipped. Please Verify Printer and reprint Ticket")
+            End If
             cashreceipt2()
             CREDITCARDRECEIPT()
 
