@@ -77,6 +77,14 @@ Partial Public Class ucInventory
 
     End Function
 
+    Private Sub ShowError(ByVal msg As String, ByVal header As String)
+        xy.ShowError(msg, header)
+    End Sub
+
+    Private Sub ShowToast(ByVal t_message As String, ByVal p_form As Control, ByVal t_location As eToastPosition)
+        xy.ShowToast(t_message, p_form, t_location)
+    End Sub
+
     Private Sub txtWildCard_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtWildCard.TextChanged
         ' Single quotes are doubled so the text stays inside the quoted RowFilter literal. An
         ' empty box gives Like '%%', which matches every non-null code or description, so clearing

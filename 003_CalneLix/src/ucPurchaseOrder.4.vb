@@ -184,7 +184,7 @@ Partial Public Class ucPurchaseOrder
 
     Private Sub cmdReceiveOrder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdReceiveOrder.Click
 
-        If xy.ErrorMsg("Are you sure you want to receive this order?", "Receive Order") Then
+        If Me.ErrorMsg("Are you sure you want to receive this order?", "Receive Order") Then
             ' The receiving screen is hosted in a borderless, maximized modal form.
             Dim f As New Form
 

@@ -283,6 +283,43 @@ Partial Public Class ucReceiving
     End Sub
 
 #Region "Report"
+    Public Delegate Sub printreport1(ByVal c1report As C1.C1Report.C1Report)
+
+    Private Sub ShowError(ByVal ErrorMessage As String, ByVal header As String)
+        xy.ShowError(ErrorMessage, header)
+    End Sub
+
+    Private Function ErrorMsg(ByVal msg As String, ByVal header As String) As Boolean
+        Return xy.f(msg, header)
+    End Function
+
+    ''' <summary>
+    ''' Loads the Receiving layout and shows the one receiving in the report tab.
+    ''' </summary>
+    Private Sub showreport(ByVal ItemRecID As String)
+        Try
+            If Me.C1Report1.IsBusy = True Then
+                ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
+                Exit Sub
+            End If
+            Me.C1Report1.Load(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\DraleVik Corp\Reports\Invoices.xml", "Receiving")
+            Me.C1Report1.DataSource.ConnectionString = ConnectionString.GetConnectionStringreport
+            Me.C1Report1.DataSource.CommandTimeOut = 99999999
+            Me.C1Report1.DataSource.Filter = "IDReceived=" & ItemRecID
+            Me.C1DockingTabReport.Show()
+            rbtnHandTool.Pressed = True
+            mydelegate = AddressOf showreport1
+            Me.C1PrintPreviewControl1.Invoke(mydelegate, New Object() {Me.C1Report1})
+        Catch ex As Exception
+            ShowError(ex.Message, "Software Error")
+        End Try
+    End Sub
+
+    Private Sub cmdreport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdreport.Click
+        If C1TrueDBGrid1.RowCount = 0 Then Exit Sub
+        showreport(C1TrueDBGrid1.Item(C1TrueDBGrid1.RowBookmark(C1TrueDBGrid1.Row), "IDReceived").ToString)
+    End Sub
+
     ''' <summary>
     ''' Only sets the preview document; rendering is left to the preview control.
     ''' </summary>
