@@ -323,12 +323,134 @@ Partial Public Class ucReceiving
     ''' <summary>
     ''' Only sets the preview document; rendering is left to the preview control.
     ''' </summary>
+    ''' <summary>
+    ''' Export pattern of the preview's export buttons: an empty FileName means the dialog was
+    ''' cancelled, and a name with no dot gets the extension.
+    ''' </summary>
+    Private Sub ExportReport(ByVal filter As String, ByVal ext As String, ByVal format As C1.C1Report.FileFormatEnum)
+        Dim dialog As New SaveFileDialog
+        Dim strSavePath As String = Nothing
+        dialog.Filter = filter
+        dialog.Title = "Save File"
+        dialog.ShowDialog()
+        If dialog.FileName <> "" Then
+            If dialog.FileName.Contains(".") Then
+                strSavePath = dialog.FileName.ToString
+            Else
+                strSavePath = dialog.FileName.ToString + ext
+            End If
+            C1Report1.RenderToFile(strSavePath, format)
+            If ErrorMsg("Would you like to open the file?", "Open file") Then
+                Process.Start(strSavePath)
+            End If
+        End If
+    End Sub
+
+    Private Sub rbtnExportHtml2_Click(sender As System.Object, e As System.EventArgs) Handles rbtnExportHtml2.Click
+        ExportReport("HTML Files |*.html", ".html", C1.C1Report.FileFormatEnum.HTML)
+    End Sub
+
+    Private Sub rbtnExportHtmlPaged_Click(sender As System.Object, e As System.EventArgs) Handles rbtnExportHtmlPaged.Click
+        ExportReport("HTML Files |*.html", ".html", C1.C1Report.FileFormatEnum.HTMLPaged)
+    End Sub
+
+    Private Sub rbtnExportHtmlDrillDown_Click(sender As System.Object, e As System.EventArgs) Handles rbtnExportHtmlDrillDown.Click
+        ExportReport("HTML Files |*.html", ".html", C1.C1Report.FileFormatEnum.HTMLDrillDown)
+    End Sub
+
+    Private Sub rbtnExportXls_Click(sender As System.Object, e As System.EventArgs) Handles rbtnExportXls.Click, rbtnExportXls2.Click
+        ExportReport("Excel Files |*.xls", ".xls", C1.C1Report.FileFormatEnum.Excel)
+    End Sub
+
+    Private Sub rbtnExportXlsx_Click(sender As System.Object, e As System.EventArgs) Handles rbtnExportXlsx.Click
+        ExportReport("Excel Files |*.xlsx", ".xlsx", C1.C1Report.FileFormatEnum.Excel)
+    End Sub
+
+    Private Sub rbtnExportRtf_Click(sender As System.Object, e As System.EventArgs) Handles rbtnExportRtf.Click
+        ExportReport("RTF Files |*.rtf", ".rtf", C1.C1Report.FileFormatEnum.RTF)
+    End Sub
+
+    Private Sub rbtnExportRtfLabels_Click(sender As System.Object, e As System.EventArgs) Handles rbtnExportRtfLabels.Click
+        ExportReport("RTF (Labels) File Format |*.rtf", ".rtf", C1.C1Report.FileFormatEnum.RTFLabels)
+    End Sub
+
+    Private Sub rbtnExportText_Click(sender As System.Object, e As System.EventArgs) Handles rbtnExportText.Click
+        ExportReport("Text Files |*.txt", ".txt", C1.C1Report.FileFormatEnum.Text)
+    End Sub
+
+    Private Sub rbtnExportToTextSinglePage_Click(sender As System.Object, e As System.EventArgs) Handles rbtnExportToTextSinglePage.Click
+        ExportReport("Single Page Text |*.txt", ".txt", C1.C1Report.FileFormatEnum.TextSinglePage)
+    End Sub
+
+    Private Sub rbtnExportTIFF_Click(sender As System.Object, e As System.EventArgs) Handles rbtnExportTIFF.Click
+        ExportReport("Tag Image File Format |*.tif", ".tif", C1.C1Report.FileFormatEnum.TIFF)
+    End Sub
+
+    Private Sub rbtnExportCompressedMetafile_Click(sender As System.Object, e As System.EventArgs) Handles rbtnExportCompressedMetafile.Click
+        ExportReport("Compressed Metafile |*.zip", ".zip", C1.C1Report.FileFormatEnum.CompressedMetafile)
+    End Sub
+
+    Private Sub ucReceiving_Load(sender As Object, e As System.EventArgs) Handles Me.Load
+        ' The suggestion list opens only while an item is typed, and the line editor waits off
+        ' screen until a line is double-clicked.
+        C1FlexGrid1.Visible = False
+        PanelSide.Left = Me.Width + 50
+    End Sub
+
+    Private Sub TimerSignInForm_Tick(sender As System.Object, e As System.EventArgs) Handles TimerSignInForm.Tick
+        ' Slides the line editor in from the right, 40 px a tick.
+        PanelSide.BringToFront()
+        Dim i As Integer = Me.Width - PanelSide.Width
+        If PanelSide.Left <= i Then
+            PanelSide.Left = i
+            TimerSignInForm.Stop()
+        End If
+        If PanelSide.Left > i Then
+            PanelSide.Left -= 40
+        End If
+    End Sub
+
+    Private Sub TimerSignInFormClose_Tick(sender As System.Object, e As System.EventArgs) Handles TimerSignInFormClose.Tick
+        Dim i As Integer = Me.Width
+        If PanelSide.Left >= i Then
+            PanelSide.Left = i + 50
+            TimerSignInFormClose.Stop()
+        End If
+        If PanelSide.Left < i Then
+            PanelSide.Left += 40
+        End If
+    End Sub
+
+    Private Sub cmdSignInBack_Click(sender As System.Object, e As System.EventArgs) Handles cmdSignInBack.Click
+        TimerSignInFormClose.Start()
+    End Sub
+
+    ''' <summary>
+    ''' Saves the line opened by a double-click in the grid with its new quantity, price and cost,
+    ''' then reloads the lines and totals.
+    ''' </summary>
+    Private Sub cmsaveAppointment_Click(sender As System.Object, e As System.EventArgs) Handles cmsaveAppointment.Click
+        Try
+            Dim qtyonhand As Double = tallebex.dbConnection.GetOnHandQTY(UPC1)
+            Dim avgcost As Double = C1FlexGrid2(C1FlexGrid2.Row, "AvgCost")
+            tallebex.dbConnection.DeleteReceivedItemByItemIDReceived(itemidreceived1)
+            tallebex.dbConnection.SaveReceivedItem(receiveid, UPC1, txtQty1.Text.Trim, txtNewPrice1.Text.Trim, txtNewCost1.Text.Trim, cost21, avgcost, qtyonhand)
+            Me.RecevingTableAdapter.Fill(Me.POSDataSet.Receving, receiveid)
+            GridTotalLoop()
+            txtQty11.Text = Qty
+            TimerSignInFormClose.Start()
+            txtItemNumber.Focus()
+        Catch ex As Exception
+            ShowError(ex.Message, "Software Error")
+        End Try
+    End Sub
+
     Private Sub showreport1(ByVal r As C1.C1Report.C1Report)
         'Setup Print Center
         C1PrintPreviewControl1.Document = r
     End Sub
 
-    Private Sub rbtnReturnToSearch_Click(sender As System.Object, e As System.EventArgs) Handles rbtnReturnToSearch.Click
+    Private Sub rbtnReturnToSearch_Click(sender As System.Object, e As System.EventArgs) Handles rbtnReturnToSearch.Click, ButtonX1.Click
         ' Cancels any report rendering still running before switching back to the search tab.
         C1Report1.Cancel = True
         C1DockingTabFilter.Show()

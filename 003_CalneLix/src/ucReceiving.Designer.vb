@@ -1145,12 +1145,11 @@ Partial Class ucReceiving
         Me.cmsaveAppointment.Size = New System.Drawing.Size(148, 40)
         Me.cmsaveAppointment.Text = "Save"
         Me.Label29.Text = "Edit Item"
-        Me.Panel10.Controls.Add(Me.ButtonX1)
+        Me.Panel1.Controls.Add(Me.ButtonX1)
         Me.ButtonX1.Dock = System.Windows.Forms.DockStyle.Left
         Me.ButtonX1.Name = "ButtonX1"
         Me.ButtonX1.Size = New System.Drawing.Size(95, 45)
         Me.ButtonX1.Text = "Return"
-        Me.ButtonX1.Visible = False
         Me.TimerSignInForm.Interval = 1
         Me.TimerSignInFormClose.Interval = 1
         Me.BackgroundWorker1.WorkerSupportsCancellation = True
