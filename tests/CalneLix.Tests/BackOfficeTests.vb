@@ -38,4 +38,24 @@ Public Class BackOfficeTests
         Assert.Equal("Test Soap", db.Scalar("SELECT ItemDescription FROM Inventory WHERE UPCCode = '880001'"))
         Assert.Equal(2.49D, CDec(db.Scalar("SELECT Price FROM Inventory WHERE UPCCode = '880001'")))
     End Sub
+    Private Shared Sub Key(target As Object, handler As String, box As Control, k As Keys)
+        target.GetType().GetMethod(handler, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(target, {box, New KeyEventArgs(k)})
+    End Sub
+
+    <Fact>
+    Public Sub AChangedPriceIsSavedWithItsHistory()
+        db.Scalar("INSERT INTO Inventory (UPCCode, ItemDescription, Price, Cost, OnHand) VALUES ('880002', 'Test Rice', 1.50, 0.90, 5)")
+        Using host As New Form, uc As New CalneLix.ucChangePrice
+            host.Controls.Add(uc)
+            host.Show()
+            uc.txtUPC.Text = "880002"
+            Key(uc, "txtUPC_KeyDown", uc.txtUPC, Keys.Enter)
+            Assert.Equal("Test Rice", uc.lblItemDescription.Text)
+            For Each k In {Keys.D1, Keys.D9, Keys.D9, Keys.Enter}
+                Key(uc, "txtNewPrice_KeyDown", uc.txtNewPrice, k)
+            Next
+        End Using
+        Assert.Equal(1.99D, CDec(db.Scalar("SELECT Price FROM Inventory WHERE UPCCode = '880002'")))
+        Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM PriceChangeHistory WHERE UPCCode = '880002'")))
+    End Sub
 End Class
