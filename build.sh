@@ -29,6 +29,12 @@ display() {
   fi
 }
 
+# The program reads its report definitions from the user's documents folder ($HOME under Mono).
+documents() {
+  mkdir -p "$HOME/DraleVik Corp/Reports" "$HOME/DraleVik Corp/MSA"
+  cp -n 003_CalneLix/src/Reports/*.xml "$HOME/DraleVik Corp/Reports/"
+}
+
 runtests() {
   display
   local runner passed=0 failed=0 rc=0
@@ -36,6 +42,7 @@ runtests() {
   mkdir -p TestResults
   # Tests write settings, documents and registry under HOME: give them a fresh one.
   local home; home=$(mktemp -d)
+  HOME=$home documents
   for dll in tests/*/bin/Debug/*.Tests.dll; do
     local name; name=$(basename "$dll" .dll)
     HOME=$home mono "$runner" "$dll" -noshadow -xml "TestResults/$name.xml" || rc=1
@@ -50,7 +57,7 @@ runtests() {
 case "${1:-test}" in
   test) install; build; runtests ;;
   start)
-    install; build; display
+    install; build; display; documents
     case "${2:-CalneLix}" in
       CalneLix) exec mono 003_CalneLix/src/bin/Debug/CalneLix.exe ;;
       DualScreen) exec mono 002_DualScreen/src/bin/Debug/DualScreen.exe ;;

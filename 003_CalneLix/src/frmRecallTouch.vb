@@ -46,7 +46,7 @@ Public Class frmRecallTouch
             ' The template is reloaded on every print so the RecordSource holds its "?"
             ' placeholder again; a Replace from an earlier print would otherwise leave nothing to
             ' substitute.
-            C1Report1.Load((Environment.GetFolderPath(Environment.SpecialFolder.Personal) & "\QualaTiaPOS Corp\Reports\Invoices.xml"), My.Settings.InvoiceSetupTemplate)
+            C1Report1.Load((Environment.GetFolderPath(Environment.SpecialFolder.Personal) & "\DraleVik Corp\Reports\Invoices.xml"), My.Settings.InvoiceSetupTemplate)
             C1Report1.DataSource.ConnectionString = GetConnectionStringreport()
             ' The SUB_CREDIT subreport is filtered only for these two templates.
             If My.Settings.InvoiceSetupTemplate = "CashReceipt40_4" Or My.Settings.InvoiceSetupTemplate = "CashReceipt40_5" Then

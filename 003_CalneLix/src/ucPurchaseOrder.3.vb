@@ -604,7 +604,7 @@ Partial Public Class ucPurchaseOrder
                 Exit Sub
             End If
             C1DockingTabReport.Show()
-            Me.C1Report1.Load(Environment.GetFolderPath(Environment.SpecialFolder.Personal) + "\QualaTiaPOS Corp" + "\Reports\Invoices.xml", "PurchaseOrder")
+            Me.C1Report1.Load(Environment.GetFolderPath(Environment.SpecialFolder.Personal) + "\DraleVik Corp" + "\Reports\Invoices.xml", "PurchaseOrder")
             Me.C1Report1.DataSource.ConnectionString = ConnectionString.GetConnectionStringreport
             ' Every "?" in the record source is replaced with the order ID.
             Me.C1Report1.DataSource.RecordSource = Me.C1Report1.DataSource.RecordSource.Replace("?", ItemRecID)

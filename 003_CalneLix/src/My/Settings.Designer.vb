@@ -591,7 +591,7 @@ Namespace My
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("CashReceipt40_1")>  _
         Public Property InvoiceSetupTemplate() As String
             Get
                 Return CType(Me("InvoiceSetupTemplate"),String)
@@ -2295,10 +2295,10 @@ Namespace My
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
-        Public Property ReportsCalanderView() As Integer
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property ReportsCalanderView() As String
             Get
-                Return CType(Me("ReportsCalanderView"),Integer)
+                Return CType(Me("ReportsCalanderView"),String)
             End Get
             Set
                 Me("ReportsCalanderView") = value

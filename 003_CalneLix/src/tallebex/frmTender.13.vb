@@ -26,7 +26,7 @@ Partial Public Class frmTender
             ' No separator is added before ReportUrl, so it must start with a backslash. For
             ' example, "\Reports\Invoice.xml" resolves under the fixed folder inside the user's
             ' Documents folder.
-            C1Report1.Load(System.Environment.GetFolderPath(System.Environment.SpecialFolder.Personal) & "\QualaTiaPOS Corp" & ReportUrl, ReportName)
+            C1Report1.Load(System.Environment.GetFolderPath(System.Environment.SpecialFolder.Personal) & "\DraleVik Corp" & ReportUrl, ReportName)
 
             C1Report1.DataSource.ConnectionString = Config.ConnectionString.GetConnectionStringreport()
 
