@@ -32,8 +32,8 @@ Partial Class ucElectronicJournal
         Me.Label49 = New System.Windows.Forms.Label()
         Me.Panel10 = New System.Windows.Forms.Panel()
         Me.cmdSearch = New DevComponents.DotNetBar.ButtonX()
-        Me.txtInvoiceID = New MetroFramework.Controls.MetroTextBox()
-        Me.lblInvoiceID = New System.Windows.Forms.Label()
+        Me.txtSearch = New MetroFramework.Controls.MetroTextBox()
+        Me.lblSearch = New System.Windows.Forms.Label()
         Me.dtTo = New System.Windows.Forms.DateTimePicker()
         Me.lblTo = New System.Windows.Forms.Label()
         Me.dtFrom = New System.Windows.Forms.DateTimePicker()
@@ -113,8 +113,8 @@ Partial Class ucElectronicJournal
         '
         Me.Panel10.BackColor = System.Drawing.Color.White
         Me.Panel10.Controls.Add(Me.cmdSearch)
-        Me.Panel10.Controls.Add(Me.txtInvoiceID)
-        Me.Panel10.Controls.Add(Me.lblInvoiceID)
+        Me.Panel10.Controls.Add(Me.txtSearch)
+        Me.Panel10.Controls.Add(Me.lblSearch)
         Me.Panel10.Controls.Add(Me.dtTo)
         Me.Panel10.Controls.Add(Me.lblTo)
         Me.Panel10.Controls.Add(Me.dtFrom)
@@ -159,21 +159,21 @@ Partial Class ucElectronicJournal
         Me.dtTo.Size = New System.Drawing.Size(110, 20)
         Me.dtTo.TabIndex = 3
         '
-        'lblInvoiceID
+        'lblSearch
         '
-        Me.lblInvoiceID.AutoSize = True
-        Me.lblInvoiceID.Location = New System.Drawing.Point(325, 16)
-        Me.lblInvoiceID.Name = "lblInvoiceID"
-        Me.lblInvoiceID.Size = New System.Drawing.Size(52, 13)
-        Me.lblInvoiceID.TabIndex = 4
-        Me.lblInvoiceID.Text = "Invoice #"
+        Me.lblSearch.AutoSize = True
+        Me.lblSearch.Location = New System.Drawing.Point(325, 16)
+        Me.lblSearch.Name = "lblSearch"
+        Me.lblSearch.Size = New System.Drawing.Size(41, 13)
+        Me.lblSearch.TabIndex = 4
+        Me.lblSearch.Text = "Search"
         '
-        'txtInvoiceID
+        'txtSearch
         '
-        Me.txtInvoiceID.Location = New System.Drawing.Point(385, 12)
-        Me.txtInvoiceID.Name = "txtInvoiceID"
-        Me.txtInvoiceID.Size = New System.Drawing.Size(110, 23)
-        Me.txtInvoiceID.TabIndex = 5
+        Me.txtSearch.Location = New System.Drawing.Point(385, 12)
+        Me.txtSearch.Name = "txtSearch"
+        Me.txtSearch.Size = New System.Drawing.Size(110, 23)
+        Me.txtSearch.TabIndex = 5
         '
         'cmdSearch
         '
@@ -226,8 +226,8 @@ Partial Class ucElectronicJournal
     Friend WithEvents Label49 As System.Windows.Forms.Label
     Friend WithEvents Panel10 As System.Windows.Forms.Panel
     Friend WithEvents cmdSearch As DevComponents.DotNetBar.ButtonX
-    Friend WithEvents txtInvoiceID As MetroFramework.Controls.MetroTextBox
-    Friend WithEvents lblInvoiceID As System.Windows.Forms.Label
+    Friend WithEvents txtSearch As MetroFramework.Controls.MetroTextBox
+    Friend WithEvents lblSearch As System.Windows.Forms.Label
     Friend WithEvents dtTo As System.Windows.Forms.DateTimePicker
     Friend WithEvents lblTo As System.Windows.Forms.Label
     Friend WithEvents dtFrom As System.Windows.Forms.DateTimePicker

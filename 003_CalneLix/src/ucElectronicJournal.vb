@@ -1,6 +1,6 @@
 ''' <summary>
-''' Electronic journal: the sales of a date range, or one invoice looked up by its number, listed
-''' through ElectronicJournalTableAdapter.
+''' Electronic journal: the sales of a date range, listed through ElectronicJournalTableAdapter
+''' and searched by invoice number, customer or cashier.
 ''' </summary>
 Public Class ucElectronicJournal
     Public mainform As MainScreen
@@ -28,15 +28,17 @@ Public Class ucElectronicJournal
         End Try
     End Sub
     ''' <summary>
-    ''' A number in the invoice box finds that invoice; otherwise the dates bound the list, the
-    ''' last day included.
+    ''' Lists the sales of the dates, the last day included. Text in the search box keeps the
+    ''' sales whose invoice number, customer or cashier holds it.
     ''' </summary>
     Private Sub UpdateGrid()
         Try
-            If IsNumeric(txtInvoiceID.Text) Then
-                Me.ElectronicJournalTableAdapter.FillBy(Me.POSDataSet.ElectronicJournal, CInt(txtInvoiceID.Text))
+            Me.ElectronicJournalTableAdapter.Fill(Me.POSDataSet.ElectronicJournal, dtFrom.Value.Date, dtTo.Value.Date.AddDays(1).AddSeconds(-1))
+            Dim text As String = txtSearch.Text.Replace("'", "''")
+            If text = String.Empty Then
+                Me.ElectronicJournalBindingSource.RemoveFilter()
             Else
-                Me.ElectronicJournalTableAdapter.Fill(Me.POSDataSet.ElectronicJournal, dtFrom.Value.Date, dtTo.Value.Date.AddDays(1).AddSeconds(-1))
+                Me.ElectronicJournalBindingSource.Filter = String.Format("CONVERT(InvoiceID, 'System.String') LIKE '%{0}%' OR CompanyName LIKE '%{0}%' OR Name LIKE '%{0}%'", text)
             End If
         Catch ex As Exception
             xy.ShowError(ex.Message, "Software Error")

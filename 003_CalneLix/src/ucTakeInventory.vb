@@ -1,6 +1,9 @@
+Imports System.Data.SqlClient
+Imports Microsoft.ApplicationBlocks.Data
+
 ''' <summary>
 ''' Physical inventory: every item is listed with its on-hand quantity; the counted quantities
-''' typed into the OnHand column are saved to Inventory through TakeInventoryTableAdapter.
+''' typed into the OnHand column are saved to Inventory. TakeInventoryTableAdapter loads the list.
 ''' </summary>
 Public Class ucTakeInventory
     Public mainform As MainScreen
@@ -37,7 +40,15 @@ Public Class ucTakeInventory
         Try
             Me.Validate()
             Me.TakeInventoryBindingSource.EndEdit()
-            Me.TakeInventoryTableAdapter.Update(Me.POSDataSet.TakeInventory)
+            ' Only the counted quantity is written back, so items whose other columns are empty
+            ' save as well.
+            For Each row As DataRow In Me.POSDataSet.TakeInventory.Rows
+                If row.RowState = DataRowState.Modified Then
+                    SqlHelper.ExecuteNonQuery(tallebex.dbConnection.SqlConn, CommandType.Text, "UPDATE Inventory SET OnHand = @OnHand WHERE UPCCode = @UPCCode", _
+                        New SqlParameter("@OnHand", row("OnHand")), New SqlParameter("@UPCCode", row("UPCCode")))
+                End If
+            Next
+            Me.POSDataSet.TakeInventory.AcceptChanges()
             xy.ShowToast("Inventory counts saved", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
         Catch ex As Exception
             xy.ShowError(ex.Message, "Software Error")
