@@ -27,7 +27,6 @@ Partial Class WaitForm1
         '
         'ProgressPanel1
         '
-        Me.ProgressPanel1.Appearance.BackColor = System.Drawing.Color.Transparent
         Me.ProgressPanel1.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
         Me.ProgressPanel1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ProgressPanel1.Location = New System.Drawing.Point(0, 17)
@@ -40,8 +39,6 @@ Partial Class WaitForm1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.AutoSize = True
-        Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.BackColor = System.Drawing.Color.White
         Me.ClientSize = New System.Drawing.Size(246, 73)
         Me.Controls.Add(Me.ProgressPanel1)

@@ -16,6 +16,8 @@ Public Class frmDriversLScan
             For Each line As String In lines
                 Dim l As String = line.Trim()
                 If l.StartsWith(code) Then Return l.Substring(3).Trim()
+                ' The first field follows the header on its line, after the subfile type DL.
+                If l.StartsWith("ANSI ") And l.Contains("DL" & code) Then Return l.Substring(l.IndexOf("DL" & code) + 5).Trim()
             Next
         Next
         Return String.Empty

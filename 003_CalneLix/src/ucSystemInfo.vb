@@ -26,7 +26,7 @@ Public Class ucSystemInfo
             lblDetails.Text = DataHelper.GetFeaturesFormat("Machine: " & Environment.MachineName & ", User: " & Environment.UserName & _
                 ", Operating system: " & os.Name & ", 64-bit: " & Environment.Is64BitOperatingSystem & _
                 ", Processors: " & Environment.ProcessorCount & ", Processes: " & os.Processes & ", Threads: " & os.Threads & _
-                ", Program memory (MB): " & (Environment.WorkingSet \ 1048576) & ", Program version: " & Application.ProductVersion & _
+                ", Program memory (MB): " & (Process.GetCurrentProcess().WorkingSet64 \ 1048576) & ", Program version: " & Application.ProductVersion & _
                 ", Runtime: " & Environment.Version.ToString)
         Catch ex As Exception
             xy.ShowError(ex.Message, "Software Error")
