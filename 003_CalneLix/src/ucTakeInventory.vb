@@ -31,6 +31,13 @@ Public Class ucTakeInventory
     Private Sub UpdateGrid()
         Try
             Me.TakeInventoryTableAdapter.Fill(Me.POSDataSet.TakeInventory)
+            ' The sheet shows the item and its count; only the count can be typed over.
+            For Each col As C1.Win.C1TrueDBGrid.C1DisplayColumn In C1TrueDBGrid1.Splits(0).DisplayColumns
+                col.Visible = col.Name = "UPCCode" Or col.Name = "ItemDescription" Or col.Name = "DepartmentID" Or col.Name = "OnHand"
+            Next
+            For Each col As DataColumn In Me.POSDataSet.TakeInventory.Columns
+                col.ReadOnly = col.ColumnName <> "OnHand"
+            Next
         Catch ex As Exception
             xy.ShowError(ex.Message, "Software Error")
         End Try
