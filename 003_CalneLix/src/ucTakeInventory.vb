@@ -1,6 +1,9 @@
+Imports System.Data.SqlClient
+Imports Microsoft.ApplicationBlocks.Data
+
 ''' <summary>
 ''' Physical inventory: every item is listed with its on-hand quantity; the counted quantities
-''' typed into the OnHand column are saved to Inventory through TakeInventoryTableAdapter.
+''' typed into the OnHand column are saved to Inventory. TakeInventoryTableAdapter loads the list.
 ''' </summary>
 Public Class ucTakeInventory
     Public mainform As MainScreen
@@ -28,6 +31,13 @@ Public Class ucTakeInventory
     Private Sub UpdateGrid()
         Try
             Me.TakeInventoryTableAdapter.Fill(Me.POSDataSet.TakeInventory)
+            ' The sheet shows the item and its count; only the count can be typed over.
+            For Each col As C1.Win.C1TrueDBGrid.C1DisplayColumn In C1TrueDBGrid1.Splits(0).DisplayColumns
+                col.Visible = col.Name = "UPCCode" Or col.Name = "ItemDescription" Or col.Name = "DepartmentID" Or col.Name = "OnHand"
+            Next
+            For Each col As DataColumn In Me.POSDataSet.TakeInventory.Columns
+                col.ReadOnly = col.ColumnName <> "OnHand"
+            Next
         Catch ex As Exception
             xy.ShowError(ex.Message, "Software Error")
         End Try
@@ -37,7 +47,15 @@ Public Class ucTakeInventory
         Try
             Me.Validate()
             Me.TakeInventoryBindingSource.EndEdit()
-            Me.TakeInventoryTableAdapter.Update(Me.POSDataSet.TakeInventory)
+            ' Only the counted quantity is written back, so items whose other columns are empty
+            ' save as well.
+            For Each row As DataRow In Me.POSDataSet.TakeInventory.Rows
+                If row.RowState = DataRowState.Modified Then
+                    SqlHelper.ExecuteNonQuery(tallebex.dbConnection.SqlConn, CommandType.Text, "UPDATE Inventory SET OnHand = @OnHand WHERE UPCCode = @UPCCode", _
+                        New SqlParameter("@OnHand", row("OnHand")), New SqlParameter("@UPCCode", row("UPCCode")))
+                End If
+            Next
+            Me.POSDataSet.TakeInventory.AcceptChanges()
             xy.ShowToast("Inventory counts saved", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
         Catch ex As Exception
             xy.ShowError(ex.Message, "Software Error")
