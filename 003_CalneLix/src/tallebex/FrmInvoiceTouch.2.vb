@@ -44,6 +44,28 @@ Partial Public Class FrmInvoiceTouch
 
 
     End Function
+    ''' <summary>
+    ''' An item line under "QTY   DESCRIPTION   TOTAL": the quantity in six columns, the
+    ''' description, and the line total at the right edge.
+    ''' </summary>
+    Public Function MakePrintString(ByVal iRecLineChars As Integer, ByVal strBuf As String, ByVal strPrice As String, ByVal strScale As String, ByVal strFS As String, ByVal strTax As String, ByVal strQTY As String, ByVal strItemPrice As String) As String
+        Return MakePrintString3(iRecLineChars, (strQTY & "").PadRight(6) & strBuf, strPrice)
+    End Function
+
+    Public Function MakePrintStringkitchen(ByVal iRecLineChars As Integer, ByVal strBuf As String, ByVal strPrice As String, ByVal strScale As String, ByVal strFS As String, ByVal strTax As String, ByVal strQTY As String, ByVal strItemPrice As String) As String
+        Return MakePrintString(iRecLineChars, strBuf, strPrice, strScale, strFS, strTax, strQTY, strItemPrice)
+    End Function
+
+    Public Function MakePrintStringSLIP(ByVal iRecLineChars As Integer, ByVal strBuf As String, ByVal strPrice As String, ByVal strScale As String, ByVal strFS As String, ByVal strTax As String, ByVal strQTY As String, ByVal strItemPrice As String) As String
+        Return MakePrintString(iRecLineChars, strBuf, strPrice, strScale, strFS, strTax, strQTY, strItemPrice)
+    End Function
+
+    ''' <summary>
+    ''' A label at the left and an amount at the right edge of the line.
+    ''' </summary>
+    Public Function MakePrintString3(ByVal iRecLineChars As Integer, ByVal strBuf As String, ByVal strPrice As String) As String
+        Return strBuf & New String(" "c, Math.Max(1, iRecLineChars - strBuf.Length - strPrice.Length)) & strPrice
+    End Function
 #End Region
 
 
