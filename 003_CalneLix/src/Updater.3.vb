@@ -610,7 +610,7 @@ Partial Public Class Updater
 
 
 
-    Private Sub Panel5_Click(sender As Object, e As EventArgs) Handles PanelContinue.Click
+    Private Sub Panel5_Click(sender As Object, e As EventArgs) Handles PanelContinue.Click, Label16.Click, cmdContinueTrial.Click, cmdCancelRegistration.Click, cmdCancelDownloads.Click
         Timer_FirstTime.Stop()
         TimerAttachDBandSQL.Stop()
         Me.Close()
@@ -653,5 +653,110 @@ Partial Public Class Updater
             ErrorMessage(ex.Message)
         End Try
 
+    End Sub
+
+    Private Sub ShowError(ByVal message As String, ByVal header As String)
+        xy.ShowError(message, header)
+    End Sub
+
+    ''' <summary>
+    ''' The updater joins its arguments again without the spaces between them, so these keywords
+    ''' have none.
+    ''' </summary>
+    Private Function getConstr() As String
+        Dim b As New SqlConnectionStringBuilder(My.Settings.POSConnectionString)
+        Return "Server=" & b.DataSource & ";Database=" & b.InitialCatalog & ";UID=" & b.UserID & ";PWD=" & b.Password
+    End Function
+
+    Private Sub Updater_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+        If e.KeyCode = Keys.F1 Then
+            tabRegister.Show()
+        ElseIf e.KeyCode = Keys.F2 Then
+            tabDownloads.Show()
+        End If
+    End Sub
+
+    Private Sub cmdStandard_Click(sender As Object, e As EventArgs) Handles cmdStandard.Click, SimpleButton1.Click
+        My.Settings.LicensedVersion = 1
+        My.Settings.Save()
+        Me.Close()
+    End Sub
+
+    Private Sub cmdProfessional_Click(sender As Object, e As EventArgs) Handles cmdProfessional.Click, cmdEnterprise.Click
+        tabRegisterSettings.Show()
+    End Sub
+
+    Private Sub cmdEnterSerial_Click(sender As Object, e As EventArgs) Handles cmdEnterSerial.Click, cmdRegisterSoftware.Click, cmdCanceWeb.Click
+        TabRegisterSoftware.Show()
+    End Sub
+
+    Private Sub MetroButton1_Click(sender As Object, e As EventArgs) Handles MetroButton1.Click
+        tabEdition.Show()
+    End Sub
+
+    Private Sub cmdWebService_Click(sender As Object, e As EventArgs) Handles cmdWebService.Click
+        tabWebService.Show()
+    End Sub
+
+    Private Sub cmdPhoneActivation_Click(sender As Object, e As EventArgs) Handles cmdPhoneActivation.Click
+        lblPhone.Visible = True
+    End Sub
+
+    Private Sub cmdRegister_Click(sender As Object, e As EventArgs) Handles cmdRegister.Click
+        Try
+            Dim lic As CryptoLicense = CreateLicense()
+            lic.StorageMode = LicenseStorageMode.CurrentUserRegistry
+            lic.RegistryStoragePath &= "EvalLicense"
+            lic.LicenseCode = txtSerial.Text.Trim
+            If lic.Status <> LicenseStatus.Valid Then
+                ShowError("License Validation Failed", "License Server")
+                Exit Sub
+            End If
+            lic.Save()
+            lic.Dispose()
+            Timer_StartChecks.Start()
+        Catch ex As Exception
+            ErrorMessage(ex.Message & "- Error source Register")
+        End Try
+    End Sub
+
+    Private Sub cmdGetSerial_Click(sender As Object, e As EventArgs) Handles cmdGetSerial.Click
+        Try
+            Dim oWS As New tallebex.melvono.www.QualaTiaServices
+            txtSerial.Text = oWS.GetRegistraionCode(txtUserPassword3.Text, cmboEdition.Text).InnerText
+            TabRegisterSoftware.Show()
+        Catch ex As Exception
+            ErrorMessage(ex.Message & "- Error source GetSerial")
+        End Try
+    End Sub
+
+    Private Sub cmdRegisterUpdates_Click(sender As Object, e As EventArgs) Handles cmdRegisterUpdates.Click
+        Try
+            Dim oWS As New tallebex.melvono.www.QualaTiaServices
+            oWS.RegisterSoftware(txtCompanyName.Text, lblMAC.Text.Replace("-", ""), txtComputerDescription.Text, String.Empty, If(checkUpdates.Checked, 1, 0), txtAddress.Text, txtCity.Text, txtState.Text, txtZip.Text, txtPhone.Text, txtUserPassword.Text)
+            Me.Close()
+        Catch ex As Exception
+            ErrorMessage(ex.Message & "- Error source RegisterSoftware")
+        End Try
+    End Sub
+
+    Private Sub cmdDownloads_Click(sender As Object, e As EventArgs) Handles cmdDownloads.Click
+        Try
+            Dim oWS As New tallebex.melvono.www.QualaTiaServices
+            If oWS.VerifyUserPasword(txtUserPassword2.Text).InnerText = "No Records" Then
+                ShowError("Invalid Password", "Downloads")
+                Exit Sub
+            End If
+            lblTALLEBEX.Text = If(chkQualaTiaPOS.Checked, "Yes", "No")
+            lblDevexpress.Text = If(chkDevexpress.Checked, "Yes", "No")
+            lblC1.Text = If(chkC1.Checked, "Yes", "No")
+            lblReports.Text = If(chkreports.Checked, "Yes", "No")
+            lblReferences.Text = If(chkref.Checked, "Yes", "No")
+            lblSQL.Text = If(chksql.Checked, "Yes", "No")
+            DownloadUpdates()
+            Me.Close()
+        Catch ex As Exception
+            ErrorMessage(ex.Message & "- Error source Downloads")
+        End Try
     End Sub
 End Class

@@ -172,6 +172,7 @@ Partial Class Updater
     ''' </summary>
     Public Sub New()
         InitializeComponent()
+        Me.KeyPreview = True
     End Sub
 
 End Class

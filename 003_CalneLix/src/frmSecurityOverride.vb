@@ -114,6 +114,24 @@ Partial Public Class frmSecurityOverride
 
     End Sub
 
+    Private Sub scannerOn()
+        Try
+            scanner = New OposScanner_CCO.OPOSScannerClass
+            AddHandler scanner.DataEvent, AddressOf Scanner_DataEvent
+            scanner.Open(My.Settings.RegisterSetup_ScannerScaleCom)
+            scanner.ClaimDevice(1000)
+            scanner.DeviceEnabled = True
+            scanner.DataEventEnabled = True
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
+        Timer1.Stop()
+        Me.Activate()
+    End Sub
+
     Private Sub ScanerClose()
         Try
             If scanner IsNot Nothing Then

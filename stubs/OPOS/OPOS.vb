@@ -7,6 +7,15 @@ Namespace OposScanner_CCO
         Public Property DeviceEnabled As Boolean
         Public Property DataEventEnabled As Boolean
         Public ReadOnly Property ScanDataLabel As String = ""
+        Public Event DataEvent(ByVal Status As Integer)
+
+        Public Function Open(ByVal deviceName As String) As Integer
+            Return 0
+        End Function
+
+        Public Function ClaimDevice(ByVal timeout As Integer) As Integer
+            Return 0
+        End Function
 
         Public Function ReleaseDevice() As Integer
             DeviceEnabled = False
