@@ -18,7 +18,7 @@ Partial Public Class frmFirstTime
     ''' Tab headers are hidden, so the user can move between wizard pages only through the buttons
     ''' that call Show on each page.
     ''' </summary>
-    Private Sub frmFirstTime_Load(sender As Object, e As EventArgs)
+    Private Sub frmFirstTime_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.ReceiptSetupTableAdapter.Fill(Me.POSDataSet.ReceiptSetup)
         Me.LocationInfoTableAdapter.Fill(Me.POSDataSet.LocationInfo)
         Me.C1DockingTab1.ShowTabs = False
