@@ -92,19 +92,22 @@ Namespace Microsoft.ApplicationBlocks.Data
             Return ds
         End Function
 
-        ''' <summary>Opens a closed connection for the one command and closes it again afterwards.</summary>
+        ''' <summary>Opens a closed connection for the one command and closes it again afterwards. Commands
+        ''' on one connection from several threads (the program's background workers share one) take turns.</summary>
         Private Shared Function Run(Of T)(connection As SqlConnection, transaction As SqlTransaction, commandType As CommandType, commandText As String, commandParameters As SqlParameter(), work As Func(Of SqlCommand, T)) As T
-            Dim opened = connection.State <> ConnectionState.Open
-            If opened Then connection.Open()
-            Try
-                Using cmd = Prepare(connection, transaction, commandType, commandText, commandParameters)
-                    Dim result = work(cmd)
-                    cmd.Parameters.Clear()
-                    Return result
-                End Using
-            Finally
-                If opened Then connection.Close()
-            End Try
+            SyncLock connection
+                Dim opened = connection.State <> ConnectionState.Open
+                If opened Then connection.Open()
+                Try
+                    Using cmd = Prepare(connection, transaction, commandType, commandText, commandParameters)
+                        Dim result = work(cmd)
+                        cmd.Parameters.Clear()
+                        Return result
+                    End Using
+                Finally
+                    If opened Then connection.Close()
+                End Try
+            End SyncLock
         End Function
 
         ''' <summary>A command with its parameters; a parameter left Nothing is sent as NULL.</summary>
