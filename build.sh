@@ -26,6 +26,13 @@ display() {
   fi
 }
 
+# The SQL Server stand-in on 127.0.0.1:1433, where the settings point, unless something listens there already.
+sqlserver() {
+  (exec 3<>/dev/tcp/127.0.0.1/1433) 2>/dev/null && return
+  mono stubs/SqlServer/bin/Debug/SqlServer.exe 1433 .data/sql 003_CalneLix/src/Database >/dev/null 2>&1 &
+  for _ in $(seq 30); do (exec 3<>/dev/tcp/127.0.0.1/1433) 2>/dev/null && return; sleep 1; done
+}
+
 runtests() {
   display
   local runner passed=0 failed=0 rc=0
@@ -49,7 +56,7 @@ case "${1:-test}" in
   start)
     install; build; display
     case "${2:-CalneLix}" in
-      CalneLix) exec mono 003_CalneLix/src/bin/Debug/CalneLix.exe ;;
+      CalneLix) sqlserver; exec mono 003_CalneLix/src/bin/Debug/CalneLix.exe ;;
       DualScreen) exec mono 002_DualScreen/src/bin/Debug/DualScreen.exe ;;
       updater) shift 2; exec mono 003_CalneLix/src/bin/Debug/updater.exe "$@" ;;
       *) echo "unknown program: $2" >&2; exit 2 ;;
