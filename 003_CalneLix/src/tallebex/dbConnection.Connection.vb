@@ -75,7 +75,17 @@ Partial Public NotInheritable Class dbConnection
                 con.Open()
                 Dim del As SqlCeCommand = con.CreateCommand()
                 del.CommandText = "DELETE FROM " & name
-                del.ExecuteNonQuery()
+                Try
+                    del.ExecuteNonQuery()
+                Catch
+                    ' A local copy without the table gets it, with the server's columns.
+                    Dim defs As New List(Of String)
+                    For Each c As DataColumn In dt.Columns
+                        defs.Add("[" & c.ColumnName & "] " & CeType(c.DataType))
+                    Next
+                    del.CommandText = "CREATE TABLE " & name & " (" & String.Join(", ", defs) & ")"
+                    del.ExecuteNonQuery()
+                End Try
                 Dim cols As New List(Of String), pars As New List(Of String)
                 For i As Integer = 0 To dt.Columns.Count - 1
                     cols.Add("[" & dt.Columns(i).ColumnName & "]")
@@ -95,6 +105,19 @@ Partial Public NotInheritable Class dbConnection
             r("Status") = ex.Message
         End Try
     End Sub
+
+    Private Shared Function CeType(ByVal t As Type) As String
+        Select Case Type.GetTypeCode(t)
+            Case TypeCode.Boolean : Return "bit"
+            Case TypeCode.Byte, TypeCode.Int16, TypeCode.Int32 : Return "int"
+            Case TypeCode.Int64 : Return "bigint"
+            Case TypeCode.Decimal : Return "numeric(19,4)"
+            Case TypeCode.Double, TypeCode.Single : Return "float"
+            Case TypeCode.DateTime : Return "datetime"
+            Case TypeCode.String : Return "nvarchar(4000)"
+            Case Else : Return "image"
+        End Select
+    End Function
 
 End Class
 End Namespace

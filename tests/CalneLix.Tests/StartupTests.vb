@@ -1,0 +1,63 @@
+Imports System.Data.SqlClient
+Imports System.Windows.Forms
+Imports CalneLix.tallebex
+Imports Xunit
+
+<Collection("Database")>
+Public Class StartupTests
+    Private ReadOnly db As Database
+
+    Public Sub New(db As Database)
+        Me.db = db
+    End Sub
+
+    ''' <summary>Opens the override as a tile does, picks the manager and presses OK.</summary>
+    Private Function Override(password As String) As frmSecurityOverride
+        Dim frm As New frmSecurityOverride
+        frm.SecurityMessage = ""
+        frm.FormId = 26
+        frm.Show()
+        Application.DoEvents()
+        frm.txtPassword.Text = password
+        frm.cmdOK.PerformClick()
+        Return frm
+    End Function
+
+    <Fact>
+    Public Sub SecurityOverrideAcceptsTheManagerAndRefusesAWrongPassword()
+        Dim ok = Override("1234")
+        Assert.True(ok.Authorized)
+        Assert.False(ok.Visible)
+        ok.Dispose()
+
+        Dim refused = Override("4321")
+        Assert.False(refused.Authorized)
+        Assert.Equal("You dont meet the security conditions", refused.TxtMessage.Text)
+        refused.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub ItemIsFoundOfflineAfterTheBackupDatabaseIsUpdated()
+        AppDomain.CurrentDomain.SetData("DataDirectory", db.Folder)
+        db.Scalar("INSERT INTO Inventory (UPCCode, ItemDescription, DepartmentID, Price, Taxed) VALUES (@upc, 'Offline soda', 'General', 1.25, 1)", New SqlParameter("@upc", "0700"))
+        Dim import As New frmOfflineImport
+        import.Show()
+        Dim until = Date.Now.AddSeconds(20)
+        Do While import.Timer1.Enabled AndAlso Date.Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        Loop
+        import.Dispose()
+
+        CalneLix.My.MySettings.Default.Offline = True
+        Try
+            Dim item = dbConnection.GetInvoiceItem("0700", "Price")
+            Assert.NotNull(item)
+            Assert.Equal("Offline soda", item.description)
+            Assert.Equal(1.25, item.price)
+            Assert.Null(dbConnection.GetInvoiceItem("0701", "Price"))
+        Finally
+            CalneLix.My.MySettings.Default.Offline = False
+        End Try
+    End Sub
+End Class
