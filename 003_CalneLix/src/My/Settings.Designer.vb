@@ -20,8 +20,11 @@ Namespace My
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)> _
     Private Shared Sub MySettingsSaving(ByVal sender As Global.System.Object, ByVal e As Global.System.ComponentModel.CancelEventArgs)
-        ' Mono writes a setting that still holds its default as an empty value; setting the value
-        ' again makes it write the value itself.
+        ' Mono writes a setting that still holds its default as an empty value; reading each one
+        ' and setting the value again makes it write the value itself.
+        For Each p As Global.System.Configuration.SettingsProperty In defaultInstance.Properties
+            Dim value As Object = defaultInstance(p.Name)
+        Next
         For Each v As Global.System.Configuration.SettingsPropertyValue In defaultInstance.PropertyValues
             If v.UsingDefaultValue Then v.PropertyValue = v.PropertyValue
         Next
