@@ -22,8 +22,17 @@ build() { dotnet build CalneLix.sln -v q -nologo -clp:NoSummary; }
 display() {
   if [ -z "${DISPLAY:-}" ]; then
     export DISPLAY=:99
-    pgrep -f "Xvfb :99" >/dev/null || { Xvfb :99 -screen 0 1366x768x24 >/dev/null 2>&1 & sleep 1; }
+    if ! pgrep -f "Xvfb :99" >/dev/null; then
+      Xvfb :99 -screen 0 1366x768x24 >/dev/null 2>&1 &
+      for _ in $(seq 50); do [ -e /tmp/.X11-unix/X99 ] && break; sleep 0.1; done
+    fi
   fi
+}
+
+# The program reads its report definitions from the user's documents folder ($HOME under Mono).
+documents() {
+  mkdir -p "$HOME/DraleVik Corp/Reports" "$HOME/DraleVik Corp/MSA"
+  cp -n 003_CalneLix/src/Reports/*.xml "$HOME/DraleVik Corp/Reports/"
 }
 
 # The SQL Server stand-in on 127.0.0.1:1433, where the settings point, unless something listens there already.
@@ -40,6 +49,7 @@ runtests() {
   mkdir -p TestResults
   # Tests write settings, documents and registry under HOME: give them a fresh one.
   local home; home=$(mktemp -d)
+  HOME=$home documents
   for dll in tests/*/bin/Debug/*.Tests.dll; do
     local name; name=$(basename "$dll" .dll)
     HOME=$home mono "$runner" "$dll" -noshadow -xml "TestResults/$name.xml" || rc=1
@@ -54,7 +64,7 @@ runtests() {
 case "${1:-test}" in
   test) install; build; runtests ;;
   start)
-    install; build; display
+    install; build; display; documents
     case "${2:-CalneLix}" in
       CalneLix) sqlserver; exec mono 003_CalneLix/src/bin/Debug/CalneLix.exe ;;
       DualScreen) exec mono 002_DualScreen/src/bin/Debug/DualScreen.exe ;;

@@ -53,6 +53,11 @@ Namespace C1.Win.C1Ribbon
             End If
         End Sub
 
+        ''' <summary>Raises Click, as a click on the item does.</summary>
+        Protected Overridable Sub OnClick(e As EventArgs)
+            RaiseEvent Click(Me, e)
+        End Sub
+
         Public Property Name As String
             Get
                 Return View.Name
@@ -386,9 +391,10 @@ Namespace C1.Win.C1Ribbon
         Public Event DropDown As EventHandler
 
         Public Sub New()
-            MyBase.New(New ComboBox() With {.Width = 100})
+            MyBase.New(New ComboBox() With {.Width = 100, .DisplayMember = "Text"})
             Dim combo = DirectCast(Editor, ComboBox)
-            _items = New RibbonItemCollection(Sub(i, item) combo.Items.Insert(Math.Min(i, combo.Items.Count), item.Text))
+            ' The item itself goes in the list, so a caption set after Items.Add still shows.
+            _items = New RibbonItemCollection(Sub(i, item) combo.Items.Insert(Math.Min(i, combo.Items.Count), item))
             AddHandler combo.SelectedIndexChanged, Sub(s, e) RaiseEvent SelectedIndexChanged(Me, e)
             AddHandler combo.DropDown, Sub(s, e) RaiseEvent DropDown(Me, e)
         End Sub

@@ -7,13 +7,14 @@ Namespace OposScanner_CCO
         Public Property DeviceEnabled As Boolean
         Public Property DataEventEnabled As Boolean
         Public ReadOnly Property ScanDataLabel As String = ""
+        ''' <summary>Raised with the status of each label read; a scanner here reads none.</summary>
         Public Event DataEvent(ByVal Status As Integer)
 
-        Public Function Open(ByVal deviceName As String) As Integer
+        Public Function Open(ByVal DeviceName As String) As Integer
             Return 0
         End Function
 
-        Public Function ClaimDevice(ByVal timeout As Integer) As Integer
+        Public Function ClaimDevice(ByVal Timeout As Integer) As Integer
             Return 0
         End Function
 
