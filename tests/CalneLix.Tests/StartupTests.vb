@@ -11,6 +11,40 @@ Public Class StartupTests
         Me.db = db
     End Sub
 
+    ''' <summary>MainScreen opens the sign-in panel when it loads; the manager's tile is chosen and the password typed.</summary>
+    Private Function SignIn(main As MainScreen, password As String) As ucLogIn
+        main.Show()
+        Application.DoEvents()
+        Dim login = CType(main.z, ucLogIn)
+        login.UserNumber = "1"
+        login.UserName = "Manager"
+        login.txtPassword.Text = password
+        CType(login.Controls.Find("cmLogIn", True)(0), Button).PerformClick()
+        Return login
+    End Function
+
+    <Fact>
+    Public Sub TheManagerSignsInAndTheDashboardShows()
+        db.Scalar("UPDATE Terminal SET Online = 0")
+        Using main As New MainScreen
+            SignIn(main, "1234")
+            Assert.Null(main.z)
+            Assert.Equal("1", CalneLix.My.MySettings.Default.RegisterSetup_LastUserID)
+            Assert.True(CBool(db.Scalar("SELECT Online FROM Terminal WHERE ID = 1")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AWrongPasswordKeepsTheSignInPanelAndIsAudited()
+        Dim before = CInt(db.Scalar("SELECT COUNT(*) FROM Audit WHERE Description = 'Logged In Failed'"))
+        Using main As New MainScreen
+            Dim login = SignIn(main, "4321")
+            Assert.Same(login, main.z)
+            Assert.Equal("", login.txtPassword.Text)
+        End Using
+        Assert.Equal(before + 1, CInt(db.Scalar("SELECT COUNT(*) FROM Audit WHERE Description = 'Logged In Failed'")))
+    End Sub
+
     ''' <summary>Opens the override as a tile does, picks the manager and presses OK.</summary>
     Private Function Override(password As String) As frmSecurityOverride
         Dim frm As New frmSecurityOverride
