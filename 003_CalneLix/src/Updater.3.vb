@@ -668,14 +668,6 @@ Partial Public Class Updater
         Return "Server=" & b.DataSource & ";Database=" & b.InitialCatalog & ";UID=" & b.UserID & ";PWD=" & b.Password
     End Function
 
-    Private Sub Updater_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
-        If e.KeyCode = Keys.F1 Then
-            tabRegister.Show()
-        ElseIf e.KeyCode = Keys.F2 Then
-            tabDownloads.Show()
-        End If
-    End Sub
-
     Private Sub cmdStandard_Click(sender As Object, e As EventArgs) Handles cmdStandard.Click, SimpleButton1.Click
         My.Settings.LicensedVersion = 1
         My.Settings.Save()

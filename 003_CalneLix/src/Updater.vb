@@ -172,7 +172,6 @@ Partial Class Updater
     ''' </summary>
     Public Sub New()
         InitializeComponent()
-        Me.KeyPreview = True
     End Sub
 
 End Class
