@@ -52,7 +52,7 @@ runtests() {
   HOME=$home documents
   for dll in tests/*/bin/Debug/*.Tests.dll; do
     local name; name=$(basename "$dll" .dll)
-    HOME=$home mono "$runner" "$dll" -noshadow -xml "TestResults/$name.xml" || rc=1
+    HOME=$home mono "$runner" "$dll" -noshadow -noappdomain -xml "TestResults/$name.xml" || rc=1
     read -r p f < <(python3 -c "import sys,xml.etree.ElementTree as E;a=E.parse(sys.argv[1]).getroot().find('assembly');print(a.get('passed'),int(a.get('failed'))+int(a.get('errors')))" "TestResults/$name.xml")
     passed=$((passed + p)); failed=$((failed + f))
   done
