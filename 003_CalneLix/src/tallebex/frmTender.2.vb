@@ -110,7 +110,9 @@ Partial Public Class frmTender
             str = ""
             txtAmount.Text = "0.00"
             Tender(Sender, e)
-            If C1DockingTabChange.Visible = False Then
+            ' Tender has saved when cmdSave_Click locked the tender buttons; the change page is not
+            ' visible yet while the form loads (quick cash), so it alone would save a second time.
+            If C1DockingTabChange.Visible = False And cmdCash.Enabled Then
                 Dim Remaining As Double = CType(txtRemaining.Text, Double)
                 Dim Total As Double = CType(txtInvoiceTotal.Text, Double)
                 If txtInvoiceTotal.Text.Contains("(") Then

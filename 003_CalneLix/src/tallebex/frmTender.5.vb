@@ -300,11 +300,12 @@ Partial Public Class frmTender
                     End If
                 End If
             Else
-                ' Without OPOS, printing runs asynchronously, so the settings save and the
-                ' displays below do not wait for it. PrintAfterTender catches its own errors
-                ' because nothing waits on its result.
+                ' Without OPOS, printing is queued on the form's thread (it shows messages and
+                ' starts the form's timer), so the settings save and the displays below do not
+                ' wait for it. PrintAfterTender catches its own errors because nothing waits on
+                ' its result.
                 Dim c As New MethodInvoker(AddressOf Me.PrintAfterTender)
-                c.BeginInvoke(Nothing, Nothing)
+                Me.BeginInvoke(c)
             End If
 
             My.Settings.Save()

@@ -73,7 +73,7 @@ Public Class ClassicRegisterTests
         Return f
     End Function
 
-    <Fact(Skip:="The tender dialog ends the test process with an X error under Mono (open, see the report)")>
+    <Fact>
     Public Sub NumberPadItemsAndQuickCashTwentySaveTheSaleWithTaxAndChange()
         Dim f = OpenRegister()
         f.txtQuantity.Text = "2"
