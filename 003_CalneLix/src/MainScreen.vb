@@ -67,6 +67,8 @@ Public Class MainScreen
                 Dim frmInvoice As New tallebex.frmInvoiceClassic
                 frmInvoice.mainform = Me
                 frmInvoice.ShowDialog()
+                ' The register's Log Out closes it with logoutok set: the login panel comes back.
+                If frmInvoice.logoutok = "True" Then TileLogOut_ItemClick(Nothing, Nothing)
                 ' ShowDialog does not dispose the form when it closes, so it is disposed here
                 ' after the dialog returns.
                 frmInvoice.Dispose()
@@ -75,6 +77,7 @@ Public Class MainScreen
                 Dim frmnewforminvoiceTouch As New tallebex.FrmInvoiceTouch
                 frmnewforminvoiceTouch.mainform = Me
                 frmnewforminvoiceTouch.ShowDialog()
+                If frmnewforminvoiceTouch.logoutok = "True" Then TileLogOut_ItemClick(Nothing, Nothing)
                 frmnewforminvoiceTouch.Dispose()
                 frmnewforminvoiceTouch = Nothing
             End If

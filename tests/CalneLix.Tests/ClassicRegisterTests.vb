@@ -12,10 +12,13 @@ Public Class ClassicRegisterTests
     Implements IDisposable
     Private ReadOnly db As Database
     Private ReadOnly saved As New Dictionary(Of String, Object)
+    Private ReadOnly timers As New List(Of Timer)
+    Private ReadOnly openBefore As New List(Of Form)
 
     Public Sub New(db As Database)
         Me.db = db
-        For Each name In {"RegisterSetupClassicMode", "RegisterSetup_ClassicV2", "RegisterSetup_LastUserID", "RegisterSetup_LastUserPassword"}
+        openBefore.AddRange(Application.OpenForms.Cast(Of Form)())
+        For Each name In {"RegisterSetupClassicMode", "RegisterSetup_ClassicV2", "RegisterSetup_LastUserID", "RegisterSetup_LastUserPassword", "UseReasonCodes"}
             saved(name) = CalneLix.My.MySettings.Default(name)
         Next
         CalneLix.My.MySettings.Default.RegisterSetupClassicMode = True
@@ -31,7 +34,14 @@ Public Class ClassicRegisterTests
         AddItem("32", "Chips B", 2.5, False, True)
     End Sub
 
+    ''' <summary>Stops the answering timers, disposes the forms a test left open and puts the settings back.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
+        For Each tm In timers
+            tm.Dispose()
+        Next
+        For Each frm In Application.OpenForms.Cast(Of Form)().Except(openBefore).Reverse().ToList()
+            frm.Dispose()
+        Next
         For Each setting In saved
             CalneLix.My.MySettings.Default(setting.Key) = setting.Value
         Next
@@ -50,12 +60,13 @@ Public Class ClassicRegisterTests
         Return f
     End Function
 
-    ''' <summary>Answers the modal dialog of type T (not skip) once act returns True, while the code waits on it.</summary>
-    Private Shared Sub Answer(Of T As Form)(act As Func(Of T, Boolean), Optional skip As Form = Nothing)
+    ''' <summary>Answers the modal dialog of type T once act returns True, while the code waits on it.</summary>
+    Private Sub Answer(Of T As Form)(act As Func(Of T, Boolean))
         Dim tm As New Timer With {.Interval = 300}
+        timers.Add(tm)
         AddHandler tm.Tick, Sub()
                                 For Each frm As Form In Application.OpenForms
-                                    If TypeOf frm Is T AndAlso frm IsNot skip AndAlso frm.Visible AndAlso act(CType(frm, T)) Then
+                                    If TypeOf frm Is T AndAlso frm.Visible AndAlso act(CType(frm, T)) Then
                                         tm.Stop()
                                         Exit For
                                     End If
@@ -120,7 +131,6 @@ Public Class ClassicRegisterTests
         Assert.Equal(reason, db.Scalar("SELECT ReasonCode FROM InvoiceDetails WHERE OrderID = @ID", New SqlParameter("@ID", invoice)).ToString)
         Assert.Equal("-2.15", f.txtTotal.Text)
         f.Close()
-        CalneLix.My.MySettings.Default.UseReasonCodes = False
     End Sub
 
     <Fact>
@@ -155,9 +165,10 @@ Public Class ClassicRegisterTests
         t.Show()
         t.txtAmount.Text = "15.00"
         Answer(Of Form)(Function(m)
+                            If m.Text <> "Credit Card" Then Return False
                             m.Close()
                             Return True
-                        End Function, t)
+                        End Function)
         t.cmdCreditCard.PerformClick()
         Assert.Equal(0.0, t.Tender_Credit)
         Assert.Equal(1, t.C1FlexGrid1.Rows.Count)

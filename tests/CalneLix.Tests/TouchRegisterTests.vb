@@ -1,0 +1,183 @@
+Imports System.Data.SqlClient
+Imports System.IO
+Imports System.Windows.Forms
+Imports CalneLix.tallebex
+Imports Xunit
+
+''' <summary>
+''' The touch register as the Register tile opens it (RegisterSetupClassicMode off), driven through
+''' its menu keys, item box and buttons; the tender screen is answered by a timer, as a cashier would.
+''' </summary>
+<Collection("Database")>
+Public Class TouchRegisterTests
+    Implements IDisposable
+    Private ReadOnly db As Database
+    Private ReadOnly saved As New Dictionary(Of String, Object)
+    Private ReadOnly timers As New List(Of Timer)
+    Private ReadOnly openBefore As New List(Of Form)
+
+    Public Sub New(db As Database)
+        Me.db = db
+        openBefore.AddRange(Application.OpenForms.Cast(Of Form)())
+        For Each name In {"RegisterSetupClassicMode", "RegisterSetup_LastUserID", "RegisterSetup_LastUserPassword", "ShowOrderType", "TouchServer_Show_DineIn", "TouchServer_Show_TakeOut",
+                          "TouchServe_Setup_PageRow", "TouchServe_Setup_PageColumn", "TouchServe_Setup_MenuRow", "TouchServe_Setup_MenuColumn", "UseOPOS", "ReceiptSetup_UseReport1", "PrinterSetupPrinter1"}
+            saved(name) = CalneLix.My.MySettings.Default(name)
+        Next
+        CalneLix.My.MySettings.Default.RegisterSetupClassicMode = False
+        CalneLix.My.MySettings.Default.RegisterSetup_LastUserID = "1"
+        CalneLix.My.MySettings.Default.RegisterSetup_LastUserPassword = "1234"
+        CalneLix.My.MySettings.Default.ShowOrderType = True
+        CalneLix.My.MySettings.Default.TouchServer_Show_DineIn = True
+        CalneLix.My.MySettings.Default.TouchServer_Show_TakeOut = True
+        CalneLix.My.MySettings.Default.TouchServe_Setup_PageRow = "1"
+        CalneLix.My.MySettings.Default.TouchServe_Setup_PageColumn = "2"
+        CalneLix.My.MySettings.Default.TouchServe_Setup_MenuRow = "2"
+        CalneLix.My.MySettings.Default.TouchServe_Setup_MenuColumn = "2"
+        db.Scalar("IF NOT EXISTS (SELECT * FROM Department WHERE Name = 'Cafe') INSERT INTO Department (Name, AgeVerify, [Tax Rate1]) VALUES ('Cafe', 0, '1')")
+        AddItem("T1", "Coffee", 1.5, True)
+        AddItem("T2", "Muffin", 2, False)
+        ' The first key of the first menu page sells the coffee, set up as the touch setup screen does.
+        Dim keys As DataTable = dbConnection.GetMenuRowsColumns1(CalneLix.My.MySettings.Default.RegisterSetupTerminalNumber, 0)
+        dbConnection.UpdateMenuButtonDetails("", CInt(keys.Rows(0)("IDNum")), "T1", "Coffee", "", "", "14", "", "", "", "", "", "Arial", "0", "0", "14", "0", "0", 1, "", "", "", Nothing, False, "", "", "", "")
+    End Sub
+
+    ''' <summary>Stops the answering timers, disposes the forms a test left open and puts the settings back.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each tm In timers
+            tm.Dispose()
+        Next
+        For Each frm In Application.OpenForms.Cast(Of Form)().Except(openBefore).Reverse().ToList()
+            frm.Dispose()
+        Next
+        For Each setting In saved
+            CalneLix.My.MySettings.Default(setting.Key) = setting.Value
+        Next
+    End Sub
+
+    Private Sub AddItem(upc As String, name As String, price As Double, taxed As Boolean)
+        db.Scalar("IF NOT EXISTS (SELECT * FROM Inventory WHERE UPCCode = @UPC) INSERT INTO Inventory (UPCCode, ItemDescription, DepartmentID, Price, Cost, Taxed, ManualPrice, UseMixandMatch, FoodStamp, Scale, SubMenu1) VALUES (@UPC, @Name, 'Cafe', @Price, 1, @Taxed, 0, 0, 0, 0, 0)",
+                  New SqlParameter("@UPC", upc), New SqlParameter("@Name", name), New SqlParameter("@Price", price), New SqlParameter("@Taxed", taxed))
+    End Sub
+
+    Private Function OpenRegister() As FrmInvoiceTouch
+        Dim f As New FrmInvoiceTouch
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    Private Shared Sub Scan(f As FrmInvoiceTouch, code As String)
+        f.txtItemNumber.Text = code
+        f.txtItemNumber_KeyDown(f.txtItemNumber, New KeyEventArgs(Keys.Enter))
+    End Sub
+
+    ''' <summary>The key of the coffee on the menu page shown.</summary>
+    Private Shared Function CoffeeKey(f As FrmInvoiceTouch) As DevComponents.DotNetBar.Metro.MetroTileItem
+        For Each page As Control In f.Panel4.Controls
+            If page.Visible AndAlso page.Controls.Count > 0 AndAlso TypeOf page.Controls(0) Is DevComponents.DotNetBar.Metro.MetroTilePanel Then
+                Dim group = CType(CType(page.Controls(0), DevComponents.DotNetBar.Metro.MetroTilePanel).Items(0), DevComponents.DotNetBar.ItemContainer)
+                Return CType(group.SubItems.Cast(Of Object).First(Function(i) CType(i, DevComponents.DotNetBar.Metro.MetroTileItem).Tag.ToString = "T1"), DevComponents.DotNetBar.Metro.MetroTileItem)
+            End If
+        Next
+        Return Nothing
+    End Function
+
+    Private Function InvoiceValue(column As String, invoice As Integer) As Object
+        Return db.Scalar("SELECT " & column & " FROM Invoices WHERE InvoiceID = @ID", New SqlParameter("@ID", invoice))
+    End Function
+
+    <Fact>
+    Public Sub AMenuKeyAndAScannedCodeTenderedInCashSaveTheSaleWithTaxAndPrintTheReceipt()
+        CalneLix.My.MySettings.Default.UseOPOS = True
+        CalneLix.My.MySettings.Default.ReceiptSetup_UseReport1 = True
+        CalneLix.My.MySettings.Default.PrinterSetupPrinter1 = "TouchRegisterTest"
+        Dim receipt As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "TouchRegisterTest.txt")
+        If File.Exists(receipt) Then File.Delete(receipt)
+        Dim f = OpenRegister()
+        Dim key = CoffeeKey(f)
+        Assert.Equal("Coffee", key.TitleText)
+        f.MenuButton_Click(key, EventArgs.Empty)
+        Scan(f, "T2")
+        f.cmdToGo.PerformClick()
+        ' 1.50 taxed at 8.25% (0.12) and 2.00 untaxed.
+        Assert.Equal("3.62", f.txtTotal.Text)
+        Dim invoice As Integer = f.invoice_id
+        Dim change As String = Nothing
+        Answer(Of frmTender)(Function(t)
+                                 t.cmd5.PerformClick()
+                                 If Not t.txtChange.Visible Then Return False
+                                 change = t.txtChange.Text
+                                 t.cmdOK.PerformClick()
+                                 Return True
+                             End Function)
+        f.cmdTender.PerformClick()
+        Assert.Equal("0.00", f.txtTotal.Text)
+        f.Close()
+
+        Assert.Equal(3.62D, CDec(InvoiceValue("OrderTotal", invoice)))
+        Assert.Equal(0.12D, CDec(InvoiceValue("OrderTax", invoice)))
+        Assert.Equal(5D, CDec(InvoiceValue("Cash", invoice)))
+        Assert.Equal("1.38", change)
+        Assert.Equal("To Go", InvoiceValue("OrderStatus", invoice).ToString)
+        Assert.False(CBool(InvoiceValue("OnHold", invoice)))
+        Assert.Equal(2, CInt(db.Scalar("SELECT COUNT(*) FROM InvoiceDetails WHERE OrderID = @ID", New SqlParameter("@ID", invoice))))
+        Assert.Contains("Coffee", File.ReadAllText(receipt))
+    End Sub
+
+    <Fact>
+    Public Sub AHeldOrderIsRecalledWithItsLinesAndOrderType()
+        Dim f = OpenRegister()
+        Handler(f, "cmdPlus_Click")
+        Scan(f, "T2")
+        f.cmdHere.PerformClick()
+        Dim invoice As Integer = f.invoice_id
+        f.cmdHold.PerformClick()
+        Assert.True(CBool(InvoiceValue("OnHold", invoice)))
+        Assert.Equal("Here", InvoiceValue("OrderStatus", invoice).ToString)
+        Assert.Equal(4D, CDec(InvoiceValue("OrderTotal", invoice)))
+        Assert.Equal("0.00", f.txtTotal.Text)
+        f.RecallInvoice(invoice.ToString)
+        Assert.Equal(invoice, f.invoice_id)
+        Assert.Equal(2, f.flexGridInvoice.Rows.Count)
+        Assert.Equal(2.0, CDbl(f.flexGridInvoice(1, "quantity")))
+        Assert.Equal("4.00", f.txtTotal.Text)
+        Assert.Equal("Here", f.InvoiceOrderStatus)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ARemovedLineLeavesTheInvoiceAndIsLogged()
+        Dim f = OpenRegister()
+        Scan(f, "2*T1")
+        Scan(f, "T2")
+        Dim invoice As Integer = f.invoice_id
+        Assert.Equal("5.25", f.txtTotal.Text)
+        f.flexGridInvoice.Row = 1
+        Dim removed = CInt(db.Scalar("SELECT COUNT(*) FROM RemovedItems WHERE UPCCode = 'T1'"))
+        Handler(f, "RadialRemoveItem_Click")
+        Assert.Equal("2.00", f.txtTotal.Text)
+        Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM InvoiceDetails WHERE OrderID = @ID", New SqlParameter("@ID", invoice))))
+        Assert.Equal(removed + 1, CInt(db.Scalar("SELECT COUNT(*) FROM RemovedItems WHERE UPCCode = 'T1'")))
+        f.Close()
+    End Sub
+
+    ''' <summary>Runs a handler of the register, as its control's click does.</summary>
+    Private Shared Sub Handler(f As FrmInvoiceTouch, name As String)
+        GetType(FrmInvoiceTouch).GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {f, EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Answers the modal dialog of type T once act returns True, while the code waits on it.</summary>
+    Private Sub Answer(Of T As Form)(act As Func(Of T, Boolean))
+        Dim tm As New Timer With {.Interval = 300}
+        timers.Add(tm)
+        AddHandler tm.Tick, Sub()
+                                For Each frm As Form In Application.OpenForms
+                                    If TypeOf frm Is T AndAlso frm.Visible AndAlso act(CType(frm, T)) Then
+                                        tm.Stop()
+                                        Exit For
+                                    End If
+                                Next
+                            End Sub
+        tm.Start()
+    End Sub
+End Class
