@@ -9,9 +9,13 @@ Imports Xunit
 ''' </summary>
 <Collection("Database")>
 Public Class SetupTests
+    Implements IDisposable
     Private ReadOnly db As Database
     Private ReadOnly errors As New List(Of String)
     Private ReadOnly answer As New Timer With {.Interval = 50}
+    Private ReadOnly hosts As New List(Of Form)
+    ''' <summary>What the next amount dialog (frmManualPrice) is answered with.</summary>
+    Private amount As String
 
     Public Sub New(db As Database)
         Me.db = db
@@ -21,13 +25,25 @@ Public Class SetupTests
                                         f.Result = True
                                         f.Close()
                                     Next
+                                    For Each f In Application.OpenForms.OfType(Of frmManualPrice)().ToList()
+                                        f.txtAmount.Text = amount
+                                        f.DialogResult = DialogResult.OK
+                                    Next
                                 End Sub
         answer.Start()
     End Sub
 
+    Public Sub Dispose() Implements IDisposable.Dispose
+        answer.Dispose()
+        For Each f In hosts
+            f.Dispose()
+        Next
+    End Sub
+
     ''' <summary>Hosts a panel in a shown form, as ShowModalPanel does.</summary>
-    Private Shared Function Host(Of T As Control)(uc As T) As T
+    Private Function Host(Of T As Control)(uc As T) As T
         Dim f As New Form With {.Size = New Size(1280, 900)}
+        hosts.Add(f)
         uc.Dock = DockStyle.Fill
         f.Controls.Add(uc)
         f.Show()
@@ -115,5 +131,23 @@ Public Class SetupTests
         Assert.Equal(DBNull.Value, outstanding())
         Assert.Equal(42.5D, CDec(db.Scalar("SELECT Cash FROM BillingPayments WHERE OrderID = 9001")))
         Assert.Equal(0D, CDec(db.Scalar("SELECT CustomerBalance FROM Customers WHERE CustomerID = @c", New SqlParameter("@c", cust))))
+    End Sub
+
+    <Fact>
+    Public Sub BankReconciliationCarriesTheBalanceAndAddsCashFromTheBank()
+        db.Scalar("INSERT INTO Bank_Recon VALUES (@d, 0, 50, @d, @d)", New SqlParameter("@d", Date.Today))
+        Dim uc = Host(New ucBank With {.mainform = New MainScreen()})
+        uc.Shown()
+        Click(uc.cmdCashFromBank)
+        amount = "200"
+        Click(uc.cmdAddBank)
+        Assert.Equal(200D, CDec(db.Scalar("SELECT SUM(CashFromBank) FROM Bank")))
+        ' F11 opens the reconciliation page; the run counts up to the picked date and time.
+        uc.TabPageManual.Show()
+        uc.DateTimePicker1.Value = Date.Today.AddDays(1)
+        Click(uc.C1Button1)
+        Assert.Empty(errors)
+        Assert.Equal("250.00", uc.txtTodayCashBalance.Text)
+        Assert.Equal(250D, CDec(db.Scalar("SELECT EndingCash FROM Bank_Recon WHERE ID = (SELECT MAX(ID) FROM Bank_Recon)")))
     End Sub
 End Class
