@@ -250,7 +250,8 @@ Public Class Engine
                         Try
                             row(i) = r.GetValue(i)
                         Catch ex As FormatException
-                            row(i) = DBNull.Value
+                            ' A text SQLite cannot read as its declared date/time type: the column's kind decides below.
+                            row(i) = r.GetString(i)
                         End Try
                     Next
                     rows.Add(row)
@@ -343,6 +344,8 @@ Public Class Engine
                 Case "datetime" : Return If(TypeOf v Is DateTime, v, DateTime.Parse(CStr(v), inv))
                 Case "time"
                     If TypeOf v Is TimeSpan Then Return v
+                    Dim span As TimeSpan
+                    If TypeOf v Is String AndAlso TimeSpan.TryParse(CStr(v), inv, span) Then Return span
                     Return If(TypeOf v Is DateTime, CDate(v), DateTime.Parse(CStr(v), inv)).TimeOfDay
                 Case "guid"
                     If TypeOf v Is Guid Then Return v
@@ -361,6 +364,8 @@ Public Class Engine
     Private Shared Function ToSqlite(v As Object) As Object
         If TypeOf v Is DateTime Then Return Translator.DateText(CDate(v))
         If TypeOf v Is TimeSpan Then Return CType(v, TimeSpan).ToString(If(CType(v, TimeSpan).Milliseconds = 0, "hh\:mm\:ss", "hh\:mm\:ss\.fff"))
+        ' A time of day sent as text ("9:0:0") is kept in the same form, so it compares with a TimeSpan.
+        If TypeOf v Is String AndAlso Regex.IsMatch(CStr(v), "^\d{1,2}:\d{1,2}:\d{1,2}$") Then Return TimeSpan.Parse(CStr(v), CultureInfo.InvariantCulture).ToString("hh\:mm\:ss")
         If TypeOf v Is Boolean Then Return If(CBool(v), 1L, 0L)
         If TypeOf v Is Decimal Then Return CDbl(v)
         If TypeOf v Is Guid Then Return v.ToString().ToUpperInvariant()

@@ -150,4 +150,28 @@ Public Class SetupTests
         Assert.Equal("250.00", uc.txtTodayCashBalance.Text)
         Assert.Equal(250D, CDec(db.Scalar("SELECT EndingCash FROM Bank_Recon WHERE ID = (SELECT MAX(ID) FROM Bank_Recon)")))
     End Sub
+
+    <Fact>
+    Public Sub TimeCardIsAddedThenEdited()
+        Dim period = CalneLix.tallebex.dbConnection.NewReportDates(Date.Today.AddDays(-7), Date.Today.AddDays(7))
+        Dim uc = Host(New ucTimeCardMain With {.mainform = New MainScreen()})
+        uc.Shown()
+        uc.MetroTabControl1.SelectedTab = uc.MetroTabPage2
+        Application.DoEvents()
+        Click(uc.C1TrueDBGrid1)
+        uc.cmboPeriod.SelectedIndex = uc.ReportDatesBindingSource.Find("Id", period)
+        uc.MetroTabControl1.SelectedTab = uc.MetroTabPage3
+        Click(uc.cmdAdd)
+        uc.AddTimeIn.Value = Date.Today.AddHours(9)
+        uc.AddTimeOut.Value = Date.Today.AddHours(18)
+        Click(uc.Button3)
+        Assert.Empty(errors)
+        Dim card = CType(uc.EditClockInBindingSource(uc.EditClockInBindingSource.Find("Total", TimeSpan.FromHours(9))), DataRowView)
+        Assert.Equal(TimeSpan.FromHours(8), card("RegularHours"))
+        card("RegularHours") = TimeSpan.FromHours(7)
+        Dim id = New SqlParameter("@id", card("ID"))
+        Click(uc.cmdUpdateEdit)
+        Assert.Empty(errors)
+        Assert.Equal(TimeSpan.FromHours(7), db.Scalar("SELECT RegularHours FROM TimeClock WHERE ID = @id", id))
+    End Sub
 End Class
