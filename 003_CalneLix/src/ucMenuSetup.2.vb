@@ -275,7 +275,7 @@ Partial Public Class ucMenuSetup
     Public Sub MenuButton_Click(ByVal sender As Object, ByVal e As EventArgs)
         Dim MenuItemProperty As MetroTileItem
         MenuItemProperty = DirectCast(sender, MetroTileItem)
-
+        ButtonType = "TouchScreen"
         ButtonSetup(CInt(MenuItemProperty.Name.Trim), False)
         GroupSubeMenu.Visible = True
     End Sub

@@ -174,4 +174,20 @@ Public Class SetupTests
         Assert.Empty(errors)
         Assert.Equal(TimeSpan.FromHours(7), db.Scalar("SELECT RegularHours FROM TimeClock WHERE ID = @id", id))
     End Sub
+
+    <Fact>
+    Public Sub TouchMenuButtonIsSaved()
+        Dim uc = Host(New ucMenuSetup With {.mainform = New MainScreen()})
+        uc.Shown()
+        Click(uc.cmdMenuSetup)
+        Dim page As Object = uc.Panel1.Controls(0)
+        Dim tile As Object = page.Items(0).SubItems(0)
+        Click(tile)
+        uc.txtDescription.Text = "Coffee"
+        uc.txtUPC.Text = "111"
+        Click(uc.Controls.Find("MetroButton1", True)(0))
+        Assert.Empty(errors)
+        Assert.Equal("Coffee", db.Scalar("SELECT Description FROM MenuButtons WHERE IDNum = @id AND PLU = '111'", New SqlParameter("@id", CInt(tile.Name))))
+        Assert.Equal("Coffee", tile.TitleText)
+    End Sub
 End Class
