@@ -52,9 +52,13 @@ runtests() {
   HOME=$home documents
   for dll in tests/*/bin/Debug/*.Tests.dll; do
     local name; name=$(basename "$dll" .dll)
-    HOME=$home mono "$runner" "$dll" -noshadow -noappdomain -xml "TestResults/$name.xml" || rc=1
+    # The results are judged from the XML: Mono's WinForms finalizers may fail as the runner exits, after it wrote it.
+    rm -f "TestResults/$name.xml"
+    HOME=$home mono "$runner" "$dll" -noshadow -noappdomain -xml "TestResults/$name.xml" || true
+    if [ ! -s "TestResults/$name.xml" ]; then echo "$name: no results"; rc=1; continue; fi
     read -r p f < <(python3 -c "import sys,xml.etree.ElementTree as E;a=E.parse(sys.argv[1]).getroot().find('assembly');print(a.get('passed'),int(a.get('failed'))+int(a.get('errors')))" "TestResults/$name.xml")
     passed=$((passed + p)); failed=$((failed + f))
+    [ "$f" -eq 0 ] || rc=1
   done
   rm -rf "$home"
   echo "tests: $passed passed, $failed failed"
