@@ -25,10 +25,10 @@ Partial Public Class ucReports
                     ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
                 Else
                     grpUser.Visible = True
-                    chkAllUsers.Checked = False
 
                     grpDates.Visible = True
                     showonlyFilter()
+                    chkAllUsers.Checked = False
                     FilterOpen = True
                     b = ShiftReport
                     lblReportName.Text = "Report Filter - " & b.Text.Trim

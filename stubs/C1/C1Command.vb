@@ -1,5 +1,5 @@
 ' Stand-in for ComponentOne Command for WinForms (C1.Win.C1Command): C1DockingTab is a TabControl (ShowTabs False hides
-' the tab headers, a page with TabVisible False leaves the headers), C1DockingTabPage a TabPage (Show selects it), and
+' the tab headers, a page with TabVisible False leaves the headers), C1DockingTabPage a TabPage (Show or Visible True selects it), and
 ' C1Command/C1CommandHolder plain components; only the members the project uses.
 Imports System.ComponentModel
 
@@ -228,8 +228,26 @@ Namespace C1.Win.C1Command
             End Set
         End Property
 
-        ''' <summary>Selects this page in its docking tab.</summary>
+        ''' <summary>True brings the page to the front of its docking tab (the code shows its pages so); False hides it.</summary>
+        Public Shadows Property Visible As Boolean
+            Get
+                Return MyBase.Visible
+            End Get
+            Set(value As Boolean)
+                If value Then
+                    Show()
+                Else
+                    MyBase.Visible = False
+                End If
+            End Set
+        End Property
+
+        ''' <summary>Selects this page in its docking tab, on the thread that made the tab (the code calls it from a worker).</summary>
         Public Shadows Sub Show()
+            If _owner IsNot Nothing AndAlso _owner.InvokeRequired Then
+                _owner.Invoke(New MethodInvoker(AddressOf Show))
+                Return
+            End If
             MyBase.Show()
             If _owner IsNot Nothing Then _owner.SelectPage(Me)
         End Sub

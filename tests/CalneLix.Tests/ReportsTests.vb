@@ -71,13 +71,10 @@ Public Class ReportsTests
 
     <Fact>
     Public Sub ShiftReportShowsTheCashiersSaleOfTheDay()
-        Dim id = db.Scalar("INSERT INTO Invoices (UserID, OrderDate, OrderSubTotal, OrderTax, OrderTotal, Cash, Type, OnHold) VALUES (1, GETDATE(), 10, 0.85, 10.85, 10.85, 'Sale', 0); SELECT SCOPE_IDENTITY()")
+        Dim id = db.Scalar("INSERT INTO Invoices (UserID, OrderDate, OrderSubTotal, OrderTax, OrderTotal, Cash, Discount, ReturnAmount, Type, OnHold) VALUES (1, GETDATE(), 10, 0.85, 10.85, 10.85, 0, 0, 'Sale', 0); SELECT SCOPE_IDENTITY()")
         db.Scalar("INSERT INTO InvoiceDetails (OrderID, ProductID, Qty, UnitPrice, DeptID) VALUES (@id, 'TESTPLU', 2, 5, 'GROCERY')", New SqlParameter("@id", id))
         Dim uc = OpenReports()
-        Dim text = Run(uc, uc.ShiftReport, Sub()
-                                               uc.cmboUser.SelectedIndex = uc.UsersBindingSource.Find("IDNumber", 1)
-                                               uc.chkAllUsers.Checked = False
-                                           End Sub)
+        Dim text = Run(uc, uc.ShiftReport, Sub() uc.cmboUser.SelectedIndex = uc.UsersBindingSource.Find("IDNumber", 1))
         Assert.Empty(errors)
         Assert.Contains("Shift Report", text)
         Assert.Contains("10.85", text)
