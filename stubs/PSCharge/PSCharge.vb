@@ -1,7 +1,9 @@
 ' Stand-in for the PC-Charge payment client (PSCharge COM): only the members the project calls or its designer files set.
-' PC-Charge does not run on this machine: PccSysExists answers True (not running), and Send
-' answers every request with an error naming where PC-Charge was looked for. The card number
-' checks are done here.
+' PC-Charge itself is not reached: Send answers each request from what it holds. A charge is
+' captured for the amount asked, gift cards keep their balance here, and a batch inquiry or
+' settlement reports the charges captured since the last settlement. Setting DeclineWith makes
+' every charge and gift request come back declined with that text. The card number checks are
+' done here.
 Namespace PSCharge
 
     Public Enum CommMethod
@@ -17,6 +19,15 @@ Namespace PSCharge
     Public MustInherit Class Request
         Private _errorCode As Integer
         Private _errorDesc As String = ""
+        Protected _result As String = ""
+        Protected _auth As String = ""
+        Protected _troutD As String = ""
+        Protected _amountDue As String = ""
+
+        ' When not empty, every charge and gift request is declined with this text.
+        Public Shared Property DeclineWith As String = ""
+        Protected Shared ReadOnly Batch As New List(Of Decimal)
+        Private Shared _troutDs As Integer
 
         Public Property CommMethod As CommMethod
         Public Property Path As String = ""
@@ -28,17 +39,40 @@ Namespace PSCharge
         Public Property Processor As String = ""
         Public Property MerchantNumber As String = ""
 
+        ' False: the answering side is there (True would mean PC-Charge is not running).
         Public ReadOnly Property PccSysExists As Boolean
             Get
-                Return True
+                Return False
             End Get
         End Property
 
         Public Sub Send(Optional ByVal type As FileType = FileType.TTYPE_INP)
-            _errorCode = 1
-            _errorDesc = "PC-Charge is not running " &
-                If(CommMethod = CommMethod.TCPIP, "at " & IPAddress & ":" & Port, "in " & Path) & "; nothing was sent."
+            Clear()
+            SyncLock Batch
+                Answer()
+            End SyncLock
         End Sub
+
+        Protected MustOverride Sub Answer()
+
+        ' A captured request gets the next TroutD and an auth code made from it.
+        Protected Sub Captured(ByVal result As String)
+            _troutDs += 1
+            _troutD = _troutDs.ToString
+            _auth = "A" & _troutDs.ToString("00000")
+            _result = result
+        End Sub
+
+        Protected Sub Failed(ByVal code As Integer, ByVal text As String)
+            _errorCode = code
+            _errorDesc = text
+        End Sub
+
+        Protected Shared Function Money(ByVal text As String) As Decimal
+            Dim result As Decimal
+            Decimal.TryParse(text, Globalization.NumberStyles.Number, Globalization.CultureInfo.InvariantCulture, result)
+            Return result
+        End Function
 
         Public Function GetErrorCode() As Integer
             Return _errorCode
@@ -48,25 +82,24 @@ Namespace PSCharge
             Return _errorDesc
         End Function
 
-        ' No answer came, so the answer's fields are empty.
         Public Function GetResult() As String
-            Return ""
+            Return _result
         End Function
 
         Public Function GetRespCode() As String
-            Return ""
+            Return If(_result = "", "", If(_result = "NOT CAPTURED", "05", "00"))
         End Function
 
         Public Function GetAuth() As String
-            Return ""
+            Return _auth
         End Function
 
         Public Function GetAmountDue() As String
-            Return ""
+            Return _amountDue
         End Function
 
         Public Function GetTroutD() As String
-            Return ""
+            Return _troutD
         End Function
 
         Public Sub DeleteUserFiles()
@@ -75,6 +108,10 @@ Namespace PSCharge
         Public Sub Clear()
             _errorCode = 0
             _errorDesc = ""
+            _result = ""
+            _auth = ""
+            _troutD = ""
+            _amountDue = ""
         End Sub
     End Class
 
@@ -100,17 +137,38 @@ Namespace PSCharge
         Public Property Multi As String = ""
         Public Property PrintReceipts As String = ""
         Public Property XMLTrans As Boolean
+        Private _authAmount As String = ""
+
+        ' Commands "1 " sale, "2 " credit, "3 " void ... "P1" balance inquiry: the first two characters of the choice.
+        Protected Overrides Sub Answer()
+            _authAmount = ""
+            If Card.Trim = "" AndAlso Track.Trim = "" AndAlso TroutD.Trim = "" Then
+                Failed(2, "No card or TroutD given")
+            ElseIf DeclineWith <> "" Then
+                _result = "NOT CAPTURED"
+                _amountDue = Amount
+                Failed(0, DeclineWith)
+            Else
+                Dim charged As Decimal = Money(Amount) + Money(GratuityAmount)
+                Captured("CAPTURED")
+                _authAmount = charged.ToString("0.00")
+                Select Case Command.Trim
+                    Case "1", "5", "8", "10", "14" : Batch.Add(charged)
+                    Case "2", "9" : Batch.Add(-charged)
+                End Select
+            End If
+        End Sub
 
         Public Function GetAVS() As String
-            Return ""
+            Return If(_result = "CAPTURED" AndAlso Zip <> "", "Y", "")
         End Function
 
         Public Function GetCVV2() As String
-            Return ""
+            Return If(_result = "CAPTURED" AndAlso CVV2 <> "", "M", "")
         End Function
 
         Public Function GetAuthAmount() As String
-            Return ""
+            Return _authAmount
         End Function
 
         Public Function GetCCAvailBalance() As String
@@ -118,11 +176,11 @@ Namespace PSCharge
         End Function
 
         Public Function GetTraceNumber() As String
-            Return ""
+            Return _troutD
         End Function
 
         Public Function GetTransactionReferenceNumber() As String
-            Return ""
+            Return _troutD
         End Function
 
         Public Function GetCreditCardIssuer(ByVal card As String) As String
@@ -177,13 +235,59 @@ Namespace PSCharge
         Public Property Loyalty As Boolean
         Public Property LastValidDate As String = ""
         Public Property XMLTran As Boolean
+        Private Shared ReadOnly Balances As New Dictionary(Of String, Decimal)
+        Private _balance As String = ""
+
+        ' Actions: 18 balance, 25 redemption, 27 add value, 28 activate, 29 void, 0A deactivate, 0B refund, 0T cash out.
+        Protected Overrides Sub Answer()
+            _balance = ""
+            Dim key As String = If(Card.Trim <> "", Card.Trim, Track.Split("="c)(0).Trim(";"c, " "c))
+            If key = "" Then
+                Failed(2, "No gift card given")
+                Return
+            End If
+            If DeclineWith <> "" Then
+                _result = "NOT CAPTURED"
+                Failed(0, DeclineWith)
+                Return
+            End If
+            Dim amt As Decimal = Money(Amount)
+            Dim active As Boolean = Balances.ContainsKey(key)
+            Dim held As Decimal = If(active, Balances(key), 0D)
+            Select Case Action.Trim
+                Case "28"
+                    held = amt
+                Case "27", "0B"
+                    If Not active Then Failed(3, "Card not active") : Return
+                    held += amt
+                Case "25", "0T"
+                    If Not active Then Failed(3, "Card not active") : Return
+                    If amt > held Then
+                        _result = "NOT CAPTURED"
+                        _amountDue = (amt - held).ToString("0.00")
+                        _balance = held.ToString("0.00")
+                        Return
+                    End If
+                    held -= amt
+                Case "0A"
+                    Balances.Remove(key)
+                    Captured("CAPTURED")
+                    _balance = "0.00"
+                    Return
+                Case "18", "29", "0V", "0I"
+                    If Not active Then Failed(3, "Card not active") : Return
+            End Select
+            Balances(key) = held
+            Captured("CAPTURED")
+            _balance = held.ToString("0.00")
+        End Sub
 
         Public Function GetGiftCardBalance() As String
-            Return ""
+            Return _balance
         End Function
 
         Public Function GetPointsBalance() As String
-            Return ""
+            Return _balance
         End Function
     End Class
 
@@ -192,25 +296,44 @@ Namespace PSCharge
 
         Public Property Action As String = ""
         Public Property XMLTrans As Boolean
+        Private Shared _batchNumber As Integer = 1
+        Private _count As Integer
+        Private _total As Decimal
+        Private _number As Integer
+
+        ' Actions: 30 batch inquiry, 31 batch settlement (which starts the next batch).
+        Protected Overrides Sub Answer()
+            _count = Batch.Count
+            _total = Batch.Sum()
+            _number = _batchNumber
+            Select Case Action.Trim
+                Case "30" : _result = "INQUIRY"
+                Case "31"
+                    _result = "SETTLED"
+                    Batch.Clear()
+                    _batchNumber += 1
+                Case Else : Failed(4, "Batch action " & Action & " not known")
+            End Select
+        End Sub
 
         Public Function GetBatches() As String
-            Return ""
+            Return "1"
         End Function
 
         Public Function GetItemCount() As String
-            Return ""
+            Return _count.ToString
         End Function
 
         Public Function GetBalance() As String
-            Return ""
+            Return _total.ToString("0.00")
         End Function
 
         Public Function GetBatchNumber() As String
-            Return ""
+            Return _number.ToString
         End Function
 
         Public Function GetStatus() As String
-            Return ""
+            Return _result
         End Function
     End Class
 
