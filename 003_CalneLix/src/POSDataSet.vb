@@ -2953,6 +2953,12 @@ Partial Public Class POSDataSet
             Me.Columns.Add("POInvoiceID", GetType(Integer))
             Me.Columns.Add("ItemQty", GetType(Double))
             Me.Columns.Add("Total", GetType(Decimal))
+            Me.Columns.Add("Name", GetType(String))
+            Me.Columns.Add("Date", GetType(Date))
+            Me.Columns.Add("TotalQTY", GetType(Double))
+            Me.Columns.Add("BOL", GetType(String))
+            Me.Columns.Add("BOLDate", GetType(Date))
+            Me.Columns.Add("Carrier", GetType(String))
         End Sub
     End Class
 

@@ -114,7 +114,7 @@ Partial Public Class frmCustomerInput
         txtNameShip.Text = txtCompanyName.Text
     End Sub
 
-    Private Sub InputButton4_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub InputButton4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles InputButton4.Click
         Dim f As New frmDriversLScan
 
         f.ScanID2Only = True

@@ -54,6 +54,7 @@ Partial Class frmCustomerInput
     Friend WithEvents InputDatePicker1 As C1.Win.C1InputPanel.InputDatePicker
     Friend WithEvents InputButton2 As C1.Win.C1InputPanel.InputButton
     Friend WithEvents InputButton3 As C1.Win.C1InputPanel.InputButton
+    Friend WithEvents InputButton4 As C1.Win.C1InputPanel.InputButton
     Friend WithEvents AuthPurchaserBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents AuthPurchaserTableAdapter As CalneLix.POSDataSetTableAdapters.AuthPurchaserTableAdapter
     Friend WithEvents Panel10 As System.Windows.Forms.Panel

@@ -165,6 +165,7 @@ Partial Class frmCustomerInput
         Me.txtAuthNotes = New DevComponents.DotNetBar.Controls.TextBoxX
         Me.InputButton2 = New C1.Win.C1InputPanel.InputButton
         Me.InputButton3 = New C1.Win.C1InputPanel.InputButton
+        Me.InputButton4 = New C1.Win.C1InputPanel.InputButton
         Me.InputCheckBox1 = New C1.Win.C1InputPanel.InputCheckBox
         Me.InputCheckBox2 = New C1.Win.C1InputPanel.InputCheckBox
         Me.InputCheckBox3 = New C1.Win.C1InputPanel.InputCheckBox
@@ -255,6 +256,7 @@ Partial Class frmCustomerInput
         Me.C1InputPanel1.Items.Add(Me.txtCustomerNumber)
         Me.C1InputPanel1.Items.Add(Me.lblCompanyName)
         Me.C1InputPanel1.Items.Add(Me.txtCompanyName)
+        Me.C1InputPanel1.Items.Add(Me.InputButton4)
         Me.C1InputPanel1.Items.Add(Me.lblFirstName)
         Me.C1InputPanel1.Items.Add(Me.txtFirstName)
         Me.C1InputPanel1.Items.Add(Me.lblMiddleName)
@@ -1402,6 +1404,11 @@ Partial Class frmCustomerInput
         Me.InputButton3.Padding = New System.Windows.Forms.Padding(0, 5, 0, 0)
         Me.InputButton3.Text = "Update"
         Me.InputButton3.Width = 85
+        '
+        'InputButton4
+        '
+        Me.InputButton4.Name = "InputButton4"
+        Me.InputButton4.Text = "Scan ID"
         '
         'InputCheckBox1
         '

@@ -373,7 +373,7 @@ Public Class ucDandH_Main
     Private Sub RibbonButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
-    Private Sub cmdImportDatafromFTP_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdImportDatafromFTP.Click
+    Private Sub cmdImportDatafromFTP_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
 
             Dim localpath As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) + "\DraleVik Corp\DandH"

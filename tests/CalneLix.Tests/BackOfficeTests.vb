@@ -58,4 +58,74 @@ Public Class BackOfficeTests
         Assert.Equal(1.99D, CDec(db.Scalar("SELECT Price FROM Inventory WHERE UPCCode = '880002'")))
         Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM PriceChangeHistory WHERE UPCCode = '880002'")))
     End Sub
+
+    ''' <summary>Answers the modal dialog of type T once act returns True, while the code waits on it.</summary>
+    Private Shared Sub Answer(Of T As Form)(act As Func(Of T, Boolean))
+        Dim tm As New Timer With {.Interval = 200}
+        AddHandler tm.Tick, Sub()
+                                For Each frm In Application.OpenForms.OfType(Of T)().ToList()
+                                    If frm.Visible AndAlso act(frm) Then
+                                        tm.Stop()
+                                        tm.Dispose()
+                                        Exit For
+                                    End If
+                                Next
+                            End Sub
+        tm.Start()
+    End Sub
+
+    <Fact>
+    Public Sub ACustomerAddedThroughTheCustomerScreenIsSaved()
+        Using frm As New CalneLix.frmCustomerInput
+            frm.AddNew = True
+            frm.Show()
+            Application.DoEvents()
+            Enter(frm.txtCustomerNumber, "C-880")
+            Enter(frm.txtCompanyName, "Test Bakery")
+            Click(frm.MetroNavigation1, "NavUpdate")
+        End Using
+        Assert.Equal("Test Bakery", db.Scalar("SELECT CompanyName FROM Customers WHERE CustomerNumber = 'C-880'"))
+    End Sub
+
+    <Fact>
+    Public Sub APurchaseOrderReceivedAddsItsQuantityToStockAtTheOrderedCost()
+        db.Scalar("INSERT INTO Vendors (Name) VALUES ('Test Mill')")
+        db.Scalar("INSERT INTO Inventory (UPCCode, ItemDescription, Price, Cost, OnHand, Taxed) VALUES ('880003', 'Test Flour', 3.00, 1.20, 4, 0)")
+        Using host As New Form, uc As New CalneLix.ucPurchaseOrder With {.mainform = New CalneLix.MainScreen}
+            host.Controls.Add(uc)
+            host.Show()
+            uc.Shown()
+            Answer(Of CalneLix.frmVendorSelect)(Function(f)
+                                                    If f.BackgroundWorker1.IsBusy OrElse f.C1TrueDBGrid1.RowCount = 0 Then Return False
+                                                    f.C1TrueDBGrid1.Row = Enumerable.Range(0, f.C1TrueDBGrid1.RowCount).First(Function(i) f.C1TrueDBGrid1(i, "Name").ToString = "Test Mill")
+                                                    f.cmdSelect.PerformClick()
+                                                    Return True
+                                                End Function)
+            uc.cmdNew.PerformClick()
+            uc.txtItemNumber.Text = "880003"
+            Key(uc, "txtItemNumber_KeyDown", uc.txtItemNumber, Keys.Enter)
+            uc.txtQty.Text = "10"
+            uc.cmdAddItem_Click(uc, EventArgs.Empty)
+            uc.cmdSave.PerformClick()
+            uc.GetType().GetMethod("rbtnReturnToSearch_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(uc, {uc, EventArgs.Empty})
+            ' The item's cost changes after ordering; receiving brings back the ordered cost.
+            db.Scalar("UPDATE Inventory SET Cost = 1.50 WHERE UPCCode = '880003'")
+            uc.C1TrueDBGrid1.Row = Enumerable.Range(0, uc.C1TrueDBGrid1.RowCount).First(Function(i) uc.C1TrueDBGrid1(i, "InvoiceId").ToString = uc.OrderID)
+            Answer(Of CalneLix.frmError2)(Function(f)
+                                              f.cmdyes.PerformClick()
+                                              Return True
+                                          End Function)
+            Answer(Of Form)(Function(f)
+                                Dim r = f.Controls.OfType(Of CalneLix.ucReceiving)().FirstOrDefault()
+                                If r Is Nothing OrElse r.BackgroundWorker1.IsBusy OrElse r.C1FlexGrid2.Rows.Count < 2 Then Return False
+                                r.cmdReceive.PerformClick()
+                                f.Close()
+                                Return True
+                            End Function)
+            uc.cmdReceiveOrder.PerformClick()
+        End Using
+        Assert.Equal(14.0, CDbl(db.Scalar("SELECT OnHand FROM Inventory WHERE UPCCode = '880003'")))
+        Assert.Equal(1.2D, CDec(db.Scalar("SELECT Cost FROM Inventory WHERE UPCCode = '880003'")))
+        Assert.True(CBool(db.Scalar("SELECT Received FROM PurchaseOrder WHERE VendorID = (SELECT VendorID FROM Vendors WHERE Name = 'Test Mill')")))
+    End Sub
 End Class
