@@ -24,7 +24,7 @@ Public Class frmOffline
         Catch ex As System.Exception
             ' Unreachable-server errors are ignored, leaving the user offline silently; other
             ' exceptions are shown.
-            If ex.ToString.Contains("network-related") Or ex.ToString.Contains("Error Locating Server") Then
+            If My.MyApplication.ServerUnreachable(ex) Then
             Else
                 MessageBox.Show(ex.Message)
             End If

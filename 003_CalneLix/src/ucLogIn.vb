@@ -386,6 +386,12 @@ Public Class ucLogIn
 
                     If My.Settings.Offline = False Then
                         tallebex.dbConnection.UpdateRegisterStatus(1, w)
+                        ' A message left for this terminal (ucMessaging) is shown at sign-in.
+                        If tallebex.dbConnection.GetTerminalMessage(w) <> String.Empty Then
+                            Dim msg As New frmMessage
+                            msg.ShowDialog()
+                            msg.Dispose()
+                        End If
                     End If
                     My.Settings.RegisterSetup_LastUserID = userid
                     My.Settings.RegisterSetup_LastUserName = UserName

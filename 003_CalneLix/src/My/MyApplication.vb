@@ -134,7 +134,7 @@ Namespace My
                 End If
             Catch ex As Exception
                 'It will open offline
-                If ex.ToString.Contains("network-related") Or ex.ToString.Contains("Error Locating Server") Then
+                If ServerUnreachable(ex) Then
                     'Open this module in offline mode with no connection.
                     Dim newFrm As New frmOffline
                     newFrm.TopMost = True
@@ -145,6 +145,14 @@ Namespace My
                 End If
             End Try
         End Sub
+
+        ''' <summary>
+        ''' The server can't be reached. Mono's SqlClient words a failed connection otherwise than
+        ''' .NET's, but raises it as a SqlException of class 20 or above, as a broken connection is.
+        ''' </summary>
+        Friend Shared Function ServerUnreachable(ByVal ex As Exception) As Boolean
+            Return ex.ToString.Contains("network-related") Or ex.ToString.Contains("Error Locating Server") Or (TypeOf ex Is System.Data.SqlClient.SqlException AndAlso CType(ex, System.Data.SqlClient.SqlException).Class >= 20)
+        End Function
 
         'The Default Connection String in the Settings is Overwritten.
         Public Shared Function SaveConnection(ByVal strConn As String) As Boolean
