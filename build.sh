@@ -21,11 +21,13 @@ build() { dotnet build CalneLix.sln -v q -nologo -clp:NoSummary; }
 
 display() {
   if [ -z "${DISPLAY:-}" ]; then
-    export DISPLAY=:99
-    if ! pgrep -f "Xvfb :99" >/dev/null; then
-      Xvfb :99 -screen 0 1366x768x24 >/dev/null 2>&1 &
-      for _ in $(seq 50); do [ -e /tmp/.X11-unix/X99 ] && break; sleep 0.1; done
-    fi
+    # A display of this run's own: Xvfb picks a free number and writes it to the file.
+    local f; f=$(mktemp)
+    Xvfb -displayfd 5 -screen 0 1366x768x24 5>"$f" >/dev/null 2>&1 &
+    XVFB_PID=$!
+    for _ in $(seq 100); do [ -s "$f" ] && break; sleep 0.1; done
+    export DISPLAY=":$(cat "$f")"
+    rm -f "$f"
   fi
 }
 
@@ -42,25 +44,40 @@ sqlserver() {
   for _ in $(seq 30); do (exec 3<>/dev/tcp/127.0.0.1/1433) 2>/dev/null && return; sleep 1; done
 }
 
+# Runs one test assembly (or one class of it, $3) with a fresh HOME; adds its result file's counts.
+runone() {
+  local dll=$1 out=$2 home
+  home=$(mktemp -d)
+  HOME=$home documents
+  rm -f "$out"
+  # The results are judged from the XML: Mono's WinForms finalizers may fail as the runner exits, after it wrote it.
+  HOME=$home mono "$runner" "$dll" -noshadow -noappdomain -xml "$out" ${3:+-class "$3"} || true
+  rm -rf "$home"
+  if [ ! -s "$out" ]; then echo "$(basename "$out"): no results"; rc=1; return; fi
+  read -r p f < <(python3 -c "import sys,xml.etree.ElementTree as E;a=E.parse(sys.argv[1]).getroot().find('assembly');g=lambda k:int(a.get(k) or 0) if a is not None else 0;print(g('passed'),g('failed')+g('errors'))" "$out")
+  passed=$((passed + p)); failed=$((failed + f))
+  [ "$f" -eq 0 ] || rc=1
+}
+
 runtests() {
   display
   local runner passed=0 failed=0 rc=0
   runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
   mkdir -p TestResults
-  # Tests write settings, documents and registry under HOME: give them a fresh one.
-  local home; home=$(mktemp -d)
-  HOME=$home documents
   for dll in tests/*/bin/Debug/*.Tests.dll; do
-    local name; name=$(basename "$dll" .dll)
-    # The results are judged from the XML: Mono's WinForms finalizers may fail as the runner exits, after it wrote it.
-    rm -f "TestResults/$name.xml"
-    HOME=$home mono "$runner" "$dll" -noshadow -noappdomain -xml "TestResults/$name.xml" || true
-    if [ ! -s "TestResults/$name.xml" ]; then echo "$name: no results"; rc=1; continue; fi
-    read -r p f < <(python3 -c "import sys,xml.etree.ElementTree as E;a=E.parse(sys.argv[1]).getroot().find('assembly');print(a.get('passed'),int(a.get('failed'))+int(a.get('errors')))" "TestResults/$name.xml")
-    passed=$((passed + p)); failed=$((failed + f))
-    [ "$f" -eq 0 ] || rc=1
+    local name dir cls
+    name=$(basename "$dll" .dll); dir=tests/$name
+    if ls "$dir"/*.vb >/dev/null 2>&1; then
+      # Visual Basic test classes drive the program's forms: each class runs in a process of its own,
+      # so what one leaves behind in Mono's WinForms or in the settings can't disturb another.
+      for cls in $(grep -l "<Fact" "$dir"/*.vb | xargs sed -n 's/^Public Class \([A-Za-z0-9_]*\).*/\1/p'); do
+        runone "$dll" "TestResults/$name.$cls.xml" "$name.$cls"
+      done
+    else
+      runone "$dll" "TestResults/$name.xml"
+    fi
   done
-  rm -rf "$home"
+  [ -n "${XVFB_PID:-}" ] && kill "$XVFB_PID" 2>/dev/null
   echo "tests: $passed passed, $failed failed"
   return $rc
 }
