@@ -528,16 +528,13 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
-        Public Property FirstTimeSetup() As Boolean
+        Public ReadOnly Property FirstTimeSetup() As Boolean
             Get
                 Return CType(Me("FirstTimeSetup"),Boolean)
             End Get
-            Set
-                Me("FirstTimeSetup") = value
-            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
@@ -1008,16 +1005,13 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
-        Public Property OPOSDualCD() As Boolean
+        Public ReadOnly Property OPOSDualCD() As Boolean
             Get
                 Return CType(Me("OPOSDualCD"),Boolean)
             End Get
-            Set
-                Me("OPOSDualCD") = value
-            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
