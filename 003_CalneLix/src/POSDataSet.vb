@@ -1538,7 +1538,7 @@ Partial Public Class POSDataSet
             Me.Columns.Add("EBTCashBalance", GetType(Decimal))
             Me.Columns.Add("PurchaseAmount", GetType(Decimal))
             Me.Columns.Add("BillingInvoice", GetType(String))
-            Me.Columns.Add("billing", GetType(String))
+            Me.Columns.Add("billing", GetType(Boolean), "BillingInvoice = '1'")
         End Sub
     End Class
 

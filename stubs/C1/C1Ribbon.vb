@@ -413,12 +413,23 @@ Namespace C1.Win.C1Ribbon
             MyBase.New(New DateTimePicker() With {.Format = DateTimePickerFormat.Short, .Width = 100})
         End Sub
 
+        ''' <summary>The picked day (the picker holds no time of day).</summary>
         Public Property Value As Date
             Get
-                Return DirectCast(Editor, DateTimePicker).Value
+                Return DirectCast(Editor, DateTimePicker).Value.Date
             End Get
             Set(value As Date)
                 DirectCast(Editor, DateTimePicker).Value = value
+            End Set
+        End Property
+
+        ''' <summary>Text set by code is read as a date and time (Mono's picker reads only its display format).</summary>
+        Public Overrides Property Text As String
+            Get
+                Return Editor.Text
+            End Get
+            Set(value As String)
+                Me.Value = Date.Parse(value)
             End Set
         End Property
     End Class

@@ -119,7 +119,7 @@ Namespace DevExpress.XtraGrid
             AutoGenerateColumns = False
             Columns.Clear()
             Dim props As PropertyDescriptorCollection = Nothing
-            If DataSource IsNot Nothing Then props = ListBindingHelper.GetListItemProperties(DataSource, DataMember, Nothing)
+            If DataSource IsNot Nothing Then props = ListBindingHelper.GetListItemProperties(ListBindingHelper.GetList(DataSource, DataMember))
             For Each c In cols
                 Dim p = If(props Is Nothing, Nothing, props.Find(c.FieldName, True))
                 Dim isImage = p IsNot Nothing AndAlso (p.PropertyType Is GetType(Byte()) OrElse GetType(Image).IsAssignableFrom(p.PropertyType))

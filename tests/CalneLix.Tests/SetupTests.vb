@@ -211,4 +211,29 @@ Public Class SetupTests
         Assert.Equal({"Are you sure you want to copy over settings?"}, errors)
         Assert.Equal(saved, IO.File.ReadAllText(config))
     End Sub
+
+    <Fact>
+    Public Sub ClassicKeyIsProgrammed()
+        Dim f As New frmKeyboardSetup
+        hosts.Add(f)
+        f.Show()
+        Click(f.cmdTouch_1)
+        f.txtDescription.Text = "Milk"
+        Click(f.Controls.Find("cmdSave", True)(0))
+        Assert.Equal("Milk", db.Scalar("SELECT Text FROM KeyboardSetup WHERE ButtonID = 'cmdTouch_1'"))
+        Assert.Equal("Milk", f.cmdTouch_1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub TodaysCardTransactionIsFoundAndItsReceiptPreviewed()
+        db.Scalar("INSERT INTO CreditCard (InvoiceID, CardNumber, PurchaseAmount, OrderDate, BillingInvoice) VALUES ('5', '1234', 10, @d, 0)", New SqlParameter("@d", Date.Now))
+        Dim uc = Host(New ucCreditCardBatch With {.mainform = New MainScreen()})
+        uc.Shown()
+        uc.cmborangedates.Text = "Today"
+        Click(uc.cmdcreditSearch)
+        Assert.Equal(1, uc.POSDataSet.CreditCard.Rows.Count)
+        Click(uc.cmdPrintReceipt)
+        Assert.Empty(errors)
+        Assert.NotNull(uc.C1PrintPreviewControl1.Document)
+    End Sub
 End Class
