@@ -359,7 +359,7 @@ Friend Class Translator
     ''' <summary>Dates written as M/d/yyyy or yyyy-MM-dd become the stored form yyyy-MM-dd HH:mm:ss, so they compare as text.</summary>
     Friend Shared Function NormalizeDate(s As String) As String
         Dim d As DateTime
-        If Regex.IsMatch(s, "^\s*(\d{1,2}/\d{1,2}/\d{4}|\d{4}-\d{2}-\d{2})([ T]\d{1,2}:\d{2}(:\d{2}(\.\d+)?)?( ?[AaPp][Mm])?)?\s*$") AndAlso
+        If Regex.IsMatch(s, "^\s*(\d{1,2}/\d{1,2}/\d{4}|\d{4}-\d{2}-\d{2})([ T]+\d{1,2}:\d{2}(:\d{2}(\.\d+)?)?( ?[AaPp][Mm])?)?\s*$") AndAlso
             DateTime.TryParse(s, CultureInfo.InvariantCulture, DateTimeStyles.None, d) Then Return DateText(d)
         Return s
     End Function
