@@ -111,6 +111,16 @@ Namespace DevExpress.XtraGrid
             End Set
         End Property
 
+        ''' <summary>A row without a picture shows none (Mono's image cell cannot format DBNull).</summary>
+        Protected Overrides Sub OnCellFormatting(e As DataGridViewCellFormattingEventArgs)
+            If TypeOf e.Value Is DBNull AndAlso TypeOf Columns(e.ColumnIndex) Is DataGridViewImageColumn Then
+                e.Value = Nothing
+                e.FormattingApplied = True
+                Return
+            End If
+            MyBase.OnCellFormatting(e)
+        End Sub
+
         Friend Sub BuildColumns()
             Dim v = TryCast(view, Views.BandedGrid.AdvBandedGridView)
             If v Is Nothing Then Return

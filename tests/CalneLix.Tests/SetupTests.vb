@@ -236,4 +236,20 @@ Public Class SetupTests
         Assert.Empty(errors)
         Assert.NotNull(uc.C1PrintPreviewControl1.Document)
     End Sub
+
+    <Fact>
+    Public Sub CashierMonitorShowsTheCashiersLastSale()
+        Dim inv = CInt(db.Scalar("INSERT INTO Invoices (UserID, OrderTotal, OrderTax, OrderSubTotal, Discount) VALUES (1, 10.8, 0.8, 10, 0); SELECT SCOPE_IDENTITY()"))
+        db.Scalar("INSERT INTO Inventory (UPCCode, ItemDescription, Price) VALUES ('CM1', 'Bread', 5)")
+        db.Scalar("INSERT INTO InvoiceDetails (OrderID, ProductID, Qty, UnitPrice) VALUES (@i, 'CM1', 2, 5)", New SqlParameter("@i", inv))
+        db.Scalar("INSERT INTO CashierMonitoring (InvoiceID, TenderAmount, Change) VALUES (@i, 20, 9.2)", New SqlParameter("@i", inv))
+        Dim uc = Host(New ucCashierMonitoring With {.mainform = New MainScreen()})
+        uc.Shown()
+        uc.C1Combo1.SelectedIndex = 0
+        Click(uc.Controls.Find("C1Button1", True)(0))
+        WaitWhile(Function() uc.txtChange.Text <> "9.20")
+        Assert.Equal(CStr(inv), uc.txtOrderID.Text)
+        Assert.Equal("10.80", uc.txtTotal.Text)
+        Assert.Equal(1, uc.POSDataSet.DualMonitor.Rows.Count)
+    End Sub
 End Class
