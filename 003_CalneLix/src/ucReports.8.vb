@@ -95,7 +95,7 @@ Partial Public Class ucReports
                 C1Report1.Fields("SUB_DRAWERTOTAL").Subreport.Fields("SubBilling").Subreport.DataSource.RecordSource = _
                 C1Report1.Fields("SUB_DRAWERTOTAL").Subreport.Fields("SubBilling").Subreport.DataSource.RecordSource.Replace("?", filterBilling)
                 C1Report1.Fields("TitleMain").Value = "Shift Report"
-                C1Report1.Fields("User").Value = FilterUser
+                C1Report1.Fields("User").Value = ReportUser
 
                 ' Convert.ToDateTime throws on text it cannot parse. The Catch then shows it as a
                 ' software error before any rendering starts. ToShortDateString follows the
@@ -178,7 +178,7 @@ Partial Public Class ucReports
                 C1Report1.Fields("SUB_GROSSSALES").Subreport.DataSource.RecordSource = C1Report1.Fields("SUB_GROSSSALES").Subreport.DataSource.RecordSource.Replace("?", filterString)
                 C1Report1.Fields("SUB_NOSALE").Subreport.DataSource.RecordSource = C1Report1.Fields("SUB_NOSALE").Subreport.DataSource.RecordSource.Replace("?", filterNoSale)
                 C1Report1.Fields("TitleMain").Value = "Day Report"
-                C1Report1.Fields("User").Value = FilterUser
+                C1Report1.Fields("User").Value = ReportUser
 
                 C1Report1.Fields("DateFrom").Value = "Start: " & Convert.ToDateTime(FilterDateFrom).ToShortDateString()
                 C1Report1.DataSource.CommandTimeOut = 99999999
