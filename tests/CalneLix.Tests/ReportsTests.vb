@@ -5,26 +5,22 @@ Imports System.Windows.Forms
 Imports Xunit
 
 ''' <summary>
-''' The Reports panel as MainScreen opens it: each report button's first click opens the filter,
-''' Run Report (rbtnSelectFilter) replays it and the preview shows the rows. Needs the report
-''' definitions under the documents folder (the start step copies 003_CalneLix/src/Reports there).
+''' The Reports and Dash Board panels as MainScreen opens them: each report button's first click opens
+''' the filter, Run Report (rbtnSelectFilter) replays it and the preview shows the rows; the charts and
+''' the dashboard show the sales. Needs the report definitions under the documents folder (the start
+''' step copies 003_CalneLix/src/Reports there).
 ''' </summary>
 <Collection("Database")>
 Public Class ReportsTests
+    Implements IDisposable
     Private ReadOnly db As Database
     Private ReadOnly errors As New List(Of String)
+    Private ReadOnly host As New Form With {.Size = New Size(1200, 800)}
+    Private ReadOnly answer As New Timer With {.Interval = 50}
 
+    ''' <summary>frmError dialogs are answered and their messages kept.</summary>
     Public Sub New(db As Database)
         Me.db = db
-    End Sub
-
-    ''' <summary>Opens the panel as TileReports_ItemClick does; frmError dialogs are answered and their messages kept.</summary>
-    Private Function OpenReports() As ucReports
-        Dim host As New Form With {.Size = New Size(1200, 800)}
-        Dim uc As New ucReports With {.Dock = DockStyle.Fill, .mainform = New MainScreen(), .LoadGraphs = True}
-        host.Controls.Add(uc)
-        host.Show()
-        Dim answer As New Timer With {.Interval = 50}
         AddHandler answer.Tick, Sub()
                                     For Each f In Application.OpenForms.OfType(Of frmError)().ToList()
                                         errors.Add(f.message)
@@ -33,22 +29,37 @@ Public Class ReportsTests
                                     Next
                                 End Sub
         answer.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        answer.Dispose()
+        host.Dispose()
+    End Sub
+
+    ''' <summary>Shows a panel filling a form, as its dashboard tile does.</summary>
+    Private Sub Open(uc As UserControl)
+        uc.Dock = DockStyle.Fill
+        host.Controls.Add(uc)
+        host.Show()
+    End Sub
+
+    ''' <summary>Opens the panel as TileReports_ItemClick does and waits for its charts.</summary>
+    Private Function OpenReports() As ucReports
+        Dim uc As New ucReports With {.mainform = New MainScreen(), .LoadGraphs = True}
+        Open(uc)
         uc.Shown()
-        Dim until = Date.Now.AddSeconds(30)
-        Do While uc.LoadGraphs AndAlso Date.Now < until
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-        WaitFor(uc)
+        WaitFor(uc, Function() uc.LoadGraphs)
         Return uc
     End Function
 
-    Private Shared Sub WaitFor(uc As ucReports)
+    ''' <summary>Lets the panel's worker (and what else is pending) finish.</summary>
+    Private Shared Sub WaitFor(uc As Control, Optional pending As Func(Of Boolean) = Nothing)
+        Dim worker = CType(uc.GetType().GetField("_BackgroundWorker1", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(uc), System.ComponentModel.BackgroundWorker)
         Dim until = Date.Now.AddSeconds(30)
         Do
             Application.DoEvents()
             Threading.Thread.Sleep(20)
-        Loop While uc.BackgroundWorker1.IsBusy AndAlso Date.Now < until
+        Loop While (worker.IsBusy OrElse (pending IsNot Nothing AndAlso pending())) AndAlso Date.Now < until
         Application.DoEvents()
     End Sub
 
@@ -69,16 +80,23 @@ Public Class ReportsTests
         Return IO.File.ReadAllText(file)
     End Function
 
+    ''' <summary>A sale today of an item of a department of its own (the charts and the dashboard join Inventory).</summary>
+    Private Sub SaleOf(dept As String, total As Double)
+        db.Scalar("INSERT INTO Department (Name) VALUES (@d); INSERT INTO Inventory (UPCCode, ItemDescription, DepartmentID, Price) VALUES (@d, @d, @d, @t)", New SqlParameter("@d", dept), New SqlParameter("@t", total))
+        Dim id = db.Scalar("INSERT INTO Invoices (UserID, OrderDate, OrderSubTotal, OrderTax, OrderTotal, Cash, Change, Discount, ReturnAmount, Type, OnHold) VALUES (1, GETDATE(), @t, 0, @t, @t, 0, 0, 0, 'Sale', 0); SELECT SCOPE_IDENTITY()", New SqlParameter("@t", total))
+        db.Scalar("INSERT INTO InvoiceDetails (OrderID, ProductID, Qty, UnitPrice, DeptID) VALUES (@id, @d, 1, @t, @d)", New SqlParameter("@id", id), New SqlParameter("@d", dept), New SqlParameter("@t", total))
+    End Sub
+
     <Fact>
     Public Sub ShiftReportShowsTheCashiersSaleOfTheDay()
-        Dim id = db.Scalar("INSERT INTO Invoices (UserID, OrderDate, OrderSubTotal, OrderTax, OrderTotal, Cash, Discount, ReturnAmount, Type, OnHold) VALUES (1, GETDATE(), 10, 0.85, 10.85, 10.85, 0, 0, 'Sale', 0); SELECT SCOPE_IDENTITY()")
-        db.Scalar("INSERT INTO InvoiceDetails (OrderID, ProductID, Qty, UnitPrice, DeptID) VALUES (@id, 'TESTPLU', 2, 5, 'GROCERY')", New SqlParameter("@id", id))
+        SaleOf("SHIFTDEPT", 10.85)
         Dim uc = OpenReports()
         Dim text = Run(uc, uc.ShiftReport, Sub() uc.cmboUser.SelectedIndex = uc.UsersBindingSource.Find("IDNumber", 1))
         Assert.Empty(errors)
         Assert.Contains("Shift Report", text)
+        Assert.Contains("User: Manager", text)
         Assert.Contains("10.85", text)
-        Assert.Contains("GROCERY", text)
+        Assert.Contains("SHIFTDEPT", text)
         Assert.True(uc.C1PrintPreviewControl1.PreviewPane.Pages.Count > 0)
     End Sub
 
@@ -87,15 +105,39 @@ Public Class ReportsTests
         CalneLix.My.MySettings.Default.LicensedVersion = 2
         Dim uc = OpenReports()
         Try
-        For Each button In New C1.Win.C1Ribbon.RibbonItem() {uc.custsalesbyCustomer, uc.FinanSnapshot, uc.CloseDay, uc.deptSales, uc.PricePromoBatch,
-                                                             uc.inventoryOnHand, uc.ListVendor, uc.PLUZeroMovement, uc.hourlysales, uc.Canceled}
-            Dim text = Run(uc, button)
-            Assert.True(errors.Count = 0, button.Text & ": " & String.Join("; ", errors))
-            Assert.Contains("row(s)", text)
-            Assert.DoesNotContain("filter not applied", text)
-        Next
+            For Each button In New C1.Win.C1Ribbon.RibbonItem() {uc.custsalesbyCustomer, uc.FinanSnapshot, uc.CloseDay, uc.deptSales, uc.PricePromoBatch,
+                                                                 uc.inventoryOnHand, uc.ListVendor, uc.PLUZeroMovement, uc.hourlysales, uc.Canceled}
+                Dim text = Run(uc, button)
+                Assert.True(errors.Count = 0, button.Text & ": " & String.Join("; ", errors))
+                Assert.Contains("row(s)", text)
+                Assert.DoesNotContain("filter not applied", text)
+            Next
         Finally
             CalneLix.My.MySettings.Default.LicensedVersion = 1
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub TheReportsChartShowsTheDaysSalesByDepartment()
+        SaleOf("CHARTDEPT", 12)
+        Dim uc = OpenReports()
+        Dim chart = CType(uc.Controls.Find("ChartDepartment", True)(0), DevExpress.XtraCharts.ChartControl)
+        WaitFor(uc, Function() chart.Series.Count = 0)
+        Dim point = chart.Series(0).Points.Cast(Of DevExpress.XtraCharts.SeriesPoint)().Single(Function(p) p.Argument = "CHARTDEPT")
+        Assert.Equal(12.0, point.Values(0))
+        Assert.Empty(errors)
+    End Sub
+
+    <Fact>
+    Public Sub TheDashboardShowsThisYearsSalesByDepartment()
+        SaleOf("DASHDEPT", 7.5)
+        Dim uc As New ucDashBoard With {.mainform = New MainScreen()}
+        Open(uc)
+        uc.Shown()
+        WaitFor(uc)
+        Dim grid = CType(uc.Controls.Find("pivotGridControl", True)(0), DataGridView)
+        Dim row = grid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells(0).Value) = "DASHDEPT")
+        Assert.Equal(7.5, CDbl(row.Cells("Grand Total").Value))
+        Assert.Empty(errors)
     End Sub
 End Class
