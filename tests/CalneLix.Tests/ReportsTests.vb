@@ -80,10 +80,10 @@ Public Class ReportsTests
         Return IO.File.ReadAllText(file)
     End Function
 
-    ''' <summary>A sale today of an item of a department of its own (the charts and the dashboard join Inventory).</summary>
+    ''' <summary>A card sale today of an item of a department of its own (the charts and the dashboard join Inventory).</summary>
     Private Sub SaleOf(dept As String, total As Double)
         db.Scalar("INSERT INTO Department (Name) VALUES (@d); INSERT INTO Inventory (UPCCode, ItemDescription, DepartmentID, Price) VALUES (@d, @d, @d, @t)", New SqlParameter("@d", dept), New SqlParameter("@t", total))
-        Dim id = db.Scalar("INSERT INTO Invoices (UserID, OrderDate, OrderSubTotal, OrderTax, OrderTotal, Cash, Change, Discount, ReturnAmount, Type, OnHold) VALUES (1, GETDATE(), @t, 0, @t, @t, 0, 0, 0, 'Sale', 0); SELECT SCOPE_IDENTITY()", New SqlParameter("@t", total))
+        Dim id = db.Scalar("INSERT INTO Invoices (UserID, OrderDate, OrderSubTotal, OrderTax, OrderTotal, Cash, CreditCard, Change, Discount, ReturnAmount, Type, OnHold) VALUES (1, GETDATE(), @t, 0, @t, 0, @t, 0, 0, 0, 'Sale', 0); SELECT SCOPE_IDENTITY()", New SqlParameter("@t", total))
         db.Scalar("INSERT INTO InvoiceDetails (OrderID, ProductID, Qty, UnitPrice, DeptID) VALUES (@id, @d, 1, @t, @d)", New SqlParameter("@id", id), New SqlParameter("@d", dept), New SqlParameter("@t", total))
     End Sub
 
