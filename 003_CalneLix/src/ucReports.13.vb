@@ -498,8 +498,6 @@ Partial Public Class ucReports
                 Exit Sub
             End If
             C1Report1.Load(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) + "\DraleVik Corp\Reports\CustomerReport.xml", "custBalances")
-            ' b is set so that a later ViewReportFilter call replays this report.
-            b = custbalances
 
             FilterOpen = False
             If CancelReport = True Then Exit Sub

@@ -69,11 +69,11 @@ Public Class ReportsTests
         Application.DoEvents()
     End Sub
 
-    ''' <summary>Both passes of a report button; returns the text of the rendered report.</summary>
+    ''' <summary>Both passes of a report button (Run Report when its filter opened); returns the text of the rendered report.</summary>
     Private Function Run(uc As ucReports, button As C1.Win.C1Ribbon.RibbonItem, Optional chooseFilter As Action = Nothing) As String
         Click(button)
         chooseFilter?.Invoke()
-        Click(uc.rbtnSelectFilter)
+        If uc.RibbonTab5.Visible Then Click(uc.rbtnSelectFilter)
         WaitFor(uc)
         Dim file = Path.GetTempFileName()
         uc.C1Report1.RenderToFile(file, C1.C1Report.FileFormatEnum.Text)
@@ -105,10 +105,14 @@ Public Class ReportsTests
         CalneLix.My.MySettings.Default.LicensedVersion = 2
         Dim uc = OpenReports()
         Try
-            For Each button In New C1.Win.C1Ribbon.RibbonItem() {uc.custsalesbyCustomer, uc.FinanSnapshot, uc.CloseDay, uc.deptSales, uc.PricePromoBatch,
-                                                                 uc.inventoryOnHand, uc.ListVendor, uc.PLUZeroMovement, uc.hourlysales, uc.Canceled}
-                Dim text = Run(uc, button)
-                Assert.True(errors.Count = 0, button.Text & ": " & String.Join("; ", errors))
+            ' Customer Balances renders at once; the split-button report after it still renders its own.
+            For Each t In {(uc.custsalesbyCustomer, "custTotalSalesbyCustomer"), (uc.FinanSnapshot, "FinancialSnapshot"), (uc.CloseDay, "POSInformation"),
+                           (uc.deptSales, "DepartmentSales"), (uc.PricePromoBatch, "PromoBatch"), (uc.inventoryOnHand, "OnHand"), (uc.ListVendor, "VendorList"),
+                           (uc.PLUZeroMovement, "ZeroMovement"), (uc.hourlysales, "HourlySales"), (uc.Canceled, "CanceledItems"), (uc.Removeditems, "Removeditems"),
+                           (CType(uc.custbalances, C1.Win.C1Ribbon.RibbonItem), "custBalances"), (uc.finanTaxSum, "TaxSummary")}
+                Dim text = Run(uc, t.Item1)
+                Assert.True(errors.Count = 0, t.Item1.Text & ": " & String.Join("; ", errors))
+                Assert.StartsWith(t.Item2 & vbCrLf, text)
                 Assert.Contains("row(s)", text)
                 Assert.DoesNotContain("filter not applied", text)
             Next
