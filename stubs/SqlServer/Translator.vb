@@ -111,9 +111,12 @@ Friend Class Translator
                 Dim w = sql.Substring(start, i - start)
                 list.Add(New Token(If(w.StartsWith("@") AndAlso Not w.StartsWith("@@"), TokKind.Param, TokKind.Word), w))
             Else
-                Dim two = If(i + 1 < sql.Length, sql.Substring(i, 2), "")
+                ' T-SQL also takes <=, >=, <> and != with blanks between their two characters ("< =").
+                Dim j = i + 1
+                While "<>!".Contains(c) AndAlso j < sql.Length AndAlso Char.IsWhiteSpace(sql(j)) : j += 1 : End While
+                Dim two = If(j < sql.Length, c & sql(j), "")
                 If {"<=", ">=", "<>", "!=", "||"}.Contains(two) Then
-                    list.Add(New Token(TokKind.Op, two)) : i += 2
+                    list.Add(New Token(TokKind.Op, two)) : i = j + 1
                 Else
                     list.Add(New Token(TokKind.Op, c.ToString())) : i += 1
                 End If

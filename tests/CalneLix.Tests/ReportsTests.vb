@@ -144,4 +144,24 @@ Public Class ReportsTests
         Assert.Equal(7.5, CDbl(row.Cells("Grand Total").Value))
         Assert.Empty(errors)
     End Sub
+
+    <Fact>
+    Public Sub TheTimeCardReportShowsThePunchesOfThePeriod()
+        Dim period = CalneLix.tallebex.dbConnection.NewReportDates(Date.Today.AddDays(-7), Date.Today.AddDays(7))
+        db.Scalar("INSERT INTO TimeClock (IDNumber, date_timein, time_timein, time_timeout) VALUES (1, @d, @d, @o)", New SqlParameter("@d", Date.Today.AddHours(8)), New SqlParameter("@o", Date.Today.AddHours(16)))
+        Dim uc As New ucTimeCardMain With {.mainform = New MainScreen()}
+        Open(uc)
+        uc.Shown()
+        uc.MetroTabControl1.SelectedTab = uc.MetroTabPage3
+        uc.cmboPeriod.SelectedIndex = uc.ReportDatesBindingSource.Find("Id", period)
+        uc.MetroTabControl1.SelectedTab = uc.MetroTabPage4
+        Application.DoEvents()
+        uc.cmdPreviewReport.PerformClick()
+        Dim file = Path.GetTempFileName()
+        uc.C1Report1.RenderToFile(file, C1.C1Report.FileFormatEnum.Text)
+        Dim text = IO.File.ReadAllText(file)
+        Assert.Empty(errors)
+        Assert.Contains("Manager", text)
+        Assert.Contains(Date.Today.AddHours(16).ToString("g"), text)
+    End Sub
 End Class
