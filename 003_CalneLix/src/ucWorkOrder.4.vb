@@ -1,4 +1,4 @@
-Partial Public Class ucWorkOrder
+﻿Partial Public Class ucWorkOrder
     Inherits System.Windows.Forms.UserControl
 
 #Region "Edit Stuff"
@@ -232,7 +232,18 @@ Partial Public Class ucWorkOrder
             Exit Sub
         End If
         ' The InvoiceId of the selected work order is handed to the invoice form.
-        mainform1.GetWoItem(Me.C1TrueDBGrid1.Item(Me.C1TrueDBGrid1.RowBookmark(Me.C1TrueDBGrid1.Row), "InvoiceId").ToString)
+        Dim WorkOrderID As String = Me.C1TrueDBGrid1.Item(Me.C1TrueDBGrid1.RowBookmark(Me.C1TrueDBGrid1.Row), "InvoiceId").ToString
+        If mainform1 Is Nothing Then
+            ' Opened from the dashboard: the register opens as its tile opens it, with the work order rung up once loaded.
+            Dim frmInvoice As New CalneLix.tallebex.frmInvoiceClassic
+            frmInvoice.mainform = mainform
+            AddHandler frmInvoice.Shown, Sub() frmInvoice.GetWoItem(WorkOrderID)
+            mainform.returntomain()
+            frmInvoice.ShowDialog()
+            frmInvoice.Dispose()
+            Exit Sub
+        End If
+        mainform1.GetWoItem(WorkOrderID)
         mainform1.returntomain()
     End Sub
 End Class

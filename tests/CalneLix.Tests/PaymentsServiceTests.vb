@@ -57,24 +57,196 @@ Public Class PaymentsServiceTests
         End Using
         Assert.Equal(0, CInt(db.Scalar("SELECT COUNT(*) FROM CreditCard WHERE InvoiceID = '9103'")))
     End Sub
+
+    ''' <summary>Swipes the test card into a gift-card screen, key by key, as the reader types it.</summary>
+    Private Shared Sub SwipeGift(ByVal frm As frmGiftCardMercury)
+        Dim press As Reflection.MethodInfo = GetType(frmGiftCardMercury).GetMethod("frmGiftCardMercury_KeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        For Each c As Char In Swipe & vbCr
+            press.Invoke(frm, New Object() {frm, New KeyPressEventArgs(c)})
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub AGiftCardIssuedAtTenderShowsItsBalanceFromTheGiftCardMenu()
+        ' Issued for 25.00 as the tender screen issues a sold gift card.
+        Using issue As New frmGiftCardMercury
+            issue.transactionType.Text = "Issue"
+            issue.txtAmount.Text = "25.00"
+            issue.Show()
+            SwipeGift(issue)
+            Assert.Equal(25.0, issue.GiftCardAmount)
+        End Using
+        Dim shown As String = Nothing
+        Using dialogs As New DialogCloser(), menu As New frmGiftCardMain
+            dialogs.OnOpen(Of frmGiftCardMercury)(Function(f)
+                                                      SwipeGift(f)
+                                                      shown = f.Status.Text
+                                                      Return True
+                                                  End Function)
+            menu.Show()
+            menu.C1Button1.PerformClick()
+        End Using
+        Assert.StartsWith("Balance: 25.00", shown)
+        Assert.Equal(25.0, CDbl(db.Scalar("SELECT Balance FROM GiftCardTransactionDetails WHERE TranCode = 'Balance' AND CardNumber = 'XXXXXXXX1111'")))
+    End Sub
+
+    <Fact>
+    Public Sub SettlingTheBatchRecordsItsSummaryAndItsClose()
+        SwipeSale("9104", "10.00").Dispose()
+        CalneLix.My.MySettings.Default.RegisterSetupUseMercuryPay = True
+        Try
+            Using dialogs As New DialogCloser(), frm As New frmBatchSettle
+                frm.Show()
+                frm.cmdOK.PerformClick()
+                Assert.True(frm.logout)
+            End Using
+        Finally
+            CalneLix.My.MySettings.Default.RegisterSetupUseMercuryPay = False
+        End Try
+        Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM MercuryBatch WHERE Summary = 1 AND NetBatchTotal >= 10")))
+        Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM MercuryBatch WHERE Summary = 0 AND NetBatchTotal >= 10")))
+    End Sub
+
+    ''' <summary>Opens a panel in a form with MainScreen as its mainform, the way the dashboard tiles do.</summary>
+    Private Shared Function Host(ByVal panel As UserControl) As Form
+        Dim f As New Form
+        panel.Dock = DockStyle.Fill
+        f.Controls.Add(panel)
+        f.Show()
+        Return f
+    End Function
+
+    Private Shared Sub WaitFor(ByVal done As Func(Of Boolean))
+        Dim until As Date = Now.AddSeconds(20)
+        Do Until done() OrElse Now > until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+    End Sub
+
+    ''' <summary>Clicks a ribbon button as the user does.</summary>
+    Private Shared Sub Click(ByVal button As C1.Win.C1Ribbon.RibbonItem)
+        GetType(C1.Win.C1Ribbon.RibbonItem).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(button, {EventArgs.Empty})
+    End Sub
+
+    Private Shared Sub Key(ByVal target As Object, ByVal handler As String, ByVal box As Control, ByVal k As Keys)
+        target.GetType().GetMethod(handler, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(target, {box, New KeyEventArgs(k)})
+    End Sub
+
+    <Fact>
+    Public Sub AWorkOrderQuoteIsSavedWithItsItems()
+        Dim cust As Integer = CInt(db.Scalar("INSERT INTO Customers (CompanyName, CustomerNumber) VALUES ('Quote Tester', 'Q-1'); SELECT SCOPE_IDENTITY()"))
+        Dim uc As New ucWorkOrder With {.mainform = New MainScreen}
+        Using dialogs As New DialogCloser(), frm As Form = Host(uc)
+            uc.Shown()
+            ' The customer is picked from the customer list as the user double-clicks it.
+            dialogs.OnOpen(Of frmCustomerList)(Function(f)
+                                                   For i As Integer = 0 To f.C1TrueDBGrid1.RowCount - 1
+                                                       If CStr(f.C1TrueDBGrid1(i, "CustomerID")) = cust.ToString Then
+                                                           f.C1TrueDBGrid1.Row = i
+                                                           f.cmdselect_Click(f, EventArgs.Empty)
+                                                       End If
+                                                   Next
+                                                   Return False
+                                               End Function)
+            uc.cmdNew.PerformClick()
+            Assert.Equal(cust.ToString, uc.CustomerID)
+            uc.txtItemNumber.Text = "WO-LABOUR"
+            uc.txtDescription.Text = "Bench labour"
+            uc.txtQty.Text = "2"
+            uc.txtPrice.Text = "3.50"
+            uc.GetType().GetMethod("cmdAddItem_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(uc, {uc, EventArgs.Empty})
+            uc.cmdSave.PerformClick()
+        End Using
+        Assert.Equal(7.0, CDbl(db.Scalar("SELECT OrderTotal FROM WorkOrder WHERE CustomerID = @c", New SqlClient.SqlParameter("@c", cust))))
+        Assert.Equal(2.0, CDbl(db.Scalar("SELECT d.Qty FROM WorkOrderDetails d INNER JOIN WorkOrder w ON w.InvoiceID = d.OrderID WHERE w.CustomerID = @c AND d.ProductID = 'WO-LABOUR'", New SqlClient.SqlParameter("@c", cust))))
+    End Sub
+
+    <Fact>
+    Public Sub AServiceTicketIsOpenedAndItsDiagnosticSaved()
+        Dim cust As Integer = CInt(db.Scalar("INSERT INTO Customers (CompanyName, Phone) VALUES ('Repair Tester', '555-0111'); SELECT SCOPE_IDENTITY()"))
+        Dim code As Integer = CInt(db.Scalar("INSERT INTO ServiceDeptDiagCodes (Diagnostic) VALUES ('Fan replaced'); SELECT SCOPE_IDENTITY()"))
+        Dim uc As New ucServiceDept With {.MainForm = New MainScreen}
+        Using dialogs As New DialogCloser(), frm As Form = Host(uc)
+            dialogs.No.AddRange({"Print Service Order", "create an Invoice"})
+            uc.Shown()
+            WaitFor(Function() Not uc.BackgroundWorker1.IsBusy)
+            uc.txtCustID.Text = cust.ToString
+            uc.txtCustName.Text = "Repair Tester"
+            uc.txtMake.Text = "Acme"
+            Click(uc.cmdSaveServiceTicket)
+            Assert.NotEqual("", uc.lblServiceID.Text)
+            uc.cmboDiagCode.SelectedIndex = uc.ServiceDeptDiagCodesBindingSource.Find("ID", code)
+            uc.txtOther.Text = "Noisy fan"
+            Click(uc.cmdUpdateDiag1)
+        End Using
+        Dim ticket As Object = db.Scalar("SELECT ID FROM ServiceDept WHERE CustID = @c AND SystemMake = 'Acme'", New SqlClient.SqlParameter("@c", cust))
+        Assert.Equal(code, CInt(db.Scalar("SELECT DiagCode FROM ServiceDeptDiagnostic WHERE ServiceID = @t AND Other = 'Noisy fan'", New SqlClient.SqlParameter("@t", ticket))))
+    End Sub
+
+    <Fact>
+    Public Sub AWICSerialIsCapturedAndItsFileSentToTheFTPServer()
+        Dim ftp As String = IO.Path.Combine(IO.Path.GetTempPath(), "wic-ftp-" & Guid.NewGuid().ToString("N"))
+        Environment.SetEnvironmentVariable("FTP_ROOT", ftp)
+        db.Scalar("UPDATE LocationInfo SET VendorID = 'V123', WicUserID = 'wic', WicPassword = 'pw'")
+        Dim uc As New ucWICMain With {.mainform = New MainScreen}
+        Try
+            Using dialogs As New DialogCloser(), frm As Form = Host(uc)
+                dialogs.No.Add("view the current WIC File")
+                dialogs.OnOpen(Of frmWicUpload)(Function(f)
+                                                    f.cmdSelect.PerformClick()
+                                                    Return True
+                                                End Function)
+                uc.Shown()
+                uc.txtSerial.Text = "WX12345678"
+                Key(uc, "txtSerial_KeyDown", uc.txtSerial, Keys.Enter)
+                Dim view As DataView = CType(CType(uc.C1List1.DataSource, BindingSource).List, DataView)
+                For i As Integer = 0 To view.Count - 1
+                    uc.C1List1.SetSelected(i, CStr(view(i)("SerialNumber")) = "WX12345678")
+                Next
+                Click(uc.cmdSend)
+                Assert.Empty(dialogs.Shown.Where(Function(m) Not m.Contains("WIC File")))
+            End Using
+            Dim sent As String = IO.Directory.GetFiles(IO.Path.Combine(ftp, "ftp.vwix.ca.gov")).Single()
+            Assert.Equal({"MVWIX", "HV123", "DWX12345678", "T0000001"}, IO.File.ReadAllLines(sent))
+            Assert.True(CBool(db.Scalar("SELECT Sent FROM WICFTP WHERE SerialNumber = 'WX12345678'")))
+        Finally
+            Environment.SetEnvironmentVariable("FTP_ROOT", Nothing)
+            If IO.Directory.Exists(ftp) Then IO.Directory.Delete(ftp, True)
+        End Try
+    End Sub
 End Class
 
-' Closes the program's message dialogs (frmError) as they open, answering Yes.
+' Closes the program's message dialogs (frmError) as they open, answering Yes unless the message
+' holds one of the texts in No; other dialogs go to what OnOpen registered for their type.
 Public Class DialogCloser
     Implements IDisposable
     Private ReadOnly timer As New Timer With {.Interval = 50}
+    Private ReadOnly handlers As New Dictionary(Of Type, Func(Of Form, Boolean))
+    Private ReadOnly handled As New HashSet(Of Form)
     Public Shown As New List(Of String)
+    Public No As New List(Of String)
 
     Public Sub New()
         AddHandler timer.Tick, Sub()
                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                                        If TypeOf f Is frmError Then
-                                           Shown.Add(CType(f, frmError).message)
+                                           Dim m As frmError = CType(f, frmError)
+                                           Shown.Add(m.message)
+                                           If No.Any(Function(t) m.message.Contains(t)) Then m.Result = False
                                            f.Close()
+                                       ElseIf handlers.ContainsKey(f.GetType()) AndAlso f.Visible AndAlso Not handled.Contains(f) Then
+                                           handled.Add(f)
+                                           If handlers(f.GetType())(f) Then f.Close() Else handled.Remove(f)
                                        End If
                                    Next
                                End Sub
         timer.Start()
+    End Sub
+
+    ''' <summary>Runs act on a dialog of type T once it shows; it closes when act returns True, else act runs again.</summary>
+    Public Sub OnOpen(Of T As Form)(ByVal act As Func(Of T, Boolean))
+        handlers(GetType(T)) = Function(f) act(CType(f, T))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
