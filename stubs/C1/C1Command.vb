@@ -251,16 +251,6 @@ Namespace C1.Win.C1Command
             MyBase.Show()
             If _owner IsNot Nothing Then _owner.SelectPage(Me)
         End Sub
-
-        ''' <summary>True shows the page (selects it in its docking tab); a tab page alone ignores it.</summary>
-        Public Shadows Property Visible As Boolean
-            Get
-                Return MyBase.Visible
-            End Get
-            Set(value As Boolean)
-                If value Then Show()
-            End Set
-        End Property
     End Class
 
     Public Delegate Sub ClickEventHandler(sender As Object, e As ClickEventArgs)
