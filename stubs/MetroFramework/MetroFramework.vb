@@ -421,6 +421,10 @@ Namespace MetroFramework.Controls
 
     Public Class MetroTrackBar
         Inherits TrackBar
+
+        Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
+        End Sub
     End Class
 
 End Namespace
