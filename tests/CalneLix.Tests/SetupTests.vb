@@ -9,9 +9,13 @@ Imports Xunit
 ''' </summary>
 <Collection("Database")>
 Public Class SetupTests
+    Implements IDisposable
     Private ReadOnly db As Database
     Private ReadOnly errors As New List(Of String)
     Private ReadOnly answer As New Timer With {.Interval = 50}
+    Private ReadOnly hosts As New List(Of Form)
+    ''' <summary>What the next amount dialog (frmManualPrice) is answered with.</summary>
+    Private amount As String
 
     Public Sub New(db As Database)
         Me.db = db
@@ -21,13 +25,25 @@ Public Class SetupTests
                                         f.Result = True
                                         f.Close()
                                     Next
+                                    For Each f In Application.OpenForms.OfType(Of frmManualPrice)().ToList()
+                                        f.txtAmount.Text = amount
+                                        f.DialogResult = DialogResult.OK
+                                    Next
                                 End Sub
         answer.Start()
     End Sub
 
+    Public Sub Dispose() Implements IDisposable.Dispose
+        answer.Dispose()
+        For Each f In hosts
+            f.Dispose()
+        Next
+    End Sub
+
     ''' <summary>Hosts a panel in a shown form, as ShowModalPanel does.</summary>
-    Private Shared Function Host(Of T As Control)(uc As T) As T
+    Private Function Host(Of T As Control)(uc As T) As T
         Dim f As New Form With {.Size = New Size(1280, 900)}
+        hosts.Add(f)
         uc.Dock = DockStyle.Fill
         f.Controls.Add(uc)
         f.Show()
@@ -115,5 +131,125 @@ Public Class SetupTests
         Assert.Equal(DBNull.Value, outstanding())
         Assert.Equal(42.5D, CDec(db.Scalar("SELECT Cash FROM BillingPayments WHERE OrderID = 9001")))
         Assert.Equal(0D, CDec(db.Scalar("SELECT CustomerBalance FROM Customers WHERE CustomerID = @c", New SqlParameter("@c", cust))))
+    End Sub
+
+    <Fact>
+    Public Sub BankReconciliationCarriesTheBalanceAndAddsCashFromTheBank()
+        db.Scalar("INSERT INTO Bank_Recon VALUES (@d, 0, 50, @d, @d)", New SqlParameter("@d", Date.Today))
+        Dim uc = Host(New ucBank With {.mainform = New MainScreen()})
+        uc.Shown()
+        Click(uc.cmdCashFromBank)
+        amount = "200"
+        Click(uc.cmdAddBank)
+        Assert.Equal(200D, CDec(db.Scalar("SELECT SUM(CashFromBank) FROM Bank")))
+        ' F11 opens the reconciliation page; the run counts up to the picked date and time.
+        uc.TabPageManual.Show()
+        uc.DateTimePicker1.Value = Date.Today.AddDays(1)
+        Click(uc.C1Button1)
+        Assert.Empty(errors)
+        Assert.Equal("250.00", uc.txtTodayCashBalance.Text)
+        Assert.Equal(250D, CDec(db.Scalar("SELECT EndingCash FROM Bank_Recon WHERE ID = (SELECT MAX(ID) FROM Bank_Recon)")))
+    End Sub
+
+    <Fact>
+    Public Sub TimeCardIsAddedThenEdited()
+        Dim period = CalneLix.tallebex.dbConnection.NewReportDates(Date.Today.AddDays(-7), Date.Today.AddDays(7))
+        Dim uc = Host(New ucTimeCardMain With {.mainform = New MainScreen()})
+        uc.Shown()
+        uc.MetroTabControl1.SelectedTab = uc.MetroTabPage2
+        Application.DoEvents()
+        Click(uc.C1TrueDBGrid1)
+        uc.cmboPeriod.SelectedIndex = uc.ReportDatesBindingSource.Find("Id", period)
+        uc.MetroTabControl1.SelectedTab = uc.MetroTabPage3
+        Click(uc.cmdAdd)
+        uc.AddTimeIn.Value = Date.Today.AddHours(9)
+        uc.AddTimeOut.Value = Date.Today.AddHours(18)
+        Click(uc.Button3)
+        Assert.Empty(errors)
+        Dim card = CType(uc.EditClockInBindingSource(uc.EditClockInBindingSource.Find("Total", TimeSpan.FromHours(9))), DataRowView)
+        Assert.Equal(TimeSpan.FromHours(8), card("RegularHours"))
+        card("RegularHours") = TimeSpan.FromHours(7)
+        Dim id = New SqlParameter("@id", card("ID"))
+        Click(uc.cmdUpdateEdit)
+        Assert.Empty(errors)
+        Assert.Equal(TimeSpan.FromHours(7), db.Scalar("SELECT RegularHours FROM TimeClock WHERE ID = @id", id))
+    End Sub
+
+    <Fact>
+    Public Sub TouchMenuButtonIsSaved()
+        Dim uc = Host(New ucMenuSetup With {.mainform = New MainScreen()})
+        uc.Shown()
+        Click(uc.cmdMenuSetup)
+        Dim page As Object = uc.Panel1.Controls(0)
+        Dim tile As Object = page.Items(0).SubItems(0)
+        Click(tile)
+        uc.txtDescription.Text = "Coffee"
+        uc.txtUPC.Text = "111"
+        Click(uc.Controls.Find("MetroButton1", True)(0))
+        Assert.Empty(errors)
+        Assert.Equal("Coffee", db.Scalar("SELECT Description FROM MenuButtons WHERE IDNum = @id AND PLU = '111'", New SqlParameter("@id", CInt(tile.Name))))
+        Assert.Equal("Coffee", tile.TitleText)
+    End Sub
+
+    <Fact>
+    Public Sub SettingsAreCopiedToTheServerAndBack()
+        ' Mono's settings provider saves My.Settings elsewhere; the copy reads the user configuration file .NET uses.
+        Dim config = Configuration.ConfigurationManager.OpenExeConfiguration(Configuration.ConfigurationUserLevel.PerUserRoamingAndLocal).FilePath
+        Dim saved = "<configuration />"
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(config))
+        IO.File.WriteAllText(config, saved)
+        Dim uc = Host(New ucSystemSetup With {.mainform = New MainScreen()})
+        uc.Shown()
+        WaitWhile(Function() uc.BackgroundWorker1.IsBusy)
+        Click(uc.Controls.Find("cmdCopytoServer", True)(0))
+        Assert.Empty(errors)
+        Assert.Equal(saved, db.Scalar("SELECT ConfigFileXML FROM Settings WHERE POSNumber = @p", New SqlParameter("@p", CalneLix.My.MySettings.Default.RegisterSetupTerminalNumber)))
+        IO.File.WriteAllText(config, "<configuration></configuration>")
+        uc.SettingsTableAdapter.Fill(uc.POSDataSet.Settings)
+        uc.cmboTermNumber.Text = CalneLix.My.MySettings.Default.RegisterSetupTerminalNumber
+        Click(uc.Controls.Find("cmdCopyfromServer", True)(0))
+        Assert.Equal({"Are you sure you want to copy over settings?"}, errors)
+        Assert.Equal(saved, IO.File.ReadAllText(config))
+    End Sub
+
+    <Fact>
+    Public Sub ClassicKeyIsProgrammed()
+        Dim f As New frmKeyboardSetup
+        hosts.Add(f)
+        f.Show()
+        Click(f.cmdTouch_1)
+        f.txtDescription.Text = "Milk"
+        Click(f.Controls.Find("cmdSave", True)(0))
+        Assert.Equal("Milk", db.Scalar("SELECT Text FROM KeyboardSetup WHERE ButtonID = 'cmdTouch_1'"))
+        Assert.Equal("Milk", f.cmdTouch_1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub TodaysCardTransactionIsFoundAndItsReceiptPreviewed()
+        db.Scalar("INSERT INTO CreditCard (InvoiceID, CardNumber, PurchaseAmount, OrderDate, BillingInvoice) VALUES ('5', '1234', 10, @d, 0)", New SqlParameter("@d", Date.Now))
+        Dim uc = Host(New ucCreditCardBatch With {.mainform = New MainScreen()})
+        uc.Shown()
+        uc.cmborangedates.Text = "Today"
+        Click(uc.cmdcreditSearch)
+        Assert.Equal(1, uc.POSDataSet.CreditCard.Rows.Count)
+        Click(uc.cmdPrintReceipt)
+        Assert.Empty(errors)
+        Assert.NotNull(uc.C1PrintPreviewControl1.Document)
+    End Sub
+
+    <Fact>
+    Public Sub CashierMonitorShowsTheCashiersLastSale()
+        Dim inv = CInt(db.Scalar("INSERT INTO Invoices (UserID, OrderTotal, OrderTax, OrderSubTotal, Discount) VALUES (1, 10.8, 0.8, 10, 0); SELECT SCOPE_IDENTITY()"))
+        db.Scalar("INSERT INTO Inventory (UPCCode, ItemDescription, Price) VALUES ('CM1', 'Bread', 5)")
+        db.Scalar("INSERT INTO InvoiceDetails (OrderID, ProductID, Qty, UnitPrice) VALUES (@i, 'CM1', 2, 5)", New SqlParameter("@i", inv))
+        db.Scalar("INSERT INTO CashierMonitoring (InvoiceID, TenderAmount, Change) VALUES (@i, 20, 9.2)", New SqlParameter("@i", inv))
+        Dim uc = Host(New ucCashierMonitoring With {.mainform = New MainScreen()})
+        uc.Shown()
+        uc.C1Combo1.SelectedIndex = 0
+        Click(uc.Controls.Find("C1Button1", True)(0))
+        WaitWhile(Function() uc.txtChange.Text <> "9.20")
+        Assert.Equal(CStr(inv), uc.txtOrderID.Text)
+        Assert.Equal("10.80", uc.txtTotal.Text)
+        Assert.Equal(1, uc.POSDataSet.DualMonitor.Rows.Count)
     End Sub
 End Class

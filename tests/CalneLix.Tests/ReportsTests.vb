@@ -1,0 +1,167 @@
+Imports System.Data.SqlClient
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Xunit
+
+''' <summary>
+''' The Reports and Dash Board panels as MainScreen opens them: each report button's first click opens
+''' the filter, Run Report (rbtnSelectFilter) replays it and the preview shows the rows; the charts and
+''' the dashboard show the sales. Needs the report definitions under the documents folder (the start
+''' step copies 003_CalneLix/src/Reports there).
+''' </summary>
+<Collection("Database")>
+Public Class ReportsTests
+    Implements IDisposable
+    Private ReadOnly db As Database
+    Private ReadOnly errors As New List(Of String)
+    Private ReadOnly host As New Form With {.Size = New Size(1200, 800)}
+    Private ReadOnly answer As New Timer With {.Interval = 50}
+
+    ''' <summary>frmError dialogs are answered and their messages kept.</summary>
+    Public Sub New(db As Database)
+        Me.db = db
+        AddHandler answer.Tick, Sub()
+                                    For Each f In Application.OpenForms.OfType(Of frmError)().ToList()
+                                        errors.Add(f.message)
+                                        f.Result = False
+                                        f.Close()
+                                    Next
+                                End Sub
+        answer.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        answer.Dispose()
+        host.Dispose()
+    End Sub
+
+    ''' <summary>Shows a panel filling a form, as its dashboard tile does.</summary>
+    Private Sub Open(uc As UserControl)
+        uc.Dock = DockStyle.Fill
+        host.Controls.Add(uc)
+        host.Show()
+    End Sub
+
+    ''' <summary>Opens the panel as TileReports_ItemClick does and waits for its charts.</summary>
+    Private Function OpenReports() As ucReports
+        Dim uc As New ucReports With {.mainform = New MainScreen(), .LoadGraphs = True}
+        Open(uc)
+        uc.Shown()
+        WaitFor(uc, Function() uc.LoadGraphs)
+        Return uc
+    End Function
+
+    ''' <summary>Lets the panel's worker (and what else is pending) finish.</summary>
+    Private Shared Sub WaitFor(uc As Control, Optional pending As Func(Of Boolean) = Nothing)
+        Dim worker = CType(uc.GetType().GetField("_BackgroundWorker1", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(uc), System.ComponentModel.BackgroundWorker)
+        Dim until = Date.Now.AddSeconds(30)
+        Do
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop While (worker.IsBusy OrElse (pending IsNot Nothing AndAlso pending())) AndAlso Date.Now < until
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Clicks a ribbon button the way the filter replay does (its OnClick).</summary>
+    Private Shared Sub Click(item As C1.Win.C1Ribbon.RibbonItem)
+        item.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, {EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Both passes of a report button (Run Report when its filter opened); returns the text of the rendered report.</summary>
+    Private Function Run(uc As ucReports, button As C1.Win.C1Ribbon.RibbonItem, Optional chooseFilter As Action = Nothing) As String
+        Click(button)
+        chooseFilter?.Invoke()
+        If uc.RibbonTab5.Visible Then Click(uc.rbtnSelectFilter)
+        WaitFor(uc)
+        Dim file = Path.GetTempFileName()
+        uc.C1Report1.RenderToFile(file, C1.C1Report.FileFormatEnum.Text)
+        Return IO.File.ReadAllText(file)
+    End Function
+
+    ''' <summary>A card sale today of an item of a department of its own (the charts and the dashboard join Inventory).</summary>
+    Private Sub SaleOf(dept As String, total As Double)
+        db.Scalar("INSERT INTO Department (Name) VALUES (@d); INSERT INTO Inventory (UPCCode, ItemDescription, DepartmentID, Price) VALUES (@d, @d, @d, @t)", New SqlParameter("@d", dept), New SqlParameter("@t", total))
+        Dim id = db.Scalar("INSERT INTO Invoices (UserID, OrderDate, OrderSubTotal, OrderTax, OrderTotal, Cash, CreditCard, Change, Discount, ReturnAmount, Type, OnHold) VALUES (1, GETDATE(), @t, 0, @t, 0, @t, 0, 0, 0, 'Sale', 0); SELECT SCOPE_IDENTITY()", New SqlParameter("@t", total))
+        db.Scalar("INSERT INTO InvoiceDetails (OrderID, ProductID, Qty, UnitPrice, DeptID) VALUES (@id, @d, 1, @t, @d)", New SqlParameter("@id", id), New SqlParameter("@d", dept), New SqlParameter("@t", total))
+    End Sub
+
+    <Fact>
+    Public Sub ShiftReportShowsTheCashiersSaleOfTheDay()
+        SaleOf("SHIFTDEPT", 10.85)
+        Dim uc = OpenReports()
+        Dim text = Run(uc, uc.ShiftReport, Sub() uc.cmboUser.SelectedIndex = uc.UsersBindingSource.Find("IDNumber", 1))
+        Assert.Empty(errors)
+        Assert.Contains("Shift Report", text)
+        Assert.Contains("User: Manager", text)
+        Assert.Contains("10.85", text)
+        Assert.Contains("SHIFTDEPT", text)
+        Assert.True(uc.C1PrintPreviewControl1.PreviewPane.Pages.Count > 0)
+    End Sub
+
+    <Fact>
+    Public Sub OneReportOfEachDefinitionFileRendersWithItsFilters()
+        CalneLix.My.MySettings.Default.LicensedVersion = 2
+        Dim uc = OpenReports()
+        Try
+            ' Customer Balances renders at once; the split-button report after it still renders its own.
+            For Each t In {(uc.custsalesbyCustomer, "custTotalSalesbyCustomer"), (uc.FinanSnapshot, "FinancialSnapshot"), (uc.CloseDay, "POSInformation"),
+                           (uc.deptSales, "DepartmentSales"), (uc.PricePromoBatch, "PromoBatch"), (uc.inventoryOnHand, "OnHand"), (uc.ListVendor, "VendorList"),
+                           (uc.PLUZeroMovement, "ZeroMovement"), (uc.hourlysales, "HourlySales"), (uc.Canceled, "CanceledItems"), (uc.Removeditems, "Removeditems"),
+                           (CType(uc.custbalances, C1.Win.C1Ribbon.RibbonItem), "custBalances"), (uc.finanTaxSum, "TaxSummary")}
+                Dim text = Run(uc, t.Item1)
+                Assert.True(errors.Count = 0, t.Item1.Text & ": " & String.Join("; ", errors))
+                Assert.StartsWith(t.Item2 & vbCrLf, text)
+                Assert.Contains("row(s)", text)
+                Assert.DoesNotContain("filter not applied", text)
+            Next
+        Finally
+            CalneLix.My.MySettings.Default.LicensedVersion = 1
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TheReportsChartShowsTheDaysSalesByDepartment()
+        SaleOf("CHARTDEPT", 12)
+        Dim uc = OpenReports()
+        Dim chart = CType(uc.Controls.Find("ChartDepartment", True)(0), DevExpress.XtraCharts.ChartControl)
+        WaitFor(uc, Function() chart.Series.Count = 0)
+        Dim point = chart.Series(0).Points.Cast(Of DevExpress.XtraCharts.SeriesPoint)().Single(Function(p) p.Argument = "CHARTDEPT")
+        Assert.Equal(12.0, point.Values(0))
+        Assert.Empty(errors)
+    End Sub
+
+    <Fact>
+    Public Sub TheDashboardShowsThisYearsSalesByDepartment()
+        SaleOf("DASHDEPT", 7.5)
+        Dim uc As New ucDashBoard With {.mainform = New MainScreen()}
+        Open(uc)
+        uc.Shown()
+        WaitFor(uc)
+        Dim grid = CType(uc.Controls.Find("pivotGridControl", True)(0), DataGridView)
+        Dim row = grid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells(0).Value) = "DASHDEPT")
+        Assert.Equal(7.5, CDbl(row.Cells("Grand Total").Value))
+        Assert.Empty(errors)
+    End Sub
+
+    <Fact>
+    Public Sub TheTimeCardReportShowsThePunchesOfThePeriod()
+        Dim period = CalneLix.tallebex.dbConnection.NewReportDates(Date.Today.AddDays(-7), Date.Today.AddDays(7))
+        db.Scalar("INSERT INTO TimeClock (IDNumber, date_timein, time_timein, time_timeout) VALUES (1, @d, @d, @o)", New SqlParameter("@d", Date.Today.AddHours(8)), New SqlParameter("@o", Date.Today.AddHours(16)))
+        Dim uc As New ucTimeCardMain With {.mainform = New MainScreen()}
+        Open(uc)
+        uc.Shown()
+        uc.MetroTabControl1.SelectedTab = uc.MetroTabPage3
+        uc.cmboPeriod.SelectedIndex = uc.ReportDatesBindingSource.Find("Id", period)
+        uc.MetroTabControl1.SelectedTab = uc.MetroTabPage4
+        Application.DoEvents()
+        uc.cmdPreviewReport.PerformClick()
+        Dim file = Path.GetTempFileName()
+        uc.C1Report1.RenderToFile(file, C1.C1Report.FileFormatEnum.Text)
+        Dim text = IO.File.ReadAllText(file)
+        Assert.Empty(errors)
+        Assert.Contains("Manager", text)
+        Assert.Contains(Date.Today.AddHours(16).ToString("g"), text)
+    End Sub
+End Class
