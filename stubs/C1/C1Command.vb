@@ -192,16 +192,6 @@ Namespace C1.Win.C1Command
             End If
         End Sub
 
-        ' Pages whose tab is hidden are not in TabPages, so they are disposed here with the docking tab.
-        Protected Overrides Sub Dispose(disposing As Boolean)
-            If disposing Then
-                For Each p In _pages.Where(Function(q) Not TabPages.Contains(q)).ToList()
-                    p.Dispose()
-                Next
-            End If
-            MyBase.Dispose(disposing)
-        End Sub
-
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 

@@ -691,16 +691,6 @@ Namespace C1.Win.C1Ribbon
             MyBase.OnLayout(levent)
         End Sub
 
-        ' The pages of hidden tabs are not in the tab control, so they are disposed here with the ribbon.
-        Protected Overrides Sub Dispose(disposing As Boolean)
-            If disposing Then
-                For Each t In _tabs
-                    t.Page.Dispose()
-                Next
-            End If
-            MyBase.Dispose(disposing)
-        End Sub
-
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 

@@ -115,6 +115,24 @@ Public Class ClassicRegisterTests
     End Sub
 
     <Fact>
+    Public Sub TheCashKeySettlesTheSaleOnceInExactCash()
+        Dim f = OpenRegister()
+        Key(f, "12")
+        Dim invoice As Integer = f.invoice_id
+        Answer(Of frmTender)(Function(t)
+                                 If Not t.txtChange.Visible Then Return False
+                                 t.cmdOK.PerformClick()
+                                 Return True
+                             End Function)
+        f.C1DockingTab1.SelectedTab = f.DockClassic
+        f.cmdCash.PerformClick()
+        f.Close()
+        Assert.Equal(2.15D, CDec(db.Scalar("SELECT Cash FROM Invoices WHERE InvoiceID = @ID", New SqlParameter("@ID", invoice))))
+        ' Saved once: a second save would record the sale to the cashier (and the customer) twice.
+        Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM CashierMonitoring WHERE InvoiceID = @ID", New SqlParameter("@ID", invoice))))
+    End Sub
+
+    <Fact>
     Public Sub AReturnRungAfterPickingAReasonIsSavedNegativeWithItsCode()
         CalneLix.My.MySettings.Default.UseReasonCodes = True
         Dim f = OpenRegister()

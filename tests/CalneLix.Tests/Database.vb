@@ -38,9 +38,6 @@ Public Class Database
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        ' Controls the tests left to the collector are finalized now, while X and GDI+ still run, not at exit.
-        GC.Collect()
-        GC.WaitForPendingFinalizers()
         SqlConnection.ClearAllPools()
         Server.Stop()
         Directory.Delete(Folder, True)
