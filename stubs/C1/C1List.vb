@@ -202,6 +202,20 @@ Namespace C1.Win.C1List
             End If
         End Sub
 
+        ''' <summary>Mono can leave the combo without its list when it gets its binding context after its data source
+        ''' (a panel moved onto a shown form): it binds again when it shows empty or out of step.</summary>
+        Protected Overrides Sub OnVisibleChanged(e As EventArgs)
+            MyBase.OnVisibleChanged(e)
+            Dim src = DataSource
+            If Not Visible OrElse src Is Nothing OrElse BindingContext Is Nothing Then Return
+            If Items.Count > 0 AndAlso Items.Count = BindingContext(src).Count Then Return
+            Dim display = DisplayMember, value = ValueMember
+            DataSource = Nothing
+            DataSource = src
+            DisplayMember = display
+            ValueMember = value
+        End Sub
+
         Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
             If [ReadOnly] Then e.Handled = True
             If Not Char.IsControl(e.KeyChar) Then

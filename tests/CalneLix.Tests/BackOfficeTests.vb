@@ -127,5 +127,6 @@ Public Class BackOfficeTests
         Assert.Equal(14.0, CDbl(db.Scalar("SELECT OnHand FROM Inventory WHERE UPCCode = '880003'")))
         Assert.Equal(1.2D, CDec(db.Scalar("SELECT Cost FROM Inventory WHERE UPCCode = '880003'")))
         Assert.True(CBool(db.Scalar("SELECT Received FROM PurchaseOrder WHERE VendorID = (SELECT VendorID FROM Vendors WHERE Name = 'Test Mill')")))
+        Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM Receiving WHERE VendorName = 'Test Mill' AND RecordStatus = 1")))
     End Sub
 End Class
