@@ -466,6 +466,22 @@ Partial Public Class frmInvoiceClassic
             va.Dispose()
             If Not verified Then Return False
         End If
+        If My.Settings.ShowLowQtyMsg AndAlso Val(invoice_item.OnHand) - Qty < invoice_item.MinQty Then
+            Dim oh As New frmOnhand
+            oh.UpcCode = UPCCode
+            oh.Message = "On hand: " & invoice_item.OnHand & "  Minimum: " & invoice_item.MinQty
+            oh.Message2 = invoice_item.description
+            oh.ShowDialog()
+            Dim stopItem As Boolean = oh.Cancel
+            oh.Dispose()
+            If stopItem Then Return False
+        End If
+        If Not String.IsNullOrEmpty(invoice_item.MessageId) Then
+            Dim im As New frmMessage
+            im.MessageID = invoice_item.MessageId
+            im.ShowDialog()
+            im.Dispose()
+        End If
         Dim price As Double = invoice_item.price
         If invoice_item.isManualPrice Or KeyboardManualPrice Then
             Dim mp As New frmManualPrice
@@ -1226,6 +1242,14 @@ Partial Public Class frmInvoiceClassic
         f.ShiftTotal = Val(cash & "")
         f.ShowDialog()
         f.Dispose()
+        ' Close day goes on to settle the card batch; the batch screen asks to log off when done.
+        If sender Is cmdCloseDay Then
+            Dim bs As New frmBatchSettle
+            bs.ShowDialog()
+            Dim out As Boolean = bs.logout
+            bs.Dispose()
+            If out Then cmdLogOut_ItemClick(sender, e)
+        End If
     End Sub
 
     Private Sub cmdElectronicJournal_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.TileItemEventArgs) Handles cmdElectronicJournal.ItemClick
@@ -1275,20 +1299,27 @@ Partial Public Class frmInvoiceClassic
     End Sub
 
     Private Sub cmdExit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdExit.Click
-        cmdReturnToMenu_ItemClick(sender, Nothing)
+        CloseRegister()
     End Sub
 
     ''' <summary>
     ''' Back to the dashboard; an unfinished sale is held, not lost.
     ''' </summary>
+    ''' <summary>The register utilities (online/offline, backup database, restart, pin pad).</summary>
     Private Sub cmdReturnToMenu_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.TileItemEventArgs) Handles cmdReturnToMenu.ItemClick
+        Dim menu As New frmMainMenu
+        menu.ShowDialog()
+        menu.Dispose()
+    End Sub
+
+    Private Sub CloseRegister()
         If invoice_id <> 0 And txtSearchInvoice.Text = String.Empty Then HoldInvoice()
         Me.Close()
     End Sub
 
     Private Sub cmdLogOut_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.TileItemEventArgs) Handles cmdLogOut.ItemClick
         logoutok = "True"
-        cmdReturnToMenu_ItemClick(sender, e)
+        CloseRegister()
     End Sub
 
 #End Region

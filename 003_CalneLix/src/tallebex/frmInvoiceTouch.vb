@@ -604,6 +604,22 @@ Partial Public Class FrmInvoiceTouch
             va.Dispose()
             If Not verified Then Return False
         End If
+        If My.Settings.ShowLowQtyMsg AndAlso Val(invoice_item.OnHand) - Qty < invoice_item.MinQty Then
+            Dim oh As New frmOnhand
+            oh.UpcCode = UPCCode
+            oh.Message = "On hand: " & invoice_item.OnHand & "  Minimum: " & invoice_item.MinQty
+            oh.Message2 = invoice_item.description
+            oh.ShowDialog()
+            Dim stopItem As Boolean = oh.Cancel
+            oh.Dispose()
+            If stopItem Then Return False
+        End If
+        If Not String.IsNullOrEmpty(invoice_item.MessageId) Then
+            Dim im As New frmMessage
+            im.MessageID = invoice_item.MessageId
+            im.ShowDialog()
+            im.Dispose()
+        End If
         Dim price As Double = invoice_item.price
         If invoice_item.isManualPrice Then
             Dim mp As New frmManualPrice
@@ -1345,6 +1361,14 @@ Partial Public Class FrmInvoiceTouch
         f.ShiftTotal = Val(cash & "")
         f.ShowDialog()
         f.Dispose()
+        ' Close day goes on to settle the card batch; the batch screen asks to log off when done.
+        If sender Is cmdCloseDay Then
+            Dim bs As New frmBatchSettle
+            bs.ShowDialog()
+            Dim out As Boolean = bs.logout
+            bs.Dispose()
+            If out Then cmdLogOut_ItemClick(sender, e)
+        End If
     End Sub
 
     Private Sub cmdElectronicJournal_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.TileItemEventArgs) Handles cmdElectronicJournal.ItemClick
@@ -1386,14 +1410,21 @@ Partial Public Class FrmInvoiceTouch
     ''' <summary>
     ''' Back to the dashboard; an unfinished sale is held, not lost.
     ''' </summary>
-    Private Sub cmdReturnToMenu_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.TileItemEventArgs) Handles cmdReturnToMenu.ItemClick, cmdExit.ItemClick
+    ''' <summary>The register utilities (online/offline, backup database, restart, pin pad).</summary>
+    Private Sub cmdReturnToMenu_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.TileItemEventArgs) Handles cmdReturnToMenu.ItemClick
+        Dim menu As New frmMainMenu
+        menu.ShowDialog()
+        menu.Dispose()
+    End Sub
+
+    Private Sub cmdExit_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.TileItemEventArgs) Handles cmdExit.ItemClick
         If invoice_id <> 0 AndAlso Not RecalledisTrue Then HoldInvoice()
         Me.Close()
     End Sub
 
     Private Sub cmdLogOut_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.TileItemEventArgs) Handles cmdLogOut.ItemClick
         logoutok = "True"
-        cmdReturnToMenu_ItemClick(sender, e)
+        cmdExit_ItemClick(sender, e)
     End Sub
 
     ''' <summary>
