@@ -164,6 +164,33 @@ Public Class PaymentsServiceTests
     End Sub
 
     <Fact>
+    Public Sub AWorkOrderConvertedFromTheDashboardOpensTheRegisterWithItsLines()
+        db.Scalar("INSERT INTO Inventory (UPCCode, ItemDescription, DepartmentID, Price, Cost, Taxed, ManualPrice, UseMixandMatch, FoodStamp, Scale) VALUES ('WO-CONV', 'Quoted part', 'General', 4.25, 1, 0, 0, 0, 0, 0)")
+        Dim order As Integer = CInt(db.Scalar("INSERT INTO WorkOrder (OrderDate, CustomerID) VALUES (GETDATE(), '1'); SELECT SCOPE_IDENTITY()"))
+        db.Scalar("INSERT INTO WorkOrderDetails (OrderID, ProductID, Qty, UnitPrice, Cost, Tax, ItemDescription) VALUES (@o, 'WO-CONV', 3, 4.25, 0, 0, 'Quoted part')", New SqlClient.SqlParameter("@o", order))
+        Dim rung As New List(Of String)
+        Dim uc As New ucWorkOrder With {.mainform = New MainScreen}
+        Using dialogs As New DialogCloser(), frm As Form = Host(uc)
+            dialogs.OnOpen(Of Form)(Function(f)
+                                        f.DialogResult = DialogResult.Yes
+                                        Return False
+                                    End Function, GetType(MessageBox).GetNestedType("MessageBoxForm", Reflection.BindingFlags.NonPublic))
+            dialogs.OnOpen(Of CalneLix.tallebex.frmInvoiceClassic)(Function(f)
+                                                                       For r As Integer = 1 To f.flexGridInvoice.Rows.Count - 1
+                                                                           rung.Add(f.flexGridInvoice(r, "plu").ToString & " x" & f.flexGridInvoice(r, "quantity").ToString)
+                                                                       Next
+                                                                       Return True
+                                                                   End Function)
+            uc.Shown()
+            For r As Integer = 0 To uc.C1TrueDBGrid1.RowCount - 1
+                If CStr(uc.C1TrueDBGrid1(r, "InvoiceId")) = order.ToString Then uc.C1TrueDBGrid1.Row = r
+            Next
+            uc.cmdConvertInvoice.PerformClick()
+        End Using
+        Assert.Equal({"WO-CONV x3"}, rung.ToArray())
+    End Sub
+
+    <Fact>
     Public Sub AServiceTicketIsOpenedAndItsDiagnosticSaved()
         Dim cust As Integer = CInt(db.Scalar("INSERT INTO Customers (CompanyName, Phone) VALUES ('Repair Tester', '555-0111'); SELECT SCOPE_IDENTITY()"))
         Dim code As Integer = CInt(db.Scalar("INSERT INTO ServiceDeptDiagCodes (Diagnostic) VALUES ('Fan replaced'); SELECT SCOPE_IDENTITY()"))
@@ -246,8 +273,8 @@ Public Class DialogCloser
     End Sub
 
     ''' <summary>Runs act on a dialog of type T once it shows; it closes when act returns True, else act runs again.</summary>
-    Public Sub OnOpen(Of T As Form)(ByVal act As Func(Of T, Boolean))
-        handlers(GetType(T)) = Function(f) act(CType(f, T))
+    Public Sub OnOpen(Of T As Form)(ByVal act As Func(Of T, Boolean), Optional ByVal type As Type = Nothing)
+        handlers(If(type, GetType(T))) = Function(f) act(CType(f, T))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
