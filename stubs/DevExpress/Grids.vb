@@ -111,6 +111,16 @@ Namespace DevExpress.XtraGrid
             End Set
         End Property
 
+        ''' <summary>A row without a picture shows none (Mono's image cell cannot format DBNull).</summary>
+        Protected Overrides Sub OnCellFormatting(e As DataGridViewCellFormattingEventArgs)
+            If TypeOf e.Value Is DBNull AndAlso TypeOf Columns(e.ColumnIndex) Is DataGridViewImageColumn Then
+                e.Value = Nothing
+                e.FormattingApplied = True
+                Return
+            End If
+            MyBase.OnCellFormatting(e)
+        End Sub
+
         Friend Sub BuildColumns()
             Dim v = TryCast(view, Views.BandedGrid.AdvBandedGridView)
             If v Is Nothing Then Return
@@ -119,7 +129,7 @@ Namespace DevExpress.XtraGrid
             AutoGenerateColumns = False
             Columns.Clear()
             Dim props As PropertyDescriptorCollection = Nothing
-            If DataSource IsNot Nothing Then props = ListBindingHelper.GetListItemProperties(DataSource, DataMember, Nothing)
+            If DataSource IsNot Nothing Then props = ListBindingHelper.GetListItemProperties(ListBindingHelper.GetList(DataSource, DataMember))
             For Each c In cols
                 Dim p = If(props Is Nothing, Nothing, props.Find(c.FieldName, True))
                 Dim isImage = p IsNot Nothing AndAlso (p.PropertyType Is GetType(Byte()) OrElse GetType(Image).IsAssignableFrom(p.PropertyType))
