@@ -3,6 +3,7 @@ Imports Xunit
 
 <Collection("Database")>
 Public Class PaymentsServiceTests
+    Implements IDisposable
     Private ReadOnly db As Database
     Private Const Swipe As String = "%B4111111111111111^TESTER/PAT^2512101000000000?;4111111111111111=25121010000000000000?"
 
@@ -11,6 +12,12 @@ Public Class PaymentsServiceTests
         db.Scalar("DELETE FROM MercuryConfig")
         db.Scalar("INSERT INTO MercuryConfig (Server1, MerchantID) VALUES ('127.0.0.1', '494901')")
         DSICLIENTXLib.DSICLientX.DeclineWith = ""
+    End Sub
+
+    ''' <summary>The card sales of these tests leave no transactions for the batch screens of later tests.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        db.Scalar("DELETE FROM CreditCard WHERE InvoiceID LIKE '910_'")
+        db.Scalar("DELETE FROM MercuryConfig")
     End Sub
 
     ' Opens the card screen as the tender screen does and swipes the card into it, key by key.
