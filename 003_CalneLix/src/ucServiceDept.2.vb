@@ -173,4 +173,54 @@ Partial Public Class ucServiceDept
         POSDataSet.ServiceDeptCheckList.RejectChanges()
     End Sub
 
+    ''' <summary>
+    ''' Enter on an invoice line fills its description, price and cost from the item in UPCCode.
+    ''' </summary>
+    Private Sub gridInvoiceEntry_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles gridInvoiceEntry.KeyDown
+        If e.KeyCode <> Keys.Enter Then Exit Sub
+        Dim r As Integer = gridInvoiceEntry.Row
+        Dim item As InvoiceItem = dbConnection.GetInvoiceItem(Convert.ToString(gridInvoiceEntry(r, "UPCCode")).Trim, "Price")
+        If item Is Nothing Then
+            xy.ShowError("Item not found", "DraleVik")
+            Exit Sub
+        End If
+        gridInvoiceEntry(r, "Description") = item.description
+        gridInvoiceEntry(r, "Price") = item.price
+        gridInvoiceEntry(r, "Cost") = item.Cost
+        If Val(Convert.ToString(gridInvoiceEntry(r, "Qty"))) = 0 Then gridInvoiceEntry(r, "Qty") = 1
+    End Sub
+
+    ''' <summary>
+    ''' Saves the invoice lines as an invoice on hold for the ticket's customer and links it to the ticket.
+    ''' </summary>
+    Private Sub cmdSaveInvoice1_Click(sender As System.Object, e As System.EventArgs) Handles cmdSaveInvoice1.Click
+        Try
+            If lblServiceID.Text = String.Empty Then
+                xy.ShowError("You must select a Service Ticket", "DraleVik")
+                Exit Sub
+            End If
+            Dim total As Double = 0
+            Dim lines As New List(Of Integer)
+            For r As Integer = 0 To gridInvoiceEntry.Rows.Count - 1
+                If Convert.ToString(gridInvoiceEntry(r, "UPCCode")) = String.Empty Then Continue For
+                lines.Add(r)
+                total += Val(Convert.ToString(gridInvoiceEntry(r, "Qty"))) * Val(Convert.ToString(gridInvoiceEntry(r, "Price")))
+            Next
+            InvoiceNumber = CInt(SqlHelper.ExecuteScalar(My.Settings.POSConnectionString, CommandType.Text, "INSERT INTO Invoices (UserID, OrderDate, OrderTime, OnHold, Type, TerminalID, CustomerID, OrderSubTotal, OrderTax, OrderTotal) " & _
+                "VALUES (@UserID, GETDATE(), GETDATE(), 1, N'Sale', @TerminalID, @CustomerID, @Total, 0, @Total); SELECT SCOPE_IDENTITY()", New SqlParameter("@UserID", My.Settings.RegisterSetup_LastUserID), _
+                New SqlParameter("@TerminalID", My.Settings.RegisterSetupTerminalNumber), New SqlParameter("@CustomerID", lblCustID.Text.Trim), New SqlParameter("@Total", total)))
+            For Each r As Integer In lines
+                SqlHelper.ExecuteNonQuery(My.Settings.POSConnectionString, CommandType.Text, "INSERT INTO InvoiceDetails (OrderID, ProductID, Qty, UnitPrice, Cost, ItemDescription) VALUES (@OrderID, @ProductID, @Qty, @UnitPrice, @Cost, @ItemDescription)", _
+                    New SqlParameter("@OrderID", InvoiceNumber), New SqlParameter("@ProductID", Convert.ToString(gridInvoiceEntry(r, "UPCCode"))), New SqlParameter("@Qty", Val(Convert.ToString(gridInvoiceEntry(r, "Qty")))), _
+                    New SqlParameter("@UnitPrice", Val(Convert.ToString(gridInvoiceEntry(r, "Price")))), New SqlParameter("@Cost", Val(Convert.ToString(gridInvoiceEntry(r, "Cost")))), New SqlParameter("@ItemDescription", Convert.ToString(gridInvoiceEntry(r, "Description"))))
+            Next
+            SqlHelper.ExecuteNonQuery(My.Settings.POSConnectionString, CommandType.Text, "UPDATE ServiceDept SET InvoiceID = @InvoiceID WHERE ID = @ID", New SqlParameter("@InvoiceID", InvoiceNumber), New SqlParameter("@ID", CInt(lblServiceID.Text.Trim)))
+            txtInvoiceNumber.Text = InvoiceNumber.ToString
+            gridInvoiceEntry.SetDataBinding()
+            updateinvoicegrids()
+        Catch ex As Exception
+            xy.ShowError(ex.Message, "Software Error")
+        End Try
+    End Sub
+
 End Class

@@ -220,6 +220,31 @@ Public Class PaymentsServiceTests
     End Sub
 
     <Fact>
+    Public Sub AnInvoiceEnteredOnATicketIsSavedOnHoldAndLinkedToIt()
+        db.Scalar("INSERT INTO Inventory (UPCCode, ItemDescription, DepartmentID, Price, Cost, Taxed, ManualPrice, UseMixandMatch, FoodStamp, Scale) VALUES ('SVC-PART', 'Power supply', 'General', 39.99, 20, 0, 0, 0, 0, 0)")
+        Dim cust As Integer = CInt(db.Scalar("INSERT INTO Customers (CompanyName) VALUES ('Invoice Tester'); SELECT SCOPE_IDENTITY()"))
+        Dim ticket As Integer = CInt(db.Scalar("INSERT INTO ServiceDept (Closed, Completed, CreatedDate, CustID) VALUES (0, 0, GETDATE(), @c); SELECT SCOPE_IDENTITY()", New SqlClient.SqlParameter("@c", cust)))
+        Dim uc As New ucServiceDept With {.MainForm = New MainScreen}
+        Using dialogs As New DialogCloser(), frm As Form = Host(uc)
+            uc.Shown()
+            WaitFor(Function() Not uc.BackgroundWorker1.IsBusy)
+            ' The ticket is picked as a double-click on the ticket list picks it.
+            uc.lblServiceID.Text = ticket.ToString
+            uc.lblCustID.Text = cust.ToString
+            Dim line As DataRow = uc.gridInvoiceEntry.NewRow()
+            line("UPCCode") = "SVC-PART"
+            uc.gridInvoiceEntry.Rows.Add(line)
+            uc.gridInvoiceEntry.Row = 0
+            Key(uc, "gridInvoiceEntry_KeyDown", uc.gridInvoiceEntry, Keys.Enter)
+            Click(uc.cmdSaveInvoice1)
+            Assert.Empty(dialogs.Shown)
+        End Using
+        Dim invoice As Object = db.Scalar("SELECT InvoiceID FROM ServiceDept WHERE ID = @t", New SqlClient.SqlParameter("@t", ticket))
+        Assert.Equal(39.99, CDbl(db.Scalar("SELECT OrderTotal FROM Invoices WHERE InvoiceID = @i AND OnHold = 1", New SqlClient.SqlParameter("@i", invoice))))
+        Assert.Equal("Power supply", db.Scalar("SELECT ItemDescription FROM InvoiceDetails WHERE OrderID = @i AND ProductID = 'SVC-PART' AND Qty = 1", New SqlClient.SqlParameter("@i", invoice)))
+    End Sub
+
+    <Fact>
     Public Sub AWICSerialIsCapturedAndItsFileSentToTheFTPServer()
         Dim ftp As String = IO.Path.Combine(IO.Path.GetTempPath(), "wic-ftp-" & Guid.NewGuid().ToString("N"))
         Environment.SetEnvironmentVariable("FTP_ROOT", ftp)
