@@ -3,6 +3,7 @@ Imports Xunit
 
 <Collection("Database")>
 Public Class PaymentsServiceTests
+    Implements IDisposable
     Private ReadOnly db As Database
     Private Const Swipe As String = "%B4111111111111111^TESTER/PAT^2512101000000000?;4111111111111111=25121010000000000000?"
 
@@ -11,6 +12,12 @@ Public Class PaymentsServiceTests
         db.Scalar("DELETE FROM MercuryConfig")
         db.Scalar("INSERT INTO MercuryConfig (Server1, MerchantID) VALUES ('127.0.0.1', '494901')")
         DSICLIENTXLib.DSICLientX.DeclineWith = ""
+    End Sub
+
+    ''' <summary>The card sales of these tests leave no transactions for the batch screens of later tests.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        db.Scalar("DELETE FROM CreditCard WHERE InvoiceID LIKE '910_'")
+        db.Scalar("DELETE FROM MercuryConfig")
     End Sub
 
     ' Opens the card screen as the tender screen does and swipes the card into it, key by key.
@@ -164,6 +171,33 @@ Public Class PaymentsServiceTests
     End Sub
 
     <Fact>
+    Public Sub AWorkOrderConvertedFromTheDashboardOpensTheRegisterWithItsLines()
+        db.Scalar("INSERT INTO Inventory (UPCCode, ItemDescription, DepartmentID, Price, Cost, Taxed, ManualPrice, UseMixandMatch, FoodStamp, Scale) VALUES ('WO-CONV', 'Quoted part', 'General', 4.25, 1, 0, 0, 0, 0, 0)")
+        Dim order As Integer = CInt(db.Scalar("INSERT INTO WorkOrder (OrderDate, CustomerID) VALUES (GETDATE(), '1'); SELECT SCOPE_IDENTITY()"))
+        db.Scalar("INSERT INTO WorkOrderDetails (OrderID, ProductID, Qty, UnitPrice, Cost, Tax, ItemDescription) VALUES (@o, 'WO-CONV', 3, 4.25, 0, 0, 'Quoted part')", New SqlClient.SqlParameter("@o", order))
+        Dim rung As New List(Of String)
+        Dim uc As New ucWorkOrder With {.mainform = New MainScreen}
+        Using dialogs As New DialogCloser(), frm As Form = Host(uc)
+            dialogs.OnOpen(Of Form)(Function(f)
+                                        f.DialogResult = DialogResult.Yes
+                                        Return False
+                                    End Function, GetType(MessageBox).GetNestedType("MessageBoxForm", Reflection.BindingFlags.NonPublic))
+            dialogs.OnOpen(Of CalneLix.tallebex.frmInvoiceClassic)(Function(f)
+                                                                       For r As Integer = 1 To f.flexGridInvoice.Rows.Count - 1
+                                                                           rung.Add(f.flexGridInvoice(r, "plu").ToString & " x" & f.flexGridInvoice(r, "quantity").ToString)
+                                                                       Next
+                                                                       Return True
+                                                                   End Function)
+            uc.Shown()
+            For r As Integer = 0 To uc.C1TrueDBGrid1.RowCount - 1
+                If CStr(uc.C1TrueDBGrid1(r, "InvoiceId")) = order.ToString Then uc.C1TrueDBGrid1.Row = r
+            Next
+            uc.cmdConvertInvoice.PerformClick()
+        End Using
+        Assert.Equal({"WO-CONV x3"}, rung.ToArray())
+    End Sub
+
+    <Fact>
     Public Sub AServiceTicketIsOpenedAndItsDiagnosticSaved()
         Dim cust As Integer = CInt(db.Scalar("INSERT INTO Customers (CompanyName, Phone) VALUES ('Repair Tester', '555-0111'); SELECT SCOPE_IDENTITY()"))
         Dim code As Integer = CInt(db.Scalar("INSERT INTO ServiceDeptDiagCodes (Diagnostic) VALUES ('Fan replaced'); SELECT SCOPE_IDENTITY()"))
@@ -183,6 +217,31 @@ Public Class PaymentsServiceTests
         End Using
         Dim ticket As Object = db.Scalar("SELECT ID FROM ServiceDept WHERE CustID = @c AND SystemMake = 'Acme'", New SqlClient.SqlParameter("@c", cust))
         Assert.Equal(code, CInt(db.Scalar("SELECT DiagCode FROM ServiceDeptDiagnostic WHERE ServiceID = @t AND Other = 'Noisy fan'", New SqlClient.SqlParameter("@t", ticket))))
+    End Sub
+
+    <Fact>
+    Public Sub AnInvoiceEnteredOnATicketIsSavedOnHoldAndLinkedToIt()
+        db.Scalar("INSERT INTO Inventory (UPCCode, ItemDescription, DepartmentID, Price, Cost, Taxed, ManualPrice, UseMixandMatch, FoodStamp, Scale) VALUES ('SVC-PART', 'Power supply', 'General', 39.99, 20, 0, 0, 0, 0, 0)")
+        Dim cust As Integer = CInt(db.Scalar("INSERT INTO Customers (CompanyName) VALUES ('Invoice Tester'); SELECT SCOPE_IDENTITY()"))
+        Dim ticket As Integer = CInt(db.Scalar("INSERT INTO ServiceDept (Closed, Completed, CreatedDate, CustID) VALUES (0, 0, GETDATE(), @c); SELECT SCOPE_IDENTITY()", New SqlClient.SqlParameter("@c", cust)))
+        Dim uc As New ucServiceDept With {.MainForm = New MainScreen}
+        Using dialogs As New DialogCloser(), frm As Form = Host(uc)
+            uc.Shown()
+            WaitFor(Function() Not uc.BackgroundWorker1.IsBusy)
+            ' The ticket is picked as a double-click on the ticket list picks it.
+            uc.lblServiceID.Text = ticket.ToString
+            uc.lblCustID.Text = cust.ToString
+            Dim line As DataRow = uc.gridInvoiceEntry.NewRow()
+            line("UPCCode") = "SVC-PART"
+            uc.gridInvoiceEntry.Rows.Add(line)
+            uc.gridInvoiceEntry.Row = 0
+            Key(uc, "gridInvoiceEntry_KeyDown", uc.gridInvoiceEntry, Keys.Enter)
+            Click(uc.cmdSaveInvoice1)
+            Assert.Empty(dialogs.Shown)
+        End Using
+        Dim invoice As Object = db.Scalar("SELECT InvoiceID FROM ServiceDept WHERE ID = @t", New SqlClient.SqlParameter("@t", ticket))
+        Assert.Equal(39.99, CDbl(db.Scalar("SELECT OrderTotal FROM Invoices WHERE InvoiceID = @i AND OnHold = 1", New SqlClient.SqlParameter("@i", invoice))))
+        Assert.Equal("Power supply", db.Scalar("SELECT ItemDescription FROM InvoiceDetails WHERE OrderID = @i AND ProductID = 'SVC-PART' AND Qty = 1", New SqlClient.SqlParameter("@i", invoice)))
     End Sub
 
     <Fact>
@@ -246,8 +305,8 @@ Public Class DialogCloser
     End Sub
 
     ''' <summary>Runs act on a dialog of type T once it shows; it closes when act returns True, else act runs again.</summary>
-    Public Sub OnOpen(Of T As Form)(ByVal act As Func(Of T, Boolean))
-        handlers(GetType(T)) = Function(f) act(CType(f, T))
+    Public Sub OnOpen(Of T As Form)(ByVal act As Func(Of T, Boolean), Optional ByVal type As Type = Nothing)
+        handlers(If(type, GetType(T))) = Function(f) act(CType(f, T))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
