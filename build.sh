@@ -25,9 +25,11 @@ display() {
     local f; f=$(mktemp)
     Xvfb -displayfd 5 -screen 0 1366x768x24 5>"$f" >/dev/null 2>&1 &
     XVFB_PID=$!
-    for _ in $(seq 100); do [ -s "$f" ] && break; sleep 0.1; done
-    export DISPLAY=":$(cat "$f")"
+    for _ in $(seq 300); do [ -s "$f" ] && break; sleep 0.1; done
+    export DISPLAY=":$(tr -dc 0-9 < "$f")"
     rm -f "$f"
+    for _ in $(seq 100); do [ -e "/tmp/.X11-unix/X${DISPLAY#:}" ] && break; sleep 0.1; done
+    sleep 1
   fi
 }
 
