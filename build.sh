@@ -49,6 +49,8 @@ sqlserver() {
 # Runs one test assembly (or one class of it, $3) with a fresh HOME; adds its result file's counts.
 runone() {
   local dll=$1 out=$2 home
+  # The display of this run is started again if it went away.
+  if [ -n "${XVFB_PID:-}" ] && ! kill -0 "$XVFB_PID" 2>/dev/null; then unset DISPLAY; display; fi
   home=$(mktemp -d)
   HOME=$home documents
   rm -f "$out"
