@@ -19,26 +19,25 @@ Public Class frmDailyDeal
     End Sub
 
     Private Sub cmdselect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSelect.Click
-        ' Every value comes from the current row of C1TrueDBGrid1, the grid bound to
-        ' DailyDealAlreadySold, whichever tab is showing.
-        Dim Tub As String = C1TrueDBGrid1(C1TrueDBGrid1.RowBookmark(C1TrueDBGrid1.Row), "VoucherID")
+        ' Every value comes from the current row of the Daily Deals grid (unsold vouchers).
+        Dim Tub As String = C1TrueDBGrid4(C1TrueDBGrid4.RowBookmark(C1TrueDBGrid4.Row), "VoucherID")
         Dim nme As String
         Dim monday, tuesday, wednesday, thursday, friday, saturday, sunday As Boolean
-        nme = C1TrueDBGrid1(C1TrueDBGrid1.RowBookmark(C1TrueDBGrid1.Row), "Name")
+        nme = C1TrueDBGrid4(C1TrueDBGrid4.RowBookmark(C1TrueDBGrid4.Row), "Name")
         ' An amount equal to VoucherAmount passes; only a larger one is refused.
-        If Amount > C1TrueDBGrid1(C1TrueDBGrid1.RowBookmark(C1TrueDBGrid1.Row), "VoucherAmount") Then
+        If Amount > C1TrueDBGrid4(C1TrueDBGrid4.RowBookmark(C1TrueDBGrid4.Row), "VoucherAmount") Then
             accepted = False
             xy.ShowError("Voucher amount is greater than approved amount", "Limit Reached")
             Exit Sub
         Else
             'Check Deal days
-            monday = C1TrueDBGrid1(C1TrueDBGrid1.RowBookmark(C1TrueDBGrid1.Row), "Mon")
-            tuesday = C1TrueDBGrid1(C1TrueDBGrid1.RowBookmark(C1TrueDBGrid1.Row), "Tues")
-            wednesday = C1TrueDBGrid1(C1TrueDBGrid1.RowBookmark(C1TrueDBGrid1.Row), "Wed")
-            thursday = C1TrueDBGrid1(C1TrueDBGrid1.RowBookmark(C1TrueDBGrid1.Row), "Thru")
-            friday = C1TrueDBGrid1(C1TrueDBGrid1.RowBookmark(C1TrueDBGrid1.Row), "Fri")
-            saturday = C1TrueDBGrid1(C1TrueDBGrid1.RowBookmark(C1TrueDBGrid1.Row), "Sat")
-            sunday = C1TrueDBGrid1(C1TrueDBGrid1.RowBookmark(C1TrueDBGrid1.Row), "Sun")
+            monday = C1TrueDBGrid4(C1TrueDBGrid4.RowBookmark(C1TrueDBGrid4.Row), "Mon")
+            tuesday = C1TrueDBGrid4(C1TrueDBGrid4.RowBookmark(C1TrueDBGrid4.Row), "Tues")
+            wednesday = C1TrueDBGrid4(C1TrueDBGrid4.RowBookmark(C1TrueDBGrid4.Row), "Wed")
+            thursday = C1TrueDBGrid4(C1TrueDBGrid4.RowBookmark(C1TrueDBGrid4.Row), "Thru")
+            friday = C1TrueDBGrid4(C1TrueDBGrid4.RowBookmark(C1TrueDBGrid4.Row), "Fri")
+            saturday = C1TrueDBGrid4(C1TrueDBGrid4.RowBookmark(C1TrueDBGrid4.Row), "Sat")
+            sunday = C1TrueDBGrid4(C1TrueDBGrid4.RowBookmark(C1TrueDBGrid4.Row), "Sun")
             ' Stays False unless today's weekday column is True; the two tests below only ever set
             ' it to True.
             Dim day As Boolean = False

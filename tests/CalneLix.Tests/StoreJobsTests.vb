@@ -1,0 +1,96 @@
+Imports System.Windows.Forms
+Imports Xunit
+
+<Collection("Database")>
+Public Class StoreJobsTests
+    Implements IDisposable
+    Private ReadOnly db As Database
+
+    Public Sub New(db As Database)
+        Me.db = db
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        db.Scalar("DELETE FROM DailyDeal WHERE VoucherID LIKE 'DD9%'")
+        db.Scalar("DELETE FROM LayawayDetails WHERE OrderID = 9141")
+        db.Scalar("DELETE FROM Layaway WHERE InvoiceID = 9141")
+        db.Scalar("DELETE FROM Inventory WHERE UPCCode = 'LW9141'")
+    End Sub
+
+    <Fact>
+    Public Sub AgeIsVerifiedByDateOfBirthAndByAScannedLicence()
+        ' Typed at the register's prompt, as the register opens it for a 21+ item.
+        Dim va As New frmVerifyage
+        va.AgeToVerify = 21
+        va.Show()
+        va.txtDate.Text = Today.AddYears(-30).AddDays(-10).ToShortDateString()
+        va.cmdVerify.PerformClick()
+        Assert.True(va.AgeVerified)
+        Assert.Equal("30", va.CustomerAge)
+        va.Dispose()
+        ' Read from a licence swiped into the scan screen: born in 1987.
+        va = New frmVerifyage
+        va.AgeToVerify = 21
+        va.Show()
+        Using closer As New DialogCloser()
+            closer.OnOpen(Of frmScanIDAge)(Function(f)
+                                               f.txtID.Text = "%CATESTER^PAT?;6360100462172082009=210119870908?"
+                                               GetType(frmScanIDAge).GetMethod("Timer1_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, New Object() {f, EventArgs.Empty})
+                                               Return False
+                                           End Function)
+            va.cmdScanID.PerformClick()
+        End Using
+        Assert.True(va.AgeVerified)
+        Assert.True(CInt(va.CustomerAge) >= 38)
+        va.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub ADailyDealVoucherIsRedeemedOncePerNameADay()
+        db.Scalar("INSERT INTO DailyDeal (VoucherID, Name, Sold, Expired, Mon, Tues, Wed, Thru, Fri, Sat, Sun, VoucherAmount) VALUES ('DD91', 'Deal Tester', 0, 0, 1, 1, 1, 1, 1, 1, 1, 20)")
+        ' Opened as the tender screen opens it for a check tender.
+        Dim dd As New frmDailyDeal
+        dd.invoiceid = "9171"
+        dd.Amount = 15
+        dd.Show()
+        dd.cmdSelect.PerformClick()
+        Assert.True(dd.accepted)
+        dd.Dispose()
+        Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM DailyDeal WHERE VoucherID = 'DD91' AND Sold = 1 AND InvoiceID = '9171'")))
+        ' A second voucher of the same name is refused the same day and stays unsold.
+        db.Scalar("INSERT INTO DailyDeal (VoucherID, Name, Sold, Expired, Mon, Tues, Wed, Thru, Fri, Sat, Sun, VoucherAmount) VALUES ('DD92', 'Deal Tester', 0, 0, 1, 1, 1, 1, 1, 1, 1, 20)")
+        dd = New frmDailyDeal
+        dd.invoiceid = "9172"
+        dd.Amount = 15
+        dd.Show()
+        Using closer As New DialogCloser()
+            dd.cmdSelect.PerformClick()
+            Assert.Contains(closer.Shown, Function(m) m.Contains("Voucher has been used today"))
+        End Using
+        Assert.False(dd.accepted)
+        dd.Dispose()
+        Assert.Equal(0, CInt(db.Scalar("SELECT COUNT(*) FROM DailyDeal WHERE VoucherID = 'DD92' AND Sold = 1")))
+    End Sub
+
+    <Fact>
+    Public Sub ALayawayAuditRemovesAnItemLowersTheBalanceAndReturnsTheStock()
+        db.Scalar("INSERT INTO Inventory (UPCCode, ItemDescription, OnHand) VALUES ('LW9141', 'Layaway item', 3)")
+        db.Scalar("INSERT INTO Layaway (InvoiceID, OrderTotal, RemainingAmount, Paid) VALUES (9141, 60, 50, 0)")
+        db.Scalar("INSERT INTO LayawayDetails (OrderID, ProductID, Qty, UnitPrice, TaxRate1, TaxRate2, TaxRate3, TaxRate4) VALUES (9141, 'LW9141', 2, 5, 0.4, 0, 0, 0)")
+        Dim main As New frmLayawayMain
+        main.Show()
+        Using closer As New DialogCloser()
+            closer.OnOpen(Of frmLayawayAudit)(Function(f)
+                                                  Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+                                                  GetType(frmLayawayAudit).GetMethod("C1TrueDBGrid1_DoubleClick", flags).Invoke(f, New Object() {f, EventArgs.Empty})
+                                                  GetType(frmLayawayAudit).GetMethod("C1FlexGrid3_KeyDown", flags).Invoke(f, New Object() {f, New KeyEventArgs(Keys.Delete)})
+                                                  f.cmdupdate.PerformClick()
+                                                  Return True
+                                              End Function)
+            main.cmdView.PerformClick()
+        End Using
+        main.Dispose()
+        Assert.Equal(39.6, CDbl(db.Scalar("SELECT RemainingAmount FROM Layaway WHERE InvoiceID = 9141")), 2)
+        Assert.Equal(5.0, CDbl(db.Scalar("SELECT OnHand FROM Inventory WHERE UPCCode = 'LW9141'")))
+    End Sub
+End Class
