@@ -19,12 +19,14 @@ Public Class StoreJobsTests
 
     <Fact>
     Public Sub AgeIsVerifiedByDateOfBirthAndByAScannedLicence()
+        Using closer As New DialogCloser()
         ' Typed at the register's prompt, as the register opens it for a 21+ item.
         Dim va As New frmVerifyage
         va.AgeToVerify = 21
         va.Show()
-        va.txtDate.Text = Today.AddYears(-30).AddDays(-10).ToShortDateString()
+        va.txtDate.Text = Today.AddYears(-30).AddDays(-10).ToString("MMddyyyy")
         va.cmdVerify.PerformClick()
+        Assert.Equal("", String.Join(";", closer.Shown))
         Assert.True(va.AgeVerified)
         Assert.Equal("30", va.CustomerAge)
         va.Dispose()
@@ -32,17 +34,17 @@ Public Class StoreJobsTests
         va = New frmVerifyage
         va.AgeToVerify = 21
         va.Show()
-        Using closer As New DialogCloser()
             closer.OnOpen(Of frmScanIDAge)(Function(f)
                                                f.txtID.Text = "%CATESTER^PAT?;6360100462172082009=210119870908?"
                                                GetType(frmScanIDAge).GetMethod("Timer1_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, New Object() {f, EventArgs.Empty})
                                                Return False
                                            End Function)
             va.cmdScanID.PerformClick()
-        End Using
+        Assert.Equal("", String.Join(";", closer.Shown))
         Assert.True(va.AgeVerified)
         Assert.True(CInt(va.CustomerAge) >= 38)
         va.Dispose()
+        End Using
     End Sub
 
     <Fact>
@@ -53,6 +55,7 @@ Public Class StoreJobsTests
         dd.invoiceid = "9171"
         dd.Amount = 15
         dd.Show()
+        dd.C1TrueDBGrid4.Row = 0
         dd.cmdSelect.PerformClick()
         Assert.True(dd.accepted)
         dd.Dispose()
@@ -63,6 +66,7 @@ Public Class StoreJobsTests
         dd.invoiceid = "9172"
         dd.Amount = 15
         dd.Show()
+        dd.C1TrueDBGrid4.Row = 0
         Using closer As New DialogCloser()
             dd.cmdSelect.PerformClick()
             Assert.Contains(closer.Shown, Function(m) m.Contains("Voucher has been used today"))
