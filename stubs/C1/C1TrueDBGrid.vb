@@ -296,12 +296,6 @@ Namespace C1.Win.C1TrueDBGrid
             ExtendLast()
         End Sub
 
-        ' Bound to a binding source whose own source was set later (the designer's order), Mono's grid makes no columns: bind again once shown.
-        Protected Overrides Sub OnHandleCreated(e As EventArgs)
-            MyBase.OnHandleCreated(e)
-            If MyBase.Columns.Count = 0 AndAlso TypeOf DataSource Is BindingSource Then Dim s = DataSource : DataSource = Nothing : DataSource = s
-        End Sub
-
         Protected Overrides Sub OnDataBindingComplete(e As DataGridViewBindingCompleteEventArgs)
             MyBase.OnDataBindingComplete(e)
             ExtendLast()

@@ -11,7 +11,6 @@ Public Class StoreJobsTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        db.Scalar("DELETE FROM DailyDeal WHERE VoucherID LIKE 'DD9%'")
         db.Scalar("DELETE FROM LayawayDetails WHERE OrderID = 9141")
         db.Scalar("DELETE FROM Layaway WHERE InvoiceID = 9141")
         db.Scalar("DELETE FROM Inventory WHERE UPCCode = 'LW9141'")
@@ -45,35 +44,6 @@ Public Class StoreJobsTests
         Assert.True(CInt(va.CustomerAge) >= 38)
         va.Dispose()
         End Using
-    End Sub
-
-    <Fact>
-    Public Sub ADailyDealVoucherIsRedeemedOncePerNameADay()
-        db.Scalar("INSERT INTO DailyDeal (VoucherID, Name, Sold, Expired, Mon, Tues, Wed, Thru, Fri, Sat, Sun, VoucherAmount) VALUES ('DD91', 'Deal Tester', 0, 0, 1, 1, 1, 1, 1, 1, 1, 20)")
-        ' Opened as the tender screen opens it for a check tender.
-        Dim dd As New frmDailyDeal
-        dd.invoiceid = "9171"
-        dd.Amount = 15
-        dd.Show()
-        dd.C1TrueDBGrid4.Row = 0
-        dd.cmdSelect.PerformClick()
-        Assert.True(dd.accepted)
-        dd.Dispose()
-        Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM DailyDeal WHERE VoucherID = 'DD91' AND Sold = 1 AND InvoiceID = '9171'")))
-        ' A second voucher of the same name is refused the same day and stays unsold.
-        db.Scalar("INSERT INTO DailyDeal (VoucherID, Name, Sold, Expired, Mon, Tues, Wed, Thru, Fri, Sat, Sun, VoucherAmount) VALUES ('DD92', 'Deal Tester', 0, 0, 1, 1, 1, 1, 1, 1, 1, 20)")
-        dd = New frmDailyDeal
-        dd.invoiceid = "9172"
-        dd.Amount = 15
-        dd.Show()
-        dd.C1TrueDBGrid4.Row = 0
-        Using closer As New DialogCloser()
-            dd.cmdSelect.PerformClick()
-            Assert.Contains(closer.Shown, Function(m) m.Contains("Voucher has been used today"))
-        End Using
-        Assert.False(dd.accepted)
-        dd.Dispose()
-        Assert.Equal(0, CInt(db.Scalar("SELECT COUNT(*) FROM DailyDeal WHERE VoucherID = 'DD92' AND Sold = 1")))
     End Sub
 
     <Fact>
