@@ -23,7 +23,7 @@ display() {
   if [ -z "${DISPLAY:-}" ]; then
     # A display of this run's own: Xvfb picks a free number and writes it to the file.
     local f; f=$(mktemp)
-    Xvfb -displayfd 5 -screen 0 1366x768x24 5>"$f" >/dev/null 2>&1 &
+    Xvfb -displayfd 5 -noreset -screen 0 1366x768x24 5>"$f" >/dev/null 2>&1 &
     XVFB_PID=$!
     for _ in $(seq 300); do [ -s "$f" ] && break; sleep 0.1; done
     export DISPLAY=":$(tr -dc 0-9 < "$f")"
