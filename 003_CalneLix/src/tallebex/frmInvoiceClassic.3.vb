@@ -466,22 +466,7 @@ Partial Public Class frmInvoiceClassic
             va.Dispose()
             If Not verified Then Return False
         End If
-        If My.Settings.ShowLowQtyMsg AndAlso Val(invoice_item.OnHand) - Qty < invoice_item.MinQty Then
-            Dim oh As New frmOnhand
-            oh.UpcCode = UPCCode
-            oh.Message = "On hand: " & invoice_item.OnHand & "  Minimum: " & invoice_item.MinQty
-            oh.Message2 = invoice_item.description
-            oh.ShowDialog()
-            Dim stopItem As Boolean = oh.Cancel
-            oh.Dispose()
-            If stopItem Then Return False
-        End If
-        If Not String.IsNullOrEmpty(invoice_item.MessageId) Then
-            Dim im As New frmMessage
-            im.MessageID = invoice_item.MessageId
-            im.ShowDialog()
-            im.Dispose()
-        End If
+        If Not ItemNotices(invoice_item, UPCCode, Qty) Then Return False
         Dim price As Double = invoice_item.price
         If invoice_item.isManualPrice Or KeyboardManualPrice Then
             Dim mp As New frmManualPrice
