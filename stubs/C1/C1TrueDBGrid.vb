@@ -301,6 +301,24 @@ Namespace C1.Win.C1TrueDBGrid
             ExtendLast()
         End Sub
 
+        ' Mono's BindingSource drops a DataMember that its source, a binding source not yet given its own source in the
+        ' designer's order, can't resolve: it is found again from the designer's name for the binding source.
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            Dim bs = TryCast(DataSource, BindingSource)
+            If bs Is Nothing OrElse bs.DataMember <> "" OrElse Not TypeOf bs.DataSource Is BindingSource Then Return
+            Dim c As Control = Parent
+            Do Until c Is Nothing
+                For Each f In c.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                    Dim member = f.Name.Trim("_"c).Replace("BindingSource", "")
+                    If f.GetValue(c) Is bs AndAlso ListBindingHelper.GetListItemProperties(bs.DataSource).Find(member, False) IsNot Nothing Then
+                        bs.DataMember = member : DataSource = Nothing : DataSource = bs : Return
+                    End If
+                Next
+                c = c.Parent
+            Loop
+        End Sub
+
         ' ---- data access ----
 
         ''' <summary>The table the grid shows, or (when nothing is bound) a table of its own with one column per grid column.</summary>
