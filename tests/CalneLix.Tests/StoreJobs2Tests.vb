@@ -12,6 +12,9 @@ Public Class StoreJobs2Tests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         db.Scalar("DELETE FROM DailyDeal WHERE VoucherID LIKE 'DD9%'")
+        db.Scalar("DELETE FROM CreditCard WHERE InvoiceID LIKE '919_'")
+        db.Scalar("DELETE FROM MercuryConfig")
+        VER1000XLib.Ver1000X.Pin = ""
     End Sub
 
     <Fact>
@@ -39,5 +42,42 @@ Public Class StoreJobs2Tests
             Assert.False(dd.accepted)
         End Using
         Assert.Equal(0, CInt(db.Scalar("SELECT COUNT(*) FROM DailyDeal WHERE VoucherID = 'DD92' AND Sold = 1")))
+    End Sub
+
+    ''' <summary>Swipes a card into the card screen key by key, as the reader types it.</summary>
+    Private Shared Sub Swipe(ByVal frm As frmCreditCardMercury, ByVal stripe As String)
+        Dim press As Reflection.MethodInfo = GetType(frmCreditCardMercury).GetMethod("frmCreditCardMercury_KeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        For Each c As Char In stripe & vbCr
+            press.Invoke(frm, New Object() {frm, New KeyPressEventArgs(c)})
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub AnEBTFoodBalanceIsShownFromTheBalanceTile()
+        Const Card As String = ";6006491234567890=25121010000000000000?"
+        db.Scalar("DELETE FROM MercuryConfig")
+        db.Scalar("INSERT INTO MercuryConfig (Server1, MerchantID) VALUES ('127.0.0.1', '494901')")
+        ' The PIN the customer keys into the pin pad.
+        VER1000XLib.Ver1000X.Pin = "1234"
+        ' A food-stamp return of 12.50 put on the card as the tender screen does for a negative total.
+        Using ret As New frmCreditCardMercury
+            ret.txtTicket.Text = "9191"
+            ret.txtAmount.Text = "12.50"
+            ret.transactionType.Text = "return"
+            ret.TranTypeEBTFood = True
+            ret.Show()
+            Swipe(ret, Card)
+        End Using
+        Dim shown As String = Nothing
+        Using dialogs As New DialogCloser(), f As New frmEBTBalance
+            dialogs.OnOpen(Of frmCreditCardMercury)(Function(m)
+                                                        Swipe(m, Card)
+                                                        shown = m.Status.Text
+                                                        Return True
+                                                    End Function)
+            f.Show()
+            f.MetroButton1.PerformClick()
+        End Using
+        Assert.EndsWith("Balance: 12.50", shown)
     End Sub
 End Class
