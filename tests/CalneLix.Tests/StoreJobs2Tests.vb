@@ -80,4 +80,49 @@ Public Class StoreJobs2Tests
         End Using
         Assert.EndsWith("Balance: 12.50", shown)
     End Sub
+
+    <Fact>
+    Public Sub AGiftCardIsReloadedCheckedVoidedAndDeactivatedThroughPCCharge()
+        Dim msgBox As Type = GetType(MessageBox).GetNestedType("MessageBoxForm", Reflection.BindingFlags.NonPublic)
+        Dim shown As New List(Of String)
+        CalneLix.My.MySettings.Default.RegisterSetupUsePCCharge = True
+        Try
+            Using dialogs As New DialogCloser()
+                dialogs.OnOpen(Of Form)(Function(f)
+                                            shown.Add(CStr(msgBox.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                                            Return True
+                                        End Function, msgBox)
+                ' 15.00 keyed on the amount pad.
+                dialogs.OnOpen(Of frmGiftCardAmount)(Function(f)
+                                                         For Each key As Button In {f.btn1, f.btn5, f.btn0, f.btn0, f.cmdOK}
+                                                             key.PerformClick()
+                                                         Next
+                                                         Return False
+                                                     End Function)
+                dialogs.OnOpen(Of frmGiftCard)(Function(f)
+                                                   ' Keyed once and processed after this tick, so a later tick closes the result's message box.
+                                                   If f.txtCard.Text = "" Then
+                                                       f.txtCard.Text = "6035000000001111"
+                                                       f.BeginInvoke(New Action(AddressOf f.cmdProcess.PerformClick))
+                                                   End If
+                                                   Return False
+                                               End Function)
+                ' Reload, balance, void, deactivate, balance: each from a gift card menu as the register opens it.
+                For Each pick As Func(Of frmGiftCardMain, Button) In New Func(Of frmGiftCardMain, Button)() {Function(m) m.C1Button2, Function(m) m.C1Button1, Function(m) m.C1Button3, Function(m) m.C1Button4, Function(m) m.C1Button1}
+                    Using menu As New frmGiftCardMain
+                        menu.Show()
+                        pick(menu).PerformClick()
+                    End Using
+                Next
+            End Using
+        Finally
+            CalneLix.My.MySettings.Default.RegisterSetupUsePCCharge = False
+        End Try
+        Assert.Equal(5, shown.Count)
+        Assert.Contains("Gift Card Balance: 15.00", shown(0))
+        Assert.Contains("Gift Card Balance: 15.00", shown(1))
+        Assert.Contains("Result: CAPTURED", shown(2))
+        Assert.Contains("Gift Card Balance: 0.00", shown(3))
+        Assert.Contains("Card not active", shown(4))
+    End Sub
 End Class
