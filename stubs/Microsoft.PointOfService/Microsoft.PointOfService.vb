@@ -92,19 +92,31 @@ Namespace Microsoft.PointOfService
         End Sub
     End Class
 
-    ' A check reader with no check in it: each wait for a check times out.
+    ' A check reader. A run feeds it the MICR line of the check the cashier would insert (Check):
+    ' with none each wait for a check times out; an inserted check is read once insertion ends and
+    ' handed on in a DataEvent, its account number the on-us field (after the last transit mark T,
+    ' before the on-us mark O).
     Public Class Micr
         Inherits PosCommon
+
+        Public Shared Property Check As String = ""
+        Private _inserted As String = ""
 
         Public Event DataEvent As DataEventHandler
 
         Public ReadOnly Property AccountNumber As String = ""
 
         Public Sub BeginInsertion(ByVal timeout As Integer)
-            Throw New PosControlException("No check was inserted.", ErrorCode.Timeout)
+            If Check = "" Then Throw New PosControlException("No check was inserted.", ErrorCode.Timeout)
+            _inserted = Check
         End Sub
 
         Public Sub EndInsertion()
+            If _inserted = "" OrElse Not DeviceEnabled OrElse Not DataEventEnabled Then Return
+            _AccountNumber = _inserted.Substring(_inserted.LastIndexOf("T"c) + 1).Split("O"c)(0).Trim
+            _inserted = ""
+            DataEventEnabled = False
+            RaiseEvent DataEvent(Me, New DataEventArgs())
         End Sub
 
         Public Sub BeginRemoval(ByVal timeout As Integer)

@@ -15,6 +15,8 @@ Public Class StoreJobs2Tests
         db.Scalar("DELETE FROM CreditCard WHERE InvoiceID LIKE '919_'")
         db.Scalar("DELETE FROM MercuryConfig")
         VER1000XLib.Ver1000X.Pin = ""
+        Microsoft.PointOfService.Micr.Check = ""
+        db.Scalar("DELETE FROM WICPriceGroup WHERE FoodItemNbr = 4101")
     End Sub
 
     <Fact>
@@ -124,5 +126,46 @@ Public Class StoreJobs2Tests
         Assert.Contains("Result: CAPTURED", shown(2))
         Assert.Contains("Gift Card Balance: 0.00", shown(3))
         Assert.Contains("Card not active", shown(4))
+    End Sub
+
+    <Fact>
+    Public Sub AWICCheckReadAtTheClassicRegisterSetsItsMaximumFromThePriceGroup()
+        db.Scalar("INSERT INTO WICPriceGroup (FoodItemNbr, PeerGroup, CurMARDate, CurMAR, FutMARDate, FutMAR, AllowSplitTender) VALUES (4101, 'A', DATEADD(day, -10, GETDATE()), 4.5, '1900-01-01', 0, 1)")
+        ' The check in the MICR reader: transit, on-us (the WIC serial) and check number fields.
+        Microsoft.PointOfService.Micr.Check = "T122000661T 0001234567O 1001"
+        ' The Epson MICR through POS for .NET, at the register as the Register tile opens it (its keys on show).
+        Dim names As String() = {"UseOPOS", "OPOSEpson", "RegisterSetupClassicMode", "RegisterSetup_ClassicV2"}
+        Dim saved As Object() = names.Select(Function(n) CalneLix.My.MySettings.Default(n)).ToArray()
+        For Each n As String In names
+            CalneLix.My.MySettings.Default(n) = True
+        Next
+        Dim serial As String = Nothing
+        Try
+            Using dialogs As New DialogCloser(), register As New tallebex.frmInvoiceClassic
+                register.Show()
+                ' Read, dated and given its food item as the cashier does, after this tick.
+                dialogs.OnOpen(Of frmWic)(Function(f)
+                                              If f.txtFooditemId.Text = "" Then
+                                                  f.txtFooditemId.Text = "4101"
+                                                  f.BeginInvoke(New Action(Sub()
+                                                                               f.cmdStart.PerformClick()
+                                                                               serial = f.txtserial.Text
+                                                                               f.DateLastDay.Text = Today.AddDays(5).ToString("MM/dd/yy")
+                                                                               f.cmdselect.PerformClick()
+                                                                           End Sub))
+                                              End If
+                                              Return False
+                                          End Function)
+                register.cmdWicMode.PerformClick()
+                Assert.Equal("0001234567", serial)
+                Assert.Equal(4.5, register.WicMaxAmount)
+                Assert.True(register.AlowWicOT)
+                Assert.True(register.lblWICMode.Visible)
+            End Using
+        Finally
+            For i As Integer = 0 To names.Length - 1
+                CalneLix.My.MySettings.Default(names(i)) = saved(i)
+            Next
+        End Try
     End Sub
 End Class

@@ -265,6 +265,7 @@ Partial Public Class frmInvoiceClassic
         DisableShipBill()
         Me.Resale = ""
         WicMaxAmount = 0
+        lblWICMode.Visible = False
         AlowWicOT = False
         cancelwic = False
         WicSerial = String.Empty
