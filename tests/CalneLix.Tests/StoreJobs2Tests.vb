@@ -16,7 +16,7 @@ Public Class StoreJobs2Tests
         db.Scalar("DELETE FROM MercuryConfig")
         VER1000XLib.Ver1000X.Pin = ""
         Microsoft.PointOfService.Micr.Check = ""
-        db.Scalar("DELETE FROM WICPriceGroup WHERE FoodItemNbr = 4101")
+        db.Scalar("DELETE FROM WICPriceGroup WHERE FoodItemNbr IN (4101, 4201)")
     End Sub
 
     <Fact>
@@ -167,5 +167,35 @@ Public Class StoreJobs2Tests
                 CalneLix.My.MySettings.Default(names(i)) = saved(i)
             Next
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub WICPriceGroupsAreImportedFromAFileAndSaved()
+        Dim csv As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(csv, "PeerGroup,FoodItemNbr,CurMARDate,CurMAR,FutMARDate,FutMAR" & vbCrLf & "B,4201,01/15/2026,3.25,02/01/2026,3.50" & vbCrLf)
+        Dim uc As New ucWICMain With {.mainform = New MainScreen}
+        Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Try
+            Using dialogs As New DialogCloser(), frm As New Form
+                ' The file is typed into the open-file dialog and opened.
+                dialogs.OnOpen(Of Form)(Function(f)
+                                            Dim d As OpenFileDialog = uc.OpenFileDialog1
+                                            CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(d), ComboBox).Text = csv
+                                            GetType(FileDialog).GetMethod("OnClickOpenSaveButton", flags).Invoke(d, {d, EventArgs.Empty})
+                                            Return False
+                                        End Function, GetType(Form).Assembly.GetType("System.Windows.Forms.DialogForm"))
+                uc.Dock = DockStyle.Fill
+                frm.Controls.Add(uc)
+                frm.Show()
+                uc.Shown()
+                For Each button As C1.Win.C1Ribbon.RibbonButton In {uc.cmdImport, uc.cmdSaveImport}
+                    GetType(C1.Win.C1Ribbon.RibbonItem).GetMethod("OnClick", flags).Invoke(button, {EventArgs.Empty})
+                Next
+                Assert.Empty(dialogs.Shown)
+            End Using
+        Finally
+            IO.File.Delete(csv)
+        End Try
+        Assert.Equal(3.25, CDbl(db.Scalar("SELECT CurMAR FROM WICPriceGroup WHERE FoodItemNbr = 4201 AND PeerGroup = 'B' AND FutMAR = 3.5")))
     End Sub
 End Class
