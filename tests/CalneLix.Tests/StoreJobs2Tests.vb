@@ -12,6 +12,7 @@ Public Class StoreJobs2Tests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         db.Scalar("DELETE FROM DailyDeal WHERE VoucherID LIKE 'DD9%'")
+        db.Scalar("DELETE FROM Invoices WHERE WicSerial = 'WX-L4'")
         db.Scalar("DELETE FROM CreditCard WHERE InvoiceID LIKE '919_'")
         db.Scalar("DELETE FROM MercuryConfig")
         VER1000XLib.Ver1000X.Pin = ""
@@ -197,5 +198,38 @@ Public Class StoreJobs2Tests
             IO.File.Delete(csv)
         End Try
         Assert.Equal(3.25, CDbl(db.Scalar("SELECT CurMAR FROM WICPriceGroup WHERE FoodItemNbr = 4201 AND PeerGroup = 'B' AND FutMAR = 3.5")))
+    End Sub
+
+    <Fact>
+    Public Sub TodaysWICSerialsAreExportedFromTheReportsPanel()
+        db.Scalar("UPDATE LocationInfo SET VendorID = 'V123'")
+        db.Scalar("INSERT INTO Invoices (OrderDate, WIC, WicSerial) VALUES (GETDATE(), 1, 'WX-L4')")
+        Dim saved As Object = CalneLix.My.MySettings.Default.LicensedVersion
+        CalneLix.My.MySettings.Default.LicensedVersion = 2
+        Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Dim uc As New ucReports With {.mainform = New MainScreen}
+        Try
+            Using dialogs As New DialogCloser(), frm As New Form
+                ' Neither viewed in notepad nor sent.
+                dialogs.OnOpen(Of Form)(Function(f)
+                                            f.DialogResult = DialogResult.No
+                                            Return False
+                                        End Function, GetType(MessageBox).GetNestedType("MessageBoxForm", Reflection.BindingFlags.NonPublic))
+                frm.Controls.Add(uc)
+                frm.Show()
+                ' The first click opens the date filter, the second runs it for today.
+                Dim click As Reflection.MethodInfo = GetType(C1.Win.C1Ribbon.RibbonItem).GetMethod("OnClick", flags)
+                click.Invoke(uc.WIC, {EventArgs.Empty})
+                For Each box As String In {"C1DateEdit1", "C1DateEdit2"}
+                    CType(GetType(ucReports).GetField("_" & box, flags).GetValue(uc), DevExpress.XtraEditors.DateEdit).DateTime = Today
+                Next
+                click.Invoke(uc.WIC, {EventArgs.Empty})
+            End Using
+        Finally
+            CalneLix.My.MySettings.Default.LicensedVersion = CInt(saved)
+        End Try
+        Dim name As String = Today.ToString("MM/dd/yyyy").Replace("/", "")
+        Dim lines As String() = IO.File.ReadAllLines(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "DraleVik Corp", "MSA", name & "TO" & name & ".txt"))
+        Assert.Equal({"MVWIX", "HV123", "DWX-L4", "T0000001"}, lines)
     End Sub
 End Class
