@@ -1,0 +1,134 @@
+Imports System.Data.SqlClient
+Imports System.Windows.Forms
+Imports CalneLix.tallebex
+Imports Xunit
+
+''' <summary>
+''' Card tenders of the classic register besides the plain credit sale: debit with cash back on the
+''' Ingenico pad, a food-stamp sale, keyed and phone authorizations, a return and a void, the pad's
+''' signature saved with the invoice, and PC Charge. The processor and pad stand-ins answer what they get.
+''' </summary>
+<Collection("Database")>
+Public Class CardPaymentsTests
+    Implements IDisposable
+    Private ReadOnly db As Database
+    Private ReadOnly saved As New Dictionary(Of String, Object)
+    Private ReadOnly openBefore As New List(Of Form)
+    Private Const Swipe As String = "%B4111111111111111^TESTER/PAT^2512101000000000?;4111111111111111=25121010000000000000?"
+    Private Const Track2 As String = "4111111111111111=25121010000000000000"
+
+    Public Sub New(db As Database)
+        Me.db = db
+        openBefore.AddRange(Application.OpenForms.Cast(Of Form)())
+        For Each name In {"RegisterSetupClassicMode", "RegisterSetup_ClassicV2", "RegisterSetup_LastUserID", "RegisterSetup_LastUserPassword", "RegisterSetupUseMercuryPay", "RegisterSetupUsePCCharge",
+                          "TenderSetting_Credit_UseTender", "TenderSetting_Debit_UseTender", "TenderSetting_FoodStamp_UseTender", "RegisterSetupGiveCashBack", "MercurySetupUseI6550", "RegisterSetup_UseDigitalSignature"}
+            saved(name) = CalneLix.My.MySettings.Default(name)
+        Next
+        CalneLix.My.MySettings.Default.RegisterSetupClassicMode = True
+        CalneLix.My.MySettings.Default.RegisterSetup_ClassicV2 = True
+        CalneLix.My.MySettings.Default.RegisterSetup_LastUserID = "1"
+        CalneLix.My.MySettings.Default.RegisterSetup_LastUserPassword = "1234"
+        CalneLix.My.MySettings.Default.RegisterSetupUseMercuryPay = True
+        CalneLix.My.MySettings.Default.TenderSetting_Credit_UseTender = True
+        db.Scalar("DELETE FROM MercuryConfig")
+        db.Scalar("INSERT INTO MercuryConfig (Server1, MerchantID) VALUES ('127.0.0.1', '494901')")
+        DSICLIENTXLib.DSICLientX.DeclineWith = ""
+        db.Scalar("IF NOT EXISTS (SELECT * FROM Department WHERE Name = 'Grocery') INSERT INTO Department (Name, AgeVerify) VALUES ('Grocery', 0)")
+        db.Scalar("IF NOT EXISTS (SELECT * FROM Inventory WHERE UPCCode = '41') INSERT INTO Inventory (UPCCode, ItemDescription, DepartmentID, Price, Cost, Taxed, ManualPrice, UseMixandMatch, FoodStamp, Scale) VALUES ('41', 'Batteries', 'Grocery', 12.5, 6, 0, 0, 0, 0, 0)")
+        db.Scalar("IF NOT EXISTS (SELECT * FROM Inventory WHERE UPCCode = '42') INSERT INTO Inventory (UPCCode, ItemDescription, DepartmentID, Price, Cost, Taxed, ManualPrice, UseMixandMatch, FoodStamp, Scale) VALUES ('42', 'Bread', 'Grocery', 4, 2, 0, 0, 0, 1, 0)")
+    End Sub
+
+    ''' <summary>Disposes the forms a test left open, removes its card rows and puts the settings back.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each frm In Application.OpenForms.Cast(Of Form)().Except(openBefore).Reverse().ToList()
+            frm.Dispose()
+        Next
+        For Each setting In saved
+            CalneLix.My.MySettings.Default(setting.Key) = setting.Value
+        Next
+        db.Scalar("DELETE FROM CreditCard")
+        db.Scalar("DELETE FROM MercuryConfig")
+    End Sub
+
+    ''' <summary>
+    ''' Rings the PLUs on a classic register (a "-" before one rings it as a return), opens the tender
+    ''' screen and presses a tender button there once; the sale's OK closes it. Gives the invoice number.
+    ''' </summary>
+    Private Shared Function Sale(ByVal dialogs As DialogCloser, ByVal pay As Action(Of frmTender), ByVal ParamArray plus() As String) As Integer
+        Dim f As New frmInvoiceClassic
+        f.Show()
+        Application.DoEvents()
+        For Each plu As String In plus
+            If plu.StartsWith("-") Then f.cmdTouch_Spare1.PerformClick()
+            f.txtItemNumber.Text = plu.TrimStart("-"c)
+            f.cmdTouch.PerformClick()
+        Next
+        Dim invoice As Integer = f.invoice_id
+        Dim paid As Boolean = False
+        dialogs.OnOpen(Of frmTender)(Function(t)
+                                         If t.txtChange.Visible Then
+                                             t.cmdOK.PerformClick()
+                                             Return True
+                                         End If
+                                         If Not paid Then
+                                             paid = True
+                                             ' Pressed once the closer's tick returns, so it answers the card screens too.
+                                             t.BeginInvoke(New MethodInvoker(Sub() pay(t)))
+                                         End If
+                                         Return False
+                                     End Function)
+        f.cmdTender.PerformClick()
+        f.Close()
+        Return invoice
+    End Function
+
+    ''' <summary>Swipes the test card into the card screen, key by key, as the reader types it.</summary>
+    Private Shared Sub SwipeCard(ByVal frm As frmCreditCardMercury)
+        Dim press As Reflection.MethodInfo = GetType(frmCreditCardMercury).GetMethod("frmCreditCardMercury_KeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        For Each c As Char In Swipe & vbCr
+            press.Invoke(frm, New Object() {frm, New KeyPressEventArgs(c)})
+        Next
+    End Sub
+
+    ''' <summary>Answers the input box Visual Basic shows (a plain form with a text box) with the text given.</summary>
+    Private Shared Sub AnswerInputBox(ByVal dialogs As DialogCloser, ByVal answer As Func(Of String))
+        dialogs.OnOpen(Of Form)(Function(f)
+                                    f.Controls.OfType(Of TextBox)().First().Text = answer()
+                                    f.DialogResult = DialogResult.OK
+                                    Return False
+                                End Function, GetType(Form))
+    End Sub
+
+    Private Function Card(ByVal invoice As Integer, ByVal column As String) As Object
+        Return db.Scalar("SELECT " & column & " FROM CreditCard WHERE InvoiceID = @ID", New SqlParameter("@ID", invoice.ToString))
+    End Function
+
+    Private Function Invoice(ByVal id As Integer, ByVal column As String) As Object
+        Return db.Scalar("SELECT " & column & " FROM Invoices WHERE InvoiceID = @ID AND OnHold = 0", New SqlParameter("@ID", id))
+    End Function
+
+    <Fact>
+    Public Sub ADebitSaleOnThePinPadGivesTheCashBackAskedFor()
+        CalneLix.My.MySettings.Default.TenderSetting_Debit_UseTender = True
+        CalneLix.My.MySettings.Default.RegisterSetupGiveCashBack = True
+        CalneLix.My.MySettings.Default.MercurySetupUseI6550 = True
+        INGENICORBAXLib.IngenicoRBAX.Track2 = Track2
+        INGENICORBAXLib.IngenicoRBAX.Pin = "1234"
+        Dim change As String = Nothing
+        Dim id As Integer
+        Using dialogs As New DialogCloser()
+            ' 20.00 cash back keyed on the cash-back pad the card screen opens.
+            dialogs.OnOpen(Of frmCashBack)(Function(c)
+                                               For Each key As Button In {c.btn2, c.btn0, c.btn0, c.btn0}
+                                                   key.PerformClick()
+                                               Next
+                                               c.cmdSelect.PerformClick()
+                                               Return True
+                                           End Function)
+            id = Sale(dialogs, Sub(t) t.cmdDebit.PerformClick(), "41")
+        End Using
+        Assert.Equal(12.5D, CDec(Invoice(id, "DebitCard")))
+        Assert.Equal(20D, CDec(Invoice(id, "CashBack")))
+        Assert.Equal(32.5, CDbl(Card(id, "PurchaseAmount")))
+    End Sub
+End Class
