@@ -15,7 +15,8 @@ Namespace DSICLIENTXLib
         ' When not empty, every transaction is declined with this text.
         Public Shared Property DeclineWith As String = ""
 
-        Private Shared ReadOnly _balances As New Dictionary(Of String, Decimal)
+        ' What prepaid (gift) and EBT cards hold, by account number; a run puts a card's balance here.
+        Public Shared ReadOnly Balances As New Dictionary(Of String, Decimal)
         Private Shared ReadOnly _batch As New List(Of KeyValuePair(Of String, Decimal))
         Private Shared _refNo As Integer
         Private Shared _batchNo As Integer = 1
@@ -63,14 +64,14 @@ Namespace DSICLIENTXLib
             Dim held As Boolean = tranType = "PrePaid" OrElse tranType = "EBT"
             Dim balance As Decimal = 0
             If held Then
-                _balances.TryGetValue(account, balance)
+                Balances.TryGetValue(account, balance)
                 Select Case tranCode
                     Case "Issue", "Reload", "Return", "VoidSale" : balance += charged
                     Case "Sale", "NoNSFSale", "CashOut", "VoidIssue"
                         If charged > balance Then Return Response("Declined", "Insufficient funds", tran, "<Balance>" & balance.ToString("0.00") & "</Balance>")
                         balance -= charged
                 End Select
-                _balances(account) = balance
+                Balances(account) = balance
             End If
             _refNo += 1
             Dim refNo As String = _refNo.ToString("0000")

@@ -65,6 +65,11 @@ Public Class CardPaymentsTests
         Next
         Dim invoice As Integer = f.invoice_id
         Dim paid As Boolean = False
+        ' A message box would stop the sale: its title is kept for the test's failure text, and it is closed.
+        dialogs.OnOpen(Of Form)(Function(m)
+                                    dialogs.Shown.Add(m.Text)
+                                    Return True
+                                End Function, GetType(MessageBox).GetNestedType("MessageBoxForm", Reflection.BindingFlags.NonPublic))
         dialogs.OnOpen(Of frmTender)(Function(t)
                                          If t.txtChange.Visible Then
                                              t.cmdOK.PerformClick()
@@ -88,6 +93,17 @@ Public Class CardPaymentsTests
         For Each c As Char In Swipe & vbCr
             press.Invoke(frm, New Object() {frm, New KeyPressEventArgs(c)})
         Next
+    End Sub
+
+    ''' <summary>Does act on each card screen once the closer's tick returns, so the closer answers what act opens.</summary>
+    Private Shared Sub OnCardScreen(ByVal dialogs As DialogCloser, ByVal act As Action(Of frmCreditCardMercury))
+        dialogs.OnOpen(Of frmCreditCardMercury)(Function(m)
+                                                    If m.Tag Is Nothing Then
+                                      m.Tag = act
+                                      m.BeginInvoke(New MethodInvoker(Sub() act(m)))
+                                                    End If
+                                                    Return False
+                                                End Function)
     End Sub
 
     ''' <summary>Answers the input box Visual Basic shows (a plain form with a text box) with the text given.</summary>
@@ -114,7 +130,6 @@ Public Class CardPaymentsTests
         CalneLix.My.MySettings.Default.MercurySetupUseI6550 = True
         INGENICORBAXLib.IngenicoRBAX.Track2 = Track2
         INGENICORBAXLib.IngenicoRBAX.Pin = "1234"
-        Dim change As String = Nothing
         Dim id As Integer
         Using dialogs As New DialogCloser()
             ' 20.00 cash back keyed on the cash-back pad the card screen opens.
@@ -130,5 +145,66 @@ Public Class CardPaymentsTests
         Assert.Equal(12.5D, CDec(Invoice(id, "DebitCard")))
         Assert.Equal(20D, CDec(Invoice(id, "CashBack")))
         Assert.Equal(32.5, CDbl(Card(id, "PurchaseAmount")))
+    End Sub
+
+    <Fact>
+    Public Sub AFoodStampSaleIsPaidFromTheEBTCardWithThePinAndItsBalanceSaved()
+        CalneLix.My.MySettings.Default.TenderSetting_FoodStamp_UseTender = True
+        DSICLIENTXLib.DSICLientX.Balances("4111111111111111") = 50D
+        VER1000XLib.Ver1000X.Pin = "1234"
+        Dim id As Integer
+        Using dialogs As New DialogCloser()
+            OnCardScreen(dialogs, AddressOf SwipeCard)
+            id = Sale(dialogs, Sub(t) t.cmdFoodStamp.PerformClick(), "42")
+        End Using
+        Assert.Equal(4D, CDec(Invoice(id, "FoodStamp")))
+        Assert.Equal(46.0, CDbl(Card(id, "EBTBalance")))
+    End Sub
+
+    <Fact>
+    Public Sub AKeyedSaleAndAPhoneAuthorizationAreApproved()
+        Using dialogs As New DialogCloser()
+            ' Keyed: the manual screen takes the card number and expiry.
+            OnCardScreen(dialogs, Sub(m)
+                                      m.cmdManualTran.PerformClick()
+                                      m.account.Text = "4111111111111111"
+                                      m.expiration.Text = "1225"
+                                      m.Command1.PerformClick()
+                                  End Sub)
+            Dim keyed As Integer = Sale(dialogs, Sub(t) t.cmdCreditCard.PerformClick(), "41")
+            Assert.Equal("Sale", Card(keyed, "Response"))
+            Assert.Equal(12.5D, CDec(Invoice(keyed, "CreditCard")))
+            ' By phone: the authorization code the issuer gave is asked for.
+            OnCardScreen(dialogs, Sub(m)
+                                      m.cmdManualTran.PerformClick()
+                                      m.account.Text = "4111111111111111"
+                                      m.expiration.Text = "1225"
+                                      m.cmdPhoneAuth.PerformClick()
+                                  End Sub)
+            AnswerInputBox(dialogs, Function() "PH0NE1")
+            Dim phoned As Integer = Sale(dialogs, Sub(t) t.cmdCreditCard.PerformClick(), "41")
+            Assert.Equal("VoiceAuth", Card(phoned, "Response"))
+            Assert.Equal(12.5D, CDec(Invoice(phoned, "CreditCard")))
+        End Using
+        Assert.True(CInt(db.Scalar("SELECT COUNT(*) FROM Audit WHERE Description = 'Manual Transaction Mode'")) >= 2)
+    End Sub
+
+    <Fact>
+    Public Sub AReturnIsRefundedToTheCardAndASaleIsVoidedByItsReference()
+        Using dialogs As New DialogCloser()
+            OnCardScreen(dialogs, AddressOf SwipeCard)
+            Dim sold As Integer = Sale(dialogs, Sub(t) t.cmdCreditCard.PerformClick(), "41")
+            Dim refund As Integer = Sale(dialogs, Sub(t) t.cmdCreditCard.PerformClick(), "-41")
+            Assert.Equal("Return", Card(refund, "Response"))
+            Assert.Equal(-12.5D, CDec(Invoice(refund, "CreditCard")))
+            ' The next return voids the sale instead: its reference number is asked for.
+            OnCardScreen(dialogs, Sub(m)
+                                      m.transactionType.Text = "voidSale"
+                                      SwipeCard(m)
+                                  End Sub)
+            AnswerInputBox(dialogs, Function() CStr(Card(sold, "Reference")))
+            Dim voided As Integer = Sale(dialogs, Sub(t) t.cmdCreditCard.PerformClick(), "-41")
+            Assert.Equal("VoidSale", Card(voided, "Response"))
+        End Using
     End Sub
 End Class
