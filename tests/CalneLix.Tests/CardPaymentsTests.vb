@@ -207,4 +207,23 @@ Public Class CardPaymentsTests
             Assert.Equal("VoidSale", Card(voided, "Response"))
         End Using
     End Sub
+    <Fact>
+    Public Sub TheSignatureSignedOnThePinPadIsSavedWithTheInvoice()
+        CalneLix.My.MySettings.Default.RegisterSetup_UseDigitalSignature = True
+        ' The pad sends "|"-separated parts, each opening with a hex pair: a pen-down at (65, 64), two
+        ' moves of (8, 9), then a pen-up.
+        INGENICORBAXLib.IngenicoRBAX.Signature = "60(((!!!!!!|70"
+        Dim id As Integer
+        Using dialogs As New DialogCloser()
+            OnCardScreen(dialogs, AddressOf SwipeCard)
+            dialogs.OnOpen(Of frmSignature)(Function(f) True)
+            id = Sale(dialogs, Sub(t) t.cmdCreditCard.PerformClick(), "41")
+        End Using
+        ' Drawn upside down on a 2048 x 1024 canvas and halved: the stroke passes (36, 475).
+        Using ms As New IO.MemoryStream(CType(Invoice(id, "Signature"), Byte())), sig As New Drawing.Bitmap(ms)
+            Assert.Equal(1024, sig.Width)
+            Assert.True(sig.GetPixel(36, 475).R < 128)
+            Assert.True(sig.GetPixel(300, 300).R > 128)
+        End Using
+    End Sub
 End Class
