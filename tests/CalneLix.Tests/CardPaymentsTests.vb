@@ -96,14 +96,14 @@ Public Class CardPaymentsTests
     End Sub
 
     ''' <summary>Does act on each card screen once the closer's tick returns, so the closer answers what act opens.</summary>
-    Private Shared Sub OnCardScreen(ByVal dialogs As DialogCloser, ByVal act As Action(Of frmCreditCardMercury))
-        dialogs.OnOpen(Of frmCreditCardMercury)(Function(m)
-                                                    If m.Tag Is Nothing Then
-                                      m.Tag = act
-                                      m.BeginInvoke(New MethodInvoker(Sub() act(m)))
-                                                    End If
-                                                    Return False
-                                                End Function)
+    Private Shared Sub OnCardScreen(Of T As Form)(ByVal dialogs As DialogCloser, ByVal act As Action(Of T))
+        dialogs.OnOpen(Of T)(Function(m)
+                                 If m.Tag Is Nothing Then
+                                     m.Tag = act
+                                     m.BeginInvoke(New MethodInvoker(Sub() act(m)))
+                                 End If
+                                 Return False
+                             End Function)
     End Sub
 
     ''' <summary>Answers the input box Visual Basic shows (a plain form with a text box) with the text given.</summary>
@@ -154,7 +154,7 @@ Public Class CardPaymentsTests
         VER1000XLib.Ver1000X.Pin = "1234"
         Dim id As Integer
         Using dialogs As New DialogCloser()
-            OnCardScreen(dialogs, AddressOf SwipeCard)
+            OnCardScreen(Of frmCreditCardMercury)(dialogs, AddressOf SwipeCard)
             id = Sale(dialogs, Sub(t) t.cmdFoodStamp.PerformClick(), "42")
         End Using
         Assert.Equal(4D, CDec(Invoice(id, "FoodStamp")))
@@ -165,7 +165,7 @@ Public Class CardPaymentsTests
     Public Sub AKeyedSaleAndAPhoneAuthorizationAreApproved()
         Using dialogs As New DialogCloser()
             ' Keyed: the manual screen takes the card number and expiry.
-            OnCardScreen(dialogs, Sub(m)
+            OnCardScreen(Of frmCreditCardMercury)(dialogs, Sub(m)
                                       m.cmdManualTran.PerformClick()
                                       m.account.Text = "4111111111111111"
                                       m.expiration.Text = "1225"
@@ -175,7 +175,7 @@ Public Class CardPaymentsTests
             Assert.Equal("Sale", Card(keyed, "Response"))
             Assert.Equal(12.5D, CDec(Invoice(keyed, "CreditCard")))
             ' By phone: the authorization code the issuer gave is asked for.
-            OnCardScreen(dialogs, Sub(m)
+            OnCardScreen(Of frmCreditCardMercury)(dialogs, Sub(m)
                                       m.cmdManualTran.PerformClick()
                                       m.account.Text = "4111111111111111"
                                       m.expiration.Text = "1225"
@@ -192,13 +192,13 @@ Public Class CardPaymentsTests
     <Fact>
     Public Sub AReturnIsRefundedToTheCardAndASaleIsVoidedByItsReference()
         Using dialogs As New DialogCloser()
-            OnCardScreen(dialogs, AddressOf SwipeCard)
+            OnCardScreen(Of frmCreditCardMercury)(dialogs, AddressOf SwipeCard)
             Dim sold As Integer = Sale(dialogs, Sub(t) t.cmdCreditCard.PerformClick(), "41")
             Dim refund As Integer = Sale(dialogs, Sub(t) t.cmdCreditCard.PerformClick(), "-41")
             Assert.Equal("Return", Card(refund, "Response"))
             Assert.Equal(-12.5D, CDec(Invoice(refund, "CreditCard")))
             ' The next return voids the sale instead: its reference number is asked for.
-            OnCardScreen(dialogs, Sub(m)
+            OnCardScreen(Of frmCreditCardMercury)(dialogs, Sub(m)
                                       m.transactionType.Text = "voidSale"
                                       SwipeCard(m)
                                   End Sub)
@@ -215,7 +215,7 @@ Public Class CardPaymentsTests
         INGENICORBAXLib.IngenicoRBAX.Signature = "60(((!!!!!!|70"
         Dim id As Integer
         Using dialogs As New DialogCloser()
-            OnCardScreen(dialogs, AddressOf SwipeCard)
+            OnCardScreen(Of frmCreditCardMercury)(dialogs, AddressOf SwipeCard)
             dialogs.OnOpen(Of frmSignature)(Function(f) True)
             id = Sale(dialogs, Sub(t) t.cmdCreditCard.PerformClick(), "41")
         End Using
@@ -225,5 +225,25 @@ Public Class CardPaymentsTests
             Assert.True(sig.GetPixel(36, 475).R < 128)
             Assert.True(sig.GetPixel(300, 300).R > 128)
         End Using
+    End Sub
+    <Fact>
+    Public Sub ACreditSaleThroughPCChargeIsCapturedAndSaved()
+        CalneLix.My.MySettings.Default.RegisterSetupUseMercuryPay = False
+        CalneLix.My.MySettings.Default.RegisterSetupUsePCCharge = True
+        Dim id As Integer
+        Using dialogs As New DialogCloser()
+            ' The reader types the swipe into the card box; the box takes each key its handler lets through.
+            OnCardScreen(Of frmCreditCardScan)(dialogs, Sub(s)
+                                                            Dim press As Reflection.MethodInfo = GetType(frmCreditCardScan).GetMethod("txtCard_KeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                                            For Each c As Char In Swipe
+                                                                Dim key As New KeyPressEventArgs(c)
+                                                                press.Invoke(s, New Object() {s.txtCard, key})
+                                                                If Not key.Handled Then s.txtCard.AppendText(c)
+                                                            Next
+                                                        End Sub)
+            id = Sale(dialogs, Sub(t) t.cmdCreditCard.PerformClick(), "41")
+        End Using
+        Assert.Equal(12.5D, CDec(Invoice(id, "CreditCard")))
+        Assert.Equal("CAPTURED", Card(id, "Result"))
     End Sub
 End Class

@@ -195,8 +195,9 @@ Partial Public Class frmTender
                     If cCreditCardFInix.Captured = False Then
                         Exit Sub
                     ElseIf cCreditCardFInix.Captured = True Then
-                        ' A captured charge falls through to the shared tail below, which
-                        ' recomputes totals and calls Tender.
+                        ' A captured charge is recorded, then falls through to the shared tail
+                        ' below, which recomputes totals and calls Tender.
+                        AddTendertoGrid("Credit", AmountDue, "")
                         Capture = True
                     End If
 

@@ -189,6 +189,7 @@ Partial Public Class frmTender
                     If Not bd.Captured Then
                         Exit Sub   ''invoice process canceled
                     End If
+                    Call AddTendertoGrid("Debit", dblamount, "")
 
                 ElseIf My.Settings.RegisterSetupUseMercuryPay = True Then
 
