@@ -21,7 +21,7 @@ Public Class CardPaymentsTests
         Me.db = db
         openBefore.AddRange(Application.OpenForms.Cast(Of Form)())
         For Each name In {"RegisterSetupClassicMode", "RegisterSetup_ClassicV2", "RegisterSetup_LastUserID", "RegisterSetup_LastUserPassword", "RegisterSetupUseMercuryPay", "RegisterSetupUsePCCharge",
-                          "TenderSetting_Credit_UseTender", "TenderSetting_Debit_UseTender", "TenderSetting_FoodStamp_UseTender", "RegisterSetupGiveCashBack", "MercurySetupUseI6550", "RegisterSetup_UseDigitalSignature"}
+                          "TenderSetting_Credit_UseTender", "TenderSetting_Debit_UseTender", "TenderSetting_FoodStamp_UseTender", "TenderSetting_EBTCash_UseTender", "RegisterSetupGiveCashBack", "MercurySetupUseI6550", "RegisterSetup_UseDigitalSignature"}
             saved(name) = CalneLix.My.MySettings.Default(name)
         Next
         CalneLix.My.MySettings.Default.RegisterSetupClassicMode = True
@@ -148,17 +148,26 @@ Public Class CardPaymentsTests
     End Sub
 
     <Fact>
-    Public Sub AFoodStampSaleIsPaidFromTheEBTCardWithThePinAndItsBalanceSaved()
+    Public Sub FoodStampsAndEBTCashWithCashBackArePaidFromTheEBTCardWithThePin()
         CalneLix.My.MySettings.Default.TenderSetting_FoodStamp_UseTender = True
+        CalneLix.My.MySettings.Default.TenderSetting_EBTCash_UseTender = True
         DSICLIENTXLib.DSICLientX.Balances("4111111111111111") = 50D
         VER1000XLib.Ver1000X.Pin = "1234"
-        Dim id As Integer
+        Dim food, cash As Integer
         Using dialogs As New DialogCloser()
             OnCardScreen(Of frmCreditCardMercury)(dialogs, AddressOf SwipeCard)
-            id = Sale(dialogs, Sub(t) t.cmdFoodStamp.PerformClick(), "42")
+            food = Sale(dialogs, Sub(t) t.cmdFoodStamp.PerformClick(), "42")
+            ' 20.00 keyed on a 12.50 sale: the 7.50 over it is cash back.
+            cash = Sale(dialogs, Sub(t)
+                                     t.txtAmount.Text = "20.00"
+                                     t.cmdEBTCash.PerformClick()
+                                 End Sub, "41")
         End Using
-        Assert.Equal(4D, CDec(Invoice(id, "FoodStamp")))
-        Assert.Equal(46.0, CDbl(Card(id, "EBTBalance")))
+        Assert.Equal(4D, CDec(Invoice(food, "FoodStamp")))
+        Assert.Equal(46.0, CDbl(Card(food, "EBTBalance")))
+        Assert.Equal(12.5D, CDec(Invoice(cash, "EBTCash")))
+        Assert.Equal(7.5D, CDec(Invoice(cash, "CashBack")))
+        Assert.Equal(26.0, CDbl(Card(cash, "EBTBalance")))
     End Sub
 
     <Fact>
