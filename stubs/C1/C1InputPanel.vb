@@ -97,6 +97,8 @@ Namespace C1.Win.C1InputPanel
                 Return Editor.Text
             End Get
             Set(value As String)
+                ' A hidden box is never created, and Mono binds a control only once it is: it is created here.
+                If Not IsHandleCreated AndAlso DataBindings.Count > 0 AndAlso BindingContext IsNot Nothing Then CreateHandle() : OnBindingContextChanged(EventArgs.Empty)
                 Editor.Text = value
                 For Each b As Binding In DataBindings
                     If b.PropertyName = "BoundValue" AndAlso b.IsBinding Then b.WriteValue()

@@ -610,6 +610,13 @@ Namespace C1.Win.C1TrueDBGrid
             End Get
         End Property
 
+        ''' <summary>Number of data rows; the add-new row is not one.</summary>
+        <Browsable(False)> Public Shadows ReadOnly Property RowCount As Integer
+            Get
+                Return MyBase.RowCount - If(AllowUserToAddRows AndAlso MyBase.RowCount > 0, 1, 0)
+            End Get
+        End Property
+
         ''' <summary>Numbers of the selected rows.</summary>
         <Browsable(False)> Public Shadows ReadOnly Property SelectedRows As SelectedRowCollection
             Get
