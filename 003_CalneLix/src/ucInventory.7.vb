@@ -10,7 +10,7 @@ Partial Public Class ucInventory
     Private Sub cmddltDiscItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmddltDiscItem.Click
         ' A DBNull cell converts to an empty string, so an empty or null code is treated as no
         ' selection.
-        Dim UPC As String = C1TrueDBGrid1(C1TrueDBGrid1.RowBookmark(C1TrueDBGrid1.Row), "UPCCODE").ToString()
+        Dim UPC As String = C1TrueDBGrid7(C1TrueDBGrid7.RowBookmark(C1TrueDBGrid7.Row), "UPCCODE").ToString()
         If UPC = String.Empty Then
             ShowError("No item selected", "Select item")
         Else
@@ -25,7 +25,7 @@ Partial Public Class ucInventory
     End Sub
 
     Private Sub cmdSaveDiscItems_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSaveDiscItems.Click
-        Dim UPC As String = C1TrueDBGrid1(C1TrueDBGrid1.RowBookmark(C1TrueDBGrid1.Row), "UPCCODE").ToString()
+        Dim UPC As String = C1TrueDBGrid7(C1TrueDBGrid7.RowBookmark(C1TrueDBGrid7.Row), "UPCCODE").ToString()
         If UPC = String.Empty Then
             ShowError("No item selected", "Select item")
             Exit Sub
