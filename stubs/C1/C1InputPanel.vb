@@ -485,12 +485,14 @@ Namespace C1.Win.C1InputPanel
             MyBase.New(New DateTimePicker() With {.Format = format, .ShowUpDown = format = DateTimePickerFormat.Time}, BreakType.Row)
         End Sub
 
-        Public Property Value As Date
+        ''' <summary>The date; bound to an empty column (DBNull) it keeps the date it shows.</summary>
+        Public Property Value As Object
             Get
                 Return DirectCast(Editor, DateTimePicker).Value
             End Get
-            Set(value As Date)
-                DirectCast(Editor, DateTimePicker).Value = value
+            Set(value As Object)
+                If value Is Nothing OrElse TypeOf value Is DBNull Then Return
+                DirectCast(Editor, DateTimePicker).Value = CDate(value)
             End Set
         End Property
 
@@ -534,13 +536,16 @@ Namespace C1.Win.C1InputPanel
             MyBase.New(New PictureBox(), BreakType.Row)
         End Sub
 
+        ''' <summary>An image; bound to a column it also takes the column's bytes, and no image for an empty one.</summary>
         <Bindable(True)>
-        Public Property Image As Image
+        Public Property Image As Object
             Get
                 Return DirectCast(Editor, PictureBox).Image
             End Get
-            Set(value As Image)
-                DirectCast(Editor, PictureBox).Image = value
+            Set(value As Object)
+                Dim bytes = TryCast(value, Byte())
+                If bytes IsNot Nothing AndAlso bytes.Length > 0 Then value = System.Drawing.Image.FromStream(New IO.MemoryStream(bytes))
+                DirectCast(Editor, PictureBox).Image = TryCast(value, Image)
             End Set
         End Property
 

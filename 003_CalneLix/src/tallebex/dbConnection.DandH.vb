@@ -50,8 +50,12 @@ Partial Public NotInheritable Class dbConnection
         Return SqlHelper.ExecuteDataset(SqlConn, CommandType.Text, "SELECT * FROM DandHItemList WHERE ItemNumber = @ItemNumber", NewTextParameter("@ItemNumber", ItemNumber)).Tables(0)
     End Function
 
+    ''' <summary>
+    ''' One ordered line; the item of that distributor number gives its UPC and description, by which the received order is applied.
+    ''' </summary>
     Public Shared Sub AddItemToDandHOrder(ByVal OrderID As String, ByVal OrderItemID As String, ByVal Qty As Double, ByVal NewCost As Double, ByVal CurrentCost As Double, ByVal CurrentPrice As Double, ByVal NewPrice As Double)
-        Dim strSQL As String = "INSERT INTO DandHOrder (OrderID, OrderItemID, Qty, Cost, OldCost, CurrentPrice, NewPrice) VALUES (@OrderID, @OrderItemID, @Qty, @NewCost, @CurrentCost, @CurrentPrice, @NewPrice)"
+        Dim strSQL As String = "INSERT INTO DandHOrder (OrderID, OrderItemID, UPCCode, ItemDescription, Qty, Cost, OldCost, CurrentPrice, NewPrice) VALUES (@OrderID, @OrderItemID, " & _
+            "(SELECT MAX(UPCCode) FROM Inventory WHERE OrderItemNumber = @OrderItemID), (SELECT MAX(ItemDescription) FROM Inventory WHERE OrderItemNumber = @OrderItemID), @Qty, @NewCost, @CurrentCost, @CurrentPrice, @NewPrice)"
         SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, strSQL, NewTextParameter("@OrderID", OrderID), NewTextParameter("@OrderItemID", OrderItemID), New SqlParameter("@Qty", Qty), New SqlParameter("@NewCost", NewCost), _
             New SqlParameter("@CurrentCost", CurrentCost), New SqlParameter("@CurrentPrice", CurrentPrice), New SqlParameter("@NewPrice", NewPrice))
         CloseSqlConn()
