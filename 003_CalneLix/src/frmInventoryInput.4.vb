@@ -443,8 +443,8 @@ Partial Public Class frmInventoryInput
                 UPCCodefromList = frm.UPCCode
                 frm.Dispose()
                 frm = Nothing
-                ' Zero means the list closed without a choice, and the current data is left as is.
-                If UPCCodefromList <> 0 Then
+                ' No code means the list closed without a choice, and the current data is left as is.
+                If UPCCodefromList <> "" Then
                     InventoryTableAdapter.FillByUPC(Me.POSDataSet.Inventory, UPCCodefromList)
                 End If
             End If
