@@ -1632,7 +1632,7 @@ Partial Public Class POSDataSet
             Me.Columns.Add("UserName", GetType(String))
             Me.Columns.Add("Password", GetType(String))
             Me.Columns.Add("BuyDown", GetType(Boolean))
-            Me.Columns.Add("ID", GetType(Integer))
+            Me.Columns.Add("ID", GetType(Integer), "CustomerID")
         End Sub
     End Class
 
