@@ -32,7 +32,7 @@ Partial Public Class frmTender
 
             ' Every "?" in the saved record source becomes the order filter. A record source with
             ' no "?" is left unchanged and runs unfiltered.
-            C1Report1.DataSource.RecordSource = C1Report1.DataSource.RecordSource.Replace("?", "InvoiceDetails.OrderID = InvoiceDetails.OrderID = " & InvoiceNum)
+            C1Report1.DataSource.RecordSource = C1Report1.DataSource.RecordSource.Replace("?", "InvoiceDetails.OrderID = " & InvoiceNum)
             ' The PDF goes to the root of drive C and is named after the invoice number, so
             ' invoice 1042 becomes "C:\invoice#1042.pdf".
             Dim tempfilename As String = "C:\invoice#" & InvoiceNum & ".pdf"

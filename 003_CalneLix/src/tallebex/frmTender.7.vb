@@ -625,7 +625,7 @@ Partial Public Class frmTender
             C1Report1.Load(Environment.GetFolderPath(Environment.SpecialFolder.Personal) & "\DraleVik Corp" & ReportPath, vReportName)
             C1Report1.DataSource.ConnectionString = ConnectionString.GetConnectionStringreport
             C1Report1.DataSource.RecordSource = _
-                C1Report1.DataSource.RecordSource.Replace("?", "InvoiceDetails.OrderID = InvoiceDetails.OrderID = " & orderid)
+                C1Report1.DataSource.RecordSource.Replace("?", "InvoiceDetails.OrderID = " & orderid)
 
             SaveFileDialog1.RestoreDirectory = True
             SaveFileDialog1.Filter = "PDF Files (*.pdf)|*.pdf"

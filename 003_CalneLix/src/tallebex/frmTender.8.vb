@@ -23,7 +23,7 @@ Partial Public Class frmTender
             Me.C1Report1.DataSource.ConnectionString = ConnectionString.GetConnectionStringreport
             ' The report's record source holds a "?" placeholder. It is replaced by a filter on
             ' the last invoice number.
-            Me.C1Report1.DataSource.RecordSource = Me.C1Report1.DataSource.RecordSource.Replace("?", "InvoiceDetails.OrderID = InvoiceDetails.OrderID = " & conStr)
+            Me.C1Report1.DataSource.RecordSource = Me.C1Report1.DataSource.RecordSource.Replace("?", "InvoiceDetails.OrderID = " & conStr)
 
             ' Puts the working directory back after the dialog closes.
             SaveFileDialog1.RestoreDirectory = True
@@ -53,7 +53,7 @@ Partial Public Class frmTender
             conStr = My.Settings.LastInvoiceNumber
             Me.C1Report1.Load(System.Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\DraleVik Corp" & Invoicereport, reportName)
             Me.C1Report1.DataSource.ConnectionString = ConnectionString.GetConnectionStringreport
-            Me.C1Report1.DataSource.RecordSource = Me.C1Report1.DataSource.RecordSource.Replace("?", "InvoiceDetails.OrderID = InvoiceDetails.OrderID = " & conStr)
+            Me.C1Report1.DataSource.RecordSource = Me.C1Report1.DataSource.RecordSource.Replace("?", "InvoiceDetails.OrderID = " & conStr)
 
             SaveFileDialog1.RestoreDirectory = True
 
