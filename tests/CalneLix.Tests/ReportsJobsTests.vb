@@ -116,4 +116,65 @@ Public Class ReportsJobsTests
         Assert.Contains("Day Report", text)
         Assert.Contains("43.75", text)
     End Sub
+    <Fact>
+    Public Sub TheCashiersDrawerIsCountedAgainstTheShiftsCash()
+        CalneLix.My.MySettings.Default.RegisterSetupClassicMode = True
+        CalneLix.My.MySettings.Default.RegisterSetup_ClassicV2 = True
+        CalneLix.My.MySettings.Default.RegisterSetup_LastUserID = "1"
+        CalneLix.My.MySettings.Default.RegisterSetup_LastUserPassword = "1234"
+        Sale(1, 25, 0)
+        Dim due As String = Nothing, counted As String = Nothing, twenties As Double
+        dialogs.OnOpen(Of frmShiftBalance)(Function(f)
+                                               due = f.txtTotalDue.Text
+                                               f.txt20.Text = "1"
+                                               f.txt5.Text = "1"
+                                               counted = f.txtReportTotal.Text & If(f.txtReportTotal.BackColor = Color.LimeGreen, " balanced", "")
+                                               f.cmdClose.PerformClick()
+                                               twenties = f.twentiesT
+                                               Return False
+                                           End Function)
+        Dim register As New CalneLix.tallebex.frmInvoiceClassic
+        hosts.Add(register)
+        register.Show()
+        Application.DoEvents()
+        ' The register's Shift Report tile, as a click on it raises it.
+        GetType(DevExpress.XtraEditors.TileItem).GetMethod("OnItemClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(register.cmdShiftReport, {New DevExpress.XtraEditors.TileItemEventArgs(register.cmdShiftReport)})
+        Assert.Empty(dialogs.Shown)
+        Assert.Equal("25.00", due)
+        Assert.Equal("25.00 balanced", counted)
+        Assert.Equal(20.0, twenties)
+    End Sub
+
+    <Fact>
+    Public Sub AClockedInUserGoesToLunchAndBackThenClocksOut()
+        Dim uc = Host(New ucTimeCardPunch With {.ReturntoMain = False})
+        uc.Shown()
+        ' Each punch: the PIN on the keypad, then the button it shows.
+        Dim punch = Sub(button As Control, caption As String)
+                        For Each digit In "1234"
+                            Click(uc.Controls.Find("btn" & digit, True)(0))
+                        Next
+                        Assert.True(button.Visible)
+                        Assert.Equal(caption, button.Text)
+                        Click(button)
+                    End Sub
+        punch(uc.cmdClock, "&Clock In")
+        punch(uc.CmdLunch, "&Lunch Out")
+        punch(uc.CmdLunch, "&Lunch In")
+        punch(uc.cmdClock, "&Clock Out")
+        Assert.Empty(dialogs.Shown)
+        Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM TimeClock WHERE IDNumber = 1 AND time_LunchOut IS NOT NULL AND time_LunchIn IS NOT NULL AND time_timeout IS NOT NULL AND RegularHours IS NOT NULL")))
+    End Sub
+
+    <Fact>
+    Public Sub ThePayPeriodRollsOverOnTheTimeClockServerOnceItsEndHasPassed()
+        CalneLix.My.MySettings.Default.TimeClockServer = True
+        CalneLix.My.MySettings.Default.TimeClockEndDate = Date.Today.AddDays(-2)
+        Dim main As New MainScreen()
+        main.BackgroundWorker1.RunWorkerAsync()
+        WaitWhile(Function() main.BackgroundWorker1.IsBusy)
+        Assert.Equal(Date.Today.AddDays(13), CalneLix.My.MySettings.Default.TimeClockEndDate)
+        Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM ReportDates WHERE StartDate = @s AND EndDate = @e", New SqlParameter("@s", Date.Today.AddDays(-1)), New SqlParameter("@e", Date.Today.AddDays(13)))))
+        main.Dispose()
+    End Sub
 End Class
