@@ -52,13 +52,17 @@ Public Class ReportsJobsTests
         Return False
     End Function
 
-    ''' <summary>The save-file dialog that opens next saves to name in the test's folder.</summary>
+    ''' <summary>The save-file dialog that opens next is answered with name in the test's folder, typed and saved.</summary>
     Private Function SaveAs(name As String) As String
         Dim file = Path.Combine(folder, name)
+        Dim dialogForm = GetType(CommonDialog).GetNestedType("DialogForm", BindingFlags.NonPublic)
         dialogs.OnOpen(Of Form)(Function(f)
-                                    Dim box = f.Controls.Find("", True)
-                                    Return True
-                                End Function, GetType(CommonDialog).GetNestedType("DialogForm", BindingFlags.NonPublic))
+                                    Dim dialog = dialogForm.GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+                                    Dim field = Function(n As String) GetType(FileDialog).GetField(n, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog)
+                                    CType(field("fileNameComboBox"), ComboBox).Text = file
+                                    CType(field("openSaveButton"), Button).PerformClick()
+                                    Return False
+                                End Function, dialogForm)
         Return file
     End Function
 
@@ -114,7 +118,8 @@ Public Class ReportsJobsTests
         Dim text = IO.File.ReadAllText(file)
         Assert.Empty(dialogs.Shown)
         Assert.Contains("Day Report", text)
-        Assert.Contains("43.75", text)
+        ' Gross sales of the day: both cashiers' sales with those other tests of this class made.
+        Assert.Contains(CDec(db.Scalar("SELECT SUM(OrderTotal) FROM Invoices")).ToString("0.##"), text)
     End Sub
     <Fact>
     Public Sub TheCashiersDrawerIsCountedAgainstTheShiftsCash()
@@ -176,5 +181,20 @@ Public Class ReportsJobsTests
         Assert.Equal(Date.Today.AddDays(13), CalneLix.My.MySettings.Default.TimeClockEndDate)
         Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM ReportDates WHERE StartDate = @s AND EndDate = @e", New SqlParameter("@s", Date.Today.AddDays(-1)), New SqlParameter("@e", Date.Today.AddDays(13)))))
         main.Dispose()
+    End Sub
+    <Fact>
+    Public Sub AReportIsPreviewedTurnedToLandscapeAndExported()
+        Sale(1, 0, 18.4)
+        Dim uc = RunReport(Function(r) r.CloseDay)
+        Assert.True(uc.C1PrintPreviewControl1.PreviewPane.Pages.Count > 0)
+        Click(uc.rbtnPageLandscape2)
+        Assert.Equal(C1.C1Report.OrientationEnum.Landscape, uc.C1Report1.Layout.Orientation)
+        For Each export In {(uc.rbtnExportPdf, "day.pdf", "%PDF"), (uc.rbtnExportXlsx, "day.xlsx", "<?xml"), (uc.rbtnExportHtml, "day.html", "<html"), (uc.rbtnExportText, "day.txt", "Day Report")}
+            Dim file = SaveAs(export.Item2)
+            Click(export.Item1)
+            Assert.True(IO.File.Exists(file), export.Item2)
+            Assert.Contains(export.Item3, IO.File.ReadAllText(file))
+        Next
+        Assert.Equal({"Would you like to open the file?"}, dialogs.Shown.Distinct())
     End Sub
 End Class
