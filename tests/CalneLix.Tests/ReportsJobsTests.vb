@@ -189,6 +189,15 @@ Public Class ReportsJobsTests
         Assert.True(uc.C1PrintPreviewControl1.PreviewPane.Pages.Count > 0)
         Click(uc.rbtnPageLandscape2)
         Assert.Equal(C1.C1Report.OrientationEnum.Landscape, uc.C1Report1.Layout.Orientation)
+        ' Print and page setup open the print dialog; with no printer installed here it is cancelled.
+        Dim printDialogs = 0
+        dialogs.OnOpen(Of Form)(Function(f)
+                                    printDialogs += 1
+                                    Return ClickButton(f, "Cancel")
+                                End Function, GetType(CommonDialog).GetNestedType("DialogForm", BindingFlags.NonPublic))
+        Click(uc.rbtnPreviewPrint)
+        Click(uc.rbtnPageSetup2)
+        Assert.Equal(2, printDialogs)
         For Each export In {(uc.rbtnExportPdf, "day.pdf", "%PDF"), (uc.rbtnExportXlsx, "day.xlsx", "<?xml"), (uc.rbtnExportHtml, "day.html", "<html"), (uc.rbtnExportText, "day.txt", "Day Report")}
             Dim file = SaveAs(export.Item2)
             Click(export.Item1)
