@@ -206,4 +206,21 @@ Public Class ReportsJobsTests
         Next
         Assert.Equal({"Would you like to open the file?"}, dialogs.Shown.Distinct())
     End Sub
+    <Fact>
+    Public Sub TheMSAFileHoldsTheStoreTheItemsAndTheCustomersPurchases()
+        CalneLix.My.MySettings.Default.LicensedVersion = 3
+        db.Scalar("UPDATE LocationInfo SET VendorID = 'VX77', ContactNumber = '5550100123'")
+        db.Scalar("INSERT INTO Inventory (UPCCode, ItemDescription, Price, OnHand, MSA) VALUES ('MSA1', 'Cigars', 7.5, 40, 1)")
+        Dim customer = db.Scalar("INSERT INTO Customers (CompanyName, MSA) VALUES ('Corner Shop', 1); SELECT SCOPE_IDENTITY()")
+        Dim invoice = db.Scalar("INSERT INTO Invoices (UserID, CustomerID, OrderDate, OrderTotal, Cash, Type, OnHold) VALUES (1, @c, GETDATE(), 15, 0, 'Sale', 0); SELECT SCOPE_IDENTITY()", New SqlParameter("@c", customer))
+        db.Scalar("INSERT INTO InvoiceDetails (OrderID, ProductID, Qty, UnitPrice) VALUES (@i, 'MSA1', 2, 7.5)", New SqlParameter("@i", invoice))
+        RunReport(Function(r) r.InventoryMSA_New)
+        Dim msa = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "DraleVik Corp", "MSA")
+        Dim lines = IO.File.ReadAllLines(Directory.GetFiles(msa, "*TO*.txt").Single())
+        Assert.Equal({"HID", "BID", "SID", "PUR", "TOT"}, lines.Select(Function(l) l.Substring(0, 3)))
+        Assert.StartsWith("HIDVX77TOB", lines(0))
+        Assert.Contains("Corner Shop", lines(2))
+        Assert.EndsWith("00000000002002" & "00000015.00", lines(3))
+        Assert.Equal({"Would you like to view the current MSA File...", "Are you Ready to send the file now..."}, dialogs.Shown)
+    End Sub
 End Class
