@@ -223,4 +223,29 @@ Public Class ReportsJobsTests
         Assert.EndsWith("00000000002002" & "00000015.00", lines(3))
         Assert.Equal({"Would you like to view the current MSA File...", "Are you Ready to send the file now..."}, dialogs.Shown)
     End Sub
+    <Fact>
+    Public Sub CashToACashierAPaidOutAndALoanAreRecordedThenDeleted()
+        Dim uc = Host(New ucBank With {.mainform = New MainScreen()})
+        uc.Shown()
+        uc.CmboUser.SelectedIndex = 0
+        Dim cashier = New SqlParameter("@c", uc.CmboUser.Columns.Item(0).Text)
+        For Each amount In {"40", "12.5", "30"}
+            amounts.Enqueue(amount)
+        Next
+        For Each button In {(uc.cmdCashtocashier, uc.cmdAddCashierto), (uc.cmdPaidOut, uc.cmdAddPaidOut), (uc.cmdCashfromOther, uc.cmdAddCashLoan)}
+            Click(button.Item1)
+            Click(button.Item2)
+        Next
+        Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM Bank WHERE CashToCasheir = 40 AND CashierID = @c", cashier)))
+        Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM Bank WHERE PaidOutAmount = 12.5 AND PaidOutTO = 'TEST'")))
+        Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM Bank WHERE CashLoanFromOther = 30 AND CashLoanFromOtherDescription = 'TEST'")))
+        ' Each tab deletes its grid's row once its question is answered Yes.
+        For Each button In {(uc.cmdCashtocashier, uc.cmdDelteCashierTo), (uc.cmdPaidOut, uc.cmdDeletePaidOut)}
+            Click(button.Item1)
+            Click(button.Item2)
+        Next
+        Assert.Equal(30D, CDec(db.Scalar("SELECT SUM(CashLoanFromOther) FROM Bank WHERE CashToCasheir + PaidOutAmount = 0")))
+        Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM Bank")))
+        Assert.Equal({"Are you sure you want to delete this?"}, dialogs.Shown)
+    End Sub
 End Class
