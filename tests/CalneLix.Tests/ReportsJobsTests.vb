@@ -248,4 +248,24 @@ Public Class ReportsJobsTests
         Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM Bank")))
         Assert.Equal({"Are you sure you want to delete this?"}, dialogs.Shown)
     End Sub
+    <Fact>
+    Public Sub TodaysSettledBatchIsFoundAndACardReceiptExported()
+        db.Scalar("INSERT INTO MercuryBatch (DateTime, MerchantID, BatchNO, BatchItemCount, NetBatchTotal) VALUES (GETDATE(), 'M1', '17', '3', 55.5)")
+        Dim invoice = db.Scalar("INSERT INTO Invoices (UserID, OrderDate, OrderTotal, CreditCard, Type, OnHold) VALUES (1, GETDATE(), 9.75, 9.75, 'Sale', 0); SELECT SCOPE_IDENTITY()")
+        db.Scalar("INSERT INTO InvoiceDetails (OrderID, ProductID, Qty, UnitPrice) VALUES (@i, 'CARDITEM', 1, 9.75); INSERT INTO CreditCard (InvoiceID, CardNumber, PurchaseAmount, OrderDate, BillingInvoice) VALUES (@i, '4321', 9.75, GETDATE(), 0)", New SqlParameter("@i", invoice))
+        Dim uc = Host(New ucCreditCardBatch With {.mainform = New MainScreen()})
+        uc.Shown()
+        uc.RibbonTabBatch.Selected = True
+        uc.cmborangedates1.Text = "Today"
+        Click(uc.cmdBatchSearch)
+        Assert.Equal(1, uc.C1TrueDBGrid1.RowCount)
+        Assert.Equal("17", uc.C1TrueDBGrid1(0, "BatchNO"))
+        uc.RibbonTabCredit.Selected = True
+        Click(uc.cmdcreditSearch)
+        Click(uc.cmdPrintReceipt)
+        Dim file = SaveAs("receipt.txt")
+        Click(uc.rbtnExportText)
+        Assert.Contains("CARDITEM", IO.File.ReadAllText(file))
+        Assert.Equal({"Would you like to open the file?"}, dialogs.Shown)
+    End Sub
 End Class
