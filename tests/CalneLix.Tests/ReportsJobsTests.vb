@@ -109,19 +109,6 @@ Public Class ReportsJobsTests
     End Function
 
     <Fact>
-    Public Sub TheDayReportTotalsEveryCashiersSales()
-        Sale(2, 0, 31.25)
-        Sale(3, 0, 12.5)
-        Dim uc = RunReport(Function(r) r.CloseDay)
-        Dim file = Path.Combine(folder, "day.txt")
-        uc.C1Report1.RenderToFile(file, C1.C1Report.FileFormatEnum.Text)
-        Dim text = IO.File.ReadAllText(file)
-        Assert.Empty(dialogs.Shown)
-        Assert.Contains("Day Report", text)
-        ' Gross sales of the day: both cashiers' sales with those other tests of this class made.
-        Assert.Contains(CDec(db.Scalar("SELECT SUM(OrderTotal) FROM Invoices")).ToString("0.##"), text)
-    End Sub
-    <Fact>
     Public Sub TheCashiersDrawerIsCountedAgainstTheShiftsCash()
         CalneLix.My.MySettings.Default.RegisterSetupClassicMode = True
         CalneLix.My.MySettings.Default.RegisterSetup_ClassicV2 = True
@@ -183,8 +170,9 @@ Public Class ReportsJobsTests
         main.Dispose()
     End Sub
     <Fact>
-    Public Sub AReportIsPreviewedTurnedToLandscapeAndExported()
-        Sale(1, 0, 18.4)
+    Public Sub TheDayReportOfEveryCashierIsPreviewedTurnedToLandscapeAndExported()
+        Sale(2, 0, 31.25)
+        Sale(3, 0, 12.5)
         Dim uc = RunReport(Function(r) r.CloseDay)
         Assert.True(uc.C1PrintPreviewControl1.PreviewPane.Pages.Count > 0)
         Click(uc.rbtnPageLandscape2)
@@ -198,10 +186,11 @@ Public Class ReportsJobsTests
         Click(uc.rbtnPreviewPrint)
         Click(uc.rbtnPageSetup2)
         Assert.Equal(2, printDialogs)
-        For Each export In {(uc.rbtnExportPdf, "day.pdf", "%PDF"), (uc.rbtnExportXlsx, "day.xlsx", "<?xml"), (uc.rbtnExportHtml, "day.html", "<html"), (uc.rbtnExportText, "day.txt", "Day Report")}
+        ' The day's gross sales: both cashiers' sales and those the other tests of this class made.
+        Dim gross = CDec(db.Scalar("SELECT SUM(OrderTotal) FROM Invoices")).ToString("0.##")
+        For Each export In {(uc.rbtnExportPdf, "day.pdf", "%PDF"), (uc.rbtnExportXlsx, "day.xlsx", gross), (uc.rbtnExportHtml, "day.html", "<html"), (uc.rbtnExportText, "day.txt", "Day Report")}
             Dim file = SaveAs(export.Item2)
             Click(export.Item1)
-            Assert.True(IO.File.Exists(file), export.Item2)
             Assert.Contains(export.Item3, IO.File.ReadAllText(file))
         Next
         Assert.Equal({"Would you like to open the file?"}, dialogs.Shown.Distinct())
