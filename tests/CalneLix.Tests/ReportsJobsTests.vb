@@ -177,6 +177,10 @@ Public Class ReportsJobsTests
         Assert.True(uc.C1PrintPreviewControl1.PreviewPane.Pages.Count > 0)
         Click(uc.rbtnPageLandscape2)
         Assert.Equal(C1.C1Report.OrientationEnum.Landscape, uc.C1Report1.Layout.Orientation)
+        Click(uc.rbtnZoom50)
+        Click(uc.rbtnLastPage)
+        Assert.Equal(0.5, uc.C1PrintPreviewControl1.PreviewPane.ZoomFactor)
+        Assert.Equal(CStr(uc.C1PrintPreviewControl1.PreviewPane.Pages.Count), uc.rebPageNo.Text)
         ' Print and page setup open the print dialog; with no printer installed here it is cancelled.
         Dim printDialogs = 0
         dialogs.OnOpen(Of Form)(Function(f)
