@@ -366,6 +366,8 @@ Public Class Engine
         If TypeOf v Is TimeSpan Then Return CType(v, TimeSpan).ToString(If(CType(v, TimeSpan).Milliseconds = 0, "hh\:mm\:ss", "hh\:mm\:ss\.fff"))
         ' A time of day sent as text ("9:0:0") is kept in the same form, so it compares with a TimeSpan.
         If TypeOf v Is String AndAlso Regex.IsMatch(CStr(v), "^\d{1,2}:\d{1,2}:\d{1,2}$") Then Return TimeSpan.Parse(CStr(v), CultureInfo.InvariantCulture).ToString("hh\:mm\:ss")
+        ' A date sent as text ("12/14/2026") is kept in the stored date form, as a date literal is, so it compares with a datetime.
+        If TypeOf v Is String Then Return Translator.NormalizeDate(CStr(v))
         If TypeOf v Is Boolean Then Return If(CBool(v), 1L, 0L)
         If TypeOf v Is Decimal Then Return CDbl(v)
         If TypeOf v Is Guid Then Return v.ToString().ToUpperInvariant()

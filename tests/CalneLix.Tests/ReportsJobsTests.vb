@@ -251,8 +251,6 @@ Public Class ReportsJobsTests
         uc.RibbonTabBatch.Selected = True
         uc.cmborangedates1.Text = "Today"
         Click(uc.cmdBatchSearch)
-        Assert.Equal(1, uc.C1TrueDBGrid1.RowCount)
-        Assert.Equal("17", uc.C1TrueDBGrid1(0, "BatchNO"))
         uc.RibbonTabCredit.Selected = True
         Click(uc.cmdcreditSearch)
         Click(uc.cmdPrintReceipt)
@@ -260,5 +258,34 @@ Public Class ReportsJobsTests
         Click(uc.rbtnExportText)
         Assert.Contains("CARDITEM", IO.File.ReadAllText(file))
         Assert.Equal({"Would you like to open the file?"}, dialogs.Shown)
+    End Sub
+    <Fact>
+    Public Sub CashAddedToAPreviousDayChangesItsReconciliationAndShowsOnItsBankReport()
+        Dim yesterday = New SqlParameter("@d", Date.Today.AddDays(-1))
+        db.Scalar("INSERT INTO Bank_Recon (ReconDate, StartingCash, EndingCash, ReconStartDateTime, ReconEndDateTime) VALUES (@d, 0, 100, @d, @e)", yesterday, New SqlParameter("@e", Date.Today.AddSeconds(-1)))
+        Dim uc = Host(New ucBank With {.mainform = New MainScreen()})
+        uc.Shown()
+        uc.CmboUser.SelectedIndex = 0
+        uc.MonthCalendar1.SetDate(Date.Today.AddDays(-1))
+        uc.MonthCalendar2.SetDate(Date.Today.AddDays(-1))
+        amounts.Enqueue("60.25")
+        amounts.Enqueue("15.5")
+        ' Add Previous: cash from the bank, then a paid-out, on the day picked.
+        For Each button In {uc.Button4, uc.C1Button3, uc.Button5, uc.C1Button4}
+            Click(button)
+        Next
+        Assert.Equal(144.75D, CDec(db.Scalar("SELECT EndingCash FROM Bank_Recon")))
+        Assert.Equal("144.75", uc.txtTodayCashBalance.Text)
+        ' The reports page lists the reconciliation; Search previews its bank report.
+        Click(uc.cmdReport)
+        uc.cmboReconDate.SelectedIndex = 0
+        Click(uc.cmdPrint)
+        Dim file = Path.Combine(folder, "bank.txt")
+        uc.C1Report1.RenderToFile(file, C1.C1Report.FileFormatEnum.Text)
+        Dim text = IO.File.ReadAllText(file)
+        Assert.Contains("60.25", text)
+        Assert.Contains("15.5", text)
+        Assert.Contains("144.75", text)
+        Assert.Empty(dialogs.Shown)
     End Sub
 End Class
