@@ -25,15 +25,20 @@ Public Class ReportsJobsTests
         For Each name In {"LicensedVersion", "TimeClockServer", "TimeClockEndDate", "RegisterSetupClassicMode", "RegisterSetup_ClassicV2", "RegisterSetup_LastUserID", "RegisterSetup_LastUserPassword"}
             saved(name) = CalneLix.My.MySettings.Default(name)
         Next
-        dialogs.No.AddRange({"open the file", "view the current MSA"})
-        ' Amount dialogs (frmManualPrice) take the next amount; a Yes/No message box is answered Yes.
+        dialogs.No.AddRange({"open the file", "view the current", "send this file"})
+        ' Amount dialogs (frmManualPrice) take the next amount; a Yes/No message box is answered as a frmError is.
         dialogs.OnOpen(Of frmManualPrice)(Function(f)
                                               f.txtAmount.Text = amounts.Dequeue()
                                               f.txtComment.Text = "TEST"
                                               f.DialogResult = DialogResult.OK
                                               Return False
                                           End Function)
-        dialogs.OnOpen(Of Form)(Function(f) ClickButton(f, "Yes"), GetType(MessageBox).GetNestedType("MessageBoxForm", BindingFlags.NonPublic))
+        Dim box = GetType(MessageBox).GetNestedType("MessageBoxForm", BindingFlags.NonPublic)
+        dialogs.OnOpen(Of Form)(Function(f)
+                                    Dim text = CStr(box.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
+                                    dialogs.Shown.Add(text)
+                                    Return ClickButton(f, If(dialogs.No.Any(Function(n) text.Contains(n)), "No", "Yes"))
+                                End Function, box)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -200,12 +205,12 @@ Public Class ReportsJobsTests
         Assert.Equal({"Would you like to open the file?"}, dialogs.Shown.Distinct())
     End Sub
     <Fact>
-    Public Sub TheMSAFileHoldsTheStoreTheItemsAndTheCustomersPurchases()
+    Public Sub TheMSAFileHoldsTheStoreTheItemsAndTheCustomersPurchasesAndTheWICFileTheSerials()
         CalneLix.My.MySettings.Default.LicensedVersion = 3
         db.Scalar("UPDATE LocationInfo SET VendorID = 'VX77', ContactNumber = '5550100123'")
         db.Scalar("INSERT INTO Inventory (UPCCode, ItemDescription, Price, OnHand, MSA) VALUES ('MSA1', 'Cigars', 7.5, 40, 1)")
         Dim customer = db.Scalar("INSERT INTO Customers (CompanyName, MSA) VALUES ('Corner Shop', 1); SELECT SCOPE_IDENTITY()")
-        Dim invoice = db.Scalar("INSERT INTO Invoices (UserID, CustomerID, OrderDate, OrderTotal, Cash, Type, OnHold) VALUES (1, @c, GETDATE(), 15, 0, 'Sale', 0); SELECT SCOPE_IDENTITY()", New SqlParameter("@c", customer))
+        Dim invoice = db.Scalar("INSERT INTO Invoices (UserID, CustomerID, OrderDate, OrderTotal, Cash, Type, OnHold, WIC, WicSerial) VALUES (1, @c, GETDATE(), 15, 0, 'Sale', 0, 1, 'WX1'); SELECT SCOPE_IDENTITY()", New SqlParameter("@c", customer))
         db.Scalar("INSERT INTO InvoiceDetails (OrderID, ProductID, Qty, UnitPrice) VALUES (@i, 'MSA1', 2, 7.5)", New SqlParameter("@i", invoice))
         RunReport(Function(r) r.InventoryMSA_New)
         Dim msa = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "DraleVik Corp", "MSA")
@@ -214,7 +219,10 @@ Public Class ReportsJobsTests
         Assert.StartsWith("HIDVX77TOB", lines(0))
         Assert.Contains("Corner Shop", lines(2))
         Assert.EndsWith("00000000002002" & "00000015.00", lines(3))
-        Assert.Equal({"Would you like to view the current MSA File...", "Are you Ready to send the file now..."}, dialogs.Shown)
+        ' The WIC file of the same dates takes the same name.
+        RunReport(Function(r) r.WIC)
+        Assert.Equal({"MVWIX", "HVX77", "DWX1", "T0000001"}, IO.File.ReadAllLines(Directory.GetFiles(msa, "*TO*.txt").Single()))
+        Assert.Equal({"Would you like to view the current MSA File...", "Are you Ready to send the file now...", "Would you like to view the current WIC File...", " Would you like to send this file now?"}, dialogs.Shown)
     End Sub
     <Fact>
     Public Sub CashToACashierAPaidOutAndALoanAreRecordedThenDeleted()
@@ -239,7 +247,7 @@ Public Class ReportsJobsTests
         Next
         Assert.Equal(30D, CDec(db.Scalar("SELECT SUM(CashLoanFromOther) FROM Bank WHERE CashToCasheir + PaidOutAmount = 0")))
         Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM Bank")))
-        Assert.Equal({"Are you sure you want to delete this?"}, dialogs.Shown)
+        Assert.Equal({"Are you sure you want to delete this?"}, dialogs.Shown.Distinct())
     End Sub
     <Fact>
     Public Sub TodaysSettledBatchIsFoundAndACardReceiptExported()
