@@ -14,7 +14,7 @@ Public Class ucReasonCode
     End Sub
 
     Private Sub navReasonCodes_ButtonClick(sender As System.Object, e As C1.Win.C1InputPanel.InputNavigatorClickEventArgs) Handles navReasonCodes.ButtonClick
-        If xy.f("Are you sure you want to delete record", "Delete Record?") = True Then
+        If e.Button = C1.Win.C1InputPanel.InputNavigatorButton.Delete AndAlso xy.f("Are you sure you want to delete record", "Delete Record?") = True Then
             ' EndEdit commits the pending bound edit into the row so that Update writes it.
             Me.ReasonCodesBindingSource.EndEdit()
             Me.ReasonCodesTableAdapter.Update(Me.POSDataSet.ReasonCodes)

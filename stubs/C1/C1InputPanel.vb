@@ -530,6 +530,16 @@ Namespace C1.Win.C1InputPanel
         Inherits InputComponent
         Public Sub New()
             MyBase.New(New PictureBox(), BreakType.Row)
+            AddHandler DataBindings.CollectionChanged, AddressOf Bound
+        End Sub
+
+        ' An empty image column (DBNull) shows a blank image and is kept empty: Mono's binding can't
+        ' convert DBNull to an Image.
+        Private Shared ReadOnly Blank As New Bitmap(1, 1)
+        Private Sub Bound(sender As Object, e As CollectionChangeEventArgs)
+            If e.Action <> CollectionChangeAction.Add Then Exit Sub
+            AddHandler CType(e.Element, Binding).Format, Sub(b, v) If IsDBNull(v.Value) Then v.Value = Blank
+            AddHandler CType(e.Element, Binding).Parse, Sub(b, v) If v.Value Is Blank Then v.Value = DBNull.Value
         End Sub
 
         <Bindable(True)>

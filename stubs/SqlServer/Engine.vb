@@ -165,6 +165,11 @@ Public Class Engine
                 Case "ROLLBACK" : Return RollbackTran()
                 Case "EXEC", "EXECUTE" : Return Procedure(t(n).Text)
                 Case "SP_DATABASES" : Return Procedure(t(a).Text)
+                Case "BACKUP" ' BACKUP DATABASE name TO DISK = file: a copy of the database's file
+                    Dim disk = t.Skip(a).Take(b - a).Last(Function(x) x.Kind = TokKind.Str OrElse x.Kind = TokKind.Param)
+                    Dim target = If(disk.Kind = TokKind.Str, disk.Text, CStr(params.First(Function(p) p.Key.Equals(disk.Text, StringComparison.OrdinalIgnoreCase)).Value))
+                    File.Copy(Path.Combine(_folder, t(Translator.NextSig(t, n + 1, b)).Text & ".db"), target, True)
+                    Return New Outcome
                 Case "TRUNCATE"
                     Dim table = t(Translator.NextSig(t, n + 1, b)).Text
                     Exec("DELETE FROM """ & table & """")

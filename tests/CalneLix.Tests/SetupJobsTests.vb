@@ -1,0 +1,323 @@
+Imports System.Data.SqlClient
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports CalneLix.tallebex
+Imports Xunit
+
+''' <summary>
+''' The setup jobs of the Settings tile and the other setup tiles, each through its own screen,
+''' then where the program uses what was saved (the register, the tender screen, the sign-in check).
+''' </summary>
+<Collection("Database")>
+Public Class SetupJobsTests
+    Implements IDisposable
+    Private ReadOnly db As Database
+    Private ReadOnly saved As New Dictionary(Of String, Object)
+    Private ReadOnly openBefore As New List(Of Form)
+    Private ReadOnly closer As New DialogCloser()
+
+    Public Sub New(db As Database)
+        Me.db = db
+        openBefore.AddRange(Application.OpenForms.Cast(Of Form)())
+        For Each p As Configuration.SettingsProperty In CalneLix.My.MySettings.Default.Properties
+            saved(p.Name) = CalneLix.My.MySettings.Default(p.Name)
+        Next
+        CalneLix.My.MySettings.Default.RegisterSetup_LastUserID = "1"
+        CalneLix.My.MySettings.Default.RegisterSetup_LastUserPassword = "1234"
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        closer.Dispose()
+        For Each f In Application.OpenForms.Cast(Of Form)().Except(openBefore).Reverse().ToList()
+            f.Dispose()
+        Next
+        For Each s In saved
+            CalneLix.My.MySettings.Default(s.Key) = s.Value
+        Next
+    End Sub
+
+    ''' <summary>Hosts a panel in a shown form, as ShowModalPanel does, and runs its Shown.</summary>
+    Private Shared Function Host(Of T As Control)(uc As T) As T
+        Dim f As New Form With {.Size = New Size(1280, 900)}
+        uc.Dock = DockStyle.Fill
+        f.Controls.Add(uc)
+        f.Show()
+        uc.GetType().GetMethod("Shown").Invoke(uc, Nothing)
+        Application.DoEvents()
+        Return uc
+    End Function
+
+    ''' <summary>The settings panel once its timer has loaded the settings onto its boxes.</summary>
+    Private Function Setup() As ucSystemSetup
+        Dim uc = Host(New ucSystemSetup With {.mainform = New MainScreen()})
+        Dim until = Date.Now.AddSeconds(30)
+        Do While (uc.Timer1.Enabled OrElse uc.BackgroundWorker1.IsBusy) AndAlso Date.Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        Return uc
+    End Function
+
+    ''' <summary>A control of the screen by its field name (many are Private).</summary>
+    Private Shared Function Field(owner As Object, name As String) As Object
+        ' A WithEvents field is a property of that name.
+        Return owner.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.IgnoreCase).GetValue(owner)
+    End Function
+
+    ''' <summary>Raises a control's Click the way a user's click does.</summary>
+    Private Shared Sub Click(c As Object)
+        c.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Presses a button of a record navigator (C1 InputDataNavigator) by its caption.</summary>
+    Private Shared Sub Nav(nav As Control, caption As String)
+        CType(nav.Controls(0), ToolStrip).Items.OfType(Of ToolStripButton)().First(Function(b) b.Text = caption).PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    Private Function Value(sql As String, ParamArray params As SqlParameter()) As String
+        Return Convert.ToString(db.Scalar(sql, params))
+    End Function
+
+    <Fact>
+    Public Sub CodesAddedOnTheirTilesAreAskedForAtTheRegisterOnceTheRegisterOptionsTurnThemOn()
+        Dim uc = Setup()
+        Field(uc, "chkUseReturnCode").Checked = True
+        Field(uc, "chkUseDiscountCode").Checked = True
+        Click(Field(uc, "cmdUpdate"))
+        Assert.True(CalneLix.My.MySettings.Default.UseReasonCodes)
+        Assert.True(CalneLix.My.MySettings.Default.UseDiscountCodes)
+
+        Dim reasons = Host(New ucReasonCode With {.mainform = New MainScreen()})
+        Nav(reasons.navReasonCodes, "+")
+        reasons.txtReason.Text = "Wrong size"
+        Nav(reasons.navReasonCodes, "Save")
+        Dim discounts = Host(New ucDiscountCodes With {.mainform = New MainScreen()})
+        Nav(discounts.navDiscountDescription, "+")
+        discounts.txtDiscountDescription.Text = "Loyal customer"
+        Nav(discounts.navDiscountDescription, "Save")
+        Dim reasonId = Value("SELECT ID FROM ReasonCodes WHERE Reason = 'Wrong size'")
+        Dim discountId = Value("SELECT ID FROM DiscountDescription WHERE DiscountDescription = 'Loyal customer'")
+        Assert.NotEqual("", reasonId)
+        Assert.NotEqual("", discountId)
+
+        ' A return at the register asks for the reason; a discount for its code.
+        db.Scalar("INSERT INTO Inventory (UPCCode, ItemDescription, DepartmentID, Price, Cost, Taxed, ManualPrice, FoodStamp, Scale) VALUES ('7301', 'Shirt', 'General', 20, 5, 0, 0, 0, 0)")
+        CalneLix.My.MySettings.Default.RegisterSetupClassicMode = True
+        CalneLix.My.MySettings.Default.RegisterSetup_ClassicV2 = True
+        Dim reg As New frmInvoiceClassic
+        reg.Show()
+        Application.DoEvents()
+        closer.OnOpen(Of frmReasonCodeSelect)(Function(r)
+                                                 r.cmdSelect.PerformClick()
+                                                 Return False
+                                             End Function)
+        reg.cmdTouch_Spare1.PerformClick()
+        reg.txtItemNumber.Text = "7301"
+        reg.cmdTouch.PerformClick()
+        Dim inv = New SqlParameter("@i", reg.invoice_id)
+        Assert.Equal(reasonId, Value("SELECT ReasonCode FROM InvoiceDetails WHERE OrderID = @i", inv))
+        closer.OnOpen(Of frmDiscount)(Function(d)
+                                          d.txtDiscount.Text = "10"
+                                          d.cmdContinue.PerformClick()
+                                          Return False
+                                      End Function)
+        closer.OnOpen(Of frmDiscountReason)(Function(d)
+                                                d.cmdSelect.PerformClick()
+                                                Return False
+                                            End Function)
+        reg.cmdDiscount.PerformClick()
+        Assert.Equal(discountId, Value("SELECT DiscountID FROM InvoiceDiscount WHERE InvoiceID = @i", New SqlParameter("@i", reg.invoice_id.ToString)))
+        reg.Close()
+    End Sub
+
+    <Fact>
+    Public Sub TheLocationAndTheReceiptSetupAreSaved()
+        Dim uc = Setup()
+        CType(uc.LocationInfoBindingSource.Current, DataRowView)("LocationName") = "Corner Shop"
+        Click(Field(uc, "cmdLocationUpdate"))
+        Assert.Equal("Corner Shop", Value("SELECT LocationName FROM LocationInfo"))
+        CType(uc.ReceiptSetupBindingSource.Current, DataRowView)("DepartmentSortFrom") = "General"
+        Field(uc, "txtCopies1").Text = "2"
+        Field(uc, "Printer1").Text = "Front printer"
+        Click(Field(uc, "cmdReceiptSetupUpdate"))
+        Assert.Empty(closer.Shown)
+        Assert.Equal("General", Value("SELECT DepartmentSortFrom FROM ReceiptSetup WHERE ReportID = 1"))
+        Assert.Equal(2, CInt(CalneLix.My.MySettings.Default.ReceiptSetup_Copies1))
+        Assert.Equal("Front printer", CalneLix.My.MySettings.Default.PrinterSetupPrinter1)
+    End Sub
+
+    <Fact>
+    Public Sub ATenderTurnedOffIsGoneFromTheTenderScreenAndOnlineOrderKeysAreKept()
+        Dim uc = Setup()
+        Field(uc, "UTCHECK").Checked = False
+        Field(uc, "UTCASH").Checked = True
+        Click(Field(uc, "cmdTenderUpdate"))
+        uc.txtLoginid.Text = "shop42"
+        uc.txtTransactionKey.Text = "K-991"
+        Click(Field(uc, "cmdSaveOnlineOrder"))
+        Assert.Equal("shop42", CalneLix.My.MySettings.Default.OnlineOrderLoginId)
+        Assert.Equal("K-991", CalneLix.My.MySettings.Default.OnlineOrderTransacKey)
+        Dim t As New frmTender With {.InvoiceTotal = 10}
+        t.Show()
+        Application.DoEvents()
+        Assert.False(t.cmdCheck.Visible)
+        Assert.True(t.cmdCash.Visible)
+        t.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ThisPcIsAssignedToATerminal()
+        Dim id = CInt(db.Scalar("INSERT INTO Terminal (TerminalName, IPAddress, Online) VALUES ('Back counter', '', 0); SELECT SCOPE_IDENTITY()"))
+        Dim uc = Setup()
+        Dim combo = CType(Field(uc, "cmboTerminalNumber"), ComboBox)
+        Click(combo)
+        combo.SelectedIndex = combo.FindStringExact(id.ToString)
+        Click(Field(uc, "cmdAssign"))
+        Assert.Empty(closer.Shown)
+        Assert.NotEqual("", Value("SELECT IPAddress FROM Terminal WHERE ID = @id", New SqlParameter("@id", id)))
+        Assert.Equal(id.ToString, CalneLix.My.MySettings.Default.RegisterSetupTerminalNumber)
+        Assert.Equal("Back counter", CalneLix.My.MySettings.Default.RegisterSetupTerminalDescription)
+    End Sub
+
+    <Fact>
+    Public Sub AToshibaKeyIsProgrammedAndTheToshibaRegisterShowsIt()
+        Dim uc = Setup()
+        closer.OnOpen(Of frmToshibaKeys)(Function(f)
+                                             f.cmdToshiba_1.PerformClick()
+                                             f.txtDescription.Text = "Bread"
+                                             f.txtUPC.Text = "7302"
+                                             f.cmdSave.PerformClick()
+                                             Return True
+                                         End Function)
+        Click(Field(uc, "cmdToshibaSetup"))
+        Assert.Equal("Bread", Value("SELECT Text FROM ToshibaKeyboard WHERE ButtonID = 'cmdTouch_1'"))
+        CalneLix.My.MySettings.Default.RegisterSetupClassicMode = True
+        CalneLix.My.MySettings.Default.RegisterSetup_ClassicV2 = False
+        CalneLix.My.MySettings.Default.RegisterSetup_ClassicV3 = True
+        Dim reg As New frmInvoiceClassic
+        reg.Show()
+        Application.DoEvents()
+        Assert.Equal("Bread", reg.cmdToshiba_1.Text)
+        reg.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AUserIsUpdatedThenTerminated()
+        Dim id = CInt(db.Scalar("INSERT INTO Users (Name, Password, Level, Terminated, Locked, AttemptLogin) VALUES ('Temp', 'x', '3', 0, 0, 0); SELECT SCOPE_IDENTITY()"))
+        Dim uc = Host(New ucUsers With {.mainform = New MainScreen()})
+        Dim nav = Function(name As String) CType(uc.MetroNavigation1.Controls.Find(name, True)(0), Button)
+        uc.UsersBindingSource.Position = uc.UsersBindingSource.Find("IDNumber", id)
+        uc.txtName.Text = "Temporary"
+        uc.chkUpdatePassword.Checked = False
+        Click(nav("NavUpdate"))
+        Assert.Equal("Temporary", Value("SELECT Name FROM Users WHERE IDNumber = @id", New SqlParameter("@id", id)))
+        uc.UsersBindingSource.Position = uc.UsersBindingSource.Find("IDNumber", id)
+        Click(nav("NavDel"))
+        Assert.Equal({"Are you sure you want to delete record"}, closer.Shown)
+        Assert.True(CBool(db.Scalar("SELECT Terminated FROM Users WHERE IDNumber = @id", New SqlParameter("@id", id))))
+    End Sub
+
+    <Fact>
+    Public Sub ALevelTakenOffAFormIsRefusedItsTileBehindTheOverride()
+        Dim hash = Cryptography.ComputeHash("clerk123", "MD5", Nothing)
+        Dim id = CInt(db.Scalar("INSERT INTO Users (Name, Password, Level, Terminated, Locked, AttemptLogin) VALUES ('Clerk2', @p, '2', 0, 0, 0); SELECT SCOPE_IDENTITY()", New SqlParameter("@p", hash)))
+        Dim uc = Host(New ucSecurityLevels With {.mainform = New MainScreen()})
+        Dim row = CType(uc.SecurityLevelsBindingSource(uc.SecurityLevelsBindingSource.Find("IDForm", 4)), DataRowView)
+        row("SecurityLevelTwo") = False
+        Click(uc.cmdedit)
+        Assert.False(CBool(db.Scalar("SELECT SecurityLevelTwo FROM SecurityLevels WHERE IDForm = 4")))
+        CalneLix.My.MySettings.Default.RegisterSetup_LastUserID = id.ToString
+        CalneLix.My.MySettings.Default.RegisterSetup_LastUserPassword = "clerk123"
+        Dim refused As String = Nothing
+        closer.OnOpen(Of frmSecurityOverride)(Function(o)
+                                                  refused = o.SecurityMessage
+                                                  Return True
+                                              End Function)
+        Using main As New MainScreen
+            GetType(MainScreen).GetMethod("TileUsers_ItemClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(main, {Nothing, Nothing})
+            Assert.False(TypeOf main.z Is ucUsers)
+        End Using
+        Assert.Equal("Your security level does not allow this", refused)
+    End Sub
+
+    <Fact>
+    Public Sub TheDatabaseIsBackedUpToTheChosenFolder()
+        Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), "calnelix-backup-" & Guid.NewGuid().ToString("N")) & IO.Path.DirectorySeparatorChar
+        IO.Directory.CreateDirectory(folder)
+        Try
+            Dim uc = Setup()
+            uc.txtBackupPath.Text = folder
+            Dim report As String = Nothing
+            closer.OnOpen(Of frmDatabaseBackup)(Function(f)
+                                                    GetType(frmDatabaseBackup).GetMethod("Timer1_Tick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {f, EventArgs.Empty})
+                                                    report = f.txtSuccess.Text
+                                                    f.cmdClose.PerformClick()
+                                                    Return False
+                                                End Function)
+            Click(Field(uc, "dbBackup"))
+            Dim file = folder & "POS" & Today.Month & Today.Day & Today.Year & ".bak"
+            Assert.StartsWith("Database successfully backed up.", report)
+            Assert.True(New IO.FileInfo(file).Length > 0)
+        Finally
+            IO.Directory.Delete(folder, True)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub MercuryAndPcChargeSetupsAreSaved()
+        Dim uc = Setup()
+        closer.OnOpen(Of frmMercurySetup)(Function(f)
+                                              f.txtServer1.Text = "127.0.0.1"
+                                              f.txtMerchantID.Text = "M-100"
+                                              f.txtdebitcashback.Text = "40"
+                                              f.txtebtcashback.Text = "20"
+                                              f.cmdSelect.PerformClick()
+                                              Return False
+                                          End Function)
+        Click(Field(uc, "CmdManager"))
+        Assert.Equal("M-100", Value("SELECT MerchantID FROM MercuryConfig"))
+        Assert.Equal(40D, CalneLix.My.MySettings.Default.Mercuryi6550_PromptDebitMaxCash)
+        ' PC Charge: the configuration screen writes its defaults first, then what is typed.
+        Dim message = GetType(MessageBox).Assembly.GetType("System.Windows.Forms.MessageBoxForm")
+        closer.OnOpen(Of Form)(Function(m) True, message)
+        closer.OnOpen(Of frmCreditCardConfig)(Function(f)
+                                                  f.txtCMerch.Text = "555000"
+                                                  f.cmdSave.PerformClick()
+                                                  Return True
+                                              End Function)
+        Click(Field(uc, "cmdPcCharge"))
+        Assert.Equal("555000", Value("SELECT CMerch FROM CreditCardConfig"))
+        Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM CreditCardConfig")))
+    End Sub
+
+    <Fact>
+    Public Sub ASlideShowImageIsAdded()
+        Dim uc = Setup()
+        closer.OnOpen(Of frmSlideShow)(Function(f)
+                                           Nav(f.navSlideShow, "+")
+                                           f.txtDescription.Text = "Summer sale"
+                                           f.imgimage.Image = New Bitmap(8, 8)
+                                           Nav(f.navSlideShow, "Save")
+                                           Return True
+                                       End Function)
+        Click(Field(uc, "MetroButton5"))
+        Assert.True(CType(db.Scalar("SELECT image FROM SlideShow WHERE Description = 'Summer sale'"), Byte()).Length > 0)
+    End Sub
+
+    <Fact>
+    Public Sub TheCalendarKeepsAnAppointmentAndTheCalculatorAddsUp()
+        Dim cal = Host(New ucCalendar With {.mainform = New MainScreen()})
+        cal.txtSubject.Text = "Stock count"
+        Click(cal.cmdAdd)
+        Assert.Equal("Stock count", Value("SELECT Subject FROM Schedule"))
+        Assert.Equal(1, CType(cal.C1TrueDBGrid1.DataSource, DataTable).Rows.Count)
+        Dim calc = Host(New ucCalculator With {.mainform = New MainScreen()})
+        For Each n In {"12.50", "7.25"}
+            calc.txtNumber.Text = n
+            Click(calc.cmdAdd)
+        Next
+        Assert.Equal((19.75).ToString("N2"), calc.lblTotal.Text)
+    End Sub
+End Class
