@@ -536,12 +536,17 @@ Namespace C1.Win.C1InputPanel
         ' An empty image column (DBNull) shows a blank image and is kept empty: Mono's binding can't
         ' convert DBNull to an Image.
         Private Shared ReadOnly Blank As New Bitmap(1, 1)
+        Private _pushed As Boolean
         Private Sub Bound(sender As Object, e As CollectionChangeEventArgs)
             If e.Action <> CollectionChangeAction.Add Then Exit Sub
-            AddHandler CType(e.Element, Binding).Format, Sub(b, v) If IsDBNull(v.Value) Then v.Value = Blank
+            AddHandler CType(e.Element, Binding).Format, Sub(b, v)
+                                                             _pushed = True ' the binding sets Image next
+                                                             If IsDBNull(v.Value) Then v.Value = Blank
+                                                         End Sub
             AddHandler CType(e.Element, Binding).Parse, Sub(b, v) If v.Value Is Blank Then v.Value = DBNull.Value
         End Sub
 
+        ''' <summary>An image set by code (a picked file) reaches the bound row as a text box's text does.</summary>
         <Bindable(True)>
         Public Property Image As Image
             Get
@@ -549,6 +554,13 @@ Namespace C1.Win.C1InputPanel
             End Get
             Set(value As Image)
                 DirectCast(Editor, PictureBox).Image = value
+                If _pushed Then
+                    _pushed = False
+                    Exit Property
+                End If
+                For Each b As Binding In DataBindings
+                    If b.PropertyName = "Image" AndAlso b.IsBinding Then b.WriteValue()
+                Next
             End Set
         End Property
 

@@ -209,10 +209,10 @@ Public Class SetupJobsTests
         Dim uc = Host(New ucUsers With {.mainform = New MainScreen()})
         Dim nav = Function(name As String) CType(uc.MetroNavigation1.Controls.Find(name, True)(0), Button)
         uc.UsersBindingSource.Position = uc.UsersBindingSource.Find("IDNumber", id)
-        uc.txtName.Text = "Temporary"
+        uc.txtName.Text = "Walker"
         uc.chkUpdatePassword.Checked = False
         Click(nav("NavUpdate"))
-        Assert.Equal("Temporary", Value("SELECT Name FROM Users WHERE IDNumber = @id", New SqlParameter("@id", id)))
+        Assert.Equal("Walker", Value("SELECT LastName FROM Users WHERE IDNumber = @id", New SqlParameter("@id", id)))
         uc.UsersBindingSource.Position = uc.UsersBindingSource.Find("IDNumber", id)
         Click(nav("NavDel"))
         Assert.Equal({"Are you sure you want to delete record"}, closer.Shown)
@@ -280,7 +280,7 @@ Public Class SetupJobsTests
         Assert.Equal("M-100", Value("SELECT MerchantID FROM MercuryConfig"))
         Assert.Equal(40D, CalneLix.My.MySettings.Default.Mercuryi6550_PromptDebitMaxCash)
         ' PC Charge: the configuration screen writes its defaults first, then what is typed.
-        Dim message = GetType(MessageBox).Assembly.GetType("System.Windows.Forms.MessageBoxForm")
+        Dim message = GetType(MessageBox).GetNestedType("MessageBoxForm", BindingFlags.NonPublic)
         closer.OnOpen(Of Form)(Function(m) True, message)
         closer.OnOpen(Of frmCreditCardConfig)(Function(f)
                                                   f.txtCMerch.Text = "555000"
