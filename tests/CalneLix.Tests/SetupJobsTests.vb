@@ -281,11 +281,20 @@ Public Class SetupJobsTests
         Assert.Equal(40D, CalneLix.My.MySettings.Default.Mercuryi6550_PromptDebitMaxCash)
         ' PC Charge: the configuration screen writes its defaults first, then what is typed.
         Dim message = GetType(MessageBox).GetNestedType("MessageBoxForm", BindingFlags.NonPublic)
-        closer.OnOpen(Of Form)(Function(m) True, message)
+        Dim pressed = False, answered = False
+        closer.OnOpen(Of Form)(Function(m)
+                                   m.DialogResult = DialogResult.OK
+                                   answered = True
+                                   Return False
+                               End Function, message)
         closer.OnOpen(Of frmCreditCardConfig)(Function(f)
-                                                  f.txtCMerch.Text = "555000"
-                                                  f.cmdSave.PerformClick()
-                                                  Return True
+                                                  If Not pressed Then
+                                                      f.txtCMerch.Text = "555000"
+                                                      ' Pressed from the message loop, where its message box can be answered.
+                                                      f.BeginInvoke(New Action(AddressOf f.cmdSave.PerformClick))
+                                                      pressed = True
+                                                  End If
+                                                  Return answered
                                               End Function)
         Click(Field(uc, "cmdPcCharge"))
         Assert.Equal("555000", Value("SELECT CMerch FROM CreditCardConfig"))
