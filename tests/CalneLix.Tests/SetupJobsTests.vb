@@ -42,7 +42,7 @@ Public Class SetupJobsTests
         uc.Dock = DockStyle.Fill
         f.Controls.Add(uc)
         f.Show()
-        uc.GetType().GetMethod("Shown").Invoke(uc, Nothing)
+        uc.GetType().GetMethod("Shown")?.Invoke(uc, Nothing)
         Application.DoEvents()
         Return uc
     End Function
@@ -316,7 +316,42 @@ Public Class SetupJobsTests
     End Sub
 
     <Fact>
-    Public Sub TheCalendarKeepsAnAppointmentAndTheCalculatorAddsUp()
+    Public Sub AMessageIsLeftForATerminal()
+        Dim uc = Host(New ucMessaging With {.mainform = New MainScreen()})
+        uc.cmboTerminal.SelectedIndex = 0
+        uc.TextBox1.Text = "Don't forget the float"
+        Click(uc.cmdsave)
+        Assert.Empty(closer.Shown)
+        Dim terminal = New SqlParameter("@t", uc.cmboTerminal.Columns(0).Text)
+        Assert.Equal("Don't forget the float", Value("SELECT Message FROM TerminalMessage WHERE Terminal = @t AND Shown = 0", terminal))
+    End Sub
+
+    <Fact>
+    Public Sub TheFirstTimeWizardSavesTheRegisterTypeLocationAndTendersThenIsNotShownAgain()
+        CalneLix.My.MySettings.Default.FirstTimeScreen = True
+        Dim f As New frmFirstTime
+        f.Show()
+        Application.DoEvents()
+        Click(f.PictureBox3)
+        Click(Field(f, "cmdNextMain"))
+        f.chkUseReturnCode.Checked = True
+        Click(Field(f, "cmdNext"))
+        CType(f.LocationInfoBindingSource.Current, DataRowView)("LocationName") = "First Shop"
+        Click(Field(f, "MetroButton3"))
+        Click(Field(f, "MetroButton5"))
+        f.UTCHECK.Checked = False
+        Click(Field(f, "MetroButton7"))
+        Assert.Empty(closer.Shown)
+        Assert.False(f.Visible)
+        Assert.True(CalneLix.My.MySettings.Default.RegisterSetup_ClassicV2)
+        Assert.True(CalneLix.My.MySettings.Default.UseReasonCodes)
+        Assert.Equal("First Shop", Value("SELECT LocationName FROM LocationInfo"))
+        Assert.False(CalneLix.My.MySettings.Default.TenderSetting_Check_UseTender)
+        Assert.False(CalneLix.My.MySettings.Default.FirstTimeScreen)
+    End Sub
+
+    <Fact>
+    Public Sub TheCalendarKeepsAnAppointmentTheCalculatorAddsUpAndSystemInfoShowsTheMachine()
         Dim cal = Host(New ucCalendar With {.mainform = New MainScreen()})
         cal.txtSubject.Text = "Stock count"
         Click(cal.cmdAdd)
@@ -328,5 +363,7 @@ Public Class SetupJobsTests
             Click(calc.cmdAdd)
         Next
         Assert.Equal((19.75).ToString("N2"), calc.lblTotal.Text)
+        Dim info = Host(New ucSystemInfo With {.mainform = New MainScreen()})
+        Assert.Contains(Environment.MachineName, info.lblDetails.Text)
     End Sub
 End Class
