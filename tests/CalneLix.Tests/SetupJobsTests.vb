@@ -316,6 +316,93 @@ Public Class SetupJobsTests
     End Sub
 
     <Fact>
+    Public Sub AMenuKeyWithColourAndImageIsCopiedToAnotherAndTheTouchRegisterShowsBoth()
+        Dim picture = IO.Path.Combine(IO.Path.GetTempPath(), "calnelix-key-" & Guid.NewGuid().ToString("N") & ".png")
+        Using b As New Bitmap(4, 4)
+            b.Save(picture, Imaging.ImageFormat.Png)
+        End Using
+        Dim dialogForm = GetType(CommonDialog).GetNestedType("DialogForm", BindingFlags.NonPublic)
+        closer.OnOpen(Of Form)(Function(d)
+                                   Dim dialog = dialogForm.GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(d)
+                                   Dim part = Function(n As String) GetType(FileDialog).GetField(n, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog)
+                                   CType(part("fileNameComboBox"), ComboBox).Text = picture
+                                   CType(part("openSaveButton"), Button).PerformClick()
+                                   Return False
+                               End Function, dialogForm)
+        Dim uc = Host(New ucMenuSetup With {.mainform = New MainScreen()})
+        Click(uc.cmdMenuSetup)
+        Dim page As Object = uc.Panel1.Controls(0)
+        Dim source As Object = page.Items(0).SubItems(0), target As Object = page.Items(0).SubItems(1)
+        Click(source)
+        uc.txtDescription.Text = "Tea"
+        uc.ColorPickerButton1.SelectedColor = Color.SeaGreen
+        Click(Field(uc, "cmdImage"))
+        Click(Field(uc, "MetroButton1"))
+        ' Right-click the key, Copy; right-click the other, Paste.
+        uc.Metro_MouseDown(source, EventArgs.Empty)
+        uc.CopyDetailsToolStripMenuItem.PerformClick()
+        uc.Metro_MouseDown(target, EventArgs.Empty)
+        uc.PasteDetailsToolStripMenuItem.PerformClick()
+        Assert.Empty(closer.Shown)
+        Dim id = New SqlParameter("@id", CInt(target.Name))
+        Assert.Equal("Tea", Value("SELECT Description FROM MenuButtons WHERE IDNum = @id", id))
+        Assert.NotEqual("", Value("SELECT Image FROM MenuButtons WHERE IDNum = @id", New SqlParameter("@id", CInt(target.Name))))
+        IO.File.Delete(picture)
+
+        CalneLix.My.MySettings.Default.RegisterSetupClassicMode = False
+        Dim reg As New FrmInvoiceTouch
+        reg.Show()
+        Application.DoEvents()
+        Dim keys = reg.Panel4.Controls.Cast(Of Control)().Where(Function(c) c.Visible AndAlso c.Controls.Count > 0 AndAlso TypeOf c.Controls(0) Is DevComponents.DotNetBar.Metro.MetroTilePanel).
+            SelectMany(Function(c) CType(CType(c.Controls(0), DevComponents.DotNetBar.Metro.MetroTilePanel).Items(0), DevComponents.DotNetBar.ItemContainer).SubItems.Cast(Of DevComponents.DotNetBar.Metro.MetroTileItem)()).
+            Where(Function(k) k.TitleText = "Tea").ToList()
+        Assert.Equal(2, keys.Count)
+        Assert.All(keys, Sub(k)
+                             Assert.Equal(Color.SeaGreen.ToArgb(), k.TileStyle.BackColor.ToArgb())
+                             Assert.NotNull(k.TileStyle.BackgroundImage)
+                         End Sub)
+        reg.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AMenuKeyOpensASubMenuSetUpOnTheSubMenuPageAtTheTouchRegister()
+        Dim uc = Host(New ucMenuSetup With {.mainform = New MainScreen()})
+        Click(uc.cmdSubSetup)
+        uc.SubMenuBindingSource.AddNew()
+        CType(uc.SubMenuBindingSource.Current, DataRowView)("Description") = "Milks"
+        Click(uc.cmdUpdateSubMenu)
+        Dim subId = Value("SELECT SubId FROM SubMenu WHERE Description = 'Milks'")
+        uc.C1TrueDBGrid1.Row = uc.SubMenuBindingSource.Find("SubId", CInt(subId))
+        Click(uc.cmdSelectSubMenu)
+        Dim subKey As Object = CType(uc.Panel7.Controls(0), DevComponents.DotNetBar.Metro.MetroTilePanel).Items(0).SubItems(0)
+        Click(subKey)
+        uc.txtDescription.Text = "Oat milk"
+        Click(Field(uc, "MetroButton1"))
+        Click(uc.cmdMenuSetup)
+        Dim page As Object = uc.Panel1.Controls(0)
+        Dim key As Object = page.Items(0).SubItems(0)
+        Click(key)
+        uc.txtDescription.Text = "Latte"
+        uc.ChkSub.Checked = True
+        uc.txtSub1.Text = subId
+        Click(Field(uc, "MetroButton1"))
+        Assert.Empty(closer.Shown)
+        Assert.Equal("Oat milk", Value("SELECT Description FROM SubMenuButtons WHERE SubMenuID = @s AND ButtonId = 1", New SqlParameter("@s", subId)))
+
+        CalneLix.My.MySettings.Default.RegisterSetupClassicMode = False
+        Dim reg As New FrmInvoiceTouch
+        reg.Show()
+        Application.DoEvents()
+        Dim latte = reg.Panel4.Controls.Cast(Of Control)().Where(Function(c) c.Visible AndAlso c.Controls.Count > 0 AndAlso TypeOf c.Controls(0) Is DevComponents.DotNetBar.Metro.MetroTilePanel).
+            SelectMany(Function(c) CType(CType(c.Controls(0), DevComponents.DotNetBar.Metro.MetroTilePanel).Items(0), DevComponents.DotNetBar.ItemContainer).SubItems.Cast(Of DevComponents.DotNetBar.Metro.MetroTileItem)()).
+            First(Function(k) k.TitleText = "Latte")
+        reg.MenuButton_Click(latte, EventArgs.Empty)
+        Dim shown = CType(CType(reg.panelSubMenu.Controls(0), DevComponents.DotNetBar.Metro.MetroTilePanel).Items(0), DevComponents.DotNetBar.ItemContainer).SubItems
+        Assert.Equal("Oat milk", CType(shown(0), DevComponents.DotNetBar.Metro.MetroTileItem).TitleText)
+        reg.Close()
+    End Sub
+
+    <Fact>
     Public Sub AMessageIsLeftForATerminal()
         Dim uc = Host(New ucMessaging With {.mainform = New MainScreen()})
         uc.cmboTerminal.SelectedIndex = 0

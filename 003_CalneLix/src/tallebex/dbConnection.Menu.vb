@@ -73,7 +73,15 @@ Partial Public NotInheritable Class dbConnection
     End Function
 
     Public Shared Function GetSubMenu1Buttons(ByVal SubMenuID As String) As DataSet
-        Return SqlHelper.ExecuteDataset(SqlConn, CommandType.Text, "SELECT * FROM SubMenuButtons WHERE SubMenuID = @SubMenuID ORDER BY ButtonId", NewTextParameter("@SubMenuID", SubMenuID))
+        Dim strSQL As String = "SELECT * FROM SubMenuButtons WHERE SubMenuID = @SubMenuID ORDER BY ButtonId"
+        Dim ds As DataSet = SqlHelper.ExecuteDataset(SqlConn, CommandType.Text, strSQL, NewTextParameter("@SubMenuID", SubMenuID))
+        ' A new sub menu gets blank buttons up to the 20 its setup screen draws.
+        If ds.Tables(0).Rows.Count >= 20 Then Return ds
+        For id As Integer = ds.Tables(0).Rows.Count + 1 To 20
+            SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, "INSERT INTO SubMenuButtons (SubMenuID, ButtonId, Description) VALUES (@SubMenuID, @ButtonId, '')", NewTextParameter("@SubMenuID", SubMenuID), New SqlParameter("@ButtonId", id))
+        Next
+        CloseSqlConn()
+        Return SqlHelper.ExecuteDataset(SqlConn, CommandType.Text, strSQL, NewTextParameter("@SubMenuID", SubMenuID))
     End Function
 
     Public Shared Function GetSubMenu1ButtonDetails(ByVal SubMenuID As String, ByVal IDNum As Integer) As DataTable
