@@ -97,6 +97,7 @@ Public Class SetupJobsTests
         Nav(discounts.navDiscountDescription, "+")
         discounts.txtDiscountDescription.Text = "Loyal customer"
         Nav(discounts.navDiscountDescription, "Save")
+        Assert.Empty(closer.Shown) ' saving asks nothing
         Dim reasonId = Value("SELECT ID FROM ReasonCodes WHERE Reason = 'Wrong size'")
         Dim discountId = Value("SELECT ID FROM DiscountDescription WHERE DiscountDescription = 'Loyal customer'")
         Assert.NotEqual("", reasonId)
