@@ -186,21 +186,22 @@ Public Class SetupJobsTests
     Public Sub AToshibaKeyIsProgrammedAndTheToshibaRegisterShowsIt()
         Dim uc = Setup()
         closer.OnOpen(Of frmToshibaKeys)(Function(f)
-                                             f.cmdToshiba_1.PerformClick()
+                                             f.cmdToshiba_3.PerformClick()
                                              f.txtDescription.Text = "Bread"
                                              f.txtUPC.Text = "7302"
                                              f.cmdSave.PerformClick()
                                              Return True
                                          End Function)
         Click(Field(uc, "cmdToshibaSetup"))
-        Assert.Equal("Bread", Value("SELECT Text FROM ToshibaKeyboard WHERE ButtonID = 'cmdTouch_1'"))
+        Assert.Equal("Bread", Value("SELECT Text FROM ToshibaKeyboard WHERE ButtonID = 'cmdTouch_3'"))
         CalneLix.My.MySettings.Default.RegisterSetupClassicMode = True
         CalneLix.My.MySettings.Default.RegisterSetup_ClassicV2 = False
         CalneLix.My.MySettings.Default.RegisterSetup_ClassicV3 = True
         Dim reg As New frmInvoiceClassic
         reg.Show()
         Application.DoEvents()
-        Assert.Equal("Bread", reg.cmdToshiba_1.Text)
+        Assert.Equal("Bread", reg.cmdToshiba_3.Text)
+        Assert.NotEqual("Bread", reg.cmdToshiba_1.Text)
         reg.Close()
     End Sub
 

@@ -214,6 +214,10 @@ Partial Public NotInheritable Class dbConnection
         Dim values As Object() = {If(ButtonID, ""), Visible, If(Text, ""), If(Font, ""), Bold, Italic, Strikeout, Underline, If(Size, ""), If(TextColor, ""), If(ButtonColor, ""), If(ItemUPC, "")}
         Dim strSQL As String = "UPDATE " & Table & " SET " & String.Join(", ", names.Skip(1).Select(Function(n) n & " = @" & n)) & " WHERE ButtonID = @ButtonID"
         If SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, strSQL, names.Select(Function(n, i) New SqlParameter("@" & n, values(i))).ToArray()) = 0 Then
+            ' The screens style the keys by row order, so the keys before this one get their empty rows first.
+            For k As Integer = 1 To CInt(Val(ButtonID.Substring(ButtonID.LastIndexOf("_"c) + 1))) - 1
+                SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, "IF NOT EXISTS (SELECT * FROM " & Table & " WHERE ButtonID = @ButtonID) INSERT INTO " & Table & " (ButtonID) VALUES (@ButtonID)", NewTextParameter("@ButtonID", "cmdTouch_" & k))
+            Next
             strSQL = "INSERT INTO " & Table & " (" & String.Join(", ", names) & ") VALUES (" & String.Join(", ", names.Select(Function(n) "@" & n)) & ")"
             SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, strSQL, names.Select(Function(n, i) New SqlParameter("@" & n, values(i))).ToArray())
         End If
