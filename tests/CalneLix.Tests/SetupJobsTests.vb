@@ -169,6 +169,30 @@ Public Class SetupJobsTests
     End Sub
 
     <Fact>
+    Public Sub TheHardwareCardCustomerScreenAndBackupTabsSaveWhatTheyShow()
+        Dim uc = Setup()
+        Field(uc, "chkusepoledisplay").Checked = True
+        Field(uc, "cmboPoleDsiplay").Text = "COM7"
+        Click(Field(uc, "cmdsavedrawer"))
+        Field(uc, "chkUseMercury").Checked = True
+        Click(Field(uc, "cmdsaveCreditCard"))
+        Field(uc, "txtDualMessage").Text = "Thank you"
+        Click(Field(uc, "cmdUpdateMonitor"))
+        Field(uc, "CheckMon").Checked = True
+        Field(uc, "ComboHour").Text = "22"
+        Click(Field(uc, "MetroButton4"))
+        Assert.Empty(closer.Shown)
+        With CalneLix.My.MySettings.Default
+            Assert.True(.UsePoleDisplay)
+            Assert.Equal("COM7", .PoleDisplayPort)
+            Assert.True(.RegisterSetupUseMercuryPay)
+            Assert.Equal("Thank you", .DualScreenComments)
+            Assert.True(.BackUPMon)
+            Assert.Equal("22", CStr(.BackUPTime))
+        End With
+    End Sub
+
+    <Fact>
     Public Sub ThisPcIsAssignedToATerminal()
         Dim id = CInt(db.Scalar("INSERT INTO Terminal (TerminalName, IPAddress, Online) VALUES ('Back counter', '', 0); SELECT SCOPE_IDENTITY()"))
         Dim uc = Setup()
