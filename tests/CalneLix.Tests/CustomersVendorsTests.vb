@@ -1,0 +1,313 @@
+Imports System.Data.SqlClient
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Xunit
+
+''' <summary>
+''' The customer, tote, check file, vendor, purchase order and receiving panels as their dashboard
+''' tiles open them for the signed-in manager, driven through their own handlers.
+''' </summary>
+<Collection("Database")>
+Public Class CustomersVendorsTests
+    Implements IDisposable
+    Private ReadOnly db As Database
+    Private ReadOnly hosts As New List(Of Form)
+    Private ReadOnly closer As New DialogCloser()
+
+    Public Sub New(db As Database)
+        Me.db = db
+        CalneLix.My.MySettings.Default.RegisterSetup_LastUserID = "1"
+        CalneLix.My.MySettings.Default.RegisterSetup_LastUserPassword = "1234"
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        closer.Dispose() : Console.WriteLine("SHOWN: " & String.Join(" | ", closer.Shown))
+        For Each f In hosts
+            f.Dispose()
+        Next
+    End Sub
+
+    ''' <summary>Shows a panel filling a form, as ShowModalPanel does, with the main screen set.</summary>
+    Private Function Host(Of T As Control)(uc As T) As T
+        Dim f As New Form With {.Size = New Size(1280, 900)}
+        hosts.Add(f)
+        uc.Dock = DockStyle.Fill
+        f.Controls.Add(uc)
+        f.Show()
+        Application.DoEvents()
+        Return uc
+    End Function
+
+    Private Shared Sub WaitWhile(busy As Func(Of Boolean))
+        Dim until = Date.Now.AddSeconds(30)
+        Do While busy() AndAlso Date.Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Runs a handler of the screen the way its control's event does.</summary>
+    Private Shared Sub Handle(target As Object, name As String, Optional e As EventArgs = Nothing)
+        target.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(target, {target, If(e, EventArgs.Empty)})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Raises a control's or ribbon item's own event (OnClick, OnLostFocus...).</summary>
+    Private Shared Sub Raise(c As Object, name As String)
+        c.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Sub Nav(nav As Control, name As String)
+        CType(nav.Controls.Find(name, True)(0), Button).PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Function Row(grid As C1.Win.C1TrueDBGrid.C1TrueDBGrid, col As String, value As String) As Integer
+        Return Enumerable.Range(0, grid.RowCount).First(Function(i) grid(i, col).ToString = value)
+    End Function
+
+    Private Shared Function Rendered(report As C1.C1Report.C1Report) As String
+        Dim file = Path.GetTempFileName()
+        report.RenderToFile(file, C1.C1Report.FileFormatEnum.Text)
+        Return IO.File.ReadAllText(file)
+    End Function
+
+    Private Function AddCustomer(number As String, name As String) As String
+        Return db.Scalar("INSERT INTO Customers (CustomerNumber, CompanyName, CustomerBalance, Balance) VALUES (@n, @c, 0, 0); SELECT SCOPE_IDENTITY()", New SqlParameter("@n", number), New SqlParameter("@c", name)).ToString
+    End Function
+
+    <Fact>
+    Public Sub ACustomerFoundBySearchIsEditedWithItsZipCodeAndABalanceTheManagerUnlocks()
+        ' Customer 1 is the walk-in customer, which is never edited.
+        db.Scalar("INSERT INTO Customers (CompanyName) SELECT 'Walk In' WHERE NOT EXISTS (SELECT 1 FROM Customers)")
+        Dim id = AddCustomer("C-2801", "Corner Deli")
+        AddCustomer("C-2802", "Harbor Cafe")
+        db.Scalar("INSERT INTO US_Zip_Codes (ZipCode, City, State, County, AreaCode) VALUES ('90210', 'Beverly Hills', 'CA', 'Los Angeles', '310')")
+        ' A cashier whose level may not change balances signed in last.
+        db.Scalar("INSERT INTO Users (Name, Password, Level, Terminated, Locked) VALUES ('Cashier', '5678', '4', 0, 0)")
+        db.Scalar("UPDATE SecurityLevels SET SecurityLevelFour = 0 WHERE IDForm = 40")
+        CalneLix.My.MySettings.Default.RegisterSetup_LastUserID = db.Scalar("SELECT IDNumber FROM Users WHERE Name = 'Cashier'").ToString
+        CalneLix.My.MySettings.Default.RegisterSetup_LastUserPassword = "5678"
+        Try
+            Dim uc = Host(New CalneLix.ucCustomers With {.mainform = New CalneLix.MainScreen})
+            uc.Shown()
+            WaitWhile(Function() uc.BackgroundWorker1.IsBusy)
+            uc.txtWildCard.Text = "deli"
+            Assert.Equal(1, uc.GridCustomers.RowCount)
+            uc.GridCustomers.Row = 0
+            Dim locked As Boolean
+            ' The manager's password answers the override the balance asks for, while the customer screen waits.
+            Dim overrider As New DialogCloser()
+            overrider.OnOpen(Of CalneLix.frmSecurityOverride)(Function(f)
+                                                                  f.cmboUserName.Text = "Manager"
+                                                                  f.txtPassword.Text = "1234"
+                                                                  f.cmdOK.PerformClick()
+                                                                  Return False
+                                                              End Function)
+            closer.OnOpen(Of CalneLix.frmCustomerInput)(Function(f)
+                                                            f.txtZipCodeBill.Text = "90210"
+                                                            Raise(f.txtZipCodeBill, "OnLostFocus")
+                                                            locked = f.numCustomerBalance.ReadOnly
+                                                            Raise(f.numBalance, "OnDoubleClick")
+                                                            If f.numCustomerBalance.ReadOnly Then Return True
+                                                            f.numCustomerBalance.Text = "25"
+                                                            Nav(f.MetroNavigation1, "NavUpdate")
+                                                            Return True
+                                                        End Function)
+            Handle(uc, "cmdEditCustomer_Click")
+            overrider.Dispose()
+            Assert.True(locked)
+        Finally
+            CalneLix.My.MySettings.Default.RegisterSetup_LastUserID = "1"
+            CalneLix.My.MySettings.Default.RegisterSetup_LastUserPassword = "1234"
+        End Try
+        Assert.Equal("Beverly Hills", db.Scalar("SELECT CityBill FROM Customers WHERE CustomerID = " & id))
+        Assert.Equal(25D, CDec(db.Scalar("SELECT CustomerBalance FROM Customers WHERE CustomerID = " & id)))
+    End Sub
+
+    <Fact>
+    Public Sub AuthorizedPurchasersPONumbersAndBuyDownsAreKeptForTheCustomer()
+        Dim id = AddCustomer("C-2803", "Bay Grocers")
+        db.Scalar("INSERT INTO Inventory (UPCCode, ItemDescription, Price, Cost, OnHand, Category) VALUES ('2803001', 'Test Jam', 4.00, 2, 5, 'Spreads'), ('2803002', 'Test Honey', 6.00, 3, 5, 'Spreads')")
+        Using frm As New CalneLix.frmCustomerInput
+            frm.CustomersBindingSource.Filter = "Customerid =" & id
+            frm.Show()
+            Application.DoEvents()
+            frm.MetroTabControl1.SelectedIndex = 1
+            frm.txtAuthPurchaser.Text = "Pat O'Neil"
+            Raise(frm.cmdenrollpurchaser, "OnClick")
+            frm.MetroTabControl1.SelectedIndex = 2
+            frm.txtPONumber.Text = "PO-77"
+            frm.txtPOAmount.Text = "150"
+            Raise(frm.cmdSavePO, "OnClick")
+            frm.MetroTabControl1.SelectedIndex = 3
+            ' One item typed by its code at its own price less a buy-down...
+            frm.txtUPC_BuyDown.Text = "2803001"
+            Handle(frm, "txtUPC_BuyDown_KeyDown", New KeyEventArgs(Keys.Enter))
+            Assert.Equal("Test Jam", frm.txtItemDescription_BuyDown.Text)
+            frm.txtAmount_BuyDown.Text = "3.25"
+            Handle(frm, "txtAmount_BuyDown_KeyDown", New KeyEventArgs(Keys.Enter))
+            ' ...and the other chosen by category in the order form.
+            closer.OnOpen(Of CalneLix.frmOrderForm)(Function(f)
+                                                        f.cmboCat.Text = "Spreads"
+                                                        f.Button1.PerformClick()
+                                                        f.C1TrueDBGrid3(Row(f.C1TrueDBGrid3, "Item Number", "2803002"), 4) = 1
+                                                        f.MetroButton2.PerformClick()
+                                                        Return False
+                                                    End Function)
+            Handle(frm, "MetroButton1_Click")
+            Assert.Equal(2, frm.C1TrueDBGrid3.RowCount)
+            frm.C1TrueDBGrid3.Row = Row(frm.C1TrueDBGrid3, "UPCCode", "2803002")
+            Raise(frm.cmdRemove_BuyDown, "OnClick")
+        End Using
+        Assert.Equal("Pat O'Neil", db.Scalar("SELECT AuthorizedPurcahser FROM AuthPurchaser WHERE CustomerID = " & id))
+        Assert.Equal(150D, CDec(db.Scalar("SELECT Amount FROM PONumbers WHERE PONumber = 'PO-77' AND CustomerID = " & id)))
+        Assert.Equal(3.25D, CDec(db.Scalar("SELECT Amount FROM BuyDown WHERE UPCCode = '2803001' AND CustomerID = " & id)))
+        Assert.Equal(0, CInt(db.Scalar("SELECT COUNT(*) FROM BuyDown WHERE UPCCode = '2803002'")))
+    End Sub
+
+    <Fact>
+    Public Sub ACustomersPurchaseHistoryListsTheSaleAndReprintsItsReceipt()
+        Dim id = AddCustomer("C-2804", "Hill Diner")
+        Dim invoice = db.Scalar("INSERT INTO Invoices (UserID, CustomerID, OrderDate, OrderSubTotal, OrderTax, OrderTotal, Cash, Change, Discount, ReturnAmount, Type, OnHold) VALUES (1, @c, DATEADD(hour, -2, GETDATE()), 12.34, 0, 12.34, 12.34, 0, 0, 0, 'Sale', 0); SELECT SCOPE_IDENTITY()", New SqlParameter("@c", id)).ToString
+        db.Scalar("INSERT INTO InvoiceDetails (OrderID, ProductID, Qty, UnitPrice) VALUES (@i, 'Test Pie', 1, 12.34)", New SqlParameter("@i", invoice))
+        Dim uc = Host(New CalneLix.ucCustomers With {.mainform = New CalneLix.MainScreen})
+        uc.Shown()
+        WaitWhile(Function() uc.BackgroundWorker1.IsBusy)
+        uc.GridCustomers.Row = Row(uc.GridCustomers, "CustomerID", id)
+        Handle(uc, "RadialCustHistory_Click")
+        WaitWhile(Function() uc.BackgroundWorker1.IsBusy)
+        uc.C1DateEdit1.Value = Today.AddDays(-1)
+        uc.C1DateEdit2.Value = Today.AddDays(1)
+        Raise(uc.cmdCustHistSearch, "OnClick")
+        WaitWhile(Function() uc.BackgroundWorker1.IsBusy)
+        uc.GridHistory.Row = Row(uc.GridHistory, "InvoiceID", invoice)
+        Raise(uc.cmdPrintReceipt, "OnClick")
+        Assert.Same(uc.C1Report1, uc.C1PrintPreviewControl1.Document)
+        Assert.Contains("12.34", Rendered(uc.C1Report1))
+    End Sub
+
+    <Fact>
+    Public Sub TotesReceivedAreAddedToTheCustomersCount()
+        CalneLix.My.MySettings.Default.LicensedVersion = 3
+        Try
+            Dim id = AddCustomer("C-2805", "Tote Market")
+            db.Scalar("UPDATE Customers SET Totes = 2 WHERE CustomerID = " & id)
+            Dim uc = Host(New CalneLix.ucTotes With {.mainform = New CalneLix.MainScreen})
+            uc.Shown()
+            uc.C1TrueDBGrid1(Row(uc.C1TrueDBGrid1, "CustomerID", id), "TotesReceived") = "3"
+            uc.cmdedit.PerformClick()
+            Assert.Equal(5.0, CDbl(db.Scalar("SELECT Totes FROM Customers WHERE CustomerID = " & id)))
+        Finally
+            CalneLix.My.MySettings.Default.LicensedVersion = 1
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ACheckMarkedClearedInTheCheckFileIsSaved()
+        db.Scalar("INSERT INTO Checks (CheckDate, CheckNumber, Name, Amount, Cleared) VALUES (GETDATE(), '2806', 'Test Payer', 40, 0)")
+        Dim uc = Host(New CalneLix.ucCheckFile With {.mainform = New CalneLix.MainScreen})
+        uc.Shown()
+        WaitWhile(Function() uc.BackgroundWorker1.IsBusy)
+        uc.GridHistory(Row(uc.GridHistory, "CheckNumber", "2806"), "Cleared") = True
+        uc.cmdsave.PerformClick()
+        Assert.True(CBool(db.Scalar("SELECT Cleared FROM Checks WHERE CheckNumber = '2806'")))
+    End Sub
+    <Fact>
+    Public Sub AVendorAndASalesRepAreAddedAndTheVendorsReceivingHistoryPrints()
+        Dim uc = Host(New CalneLix.ucVendor With {.mainform = New CalneLix.MainScreen})
+        uc.Shown()
+        Raise(uc.cmdAddCustomer, "OnClick")
+        Nav(uc.MetroNavigation1, "NavAdd")
+        uc.txtName.Text = "Test Creamery"
+        Nav(uc.MetroNavigation1, "NavUpdate")
+        uc.RibbonSalesRep.Selected = True
+        Nav(uc.MetroNavigation2, "NavAdd")
+        uc.txtName1.Text = "Rep Ray"
+        Nav(uc.MetroNavigation2, "NavUpdate")
+        Dim vendor = db.Scalar("SELECT VendorID FROM Vendors WHERE Name = 'Test Creamery'").ToString
+        Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM SalesReps WHERE Name = 'Rep Ray'")))
+        Dim received = db.Scalar("INSERT INTO Receiving (VendorID, VendorName, ReceivedDate, InvoiceNumber, ItemQty, Total, RecordStatus) VALUES (@v, 'Test Creamery', GETDATE(), 'INV-2808', 4, 10, 1); SELECT SCOPE_IDENTITY()", New SqlParameter("@v", vendor)).ToString
+        db.Scalar("INSERT INTO Receiving_Items (IDReceived, PLU, QTY, Price, Cost) VALUES (@r, '2808001', 4, 4, 2.5)", New SqlParameter("@r", received))
+        uc.GridVendor.Row = Row(uc.GridVendor, "Name", "Test Creamery")
+        uc.C1DateEdit1.Value = Today
+        uc.C1DateEdit2.Value = Today
+        Raise(uc.cmdHistSearch, "OnClick")
+        WaitWhile(Function() uc.BackgroundWorker1.IsBusy)
+        uc.GridHistory.Row = Row(uc.GridHistory, "IDReceived", received)
+        Raise(uc.cmdPrintReceipt, "OnClick")
+        Assert.Contains("INV-2808", Rendered(uc.C1Report1))
+    End Sub
+
+    <Fact>
+    Public Sub APurchaseOrderPrintsItsLines()
+        db.Scalar("INSERT INTO Vendors (Name) VALUES ('Test Oat Mill')")
+        Dim order = db.Scalar("INSERT INTO PurchaseOrder (VendorID, OrderDate, PO, ItemQty, OrderTotal, Received) VALUES ((SELECT VendorID FROM Vendors WHERE Name = 'Test Oat Mill'), GETDATE(), 'PO-2809', 3, 7.5, 0); SELECT SCOPE_IDENTITY()").ToString
+        db.Scalar("INSERT INTO PurchaseOrderDetails (OrderID, ProductID, ItemDescription, Qty, Cost, UnitPrice) VALUES (@o, '2809001', 'Test Oats', 3, 2.5, 4)", New SqlParameter("@o", order))
+        Dim uc = Host(New CalneLix.ucPurchaseOrder With {.mainform = New CalneLix.MainScreen})
+        uc.Shown()
+        uc.C1TrueDBGrid1.Row = Row(uc.C1TrueDBGrid1, "InvoiceId", order)
+        uc.cmdreport.PerformClick()
+        Dim text = Rendered(uc.C1Report1)
+        Assert.Contains("Test Oats", text)
+        Assert.Contains("Test Oat Mill", text)
+    End Sub
+
+    <Fact>
+    Public Sub StockIsReceivedByCaseSerialAndNewItemAtItsNewCostAndPriceAndTheReceiptShows()
+        db.Scalar("INSERT INTO Vendors (Name) VALUES ('Test Dairy')")
+        db.Scalar("INSERT INTO Inventory (UPCCode, ItemDescription, Price, Cost, Cost2, OnHand, ItemType) VALUES ('2807001', 'Test Milk', 2.00, 1.00, 0, 3, ''), ('2807CASE', 'Test Milk Case', 20, 10, 0, 0, 'CaseSKU'), ('2807SER', 'Test Radio', 30, 15, 0, 0, 'Serialized')")
+        db.Scalar("INSERT INTO CaseSku (UPCCode, CaseUPCCode, Qty) VALUES ('2807001', '2807CASE', 12)")
+        Dim uc = Host(New CalneLix.ucReceiving With {.mainform = New CalneLix.MainScreen})
+        uc.Shown()
+        WaitWhile(Function() uc.BackgroundWorker1.IsBusy)
+        uc.cmdNew.PerformClick()
+        WaitWhile(Function() uc.BackgroundWorker1.IsBusy)
+        uc.cmboVendor.Text = "Test Dairy"
+        ' Two cases of twelve come in as 24 units of the item, at a new cost and price.
+        uc.txtItemNumber.Text = "2807CASE"
+        uc.txtQty.Text = "2"
+        Handle(uc, "txtItemNumber_KeyDown", New KeyEventArgs(Keys.Enter))
+        Assert.Equal("2807001", uc.txtItemNumber.Text)
+        Assert.Equal("24", uc.txtQty.Text)
+        uc.txtCost1.Text = "0.90"
+        uc.txtPrice.Text = "2.25"
+        Handle(uc, "cmdAddItem_Click")
+        ' A serialized item asks for its serial numbers.
+        closer.OnOpen(Of CalneLix.frmSerialAdd)(Function(f)
+                                                    f.txtSerial.Text = "SN-1" & vbCrLf & "SN-2"
+                                                    f.cmdSave.PerformClick()
+                                                    Return False
+                                                End Function)
+        uc.txtItemNumber.Text = "2807SER"
+        Handle(uc, "txtItemNumber_KeyDown", New KeyEventArgs(Keys.Enter))
+        uc.txtQty.Text = "2"
+        Handle(uc, "cmdAddItem_Click")
+        ' An unknown code opens the item screen to add it.
+        closer.OnOpen(Of CalneLix.frmInventoryInput)(Function(f)
+                                                         f.txtItemDescription.Text = "Test Butter"
+                                                         f.numPrice.Text = "3.10"
+                                                         f.numCost.Text = "1.40"
+                                                         f.cmboDepartment.Text = "1"
+                                                         Nav(f.MetroNavigation1, "NavUpdate")
+                                                         Return True
+                                                     End Function)
+        uc.txtItemNumber.Text = "2807NEW"
+        Handle(uc, "txtItemNumber_KeyDown", New KeyEventArgs(Keys.Enter))
+        Handle(uc, "txtItemNumber_KeyDown", New KeyEventArgs(Keys.Enter))
+        uc.txtQty.Text = "6"
+        Handle(uc, "cmdAddItem_Click")
+        uc.cmdReceive.PerformClick()
+        Assert.Equal(27.0, CDbl(db.Scalar("SELECT OnHand FROM Inventory WHERE UPCCode = '2807001'")))
+        Assert.Equal(0.9D, CDec(db.Scalar("SELECT Cost FROM Inventory WHERE UPCCode = '2807001'")))
+        Assert.Equal(2.25D, CDec(db.Scalar("SELECT Price FROM Inventory WHERE UPCCode = '2807001'")))
+        Assert.Equal(2, CInt(db.Scalar("SELECT COUNT(*) FROM Serial WHERE UPCCode = '2807SER' AND SerialID LIKE 'SN-%'")))
+        Assert.Equal(6.0, CDbl(db.Scalar("SELECT OnHand FROM Inventory WHERE UPCCode = '2807NEW'")))
+        Dim text = Rendered(uc.C1Report1)
+        Assert.Contains("Test Milk", text)
+        Assert.Contains("Test Dairy", text)
+    End Sub
+End Class
