@@ -748,7 +748,7 @@ Namespace C1.Win.C1FlexGrid
                     Return
                 End If
                 If r Is Nothing Then Throw New ArgumentOutOfRangeException(NameOf(row))
-                If c Is Nothing Then r.HeaderCell.Value = value Else r.Cells(c.Index).Value = value
+                If c Is Nothing Then r.HeaderCell.Value = Convert.ToString(value) Else r.Cells(c.Index).Value = value
             End Set
         End Property
 

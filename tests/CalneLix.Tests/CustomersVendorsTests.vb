@@ -22,7 +22,7 @@ Public Class CustomersVendorsTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        closer.Dispose() : Console.WriteLine("SHOWN: " & String.Join(" | ", closer.Shown))
+        closer.Dispose()
         For Each f In hosts
             f.Dispose()
         Next
@@ -291,6 +291,8 @@ Public Class CustomersVendorsTests
                                                          f.txtItemDescription.Text = "Test Butter"
                                                          f.numPrice.Text = "3.10"
                                                          f.numCost.Text = "1.40"
+                                                         Raise(f.InputGroupHeader1, "OnClick")
+                                                         f.numCost2.Text = "0"
                                                          f.cmboDepartment.Text = "1"
                                                          Nav(f.MetroNavigation1, "NavUpdate")
                                                          Return True
@@ -309,5 +311,52 @@ Public Class CustomersVendorsTests
         Dim text = Rendered(uc.C1Report1)
         Assert.Contains("Test Milk", text)
         Assert.Contains("Test Dairy", text)
+    End Sub
+    ''' <summary>A one-sheet .xlsx of numbers: row 0 a header, then item number (column 2), quantity (7) and cost (9).</summary>
+    Private Shared Function Sheet(item As String, qty As String, cost As String) As String
+        Dim file = Path.Combine(Path.GetTempPath(), "receiving-2810.xlsx")
+        Dim ns = "http://schemas.openxmlformats.org/"
+        Dim parts As New Dictionary(Of String, String) From {
+            {"[Content_Types].xml", "<Types xmlns=""" & ns & "package/2006/content-types""><Default Extension=""rels"" ContentType=""application/vnd.openxmlformats-package.relationships+xml""/><Default Extension=""xml"" ContentType=""application/xml""/><Override PartName=""/xl/workbook.xml"" ContentType=""application/vnd.openxmlformats-officedocument.spreadsheetml.sheet.main+xml""/><Override PartName=""/xl/worksheets/sheet1.xml"" ContentType=""application/vnd.openxmlformats-officedocument.spreadsheetml.worksheet+xml""/></Types>"},
+            {"_rels/.rels", "<Relationships xmlns=""" & ns & "package/2006/relationships""><Relationship Id=""rId1"" Type=""" & ns & "officeDocument/2006/relationships/officeDocument"" Target=""xl/workbook.xml""/></Relationships>"},
+            {"xl/workbook.xml", "<workbook xmlns=""" & ns & "spreadsheetml/2006/main"" xmlns:r=""" & ns & "officeDocument/2006/relationships""><sheets><sheet name=""Order"" sheetId=""1"" r:id=""rId1""/></sheets></workbook>"},
+            {"xl/_rels/workbook.xml.rels", "<Relationships xmlns=""" & ns & "package/2006/relationships""><Relationship Id=""rId1"" Type=""" & ns & "officeDocument/2006/relationships/worksheet"" Target=""worksheets/sheet1.xml""/></Relationships>"},
+            {"xl/worksheets/sheet1.xml", "<worksheet xmlns=""" & ns & "spreadsheetml/2006/main""><sheetData><row r=""1""><c r=""A1""><v>0</v></c></row><row r=""2""><c r=""C2""><v>" & item & "</v></c><c r=""H2""><v>" & qty & "</v></c><c r=""J2""><v>" & cost & "</v></c></row></sheetData></worksheet>"}}
+        Using zip As New ICSharpCode.SharpZipLib.Zip.ZipOutputStream(IO.File.Create(file))
+            For Each part In parts
+                zip.PutNextEntry(New ICSharpCode.SharpZipLib.Zip.ZipEntry(part.Key))
+                Dim bytes = Text.Encoding.UTF8.GetBytes(part.Value)
+                zip.Write(bytes, 0, bytes.Length)
+            Next
+        End Using
+        Return file
+    End Function
+
+    <Fact>
+    Public Sub ReceivingLinesAreImportedFromASpreadsheetByTheVendorsItemNumber()
+        db.Scalar("INSERT INTO Vendors (Name) VALUES ('Test Farm')")
+        db.Scalar("INSERT INTO Inventory (UPCCode, ItemDescription, Price, Cost, Cost2, OnHand, OrderItemNumber) VALUES ('2810001', 'Test Eggs', 3.00, 1.50, 0, 2, '55501')")
+        Dim file = Sheet("55501", "8", "1.75")
+        Dim uc = Host(New CalneLix.ucReceiving With {.mainform = New CalneLix.MainScreen})
+        uc.Shown()
+        WaitWhile(Function() uc.BackgroundWorker1.IsBusy)
+        uc.cmdNew.PerformClick()
+        WaitWhile(Function() uc.BackgroundWorker1.IsBusy)
+        uc.cmboVendor.Text = "Test Farm"
+        uc.cmdImport.PerformClick()
+        ' The file is chosen in the open-file dialog.
+        Dim dialogForm = GetType(CommonDialog).GetNestedType("DialogForm", BindingFlags.NonPublic)
+        closer.OnOpen(Of Form)(Function(f)
+                                   Dim dlg = dialogForm.GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+                                   CType(GetType(FileDialog).GetField("fileNameComboBox", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dlg), ComboBox).Text = file
+                                   GetType(FileDialog).GetMethod("OnClickOpenSaveButton", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dlg, {dlg, EventArgs.Empty})
+                                   Return False
+                               End Function, dialogForm)
+        Raise(uc.cmdFile, "OnClick")
+        Raise(uc.cmdInsertImport, "OnClick")
+        uc.cmdReceive.PerformClick()
+        IO.File.Delete(file)
+        Assert.Equal(1.75D, CDec(db.Scalar("SELECT Cost FROM Receiving_Items WHERE PLU = '2810001' AND QTY = 8")))
+        Assert.Equal(10.0, CDbl(db.Scalar("SELECT OnHand FROM Inventory WHERE UPCCode = '2810001'")))
     End Sub
 End Class
