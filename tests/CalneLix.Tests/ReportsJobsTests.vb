@@ -1,0 +1,299 @@
+Imports System.Data.SqlClient
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Xunit
+
+''' <summary>
+''' The cash, time-clock and report jobs of the dashboard panels (and the registers' shift tile),
+''' run through the screens' own handlers; dialogs are answered by a DialogCloser, the save-file
+''' dialog with a file of the test's own.
+''' </summary>
+<Collection("Database")>
+Public Class ReportsJobsTests
+    Implements IDisposable
+    Private ReadOnly db As Database
+    Private ReadOnly dialogs As New DialogCloser()
+    Private ReadOnly hosts As New List(Of Form)
+    Private ReadOnly saved As New Dictionary(Of String, Object)
+    Private ReadOnly amounts As New Queue(Of String)
+    Private ReadOnly folder As String = Path.Combine(Path.GetTempPath(), "w29-" & Guid.NewGuid().ToString("N"))
+
+    Public Sub New(db As Database)
+        Me.db = db
+        Directory.CreateDirectory(folder)
+        For Each name In {"LicensedVersion", "TimeClockServer", "TimeClockEndDate", "RegisterSetupClassicMode", "RegisterSetup_ClassicV2", "RegisterSetup_LastUserID", "RegisterSetup_LastUserPassword"}
+            saved(name) = CalneLix.My.MySettings.Default(name)
+        Next
+        dialogs.No.AddRange({"open the file", "view the current", "send this file"})
+        ' Amount dialogs (frmManualPrice) take the next amount; a Yes/No message box is answered as a frmError is.
+        dialogs.OnOpen(Of frmManualPrice)(Function(f)
+                                              f.txtAmount.Text = amounts.Dequeue()
+                                              f.txtComment.Text = "TEST"
+                                              f.DialogResult = DialogResult.OK
+                                              Return False
+                                          End Function)
+        Dim box = GetType(MessageBox).GetNestedType("MessageBoxForm", BindingFlags.NonPublic)
+        dialogs.OnOpen(Of Form)(Function(f)
+                                    Dim text = CStr(box.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
+                                    dialogs.Shown.Add(text)
+                                    Return ClickButton(f, If(dialogs.No.Any(Function(n) text.Contains(n)), "No", "Yes"))
+                                End Function, box)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        dialogs.Dispose()
+        For Each f In hosts
+            f.Dispose()
+        Next
+        For Each setting In saved
+            CalneLix.My.MySettings.Default(setting.Key) = setting.Value
+        Next
+        Directory.Delete(folder, True)
+    End Sub
+
+    Private Shared Function ClickButton(f As Form, text As String) As Boolean
+        f.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = text).PerformClick()
+        Return False
+    End Function
+
+    ''' <summary>The save-file dialog that opens next is answered with name in the test's folder, typed and saved.</summary>
+    Private Function SaveAs(name As String) As String
+        Dim file = Path.Combine(folder, name)
+        Dim dialogForm = GetType(CommonDialog).GetNestedType("DialogForm", BindingFlags.NonPublic)
+        dialogs.OnOpen(Of Form)(Function(f)
+                                    Dim dialog = dialogForm.GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+                                    Dim field = Function(n As String) GetType(FileDialog).GetField(n, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog)
+                                    CType(field("fileNameComboBox"), ComboBox).Text = file
+                                    CType(field("openSaveButton"), Button).PerformClick()
+                                    Return False
+                                End Function, dialogForm)
+        Return file
+    End Function
+
+    ''' <summary>Hosts a panel in a shown form, as ShowModalPanel does.</summary>
+    Private Function Host(Of T As Control)(uc As T) As T
+        Dim f As New Form With {.Size = New Size(1280, 900)}
+        hosts.Add(f)
+        uc.Dock = DockStyle.Fill
+        f.Controls.Add(uc)
+        f.Show()
+        Application.DoEvents()
+        Return uc
+    End Function
+
+    ''' <summary>Raises a control's or ribbon item's Click the way a user's click does.</summary>
+    Private Shared Sub Click(c As Object)
+        c.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {GetType(EventArgs)}, Nothing).Invoke(c, {EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Sub WaitWhile(busy As Func(Of Boolean))
+        Dim until = Date.Now.AddSeconds(30)
+        Do While busy() AndAlso Date.Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        Application.DoEvents()
+    End Sub
+
+    Private Sub Sale(user As Integer, cash As Double, card As Double)
+        db.Scalar("INSERT INTO Invoices (UserID, OrderDate, OrderSubTotal, OrderTax, OrderTotal, Cash, CreditCard, Change, Discount, ReturnAmount, Type, OnHold) VALUES (@u, GETDATE(), @t, 0, @t, @c, @k, 0, 0, 0, 'Sale', 0)",
+                  New SqlParameter("@u", user), New SqlParameter("@t", cash + card), New SqlParameter("@c", cash), New SqlParameter("@k", card))
+    End Sub
+
+    ''' <summary>The reports panel with its report's two passes run (filter, then Run Report).</summary>
+    Private Function RunReport(button As Func(Of ucReports, C1.Win.C1Ribbon.RibbonItem)) As ucReports
+        Dim uc = Host(New ucReports With {.mainform = New MainScreen()})
+        uc.Shown()
+        Click(button(uc))
+        Click(uc.rbtnSelectFilter)
+        Dim worker = CType(GetType(ucReports).GetField("_BackgroundWorker1", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(uc), System.ComponentModel.BackgroundWorker)
+        WaitWhile(Function() worker.IsBusy)
+        Return uc
+    End Function
+
+    <Fact>
+    Public Sub TheCashiersDrawerIsCountedAgainstTheShiftsCash()
+        CalneLix.My.MySettings.Default.RegisterSetupClassicMode = True
+        CalneLix.My.MySettings.Default.RegisterSetup_ClassicV2 = True
+        CalneLix.My.MySettings.Default.RegisterSetup_LastUserID = "1"
+        CalneLix.My.MySettings.Default.RegisterSetup_LastUserPassword = "1234"
+        Sale(1, 25, 0)
+        Dim due As String = Nothing, counted As String = Nothing, twenties As Double
+        dialogs.OnOpen(Of frmShiftBalance)(Function(f)
+                                               due = f.txtTotalDue.Text
+                                               f.txt20.Text = "1"
+                                               f.txt5.Text = "1"
+                                               counted = f.txtReportTotal.Text & If(f.txtReportTotal.BackColor = Color.LimeGreen, " balanced", "")
+                                               f.cmdClose.PerformClick()
+                                               twenties = f.twentiesT
+                                               Return False
+                                           End Function)
+        Dim register As New CalneLix.tallebex.frmInvoiceClassic
+        hosts.Add(register)
+        register.Show()
+        Application.DoEvents()
+        ' The register's Shift Report tile, as a click on it raises it.
+        GetType(DevExpress.XtraEditors.TileItem).GetMethod("OnItemClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(register.cmdShiftReport, {New DevExpress.XtraEditors.TileItemEventArgs(register.cmdShiftReport)})
+        Assert.Empty(dialogs.Shown)
+        Assert.Equal("25.00", due)
+        Assert.Equal("25.00 balanced", counted)
+        Assert.Equal(20.0, twenties)
+    End Sub
+
+    <Fact>
+    Public Sub AClockedInUserGoesToLunchAndBackThenClocksOut()
+        Dim uc = Host(New ucTimeCardPunch With {.ReturntoMain = False})
+        uc.Shown()
+        ' Each punch: the PIN on the keypad, then the button it shows.
+        Dim punch = Sub(button As Control, caption As String)
+                        For Each digit In "1234"
+                            Click(uc.Controls.Find("btn" & digit, True)(0))
+                        Next
+                        Assert.True(button.Visible)
+                        Assert.Equal(caption, button.Text)
+                        Click(button)
+                    End Sub
+        punch(uc.cmdClock, "&Clock In")
+        punch(uc.CmdLunch, "&Lunch Out")
+        punch(uc.CmdLunch, "&Lunch In")
+        punch(uc.cmdClock, "&Clock Out")
+        Assert.Empty(dialogs.Shown)
+        Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM TimeClock WHERE IDNumber = 1 AND time_LunchOut IS NOT NULL AND time_LunchIn IS NOT NULL AND time_timeout IS NOT NULL AND RegularHours IS NOT NULL")))
+    End Sub
+
+    <Fact>
+    Public Sub ThePayPeriodRollsOverOnTheTimeClockServerOnceItsEndHasPassed()
+        CalneLix.My.MySettings.Default.TimeClockServer = True
+        CalneLix.My.MySettings.Default.TimeClockEndDate = Date.Today.AddDays(-2)
+        Dim main As New MainScreen()
+        main.BackgroundWorker1.RunWorkerAsync()
+        WaitWhile(Function() main.BackgroundWorker1.IsBusy)
+        Assert.Equal(Date.Today.AddDays(13), CalneLix.My.MySettings.Default.TimeClockEndDate)
+        Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM ReportDates WHERE StartDate = @s AND EndDate = @e", New SqlParameter("@s", Date.Today.AddDays(-1)), New SqlParameter("@e", Date.Today.AddDays(13)))))
+        main.Dispose()
+    End Sub
+    <Fact>
+    Public Sub TheDayReportOfEveryCashierIsPreviewedTurnedToLandscapeAndExported()
+        Sale(2, 0, 31.25)
+        Sale(3, 0, 12.5)
+        Dim uc = RunReport(Function(r) r.CloseDay)
+        Assert.True(uc.C1PrintPreviewControl1.PreviewPane.Pages.Count > 0)
+        Click(uc.rbtnPageLandscape2)
+        Assert.Equal(C1.C1Report.OrientationEnum.Landscape, uc.C1Report1.Layout.Orientation)
+        Click(uc.rbtnZoom50)
+        Click(uc.rbtnLastPage)
+        Assert.Equal(0.5, uc.C1PrintPreviewControl1.PreviewPane.ZoomFactor)
+        Assert.Equal(CStr(uc.C1PrintPreviewControl1.PreviewPane.Pages.Count), uc.rebPageNo.Text)
+        ' Print and page setup open the print dialog; with no printer installed here it is cancelled.
+        Dim printDialogs = 0
+        dialogs.OnOpen(Of Form)(Function(f)
+                                    printDialogs += 1
+                                    Return ClickButton(f, "Cancel")
+                                End Function, GetType(CommonDialog).GetNestedType("DialogForm", BindingFlags.NonPublic))
+        Click(uc.rbtnPreviewPrint)
+        Click(uc.rbtnPageSetup2)
+        Assert.Equal(2, printDialogs)
+        ' The day's gross sales: both cashiers' sales and those the other tests of this class made.
+        Dim gross = CDec(db.Scalar("SELECT SUM(OrderTotal) FROM Invoices")).ToString("0.##")
+        For Each export In {(uc.rbtnExportPdf, "day.pdf", "%PDF"), (uc.rbtnExportXlsx, "day.xlsx", gross), (uc.rbtnExportHtml, "day.html", "<html"), (uc.rbtnExportText, "day.txt", "Day Report")}
+            Dim file = SaveAs(export.Item2)
+            Click(export.Item1)
+            Assert.Contains(export.Item3, IO.File.ReadAllText(file))
+        Next
+        Assert.Equal({"Would you like to open the file?"}, dialogs.Shown.Distinct())
+    End Sub
+    <Fact>
+    Public Sub TheMSAFileHoldsTheStoreTheItemsAndTheCustomersPurchasesAndTheWICFileTheSerials()
+        CalneLix.My.MySettings.Default.LicensedVersion = 3
+        db.Scalar("UPDATE LocationInfo SET VendorID = 'VX77', ContactNumber = '5550100123'")
+        db.Scalar("INSERT INTO Inventory (UPCCode, ItemDescription, Price, OnHand, MSA) VALUES ('MSA1', 'Cigars', 7.5, 40, 1)")
+        Dim customer = db.Scalar("INSERT INTO Customers (CompanyName, MSA) VALUES ('Corner Shop', 1); SELECT SCOPE_IDENTITY()")
+        Dim invoice = db.Scalar("INSERT INTO Invoices (UserID, CustomerID, OrderDate, OrderTotal, Cash, Type, OnHold, WIC, WicSerial) VALUES (1, @c, GETDATE(), 15, 0, 'Sale', 0, 1, 'WX1'); SELECT SCOPE_IDENTITY()", New SqlParameter("@c", customer))
+        db.Scalar("INSERT INTO InvoiceDetails (OrderID, ProductID, Qty, UnitPrice) VALUES (@i, 'MSA1', 2, 7.5)", New SqlParameter("@i", invoice))
+        RunReport(Function(r) r.InventoryMSA_New)
+        Dim msa = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "DraleVik Corp", "MSA")
+        Dim lines = IO.File.ReadAllLines(Directory.GetFiles(msa, "*TO*.txt").Single())
+        Assert.Equal({"HID", "BID", "SID", "PUR", "TOT"}, lines.Select(Function(l) l.Substring(0, 3)))
+        Assert.StartsWith("HIDVX77TOB", lines(0))
+        Assert.Contains("Corner Shop", lines(2))
+        Assert.EndsWith("00000000002002" & "00000015.00", lines(3))
+        ' The WIC file of the same dates takes the same name.
+        RunReport(Function(r) r.WIC)
+        Assert.Equal({"MVWIX", "HVX77", "DWX1", "T0000001"}, IO.File.ReadAllLines(Directory.GetFiles(msa, "*TO*.txt").Single()))
+        Assert.Equal({"Would you like to view the current MSA File...", "Are you Ready to send the file now...", "Would you like to view the current WIC File...", " Would you like to send this file now?"}, dialogs.Shown)
+    End Sub
+    <Fact>
+    Public Sub CashToACashierAPaidOutAndALoanAreRecordedThenDeleted()
+        Dim uc = Host(New ucBank With {.mainform = New MainScreen()})
+        uc.Shown()
+        uc.CmboUser.SelectedIndex = 0
+        Dim cashier = New SqlParameter("@c", uc.CmboUser.Columns.Item(0).Text)
+        For Each amount In {"40", "12.5", "30"}
+            amounts.Enqueue(amount)
+        Next
+        For Each button In {(uc.cmdCashtocashier, uc.cmdAddCashierto), (uc.cmdPaidOut, uc.cmdAddPaidOut), (uc.cmdCashfromOther, uc.cmdAddCashLoan)}
+            Click(button.Item1)
+            Click(button.Item2)
+        Next
+        Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM Bank WHERE CashToCasheir = 40 AND CashierID = @c", cashier)))
+        Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM Bank WHERE PaidOutAmount = 12.5 AND PaidOutTO = 'TEST'")))
+        Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM Bank WHERE CashLoanFromOther = 30 AND CashLoanFromOtherDescription = 'TEST'")))
+        ' Each tab deletes its grid's row once its question is answered Yes.
+        For Each button In {(uc.cmdCashtocashier, uc.cmdDelteCashierTo), (uc.cmdPaidOut, uc.cmdDeletePaidOut)}
+            Click(button.Item1)
+            Click(button.Item2)
+        Next
+        Assert.Equal(30D, CDec(db.Scalar("SELECT SUM(CashLoanFromOther) FROM Bank WHERE CashToCasheir + PaidOutAmount = 0")))
+        Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM Bank")))
+        Assert.Equal({"Are you sure you want to delete this?"}, dialogs.Shown.Distinct())
+    End Sub
+    <Fact>
+    Public Sub TodaysSettledBatchIsFoundAndACardReceiptExported()
+        db.Scalar("INSERT INTO MercuryBatch (DateTime, MerchantID, BatchNO, BatchItemCount, NetBatchTotal) VALUES (GETDATE(), 'M1', '17', '3', 55.5)")
+        Dim invoice = db.Scalar("INSERT INTO Invoices (UserID, OrderDate, OrderTotal, CreditCard, Type, OnHold) VALUES (1, GETDATE(), 9.75, 9.75, 'Sale', 0); SELECT SCOPE_IDENTITY()")
+        db.Scalar("INSERT INTO InvoiceDetails (OrderID, ProductID, Qty, UnitPrice) VALUES (@i, 'CARDITEM', 1, 9.75); INSERT INTO CreditCard (InvoiceID, CardNumber, PurchaseAmount, OrderDate, BillingInvoice) VALUES (@i, '4321', 9.75, GETDATE(), 0)", New SqlParameter("@i", invoice))
+        Dim uc = Host(New ucCreditCardBatch With {.mainform = New MainScreen()})
+        uc.Shown()
+        uc.RibbonTabBatch.Selected = True
+        uc.cmborangedates1.Text = "Today"
+        Click(uc.cmdBatchSearch)
+        uc.RibbonTabCredit.Selected = True
+        Click(uc.cmdcreditSearch)
+        Click(uc.cmdPrintReceipt)
+        Dim file = SaveAs("receipt.txt")
+        Click(uc.rbtnExportText)
+        Assert.Contains("CARDITEM", IO.File.ReadAllText(file))
+        Assert.Equal({"Would you like to open the file?"}, dialogs.Shown)
+    End Sub
+    <Fact>
+    Public Sub CashAddedToAPreviousDayChangesItsReconciliationAndShowsOnItsBankReport()
+        Dim yesterday = New SqlParameter("@d", Date.Today.AddDays(-1))
+        db.Scalar("INSERT INTO Bank_Recon (ReconDate, StartingCash, EndingCash, ReconStartDateTime, ReconEndDateTime) VALUES (@d, 0, 100, @d, @e)", yesterday, New SqlParameter("@e", Date.Today.AddSeconds(-1)))
+        Dim uc = Host(New ucBank With {.mainform = New MainScreen()})
+        uc.Shown()
+        uc.CmboUser.SelectedIndex = 0
+        uc.MonthCalendar1.SetDate(Date.Today.AddDays(-1))
+        uc.MonthCalendar2.SetDate(Date.Today.AddDays(-1))
+        amounts.Enqueue("60.25")
+        amounts.Enqueue("15.5")
+        ' Add Previous: cash from the bank, then a paid-out, on the day picked.
+        For Each button In {uc.Button4, uc.C1Button3, uc.Button5, uc.C1Button4}
+            Click(button)
+        Next
+        Assert.Equal(144.75D, CDec(db.Scalar("SELECT EndingCash FROM Bank_Recon")))
+        Assert.Equal("144.75", uc.txtTodayCashBalance.Text)
+        ' The reports page lists the reconciliation; Search previews its bank report.
+        Click(uc.cmdReport)
+        uc.cmboReconDate.SelectedIndex = 0
+        Click(uc.cmdPrint)
+        Dim file = Path.Combine(folder, "bank.txt")
+        uc.C1Report1.RenderToFile(file, C1.C1Report.FileFormatEnum.Text)
+        Dim text = IO.File.ReadAllText(file)
+        Assert.Contains("60.25", text)
+        Assert.Contains("15.5", text)
+        Assert.Contains("144.75", text)
+        Assert.Empty(dialogs.Shown)
+    End Sub
+End Class
