@@ -191,6 +191,21 @@ Public Class CustomersVendorsTests
     End Sub
 
     <Fact>
+    Public Sub TheCustomerPickerFindsACustomerByNameAndHandsItBack()
+        Dim id = AddCustomer("C-2811", "Lakeside Bistro")
+        Using frm As New CalneLix.frmCustomerList With {.WorkOrder = True}
+            frm.Show()
+            WaitWhile(Function() frm.BackgroundWorker1.IsBusy)
+            frm.txtWildCard.Text = "lakeside"
+            Assert.Equal(1, frm.C1TrueDBGrid1.RowCount)
+            frm.C1TrueDBGrid1.Row = 0
+            Handle(frm, "C1TrueDBGrid1_DoubleClick")
+            Assert.Equal(id, frm.CustomerID)
+            Assert.Equal("Lakeside Bistro", frm.customername)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TotesReceivedAreAddedToTheCustomersCount()
         CalneLix.My.MySettings.Default.LicensedVersion = 3
         Try
@@ -243,10 +258,10 @@ Public Class CustomersVendorsTests
     End Sub
 
     <Fact>
-    Public Sub APurchaseOrderPrintsItsLines()
+    Public Sub APurchaseOrderIsPrintedEditedAndDeleted()
         db.Scalar("INSERT INTO Vendors (Name) VALUES ('Test Oat Mill')")
         Dim order = db.Scalar("INSERT INTO PurchaseOrder (VendorID, OrderDate, PO, ItemQty, OrderTotal, Received) VALUES ((SELECT VendorID FROM Vendors WHERE Name = 'Test Oat Mill'), GETDATE(), 'PO-2809', 3, 7.5, 0); SELECT SCOPE_IDENTITY()").ToString
-        db.Scalar("INSERT INTO PurchaseOrderDetails (OrderID, ProductID, ItemDescription, Qty, Cost, UnitPrice) VALUES (@o, '2809001', 'Test Oats', 3, 2.5, 4)", New SqlParameter("@o", order))
+        db.Scalar("INSERT INTO PurchaseOrderDetails (OrderID, ProductID, ItemDescription, Qty, Cost, UnitPrice, Tax, AvgCost) VALUES (@o, '2809001', 'Test Oats', 3, 2.5, 4, 0, 2.5)", New SqlParameter("@o", order))
         Dim uc = Host(New CalneLix.ucPurchaseOrder With {.mainform = New CalneLix.MainScreen})
         uc.Shown()
         uc.C1TrueDBGrid1.Row = Row(uc.C1TrueDBGrid1, "InvoiceId", order)
@@ -254,6 +269,16 @@ Public Class CustomersVendorsTests
         Dim text = Rendered(uc.C1Report1)
         Assert.Contains("Test Oats", text)
         Assert.Contains("Test Oat Mill", text)
+        ' Opened again, its line gets a new price; then the whole order is deleted.
+        Handle(uc, "cmdedit_Click")
+        uc.C1FlexGrid2.Row = 1
+        Handle(uc, "cmdEditItem_Click")
+        uc.txtNewPriceE.Text = "4.50"
+        Handle(uc, "cmsaveEditPrice_Click")
+        Assert.Equal(4.5D, CDec(db.Scalar("SELECT UnitPrice FROM PurchaseOrderDetails WHERE OrderID = " & order)))
+        Handle(uc, "cmdDelete_Click")
+        Assert.Equal(0, CInt(db.Scalar("SELECT COUNT(*) FROM PurchaseOrder WHERE InvoiceID = " & order)))
+        Assert.Equal(0, CInt(db.Scalar("SELECT COUNT(*) FROM PurchaseOrderDetails WHERE OrderID = " & order)))
     End Sub
 
     <Fact>
