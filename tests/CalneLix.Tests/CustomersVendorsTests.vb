@@ -121,6 +121,7 @@ Public Class CustomersVendorsTests
             overrider.Dispose()
             Assert.True(locked)
         Finally
+            db.Scalar("UPDATE SecurityLevels SET SecurityLevelFour = 1 WHERE IDForm = 40")
             CalneLix.My.MySettings.Default.RegisterSetup_LastUserID = "1"
             CalneLix.My.MySettings.Default.RegisterSetup_LastUserPassword = "1234"
         End Try
