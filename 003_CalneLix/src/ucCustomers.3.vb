@@ -311,7 +311,7 @@ Partial Public Class ucCustomers
         End If
         ' The customer ID comes from the row current at the moment the worker runs, not when the
         ' button was pressed.
-        Me.CustomerHistoryTableAdapter.Fill(Me.POSDataSet.CustomerHistory, GridCustomers(GridCustomers.RowBookmark(GridCustomers.Row), "CustomerID"), Me.C1DateEdit1.Text, Me.C1DateEdit2.Text)
+        Me.CustomerHistoryTableAdapter.Fill(Me.POSDataSet.CustomerHistory, GridCustomers(GridCustomers.RowBookmark(GridCustomers.Row), "ID"), Me.C1DateEdit1.Text, Me.C1DateEdit2.Text)
         For I As Integer = 0 To GridHistory.Columns.Count - 1
             GridHistory.Splits(0).DisplayColumns(I).ColumnDivider.Style = C1.Win.C1TrueDBGrid.LineStyleEnum.None
         Next
