@@ -81,8 +81,6 @@ Public Class CustomersVendorsTests
 
     <Fact>
     Public Sub ACustomerFoundBySearchIsEditedWithItsZipCodeAndABalanceTheManagerUnlocks()
-        ' Customer 1 is the walk-in customer, which is never edited.
-        db.Scalar("INSERT INTO Customers (CompanyName) SELECT 'Walk In' WHERE NOT EXISTS (SELECT 1 FROM Customers)")
         Dim id = AddCustomer("C-2801", "Corner Deli")
         AddCustomer("C-2802", "Harbor Cafe")
         db.Scalar("INSERT INTO US_Zip_Codes (ZipCode, City, State, County, AreaCode) VALUES ('90210', 'Beverly Hills', 'CA', 'Los Angeles', '310')")

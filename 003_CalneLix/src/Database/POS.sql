@@ -1299,6 +1299,8 @@ INSERT INTO [TaxInfo] ([IDNumber], [TaxName], [Value], [TypePercent], [TypeFixed
 INSERT INTO [Terminal] ([TerminalName], [IPAddress], [Online]) VALUES ('1', '127.0.0.1', 0)
 INSERT INTO [Department] ([Name], [Tax Rate1], [Taxed]) VALUES ('General', '1', 1)
 INSERT INTO [OfflineTables] ([TableName]) VALUES ('Inventory'), ('Department'), ('TaxInfo')
+-- Customer 1 is the walk-in customer, which the customer screens keep from being edited.
+INSERT INTO [Customers] ([CompanyName], [FirstName], [LastName]) VALUES ('Walk In Customer', 'Walk In', 'Customer')
 GO
 
 -- The manager: user ID 1, password 1234 (stored as the MD5 hash, Base64, that Cryptography.VerifyHash checks).
