@@ -480,8 +480,8 @@ Public Class ucDandH_Main
             Dim NewCustomer As New frmInventoryInput
             NewCustomer.AddItem = True
             NewCustomer.DandH = True
-            Dim UPCCode As String = NewCustomer.UPC
             NewCustomer.ShowDialog()
+            Dim UPCCode As String = NewCustomer.txtUPCCode.Text.Trim
             Dim dt As DataTable = tallebex.dbConnection.GetInventoryDataByUPCCode(UPCCode)
             Dim i As Integer
             For i = 0 To dt.Rows.Count - 1
