@@ -35,7 +35,7 @@ display() {
 
 # The program reads its report definitions from the user's documents folder ($HOME under Mono).
 documents() {
-  mkdir -p "$HOME/DraleVik Corp/Reports" "$HOME/DraleVik Corp/MSA"
+  mkdir -p "$HOME/DraleVik Corp/Reports" "$HOME/DraleVik Corp/MSA" "$HOME/DraleVik Corp/DandH"
   cp -n 003_CalneLix/src/Reports/*.xml "$HOME/DraleVik Corp/Reports/"
 }
 
