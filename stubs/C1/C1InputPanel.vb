@@ -97,6 +97,8 @@ Namespace C1.Win.C1InputPanel
                 Return Editor.Text
             End Get
             Set(value As String)
+                ' A hidden box is never created, and Mono binds a control only once it is: it is created here.
+                If Not IsHandleCreated AndAlso DataBindings.Count > 0 AndAlso BindingContext IsNot Nothing Then CreateHandle() : OnBindingContextChanged(EventArgs.Empty)
                 Editor.Text = value
                 For Each b As Binding In DataBindings
                     If b.PropertyName = "BoundValue" AndAlso b.IsBinding Then b.WriteValue()
@@ -483,12 +485,14 @@ Namespace C1.Win.C1InputPanel
             MyBase.New(New DateTimePicker() With {.Format = format, .ShowUpDown = format = DateTimePickerFormat.Time}, BreakType.Row)
         End Sub
 
-        Public Property Value As Date
+        ''' <summary>The date; bound to an empty column (DBNull) it keeps the date it shows.</summary>
+        Public Property Value As Object
             Get
                 Return DirectCast(Editor, DateTimePicker).Value
             End Get
-            Set(value As Date)
-                DirectCast(Editor, DateTimePicker).Value = value
+            Set(value As Object)
+                If value Is Nothing OrElse TypeOf value Is DBNull Then Return
+                DirectCast(Editor, DateTimePicker).Value = CDate(value)
             End Set
         End Property
 
@@ -530,8 +534,23 @@ Namespace C1.Win.C1InputPanel
         Inherits InputComponent
         Public Sub New()
             MyBase.New(New PictureBox(), BreakType.Row)
+            AddHandler DataBindings.CollectionChanged, AddressOf Bound
         End Sub
 
+        ' An empty image column (DBNull) shows a blank image and is kept empty: Mono's binding can't
+        ' convert DBNull to an Image.
+        Private Shared ReadOnly Blank As New Bitmap(1, 1)
+        Private _pushed As Boolean
+        Private Sub Bound(sender As Object, e As CollectionChangeEventArgs)
+            If e.Action <> CollectionChangeAction.Add Then Exit Sub
+            AddHandler CType(e.Element, Binding).Format, Sub(b, v)
+                                                             _pushed = True ' the binding sets Image next
+                                                             If IsDBNull(v.Value) Then v.Value = Blank
+                                                         End Sub
+            AddHandler CType(e.Element, Binding).Parse, Sub(b, v) If v.Value Is Blank Then v.Value = DBNull.Value
+        End Sub
+
+        ''' <summary>An image set by code (a picked file) reaches the bound row as a text box's text does.</summary>
         <Bindable(True)>
         Public Property Image As Image
             Get
@@ -539,6 +558,13 @@ Namespace C1.Win.C1InputPanel
             End Get
             Set(value As Image)
                 DirectCast(Editor, PictureBox).Image = value
+                If _pushed Then
+                    _pushed = False
+                    Exit Property
+                End If
+                For Each b As Binding In DataBindings
+                    If b.PropertyName = "Image" AndAlso b.IsBinding Then b.WriteValue()
+                Next
             End Set
         End Property
 
