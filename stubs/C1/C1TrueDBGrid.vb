@@ -301,12 +301,12 @@ Namespace C1.Win.C1TrueDBGrid
             ExtendLast()
         End Sub
 
-        ' Mono's BindingSource drops a DataMember that its source, a binding source not yet given its own source in the
+        ' Mono's BindingSource drops a DataMember that its source, a binding source not yet given its DataSet in the
         ' designer's order, can't resolve: it is found again from the designer's name for the binding source.
         Protected Overrides Sub OnHandleCreated(e As EventArgs)
             MyBase.OnHandleCreated(e)
             Dim bs = TryCast(DataSource, BindingSource)
-            If bs Is Nothing OrElse bs.DataMember <> "" OrElse Not TypeOf bs.DataSource Is BindingSource Then Return
+            If bs Is Nothing OrElse bs.DataMember <> "" OrElse Not TypeOf bs.DataSource Is BindingSource OrElse Not TypeOf CType(bs.DataSource, BindingSource).DataSource Is DataSet Then Return
             Dim c As Control = Parent
             Do Until c Is Nothing
                 For Each f In c.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
