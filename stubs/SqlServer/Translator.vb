@@ -58,7 +58,7 @@ Friend Class Translator
     Private Shared ReadOnly CatalogViews As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase) From {
         {"sys.tables", "(SELECT name, rowid AS object_id, 'U' AS type FROM sqlite_master WHERE type = 'table')"},
         {"sys.objects", "(SELECT name, rowid AS object_id, CASE type WHEN 'table' THEN 'U' WHEN 'view' THEN 'V' ELSE 'X' END AS type FROM sqlite_master)"},
-        {"sys.columns", "(SELECT p.name AS name, m.rowid AS object_id FROM sqlite_master m, pragma_table_info(m.name) p WHERE m.type = 'table')"},
+        {"sys.columns", "(SELECT p.name AS name, m.rowid AS object_id, CASE WHEN p.pk = 1 AND m.sql LIKE '%AUTOINCREMENT%' THEN 1 ELSE 0 END AS is_identity FROM sqlite_master m, pragma_table_info(m.name) p WHERE m.type = 'table')"},
         {"INFORMATION_SCHEMA.TABLES", "(SELECT 'dbo' AS TABLE_SCHEMA, name AS TABLE_NAME, 'BASE TABLE' AS TABLE_TYPE FROM sqlite_master WHERE type = 'table')"},
         {"INFORMATION_SCHEMA.COLUMNS", "(SELECT 'dbo' AS TABLE_SCHEMA, m.name AS TABLE_NAME, p.name AS COLUMN_NAME, p.type AS DATA_TYPE FROM sqlite_master m, pragma_table_info(m.name) p WHERE m.type = 'table')"}}
 

@@ -1,4 +1,5 @@
 ' Stand-in for SQL Server Compact (System.Data.SqlServerCe), handing on to SQLite (Mono.Data.Sqlite): only the members the project calls or its designer files set.
+Imports System.Text.RegularExpressions
 Imports Mono.Data.Sqlite
 
 Namespace System.Data.SqlServerCe
@@ -43,12 +44,16 @@ Namespace System.Data.SqlServerCe
             Parameters = New SqlCeParameterCollection(inner)
         End Sub
 
+        ''' <summary>SQL CE's identity column, @@IDENTITY, SET IDENTITY_INSERT (SQLite always allows it) and N'' text in SQLite's words.</summary>
         Public Property CommandText As String
             Get
                 Return Inner.CommandText
             End Get
             Set(value As String)
-                Inner.CommandText = value
+                value = Regex.Replace(value, "\bint IDENTITY\(1,\s*1\) PRIMARY KEY", "INTEGER PRIMARY KEY AUTOINCREMENT", RegexOptions.IgnoreCase)
+                value = Regex.Replace(value, "^SET IDENTITY_INSERT .*", "SELECT 0", RegexOptions.IgnoreCase)
+                value = Regex.Replace(value, "\bN'", "'")
+                Inner.CommandText = value.Replace("@@IDENTITY", "last_insert_rowid()")
             End Set
         End Property
 
@@ -58,6 +63,10 @@ Namespace System.Data.SqlServerCe
 
         Public Function ExecuteNonQuery() As Integer
             Return Inner.ExecuteNonQuery()
+        End Function
+
+        Public Function ExecuteScalar() As Object
+            Return Inner.ExecuteScalar()
         End Function
 
         Public Sub Dispose() Implements IDisposable.Dispose

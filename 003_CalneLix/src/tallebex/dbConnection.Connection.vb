@@ -71,6 +71,8 @@ Partial Public NotInheritable Class dbConnection
         Dim name As String = "[" & tableName.Replace("]", "]]") & "]"
         Try
             Dim dt As DataTable = SqlHelper.ExecuteDataset(SqlConn, CommandType.Text, "SELECT * FROM " & name).Tables(0)
+            ' The identity column (an invoice number) keeps counting in the local copy.
+            Dim identity As Object = SqlHelper.ExecuteScalar(SqlConn, CommandType.Text, "SELECT c.name FROM sys.columns c INNER JOIN sys.tables t ON c.object_id = t.object_id WHERE t.name = @Table AND c.is_identity = 1", New SqlParameter("@Table", tableName))
             Using con As New SqlCeConnection(SqlCEConnStr)
                 con.Open()
                 Dim del As SqlCeCommand = con.CreateCommand()
@@ -81,11 +83,15 @@ Partial Public NotInheritable Class dbConnection
                     ' A local copy without the table gets it, with the server's columns.
                     Dim defs As New List(Of String)
                     For Each c As DataColumn In dt.Columns
-                        defs.Add("[" & c.ColumnName & "] " & CeType(c.DataType))
+                        defs.Add("[" & c.ColumnName & "] " & If(c.ColumnName.Equals(If(identity, "").ToString, StringComparison.OrdinalIgnoreCase), "int IDENTITY(1,1) PRIMARY KEY", CeType(c.DataType)))
                     Next
                     del.CommandText = "CREATE TABLE " & name & " (" & String.Join(", ", defs) & ")"
                     del.ExecuteNonQuery()
                 End Try
+                If identity IsNot Nothing Then
+                    del.CommandText = "SET IDENTITY_INSERT " & name & " ON"
+                    del.ExecuteNonQuery()
+                End If
                 Dim cols As New List(Of String), pars As New List(Of String)
                 For i As Integer = 0 To dt.Columns.Count - 1
                     cols.Add("[" & dt.Columns(i).ColumnName & "]")
@@ -105,6 +111,31 @@ Partial Public NotInheritable Class dbConnection
             r("Status") = ex.Message
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Runs one statement with its parameters on the local (SQL CE) copy, as GetPreMod reads it
+    ''' offline: the rows a SELECT gives; after an INSERT, one row with the new identity, as
+    ''' SCOPE_IDENTITY() gives online.
+    ''' </summary>
+    Public Shared Function ExecuteOffline(ByVal sql As String, ByVal ParamArray params() As SqlParameter) As DataTable
+        Dim dt As New DataTable
+        Using con As New SqlCeConnection(SqlCEConnStr)
+            con.Open()
+            Dim cmd As SqlCeCommand = con.CreateCommand()
+            cmd.CommandText = sql
+            For Each p As SqlParameter In params
+                cmd.Parameters.AddWithValue(p.ParameterName, p.Value)
+            Next
+            If Not sql.StartsWith("SELECT", StringComparison.OrdinalIgnoreCase) Then
+                cmd.ExecuteNonQuery()
+                If Not sql.StartsWith("INSERT", StringComparison.OrdinalIgnoreCase) Then Return dt
+                cmd.CommandText = "SELECT @@IDENTITY"
+            End If
+            Dim da As New SqlCeDataAdapter(cmd)
+            da.Fill(dt)
+        End Using
+        Return dt
+    End Function
 
     Private Shared Function CeType(ByVal t As Type) As String
         Select Case Type.GetTypeCode(t)

@@ -30,6 +30,11 @@ Partial Public NotInheritable Class dbConnection
             {"OrderStatus", OrderStatus}, {"Comments", Comments}, {"WIC", WIC}, {"CashBack", CashBack}, {"WICAmount", WICAmount}, {"EBTCash", EBTCash}, {"ControlCounter", ControlCounter}, {"EndTransactionHeader", EndTransactionHeader}, {"FoodStampTax", FoodStampTax}}
         Try
             Dim strSQL As String = "UPDATE Invoices SET " & String.Join(", ", values.Keys.Select(Function(k, i) k & " = @p" & i)) & " WHERE InvoiceID = @InvoiceID"
+            ' Offline, the register took the row in the local copy.
+            If My.Settings.Offline Then
+                ExecuteOffline(strSQL, InvoiceParameters(values, OrderID))
+                Return True
+            End If
             If SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, strSQL, InvoiceParameters(values, OrderID)) = 0 Then
                 strSQL = "SET IDENTITY_INSERT Invoices ON; INSERT INTO Invoices (InvoiceID, " & String.Join(", ", values.Keys) & ") VALUES (@InvoiceID, " & String.Join(", ", values.Keys.Select(Function(k, i) "@p" & i)) & "); SET IDENTITY_INSERT Invoices OFF"
                 SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, strSQL, InvoiceParameters(values, OrderID))

@@ -55,6 +55,11 @@ Partial Public NotInheritable Class dbConnection
 
     Public Shared Function GetHashedPassword(ByVal UserID As String) As String
         Dim strSQL As String = "SELECT Password FROM Users WHERE IDNumber = @IDNumber"
+        ' Offline, the sign-in reads the local copy of Users.
+        If My.Settings.Offline Then
+            Dim dt As DataTable = ExecuteOffline(strSQL, NewTextParameter("@IDNumber", UserID))
+            Return If(dt.Rows.Count > 0, dt.Rows(0)(0).ToString, String.Empty)
+        End If
         Dim ds As DataSet = SqlHelper.ExecuteDataset(SqlConn, CommandType.Text, strSQL, NewTextParameter("@IDNumber", UserID))
         If ds.Tables(0).Rows.Count > 0 Then Return ds.Tables(0).Rows(0)(0).ToString
         Return String.Empty

@@ -375,7 +375,7 @@ Partial Public Class frmInvoiceClassic
             Btn_cmdTouch_11 = New System.Text.StringBuilder : Btn_cmdTouch_12 = New System.Text.StringBuilder : Btn_cmdTouch_13 = New System.Text.StringBuilder : Btn_cmdTouch_14 = New System.Text.StringBuilder : Btn_cmdTouch_15 = New System.Text.StringBuilder : Btn_cmdTouch_16 = New System.Text.StringBuilder : Btn_cmdTouch_17 = New System.Text.StringBuilder : Btn_cmdTouch_18 = New System.Text.StringBuilder : Btn_cmdTouch_19 = New System.Text.StringBuilder : Btn_cmdTouch_20 = New System.Text.StringBuilder
             Btn_cmdToshiba_1 = New System.Text.StringBuilder : Btn_cmdToshiba_2 = New System.Text.StringBuilder : Btn_cmdToshiba_3 = New System.Text.StringBuilder : Btn_cmdToshiba_4 = New System.Text.StringBuilder : Btn_cmdToshiba_5 = New System.Text.StringBuilder : Btn_cmdToshiba_6 = New System.Text.StringBuilder : Btn_cmdToshiba_7 = New System.Text.StringBuilder : Btn_cmdToshiba_8 = New System.Text.StringBuilder : Btn_cmdToshiba_9 = New System.Text.StringBuilder : Btn_cmdToshiba_10 = New System.Text.StringBuilder : Btn_cmdToshiba_11 = New System.Text.StringBuilder : Btn_cmdToshiba_12 = New System.Text.StringBuilder
             Btn_cmdToshiba_13 = New System.Text.StringBuilder : Btn_cmdToshiba_14 = New System.Text.StringBuilder : Btn_cmdToshiba_15 = New System.Text.StringBuilder : Btn_cmdToshiba_16 = New System.Text.StringBuilder : Btn_cmdToshiba_17 = New System.Text.StringBuilder : Btn_cmdToshiba_18 = New System.Text.StringBuilder : Btn_cmdToshiba_19 = New System.Text.StringBuilder : Btn_cmdToshiba_20 = New System.Text.StringBuilder : Btn_cmdToshiba_21 = New System.Text.StringBuilder : Btn_cmdToshiba_22 = New System.Text.StringBuilder : Btn_cmdToshiba_23 = New System.Text.StringBuilder : Btn_cmdToshiba_24 = New System.Text.StringBuilder
-            Me.SalesRepsTableAdapter.Fill(Me.POSDataSet.SalesReps)
+            If Not My.Settings.Offline Then Me.SalesRepsTableAdapter.Fill(Me.POSDataSet.SalesReps)
             lblUserName.Text = My.Settings.RegisterSetup_LastUserName
             If My.Settings.RegisterSetup_ClassicV3 Then
                 loadToshibakeybaord()
@@ -549,8 +549,11 @@ Partial Public Class frmInvoiceClassic
     Private Function NewInvoice() As Integer
         Dim strSQL As String = "INSERT INTO Invoices (UserID, OrderDate, OrderTime, OnHold, Type, TerminalID, CustomerID, OrderSubTotal, OrderTax, OrderTotal) " & _
             "VALUES (@UserID, @OrderDate, @OrderDate, 0, N'Sale', @TerminalID, @CustomerID, 0, 0, 0); SELECT SCOPE_IDENTITY()"
-        Dim id As Object = SqlHelper.ExecuteScalar(dbConnection.SqlConn, CommandType.Text, strSQL, New SqlParameter("@UserID", My.Settings.RegisterSetup_LastUserID), _
-            New SqlParameter("@OrderDate", DateTime.Now), New SqlParameter("@TerminalID", My.Settings.RegisterSetupTerminalNumber), New SqlParameter("@CustomerID", CustomerID))
+        Dim pars() As SqlParameter = {New SqlParameter("@UserID", My.Settings.RegisterSetup_LastUserID), _
+            New SqlParameter("@OrderDate", DateTime.Now), New SqlParameter("@TerminalID", My.Settings.RegisterSetupTerminalNumber), New SqlParameter("@CustomerID", CustomerID)}
+        ' Offline, the sale is kept in the local copy, where the tender saves it.
+        If My.Settings.Offline Then Return CInt(dbConnection.ExecuteOffline(strSQL.Split(";"c)(0), pars).Rows(0)(0))
+        Dim id As Object = SqlHelper.ExecuteScalar(dbConnection.SqlConn, CommandType.Text, strSQL, pars)
         CloseConnection()
         Return CInt(id)
     End Function
@@ -564,10 +567,12 @@ Partial Public Class frmInvoiceClassic
                                        Optional ByVal Qty As Double = 0, Optional ByVal Price As Double = 0) As Integer
         Dim strSQL As String = "INSERT INTO InvoiceDetails (OrderID, ProductID, Qty, UnitPrice, Tax, TaxRate1, TaxRate2, TaxRate3, TaxRate4, DeptID, PriceLevel, ReturnItem, Cost, ItemDescription, ReasonCode) " & _
             "VALUES (@OrderID, @ProductID, @Qty, @UnitPrice, @Tax, @Tax1, @Tax2, @Tax3, @Tax4, @DeptID, @PriceLevel, @ReturnItem, @Cost, @ItemDescription, @ReasonCode); SELECT SCOPE_IDENTITY()"
-        Dim id As Object = SqlHelper.ExecuteScalar(dbConnection.SqlConn, CommandType.Text, strSQL, New SqlParameter("@OrderID", invoice_id), New SqlParameter("@ProductID", UPCCode), _
+        Dim pars() As SqlParameter = {New SqlParameter("@OrderID", invoice_id), New SqlParameter("@ProductID", UPCCode), _
             New SqlParameter("@Qty", Qty), New SqlParameter("@UnitPrice", Price), New SqlParameter("@Tax", Tax1 + Tax2 + Tax3 + Tax4), New SqlParameter("@Tax1", Tax1), New SqlParameter("@Tax2", Tax2), _
             New SqlParameter("@Tax3", Tax3), New SqlParameter("@Tax4", Tax4), New SqlParameter("@DeptID", If(invoice_item.DepartmentID, "")), New SqlParameter("@PriceLevel", PriceLevel), _
-            New SqlParameter("@ReturnItem", Qty < 0), New SqlParameter("@Cost", Cost), New SqlParameter("@ItemDescription", If(Description, "")), New SqlParameter("@ReasonCode", If(ReasonCode, "")))
+            New SqlParameter("@ReturnItem", Qty < 0), New SqlParameter("@Cost", Cost), New SqlParameter("@ItemDescription", If(Description, "")), New SqlParameter("@ReasonCode", If(ReasonCode, ""))}
+        If My.Settings.Offline Then Return CInt(dbConnection.ExecuteOffline(strSQL.Split(";"c)(0), pars).Rows(0)(0))
+        Dim id As Object = SqlHelper.ExecuteScalar(dbConnection.SqlConn, CommandType.Text, strSQL, pars)
         CloseConnection()
         Return CInt(id)
     End Function
