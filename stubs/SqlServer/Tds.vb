@@ -33,6 +33,7 @@ Public Class Server
             Loop
         Catch ex As SocketException
         Catch ex As ObjectDisposedException
+        Catch ex As InvalidOperationException ' stopped between two accepts
         End Try
     End Sub
 

@@ -1,0 +1,145 @@
+Imports System.Data.SqlClient
+Imports System.IO
+Imports System.Windows.Forms
+Imports CalneLix.tallebex
+Imports Xunit
+
+''' <summary>
+''' Offline mode against a SQL Server stand-in of this class's own (the Database fixture's server
+''' stays up), which the tests stop and start again. The program's error messages while the server
+''' is down are answered by a timer, as a cashier would.
+''' </summary>
+<Collection("Database")>
+Public Class OfflineTests
+    Implements IDisposable
+    Private ReadOnly db As Database
+    Private ReadOnly folder As String = Path.Combine(Path.GetTempPath(), "calnelix-offline-" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly scripts As String
+    Private server As SqlServer.Server
+    Private ReadOnly saved As New Dictionary(Of String, Object)
+    Private ReadOnly answer As New Timer With {.Interval = 300}
+    Private ReadOnly dialogs As New List(Of String)
+
+    Public Sub New(db As Database)
+        Me.db = db
+        Dim root = Path.GetDirectoryName(GetType(OfflineTests).Assembly.Location)
+        Do Until File.Exists(Path.Combine(root, "CalneLix.sln"))
+            root = Path.GetDirectoryName(root)
+        Loop
+        scripts = Path.Combine(root, "003_CalneLix", "src", "Database")
+        server = New SqlServer.Server(0, folder, scripts)
+        For Each name In {"POSConnectionString", "Offline", "RegisterSetupClassicMode", "RegisterSetup_LastUserID", "RegisterSetup_LastUserName", "RegisterSetup_LastUserPassword"}
+            saved(name) = CalneLix.My.MySettings.Default(name)
+        Next
+        CalneLix.My.MySettings.Default("POSConnectionString") = "Data Source=127.0.0.1," & server.Port & ";Initial Catalog=POS;User ID=sa;Password=sa"
+        dbConnection.SqlConnClose()
+        ' The local copy (POS.sdf) is kept beside the server's data.
+        AppDomain.CurrentDomain.SetData("DataDirectory", folder)
+        AddHandler answer.Tick, Sub()
+                                    For Each frm In Application.OpenForms.Cast(Of Form)().ToList()
+                                        Dim tender = TryCast(frm, frmTender), import = TryCast(frm, frmOfflineImport)
+                                        If tender IsNot Nothing Then
+                                            If tender.txtChange.Visible Then tender.cmdOK.PerformClick()
+                                        ElseIf import IsNot Nothing Then
+                                            If Not import.Timer1.Enabled Then import.Close()
+                                        ElseIf frm.Modal AndAlso frm.Visible Then
+                                            dialogs.Add(frm.Text)
+                                            frm.Close()
+                                        End If
+                                    Next
+                                End Sub
+        answer.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        answer.Dispose()
+        For Each setting In saved
+            CalneLix.My.MySettings.Default(setting.Key) = setting.Value
+        Next
+        dbConnection.SqlConnClose()
+        SqlConnection.ClearAllPools()
+        server.Stop()
+        AppDomain.CurrentDomain.SetData("DataDirectory", Nothing)
+        Directory.Delete(folder, True)
+    End Sub
+
+    ''' <summary>Stops the server: it takes no new connection, and the pooled ones are dropped.</summary>
+    Private Sub StopServer()
+        server.Stop()
+        dbConnection.SqlConnClose()
+        SqlConnection.ClearAllPools()
+    End Sub
+
+    Private Sub Run(sql As String)
+        Using c As New SqlConnection(CalneLix.My.MySettings.Default.POSConnectionString), cmd As New SqlCommand(sql, c)
+            c.Open()
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub WithTheServerStoppedTheManagerSignsInAndSellsAnItemFromTheBackupDatabase()
+        Run("INSERT INTO Inventory (UPCCode, ItemDescription, DepartmentID, Price, Cost, Taxed, ManualPrice, UseMixandMatch, FoodStamp, Scale) VALUES ('0700', 'Offline soda', 'General', 1.25, 1, 0, 0, 0, 0, 0)")
+        ' The register's main menu: Update Backup DB, then Go Offline.
+        Using menu As New frmMainMenu
+            menu.Show()
+            menu.cmdLoadOfflineData.PerformClick()
+            menu.cmdMode.PerformClick()
+        End Using
+        Assert.True(CalneLix.My.MySettings.Default.Offline)
+        StopServer()
+
+        Using main As New MainScreen
+            main.Show()
+            Application.DoEvents()
+            Dim login = CType(main.z, ucLogIn)
+            login.UserNumber = "1"
+            login.UserName = "Manager"
+            login.txtPassword.Text = "1234"
+            CType(login.Controls.Find("cmLogIn", True)(0), Button).PerformClick()
+            Assert.Null(main.z)
+        End Using
+        Assert.Equal("1", CalneLix.My.MySettings.Default.RegisterSetup_LastUserID)
+
+        CalneLix.My.MySettings.Default.RegisterSetupClassicMode = True
+        Dim f As New frmInvoiceClassic
+        f.Show()
+        Application.DoEvents()
+        f.txtItemNumber.Text = "0700"
+        f.txtItemNumber_KeyDown(f.txtItemNumber, New KeyEventArgs(Keys.Enter))
+        Assert.Equal("1.25", f.txtTotal.Text)
+        Dim invoice As Integer = f.invoice_id
+        f.C1DockingTab1.SelectedTab = f.DockClassic
+        f.cmdCash.PerformClick()
+        f.Close()
+
+        Dim sale = dbConnection.ExecuteOffline("SELECT OrderTotal, Cash, ProductID FROM Invoices INNER JOIN InvoiceDetails ON InvoiceID = OrderID WHERE InvoiceID = @ID", New SqlParameter("@ID", invoice))
+        Assert.Equal(1, sale.Rows.Count)
+        Assert.Equal(1.25, CDbl(sale.Rows(0)("OrderTotal")))
+        Assert.Equal(1.25, CDbl(sale.Rows(0)("Cash")))
+        Assert.Equal("0700", sale.Rows(0)("ProductID").ToString)
+    End Sub
+
+    <Fact>
+    Public Sub TheOfflinePromptReconnectsOnceTheServerIsBack()
+        CalneLix.My.MySettings.Default.Offline = True
+        StopServer()
+        Dim prompt As New frmOffline
+        prompt.Show()
+        prompt.cmdReconnect.PerformClick()
+        Assert.True(CalneLix.My.MySettings.Default.Offline)
+        Assert.Empty(dialogs)
+
+        server = New SqlServer.Server(server.Port, folder, scripts)
+        ' The connection pool fails new connections at once for 5 s after a failed one.
+        Threading.Thread.Sleep(5500)
+        prompt = New frmOffline
+        prompt.Show()
+        prompt.cmdReconnect.PerformClick()
+        Assert.False(CalneLix.My.MySettings.Default.Offline)
+        Assert.Contains("QualaTiaPOS SQL Connection", dialogs)
+        ' Items are read from the server again.
+        Run("INSERT INTO Inventory (UPCCode, ItemDescription, DepartmentID, Price, Taxed) VALUES ('0701', 'Online soda', 'General', 1.5, 0)")
+        Assert.Equal("Online soda", dbConnection.GetInvoiceItem("0701", "Price").description)
+    End Sub
+End Class
