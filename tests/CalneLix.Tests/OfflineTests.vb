@@ -12,23 +12,23 @@ Imports Xunit
 <Collection("Database")>
 Public Class OfflineTests
     Implements IDisposable
-    Private ReadOnly db As Database
     Private ReadOnly folder As String = Path.Combine(Path.GetTempPath(), "calnelix-offline-" & Guid.NewGuid().ToString("N"))
     Private ReadOnly scripts As String
     Private server As SqlServer.Server
     Private ReadOnly saved As New Dictionary(Of String, Object)
     Private ReadOnly answer As New Timer With {.Interval = 300}
     Private ReadOnly dialogs As New List(Of String)
+    Private paid As Boolean
 
     Public Sub New(db As Database)
-        Me.db = db
         Dim root = Path.GetDirectoryName(GetType(OfflineTests).Assembly.Location)
         Do Until File.Exists(Path.Combine(root, "CalneLix.sln"))
             root = Path.GetDirectoryName(root)
         Loop
         scripts = Path.Combine(root, "003_CalneLix", "src", "Database")
         server = New SqlServer.Server(0, folder, scripts)
-        For Each name In {"POSConnectionString", "Offline", "RegisterSetupClassicMode", "RegisterSetup_LastUserID", "RegisterSetup_LastUserName", "RegisterSetup_LastUserPassword"}
+        For Each name In {"POSConnectionString", "Offline", "RegisterSetup_LastUserID", "RegisterSetup_LastUserName", "RegisterSetup_LastUserPassword",
+                          "TouchServe_Setup_PageRow", "TouchServe_Setup_PageColumn", "TouchServe_Setup_MenuRow", "TouchServe_Setup_MenuColumn"}
             saved(name) = CalneLix.My.MySettings.Default(name)
         Next
         CalneLix.My.MySettings.Default("POSConnectionString") = "Data Source=127.0.0.1," & server.Port & ";Initial Catalog=POS;User ID=sa;Password=sa"
@@ -39,7 +39,13 @@ Public Class OfflineTests
                                     For Each frm In Application.OpenForms.Cast(Of Form)().ToList()
                                         Dim tender = TryCast(frm, frmTender), import = TryCast(frm, frmOfflineImport)
                                         If tender IsNot Nothing Then
-                                            If tender.txtChange.Visible Then tender.cmdOK.PerformClick()
+                                            If tender.txtChange.Visible Then
+                                                tender.cmdOK.PerformClick()
+                                            ElseIf Not paid Then
+                                                ' A $5 bill, clicked after this tick, so that the messages of the tender are answered too.
+                                                paid = True
+                                                tender.BeginInvoke(New MethodInvoker(AddressOf tender.cmd5.PerformClick))
+                                            End If
                                         ElseIf import IsNot Nothing Then
                                             If Not import.Timer1.Enabled Then import.Close()
                                         ElseIf frm.Modal AndAlso frm.Visible Then
@@ -101,22 +107,24 @@ Public Class OfflineTests
         End Using
         Assert.Equal("1", CalneLix.My.MySettings.Default.RegisterSetup_LastUserID)
 
-        CalneLix.My.MySettings.Default.RegisterSetupClassicMode = True
-        Dim f As New frmInvoiceClassic
+        ' The register tile opens the touch register (RegisterSetupClassicMode off); one page of one key.
+        For Each name In {"TouchServe_Setup_PageRow", "TouchServe_Setup_PageColumn", "TouchServe_Setup_MenuRow", "TouchServe_Setup_MenuColumn"}
+            CalneLix.My.MySettings.Default(name) = "1"
+        Next
+        Dim f As New FrmInvoiceTouch
         f.Show()
         Application.DoEvents()
         f.txtItemNumber.Text = "0700"
         f.txtItemNumber_KeyDown(f.txtItemNumber, New KeyEventArgs(Keys.Enter))
         Assert.Equal("1.25", f.txtTotal.Text)
         Dim invoice As Integer = f.invoice_id
-        f.C1DockingTab1.SelectedTab = f.DockClassic
-        f.cmdCash.PerformClick()
+        f.cmdTender.PerformClick()
         f.Close()
 
         Dim sale = dbConnection.ExecuteOffline("SELECT OrderTotal, Cash, ProductID FROM Invoices INNER JOIN InvoiceDetails ON InvoiceID = OrderID WHERE InvoiceID = @ID", New SqlParameter("@ID", invoice))
         Assert.Equal(1, sale.Rows.Count)
         Assert.Equal(1.25, CDbl(sale.Rows(0)("OrderTotal")))
-        Assert.Equal(1.25, CDbl(sale.Rows(0)("Cash")))
+        Assert.Equal(5.0, CDbl(sale.Rows(0)("Cash")))
         Assert.Equal("0700", sale.Rows(0)("ProductID").ToString)
     End Sub
 

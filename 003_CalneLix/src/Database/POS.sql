@@ -1298,7 +1298,7 @@ INSERT INTO [ReceiptSetup] ([ReportName], [Printer], [Copies], [UseReport], [Dep
 INSERT INTO [TaxInfo] ([IDNumber], [TaxName], [Value], [TypePercent], [TypeFixed]) VALUES (1, 'Sales Tax', 8.25, 1, 0)
 INSERT INTO [Terminal] ([TerminalName], [IPAddress], [Online]) VALUES ('1', '127.0.0.1', 0)
 INSERT INTO [Department] ([Name], [Tax Rate1], [Taxed]) VALUES ('General', '1', 1)
-INSERT INTO [OfflineTables] ([TableName]) VALUES ('Inventory'), ('Department'), ('TaxInfo'), ('PreModifier'), ('Users'), ('Invoices'), ('InvoiceDetails')
+INSERT INTO [OfflineTables] ([TableName]) VALUES ('Inventory'), ('Department'), ('TaxInfo'), ('PreModifier'), ('Users'), ('Invoices'), ('InvoiceDetails'), ('MenuButtons'), ('PageButtons'), ('SubMenuButtons')
 GO
 
 -- The manager: user ID 1, password 1234 (stored as the MD5 hash, Base64, that Cryptography.VerifyHash checks).

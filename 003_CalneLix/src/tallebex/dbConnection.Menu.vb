@@ -32,6 +32,8 @@ Partial Public NotInheritable Class dbConnection
     End Sub
 
     Private Shared Function ButtonRows(ByVal strSQL As String, ParamArray pars As SqlParameter()) As DataTable
+        ' Offline, the touch register reads its keys from the local copy.
+        If My.Settings.Offline Then Return ExecuteOffline(strSQL, pars)
         Return SqlHelper.ExecuteDataset(SqlConn, CommandType.Text, strSQL, pars).Tables(0)
     End Function
 
@@ -51,7 +53,7 @@ Partial Public NotInheritable Class dbConnection
         Dim strSQL As String = "SELECT MenuButtons.*, Inventory.Price FROM MenuButtons LEFT JOIN Inventory ON Inventory.UPCCode = MenuButtons.PLU WHERE MenuButtons.TerminalID = @TerminalID AND MenuButtons.PageNumber = @PageNumber ORDER BY MenuButtons.ButtonId"
         Dim dt As DataTable = ButtonRows(strSQL, NewTextParameter("@TerminalID", TerminalID), New SqlParameter("@PageNumber", PageNumber))
         Dim wanted As Integer = CInt(Val(My.Settings.TouchServe_Setup_MenuRow) * Val(My.Settings.TouchServe_Setup_MenuColumn))
-        If dt.Rows.Count >= wanted Then Return dt
+        If dt.Rows.Count >= wanted Or My.Settings.Offline Then Return dt
         For id As Integer = dt.Rows.Count + 1 To wanted
             SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, "INSERT INTO MenuButtons (TerminalID, PageNumber, ButtonId, Description, UseSubMenu) VALUES (@TerminalID, @PageNumber, @ButtonId, '', 0)", _
                 NewTextParameter("@TerminalID", TerminalID), New SqlParameter("@PageNumber", PageNumber), New SqlParameter("@ButtonId", id))
@@ -65,6 +67,11 @@ Partial Public NotInheritable Class dbConnection
     ''' </summary>
     Public Shared Function GetPageButtonDetails(ByVal TerminalID As String, ByVal ButtonId As Integer) As DataSet
         Dim strSQL As String = "SELECT * FROM PageButtons WHERE TerminalID = @TerminalID AND ButtonId = @ButtonId"
+        If My.Settings.Offline Then
+            Dim local As New DataSet
+            local.Tables.Add(ExecuteOffline(strSQL, NewTextParameter("@TerminalID", TerminalID), New SqlParameter("@ButtonId", ButtonId)))
+            Return local
+        End If
         Dim ds As DataSet = SqlHelper.ExecuteDataset(SqlConn, CommandType.Text, strSQL, NewTextParameter("@TerminalID", TerminalID), New SqlParameter("@ButtonId", ButtonId))
         If ds.Tables(0).Rows.Count > 0 Then Return ds
         SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, "INSERT INTO PageButtons (TerminalID, ButtonId, Description) VALUES (@TerminalID, @ButtonId, @Description)", NewTextParameter("@TerminalID", TerminalID), New SqlParameter("@ButtonId", ButtonId), NewTextParameter("@Description", "Page " & ButtonId))
@@ -73,6 +80,11 @@ Partial Public NotInheritable Class dbConnection
     End Function
 
     Public Shared Function GetSubMenu1Buttons(ByVal SubMenuID As String) As DataSet
+        If My.Settings.Offline Then
+            Dim local As New DataSet
+            local.Tables.Add(ExecuteOffline("SELECT * FROM SubMenuButtons WHERE SubMenuID = @SubMenuID ORDER BY ButtonId", NewTextParameter("@SubMenuID", SubMenuID)))
+            Return local
+        End If
         Return SqlHelper.ExecuteDataset(SqlConn, CommandType.Text, "SELECT * FROM SubMenuButtons WHERE SubMenuID = @SubMenuID ORDER BY ButtonId", NewTextParameter("@SubMenuID", SubMenuID))
     End Function
 

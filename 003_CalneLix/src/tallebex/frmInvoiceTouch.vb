@@ -708,8 +708,11 @@ Partial Public Class FrmInvoiceTouch
     Private Function NewInvoice() As Integer
         Dim strSQL As String = "INSERT INTO Invoices (UserID, OrderDate, OrderTime, OnHold, Type, TerminalID, CustomerID, OrderSubTotal, OrderTax, OrderTotal) " & _
             "VALUES (@UserID, @OrderDate, @OrderDate, 0, N'Sale', @TerminalID, @CustomerID, 0, 0, 0); SELECT SCOPE_IDENTITY()"
-        Return CInt(SqlHelper.ExecuteScalar(My.Settings.POSConnectionString, CommandType.Text, strSQL, New SqlParameter("@UserID", My.Settings.RegisterSetup_LastUserID), _
-            New SqlParameter("@OrderDate", DateTime.Now), New SqlParameter("@TerminalID", My.Settings.RegisterSetupTerminalNumber), New SqlParameter("@CustomerID", CustomerID)))
+        Dim pars() As SqlParameter = {New SqlParameter("@UserID", My.Settings.RegisterSetup_LastUserID), _
+            New SqlParameter("@OrderDate", DateTime.Now), New SqlParameter("@TerminalID", My.Settings.RegisterSetupTerminalNumber), New SqlParameter("@CustomerID", CustomerID)}
+        ' Offline, the sale is kept in the local copy, where the tender saves it.
+        If My.Settings.Offline Then Return CInt(dbConnection.ExecuteOffline(strSQL.Split(";"c)(0), pars).Rows(0)(0))
+        Return CInt(SqlHelper.ExecuteScalar(My.Settings.POSConnectionString, CommandType.Text, strSQL, pars))
     End Function
 
     ''' <summary>
@@ -718,10 +721,12 @@ Partial Public Class FrmInvoiceTouch
     Private Function InsertInvoiceItem(ByVal UPCCode As String, ByVal DeptID As String, ByVal tax() As Double, ByVal Cost As Double, ByVal Description As String, ByVal Qty As Double, ByVal Price As Double) As Integer
         Dim strSQL As String = "INSERT INTO InvoiceDetails (OrderID, ProductID, Qty, UnitPrice, Tax, TaxRate1, TaxRate2, TaxRate3, TaxRate4, DeptID, PriceLevel, ReturnItem, Cost, ItemDescription) " & _
             "VALUES (@OrderID, @ProductID, @Qty, @UnitPrice, @Tax, @Tax1, @Tax2, @Tax3, @Tax4, @DeptID, @PriceLevel, @ReturnItem, @Cost, @ItemDescription); SELECT SCOPE_IDENTITY()"
-        Return CInt(SqlHelper.ExecuteScalar(My.Settings.POSConnectionString, CommandType.Text, strSQL, New SqlParameter("@OrderID", invoice_id), New SqlParameter("@ProductID", UPCCode), _
+        Dim pars() As SqlParameter = {New SqlParameter("@OrderID", invoice_id), New SqlParameter("@ProductID", UPCCode), _
             New SqlParameter("@Qty", Qty), New SqlParameter("@UnitPrice", Price), New SqlParameter("@Tax", tax.Sum), New SqlParameter("@Tax1", tax(0)), New SqlParameter("@Tax2", tax(1)), _
             New SqlParameter("@Tax3", tax(2)), New SqlParameter("@Tax4", tax(3)), New SqlParameter("@DeptID", If(DeptID, "")), New SqlParameter("@PriceLevel", CustomerPriceLevel), _
-            New SqlParameter("@ReturnItem", Qty < 0), New SqlParameter("@Cost", Cost), New SqlParameter("@ItemDescription", If(Description, ""))))
+            New SqlParameter("@ReturnItem", Qty < 0), New SqlParameter("@Cost", Cost), New SqlParameter("@ItemDescription", If(Description, ""))}
+        If My.Settings.Offline Then Return CInt(dbConnection.ExecuteOffline(strSQL.Split(";"c)(0), pars).Rows(0)(0))
+        Return CInt(SqlHelper.ExecuteScalar(My.Settings.POSConnectionString, CommandType.Text, strSQL, pars))
     End Function
 
     Private ReadOnly Property CustomerID As Integer
