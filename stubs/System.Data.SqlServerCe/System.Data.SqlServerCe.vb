@@ -65,10 +65,6 @@ Namespace System.Data.SqlServerCe
             Return Inner.ExecuteNonQuery()
         End Function
 
-        Public Function ExecuteScalar() As Object
-            Return Inner.ExecuteScalar()
-        End Function
-
         Public Sub Dispose() Implements IDisposable.Dispose
             Inner.Dispose()
         End Sub
