@@ -97,6 +97,8 @@ Namespace C1.Win.C1InputPanel
                 Return Editor.Text
             End Get
             Set(value As String)
+                ' A hidden box is never created, and Mono binds a control only once it is: it is created here.
+                If Not IsHandleCreated AndAlso DataBindings.Count > 0 AndAlso BindingContext IsNot Nothing Then CreateHandle() : OnBindingContextChanged(EventArgs.Empty)
                 Editor.Text = value
                 For Each b As Binding In DataBindings
                     If b.PropertyName = "BoundValue" AndAlso b.IsBinding Then b.WriteValue()
@@ -483,12 +485,14 @@ Namespace C1.Win.C1InputPanel
             MyBase.New(New DateTimePicker() With {.Format = format, .ShowUpDown = format = DateTimePickerFormat.Time}, BreakType.Row)
         End Sub
 
-        Public Property Value As Date
+        ''' <summary>The date; bound to an empty column (DBNull) it keeps the date it shows.</summary>
+        Public Property Value As Object
             Get
                 Return DirectCast(Editor, DateTimePicker).Value
             End Get
-            Set(value As Date)
-                DirectCast(Editor, DateTimePicker).Value = value
+            Set(value As Object)
+                If value Is Nothing OrElse TypeOf value Is DBNull Then Return
+                DirectCast(Editor, DateTimePicker).Value = CDate(value)
             End Set
         End Property
 
