@@ -381,6 +381,7 @@ Partial Public Class ucReports
             End If
 
             C1Report1.DataSource.CommandTimeOut = 99999999
+            C1Report1.DataSource.ConnectionString = ConnectionString.GetConnectionStringreport
             C1Report1.DataSource.Filter = FilterCustomerCity
             BackgroundWorker1.RunWorkerAsync()
 
@@ -429,6 +430,7 @@ Partial Public Class ucReports
                 End If
                 C1Report1.Load(System.Environment.GetFolderPath(System.Environment.SpecialFolder.MyDocuments) & "\DraleVik Corp\Reports\CustomerReport.xml", "5162")
                 Me.grpCustomerCity.Visible = True
+                Me.showonlyFilter()
                 FilterOpen = True
                 b = cust5162
                 Me.lblReportName.Text = "Report Filter - " & b.Text.Trim

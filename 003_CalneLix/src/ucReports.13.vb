@@ -704,9 +704,9 @@ Partial Public Class ucReports
                 Dim ReportFilterInvDate As String = String.Empty
 
                 ReportFilterInvDate = BuildFilterString(ReportFilterInvDate, FilterInvoiceDate)
-                C1Report1.DataSource.ConnectionString = GetConnectionStringreport()
                 C1Report1.DataSource.CommandTimeOut = 99999999
                 C1Report1.Load(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) + "\DraleVik Corp\Reports\FinancialOperation.xml", "InvoiceReport")
+                C1Report1.DataSource.ConnectionString = GetConnectionStringreport()
                 ' The loaded definition's record source holds a "?" placeholder, so this
                 ' replacement must follow Load. In the main query the column is written as
                 ' Invoices.OrderDate.
