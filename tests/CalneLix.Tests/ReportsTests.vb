@@ -122,6 +122,22 @@ Public Class ReportsTests
     End Sub
 
     <Fact>
+    Public Sub TheInvoiceReportListsTheDaysSaleAndEachLabelSheetShowsItsOwnFilter()
+        SaleOf("INVREPDEPT", 12.34)
+        CalneLix.My.MySettings.Default.LicensedVersion = 3
+        Dim uc = OpenReports()
+        Try
+            Assert.Contains("12.34", Run(uc, uc.InvoiceReport))
+            ' Each label sheet opens its filter first, so the next sheet runs its own report.
+            Assert.StartsWith("5162" & vbCrLf, Run(uc, uc.cust5162))
+            Assert.StartsWith("5163" & vbCrLf, Run(uc, uc.cust5163))
+            Assert.Empty(errors)
+        Finally
+            CalneLix.My.MySettings.Default.LicensedVersion = 1
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub TheReportsChartShowsTheDaysSalesByDepartment()
         SaleOf("CHARTDEPT", 12)
         Dim uc = OpenReports()
