@@ -45,7 +45,11 @@ Public Class CustomersVendorsTests
             Application.DoEvents()
             Threading.Thread.Sleep(20)
         Loop
-        Application.DoEvents()
+        ' What the worker's fill posted to this thread (the grid's rows) is shown before the test goes on.
+        For i = 1 To 10
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Next
     End Sub
 
     ''' <summary>Runs a handler of the screen the way its control's event does.</summary>

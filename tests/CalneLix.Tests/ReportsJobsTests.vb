@@ -94,7 +94,11 @@ Public Class ReportsJobsTests
             Application.DoEvents()
             Threading.Thread.Sleep(20)
         Loop
-        Application.DoEvents()
+        ' What the worker's fill posted to this thread (the grid's rows) is shown before the test goes on.
+        For i = 1 To 10
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Next
     End Sub
 
     Private Sub Sale(user As Integer, cash As Double, card As Double)

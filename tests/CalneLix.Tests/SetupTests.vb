@@ -63,7 +63,11 @@ Public Class SetupTests
             Application.DoEvents()
             Threading.Thread.Sleep(20)
         Loop
-        Application.DoEvents()
+        ' What the worker's fill posted to this thread (the grid's rows) is shown before the test goes on.
+        For i = 1 To 10
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Next
     End Sub
 
     <Fact>
