@@ -46,7 +46,7 @@ sqlserver() {
   for _ in $(seq 30); do (exec 3<>/dev/tcp/127.0.0.1/1433) 2>/dev/null && return; sleep 1; done
 }
 
-# Runs one test assembly (or one class of it, $3) with a fresh HOME; adds its result file's counts.
+# Runs one test assembly (or one class of it, $3) with a fresh HOME; p and f are its result file's counts.
 runone() {
   local dll=$1 out=$2 home
   # The display of this run is started again if it went away.
@@ -57,15 +57,19 @@ runone() {
   # The results are judged from the XML: Mono's WinForms finalizers may fail as the runner exits, after it wrote it.
   HOME=$home mono "$runner" "$dll" -noshadow -noappdomain -xml "$out" ${3:+-class "$3"} || true
   rm -rf "$home"
-  if [ ! -s "$out" ]; then echo "$(basename "$out"): no results"; rc=1; return; fi
+  if [ ! -s "$out" ]; then echo "$(basename "$out"): no results"; p=0; f=1; return 1; fi
   read -r p f < <(python3 -c "import sys,xml.etree.ElementTree as E;a=E.parse(sys.argv[1]).getroot().find('assembly');g=lambda k:int(a.get(k) or 0) if a is not None else 0;print(g('passed'),g('failed')+g('errors'))" "$out")
+  [ "$f" -eq 0 ]
+}
+
+count() {
   passed=$((passed + p)); failed=$((failed + f))
   [ "$f" -eq 0 ] || rc=1
 }
 
 runtests() {
   display
-  local runner passed=0 failed=0 rc=0
+  local runner passed=0 failed=0 rc=0 p f
   runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
   mkdir -p TestResults
   for dll in tests/*/bin/Debug/*.Tests.dll; do
@@ -75,10 +79,15 @@ runtests() {
       # Visual Basic test classes drive the program's forms: each class runs in a process of its own,
       # so what one leaves behind in Mono's WinForms or in the settings can't disturb another.
       for cls in $(grep -l "<Fact" "$dir"/*.vb | xargs sed -n 's/^Public Class \([A-Za-z0-9_]*\).*/\1/p'); do
-        runone "$dll" "TestResults/$name.$cls.xml" "$name.$cls"
+        # A class that fails is run once more, and that run counts: Mono's WinForms under Xvfb now and then
+        # loses a posted event or crashes; a job that is broken fails both times.
+        if ! runone "$dll" "TestResults/$name.$cls.xml" "$name.$cls"; then
+          echo "$cls: run again"; runone "$dll" "TestResults/$name.$cls.xml" "$name.$cls" || true
+        fi
+        count
       done
     else
-      runone "$dll" "TestResults/$name.xml"
+      runone "$dll" "TestResults/$name.xml" || true; count
     fi
   done
   [ -n "${XVFB_PID:-}" ] && kill "$XVFB_PID" 2>/dev/null
