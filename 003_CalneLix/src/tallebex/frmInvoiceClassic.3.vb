@@ -449,24 +449,8 @@ Partial Public Class frmInvoiceClassic
     ''' mix-and-match group.
     ''' </summary>
     Private Function AddItem(ByVal UPCCode As String, ByVal Qty As Double) As Boolean
-        invoice_item = dbConnection.GetInvoiceItem(UPCCode, CustomerPriceLevel)
-        If invoice_item Is Nothing Then
-            Dim nf As New frmNotFound
-            nf.UPCCode = UPCCode
-            nf.ShowDialog()
-            nf.Dispose()
-            invoice_item = dbConnection.GetInvoiceItem(UPCCode, CustomerPriceLevel)
-            If invoice_item Is Nothing Then Return False
-        End If
-        If invoice_item.AgeVerify AndAlso Val(CustomerAge) < invoice_item.age Then
-            Dim va As New frmVerifyage
-            va.AgeToVerify = invoice_item.age
-            va.ShowDialog()
-            Dim verified As Boolean = va.AgeVerified
-            CustomerAge = va.CustomerAge
-            va.Dispose()
-            If Not verified Then Return False
-        End If
+        invoice_item = FindItem(UPCCode, CustomerPriceLevel)
+        If invoice_item Is Nothing OrElse Not AgeVerified(invoice_item, CustomerAge) Then Return False
         If Not ItemNotices(invoice_item, UPCCode, Qty) Then Return False
         Dim price As Double = invoice_item.price
         If invoice_item.isManualPrice Or KeyboardManualPrice Then
@@ -490,16 +474,7 @@ Partial Public Class frmInvoiceClassic
         If ReturnItem Then Qty = -Math.Abs(Qty)
 
         Dim subTotal As Double = Qty * price
-        Dim rates() As Double = {invoice_item.TaxRate1, invoice_item.TaxRate2, invoice_item.TaxRate3, invoice_item.TaxRate4}
-        Dim percent() As Boolean = {invoice_item.TaxTypePercent1, invoice_item.TaxTypePercent2, invoice_item.TaxTypePercent3, invoice_item.TaxTypePercent4}
-        Dim tax(3) As Double
-        If invoice_item.Taxed Then
-            For t As Integer = 0 To 3
-                ' A percent rate of 8 on a subtotal of 10.00 gives 0.80; a fixed rate is charged
-                ' once for the line.
-                tax(t) = If(percent(t), rates(t) / 100 * subTotal, rates(t))
-            Next
-        End If
+        Dim tax() As Double = LineTaxes(invoice_item, subTotal)
         If invoice_id = 0 Then invoice_id = NewInvoice()
         Dim id As Integer = InsertInvoiceItem(UPCCode, String.Empty, CustomerPriceLevel, tax(0), tax(1), tax(2), tax(3), invoice_item.Cost, invoice_item.UsePromo, invoice_item.description, ReturnReason, invoice_item.AvgCost, Qty, price)
 

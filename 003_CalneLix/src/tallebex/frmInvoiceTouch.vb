@@ -586,24 +586,8 @@ Partial Public Class FrmInvoiceTouch
     ''' mix-and-match group and opens the item's modifier sub menus.
     ''' </summary>
     Public Function AddItem(ByVal UPCCode As String, ByVal Qty As Double) As Boolean
-        invoice_item = dbConnection.GetInvoiceItem(UPCCode, CustomerPriceLevel)
-        If invoice_item Is Nothing Then
-            Dim nf As New frmNotFound
-            nf.UPCCode = UPCCode
-            nf.ShowDialog()
-            nf.Dispose()
-            invoice_item = dbConnection.GetInvoiceItem(UPCCode, CustomerPriceLevel)
-            If invoice_item Is Nothing Then Return False
-        End If
-        If invoice_item.AgeVerify AndAlso Val(CustomerAge) < invoice_item.age Then
-            Dim va As New frmVerifyage
-            va.AgeToVerify = invoice_item.age
-            va.ShowDialog()
-            Dim verified As Boolean = va.AgeVerified
-            CustomerAge = va.CustomerAge
-            va.Dispose()
-            If Not verified Then Return False
-        End If
+        invoice_item = FindItem(UPCCode, CustomerPriceLevel)
+        If invoice_item Is Nothing OrElse Not AgeVerified(invoice_item, CustomerAge) Then Return False
         If Not ItemNotices(invoice_item, UPCCode, Qty) Then Return False
         Dim price As Double = invoice_item.price
         If invoice_item.isManualPrice Then
@@ -650,22 +634,6 @@ Partial Public Class FrmInvoiceTouch
             ShowSubMenu({invoice_item.SubMenuPage1.ToString, invoice_item.SubMenuPage2.ToString, invoice_item.SubMenuPage3.ToString, invoice_item.SubMenuPage4.ToString})
         End If
         Return True
-    End Function
-
-    ''' <summary>
-    ''' The four taxes of a line: a percent rate of 8 on a subtotal of 10.00 gives 0.80; a fixed
-    ''' rate is charged once for the line.
-    ''' </summary>
-    Private Shared Function LineTaxes(ByVal item As InvoiceItem, ByVal subTotal As Double) As Double()
-        Dim rates() As Double = {item.TaxRate1, item.TaxRate2, item.TaxRate3, item.TaxRate4}
-        Dim percent() As Boolean = {item.TaxTypePercent1, item.TaxTypePercent2, item.TaxTypePercent3, item.TaxTypePercent4}
-        Dim tax(3) As Double
-        If item.Taxed Then
-            For t As Integer = 0 To 3
-                tax(t) = If(percent(t), rates(t) / 100 * subTotal, rates(t))
-            Next
-        End If
-        Return tax
     End Function
 
     Private Function AddLine(ByVal id As Integer, ByVal UPCCode As String, ByVal Description As String, ByVal Qty As Double, ByVal Price As Double, ByVal tax() As Double) As Integer

@@ -1,0 +1,71 @@
+Namespace tallebex
+    ''' <summary>
+    ''' What both registers do as an item is rung up: find it (or add it at the not-found screen),
+    ''' verify the customer's age, show the low-stock prompt (ShowLowQtyMsg) and the item's own
+    ''' message, and work out the line's taxes.
+    ''' </summary>
+    Module RegisterItems
+        ''' <summary>The item of a code at a price level; Nothing when it still isn't found after the not-found screen.</summary>
+        Function FindItem(ByVal UPCCode As String, ByVal CustomerPriceLevel As String) As InvoiceItem
+            Dim item As InvoiceItem = dbConnection.GetInvoiceItem(UPCCode, CustomerPriceLevel)
+            If item IsNot Nothing Then Return item
+            Dim nf As New frmNotFound
+            nf.UPCCode = UPCCode
+            nf.ShowDialog()
+            nf.Dispose()
+            Return dbConnection.GetInvoiceItem(UPCCode, CustomerPriceLevel)
+        End Function
+
+        ''' <summary>
+        ''' False when the item needs an age the customer isn't verified for; the age entered is kept
+        ''' in CustomerAge for the rest of the sale.
+        ''' </summary>
+        Function AgeVerified(ByVal invoice_item As InvoiceItem, ByRef CustomerAge As String) As Boolean
+            If Not invoice_item.AgeVerify OrElse Val(CustomerAge) >= invoice_item.age Then Return True
+            Dim va As New frmVerifyage
+            va.AgeToVerify = invoice_item.age
+            va.ShowDialog()
+            Dim verified As Boolean = va.AgeVerified
+            CustomerAge = va.CustomerAge
+            va.Dispose()
+            Return verified
+        End Function
+
+        ''' <summary>False when the cashier stops the item at the low-stock prompt.</summary>
+        Function ItemNotices(ByVal invoice_item As InvoiceItem, ByVal UPCCode As String, ByVal Qty As Double) As Boolean
+            If My.Settings.ShowLowQtyMsg AndAlso Val(invoice_item.OnHand) - Qty < invoice_item.MinQty Then
+                Dim oh As New frmOnhand
+                oh.UpcCode = UPCCode
+                oh.Message = "On hand: " & invoice_item.OnHand & "  Minimum: " & invoice_item.MinQty
+                oh.Message2 = invoice_item.description
+                oh.ShowDialog()
+                Dim stopItem As Boolean = oh.Cancel
+                oh.Dispose()
+                If stopItem Then Return False
+            End If
+            If Not String.IsNullOrEmpty(invoice_item.MessageId) Then
+                Dim im As New frmMessage
+                im.MessageID = invoice_item.MessageId
+                im.ShowDialog()
+                im.Dispose()
+            End If
+            Return True
+        End Function
+
+        ''' <summary>
+        ''' The four taxes of a line: a percent rate of 8 on a subtotal of 10.00 gives 0.80; a fixed
+        ''' rate is charged once for the line.
+        ''' </summary>
+        Function LineTaxes(ByVal item As InvoiceItem, ByVal subTotal As Double) As Double()
+            Dim rates() As Double = {item.TaxRate1, item.TaxRate2, item.TaxRate3, item.TaxRate4}
+            Dim percent() As Boolean = {item.TaxTypePercent1, item.TaxTypePercent2, item.TaxTypePercent3, item.TaxTypePercent4}
+            Dim tax(3) As Double
+            If item.Taxed Then
+                For t As Integer = 0 To 3
+                    tax(t) = If(percent(t), rates(t) / 100 * subTotal, rates(t))
+                Next
+            End If
+            Return tax
+        End Function
+    End Module
+End Namespace
