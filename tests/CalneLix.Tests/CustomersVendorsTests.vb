@@ -39,19 +39,6 @@ Public Class CustomersVendorsTests
         Return uc
     End Function
 
-    Private Shared Sub WaitWhile(busy As Func(Of Boolean))
-        Dim until = Date.Now.AddSeconds(30)
-        Do While busy() AndAlso Date.Now < until
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-        ' What the worker's fill posted to this thread (the grid's rows) is shown before the test goes on.
-        For i = 1 To 10
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        Next
-    End Sub
-
     ''' <summary>Runs a handler of the screen the way its control's event does.</summary>
     Private Shared Sub Handle(target As Object, name As String, Optional e As EventArgs = Nothing)
         target.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(target, {target, If(e, EventArgs.Empty)})

@@ -88,19 +88,6 @@ Public Class ReportsJobsTests
         Application.DoEvents()
     End Sub
 
-    Private Shared Sub WaitWhile(busy As Func(Of Boolean))
-        Dim until = Date.Now.AddSeconds(30)
-        Do While busy() AndAlso Date.Now < until
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-        ' What the worker's fill posted to this thread (the grid's rows) is shown before the test goes on.
-        For i = 1 To 10
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        Next
-    End Sub
-
     Private Sub Sale(user As Integer, cash As Double, card As Double)
         db.Scalar("INSERT INTO Invoices (UserID, OrderDate, OrderSubTotal, OrderTax, OrderTotal, Cash, CreditCard, Change, Discount, ReturnAmount, Type, OnHold) VALUES (@u, GETDATE(), @t, 0, @t, @c, @k, 0, 0, 0, 'Sale', 0)",
                   New SqlParameter("@u", user), New SqlParameter("@t", cash + card), New SqlParameter("@c", cash), New SqlParameter("@k", card))

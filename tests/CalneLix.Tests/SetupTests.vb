@@ -57,19 +57,6 @@ Public Class SetupTests
         Application.DoEvents()
     End Sub
 
-    Private Shared Sub WaitWhile(busy As Func(Of Boolean))
-        Dim until = Date.Now.AddSeconds(30)
-        Do While busy() AndAlso Date.Now < until
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-        ' What the worker's fill posted to this thread (the grid's rows) is shown before the test goes on.
-        For i = 1 To 10
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        Next
-    End Sub
-
     <Fact>
     Public Sub TaxRateIsSaved()
         Dim uc = Host(New ucSystemSetup With {.mainform = New MainScreen()})
