@@ -1,8 +1,11 @@
+Imports System.Data.SqlClient
+Imports Microsoft.ApplicationBlocks.Data
+
 Namespace tallebex
     ''' <summary>
     ''' What both registers do as an item is rung up: find it (or add it at the not-found screen),
     ''' verify the customer's age, show the low-stock prompt (ShowLowQtyMsg) and the item's own
-    ''' message, and work out the line's taxes.
+    ''' message, work out the line's taxes and take the number of a new invoice.
     ''' </summary>
     Module RegisterItems
         ''' <summary>The item of a code at a price level; Nothing when it still isn't found after the not-found screen.</summary>
@@ -66,6 +69,19 @@ Namespace tallebex
                 Next
             End If
             Return tax
+        End Function
+
+        ''' <summary>
+        ''' Takes the number of a new invoice: an Invoices row that the tender completes.
+        ''' </summary>
+        Function NewInvoice(ByVal CustomerID As Integer) As Integer
+            Dim strSQL As String = "INSERT INTO Invoices (UserID, OrderDate, OrderTime, OnHold, Type, TerminalID, CustomerID, OrderSubTotal, OrderTax, OrderTotal) " & _
+                "VALUES (@UserID, @OrderDate, @OrderDate, 0, N'Sale', @TerminalID, @CustomerID, 0, 0, 0); SELECT SCOPE_IDENTITY()"
+            Dim pars() As SqlParameter = {New SqlParameter("@UserID", My.Settings.RegisterSetup_LastUserID), _
+                New SqlParameter("@OrderDate", DateTime.Now), New SqlParameter("@TerminalID", My.Settings.RegisterSetupTerminalNumber), New SqlParameter("@CustomerID", CustomerID)}
+            ' Offline, the sale is kept in the local copy, where the tender saves it.
+            If My.Settings.Offline Then Return CInt(dbConnection.ExecuteOffline(strSQL.Split(";"c)(0), pars).Rows(0)(0))
+            Return CInt(SqlHelper.ExecuteScalar(My.Settings.POSConnectionString, CommandType.Text, strSQL, pars))
         End Function
     End Module
 End Namespace

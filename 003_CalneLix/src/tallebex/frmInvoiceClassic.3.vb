@@ -475,7 +475,7 @@ Partial Public Class frmInvoiceClassic
 
         Dim subTotal As Double = Qty * price
         Dim tax() As Double = LineTaxes(invoice_item, subTotal)
-        If invoice_id = 0 Then invoice_id = NewInvoice()
+        If invoice_id = 0 Then invoice_id = NewInvoice(CustomerID)
         Dim id As Integer = InsertInvoiceItem(UPCCode, String.Empty, CustomerPriceLevel, tax(0), tax(1), tax(2), tax(3), invoice_item.Cost, invoice_item.UsePromo, invoice_item.description, ReturnReason, invoice_item.AvgCost, Qty, price)
 
         Dim r As Integer = flexGridInvoice.Rows.Count
@@ -517,21 +517,6 @@ Partial Public Class frmInvoiceClassic
             PoleDisplay.Close()
         End If
         Return True
-    End Function
-
-    ''' <summary>
-    ''' Takes the number of a new invoice: an Invoices row that the tender completes.
-    ''' </summary>
-    Private Function NewInvoice() As Integer
-        Dim strSQL As String = "INSERT INTO Invoices (UserID, OrderDate, OrderTime, OnHold, Type, TerminalID, CustomerID, OrderSubTotal, OrderTax, OrderTotal) " & _
-            "VALUES (@UserID, @OrderDate, @OrderDate, 0, N'Sale', @TerminalID, @CustomerID, 0, 0, 0); SELECT SCOPE_IDENTITY()"
-        Dim pars() As SqlParameter = {New SqlParameter("@UserID", My.Settings.RegisterSetup_LastUserID), _
-            New SqlParameter("@OrderDate", DateTime.Now), New SqlParameter("@TerminalID", My.Settings.RegisterSetupTerminalNumber), New SqlParameter("@CustomerID", CustomerID)}
-        ' Offline, the sale is kept in the local copy, where the tender saves it.
-        If My.Settings.Offline Then Return CInt(dbConnection.ExecuteOffline(strSQL.Split(";"c)(0), pars).Rows(0)(0))
-        Dim id As Object = SqlHelper.ExecuteScalar(dbConnection.SqlConn, CommandType.Text, strSQL, pars)
-        CloseConnection()
-        Return CInt(id)
     End Function
 
     ''' <summary>

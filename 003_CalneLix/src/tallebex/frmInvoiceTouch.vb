@@ -608,7 +608,7 @@ Partial Public Class FrmInvoiceTouch
 
         Dim subTotal As Double = Qty * price
         Dim tax() As Double = LineTaxes(invoice_item, subTotal)
-        If invoice_id = 0 Then invoice_id = NewInvoice()
+        If invoice_id = 0 Then invoice_id = NewInvoice(CustomerID)
         Dim id As Integer = InsertInvoiceItem(UPCCode, invoice_item.DepartmentID, tax, invoice_item.Cost, invoice_item.description, Qty, price)
         Dim r As Integer = AddLine(id, UPCCode, invoice_item.description, Qty, price, tax)
         flexGridInvoice(r, "Cost") = invoice_item.Cost
@@ -664,24 +664,11 @@ Partial Public Class FrmInvoiceTouch
     ''' A note, guest seat or modifier under the items: a line with no item and no price.
     ''' </summary>
     Private Sub AddTextLine(ByVal Text As String)
-        If invoice_id = 0 Then invoice_id = NewInvoice()
+        If invoice_id = 0 Then invoice_id = NewInvoice(CustomerID)
         Dim tax(3) As Double
         AddLine(InsertInvoiceItem("", "", tax, 0, Text, 0, 0), "", Text, 0, 0, tax)
         UpdateTotals()
     End Sub
-
-    ''' <summary>
-    ''' Takes the number of a new invoice: an Invoices row that the tender completes.
-    ''' </summary>
-    Private Function NewInvoice() As Integer
-        Dim strSQL As String = "INSERT INTO Invoices (UserID, OrderDate, OrderTime, OnHold, Type, TerminalID, CustomerID, OrderSubTotal, OrderTax, OrderTotal) " & _
-            "VALUES (@UserID, @OrderDate, @OrderDate, 0, N'Sale', @TerminalID, @CustomerID, 0, 0, 0); SELECT SCOPE_IDENTITY()"
-        Dim pars() As SqlParameter = {New SqlParameter("@UserID", My.Settings.RegisterSetup_LastUserID), _
-            New SqlParameter("@OrderDate", DateTime.Now), New SqlParameter("@TerminalID", My.Settings.RegisterSetupTerminalNumber), New SqlParameter("@CustomerID", CustomerID)}
-        ' Offline, the sale is kept in the local copy, where the tender saves it.
-        If My.Settings.Offline Then Return CInt(dbConnection.ExecuteOffline(strSQL.Split(";"c)(0), pars).Rows(0)(0))
-        Return CInt(SqlHelper.ExecuteScalar(My.Settings.POSConnectionString, CommandType.Text, strSQL, pars))
-    End Function
 
     ''' <summary>
     ''' Saves a line of the current invoice and returns its InvoiceDetailID.
