@@ -11,10 +11,25 @@ install() {
   command -v mono >/dev/null || need+=(mono-complete)
   command -v Xvfb >/dev/null || need+=(xvfb)
   [ -e /usr/lib/mono/4.5/Mono.Data.Sqlite.dll ] || need+=(libmono-sqlite4.0-cil)
-  if [ ${#need[@]} -gt 0 ]; then
+  # The printer: a PDF printer from Debian's packages (CUPS, without the network printer finders it recommends).
+  local print=()
+  command -v cupsd >/dev/null || print+=(cups)
+  [ -e /usr/lib/cups/backend/cups-pdf ] || print+=(printer-driver-cups-pdf)
+  if [ $((${#need[@]} + ${#print[@]})) -gt 0 ]; then
     apt-get update -qq
-    DEBIAN_FRONTEND=noninteractive apt-get install -y -qq "${need[@]}" >/dev/null
+    [ ${#need[@]} -eq 0 ] || DEBIAN_FRONTEND=noninteractive apt-get install -y -qq "${need[@]}" >/dev/null
+    [ ${#print[@]} -eq 0 ] || DEBIAN_FRONTEND=noninteractive apt-get install -y -qq --no-install-recommends "${print[@]}" >/dev/null
   fi
+}
+
+# Starts CUPS when it isn't running and adds the PDF printer (printouts land in ~/PDF) as the default when there is none.
+printer() {
+  running() { lpstat -r 2>/dev/null | grep -q "scheduler is running"; }
+  running || /usr/sbin/cupsd
+  for _ in $(seq 50); do running && break; sleep 0.1; done
+  lpstat -d 2>/dev/null | grep -q "destination:" && return
+  lpadmin -p PDF -v cups-pdf:/ -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd -E 2>/dev/null
+  lpadmin -d PDF
 }
 
 build() { dotnet build CalneLix.sln -v q -nologo -clp:NoSummary; }
@@ -23,7 +38,7 @@ display() {
   if [ -z "${DISPLAY:-}" ]; then
     # A display of this run's own: Xvfb picks a free number and writes it to the file.
     local f; f=$(mktemp)
-    Xvfb -displayfd 5 -noreset -screen 0 1366x768x24 5>"$f" >/dev/null 2>&1 &
+    Xvfb -displayfd 5 -noreset -screen 0 1920x1200x24 5>"$f" >/dev/null 2>&1 &
     XVFB_PID=$!
     for _ in $(seq 300); do [ -s "$f" ] && break; sleep 0.1; done
     export DISPLAY=":$(tr -dc 0-9 < "$f")"
@@ -96,9 +111,9 @@ runtests() {
 }
 
 case "${1:-test}" in
-  test) install; build; runtests ;;
+  test) install; printer; build; runtests ;;
   start)
-    install; build; display; documents
+    install; printer; build; display; documents
     case "${2:-CalneLix}" in
       CalneLix) sqlserver; exec mono 003_CalneLix/src/bin/Debug/CalneLix.exe ;;
       DualScreen) exec mono 002_DualScreen/src/bin/Debug/DualScreen.exe ;;

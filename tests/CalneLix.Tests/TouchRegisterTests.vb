@@ -125,6 +125,34 @@ Public Class TouchRegisterTests
     End Sub
 
     <Fact>
+    Public Sub ACashSaleWithoutOPOSPrintsItsReceiptOnThePdfPrinter()
+        CalneLix.My.MySettings.Default.UseOPOS = False
+        CalneLix.My.MySettings.Default.ReceiptSetup_UseReport1 = True
+        CalneLix.My.MySettings.Default.PrinterSetupPrinter1 = "PDF"
+        ' The PDF printer (build.sh) writes into PDF in the home folder that the user's passwd entry names.
+        Dim pdfs = Path.Combine(File.ReadLines("/etc/passwd").Select(Function(l) l.Split(":"c)).First(Function(p) p(0) = Environment.UserName)(5), "PDF")
+        Dim started = Date.Now
+        Dim printed = Function() Directory.Exists(pdfs) AndAlso Directory.GetFiles(pdfs, "*.pdf").Any(Function(p) File.GetLastWriteTime(p) >= started)
+        Dim f = OpenRegister()
+        Scan(f, "T2")
+        Answer(Of frmTender)(Function(t)
+                                 t.cmd5.PerformClick()
+                                 If Not t.txtChange.Visible Then Return False
+                                 t.cmdOK.PerformClick()
+                                 Return True
+                             End Function)
+        ' A printing error's message boxes are closed, so the test fails below instead of waiting on them.
+        Answer(Of Form)(Function(m)
+                            If m.GetType().Name = "MessageBoxForm" Then m.Close()
+                            Return False
+                        End Function)
+        f.cmdTender.PerformClick()
+        f.Close()
+        WaitWhile(Function() Not printed())
+        Assert.True(printed())
+    End Sub
+
+    <Fact>
     Public Sub AHeldOrderIsRecalledWithItsLinesAndOrderType()
         Dim f = OpenRegister()
         Handler(f, "cmdPlus_Click")
@@ -171,7 +199,7 @@ Public Class TouchRegisterTests
         Dim tm As New Timer With {.Interval = 300}
         timers.Add(tm)
         AddHandler tm.Tick, Sub()
-                                For Each frm As Form In Application.OpenForms
+                                For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList()
                                     If TypeOf frm Is T AndAlso frm.Visible AndAlso act(CType(frm, T)) Then
                                         tm.Stop()
                                         Exit For
