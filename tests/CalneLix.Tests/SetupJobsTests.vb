@@ -141,12 +141,15 @@ Public Class SetupJobsTests
         Assert.Equal("Corner Shop", Value("SELECT LocationName FROM LocationInfo"))
         CType(uc.ReceiptSetupBindingSource.Current, DataRowView)("DepartmentSortFrom") = "General"
         Field(uc, "txtCopies1").Text = "2"
-        Field(uc, "Printer1").Text = "Front printer"
+        ' The printer boxes list the installed printers: the PDF printer that build.sh adds.
+        Field(uc, "Printer1").SelectedItem = "PDF"
+        Field(uc, "Printer14").Text = "Invoice printer 4"
         Click(Field(uc, "cmdReceiptSetupUpdate"))
         Assert.Empty(closer.Shown)
         Assert.Equal("General", Value("SELECT DepartmentSortFrom FROM ReceiptSetup WHERE ReportID = 1"))
         Assert.Equal(2, CInt(CalneLix.My.MySettings.Default.ReceiptSetup_Copies1))
-        Assert.Equal("Front printer", CalneLix.My.MySettings.Default.PrinterSetupPrinter1)
+        Assert.Equal("PDF", CalneLix.My.MySettings.Default.PrinterSetupPrinter1)
+        Assert.Equal("Invoice printer 4", CalneLix.My.MySettings.Default.PrinterSetupPrinter14)
     End Sub
 
     <Fact>
