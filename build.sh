@@ -55,7 +55,8 @@ runone() {
   HOME=$home documents
   rm -f "$out"
   # The results are judged from the XML: Mono's WinForms finalizers may fail as the runner exits, after it wrote it.
-  HOME=$home mono "$runner" "$dll" -noshadow -noappdomain -xml "$out" ${3:+-class "$3"} || true
+  # A class whose dialog never answers is stopped after 10 minutes and counts as failed.
+  HOME=$home timeout 600 mono "$runner" "$dll" -noshadow -noappdomain -xml "$out" ${3:+-class "$3"} || true
   rm -rf "$home"
   if [ ! -s "$out" ]; then echo "$(basename "$out"): no results"; p=0; f=1; return 1; fi
   read -r p f < <(python3 -c "import sys,xml.etree.ElementTree as E;a=E.parse(sys.argv[1]).getroot().find('assembly');g=lambda k:int(a.get(k) or 0) if a is not None else 0;print(g('passed'),g('failed')+g('errors'))" "$out")

@@ -28,7 +28,15 @@ Public Class frmError
     Public Sub CloseForm()
         Me.Close()
     End Sub
+    ''' <summary>The band closes with the backdrop, so the next prompt gets a new one.</summary>
+    Private Sub frmError_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        frmError2.Dispose()
+    End Sub
     Private Sub frmError_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' The band is shown once the dialog's modal loop runs, which leaves forms shown before it disabled.
+        BeginInvoke(New MethodInvoker(AddressOf ShowBand))
+    End Sub
+    Private Sub ShowBand()
         With frmError2
             AddHandler .Load, AddressOf form2_Load
 
@@ -36,6 +44,7 @@ Public Class frmError
             .ShowInTaskbar = False
             .mainform = Me
             .Show(Me)
+            frmError_SizeOrLocationChanged(Me, EventArgs.Empty)
             .TopMost = True
             .Focus()
         End With

@@ -19,13 +19,13 @@ Public Class frmError2
 
     ''' <summary>
     ''' KeyPreview routes these keys here from any control. They act even when the matching button
-    ''' is hidden.
+    ''' is hidden. Escape answers No, as on the backdrop.
     ''' </summary>
     Private Sub frmError2_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = Keys.F1 Then
             e.SuppressKeyPress = True
             cmdyes_Click(sender, e)
-        ElseIf e.KeyCode = Keys.F2 Then
+        ElseIf e.KeyCode = Keys.F2 OrElse e.KeyCode = Keys.Escape Then
             e.SuppressKeyPress = True
             cmdNo_Click(sender, e)
         ElseIf e.KeyCode = Keys.F12 Then

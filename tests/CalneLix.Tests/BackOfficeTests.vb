@@ -60,18 +60,38 @@ Public Class BackOfficeTests
     End Sub
 
     ''' <summary>Answers the modal dialog of type T once act returns True, while the code waits on it.</summary>
-    Private Shared Sub Answer(Of T As Form)(act As Func(Of T, Boolean))
-        Dim tm As New Timer With {.Interval = 200}
-        AddHandler tm.Tick, Sub()
-                                For Each frm In Application.OpenForms.OfType(Of T)().ToList()
-                                    If frm.Visible AndAlso act(frm) Then
-                                        tm.Stop()
-                                        tm.Dispose()
-                                        Exit For
-                                    End If
-                                Next
-                            End Sub
-        tm.Start()
+    ''' <summary>
+    ''' A user's delete asked twice in one run: each question shows its text on a new band, and the button
+    ''' clicked there is the answer the screen gets (No keeps the user, Yes terminates it).
+    ''' </summary>
+    <Fact>
+    Public Sub EachDeleteQuestionTakesTheButtonClickedOnItsBand()
+        Dim id = CInt(db.Scalar("INSERT INTO Users (Name, Password, Level, Terminated, Locked, AttemptLogin) VALUES ('Asked', 'x', '3', 0, 0, 0); SELECT SCOPE_IDENTITY()"))
+        Using host As New Form, uc As New CalneLix.ucUsers With {.mainform = New CalneLix.MainScreen}
+            host.Controls.Add(uc)
+            host.Show()
+            uc.Shown()
+            For Each clicked In {"cmdNo", "cmdyes"}
+                Dim asked As String = Nothing
+                Dim giveUp = Date.Now.AddSeconds(10)
+                Answer(Of CalneLix.frmError)(Function(f)
+                                                 Dim band = Application.OpenForms.OfType(Of CalneLix.frmError2)().FirstOrDefault(Function(b) b.Visible AndAlso b.mainform Is f)
+                                                 If band Is Nothing Then
+                                                     ' A band that never shows fails the test instead of leaving it waiting.
+                                                     If Date.Now < giveUp Then Return False
+                                                     f.Close()
+                                                     Return True
+                                                 End If
+                                                 asked = band.lblMessage.Text
+                                                 CType(band.Controls.Find(clicked, True)(0), Button).PerformClick()
+                                                 Return True
+                                             End Function)
+                uc.UsersBindingSource.Position = uc.UsersBindingSource.Find("IDNumber", id)
+                Click(uc.MetroNavigation1, "NavDel")
+                Assert.Equal("Are you sure you want to delete record", asked)
+                Assert.Equal(clicked = "cmdyes", CBool(db.Scalar("SELECT Terminated FROM Users WHERE IDNumber = @id", New SqlParameter("@id", id))))
+            Next
+        End Using
     End Sub
 
     <Fact>

@@ -14,4 +14,19 @@ Module TestUi
             Threading.Thread.Sleep(10)
         Next
     End Sub
+
+    ''' <summary>Runs act on a shown form of type T from a timer until act returns True, as a user answers a dialog.</summary>
+    Sub Answer(Of T As Form)(act As Func(Of T, Boolean))
+        Dim tm As New Timer With {.Interval = 200}
+        AddHandler tm.Tick, Sub()
+                                For Each frm In Application.OpenForms.OfType(Of T)().ToList()
+                                    If frm.Visible AndAlso act(frm) Then
+                                        tm.Stop()
+                                        tm.Dispose()
+                                        Exit For
+                                    End If
+                                Next
+                            End Sub
+        tm.Start()
+    End Sub
 End Module
