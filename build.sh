@@ -100,7 +100,10 @@ case "${1:-test}" in
   start)
     install; build; display; documents
     case "${2:-CalneLix}" in
-      CalneLix) sqlserver; exec mono 003_CalneLix/src/bin/Debug/CalneLix.exe ;;
+      CalneLix) sqlserver
+        # The D&H XML stand-in on 127.0.0.1:8090, where DandHXMLUrl points, unless something listens there already.
+        (exec 3<>/dev/tcp/127.0.0.1/8090) 2>/dev/null || { mono stubs/DandH/bin/Debug/DandH.exe 8090 .data/dandh >/dev/null 2>&1 & }
+        exec mono 003_CalneLix/src/bin/Debug/CalneLix.exe ;;
       DualScreen) exec mono 002_DualScreen/src/bin/Debug/DualScreen.exe ;;
       updater) shift 2; exec mono 003_CalneLix/src/bin/Debug/updater.exe "$@" ;;
       *) echo "unknown program: $2" >&2; exit 2 ;;

@@ -202,7 +202,7 @@ Public Class ucDandH_Main
             ''"Send the XML to DandH to Receive the Order - Start
             Dim obj As Object
             ' The XML is sent as the xmlDoc form field, the same way as the availability request.
-            obj = GetResponseString("https://www.dandh.com/dhXML/xmlDispatch", String.Format("xmlDoc={0}", postString))
+            obj = GetResponseString(My.Settings.DandHXMLUrl, String.Format("xmlDoc={0}", postString))
             ' The raw reply is shown as is. The order is saved locally only when the reply
             ' contains "success", matched case-sensitively.
             xy.ShowError(obj, "Response")
@@ -265,7 +265,7 @@ Public Class ucDandH_Main
             postString &= "</XMLFORMPOST>" & vbCrLf
 
             ''"Send the XML to DandH to Recieve the Order - Start
-            obj = GetResponseString("https://www.dandh.com/dhXML/xmlDispatch", String.Format("xmlDoc={0}", postString))
+            obj = GetResponseString(My.Settings.DandHXMLUrl, String.Format("xmlDoc={0}", postString))
             ''"Send the XML to DandH to Recieve the Order - End
             Availability = obj
         Catch ex As Exception

@@ -362,6 +362,18 @@ Namespace My
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8090/dhXML/xmlDispatch")>  _
+        Public Property DandHXMLUrl() As String
+            Get
+                Return CType(Me("DandHXMLUrl"),String)
+            End Get
+            Set
+                Me("DandHXMLUrl") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
         Public Property DineIn() As Boolean
             Get
