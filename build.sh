@@ -70,7 +70,8 @@ runone() {
   HOME=$home documents
   rm -f "$out"
   # The results are judged from the XML: Mono's WinForms finalizers may fail as the runner exits, after it wrote it.
-  HOME=$home mono "$runner" "$dll" -noshadow -noappdomain -xml "$out" ${3:+-class "$3"} || true
+  # A class whose dialog never answers is stopped after 10 minutes and counts as failed.
+  HOME=$home timeout 600 mono "$runner" "$dll" -noshadow -noappdomain -xml "$out" ${3:+-class "$3"} || true
   rm -rf "$home"
   if [ ! -s "$out" ]; then echo "$(basename "$out"): no results"; p=0; f=1; return 1; fi
   read -r p f < <(python3 -c "import sys,xml.etree.ElementTree as E;a=E.parse(sys.argv[1]).getroot().find('assembly');g=lambda k:int(a.get(k) or 0) if a is not None else 0;print(g('passed'),g('failed')+g('errors'))" "$out")
@@ -115,7 +116,10 @@ case "${1:-test}" in
   start)
     install; printer; build; display; documents
     case "${2:-CalneLix}" in
-      CalneLix) sqlserver; exec mono 003_CalneLix/src/bin/Debug/CalneLix.exe ;;
+      CalneLix) sqlserver
+        # The D&H XML stand-in on 127.0.0.1:8090, where DandHXMLUrl points, unless something listens there already.
+        (exec 3<>/dev/tcp/127.0.0.1/8090) 2>/dev/null || { mono stubs/DandH/bin/Debug/DandH.exe 8090 .data/dandh >/dev/null 2>&1 & }
+        exec mono 003_CalneLix/src/bin/Debug/CalneLix.exe ;;
       DualScreen) exec mono 002_DualScreen/src/bin/Debug/DualScreen.exe ;;
       updater) shift 2; exec mono 003_CalneLix/src/bin/Debug/updater.exe "$@" ;;
       *) echo "unknown program: $2" >&2; exit 2 ;;
