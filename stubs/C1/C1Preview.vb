@@ -77,7 +77,7 @@ Namespace C1.Win.C1Preview
         Private _cols As Integer = 1
         Friend PageTexts As New List(Of String())
 
-        Public Event StartPageChanged As EventHandler
+        Friend Event StartPageChanged As EventHandler
 
         Public Sub New()
             AutoScroll = True
@@ -200,7 +200,6 @@ Namespace C1.Win.C1Preview
         Public ReadOnly Reflow As New ToolStripButton("Reflow")
         Public Property ToolTipFileOpen As String
         Public Property ToolTipFileSave As String
-        Public Property ToolTipPrint As String
         Public Property ToolTipPageSetup As String
         Public Property ToolTipReflow As String
 
@@ -273,7 +272,6 @@ Namespace C1.Win.C1Preview
         Public ReadOnly Hand As New ToolStripButton("Hand") With {.CheckOnClick = True}
         Public ReadOnly SelectText As New ToolStripButton("Select") With {.CheckOnClick = True}
         Public ReadOnly Find As New ToolStripButton("Find")
-        Public Property ToolTipToolHand As String
         Public Property ToolTipToolTextSelect As String
         Public Property ToolTipFind As String
 

@@ -1069,22 +1069,18 @@ Namespace C1.Win.C1TrueDBGrid
 
         Public Sub New(lastRow As Integer, lastCol As Integer)
             Me.LastRow = lastRow
-            Me.LastCol = lastCol
         End Sub
 
         Public ReadOnly Property LastRow As Integer
-        Public ReadOnly Property LastCol As Integer
     End Class
 
     Public Class ColEventArgs
         Inherits EventArgs
 
         Public Sub New(colIndex As Integer, column As C1DisplayColumn)
-            Me.ColIndex = colIndex
             Me.Column = column
         End Sub
 
-        Public ReadOnly Property ColIndex As Integer
         Public ReadOnly Property Column As C1DisplayColumn
         Public Property Cancel As Boolean
     End Class

@@ -59,7 +59,6 @@ Namespace DevExpress.LookAndFeel
         Public Property SkinName As String = ""
         Public Property UseDefaultLookAndFeel As Boolean = True
         Public Property Style As LookAndFeelStyle = LookAndFeelStyle.Skin
-        Public Property UseWindowsXPTheme As Boolean
     End Class
 
     Public NotInheritable Class LookAndFeelHelper
@@ -102,8 +101,6 @@ Namespace DevExpress.XtraWaitForm
         Public Overridable Sub SetCaption(ByVal caption As String)
         End Sub
         Public Overridable Sub SetDescription(ByVal description As String)
-        End Sub
-        Public Overridable Sub ProcessCommand(ByVal cmd As [Enum], ByVal arg As Object)
         End Sub
     End Class
 

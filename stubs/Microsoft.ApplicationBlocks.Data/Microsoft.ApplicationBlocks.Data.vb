@@ -3,7 +3,7 @@ Imports System.Data.SqlClient
 
 Namespace Microsoft.ApplicationBlocks.Data
 
-    ''' <summary>Runs one command on a connection string, an open or closed connection, or a transaction.</summary>
+    ''' <summary>Runs one command on a connection string or an open or closed connection.</summary>
     Public NotInheritable Class SqlHelper
         Private Sub New()
         End Sub
@@ -15,11 +15,7 @@ Namespace Microsoft.ApplicationBlocks.Data
         End Function
 
         Public Shared Function ExecuteNonQuery(connection As SqlConnection, commandType As CommandType, commandText As String, ParamArray commandParameters As SqlParameter()) As Integer
-            Return Run(connection, Nothing, commandType, commandText, commandParameters, Function(cmd) cmd.ExecuteNonQuery())
-        End Function
-
-        Public Shared Function ExecuteNonQuery(transaction As SqlTransaction, commandType As CommandType, commandText As String, ParamArray commandParameters As SqlParameter()) As Integer
-            Return Run(transaction.Connection, transaction, commandType, commandText, commandParameters, Function(cmd) cmd.ExecuteNonQuery())
+            Return Run(connection, commandType, commandText, commandParameters, Function(cmd) cmd.ExecuteNonQuery())
         End Function
 
         Public Shared Function ExecuteDataset(connectionString As String, commandType As CommandType, commandText As String, ParamArray commandParameters As SqlParameter()) As DataSet
@@ -29,11 +25,7 @@ Namespace Microsoft.ApplicationBlocks.Data
         End Function
 
         Public Shared Function ExecuteDataset(connection As SqlConnection, commandType As CommandType, commandText As String, ParamArray commandParameters As SqlParameter()) As DataSet
-            Return Run(connection, Nothing, commandType, commandText, commandParameters, AddressOf Fill)
-        End Function
-
-        Public Shared Function ExecuteDataset(transaction As SqlTransaction, commandType As CommandType, commandText As String, ParamArray commandParameters As SqlParameter()) As DataSet
-            Return Run(transaction.Connection, transaction, commandType, commandText, commandParameters, AddressOf Fill)
+            Return Run(connection, commandType, commandText, commandParameters, AddressOf Fill)
         End Function
 
         Public Shared Function ExecuteScalar(connectionString As String, commandType As CommandType, commandText As String, ParamArray commandParameters As SqlParameter()) As Object
@@ -43,29 +35,14 @@ Namespace Microsoft.ApplicationBlocks.Data
         End Function
 
         Public Shared Function ExecuteScalar(connection As SqlConnection, commandType As CommandType, commandText As String, ParamArray commandParameters As SqlParameter()) As Object
-            Return Run(connection, Nothing, commandType, commandText, commandParameters, Function(cmd) cmd.ExecuteScalar())
-        End Function
-
-        Public Shared Function ExecuteScalar(transaction As SqlTransaction, commandType As CommandType, commandText As String, ParamArray commandParameters As SqlParameter()) As Object
-            Return Run(transaction.Connection, transaction, commandType, commandText, commandParameters, Function(cmd) cmd.ExecuteScalar())
-        End Function
-
-        ''' <summary>The reader owns the connection it opened: closing the reader closes it.</summary>
-        Public Shared Function ExecuteReader(connectionString As String, commandType As CommandType, commandText As String, ParamArray commandParameters As SqlParameter()) As SqlDataReader
-            Dim connection As New SqlConnection(connectionString)
-            Try
-                Return ExecuteReader(connection, commandType, commandText, commandParameters)
-            Catch
-                connection.Dispose()
-                Throw
-            End Try
+            Return Run(connection, commandType, commandText, commandParameters, Function(cmd) cmd.ExecuteScalar())
         End Function
 
         Public Shared Function ExecuteReader(connection As SqlConnection, commandType As CommandType, commandText As String, ParamArray commandParameters As SqlParameter()) As SqlDataReader
             Dim opened = connection.State <> ConnectionState.Open
             If opened Then connection.Open()
             Try
-                Using cmd = Prepare(connection, Nothing, commandType, commandText, commandParameters)
+                Using cmd = Prepare(connection, commandType, commandText, commandParameters)
                     Dim reader = cmd.ExecuteReader(If(opened, CommandBehavior.CloseConnection, CommandBehavior.Default))
                     cmd.Parameters.Clear()
                     Return reader
@@ -74,14 +51,6 @@ Namespace Microsoft.ApplicationBlocks.Data
                 If opened Then connection.Close()
                 Throw
             End Try
-        End Function
-
-        Public Shared Function ExecuteReader(transaction As SqlTransaction, commandType As CommandType, commandText As String, ParamArray commandParameters As SqlParameter()) As SqlDataReader
-            Using cmd = Prepare(transaction.Connection, transaction, commandType, commandText, commandParameters)
-                Dim reader = cmd.ExecuteReader()
-                cmd.Parameters.Clear()
-                Return reader
-            End Using
         End Function
 
         Private Shared Function Fill(cmd As SqlCommand) As DataSet
@@ -94,12 +63,12 @@ Namespace Microsoft.ApplicationBlocks.Data
 
         ''' <summary>Opens a closed connection for the one command and closes it again afterwards. Commands
         ''' on one connection from several threads (the program's background workers share one) take turns.</summary>
-        Private Shared Function Run(Of T)(connection As SqlConnection, transaction As SqlTransaction, commandType As CommandType, commandText As String, commandParameters As SqlParameter(), work As Func(Of SqlCommand, T)) As T
+        Private Shared Function Run(Of T)(connection As SqlConnection, commandType As CommandType, commandText As String, commandParameters As SqlParameter(), work As Func(Of SqlCommand, T)) As T
             SyncLock connection
                 Dim opened = connection.State <> ConnectionState.Open
                 If opened Then connection.Open()
                 Try
-                    Using cmd = Prepare(connection, transaction, commandType, commandText, commandParameters)
+                    Using cmd = Prepare(connection, commandType, commandText, commandParameters)
                         Dim result = work(cmd)
                         cmd.Parameters.Clear()
                         Return result
@@ -111,8 +80,8 @@ Namespace Microsoft.ApplicationBlocks.Data
         End Function
 
         ''' <summary>A command with its parameters; a parameter left Nothing is sent as NULL.</summary>
-        Private Shared Function Prepare(connection As SqlConnection, transaction As SqlTransaction, commandType As CommandType, commandText As String, commandParameters As SqlParameter()) As SqlCommand
-            Dim cmd As New SqlCommand(commandText, connection, transaction) With {.CommandType = commandType}
+        Private Shared Function Prepare(connection As SqlConnection, commandType As CommandType, commandText As String, commandParameters As SqlParameter()) As SqlCommand
+            Dim cmd As New SqlCommand(commandText, connection) With {.CommandType = commandType}
             If commandParameters IsNot Nothing Then
                 For Each p In commandParameters
                     If p Is Nothing Then Continue For

@@ -81,14 +81,11 @@ Namespace Microsoft.PointOfService
         End Sub
     End Class
 
-    ' The drawer opens when told and stays open until closed by hand.
+    ' No drawer is attached here: OpenDrawer has nothing to open.
     Public Class CashDrawer
         Inherits PosCommon
 
-        Public ReadOnly Property DrawerOpened As Boolean
-
         Public Sub OpenDrawer()
-            _DrawerOpened = True
         End Sub
     End Class
 

@@ -40,10 +40,9 @@ End Namespace
 
 Namespace OPOSDRWLib
 
-    ' The drawer opens when told and stays open until closed by hand.
+    ' No drawer is attached here: OpenDrawer has nothing to open.
     Public Class OPOSDRW
         Public Property DeviceEnabled As Boolean
-        Public ReadOnly Property DrawerOpened As Boolean
 
         Public Function Open(ByVal deviceName As String) As Integer
             Return 0
@@ -54,7 +53,6 @@ Namespace OPOSDRWLib
         End Function
 
         Public Function OpenDrawer() As Integer
-            _DrawerOpened = True
             Return 0
         End Function
 

@@ -177,10 +177,6 @@ Public Class Engine
                     Return New Outcome
                 Case "CREATE", "ALTER", "DROP"
                     _schema = Nothing
-                    If t(a).Upper = "ALTER" AndAlso nextWord = "TABLE" Then
-                        tr.AlterTable(t, a, b).ForEach(AddressOf Exec)
-                        Return New Outcome
-                    End If
                     Select Case If(t(a).Upper = "CREATE", nextWord, "")
                         Case "TABLE" : Exec(tr.CreateTable(t, a, b)) : Return New Outcome
                         Case "DATABASE"

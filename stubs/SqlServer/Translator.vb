@@ -226,8 +226,7 @@ Friend Class Translator
                 If u = "CASE" Then caseDepth += 1
                 If u = "END" AndAlso caseDepth > 0 Then
                     caseDepth -= 1
-                ElseIf StartWords.Contains(u) AndAlso caseDepth = 0 AndAlso Not Continues(first, u, prev, sawSet, sawRows) AndAlso
-                    Not (first = "ALTER" AndAlso t(NextSig(t, i + 1, b)).Is("COLUMN", "CONSTRAINT")) Then
+                ElseIf StartWords.Contains(u) AndAlso caseDepth = 0 AndAlso Not Continues(first, u, prev, sawSet, sawRows) Then
                     Return i
                 End If
                 If u = "SET" Then sawSet = True
@@ -346,7 +345,6 @@ Friend Class Translator
                     Case "@@SPID" : Return New Piece("51", t, False)
                     Case "@@VERSION" : Return New Piece("'Microsoft SQL Server stand-in on SQLite'", t, True)
                     Case "@@SERVERNAME" : Return New Piece("'localhost'", t, True)
-                    Case "CURRENT_TIMESTAMP" : Return New Piece("datetime('now','localtime')", t, False)
                 End Select
                 If t.Text.StartsWith("@@") Then Return New Piece("NULL", t, False)
                 Return New Piece(t.Text, t, Not Keywords.Contains(t.Upper) AndAlso _engine.IsTextColumn(t.Text))
@@ -397,11 +395,8 @@ Friend Class Translator
         Dim r = Args(a, b)
         Dim s1 = False, s2 = False
         Select Case upper
-            Case "GETDATE", "SYSDATETIME" : Return "datetime('now','localtime')"
-            Case "GETUTCDATE" : Return "datetime('now')"
+            Case "GETDATE" : Return "datetime('now','localtime')"
             Case "SCOPE_IDENTITY" : Return "last_insert_rowid()"
-            Case "NEWID" : stringy = True : Return "upper(hex(randomblob(4))||'-'||hex(randomblob(2))||'-'||hex(randomblob(2))||'-'||hex(randomblob(2))||'-'||hex(randomblob(6)))"
-            Case "DB_NAME" : stringy = True : Return Lit(_engine.Database)
             Case "ISNULL"
                 Dim x = Arg(r(0), s1), y = Arg(r(1), s2)
                 stringy = s1 OrElse s2
@@ -410,14 +405,9 @@ Friend Class Translator
             Case "SUBSTRING" : stringy = True : Return "substr(" & Arg(r(0)) & ", " & Arg(r(1)) & ", " & Arg(r(2)) & ")"
             Case "LEFT" : stringy = True : Return "substr(" & Arg(r(0)) & ", 1, " & Arg(r(1)) & ")"
             Case "RIGHT" : stringy = True : Return "substr(" & Arg(r(0)) & ", -(" & Arg(r(1)) & "))"
-            Case "CHARINDEX"
-                If r.Count = 2 Then Return "instr(" & Arg(r(1)) & ", " & Arg(r(0)) & ")"
-                Dim s = Arg(r(1)), f = Arg(r(0)), st = Arg(r(2))
-                Return "(CASE WHEN instr(substr(" & s & ", " & st & "), " & f & ") > 0 THEN instr(substr(" & s & ", " & st & "), " & f & ") + (" & st & ") - 1 ELSE 0 END)"
             Case "YEAR", "MONTH", "DAY" : Return DatePart(upper.ToLowerInvariant(), Arg(r(0)))
             Case "DATEPART" : Return DatePart(Part(r(0)), Arg(r(1)))
             Case "DATEADD" : Return DateAdd(Part(r(0)), Arg(r(1)), Arg(r(2)))
-            Case "DATEDIFF" : Return DateDiff(Part(r(0)), Arg(r(1)), Arg(r(2)))
             Case "CONVERT"
                 Dim type = Raw(r(0))
                 stringy = IsCharType(type)
@@ -432,18 +422,10 @@ Friend Class Translator
                 Dim type = Raw({asAt + 1, b})
                 stringy = IsCharType(type)
                 Return ConvertTo(type, Level(a, asAt, s1).Trim(), Nothing)
-            Case "OBJECT_ID" : Return "(SELECT rowid FROM sqlite_master WHERE name = " & Lit(BareName(r(0))) & " COLLATE NOCASE)"
-            Case "COL_LENGTH" : Return "(SELECT 1 FROM pragma_table_info(" & Lit(BareName(r(0))) & ") WHERE name = " & Lit(BareName(r(1))) & " COLLATE NOCASE)"
         End Select
         Dim inner = Level(a, b, s1)
         stringy = StringFunctions.Contains(upper) OrElse (s1 AndAlso {"COALESCE", "MAX", "MIN", "IFNULL", "NULLIF"}.Contains(upper))
         Return name & "(" & inner & ")"
-    End Function
-
-    ''' <summary>The table or column named by a literal such as N'[dbo].[KDS]'.</summary>
-    Private Function BareName(r As Integer()) As String
-        Dim s = Raw(r).Replace("[", "").Replace("]", "")
-        Return s.Substring(s.LastIndexOf("."c) + 1)
     End Function
 
     Private Function Part(r As Integer()) As String
@@ -475,22 +457,6 @@ Friend Class Translator
             Case "week" : Return "datetime(" & d & ", ((" & n & ") * 7) || ' days')"
         End Select
         Return "datetime(" & d & ", (" & n & ") || ' days')"
-    End Function
-
-    ''' <summary>DATEDIFF counts the boundaries crossed, as SQL Server does.</summary>
-    Private Shared Function DateDiff(part As String, a As String, b As String) As String
-        Dim cut = Function(f As String, x As String) "julianday(strftime('" & f & "', " & x & "))"
-        Select Case part
-            Case "year" : Return "(" & DatePart("year", b) & " - " & DatePart("year", a) & ")"
-            Case "month", "quarter"
-                Dim months = "((" & DatePart("year", b) & " - " & DatePart("year", a) & ") * 12 + " & DatePart("month", b) & " - " & DatePart("month", a) & ")"
-                Return If(part = "month", months, "(" & DatePart("quarter", b) & " - " & DatePart("quarter", a) & " + 4 * (" & DatePart("year", b) & " - " & DatePart("year", a) & "))")
-            Case "week" : Return "CAST(round((julianday(date(" & b & ", 'weekday 0')) - julianday(date(" & a & ", 'weekday 0'))) / 7) AS INTEGER)"
-            Case "hour" : Return "CAST(round((" & cut("%Y-%m-%d %H:00:00", b) & " - " & cut("%Y-%m-%d %H:00:00", a) & ") * 24) AS INTEGER)"
-            Case "minute" : Return "CAST(round((" & cut("%Y-%m-%d %H:%M:00", b) & " - " & cut("%Y-%m-%d %H:%M:00", a) & ") * 1440) AS INTEGER)"
-            Case "second" : Return "CAST(round((" & cut("%Y-%m-%d %H:%M:%S", b) & " - " & cut("%Y-%m-%d %H:%M:%S", a) & ") * 86400) AS INTEGER)"
-        End Select
-        Return "CAST(round(julianday(date(" & b & ")) - julianday(date(" & a & "))) AS INTEGER)"
     End Function
 
     Private Shared Function IsCharType(type As String) As Boolean
@@ -712,26 +678,6 @@ Friend Class Translator
         Dim columns = Enumerable.Range(i + 1, Match(_t, i) - i - 1).Where(Function(k) _t(k).Ident IsNot Nothing AndAlso Not _t(k).Is("ASC", "DESC")).Select(Function(k) _t(k).Text).ToList()
         If identity IsNot Nothing AndAlso columns.Count = 1 AndAlso columns(0).Equals(identity, StringComparison.OrdinalIgnoreCase) Then Return Nothing
         Return If(kind = "PRIMARY" AndAlso identity Is Nothing, "PRIMARY KEY (", "UNIQUE (") & String.Join(", ", columns.Select(AddressOf Q)) & ")"
-    End Function
-
-    ''' <summary>ALTER TABLE: ADD columns and DROP COLUMN; constraints and column type changes have nothing to change in SQLite.</summary>
-    Public Function AlterTable(t As List(Of Token), a As Integer, b As Integer) As List(Of String)
-        _t = t
-        Dim result As New List(Of String)
-        Dim i = NextSig(t, NextSig(t, a + 1, b) + 1, b)
-        Dim table = Q(t(i).Text)
-        i = NextSig(t, i + 1, b)
-        If t(i).Upper = "ADD" Then
-            For Each r In Args(i + 1, b)
-                Dim f = NextSig(t, r(0), r(1))
-                If Not t(f).Is("CONSTRAINT", "PRIMARY", "UNIQUE", "FOREIGN", "CHECK", "DEFAULT") Then result.Add("ALTER TABLE " & table & " ADD COLUMN " & ColumnDef(r, Nothing))
-            Next
-        ElseIf t(i).Upper = "DROP" AndAlso t(NextSig(t, i + 1, b)).Upper = "COLUMN" Then
-            For Each r In Args(NextSig(t, i + 1, b) + 1, b)
-                result.Add("ALTER TABLE " & table & " DROP COLUMN " & Q(t(NextSig(t, r(0), r(1))).Text))
-            Next
-        End If
-        Return result
     End Function
 
     ''' <summary>CREATE INDEX without the SQL Server storage options.</summary>

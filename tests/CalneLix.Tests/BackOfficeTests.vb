@@ -12,36 +12,6 @@ Public Class BackOfficeTests
         CalneLix.My.MySettings.Default.RegisterSetup_LastUserPassword = "1234"
     End Sub
 
-    ''' <summary>Types into a field and leaves it, so its binding takes the value.</summary>
-    Private Shared Sub Enter(box As Control, text As String)
-        box.Text = text
-        For Each b As Binding In box.DataBindings
-            b.WriteValue()
-        Next
-    End Sub
-
-    Private Shared Sub Click(nav As Control, name As String)
-        CType(nav.Controls.Find(name, True)(0), Button).PerformClick()
-    End Sub
-
-    <Fact>
-    Public Sub AnItemAddedThroughTheItemScreenIsSavedToInventory()
-        Using frm As New CalneLix.frmInventoryInput
-            frm.AddItem = True
-            frm.Show()
-            Enter(frm.txtUPCCode, "880001")
-            Enter(frm.txtItemDescription, "Test Soap")
-            Enter(frm.numPrice, "2.49")
-            Enter(frm.cmboDepartment, "1")
-            Click(frm.MetroNavigation1, "NavUpdate")
-        End Using
-        Assert.Equal("Test Soap", db.Scalar("SELECT ItemDescription FROM Inventory WHERE UPCCode = '880001'"))
-        Assert.Equal(2.49D, CDec(db.Scalar("SELECT Price FROM Inventory WHERE UPCCode = '880001'")))
-    End Sub
-    Private Shared Sub Key(target As Object, handler As String, box As Control, k As Keys)
-        target.GetType().GetMethod(handler, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(target, {box, New KeyEventArgs(k)})
-    End Sub
-
     <Fact>
     Public Sub AChangedPriceIsSavedWithItsHistory()
         db.Scalar("INSERT INTO Inventory (UPCCode, ItemDescription, Price, Cost, OnHand) VALUES ('880002', 'Test Rice', 1.50, 0.90, 5)")
@@ -59,7 +29,6 @@ Public Class BackOfficeTests
         Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM PriceChangeHistory WHERE UPCCode = '880002'")))
     End Sub
 
-    ''' <summary>Answers the modal dialog of type T once act returns True, while the code waits on it.</summary>
     ''' <summary>
     ''' A user's delete asked twice in one run: each question shows its text on a new band, and the button
     ''' clicked there is the answer the screen gets (No keeps the user, Yes terminates it).

@@ -14,7 +14,6 @@ Public Class CardPaymentsTests
     Private ReadOnly db As Database
     Private ReadOnly saved As New Dictionary(Of String, Object)
     Private ReadOnly openBefore As New List(Of Form)
-    Private Const Swipe As String = "%B4111111111111111^TESTER/PAT^2512101000000000?;4111111111111111=25121010000000000000?"
     Private Const Track2 As String = "4111111111111111=25121010000000000000"
 
     Public Sub New(db As Database)

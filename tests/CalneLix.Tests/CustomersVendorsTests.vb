@@ -12,7 +12,6 @@ Imports Xunit
 Public Class CustomersVendorsTests
     Implements IDisposable
     Private ReadOnly db As Database
-    Private ReadOnly hosts As New List(Of Form)
     Private ReadOnly closer As New DialogCloser()
 
     Public Sub New(db As Database)
@@ -23,21 +22,7 @@ Public Class CustomersVendorsTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         closer.Dispose()
-        For Each f In hosts
-            f.Dispose()
-        Next
     End Sub
-
-    ''' <summary>Shows a panel filling a form, as ShowModalPanel does, with the main screen set.</summary>
-    Private Function Host(Of T As Control)(uc As T) As T
-        Dim f As New Form With {.Size = New Size(1280, 900)}
-        hosts.Add(f)
-        uc.Dock = DockStyle.Fill
-        f.Controls.Add(uc)
-        f.Show()
-        Application.DoEvents()
-        Return uc
-    End Function
 
     ''' <summary>Runs a handler of the screen the way its control's event does.</summary>
     Private Shared Sub Handle(target As Object, name As String, Optional e As EventArgs = Nothing)

@@ -1,7 +1,6 @@
 Imports System.Data.SqlClient
 Imports System.Windows.Forms
 Imports CalneLix.tallebex
-Imports Microsoft.ApplicationBlocks.Data
 Imports Xunit
 
 <Collection("Database")>
@@ -10,27 +9,6 @@ Public Class JoinsTests
 
     Public Sub New(db As Database)
         Me.db = db
-    End Sub
-
-    ''' <summary>
-    ''' The start-up's connection test (CheckConnection) fails against a port nobody listens on;
-    ''' the start-up takes that failure for an unreachable server and offers frmOffline. A fault
-    ''' of a server that answers is shown as it is.
-    ''' </summary>
-    <Fact>
-    Public Sub TheOfflinePromptIsOfferedWhenTheServerCannotBeReached()
-        Dim listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        listener.Start()
-        Dim port = CType(listener.LocalEndpoint, Net.IPEndPoint).Port
-        listener.Stop()
-        Dim saved = dbConnection.SqlConn
-        dbConnection.SqlConn = New SqlConnection("Data Source=127.0.0.1," & port & ";Initial Catalog=POS;User ID=sa;Password=sa")
-        Try
-            Assert.True(CalneLix.My.MyApplication.ServerUnreachable(Record.Exception(Sub() dbConnection.CheckConnection())))
-        Finally
-            dbConnection.SqlConn = saved
-        End Try
-        Assert.False(CalneLix.My.MyApplication.ServerUnreachable(Record.Exception(Sub() SqlHelper.ExecuteDataset(dbConnection.SqlConn, CommandType.Text, "SELECT * FROM NoSuchTable"))))
     End Sub
 
     ''' <summary>

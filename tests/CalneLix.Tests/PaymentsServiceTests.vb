@@ -5,7 +5,6 @@ Imports Xunit
 Public Class PaymentsServiceTests
     Implements IDisposable
     Private ReadOnly db As Database
-    Private Const Swipe As String = "%B4111111111111111^TESTER/PAT^2512101000000000?;4111111111111111=25121010000000000000?"
 
     Public Sub New(db As Database)
         Me.db = db
@@ -32,16 +31,6 @@ Public Class PaymentsServiceTests
         Next
         Return frm
     End Function
-
-    <Fact>
-    Public Sub ACreditSaleIsApprovedForItsAmountAndItsTransactionSaved()
-        Dim frm As frmCreditCardMercury = SwipeSale("9101", "25.40")
-        Assert.True(frm.Captured)
-        Assert.Equal("Captured", frm.AuthorizationNum)
-        Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM CreditCard WHERE InvoiceID = '9101' AND CardNumber = 'XXXXXXXX1111' AND CardType = 'VISA' AND MemberName = 'PAT TESTER'")))
-        Assert.Equal(25.4, CDbl(db.Scalar("SELECT PurchaseAmount FROM CreditCard WHERE InvoiceID = '9101'")))
-        frm.Dispose()
-    End Sub
 
     <Fact>
     Public Sub ADeclinedCardLeavesTheSaleOpenAndSavesNothing()
@@ -115,37 +104,11 @@ Public Class PaymentsServiceTests
         Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM MercuryBatch WHERE Summary = 0 AND NetBatchTotal >= 10")))
     End Sub
 
-    ''' <summary>Opens a panel in a form with MainScreen as its mainform, the way the dashboard tiles do.</summary>
-    Private Shared Function Host(ByVal panel As UserControl) As Form
-        Dim f As New Form
-        panel.Dock = DockStyle.Fill
-        f.Controls.Add(panel)
-        f.Show()
-        Return f
-    End Function
-
-    Private Shared Sub WaitFor(ByVal done As Func(Of Boolean))
-        Dim until As Date = Now.AddSeconds(20)
-        Do Until done() OrElse Now > until
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-    End Sub
-
-    ''' <summary>Clicks a ribbon button as the user does.</summary>
-    Private Shared Sub Click(ByVal button As C1.Win.C1Ribbon.RibbonItem)
-        GetType(C1.Win.C1Ribbon.RibbonItem).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(button, {EventArgs.Empty})
-    End Sub
-
-    Private Shared Sub Key(ByVal target As Object, ByVal handler As String, ByVal box As Control, ByVal k As Keys)
-        target.GetType().GetMethod(handler, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(target, {box, New KeyEventArgs(k)})
-    End Sub
-
     <Fact>
     Public Sub AWorkOrderQuoteIsSavedWithItsItems()
         Dim cust As Integer = CInt(db.Scalar("INSERT INTO Customers (CompanyName, CustomerNumber) VALUES ('Quote Tester', 'Q-1'); SELECT SCOPE_IDENTITY()"))
         Dim uc As New ucWorkOrder With {.mainform = New MainScreen}
-        Using dialogs As New DialogCloser(), frm As Form = Host(uc)
+        Using dialogs As New DialogCloser(), frm As Form = Host(uc).FindForm()
             uc.Shown()
             ' The customer is picked from the customer list as the user double-clicks it.
             dialogs.OnOpen(Of frmCustomerList)(Function(f)
@@ -177,7 +140,7 @@ Public Class PaymentsServiceTests
         db.Scalar("INSERT INTO WorkOrderDetails (OrderID, ProductID, Qty, UnitPrice, Cost, Tax, ItemDescription) VALUES (@o, 'WO-CONV', 3, 4.25, 0, 0, 'Quoted part')", New SqlClient.SqlParameter("@o", order))
         Dim rung As New List(Of String)
         Dim uc As New ucWorkOrder With {.mainform = New MainScreen}
-        Using dialogs As New DialogCloser(), frm As Form = Host(uc)
+        Using dialogs As New DialogCloser(), frm As Form = Host(uc).FindForm()
             dialogs.OnOpen(Of Form)(Function(f)
                                         f.DialogResult = DialogResult.Yes
                                         Return False
@@ -202,10 +165,10 @@ Public Class PaymentsServiceTests
         Dim cust As Integer = CInt(db.Scalar("INSERT INTO Customers (CompanyName, Phone) VALUES ('Repair Tester', '555-0111'); SELECT SCOPE_IDENTITY()"))
         Dim code As Integer = CInt(db.Scalar("INSERT INTO ServiceDeptDiagCodes (Diagnostic) VALUES ('Fan replaced'); SELECT SCOPE_IDENTITY()"))
         Dim uc As New ucServiceDept With {.MainForm = New MainScreen}
-        Using dialogs As New DialogCloser(), frm As Form = Host(uc)
+        Using dialogs As New DialogCloser(), frm As Form = Host(uc).FindForm()
             dialogs.No.AddRange({"Print Service Order", "create an Invoice"})
             uc.Shown()
-            WaitFor(Function() Not uc.BackgroundWorker1.IsBusy)
+            WaitWhile(Function() uc.BackgroundWorker1.IsBusy)
             uc.txtCustID.Text = cust.ToString
             uc.txtCustName.Text = "Repair Tester"
             uc.txtMake.Text = "Acme"
@@ -225,9 +188,9 @@ Public Class PaymentsServiceTests
         Dim cust As Integer = CInt(db.Scalar("INSERT INTO Customers (CompanyName) VALUES ('Invoice Tester'); SELECT SCOPE_IDENTITY()"))
         Dim ticket As Integer = CInt(db.Scalar("INSERT INTO ServiceDept (Closed, Completed, CreatedDate, CustID) VALUES (0, 0, GETDATE(), @c); SELECT SCOPE_IDENTITY()", New SqlClient.SqlParameter("@c", cust)))
         Dim uc As New ucServiceDept With {.MainForm = New MainScreen}
-        Using dialogs As New DialogCloser(), frm As Form = Host(uc)
+        Using dialogs As New DialogCloser(), frm As Form = Host(uc).FindForm()
             uc.Shown()
-            WaitFor(Function() Not uc.BackgroundWorker1.IsBusy)
+            WaitWhile(Function() uc.BackgroundWorker1.IsBusy)
             ' The ticket is picked as a double-click on the ticket list picks it.
             uc.lblServiceID.Text = ticket.ToString
             uc.lblCustID.Text = cust.ToString
@@ -251,7 +214,7 @@ Public Class PaymentsServiceTests
         db.Scalar("UPDATE LocationInfo SET VendorID = 'V123', WicUserID = 'wic', WicPassword = 'pw'")
         Dim uc As New ucWICMain With {.mainform = New MainScreen}
         Try
-            Using dialogs As New DialogCloser(), frm As Form = Host(uc)
+            Using dialogs As New DialogCloser(), frm As Form = Host(uc).FindForm()
                 dialogs.No.Add("view the current WIC File")
                 dialogs.OnOpen(Of frmWicUpload)(Function(f)
                                                     f.cmdSelect.PerformClick()

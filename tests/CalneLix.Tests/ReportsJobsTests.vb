@@ -14,7 +14,6 @@ Public Class ReportsJobsTests
     Implements IDisposable
     Private ReadOnly db As Database
     Private ReadOnly dialogs As New DialogCloser()
-    Private ReadOnly hosts As New List(Of Form)
     Private ReadOnly saved As New Dictionary(Of String, Object)
     Private ReadOnly amounts As New Queue(Of String)
     Private ReadOnly folder As String = Path.Combine(Path.GetTempPath(), "w29-" & Guid.NewGuid().ToString("N"))
@@ -43,9 +42,6 @@ Public Class ReportsJobsTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         dialogs.Dispose()
-        For Each f In hosts
-            f.Dispose()
-        Next
         For Each setting In saved
             CalneLix.My.MySettings.Default(setting.Key) = setting.Value
         Next
@@ -70,23 +66,6 @@ Public Class ReportsJobsTests
                                 End Function, dialogForm)
         Return file
     End Function
-
-    ''' <summary>Hosts a panel in a shown form, as ShowModalPanel does.</summary>
-    Private Function Host(Of T As Control)(uc As T) As T
-        Dim f As New Form With {.Size = New Size(1280, 900)}
-        hosts.Add(f)
-        uc.Dock = DockStyle.Fill
-        f.Controls.Add(uc)
-        f.Show()
-        Application.DoEvents()
-        Return uc
-    End Function
-
-    ''' <summary>Raises a control's or ribbon item's Click the way a user's click does.</summary>
-    Private Shared Sub Click(c As Object)
-        c.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {GetType(EventArgs)}, Nothing).Invoke(c, {EventArgs.Empty})
-        Application.DoEvents()
-    End Sub
 
     Private Sub Sale(user As Integer, cash As Double, card As Double)
         db.Scalar("INSERT INTO Invoices (UserID, OrderDate, OrderSubTotal, OrderTax, OrderTotal, Cash, CreditCard, Change, Discount, ReturnAmount, Type, OnHold) VALUES (@u, GETDATE(), @t, 0, @t, @c, @k, 0, 0, 0, 'Sale', 0)",

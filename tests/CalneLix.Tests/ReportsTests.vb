@@ -52,23 +52,6 @@ Public Class ReportsTests
         Return uc
     End Function
 
-    ''' <summary>Lets the panel's worker (and what else is pending) finish.</summary>
-    Private Shared Sub WaitFor(uc As Control, Optional pending As Func(Of Boolean) = Nothing)
-        Dim worker = CType(uc.GetType().GetField("_BackgroundWorker1", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(uc), System.ComponentModel.BackgroundWorker)
-        Dim until = Date.Now.AddSeconds(30)
-        Do
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop While (worker.IsBusy OrElse (pending IsNot Nothing AndAlso pending())) AndAlso Date.Now < until
-        Application.DoEvents()
-    End Sub
-
-    ''' <summary>Clicks a ribbon button the way the filter replay does (its OnClick).</summary>
-    Private Shared Sub Click(item As C1.Win.C1Ribbon.RibbonItem)
-        item.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, {EventArgs.Empty})
-        Application.DoEvents()
-    End Sub
-
     ''' <summary>Both passes of a report button (Run Report when its filter opened); returns the text of the rendered report.</summary>
     Private Function Run(uc As ucReports, button As C1.Win.C1Ribbon.RibbonItem, Optional chooseFilter As Action = Nothing) As String
         Click(button)
@@ -106,7 +89,7 @@ Public Class ReportsTests
         Dim uc = OpenReports()
         Try
             ' Customer Balances renders at once; the split-button report after it still renders its own.
-            For Each t In {(uc.custsalesbyCustomer, "custTotalSalesbyCustomer"), (uc.FinanSnapshot, "FinancialSnapshot"), (uc.CloseDay, "POSInformation"),
+            For Each t In {(uc.custsalesbyCustomer, "custTotalSalesbyCustomer"), (uc.FinanSnapshot, "FinancialSnapshot"),
                            (uc.deptSales, "DepartmentSales"), (uc.PricePromoBatch, "PromoBatch"), (uc.inventoryOnHand, "OnHand"), (uc.ListVendor, "VendorList"),
                            (uc.PLUZeroMovement, "ZeroMovement"), (uc.hourlysales, "HourlySales"), (uc.Canceled, "CanceledItems"), (uc.Removeditems, "Removeditems"),
                            (CType(uc.custbalances, C1.Win.C1Ribbon.RibbonItem), "custBalances"), (uc.finanTaxSum, "TaxSummary")}

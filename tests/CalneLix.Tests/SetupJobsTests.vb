@@ -64,12 +64,6 @@ Public Class SetupJobsTests
         Return owner.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.IgnoreCase).GetValue(owner)
     End Function
 
-    ''' <summary>Raises a control's Click the way a user's click does.</summary>
-    Private Shared Sub Click(c As Object)
-        c.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-        Application.DoEvents()
-    End Sub
-
     ''' <summary>Presses a button of a record navigator (C1 InputDataNavigator) by its caption.</summary>
     Private Shared Sub Nav(nav As Control, caption As String)
         CType(nav.Controls(0), ToolStrip).Items.OfType(Of ToolStripButton)().First(Function(b) b.Text = caption).PerformClick()

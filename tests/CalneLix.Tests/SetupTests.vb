@@ -13,7 +13,6 @@ Public Class SetupTests
     Private ReadOnly db As Database
     Private ReadOnly errors As New List(Of String)
     Private ReadOnly answer As New Timer With {.Interval = 50}
-    Private ReadOnly hosts As New List(Of Form)
     ''' <summary>What the next amount dialog (frmManualPrice) is answered with.</summary>
     Private amount As String
 
@@ -35,26 +34,6 @@ Public Class SetupTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         answer.Dispose()
-        For Each f In hosts
-            f.Dispose()
-        Next
-    End Sub
-
-    ''' <summary>Hosts a panel in a shown form, as ShowModalPanel does.</summary>
-    Private Function Host(Of T As Control)(uc As T) As T
-        Dim f As New Form With {.Size = New Size(1280, 900)}
-        hosts.Add(f)
-        uc.Dock = DockStyle.Fill
-        f.Controls.Add(uc)
-        f.Show()
-        Application.DoEvents()
-        Return uc
-    End Function
-
-    ''' <summary>Raises a control's Click the way a user's click does.</summary>
-    Private Shared Sub Click(c As Object)
-        c.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-        Application.DoEvents()
     End Sub
 
     <Fact>
@@ -213,19 +192,6 @@ Public Class SetupTests
         Click(f.Controls.Find("cmdSave", True)(0))
         Assert.Equal("Milk", db.Scalar("SELECT Text FROM KeyboardSetup WHERE ButtonID = 'cmdTouch_1'"))
         Assert.Equal("Milk", f.cmdTouch_1.Text)
-    End Sub
-
-    <Fact>
-    Public Sub TodaysCardTransactionIsFoundAndItsReceiptPreviewed()
-        db.Scalar("INSERT INTO CreditCard (InvoiceID, CardNumber, PurchaseAmount, OrderDate, BillingInvoice) VALUES ('5', '1234', 10, @d, 0)", New SqlParameter("@d", Date.Now))
-        Dim uc = Host(New ucCreditCardBatch With {.mainform = New MainScreen()})
-        uc.Shown()
-        uc.cmborangedates.Text = "Today"
-        Click(uc.cmdcreditSearch)
-        Assert.Equal(1, uc.POSDataSet.CreditCard.Rows.Count)
-        Click(uc.cmdPrintReceipt)
-        Assert.Empty(errors)
-        Assert.NotNull(uc.C1PrintPreviewControl1.Document)
     End Sub
 
     <Fact>

@@ -1,7 +1,63 @@
+Imports System.Reflection
 Imports System.Windows.Forms
+
+<Assembly: HostsClosed>
 
 ''' <summary>What the test classes share to drive the program's forms.</summary>
 Module TestUi
+    ''' <summary>The test card as the reader types a swipe.</summary>
+    Public Const Swipe As String = "%B4111111111111111^TESTER/PAT^2512101000000000?;4111111111111111=25121010000000000000?"
+
+    ''' <summary>The forms Host made; disposed once each test is over (HostsClosed).</summary>
+    Friend ReadOnly Hosts As New List(Of Form)
+
+    ''' <summary>Hosts a panel in a shown form, as ShowModalPanel does.</summary>
+    Function Host(Of T As Control)(uc As T) As T
+        Dim f As New Form With {.Size = New Size(1280, 900)}
+        Hosts.Add(f)
+        uc.Dock = DockStyle.Fill
+        f.Controls.Add(uc)
+        f.Show()
+        Application.DoEvents()
+        Return uc
+    End Function
+
+    ''' <summary>Raises a control's or ribbon item's Click the way a user's click does, also on a page not in front.</summary>
+    Sub Click(c As Object)
+        c.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {GetType(EventArgs)}, Nothing).Invoke(c, {EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Presses a button of a record navigator by its name.</summary>
+    Sub Click(nav As Control, name As String)
+        CType(nav.Controls.Find(name, True)(0), Button).PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Lets the panel's worker (and what else is pending) finish, at most 30 s.</summary>
+    Sub WaitFor(uc As Control, Optional pending As Func(Of Boolean) = Nothing)
+        Dim worker = CType(uc.GetType().GetField("_BackgroundWorker1", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(uc), System.ComponentModel.BackgroundWorker)
+        Dim until = Date.Now.AddSeconds(30)
+        Do
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop While ((worker IsNot Nothing AndAlso worker.IsBusy) OrElse (pending IsNot Nothing AndAlso pending())) AndAlso Date.Now < until
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Types into a field and leaves it, so its binding takes the value.</summary>
+    Sub Enter(box As Control, text As String)
+        box.Text = text
+        For Each b As Binding In box.DataBindings
+            b.WriteValue()
+        Next
+    End Sub
+
+    ''' <summary>Runs a screen's key handler for a key pressed in box.</summary>
+    Sub Key(target As Object, handler As String, box As Control, k As Keys)
+        target.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {box, New KeyEventArgs(k)})
+    End Sub
+
     ''' <summary>Lets the forms' events run while busy() holds (at most 30 s), then what a worker posted to this thread (a grid's rows).</summary>
     Sub WaitWhile(busy As Func(Of Boolean))
         Dim until = Date.Now.AddSeconds(30)
@@ -30,3 +86,15 @@ Module TestUi
         tm.Start()
     End Sub
 End Module
+
+''' <summary>Disposes the forms TestUi.Host made once each test is over.</summary>
+Public Class HostsClosed
+    Inherits Xunit.Sdk.BeforeAfterTestAttribute
+
+    Public Overrides Sub After(methodUnderTest As MethodInfo)
+        For Each f In Hosts
+            f.Dispose()
+        Next
+        Hosts.Clear()
+    End Sub
+End Class
