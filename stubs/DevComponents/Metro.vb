@@ -25,6 +25,10 @@ Namespace DevComponents.DotNetBar.Metro
         Public Property BorderColor As BorderColors
         Public Property BorderThickness As Thickness
         Public Property Sizable As Boolean = True
+        ''' <summary>Takes the focus; True while the form is active, also when a control of it holds the focus.</summary>
+        Public Shadows Function Focus() As Boolean
+            Return MyBase.Focus() OrElse ContainsFocus
+        End Function
         ''' <summary>Shows the control over the other controls of the form (filling what the docked bars leave) until CloseModalPanel.</summary>
         Public Sub ShowModalPanel(ByVal panel As Control, ByVal slideSide As eSlideSide)
             If panel Is Nothing Then Return
@@ -39,7 +43,11 @@ Namespace DevComponents.DotNetBar.Metro
         End Sub
         ''' <summary>Takes a panel shown by ShowModalPanel off the form.</summary>
         Public Sub CloseModalPanel(ByVal panel As Control, ByVal slideSide As eSlideSide)
-            If panel IsNot Nothing AndAlso Controls.Contains(panel) Then Controls.Remove(panel)
+            If panel Is Nothing OrElse Not Controls.Contains(panel) Then Return
+            Dim hadFocus As Boolean = panel.ContainsFocus
+            Controls.Remove(panel)
+            ' The focus goes back to the form's controls, so its keys reach the form again.
+            If hadFocus AndAlso SelectNextControl(Nothing, True, True, True, True) Then ActiveControl.Focus()
         End Sub
     End Class
 

@@ -96,6 +96,15 @@ Namespace DevExpress.XtraCharts
 
     Public Class SeriesCollection
         Inherits List(Of Series)
+        Private ReadOnly chart As Control
+        Friend Sub New(ByVal chart As Control)
+            Me.chart = chart
+        End Sub
+        ''' <summary>Adds a series; the chart draws it at once.</summary>
+        Public Shadows Sub Add(ByVal s As Series)
+            MyBase.Add(s)
+            chart.Invalidate()
+        End Sub
     End Class
 
     Public Class ChartTitle
@@ -150,7 +159,7 @@ Namespace DevExpress.XtraCharts
         Implements ISupportInitialize
         Private src As Object
         Private Shared ReadOnly palette As Color() = {Color.SteelBlue, Color.IndianRed, Color.SeaGreen, Color.Goldenrod, Color.MediumPurple, Color.DarkCyan, Color.Chocolate, Color.SlateGray}
-        Public ReadOnly Property Series As New SeriesCollection
+        Public ReadOnly Property Series As SeriesCollection
         Public ReadOnly Property Titles As New List(Of ChartTitle)
         Public ReadOnly Property Legend As New Legend
         Public ReadOnly Property SeriesTemplate As New SeriesBase
@@ -158,6 +167,7 @@ Namespace DevExpress.XtraCharts
         Public Property SeriesDataMember As String = ""
 
         Public Sub New()
+            Series = New SeriesCollection(Me)
             SetStyle(ControlStyles.OptimizedDoubleBuffer Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.UserPaint Or ControlStyles.ResizeRedraw, True)
             BackColor = Color.White
         End Sub

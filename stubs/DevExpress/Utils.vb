@@ -196,8 +196,12 @@ Namespace DevExpress.XtraSplashScreen
             If shown Is Nothing Then Throw New InvalidOperationException("The wait form is not shown.")
             Dim f = shown
             shown = Nothing
-            f.Close()
-            f.Dispose()
+            Dim close As MethodInvoker = Sub()
+                                             f.Close()
+                                             f.Dispose()
+                                         End Sub
+            ' A background worker closes it through the thread that shows it.
+            If f.InvokeRequired Then f.BeginInvoke(close) Else close()
         End Sub
     End Class
 End Namespace

@@ -1,7 +1,8 @@
 ' Stand-in for the VeriFone pin-pad control (COM): only the members the project calls or its designer files set.
-' No pin pad is attached here. A run feeds it the PIN the customer would key in. Init and
-' ResetPinPad succeed; GetPin answers with the PIN block of that PIN for the account it was sent,
-' or an error when no PIN was fed.
+' No pin pad is attached here. A run feeds it the PIN the customer would key in; when none was fed,
+' GetPin shows the pad's keypad on screen and takes the PIN keyed there. Init and ResetPinPad
+' succeed; GetPin answers with the PIN block of that PIN for the account it was sent, or an error
+' when the customer cancelled.
 Imports System.Xml
 
 Namespace VER1000XLib
@@ -22,10 +23,11 @@ Namespace VER1000XLib
                 Case "Init", "ResetPinPad"
                     Return Answer("Success", "<TextResponse>" & command & "</TextResponse>")
                 Case "GetPin"
-                    If Pin = "" Then Return Answer("Error", "<TextResponse>No PIN entered</TextResponse>")
+                    Dim keyed As String = If(Pin <> "", Pin, PinKeypad.Ask(If(doc.SelectSingleNode("//Amount")?.InnerText, "")))
+                    If keyed = "" Then Return Answer("Error", "<TextResponse>No PIN entered</TextResponse>")
                     Dim account As String = If(doc.SelectSingleNode("//AccountNo")?.InnerText, "")
                     ' The PIN block is the PIN and account digits xor-ed as in ISO format 0, sent as hex.
-                    Dim pinField As String = ("0" & Pin.Length.ToString("X") & Pin).PadRight(16, "F"c)
+                    Dim pinField As String = ("0" & keyed.Length.ToString("X") & keyed).PadRight(16, "F"c)
                     Dim pan As String = "0000" & account.PadLeft(13, "0"c).Substring(account.PadLeft(13, "0"c).Length - 13, 12)
                     Dim block As String = ""
                     For i As Integer = 0 To 15
@@ -41,6 +43,49 @@ Namespace VER1000XLib
             Return "<?xml version=""1.0""?>" & vbCrLf & "<ResponseStream><ResponseOrigin>Client</ResponseOrigin>" &
                 "<CmdStatus>" & status & "</CmdStatus>" & fields & "</ResponseStream>"
         End Function
+    End Class
+
+    ''' <summary>The pad's own keypad, shown on screen: the customer keys the PIN and presses Enter, or Cancel.</summary>
+    Public Class PinKeypad
+        Inherits Form
+        Private ReadOnly _entry As New TextBox With {.PasswordChar = "*"c, .MaxLength = 12, .Font = New Font(FontFamily.GenericSansSerif, 16), .Bounds = New Rectangle(8, 48, 230, 30)}
+
+        Private Sub New(ByVal amount As String)
+            Text = "PIN Pad"
+            FormBorderStyle = FormBorderStyle.FixedDialog
+            StartPosition = FormStartPosition.CenterScreen
+            ControlBox = False
+            TopMost = True
+            ClientSize = New Size(246, 340)
+            Controls.Add(New Label With {.Text = "Amount " & amount & vbCrLf & "Enter PIN", .Bounds = New Rectangle(8, 6, 230, 40)})
+            Controls.Add(_entry)
+            Dim keys As String() = {"1", "2", "3", "4", "5", "6", "7", "8", "9", "Cancel", "0", "Enter"}
+            For i As Integer = 0 To keys.Length - 1
+                Dim b As New Button With {.Text = keys(i), .Bounds = New Rectangle(8 + (i Mod 3) * 78, 86 + (i \ 3) * 62, 74, 58)}
+                AddHandler b.Click, AddressOf Key_Click
+                Controls.Add(b)
+                If keys(i) = "Enter" Then AcceptButton = b
+            Next
+        End Sub
+
+        ''' <summary>The PIN keyed on the pad, or "" when the customer cancelled.</summary>
+        Public Shared Function Ask(ByVal amount As String) As String
+            Using pad As New PinKeypad(amount)
+                Return If(pad.ShowDialog() = DialogResult.OK, pad._entry.Text, "")
+            End Using
+        End Function
+
+        Private Sub Key_Click(ByVal sender As Object, ByVal e As EventArgs)
+            Dim key As String = CType(sender, Button).Text
+            If key = "Cancel" Then
+                DialogResult = DialogResult.Cancel
+            ElseIf key = "Enter" Then
+                ' A PIN has 4 to 12 digits.
+                If _entry.Text.Length >= 4 AndAlso _entry.Text.All(AddressOf Char.IsDigit) Then DialogResult = DialogResult.OK
+            Else
+                _entry.AppendText(key)
+            End If
+        End Sub
     End Class
 
 End Namespace
