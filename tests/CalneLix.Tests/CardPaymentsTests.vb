@@ -147,6 +147,30 @@ Public Class CardPaymentsTests
         Assert.Equal(32.5, CDbl(Card(id, "PurchaseAmount")))
     End Sub
 
+    ''' <summary>With no PIN fed, the pin pad shows its keypad; the customer keys the PIN there and the debit sale goes through.</summary>
+    <Fact>
+    Public Sub ADebitSaleTakesThePinKeyedOnThePinPad()
+        CalneLix.My.MySettings.Default.TenderSetting_Debit_UseTender = True
+        VER1000XLib.Ver1000X.Pin = ""
+        Dim keyed As Boolean = False
+        Dim id As Integer
+        Using dialogs As New DialogCloser()
+            OnCardScreen(Of frmCreditCardMercury)(dialogs, AddressOf SwipeCard)
+            dialogs.OnOpen(Of VER1000XLib.PinKeypad)(Function(pad)
+                                                         If keyed Then Return False
+                                                         keyed = True
+                                                         For Each key In {"1", "2", "3", "4", "Enter"}
+                                                             pad.Controls.OfType(Of Button)().Single(Function(b) b.Text = key).PerformClick()
+                                                         Next
+                                                         Return False
+                                                     End Function)
+            id = Sale(dialogs, Sub(t) t.cmdDebit.PerformClick(), "41")
+        End Using
+        Assert.True(keyed)
+        Assert.Equal(12.5D, CDec(Invoice(id, "DebitCard")))
+        Assert.Equal("Sale", Card(id, "Response"))
+    End Sub
+
     <Fact>
     Public Sub FoodStampsAndEBTCashWithCashBackArePaidFromTheEBTCardWithThePin()
         CalneLix.My.MySettings.Default.TenderSetting_FoodStamp_UseTender = True

@@ -148,6 +148,22 @@ Public Class ReportsTests
         Assert.Empty(errors)
     End Sub
 
+    ''' <summary>Each chart is drawn again once the panel's timer has given it its series, so none stays blank.</summary>
+    <Fact>
+    Public Sub TheReportsChartsAreDrawnWithTheirSeriesOnTheFirstOpening()
+        Dim uc As New ucReports With {.mainform = New MainScreen(), .LoadGraphs = True}
+        Dim drawnWith As New Dictionary(Of String, Integer)
+        For Each name In {"ChartDepartment", "ChartWeekly", "ChartMonthly"}
+            Dim chart = CType(uc.Controls.Find(name, True)(0), DevExpress.XtraCharts.ChartControl)
+            drawnWith(name) = 0
+            AddHandler chart.Invalidated, Sub() drawnWith(name) = chart.Series.Count
+        Next
+        Open(uc)
+        uc.Shown()
+        WaitFor(uc, Function() uc.TimerLoadGraphs.Enabled)
+        Assert.Equal({1, 2, 2}, drawnWith.Values.ToArray())
+    End Sub
+
     <Fact>
     Public Sub TheDashboardShowsThisYearsSalesByDepartment()
         SaleOf("DASHDEPT", 7.5)

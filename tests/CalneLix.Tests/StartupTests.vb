@@ -45,6 +45,46 @@ Public Class StartupTests
         Assert.Equal(before + 1, CInt(db.Scalar("SELECT COUNT(*) FROM Audit WHERE Description = 'Logged In Failed'")))
     End Sub
 
+    ''' <summary>
+    ''' After sign-in the focus is back on the dashboard, so F1 reaches it there (its KeyPreview) and
+    ''' opens the register.
+    ''' </summary>
+    <Fact>
+    Public Sub F1OnTheDashboardOpensTheRegister()
+        Dim opened As Form = Nothing
+        Using main As New MainScreen, closer As New DialogCloser()
+            closer.OnOpen(Of FrmInvoiceTouch)(Function(f)
+                                                  opened = f
+                                                  Return True
+                                              End Function)
+            closer.OnOpen(Of frmInvoiceClassic)(Function(f)
+                                                    opened = f
+                                                    Return True
+                                                End Function)
+            SignIn(main, "1234")
+            Dim focused = main.ActiveControl
+            Assert.True(focused IsNot Nothing AndAlso focused.Focused)
+            ' The key goes where the keyboard sends it: to the focused control, previewed by the form.
+            Dim key = Message.Create(focused.Handle, &H100, New IntPtr(Keys.F1), IntPtr.Zero)
+            GetType(Control).GetMethod("ProcessKeyMessage", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(focused, {key})
+        End Using
+        Assert.NotNull(opened)
+    End Sub
+
+    ''' <summary>The Settings tile's "Please Wait" is closed by the panel's worker once the settings are loaded.</summary>
+    <Fact>
+    Public Sub TheWaitFormOfTheSettingsTileClosesOnceTheSettingsAreLoaded()
+        Using main As New MainScreen
+            SignIn(main, "1234")
+            main.GetType().GetMethod("TileSettings_ItemClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main, {Nothing, Nothing})
+            Dim setup = CType(main.z, ucSystemSetup)
+            Assert.NotEmpty(Application.OpenForms.OfType(Of WaitForm1)())
+            WaitWhile(Function() setup.Timer1.Enabled OrElse setup.BackgroundWorker1.IsBusy)
+            Assert.Empty(Application.OpenForms.OfType(Of WaitForm1)())
+            main.returntomain()
+        End Using
+    End Sub
+
     ''' <summary>Opens the override as a tile does, picks the manager and presses OK.</summary>
     Private Function Override(password As String) As frmSecurityOverride
         Dim frm As New frmSecurityOverride
