@@ -158,8 +158,8 @@ Public Class CardPaymentsTests
             dialogs.OnOpen(Of VER1000XLib.PinKeypad)(Function(pad)
                                                          If keyed Then Return False
                                                          keyed = True
-                                                         For Each key In {"1", "2", "3", "4", "Enter"}
-                                                             pad.Controls.OfType(Of Button)().Single(Function(b) b.Text = key).PerformClick()
+                                                         For Each digit In {"1", "2", "3", "4", "Enter"}
+                                                             pad.Controls.OfType(Of Button)().Single(Function(b) b.Text = digit).PerformClick()
                                                          Next
                                                          Return False
                                                      End Function)
