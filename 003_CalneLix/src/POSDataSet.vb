@@ -137,6 +137,19 @@ Partial Public Class POSDataSet
         Me.Tables.Add(New workorder_receiptsetupDataTable())
         Me.Tables.Add(New WorkOrderItemsDataTable())
         Me.Tables.Add(New WorkOrderMainDataTable())
+        ' Every yes/no column of the database defaults to 0, so the rows the screens add start as No.
+        For Each table As Global.System.Data.DataTable In Me.Tables
+            For Each column As Global.System.Data.DataColumn In table.Columns
+                If column.DataType Is GetType(Boolean) Then column.DefaultValue = False
+            Next
+        Next
+    End Sub
+
+    ''' <summary>The named number columns start at 0 on the rows the screens add.</summary>
+    Friend Shared Sub ZeroDefaults(table As Global.System.Data.DataTable, ParamArray names As String())
+        For Each name In names
+            table.Columns(name).DefaultValue = Convert.ChangeType(0, table.Columns(name).DataType)
+        Next
     End Sub
 
     Public ReadOnly Property AddedPLUS() As AddedPLUSDataTable
@@ -2175,6 +2188,8 @@ Partial Public Class POSDataSet
             Me.Columns.Add("SubMenuPage5", GetType(Integer))
             Me.Columns.Add("SubMenuPage6", GetType(Integer))
             Me.Columns.Add("Discount", GetType(String))
+            ' A new item's prices, costs and stock start at 0, as the item screen's setdefaults shows them.
+            ZeroDefaults(Me, "Price", "PriceTwo", "PriceThree", "PriceFour", "PriceFive", "PriceSix", "PriceSeven", "PriceEight", "PriceNine", "PriceTen", "Cost", "Cost2", "OnHand")
         End Sub
     End Class
 
@@ -2725,13 +2740,13 @@ Partial Public Class POSDataSet
             MyBase.New("PurchaseOrderDetails")
             Me.Columns.Add("InvoiceDetailID", GetType(Integer))
             Me.Columns.Add("OrderID", GetType(Integer))
-            Me.Columns.Add("ProductID", GetType(Integer))
-            Me.Columns.Add("Qty", GetType(Integer))
-            Me.Columns.Add("UnitPrice", GetType(Integer))
-            Me.Columns.Add("Cost", GetType(Integer))
-            Me.Columns.Add("Tax", GetType(Integer))
+            Me.Columns.Add("ProductID", GetType(String))
+            Me.Columns.Add("Qty", GetType(Double))
+            Me.Columns.Add("UnitPrice", GetType(Decimal))
+            Me.Columns.Add("Cost", GetType(Decimal))
+            Me.Columns.Add("Tax", GetType(Double))
             Me.Columns.Add("ItemDescription", GetType(String))
-            Me.Columns.Add("AvgCost", GetType(Integer))
+            Me.Columns.Add("AvgCost", GetType(Decimal))
         End Sub
     End Class
 
@@ -2807,6 +2822,8 @@ Partial Public Class POSDataSet
             Me.Columns.Add("Vendor4", GetType(String))
             Me.Columns.Add("Category", GetType(String))
             Me.Columns.Add("Discontinued", GetType(Boolean))
+            ' A new item's prices, costs and stock start at 0, as the item screen's setdefaults shows them.
+            ZeroDefaults(Me, "Price", "PriceTwo", "PriceThree", "PriceFour", "PriceFive", "PriceSix", "PriceSeven", "PriceEight", "PriceNine", "PriceTen", "Cost", "Cost2", "OnHand")
         End Sub
     End Class
 

@@ -547,7 +547,7 @@ Partial Public Class ucPurchaseOrder
             clearfields()
             GridTotalLoop()
 
-            Me.txtQty11.Text = ItemQty
+            Me.txtQty11.Text = Qty
             Me.txtItemNumber.Focus()
         Catch ex As Exception
             ShowError(ex.Message, "Software Error")

@@ -272,6 +272,33 @@ Public Class CustomersVendorsTests
     End Sub
 
     <Fact>
+    Public Sub ANewPurchaseOrdersTwoLinesAreListedAndSavedWithItsQuantityAndTotal()
+        db.Scalar("INSERT INTO Vendors (Name) VALUES ('Test Rice Mill')")
+        db.Scalar("INSERT INTO Inventory (UPCCode, ItemDescription, Price, Cost, OnHand, Taxed) VALUES ('281011111111', 'Test Rice', 3.25, 1.25, 4, 0)")
+        db.Scalar("INSERT INTO Inventory (UPCCode, ItemDescription, Price, Cost, OnHand, Taxed) VALUES ('2810002', 'Test Beans', 2.10, 0.80, 4, 0)")
+        Dim uc = Host(New CalneLix.ucPurchaseOrder With {.mainform = New CalneLix.MainScreen})
+        uc.Shown()
+        closer.OnOpen(Of CalneLix.frmVendorSelect)(Function(f)
+                                                       If f.BackgroundWorker1.IsBusy OrElse f.C1TrueDBGrid1.RowCount = 0 Then Return False
+                                                       f.C1TrueDBGrid1.Row = Row(f.C1TrueDBGrid1, "Name", "Test Rice Mill")
+                                                       f.cmdSelect.PerformClick()
+                                                       Return True
+                                                   End Function)
+        uc.cmdNew.PerformClick()
+        For Each line In {({"281011111111", "4"}), ({"2810002", "2"})}
+            uc.txtItemNumber.Text = line(0)
+            Handle(uc, "txtItemNumber_KeyDown", New KeyEventArgs(Keys.Enter))
+            uc.txtQty.Text = line(1)
+            uc.cmdAddItem_Click(uc, EventArgs.Empty)
+        Next
+        Assert.Equal("", String.Join(";", closer.Shown))
+        Assert.Equal({"281011111111", "2810002"}, Enumerable.Range(1, uc.C1FlexGrid2.Rows.Count - 1).Select(Function(i) uc.C1FlexGrid2(i, "ProductID").ToString).ToArray())
+        uc.cmdSave.PerformClick()
+        Assert.Equal(6.0, CDbl(db.Scalar("SELECT ItemQty FROM PurchaseOrder WHERE InvoiceID = " & uc.OrderID)))
+        Assert.Equal(17.2D, CDec(db.Scalar("SELECT OrderTotal FROM PurchaseOrder WHERE InvoiceID = " & uc.OrderID)))
+    End Sub
+
+    <Fact>
     Public Sub StockIsReceivedByCaseSerialAndNewItemAtItsNewCostAndPriceAndTheReceiptShows()
         db.Scalar("INSERT INTO Vendors (Name) VALUES ('Test Dairy')")
         db.Scalar("INSERT INTO Inventory (UPCCode, ItemDescription, Price, Cost, Cost2, OnHand, ItemType) VALUES ('2807001', 'Test Milk', 2.00, 1.00, 0, 3, ''), ('2807CASE', 'Test Milk Case', 20, 10, 0, 0, 'CaseSKU'), ('2807SER', 'Test Radio', 30, 15, 0, 0, 'Serialized')")

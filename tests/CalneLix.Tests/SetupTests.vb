@@ -82,6 +82,20 @@ Public Class SetupTests
         Dim stored = CStr(db.Scalar("SELECT Password FROM Users WHERE Name = 'Clerk'"))
         Assert.NotEqual("abc1234", stored)
         Assert.True(CalneLix.tallebex.Cryptography.VerifyHash("abc1234", "MD5", stored))
+        ' The list holds the users not terminated; the sign-in shows the new user's tile and takes the password.
+        Assert.Contains(uc.POSDataSet.Users.Rows.Cast(Of DataRow), Function(r) r("Name").ToString = "Clerk")
+        Using main As New MainScreen
+            main.Show()
+            Application.DoEvents()
+            Dim login = CType(main.z, ucLogIn)
+            WaitWhile(Function() login.BackgroundWorker1.IsBusy)
+            Dim tile = login.TileControl1.Groups.SelectMany(Function(g) g.Items).First(Function(t) t.Text.Contains("Clerk"))
+            tile.GetType().GetMethod("OnItemClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(tile, {New DevExpress.XtraEditors.TileItemEventArgs(tile)})
+            login.txtPassword.Text = "abc1234"
+            CType(login.Controls.Find("cmLogIn", True)(0), Button).PerformClick()
+            Assert.Null(main.z)
+            Assert.Equal("Clerk", CalneLix.My.MySettings.Default.RegisterSetup_LastUserName)
+        End Using
     End Sub
 
     <Fact>

@@ -803,7 +803,7 @@ CREATE TABLE [ShipPay] (
 GO
 
 CREATE TABLE [TaxInfo] (
-    [IDNumber] int NOT NULL PRIMARY KEY,
+    [IDNumber] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     [TaxName] nvarchar(255) NULL,
     [Value] money NULL,
     [TypePercent] bit NULL DEFAULT (0),
@@ -1295,7 +1295,7 @@ GO
 -- The store, its receipt and register settings, one tax rate, one terminal and one department.
 INSERT INTO [LocationInfo] ([Number], [LocationName], [AddressOne], [City], [State], [ZipCode], [Country], [Phone]) VALUES ('1', 'My Store', '1 Main Street', 'Springfield', 'IL', '62701', 'USA', '555-0100')
 INSERT INTO [ReceiptSetup] ([ReportName], [Printer], [Copies], [UseReport], [DepartmentSortFrom], [DepartmentSortTo]) VALUES ('Receipt', '', 1, 1, '', '')
-INSERT INTO [TaxInfo] ([IDNumber], [TaxName], [Value], [TypePercent], [TypeFixed]) VALUES (1, 'Sales Tax', 8.25, 1, 0)
+INSERT INTO [TaxInfo] ([TaxName], [Value], [TypePercent], [TypeFixed]) VALUES ('Sales Tax', 8.25, 1, 0)
 INSERT INTO [Terminal] ([TerminalName], [IPAddress], [Online]) VALUES ('1', '127.0.0.1', 0)
 INSERT INTO [Department] ([Name], [Tax Rate1], [Taxed]) VALUES ('General', '1', 1)
 INSERT INTO [OfflineTables] ([TableName]) VALUES ('Inventory'), ('Department'), ('TaxInfo'), ('PreModifier'), ('Users'), ('Invoices'), ('InvoiceDetails'), ('MenuButtons'), ('PageButtons'), ('SubMenuButtons')
