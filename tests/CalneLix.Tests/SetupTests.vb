@@ -66,6 +66,12 @@ Public Class SetupTests
         Assert.Empty(errors)
         Assert.Equal(7.5D, CDec(db.Scalar("SELECT Value FROM TaxInfo WHERE IDNumber = 1")))
         db.Scalar("UPDATE TaxInfo SET Value = 8.25 WHERE IDNumber = 1")
+        ' A rate added with its ID left blank is numbered by the database.
+        uc.POSDataSet.TaxInfo.Rows.Add(DBNull.Value, "County Tax", 1.5D)
+        Click(uc.cmdtaxupdate)
+        Assert.Empty(errors)
+        Assert.True(CInt(db.Scalar("SELECT IDNumber FROM TaxInfo WHERE TaxName = 'County Tax'")) > 1)
+        db.Scalar("DELETE FROM TaxInfo WHERE TaxName = 'County Tax'")
     End Sub
 
     <Fact>
