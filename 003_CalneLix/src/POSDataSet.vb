@@ -2188,8 +2188,10 @@ Partial Public Class POSDataSet
             Me.Columns.Add("SubMenuPage5", GetType(Integer))
             Me.Columns.Add("SubMenuPage6", GetType(Integer))
             Me.Columns.Add("Discount", GetType(String))
-            ' A new item's prices, costs and stock start at 0, as the item screen's setdefaults shows them.
+            ' A new item's prices, costs and stock start at 0, as the item screen's setdefaults shows them;
+            ' its department, which the saves compare, is blank until one is chosen.
             ZeroDefaults(Me, "Price", "PriceTwo", "PriceThree", "PriceFour", "PriceFive", "PriceSix", "PriceSeven", "PriceEight", "PriceNine", "PriceTen", "Cost", "Cost2", "OnHand")
+            Me.Columns("DepartmentID").DefaultValue = ""
         End Sub
     End Class
 
@@ -2822,8 +2824,10 @@ Partial Public Class POSDataSet
             Me.Columns.Add("Vendor4", GetType(String))
             Me.Columns.Add("Category", GetType(String))
             Me.Columns.Add("Discontinued", GetType(Boolean))
-            ' A new item's prices, costs and stock start at 0, as the item screen's setdefaults shows them.
+            ' A new item's prices, costs and stock start at 0, as the item screen's setdefaults shows them;
+            ' its department, which the saves compare, is blank until one is chosen.
             ZeroDefaults(Me, "Price", "PriceTwo", "PriceThree", "PriceFour", "PriceFive", "PriceSix", "PriceSeven", "PriceEight", "PriceNine", "PriceTen", "Cost", "Cost2", "OnHand")
+            Me.Columns("DepartmentID").DefaultValue = ""
         End Sub
     End Class
 
