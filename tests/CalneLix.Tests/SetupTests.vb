@@ -45,6 +45,12 @@ Public Class SetupTests
         Assert.Empty(errors)
         Assert.Equal(7.5D, CDec(db.Scalar("SELECT Value FROM TaxInfo WHERE IDNumber = 1")))
         db.Scalar("UPDATE TaxInfo SET Value = 8.25 WHERE IDNumber = 1")
+        ' A rate added with its ID left blank is numbered by the database.
+        uc.POSDataSet.TaxInfo.Rows.Add(DBNull.Value, "County Tax", 1.5D)
+        Click(uc.cmdtaxupdate)
+        Assert.Empty(errors)
+        Assert.True(CInt(db.Scalar("SELECT IDNumber FROM TaxInfo WHERE TaxName = 'County Tax'")) > 1)
+        db.Scalar("DELETE FROM TaxInfo WHERE TaxName = 'County Tax'")
     End Sub
 
     <Fact>
@@ -61,6 +67,20 @@ Public Class SetupTests
         Dim stored = CStr(db.Scalar("SELECT Password FROM Users WHERE Name = 'Clerk'"))
         Assert.NotEqual("abc1234", stored)
         Assert.True(CalneLix.tallebex.Cryptography.VerifyHash("abc1234", "MD5", stored))
+        ' The list holds the users not terminated; the sign-in shows the new user's tile and takes the password.
+        Assert.Contains(uc.POSDataSet.Users.Rows.Cast(Of DataRow), Function(r) r("Name").ToString = "Clerk")
+        Using main As New MainScreen
+            main.Show()
+            Application.DoEvents()
+            Dim login = CType(main.z, ucLogIn)
+            WaitWhile(Function() login.BackgroundWorker1.IsBusy)
+            Dim tile = login.TileControl1.Groups.SelectMany(Function(g) g.Items).First(Function(t) t.Text.Contains("Clerk"))
+            tile.GetType().GetMethod("OnItemClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(tile, {New DevExpress.XtraEditors.TileItemEventArgs(tile)})
+            login.txtPassword.Text = "abc1234"
+            CType(login.Controls.Find("cmLogIn", True)(0), Button).PerformClick()
+            Assert.Null(main.z)
+            Assert.Equal("Clerk", CalneLix.My.MySettings.Default.RegisterSetup_LastUserName)
+        End Using
     End Sub
 
     <Fact>
