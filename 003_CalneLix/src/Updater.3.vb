@@ -449,7 +449,7 @@ Partial Public Class Updater
         isUpdateAvailable()
         DownloadUpdates()
         Try
-            Shell(Directory.GetParent(My.Application.Info.DirectoryPath).FullName & "\CalneLix.exe", AppWinStyle.NormalFocus)
+            Shell(Path.Combine(Directory.GetParent(My.Application.Info.DirectoryPath).FullName, "CalneLix.exe"), AppWinStyle.NormalFocus)
             Me.Close()
             End
 

@@ -230,7 +230,7 @@ Partial Public Class ucSystemSetup
         My.Settings.PrinterSetupPrinter11 = Printer11.Text  'Invoice Printer 2
         My.Settings.PrinterSetupPrinter12 = Printer12.Text  'Invoice Printer 3
         My.Settings.PrinterSetupPrinter13 = Printer13.Text  'Invoice Printer 3
-        My.Settings.PrinterSetupPrinter14 = Printer15.Text  'Invoice Printer 4
+        My.Settings.PrinterSetupPrinter14 = Printer14.Text  'Invoice Printer 4
         My.Settings.PrinterSetupPrinter15 = Printer15.Text  'Invoice Printer 4
         My.Settings.PrinterSetupPrinter16 = Printer16.Text  'Report Printer 1
         My.Settings.PrinterSetupPrinter17 = Printer17.Text  'Report Printer 2

@@ -95,14 +95,12 @@ Public Class ucTimeCardMain
         enddatedate = Nothing
         dt = tallebex.dbConnection.GetPayPeriod(y)
         If dt.Rows.Count > 0 Then
-            ' If no pay period matches, the dates keep their default value and the fill below
-            ' still runs with them.
             startdatetime = dt.Rows(0)("StartDate")
             enddatedate = dt.Rows(0)("EndDate")
 
         Else
             xy.ShowError("No Dates Selected", "Wrong Date")
-
+            Exit Sub
         End If
 
 

@@ -22,13 +22,29 @@ Public Class Updating
     Dim FullFileNameDelete As String = String.Empty
 
     Private Sub restartdralevik()
-        For Each process__1 As Process In Process.GetProcessesByName("CalneLix")
+        For Each process__1 As Process In CalneLixProcesses()
             process__1.Kill()
         Next
 
-        Shell(My.Application.Info.DirectoryPath & "\CalneLix.exe", AppWinStyle.NormalFocus, False)
+        Shell(Path.Combine(My.Application.Info.DirectoryPath, "CalneLix.exe"), AppWinStyle.NormalFocus, False)
         Me.Close()
     End Sub
+
+    ''' <summary>
+    ''' The running CalneLix of this folder. Under Mono it runs as a mono process, which maps the program's file.
+    ''' </summary>
+    Private Function CalneLixProcesses() As Process()
+        Dim exe As String = Path.Combine(My.Application.Info.DirectoryPath, "CalneLix.exe")
+        Return Process.GetProcesses().Where(Function(p) p.ProcessName = "CalneLix" OrElse (p.ProcessName.StartsWith("mono") AndAlso Maps(p.Id, exe))).ToArray()
+    End Function
+
+    Private Shared Function Maps(ByVal id As Integer, ByVal file As String) As Boolean
+        Try
+            Return System.IO.File.ReadAllText("/proc/" & id & "/maps").Contains(file)
+        Catch ex As Exception
+            Return False
+        End Try
+    End Function
 
     Private Sub Updating_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
@@ -70,7 +86,7 @@ Public Class Updating
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Timer1.[Stop]()
         Try
-            For Each process__1 As Process In Process.GetProcessesByName("CalneLix")
+            For Each process__1 As Process In CalneLixProcesses()
                 process__1.Kill()
             Next
             BackgroundWorker1.RunWorkerAsync()
@@ -82,7 +98,7 @@ Public Class Updating
     Private Sub TALLEBEX()
         Try
             If (File.Exists(sspospath & "\TALLEBEXNet.zip")) Then
-                For Each process__1 As Process In Process.GetProcessesByName("CalneLix")
+                For Each process__1 As Process In CalneLixProcesses()
                     process__1.Kill()
                 Next
                 Dim zip As ZipInputStream = New ZipInputStream(File.OpenRead(sspospath & "\TALLEBEXNet.Zip"))
@@ -126,7 +142,7 @@ Public Class Updating
     Sub DevExpressDownload()
         Try
             If (File.Exists(sspospath & "\DevExpress.zip")) Then
-                For Each process__1 As Process In Process.GetProcessesByName("CalneLix")
+                For Each process__1 As Process In CalneLixProcesses()
                     process__1.Kill()
                 Next
                 Dim zip As ZipInputStream = New ZipInputStream(File.OpenRead(sspospath & "\DevExpress.Zip"))
@@ -170,7 +186,7 @@ Public Class Updating
     Sub C1()
         Try
             If (File.Exists(sspospath & "\C1.zip")) Then
-                For Each process__1 As Process In Process.GetProcessesByName("CalneLix")
+                For Each process__1 As Process In CalneLixProcesses()
                     process__1.Kill()
                 Next
                 Dim zip As ZipInputStream = New ZipInputStream(File.OpenRead(sspospath & "\C1.Zip"))
@@ -214,7 +230,7 @@ Public Class Updating
     Sub References()
         Try
             If (File.Exists(sspospath & "\References.zip")) Then
-                For Each process__1 As Process In Process.GetProcessesByName("CalneLix")
+                For Each process__1 As Process In CalneLixProcesses()
                     process__1.Kill()
                 Next
                 Dim zip As ZipInputStream = New ZipInputStream(File.OpenRead(sspospath & "\References.Zip"))
@@ -284,7 +300,7 @@ Public Class Updating
 
         Try
             If (File.Exists(sspospath & "\SQL.zip")) Then
-                For Each process__1 As Process In Process.GetProcessesByName("CalneLix")
+                For Each process__1 As Process In CalneLixProcesses()
                     process__1.Kill()
                 Next
                 Dim zip As ZipInputStream = New ZipInputStream(File.OpenRead(sspospath & "\SQL.Zip"))
@@ -424,7 +440,7 @@ Public Class Updating
         sw2.Write("===========================================================================================" & vbNewLine)
         sw2.Close()
         fs2.Close()
-        For Each process__1 As Process In Process.GetProcessesByName("CalneLix")
+        For Each process__1 As Process In CalneLixProcesses()
             process__1.Kill()
         Next
         Dim startInfo As New System.Diagnostics.ProcessStartInfo
@@ -442,10 +458,10 @@ Public Class Updating
     Private Sub Updating_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.F12 Then
             e.SuppressKeyPress = True
-            For Each process__1 As Process In Process.GetProcessesByName("CalneLix")
+            For Each process__1 As Process In CalneLixProcesses()
                 process__1.Kill()
             Next
-            Shell(My.Application.Info.DirectoryPath & "\CalneLix.exe", AppWinStyle.NormalFocus, False)
+            Shell(Path.Combine(My.Application.Info.DirectoryPath, "CalneLix.exe"), AppWinStyle.NormalFocus, False)
             Me.Close()
         End If
     End Sub
@@ -469,7 +485,7 @@ Public Class Updating
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
-        Shell(My.Application.Info.DirectoryPath & "\CalneLix.exe", AppWinStyle.NormalFocus, False)
+        Shell(Path.Combine(My.Application.Info.DirectoryPath, "CalneLix.exe"), AppWinStyle.NormalFocus, False)
         Me.Close()
     End Sub
 

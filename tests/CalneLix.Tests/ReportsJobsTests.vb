@@ -155,6 +155,15 @@ Public Class ReportsJobsTests
     End Sub
 
     <Fact>
+    Public Sub TimeCardsSearchedWithNoPayPeriodStopAtTheMessage()
+        Dim uc = Host(New ucTimeCardMain With {.mainform = New MainScreen()})
+        uc.Shown()
+        uc.cmboPeriod.SelectedIndex = -1
+        Click(uc.cmdSearch)
+        Assert.Equal({"No Dates Selected"}, dialogs.Shown)
+    End Sub
+
+    <Fact>
     Public Sub ThePayPeriodRollsOverOnTheTimeClockServerOnceItsEndHasPassed()
         CalneLix.My.MySettings.Default.TimeClockServer = True
         CalneLix.My.MySettings.Default.TimeClockEndDate = Date.Today.AddDays(-2)

@@ -142,11 +142,13 @@ Public Class SetupJobsTests
         CType(uc.ReceiptSetupBindingSource.Current, DataRowView)("DepartmentSortFrom") = "General"
         Field(uc, "txtCopies1").Text = "2"
         Field(uc, "Printer1").Text = "Front printer"
+        Field(uc, "Printer14").Text = "Kitchen printer"
         Click(Field(uc, "cmdReceiptSetupUpdate"))
         Assert.Empty(closer.Shown)
         Assert.Equal("General", Value("SELECT DepartmentSortFrom FROM ReceiptSetup WHERE ReportID = 1"))
         Assert.Equal(2, CInt(CalneLix.My.MySettings.Default.ReceiptSetup_Copies1))
         Assert.Equal("Front printer", CalneLix.My.MySettings.Default.PrinterSetupPrinter1)
+        Assert.Equal("Kitchen printer", CalneLix.My.MySettings.Default.PrinterSetupPrinter14)
     End Sub
 
     <Fact>
@@ -441,6 +443,8 @@ Public Class SetupJobsTests
 
     <Fact>
     Public Sub TheFirstTimeWizardSavesTheRegisterTypeLocationAndTendersThenIsNotShownAgain()
+        ' A first start (no user.config) shows the wizard.
+        Assert.Equal("True", CStr(CalneLix.My.MySettings.Default.Properties("FirstTimeScreen").DefaultValue))
         CalneLix.My.MySettings.Default.FirstTimeScreen = True
         Dim f As New frmFirstTime
         f.Show()

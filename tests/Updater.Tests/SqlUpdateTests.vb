@@ -65,6 +65,37 @@ Public Class SqlUpdateTests
         Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM Kept")))
     End Sub
 
+    ''' <summary>The running programs (mono processes under Mono) that map a file.</summary>
+    Private Shared Function Running(exe As String) As List(Of Integer)
+        Return Process.GetProcesses().Where(Function(p) p.ProcessName.StartsWith("mono") AndAlso File.Exists("/proc/" & p.Id & "/maps") AndAlso File.ReadAllText("/proc/" & p.Id & "/maps").Contains(exe)).Select(Function(p) p.Id).ToList()
+    End Function
+
+    <Fact>
+    Public Sub RestartEndsTheRunningProgramOfItsFolderAndStartsItAgainFromThere()
+        ' A program that keeps running stands in for CalneLix.exe beside the updater.
+        Dim bin = Path.GetDirectoryName(GetType(SqlUpdateTests).Assembly.Location)
+        Dim exe = Path.Combine(bin, "CalneLix.exe")
+        File.Copy(Path.Combine(bin, "SqlServer.exe"), exe, True)
+        Dim first = Process.Start("mono", """" & exe & """ 0 """ & folder & """")
+        Try
+            Dim until = Date.Now.AddSeconds(20)
+            Do Until Running(exe).Contains(first.Id) OrElse Date.Now > until
+                Threading.Thread.Sleep(100)
+            Loop
+            Process.Start("mono", """" & Path.Combine(bin, "updater.exe") & """ Restart").WaitForExit(30000)
+            Assert.True(first.HasExited)
+            until = Date.Now.AddSeconds(20)
+            Do Until Running(exe).Count > 0 OrElse Date.Now > until
+                Threading.Thread.Sleep(100)
+            Loop
+            Dim again = Running(exe)
+            Assert.Single(again)
+            Process.GetProcessById(again(0)).Kill()
+        Finally
+            If Not first.HasExited Then first.Kill()
+        End Try
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         SqlConnection.ClearAllPools()
         server.Stop()
