@@ -164,6 +164,19 @@ Public Class ReportsJobsTests
     End Sub
 
     <Fact>
+    Public Sub TheYearToDateTileShowsThisYearsSales()
+        CalneLix.My.MySettings.Default.RegisterSetup_LastUserID = "1"
+        CalneLix.My.MySettings.Default.RegisterSetup_LastUserPassword = "1234"
+        Sale(3, 0, 25)
+        Dim total = CDec(db.Scalar("SELECT SUM(OrderTotal) FROM Invoices WHERE Type = 'Sale' AND OnHold = 0"))
+        Dim main As New MainScreen()
+        main.BackgroundWorker1.RunWorkerAsync()
+        WaitWhile(Function() main.BackgroundWorker1.IsBusy)
+        Assert.Equal("<size=14>" & total.ToString("0.00") & "</size>", main.TileReports.Frames(1).Elements(1).Text)
+        main.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub ThePayPeriodRollsOverOnTheTimeClockServerOnceItsEndHasPassed()
         CalneLix.My.MySettings.Default.TimeClockServer = True
         CalneLix.My.MySettings.Default.TimeClockEndDate = Date.Today.AddDays(-2)

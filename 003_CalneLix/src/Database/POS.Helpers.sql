@@ -48,7 +48,8 @@ CREATE TABLE PreModifier (ID INT IDENTITY(1,1) PRIMARY KEY, Name NVARCHAR(100))
 GO
 CREATE TABLE KDS (ID INT IDENTITY(1,1) PRIMARY KEY, InvoiceID NVARCHAR(50), Completed INT, FutureOrder INT, OrderTime DATETIME)
 GO
-CREATE TABLE YTD_Sales (ID INT IDENTITY(1,1) PRIMARY KEY, Year INT, TotalSales MONEY)
+-- The year-to-date tile reads each year's sales (as the sales chart counts them) from Invoices.
+CREATE VIEW YTD_Sales AS SELECT YEAR(OrderDate) AS Year, SUM(OrderTotal) AS TotalSales FROM Invoices WHERE Type = N'Sale' AND OnHold = 0 GROUP BY YEAR(OrderDate)
 GO
 CREATE TABLE RemovedItems (ID INT IDENTITY(1,1) PRIMARY KEY, UPCCode NVARCHAR(50), Qty FLOAT, Price MONEY, Date DATETIME, IDCashier NVARCHAR(50))
 GO
