@@ -396,6 +396,15 @@ Partial Public Class ucBank
 
     End Sub
 
+    ''' <summary>F11 and F12 are the panel's keys whichever of its controls has the focus.</summary>
+    Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
+        If keyData = Keys.F11 OrElse keyData = Keys.F12 Then
+            frmBank_KeyDown(Me, New KeyEventArgs(keyData))
+            Return True
+        End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
+    End Function
+
     Private Sub TimerBank_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerBank.Tick
         ' Only from 23:00 on. The timer stops before the work so a slow calculation is not
         ' re-entered. If today is already reconciled it exits still stopped, so checks resume only

@@ -263,6 +263,29 @@ Public Class ReportsJobsTests
         Assert.Equal({"Are you sure you want to delete this?"}, dialogs.Shown.Distinct())
     End Sub
     <Fact>
+    Public Sub F11OpensTheReconciliationPageWhoseRunRecordsTheDayForTheBankReport()
+        Dim uc = Host(New ucBank With {.mainform = New MainScreen()})
+        uc.Shown()
+        ' F11 pressed while one of the panel's controls has the focus.
+        Dim key = Message.Create(uc.CmboUser.Handle, &H100, New IntPtr(Keys.F11), IntPtr.Zero)
+        uc.CmboUser.PreProcessMessage(key)
+        Assert.Same(uc.TabPageManual, uc.C1DockingTab1.SelectedTab)
+        Dim before = CInt(db.Scalar("SELECT COUNT(*) FROM Bank_Recon"))
+        Click(uc.C1Button1)
+        Assert.Equal(before + 1, CInt(db.Scalar("SELECT COUNT(*) FROM Bank_Recon")))
+        Dim ending = CDec(db.Scalar("SELECT EndingCash FROM Bank_Recon WHERE ID = (SELECT MAX(ID) FROM Bank_Recon)"))
+        Click(uc.cmdReport)
+        uc.cmboReconDate.SelectedIndex = uc.cmboReconDate.Items.Count - 1
+        Click(uc.cmdPrint)
+        Dim file = Path.Combine(folder, "recon.txt")
+        uc.C1Report1.RenderToFile(file, C1.C1Report.FileFormatEnum.Text)
+        Assert.Contains(ending.ToString("0.00"), IO.File.ReadAllText(file))
+        Assert.Empty(dialogs.Shown)
+        ' The other reconciliation test of this class begins with no reconciliation of its own day.
+        db.Scalar("DELETE FROM Bank_Recon")
+    End Sub
+
+    <Fact>
     Public Sub TodaysSettledBatchIsFoundAndACardReceiptExported()
         db.Scalar("INSERT INTO MercuryBatch (DateTime, MerchantID, BatchNO, BatchItemCount, NetBatchTotal) VALUES (GETDATE(), 'M1', '17', '3', 55.5)")
         Dim invoice = db.Scalar("INSERT INTO Invoices (UserID, OrderDate, OrderTotal, CreditCard, Type, OnHold) VALUES (1, GETDATE(), 9.75, 9.75, 'Sale', 0); SELECT SCOPE_IDENTITY()")
