@@ -19,11 +19,11 @@ Partial Public Class ucSystemSetup
 
     Private Sub cmdCopytoServer_Click(sender As System.Object, e As System.EventArgs) Handles cmdCopytoServer.Click
         Try
-            ' PerUserRoamingAndLocal points at the user.config file where My.Settings persists, so
-            ' copying its full text moves every user setting at once.
+            ' UserConfigPath is the user.config file where My.Settings persists, so copying its full
+            ' text moves every user setting at once.
             Dim xcommonconfig As Configuration = ConfigurationManager.OpenExeConfiguration(ConfigurationUserLevel.PerUserRoamingAndLocal)
             Dim fs As IO.StreamReader
-            Dim mypa As String = xcommonconfig.FilePath.ToString()
+            Dim mypa As String = UserConfigPath(xcommonconfig)
             fs = New IO.StreamReader(mypa)
             Dim copysettgins As String = ""
             copysettgins = fs.ReadToEnd
@@ -38,11 +38,22 @@ Partial Public Class ucSystemSetup
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The user.config file My.Settings persists to. Mono's settings keep it in a folder of their own, which
+    ''' its settings provider holds, rather than at the configuration's FilePath.
+    ''' </summary>
+    Private Shared Function UserConfigPath(ByVal config As Configuration) As String
+        Dim provider As Type = Type.GetType("System.Configuration.CustomizableFileSettingsProvider, System")
+        If provider Is Nothing Then Return config.FilePath
+        Dim field = Function(name As String) CStr(provider.GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing))
+        Return IO.Path.Combine(field("userLocalPath"), field("userLocalName"))
+    End Function
+
     Private Sub cmdCopyfromServer_Click(sender As System.Object, e As System.EventArgs) Handles cmdCopyfromServer.Click
         Try
             If Not xy.f("Are you sure you want to copy over settings?", "Copy Settings") Then Exit Sub
             Dim xcommonconfig As Configuration = ConfigurationManager.OpenExeConfiguration(ConfigurationUserLevel.PerUserRoamingAndLocal)
-            Dim mypa As String = xcommonconfig.FilePath.ToString()
+            Dim mypa As String = UserConfigPath(xcommonconfig)
 
             Dim results, fileloc As String
             fileloc = mypa

@@ -195,6 +195,23 @@ Public Class SetupJobsTests
     End Sub
 
     <Fact>
+    Public Sub ThisTerminalsSettingsAreCopiedToTheServerAndAnotherTerminalsCopiedBack()
+        CalneLix.My.MySettings.Default.DualScreenComments = "Copied terminal"
+        CalneLix.My.MySettings.Default.Save()
+        Dim uc = Setup()
+        Click(Field(uc, "cmdCopytoServer"))
+        Assert.Empty(closer.Shown)
+        Dim copied = Value("SELECT ConfigFileXML FROM Settings WHERE POSNumber = @p", New SqlParameter("@p", CalneLix.My.MySettings.Default.RegisterSetupTerminalNumber))
+        Assert.Contains("Copied terminal", copied)
+        db.Scalar("INSERT INTO Settings VALUES ('T9', @x)", New SqlParameter("@x", copied.Replace("Copied terminal", "From server")))
+        Field(uc, "cmboTermNumber").Text = "T9"
+        Click(Field(uc, "cmdCopyfromServer"))
+        Assert.Equal({"Are you sure you want to copy over settings?"}, closer.Shown)
+        CalneLix.My.MySettings.Default.Reload()
+        Assert.Equal("From server", CalneLix.My.MySettings.Default.DualScreenComments)
+    End Sub
+
+    <Fact>
     Public Sub ThisPcIsAssignedToATerminal()
         Dim id = CInt(db.Scalar("INSERT INTO Terminal (TerminalName, IPAddress, Online) VALUES ('Back counter', '', 0); SELECT SCOPE_IDENTITY()"))
         Dim uc = Setup()
