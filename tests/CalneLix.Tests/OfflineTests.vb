@@ -99,6 +99,10 @@ Public Class OfflineTests
             main.Show()
             Application.DoEvents()
             Dim login = CType(main.z, ucLogIn)
+            ' The sign-in's tiles and the typed user's lookup come from the local copy.
+            WaitWhile(Function() login.BackgroundWorker1.IsBusy)
+            Assert.Contains(login.TileControl1.Groups.Cast(Of DevExpress.XtraEditors.TileGroup)().SelectMany(Function(g) g.Items.Cast(Of DevExpress.XtraEditors.TileItem)()), Function(t) t.Tag.ToString = "1")
+            Assert.Equal("Manager", dbConnection.GetUserInfoClockin("1").Rows(0)("Name").ToString)
             login.UserNumber = "1"
             login.UserName = "Manager"
             login.txtPassword.Text = "1234"
@@ -119,7 +123,22 @@ Public Class OfflineTests
         Assert.Equal("1.25", f.txtTotal.Text)
         Dim invoice As Integer = f.invoice_id
         f.cmdTender.PerformClick()
+        ' The next sale's line is removed, and the sale cancelled; the one after is held.
+        f.txtItemNumber.Text = "0700"
+        f.txtItemNumber_KeyDown(f.txtItemNumber, New KeyEventArgs(Keys.Enter))
+        Dim cancelled As Integer = f.invoice_id
+        f.flexGridInvoice.Row = 1
+        GetType(FrmInvoiceTouch).GetMethod("RadialRemoveItem_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {Nothing, EventArgs.Empty})
+        f.cmdCancel.PerformClick()
+        f.txtItemNumber.Text = "0700"
+        f.txtItemNumber_KeyDown(f.txtItemNumber, New KeyEventArgs(Keys.Enter))
+        Dim held As Integer = f.invoice_id
+        f.cmdHold.PerformClick()
         f.Close()
+        Assert.Equal(1, dbConnection.ExecuteOffline("SELECT * FROM RemovedItems WHERE UPCCode = '0700'").Rows.Count)
+        Assert.Equal(1, dbConnection.ExecuteOffline("SELECT * FROM CanceledInvoices WHERE InvoiceID = @ID", New SqlParameter("@ID", cancelled)).Rows.Count)
+        Assert.Equal(0, dbConnection.ExecuteOffline("SELECT * FROM Invoices WHERE InvoiceID = @ID", New SqlParameter("@ID", cancelled)).Rows.Count)
+        Assert.True(CBool(dbConnection.ExecuteOffline("SELECT OnHold FROM Invoices WHERE InvoiceID = @ID", New SqlParameter("@ID", held)).Rows(0)(0)))
 
         Dim sale = dbConnection.ExecuteOffline("SELECT OrderTotal, Cash, ProductID FROM Invoices INNER JOIN InvoiceDetails ON InvoiceID = OrderID WHERE InvoiceID = @ID", New SqlParameter("@ID", invoice))
         Assert.Equal(1, sale.Rows.Count)

@@ -1298,7 +1298,7 @@ INSERT INTO [ReceiptSetup] ([ReportName], [Printer], [Copies], [UseReport], [Dep
 INSERT INTO [TaxInfo] ([IDNumber], [TaxName], [Value], [TypePercent], [TypeFixed]) VALUES (1, 'Sales Tax', 8.25, 1, 0)
 INSERT INTO [Terminal] ([TerminalName], [IPAddress], [Online]) VALUES ('1', '127.0.0.1', 0)
 INSERT INTO [Department] ([Name], [Tax Rate1], [Taxed]) VALUES ('General', '1', 1)
-INSERT INTO [OfflineTables] ([TableName]) VALUES ('Inventory'), ('Department'), ('TaxInfo'), ('PreModifier'), ('Users'), ('Invoices'), ('InvoiceDetails'), ('MenuButtons'), ('PageButtons'), ('SubMenuButtons')
+INSERT INTO [OfflineTables] ([TableName]) VALUES ('Inventory'), ('Department'), ('TaxInfo'), ('PreModifier'), ('Users'), ('Invoices'), ('InvoiceDetails'), ('MenuButtons'), ('PageButtons'), ('SubMenuButtons'), ('CanceledInvoices'), ('RemovedItems')
 -- Customer 1 is the walk-in customer, which the customer screens keep from being edited.
 INSERT INTO [Customers] ([CompanyName], [FirstName], [LastName]) VALUES ('Walk In Customer', 'Walk In', 'Customer')
 GO

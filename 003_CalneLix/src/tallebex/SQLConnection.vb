@@ -33,6 +33,8 @@ Partial Public NotInheritable Class dbConnection
         ' Lists the five active users with the latest CloseShiftDate. GetAllUsersLogin lists the
         ' others.
         Dim strSQL As String = "select top 5 IDNumber, Name, CloseShiftDate, Image FROM Users Where Terminated=0 ORDER BY CloseShiftDate DESC"
+        ' Offline, the sign-in reads the local copy of Users, which takes no TOP: its first five rows.
+        If My.Settings.Offline Then Return FirstRows(ExecuteOffline(strSQL.Replace("top 5 ", "")), 5)
         Dim ds As DataSet = SqlHelper.ExecuteDataset(SqlConn, CommandType.Text, strSQL)
         Return ds.Tables(0)
     End Function
@@ -41,8 +43,23 @@ Partial Public NotInheritable Class dbConnection
         ' Leaves out the five IDNumbers with the latest CloseShiftDate, counted over all users,
         ' terminated or not. Together with GetTopFiveUsers this fills the login screen.
         Dim strSQL As String = "SELECT IDNumber, Name, CloseShiftDate, Image FROM Users Where Terminated=0 AND IDNUMBER not in (select top 5 IDNumber FROM Users ORDER BY CloseShiftDate DESC )"
+        If My.Settings.Offline Then
+            Dim top As List(Of String) = FirstRows(ExecuteOffline("SELECT IDNumber FROM Users ORDER BY CloseShiftDate DESC"), 5).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString).ToList()
+            Dim all As DataTable = ExecuteOffline("SELECT IDNumber, Name, CloseShiftDate, Image FROM Users Where Terminated=0")
+            For Each r As DataRow In all.Select().Where(Function(u) top.Contains(u(0).ToString))
+                all.Rows.Remove(r)
+            Next
+            Return all
+        End If
         Dim ds As DataSet = SqlHelper.ExecuteDataset(SqlConn, CommandType.Text, strSQL)
         Return ds.Tables(0)
+    End Function
+
+    Private Shared Function FirstRows(ByVal dt As DataTable, ByVal count As Integer) As DataTable
+        Do While dt.Rows.Count > count
+            dt.Rows.RemoveAt(count)
+        Loop
+        Return dt
     End Function
 
     Public Shared Function GetAllSchedule() As DataTable

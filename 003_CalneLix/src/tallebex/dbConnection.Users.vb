@@ -84,6 +84,7 @@ Partial Public NotInheritable Class dbConnection
 
     Public Shared Function GetUserInfoClockin(ByVal UserID As String) As DataTable
         Dim strSQL As String = "SELECT * FROM Users WHERE IDNumber = @IDNumber AND Terminated = 0"
+        If My.Settings.Offline Then Return ExecuteOffline(strSQL, NewTextParameter("@IDNumber", UserID))
         Return SqlHelper.ExecuteDataset(SqlConn, CommandType.Text, strSQL, NewTextParameter("@IDNumber", UserID)).Tables(0)
     End Function
 

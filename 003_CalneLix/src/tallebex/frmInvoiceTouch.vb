@@ -832,7 +832,7 @@ Partial Public Class FrmInvoiceTouch
     Private Sub HoldInvoice()
         If invoice_id = 0 Then Exit Sub
         Dim strSQL As String = "UPDATE Invoices SET OnHold = 1, OrderSubTotal = @SubTotal, OrderTax = @Tax, OrderTotal = @Total, ItemQty = @ItemQty, CustomerID = @CustomerID, UserID = @UserID, Comments = @Comments, OrderStatus = @OrderStatus WHERE InvoiceID = @InvoiceID"
-        SqlHelper.ExecuteNonQuery(My.Settings.POSConnectionString, CommandType.Text, strSQL, New SqlParameter("@SubTotal", invoice_SubTotal), New SqlParameter("@Tax", Invoice_Tax), New SqlParameter("@Total", Invoice_total), _
+        ExecuteSale(strSQL, New SqlParameter("@SubTotal", invoice_SubTotal), New SqlParameter("@Tax", Invoice_Tax), New SqlParameter("@Total", Invoice_total), _
             New SqlParameter("@ItemQty", CInt(Val(txtItemQty.Text))), New SqlParameter("@CustomerID", CustomerID), New SqlParameter("@UserID", My.Settings.RegisterSetup_LastUserID), New SqlParameter("@Comments", If(InvoiceComments, "")), _
             New SqlParameter("@OrderStatus", If(InvoiceOrderStatus, "")), New SqlParameter("@InvoiceID", invoice_id))
         NewSale()
@@ -846,7 +846,7 @@ Partial Public Class FrmInvoiceTouch
         If invoice_id <> 0 AndAlso Not RecalledisTrue Then
             Dim strSQL As String = "INSERT INTO CanceledInvoices (InvoiceID, CashierID, OrderDate, OrderSubTotal, OrderTax, OrderTotal, OrderTime, CustomerID, ItemQty) VALUES (@InvoiceID, @CashierID, @Date, @SubTotal, @Tax, @Total, @Date, @CustomerID, @ItemQty); " & _
                 "DELETE FROM InvoiceDetails WHERE OrderID = @InvoiceID; DELETE FROM Invoices WHERE InvoiceID = @InvoiceID"
-            SqlHelper.ExecuteNonQuery(My.Settings.POSConnectionString, CommandType.Text, strSQL, New SqlParameter("@InvoiceID", invoice_id), New SqlParameter("@CashierID", My.Settings.RegisterSetup_LastUserID), New SqlParameter("@Date", DateTime.Now), _
+            ExecuteSale(strSQL, New SqlParameter("@InvoiceID", invoice_id), New SqlParameter("@CashierID", My.Settings.RegisterSetup_LastUserID), New SqlParameter("@Date", DateTime.Now), _
                 New SqlParameter("@SubTotal", invoice_SubTotal), New SqlParameter("@Tax", Invoice_Tax), New SqlParameter("@Total", Invoice_total), New SqlParameter("@CustomerID", CustomerID), New SqlParameter("@ItemQty", CInt(Val(txtItemQty.Text))))
         End If
         NewSale()
@@ -859,10 +859,23 @@ Partial Public Class FrmInvoiceTouch
         Dim r As Integer = flexGridInvoice.Row
         If r < 1 Or r > flexGridInvoice.Rows.Count - 1 Then Exit Sub
         Dim strSQL As String = "INSERT INTO RemovedItems (UPCCode, Qty, Price, Date, IDCashier) VALUES (@UPCCode, @Qty, @Price, @Date, @IDCashier); DELETE FROM InvoiceDetails WHERE InvoiceDetailID = @ID"
-        SqlHelper.ExecuteNonQuery(My.Settings.POSConnectionString, CommandType.Text, strSQL, New SqlParameter("@UPCCode", flexGridInvoice(r, "plu").ToString), New SqlParameter("@Qty", CDbl(flexGridInvoice(r, "quantity"))), _
+        ExecuteSale(strSQL, New SqlParameter("@UPCCode", flexGridInvoice(r, "plu").ToString), New SqlParameter("@Qty", CDbl(flexGridInvoice(r, "quantity"))), _
             New SqlParameter("@Price", CDbl(flexGridInvoice(r, "price"))), New SqlParameter("@Date", DateTime.Now), New SqlParameter("@IDCashier", My.Settings.RegisterSetup_LastUserID), New SqlParameter("@ID", CInt(flexGridInvoice(r, "id"))))
         flexGridInvoice.Rows.Remove(r)
         UpdateTotals()
+    End Sub
+
+    ''' <summary>
+    ''' Runs strSQL on the server; offline, each of its statements on the local copy, as InsertInvoiceItem does.
+    ''' </summary>
+    Private Sub ExecuteSale(ByVal strSQL As String, ByVal ParamArray pars() As SqlParameter)
+        If Not My.Settings.Offline Then
+            SqlHelper.ExecuteNonQuery(My.Settings.POSConnectionString, CommandType.Text, strSQL, pars)
+            Exit Sub
+        End If
+        For Each statement As String In strSQL.Split(";"c)
+            dbConnection.ExecuteOffline(statement.Trim, pars)
+        Next
     End Sub
 
     ''' <summary>
