@@ -119,6 +119,14 @@ Public Class MainScreen
     ''' open.
     ''' </summary>
     Private Sub MDIMain2_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Restart Software (the register's menu) sets ExitSoftware: the program closes without the
+        ' question, and the updater, given "Restart", starts it again.
+        If My.Settings.ExitSoftware Then
+            My.Settings.ExitSoftware = False
+            My.Settings.Save()
+            Process.Start(New ProcessStartInfo(IO.Path.Combine(My.Application.Info.DirectoryPath, "updater.exe"), "Restart") With {.UseShellExecute = False})
+            Exit Sub
+        End If
         Dim frm As New frmError
         ' Result is preset to True. After the dialog it holds the user's choice.
         frm.Result = True
