@@ -213,6 +213,27 @@ Public Class SetupJobsTests
     End Sub
 
     <Fact>
+    Public Sub TheServerChosenInTheSqlConnectionDialogIsKeptForTheNextStart()
+        closer.OnOpen(Of SQLServerConnectionDialog)(Function(f)
+                                                       f.cbServer.Text = "localhost,1433"
+                                                       f.rbAuthenticationSql.Checked = True
+                                                       f.txtUser.Text = "sa"
+                                                       f.txtPassword.Text = "sa"
+                                                       f.cbDataBase.Text = "POS"
+                                                       Click(Field(f, "btnOK"))
+                                                       Return False
+                                                   End Function)
+        Dim uc = Setup()
+        Click(Field(uc, "cmdSQL"))
+        WaitWhile(Function() Application.OpenForms.OfType(Of SQLServerConnectionDialog)().Any())
+        Dim kept As New SqlConnectionStringBuilder(CalneLix.My.MySettings.Default.SQLPath)
+        Assert.Equal("localhost,1433", kept.DataSource)
+        Assert.Equal("POS", kept.InitialCatalog)
+        CalneLix.My.MySettings.Default.Reload()
+        Assert.Equal("localhost,1433", New SqlConnectionStringBuilder(CalneLix.My.MySettings.Default.SQLPath).DataSource)
+    End Sub
+
+    <Fact>
     Public Sub ThisPcIsAssignedToATerminal()
         Dim id = CInt(db.Scalar("INSERT INTO Terminal (TerminalName, IPAddress, Online) VALUES ('Back counter', '', 0); SELECT SCOPE_IDENTITY()"))
         Dim uc = Setup()
