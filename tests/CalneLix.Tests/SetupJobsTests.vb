@@ -190,6 +190,44 @@ Public Class SetupJobsTests
     End Sub
 
     <Fact>
+    Public Sub ThisTerminalsSettingsAreCopiedToTheServerAndAnotherTerminalsCopiedBack()
+        CalneLix.My.MySettings.Default.DualScreenComments = "Copied terminal"
+        CalneLix.My.MySettings.Default.Save()
+        Dim uc = Setup()
+        Click(Field(uc, "cmdCopytoServer"))
+        Assert.Empty(closer.Shown)
+        Dim copied = Value("SELECT ConfigFileXML FROM Settings WHERE POSNumber = @p", New SqlParameter("@p", CalneLix.My.MySettings.Default.RegisterSetupTerminalNumber))
+        Assert.Contains("Copied terminal", copied)
+        db.Scalar("INSERT INTO Settings VALUES ('T9', @x)", New SqlParameter("@x", copied.Replace("Copied terminal", "From server")))
+        Field(uc, "cmboTermNumber").Text = "T9"
+        Click(Field(uc, "cmdCopyfromServer"))
+        Assert.Equal({"Are you sure you want to copy over settings?"}, closer.Shown)
+        CalneLix.My.MySettings.Default.Reload()
+        Assert.Equal("From server", CalneLix.My.MySettings.Default.DualScreenComments)
+    End Sub
+
+    <Fact>
+    Public Sub TheServerChosenInTheSqlConnectionDialogIsKeptForTheNextStart()
+        closer.OnOpen(Of SQLServerConnectionDialog)(Function(f)
+                                                       f.cbServer.Text = "localhost,1433"
+                                                       f.rbAuthenticationSql.Checked = True
+                                                       f.txtUser.Text = "sa"
+                                                       f.txtPassword.Text = "sa"
+                                                       f.cbDataBase.Text = "POS"
+                                                       Click(Field(f, "btnOK"))
+                                                       Return False
+                                                   End Function)
+        Dim uc = Setup()
+        Click(Field(uc, "cmdSQL"))
+        WaitWhile(Function() Application.OpenForms.OfType(Of SQLServerConnectionDialog)().Any())
+        Dim kept As New SqlConnectionStringBuilder(CalneLix.My.MySettings.Default.SQLPath)
+        Assert.Equal("localhost,1433", kept.DataSource)
+        Assert.Equal("POS", kept.InitialCatalog)
+        CalneLix.My.MySettings.Default.Reload()
+        Assert.Equal("localhost,1433", New SqlConnectionStringBuilder(CalneLix.My.MySettings.Default.SQLPath).DataSource)
+    End Sub
+
+    <Fact>
     Public Sub ThisPcIsAssignedToATerminal()
         Dim id = CInt(db.Scalar("INSERT INTO Terminal (TerminalName, IPAddress, Online) VALUES ('Back counter', '', 0); SELECT SCOPE_IDENTITY()"))
         Dim uc = Setup()
@@ -438,6 +476,8 @@ Public Class SetupJobsTests
 
     <Fact>
     Public Sub TheFirstTimeWizardSavesTheRegisterTypeLocationAndTendersThenIsNotShownAgain()
+        ' A first start (no user.config) shows the wizard.
+        Assert.Equal("True", CStr(CalneLix.My.MySettings.Default.Properties("FirstTimeScreen").DefaultValue))
         CalneLix.My.MySettings.Default.FirstTimeScreen = True
         Dim f As New frmFirstTime
         f.Show()
