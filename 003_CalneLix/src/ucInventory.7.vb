@@ -297,6 +297,7 @@ Partial Public Class ucInventory
         Try
             msg = sender.ToString.Split(".")(1)
             If msg = "NavAdd" Then
+                ReturnCodeBindingSource.AddNew()
             End If
             If msg = "NavUpdate" Then
                 ReturnCodeBindingSource.EndEdit()

@@ -693,13 +693,17 @@ Namespace C1.Win.C1InputPanel
         End Sub
 
         Private Sub Press(kind As InputNavigatorButton)
+            ' The tool strip takes no focus, so the box being typed into is left here: its text reaches its row first.
+            FindForm()?.Validate()
             If _source IsNot Nothing Then
                 Select Case kind
                     Case InputNavigatorButton.MoveFirst : _source.MoveFirst()
                     Case InputNavigatorButton.MovePrevious : _source.MovePrevious()
                     Case InputNavigatorButton.MoveNext : _source.MoveNext()
                     Case InputNavigatorButton.MoveLast : _source.MoveLast()
-                    Case InputNavigatorButton.AddNew : _source.AddNew()
+                    Case InputNavigatorButton.AddNew
+                        ' Mono's BindingSource.AddNew leaves the position on the old row: the new one is made current.
+                        _source.Position = _source.IndexOf(_source.AddNew())
                     Case InputNavigatorButton.Delete : If _source.Count > 0 Then _source.RemoveCurrent()
                     Case InputNavigatorButton.Apply, InputNavigatorButton.Save : _source.EndEdit()
                     Case InputNavigatorButton.Cancel : _source.CancelEdit()
@@ -709,9 +713,10 @@ Namespace C1.Win.C1InputPanel
             RaiseEvent ButtonClick(Me, New InputNavigatorClickEventArgs(kind))
         End Sub
 
+        ''' <summary>The project's images are blank placeholders, so the caption stays beside the image.</summary>
         Private Sub SetImage(kind As InputNavigatorButton, value As Image)
             _buttons(kind).Image = value
-            _buttons(kind).DisplayStyle = If(value Is Nothing, ToolStripItemDisplayStyle.Text, ToolStripItemDisplayStyle.Image)
+            _buttons(kind).DisplayStyle = If(value Is Nothing, ToolStripItemDisplayStyle.Text, ToolStripItemDisplayStyle.ImageAndText)
         End Sub
 
         Public WriteOnly Property MoveFirstImage As Image

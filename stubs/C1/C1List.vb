@@ -65,8 +65,8 @@ Namespace C1.Win.C1List
             Get
                 Dim item As Object = Nothing
                 Dim lb = TryCast(_owner, ListBox)
-                Dim cb = TryCast(_owner, ComboBox)
-                If cb IsNot Nothing Then item = cb.SelectedItem
+                Dim cb = TryCast(_owner, C1Combo)
+                If cb IsNot Nothing Then item = cb.ShownItem
                 If lb IsNot Nothing Then item = lb.SelectedItem
                 If item Is Nothing Then Return Nothing
                 Return _prop.GetValue(item)
@@ -191,6 +191,18 @@ Namespace C1.Win.C1List
             End Set
         End Property
 
+        ''' <summary>The row the combo shows: the picked one or, when Mono has dropped the pick on a refill of the
+        ''' list, the current row of its data source whose text it still shows.</summary>
+        Friend ReadOnly Property ShownItem As Object
+            Get
+                If SelectedItem IsNot Nothing Then Return SelectedItem
+                Dim dm = DataManager
+                If dm Is Nothing OrElse dm.Position < 0 OrElse dm.Position >= dm.Count Then Return Nothing
+                If GetItemText(dm.Current) <> Text Then Return Nothing
+                Return dm.Current
+            End Get
+        End Property
+
         ''' <summary>Casing of typed text (the combo keeps it for what is typed).</summary>
         Public Property CharacterCasing As CharacterCasing
 
@@ -273,6 +285,15 @@ Namespace C1.Win.C1List
         Protected Overrides Sub OnBindingContextChanged(e As EventArgs)
             MyBase.OnBindingContextChanged(e)
             If _selectionMode <> SelectionModeEnum.One Then ClearSelected()
+        End Sub
+
+        ''' <summary>Mono can hand the list its parent's binding context without telling it (a panel shown a second
+        ''' time), so the list never takes up its data source: it does so when it shows.</summary>
+        Protected Overrides Sub OnVisibleChanged(e As EventArgs)
+            MyBase.OnVisibleChanged(e)
+            If Visible AndAlso DataManager Is Nothing AndAlso DataSource IsNot Nothing AndAlso BindingContext IsNot Nothing Then
+                OnBindingContextChanged(EventArgs.Empty)
+            End If
         End Sub
 
         Public ReadOnly Property ListCount As Integer
