@@ -245,6 +245,36 @@ Public Class PaymentsServiceTests
     End Sub
 
     <Fact>
+    Public Sub TheStoredWICSerialsAreListedWhenThePanelIsOpenedAgain()
+        db.Scalar("INSERT INTO WICFTP (SerialNumber, DateAdded, Sent) VALUES ('WX55555555', GETDATE(), 0)")
+        Dim settings = CalneLix.My.MySettings.Default
+        Dim edition = settings.LicensedVersion
+        settings.LicensedVersion = 3
+        settings.RegisterSetup_LastUserID = "1"
+        settings.RegisterSetup_LastUserPassword = "1234"
+        Try
+            Using main As New MainScreen
+                main.Show()
+                Dim uc As ucWICMain = Nothing
+                ' The WIC tile, then back to the dashboard and the tile again, each time on the serials tab.
+                For visit = 1 To 2
+                    If uc IsNot Nothing Then main.returntomain()
+                    GetType(MainScreen).GetMethod("TileWIC_ItemClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(main, {Nothing, Nothing})
+                    uc = CType(main.z, ucWICMain)
+                    uc.RibbonTabWICSerial.Selected = True
+                    WaitWhile(Function() False)
+                Next
+                Click(uc.ccmdSelectAll)
+                Dim view As DataView = CType(CType(uc.C1List1.DataSource, BindingSource).List, DataView)
+                Assert.Contains("WX55555555", uc.C1List1.SelectedIndices.Cast(Of Integer).Select(Function(i) CStr(view(i)("SerialNumber"))))
+            End Using
+        Finally
+            settings.LicensedVersion = edition
+            db.Scalar("DELETE FROM WICFTP WHERE SerialNumber = 'WX55555555'")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub AWICSerialIsCapturedAndItsFileSentToTheFTPServer()
         Dim ftp As String = IO.Path.Combine(IO.Path.GetTempPath(), "wic-ftp-" & Guid.NewGuid().ToString("N"))
         Environment.SetEnvironmentVariable("FTP_ROOT", ftp)

@@ -90,8 +90,11 @@ Public Class ReportsTests
     <Fact>
     Public Sub ShiftReportShowsTheCashiersSaleOfTheDay()
         SaleOf("SHIFTDEPT", 10.85)
+        ' With a second user the filter shows the first, the manager, without a pick.
+        db.Scalar("INSERT INTO Users (Name, Level, Terminated, Locked, AttemptLogin) VALUES ('Shift clerk', '2', 0, 0, 0)")
         Dim uc = OpenReports()
-        Dim text = Run(uc, uc.ShiftReport, Sub() uc.cmboUser.SelectedIndex = uc.UsersBindingSource.Find("IDNumber", 1))
+        Dim text = Run(uc, uc.ShiftReport)
+        db.Scalar("DELETE FROM Users WHERE Name = 'Shift clerk'")
         Assert.Empty(errors)
         Assert.Contains("Shift Report", text)
         Assert.Contains("User: Manager", text)

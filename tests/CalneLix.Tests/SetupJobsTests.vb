@@ -328,6 +328,22 @@ Public Class SetupJobsTests
     End Sub
 
     <Fact>
+    Public Sub EachPlusOfTheReasonCodesNavigatorStartsARecordOfItsOwn()
+        db.Scalar("INSERT INTO ReasonCodes (Reason) VALUES ('Expired')")
+        Try
+            Dim reasons = Host(New ucReasonCode With {.mainform = New MainScreen()})
+            For Each reason In {"Too small", "Damaged"}
+                Nav(reasons.navReasonCodes, "+")
+                reasons.txtReason.Text = reason
+            Next
+            Nav(reasons.navReasonCodes, "Save")
+            Assert.Equal(3, CInt(db.Scalar("SELECT COUNT(DISTINCT Reason) FROM ReasonCodes WHERE Reason IN ('Expired', 'Too small', 'Damaged')")))
+        Finally
+            db.Scalar("DELETE FROM ReasonCodes")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ASlideShowImageIsAdded()
         Dim uc = Setup()
         closer.OnOpen(Of frmSlideShow)(Function(f)
