@@ -301,6 +301,24 @@ Namespace C1.Win.C1TrueDBGrid
             ExtendLast()
         End Sub
 
+        ' Mono's grid can miss a refill of its binding source (a list filled while its page is shown, the grid on the
+        ' add-new row): it binds again when a reset leaves it empty while the list has rows.
+        Private _listSource As BindingSource
+
+        Protected Overrides Sub OnDataSourceChanged(e As EventArgs)
+            MyBase.OnDataSourceChanged(e)
+            If _listSource IsNot Nothing Then RemoveHandler _listSource.ListChanged, AddressOf ListReset
+            _listSource = TryCast(DataSource, BindingSource)
+            If _listSource IsNot Nothing Then AddHandler _listSource.ListChanged, AddressOf ListReset
+        End Sub
+
+        Private Sub ListReset(sender As Object, e As ListChangedEventArgs)
+            If e.ListChangedType <> ListChangedType.Reset OrElse Not IsHandleCreated OrElse BindingContext Is Nothing Then Return
+            BeginInvoke(Sub()
+                            If DataSource Is _listSource AndAlso MyBase.Rows.Cast(Of DataGridViewRow)().All(Function(r) r.IsNewRow) AndAlso BindingContext(DataSource, DataMember).Count > 0 Then OnBindingContextChanged(EventArgs.Empty)
+                        End Sub)
+        End Sub
+
         ' Mono's BindingSource drops a DataMember that its source, a binding source not yet given its DataSet in the
         ' designer's order, can't resolve: it is found again from the designer's name for the binding source.
         Protected Overrides Sub OnHandleCreated(e As EventArgs)
