@@ -253,6 +253,8 @@ Namespace C1.Win.C1TrueDBGrid
             End Get
             Set(value As Integer)
                 If value < 1 Then Return
+                ' Mono's cells draw no text in a row lower than their font needs.
+                value = Math.Max(value, Font.Height + 4)
                 RowTemplate.Height = value
                 For Each r As DataGridViewRow In MyBase.Rows
                     r.Height = value

@@ -167,6 +167,28 @@ Public Class SetupTests
     End Sub
 
     <Fact>
+    Public Sub TheTimeCardsOfThePeriodShowTheirTimesOnTheEditPage()
+        Dim period = CalneLix.tallebex.dbConnection.NewReportDates(Date.Today.AddDays(-7), Date.Today.AddDays(7))
+        db.Scalar("INSERT INTO TimeClock (IDNumber, date_timein, time_timein, time_timeout) VALUES (1, @d, @d, @d)", New SqlParameter("@d", Date.Today.AddHours(8)))
+        Dim uc = Host(New ucTimeCardMain With {.mainform = New MainScreen()})
+        uc.Shown()
+        uc.MetroTabControl1.SelectedTab = uc.MetroTabPage2
+        Application.DoEvents()
+        Click(uc.C1TrueDBGrid1)
+        uc.cmboPeriod.SelectedIndex = uc.ReportDatesBindingSource.Find("Id", period)
+        uc.MetroTabControl1.SelectedTab = uc.MetroTabPage3
+        Click(uc.cmdSearch)
+        ' The first card's IDNumber cell as the grid paints it holds the text's dark pixels.
+        Dim grid As DataGridView = uc.C1TrueDBGrid4
+        Dim cell = grid.GetCellDisplayRectangle(1, 0, False)
+        cell.Inflate(-2, -2)
+        Using picture As New Bitmap(grid.Width, grid.Height)
+            grid.DrawToBitmap(picture, New Rectangle(Point.Empty, grid.Size))
+            Assert.Contains(Enumerable.Range(cell.Left, cell.Width).SelectMany(Function(x) Enumerable.Range(cell.Top, cell.Height).Select(Function(y) picture.GetPixel(x, y))), Function(c) c.GetBrightness() < 0.3)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TouchMenuButtonIsSaved()
         Dim uc = Host(New ucMenuSetup With {.mainform = New MainScreen()})
         uc.Shown()
