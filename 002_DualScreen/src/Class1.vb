@@ -37,6 +37,10 @@ Public Class Class1
         If frm IsNot Nothing Then frm.Change(Double.Parse(tendered, Globalization.NumberStyles.Currency), Double.Parse(change, Globalization.NumberStyles.Currency))
     End Sub
 
+    Public Shared Sub UpdateGrid(ByVal invoiceId As Integer, ByVal total As Double)
+        If frm IsNot Nothing Then frm.UpdateGrid(invoiceId.ToString, total)
+    End Sub
+
     Public Shared Sub resetaftertender()
         If frm IsNot Nothing Then frm.resetafterchange()
     End Sub

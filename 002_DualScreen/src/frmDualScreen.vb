@@ -9,6 +9,14 @@ Friend Class frmDualScreen
     Dim startDate As Date = Now
     Delegate Sub LoadImages()
 
+    Public Sub New()
+        InitializeComponent()
+        ' A store, slide or item with no picture shows an empty one: Mono's binding makes no Image of DBNull.
+        For Each b As Binding In {PicLogo.DataBindings("Image"), ImageBox.DataBindings("Image"), ImageShow.DataBindings("Image")}
+            b.NullValue = New Bitmap(1, 1)
+        Next
+    End Sub
+
     Private Sub ImageAdapter()
         Me.SlideShowTableAdapter.Fill(Me.DataSet1.SlideShow)
     End Sub

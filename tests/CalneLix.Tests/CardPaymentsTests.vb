@@ -254,4 +254,85 @@ Public Class CardPaymentsTests
         Assert.Equal(12.5D, CDec(Invoice(id, "CreditCard")))
         Assert.Equal("CAPTURED", Card(id, "Result"))
     End Sub
+
+    ''' <summary>Types a card's swipe into a screen's handler key by key, as the reader does; keys it lets through land in box.</summary>
+    Private Shared Sub SwipeInto(ByVal frm As Form, ByVal handler As String, ByVal box As TextBox, ByVal stripe As String)
+        Dim press As Reflection.MethodInfo = frm.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        For Each c As Char In stripe
+            Dim key As New KeyPressEventArgs(c)
+            press.Invoke(frm, New Object() {If(box, CObj(frm)), key})
+            If box IsNot Nothing AndAlso Not key.Handled Then box.AppendText(c)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub ValueAddedToAGiftCardIsChargedWithTheSaleAndTheCardIssuedAtTender()
+        db.Scalar("UPDATE MercuryConfig SET MerchantID2 = '595901'")
+        Const GiftSwipe As String = "%B6035000000004101^GIFT/CARD^2512101000000000?;6035000000004101=25121010000000000000?"
+        Dim f As New frmInvoiceClassic
+        f.Show()
+        f.txtItemNumber.Text = "41"
+        f.cmdTouch.PerformClick()
+        Dim id As Integer = f.invoice_id
+        Using dialogs As New DialogCloser()
+            ' Gift Card key, then Add Value: 10.00 keyed on the amount pad.
+            OnCardScreen(Of frmGiftCardMain)(dialogs, Sub(m) m.C1Button5.PerformClick())
+            dialogs.OnOpen(Of frmGiftCardAmount)(Function(a)
+                                                     For Each key As Button In {a.btn1, a.btn0, a.btn0, a.btn0, a.cmdOK}
+                                                         key.PerformClick()
+                                                     Next
+                                                     Return False
+                                                 End Function)
+            f.cmdGiftCard.PerformClick()
+            Assert.Equal("22.50", f.txtTotal.Text)
+            ' Paid by credit card; the tender issues the gift card for 10.00, swiped on its Mercury screen.
+            OnCardScreen(Of frmCreditCardMercury)(dialogs, AddressOf SwipeCard)
+            OnCardScreen(Of frmGiftCardMercury)(dialogs, Sub(m) SwipeInto(m, "frmGiftCardMercury_KeyPress", Nothing, GiftSwipe & vbCr))
+            dialogs.OnOpen(Of frmTender)(Function(t)
+                                             If t.txtChange.Visible Then
+                                                 t.cmdOK.PerformClick()
+                                                 Return True
+                                             End If
+                                             If t.Tag Is Nothing Then
+                                                 t.Tag = "paid"
+                                                 t.BeginInvoke(New MethodInvoker(AddressOf t.cmdCreditCard.PerformClick))
+                                             End If
+                                             Return False
+                                         End Function)
+            f.cmdTender.PerformClick()
+        End Using
+        f.Close()
+        Assert.Equal(22.5D, CDec(Invoice(id, "OrderTotal")))
+        Assert.Equal(22.5D, CDec(Invoice(id, "CreditCard")))
+        Assert.Equal(10D, DSICLIENTXLib.DSICLientX.Balances("6035000000004101"))
+    End Sub
+
+    <Fact>
+    Public Sub AGiftCardSwipedIntoThePCChargeScreenIsReloaded()
+        CalneLix.My.MySettings.Default.RegisterSetupUseMercuryPay = False
+        CalneLix.My.MySettings.Default.RegisterSetupUsePCCharge = True
+        Dim msgBox As Type = GetType(MessageBox).GetNestedType("MessageBoxForm", Reflection.BindingFlags.NonPublic)
+        Dim shown As New List(Of String)
+        Using dialogs As New DialogCloser(), menu As New frmGiftCardMain
+            dialogs.OnOpen(Of Form)(Function(m)
+                                        shown.Add(CStr(msgBox.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(m)))
+                                        Return True
+                                    End Function, msgBox)
+            ' Reload: 15.00 keyed on the amount pad, then the card swiped into the PC Charge screen and processed.
+            dialogs.OnOpen(Of frmGiftCardAmount)(Function(a)
+                                                     For Each key As Button In {a.btn1, a.btn5, a.btn0, a.btn0, a.cmdOK}
+                                                         key.PerformClick()
+                                                     Next
+                                                     Return False
+                                                 End Function)
+            OnCardScreen(Of frmGiftCard)(dialogs, Sub(g)
+                                                      SwipeInto(g, "txtCard_KeyPress", g.txtCard, "%B6035000000004102^GIFT/CARD^2512101000000000?;6035000000004102=25121010000000000000?")
+                                                      g.cmdProcess.PerformClick()
+                                                  End Sub)
+            menu.Show()
+            menu.C1Button2.PerformClick()
+        End Using
+        Assert.Contains(shown, Function(m) m.Contains("Gift Card Balance: 15.00"))
+        Assert.DoesNotContain(shown, Function(m) m.Contains("Object reference"))
+    End Sub
 End Class

@@ -192,4 +192,84 @@ Public Class ClassicRegisterTests
         Assert.Equal(1, t.C1FlexGrid1.Rows.Count)
         t.Close()
     End Sub
+
+    <Fact>
+    Public Sub TheCustomerDisplayShowsTheLinesAndTotalAsTheyAreRungWithNoStoreLogo()
+        db.Scalar("UPDATE LocationInfo SET Logo = NULL")
+        Dim faults As New List(Of Exception)
+        Dim record As New Threading.ThreadExceptionEventHandler(Sub(s, e) faults.Add(e.Exception))
+        AddHandler Application.ThreadException, record
+        CalneLix.My.MySettings.Default.RegisterSetupUseDualMonitor = True
+        Try
+            ' Opened as MainScreen opens it at sign-in and shows it on the Register tile.
+            DualScreen.Class1.SaveConnection(CalneLix.My.MySettings.Default.POSConnectionString)
+            DualScreen.Class1.DualScreenOpen("Welcome", "1", False, False, False, "93304", 0, False)
+            DualScreen.Class1.Open()
+            Dim f = OpenRegister()
+            Key(f, "12")
+            Key(f, "31")
+            Dim display As Form = Application.OpenForms.Cast(Of Form)().Single(Function(x) x.Name = "frmDualScreen")
+            Dim grid = CType(display.Controls.Find("C1TrueDBGrid1", True)(0), DataGridView)
+            Dim shown = grid.Rows.Cast(Of DataGridViewRow)().SelectMany(Function(r) r.Cells.Cast(Of DataGridViewCell)()).Select(Function(c) CStr(If(c.Value, "").ToString)).ToList()
+            Assert.Contains("Soda", shown)
+            Assert.Contains("Chips A", shown)
+            Assert.Equal("$" & f.txtTotal.Text, display.Controls.Find("txtTotal", True)(0).Text)
+            f.Close()
+        Finally
+            CalneLix.My.MySettings.Default.RegisterSetupUseDualMonitor = False
+            RemoveHandler Application.ThreadException, record
+            DualScreen.Class1.exitall()
+        End Try
+        Assert.Empty(faults)
+    End Sub
+
+    <Fact>
+    Public Sub AWICCheckPaysUpToItsMaximumAndItsSerialIsSavedWithTheSale()
+        db.Scalar("DELETE FROM WICPriceGroup WHERE FoodItemNbr = 4102")
+        db.Scalar("INSERT INTO WICPriceGroup (FoodItemNbr, PeerGroup, CurMARDate, CurMAR, FutMARDate, FutMAR, AllowSplitTender) VALUES (4102, 'A', DATEADD(day, -10, GETDATE()), 4.5, '1900-01-01', 0, 1)")
+        ' The check in the Epson MICR (POS for .NET): its on-us field is the WIC serial.
+        Microsoft.PointOfService.Micr.Check = "T122000661T 0004102001O 1001"
+        Dim names As String() = {"UseOPOS", "OPOSEpson"}
+        Dim before As Object() = names.Select(Function(n) CalneLix.My.MySettings.Default(n)).ToArray()
+        For Each n As String In names
+            CalneLix.My.MySettings.Default(n) = True
+        Next
+        Try
+            Dim f = OpenRegister()
+            f.txtQuantity.Text = "2"
+            Key(f, "12")
+            Key(f, "31")
+            Dim invoice As Integer = f.invoice_id
+            ' Read, dated and given its food item as the cashier does.
+            Answer(Of frmWic)(Function(w)
+                                  w.txtFooditemId.Text = "4102"
+                                  w.cmdStart.PerformClick()
+                                  w.DateLastDay.Text = Today.AddDays(5).ToString("MM/dd/yy")
+                                  w.cmdselect.PerformClick()
+                                  Return True
+                              End Function)
+            f.cmdWicMode.PerformClick()
+            Answer(Of frmTender)(Function(t)
+                                     If Not t.txtChange.Visible Then Return False
+                                     t.cmdOK.PerformClick()
+                                     Return True
+                                 End Function)
+            f.C1DockingTab1.SelectedTab = f.DockClassic
+            f.cmdCash.PerformClick()
+            f.Close()
+            ' 6.81 due: the check pays its 4.50 maximum (its price group allows the rest to be tendered), cash the 2.31 left.
+            Dim saved = Function(column As String) db.Scalar("SELECT " & column & " FROM Invoices WHERE InvoiceID = @ID", New SqlParameter("@ID", invoice))
+            Assert.Equal(6.81D, CDec(saved("OrderTotal")))
+            Assert.Equal(4.5D, CDec(saved("WICAmount")))
+            Assert.Equal(2.31D, CDec(saved("Cash")))
+            Assert.True(CBool(saved("WIC")))
+            Assert.Equal("0004102001", saved("WicSerial").ToString)
+        Finally
+            For i As Integer = 0 To names.Length - 1
+                CalneLix.My.MySettings.Default(names(i)) = before(i)
+            Next
+            Microsoft.PointOfService.Micr.Check = ""
+            db.Scalar("DELETE FROM WICPriceGroup WHERE FoodItemNbr = 4102")
+        End Try
+    End Sub
 End Class

@@ -284,6 +284,7 @@ Partial Public Class frmInvoiceClassic
         Invoice_total = 0D
         invoice_SubTotal = 0D
         Invoice_Tax = 0D
+        If My.Settings.RegisterSetupUseDualMonitor Then DualScreen.Class1.UpdateGrid(0, 0)
 
     End Sub
 
@@ -426,7 +427,10 @@ Partial Public Class frmInvoiceClassic
         Next
         invoice_SubTotal = Math.Round(invoice_SubTotal, 2)
         Invoice_Tax = Math.Round(Invoice_Tax, 2)
+        ' Value added to a gift card (the Gift Card key's Add Value) is charged with the sale.
+        invoice_SubTotal += giftcardamount
         Invoice_total = Math.Round(invoice_SubTotal + Invoice_Tax, 2)
+        If My.Settings.RegisterSetupUseDualMonitor Then DualScreen.Class1.UpdateGrid(If(flexGridInvoice.Rows.Count > 1, invoice_id, 0), Invoice_total)
         txtSubTotal.ReadOnly = False
         txtSubTotal.Text = invoice_SubTotal.ToString("0.00")
         txtSubTotal.ReadOnly = True
@@ -699,6 +703,16 @@ Partial Public Class frmInvoiceClassic
             End If
             points += Val(flexGridInvoice(i, "Points") & "") * CDbl(flexGridInvoice(i, "quantity"))
         Next
+        If lblWICMode.Visible Then
+            ' The WIC check pays up to its maximum; a larger sale only where its price group lets the rest be tendered.
+            If Invoice_total > WicMaxAmount AndAlso Not AlowWicOT Then
+                xy.ShowError("The WIC check pays at most " & WicMaxAmount.ToString("0.00"), "WIC")
+                Exit Sub
+            End If
+            WICTendredAmount = Math.Min(Invoice_total, WicMaxAmount)
+            Dim wic() As SqlParameter = {New SqlParameter("@Serial", WicSerial), New SqlParameter("@ID", invoice_id)}
+            If My.Settings.Offline Then dbConnection.ExecuteOffline("UPDATE Invoices SET WicSerial = @Serial WHERE InvoiceID = @ID", wic) Else SqlHelper.ExecuteNonQuery(My.Settings.POSConnectionString, CommandType.Text, "UPDATE Invoices SET WicSerial = @Serial WHERE InvoiceID = @ID", wic)
+        End If
         Dim f As New frmTender
         f.FormClassic = Me
         f.UsingTouch = False
@@ -734,6 +748,9 @@ Partial Public Class frmInvoiceClassic
         f.GiftCardTotal = giftcardamount
         If giftcardamount <> 0 Then f.DTGiftCard.Add(giftcardamount)
         f.WicTenderedAmount = WICTendredAmount
+        ' The tender takes what the WIC check leaves and adds the check back when it saves the invoice.
+        f.InvoiceSubTotal -= WICTendredAmount
+        f.InvoiceTotal -= WICTendredAmount
         f.QuickCash = Quick
         f.PassDenomination = Denomination <> 0
         f.PassedDenomAmount = Denomination
@@ -1106,6 +1123,7 @@ Partial Public Class frmInvoiceClassic
         f.ShowDialog()
         If Not f.CanceldGiftCard Then giftcardamount += f.GiftCardAmount
         f.Dispose()
+        UpdateTotals()
     End Sub
 
     ''' <summary>
@@ -1122,6 +1140,7 @@ Partial Public Class frmInvoiceClassic
         If Not f.cancel Then
             WicMaxAmount = f.MaximumAmount
             AlowWicOT = f.AllowoverTender
+            WicSerial = f.txtserial.Text
             lblWICMode.Visible = True
         End If
         f.Dispose()

@@ -564,7 +564,10 @@ Partial Public Class FrmInvoiceTouch
         Next
         invoice_SubTotal = Math.Round(invoice_SubTotal, 2)
         Invoice_Tax = Math.Round(Invoice_Tax, 2)
+        ' Value added to a gift card (the Gift Card key's Add Value) is charged with the sale.
+        invoice_SubTotal += giftcardamount
         Invoice_total = Math.Round(invoice_SubTotal + Invoice_Tax, 2)
+        If My.Settings.RegisterSetupUseDualMonitor Then DualScreen.Class1.UpdateGrid(If(flexGridInvoice.Rows.Count > 1, invoice_id, 0), Invoice_total)
         txtSubTotal.Value = invoice_SubTotal
         txtTax.Value = Invoice_Tax
         txtTotal.Text = Invoice_total.ToString("0.00")
@@ -1257,6 +1260,7 @@ Partial Public Class FrmInvoiceTouch
         f.ShowDialog()
         If Not f.CanceldGiftCard Then giftcardamount += f.GiftCardAmount
         f.Dispose()
+        UpdateTotals()
     End Sub
 
 #End Region
