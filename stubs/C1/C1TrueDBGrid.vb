@@ -764,6 +764,14 @@ Namespace C1.Win.C1TrueDBGrid
             lastCol = CurrentCellAddress.X
         End Sub
 
+        ''' <summary>A click in a data cell leaves the filter bar, as the real grid's FilterActive tells.</summary>
+        Protected Overrides Sub OnCellMouseDown(e As DataGridViewCellMouseEventArgs)
+            If e.RowIndex >= 0 AndAlso FilterActive Then
+                FilterActive = False
+                RaiseEvent RowColChange(Me, New RowColChangeEventArgs(-1, -1))
+            End If
+            MyBase.OnCellMouseDown(e)
+        End Sub
         Protected Overrides Sub OnCellBeginEdit(e As DataGridViewCellCancelEventArgs)
             MyBase.OnCellBeginEdit(e)
             If e.Cancel Then Return
