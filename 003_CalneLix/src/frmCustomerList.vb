@@ -70,10 +70,8 @@ Public Class frmCustomerList
                 Exit Sub
             End If
 
-            ' The setting picks which invoice form gets the customer. The caller must have set the
-            ' matching FormClassic or FormTouch, otherwise the exception is caught below and
-            ' shown.
-            If My.Settings.RegisterSetupClassicMode Then
+            ' The customer goes to the register that opened the list (FormClassic or FormTouch).
+            If FormClassic IsNot Nothing Then
 
                 ' Ship/bill is enabled before anything else so the walk-in check at the end can
                 ' turn it back off.

@@ -14,8 +14,13 @@ Public Class frmNotFound
         Dim y As New frmInventoryInput
         y.InventoryBindingSource.AddNew()
         y.setdefaults()
-        y.txtUPCCode.Text = UPCCode
+        ' The item screen puts UPC in the code box as it is shown.
+        y.UPC = UPCCode
         y.txtUPCCode.Focus()
+        ' Once the new item is saved, the item screen closes and the register sells it.
+        AddHandler y.MetroNavigation1.UC_Button1Click, Sub(btn, ev)
+                                                           If btn.ToString.EndsWith(".NavUpdate") AndAlso tallebex.dbConnection.GetInventoryItemDetails(y.txtUPCCode.Text.Trim).Rows.Count > 0 Then y.Close()
+                                                       End Sub
         y.ShowDialog()
         ' Closes once the inventory dialog returns, whatever its result.
         Me.Close()

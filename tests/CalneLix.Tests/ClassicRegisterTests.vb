@@ -18,7 +18,7 @@ Public Class ClassicRegisterTests
     Public Sub New(db As Database)
         Me.db = db
         openBefore.AddRange(Application.OpenForms.Cast(Of Form)())
-        For Each name In {"RegisterSetupClassicMode", "RegisterSetup_ClassicV2", "RegisterSetup_LastUserID", "RegisterSetup_LastUserPassword", "UseReasonCodes"}
+        For Each name In {"RegisterSetupClassicMode", "RegisterSetup_ClassicV2", "RegisterSetup_LastUserID", "RegisterSetup_LastUserPassword", "UseReasonCodes", "LicensedVersion", "RegisterSetup_UseSearchForInvoice"}
             saved(name) = CalneLix.My.MySettings.Default(name)
         Next
         CalneLix.My.MySettings.Default.RegisterSetupClassicMode = True
@@ -174,6 +174,177 @@ Public Class ClassicRegisterTests
         Assert.Equal(invoice, f.invoice_id)
         Assert.Equal("2.15", f.txtTotal.Text)
         f.Close()
+    End Sub
+
+    ''' <summary>Runs a handler of the register, as its control's click does.</summary>
+    Private Shared Sub Handler(f As frmInvoiceClassic, name As String, Optional e As EventArgs = Nothing)
+        GetType(frmInvoiceClassic).GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {f, e})
+    End Sub
+
+    Private Function Value(sql As String, key As Object) As Object
+        Return db.Scalar(sql, New SqlParameter("@ID", key))
+    End Function
+
+    <Fact>
+    Public Sub TheWorkOrderTileAtEditionOneShowsTheRestrictionAndNoPanel()
+        CalneLix.My.MySettings.Default.LicensedVersion = 1
+        Dim f = OpenRegister()
+        Dim restricted As Boolean
+        Answer(Of frmVersionRestriction)(Function(v)
+                                             restricted = v.V2 AndAlso v.V3
+                                             v.cmdOK.PerformClick()
+                                             Return True
+                                         End Function)
+        Handler(f, "cmdWorkOrder_ItemClick")
+        Assert.True(restricted)
+        Assert.Null(GetType(frmInvoiceClassic).GetField("z", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ChangePriceOnceRepricesTheLineAndPermanentlyTheItemToo()
+        AddItem("51", "Tea", 3, False, False)
+        db.Scalar("UPDATE Inventory SET Price = 3 WHERE UPCCode = '51'")
+        Dim f = OpenRegister()
+        Key(f, "12")
+        Key(f, "51")
+        Dim invoice As Integer = f.invoice_id
+        For Each line In {New With {.Row = 1, .Price = "1.50", .Permanent = False}, New With {.Row = 2, .Price = "2.75", .Permanent = True}}
+            f.flexGridInvoice.Row = line.Row
+            Answer(Of frmAdjustItem)(Function(a)
+                                         a.txtFixed.Text = line.Price
+                                         a.btnDB.Checked = line.Permanent
+                                         a.cmdUpdate.PerformClick()
+                                         Return True
+                                     End Function)
+            Handler(f, "contextEditItem_Click", EventArgs.Empty)
+        Next
+        Assert.Equal(1.5, CDbl(f.flexGridInvoice(1, "price")))
+        Assert.Equal(1.5D, CDec(Value("SELECT UnitPrice FROM InvoiceDetails WHERE OrderID = @ID AND ProductID = '12'", invoice)))
+        Assert.Equal(1.99D, CDec(db.Scalar("SELECT Price FROM Inventory WHERE UPCCode = '12'")))
+        Assert.Equal(2.75, CDbl(f.flexGridInvoice(2, "price")))
+        Assert.Equal(2.75D, CDec(db.Scalar("SELECT Price FROM Inventory WHERE UPCCode = '51'")))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub WithSearchForInvoiceOnAnInvoiceNumberTypedInTheSearchBoxIsRecalled()
+        CalneLix.My.MySettings.Default.RegisterSetup_UseSearchForInvoice = True
+        Dim f = OpenRegister()
+        Assert.True(f.txtSearchInvoice.Enabled)
+        Key(f, "12")
+        Dim invoice As Integer = f.invoice_id
+        f.cmdHold.PerformClick()
+        f.txtSearchInvoice.Text = invoice.ToString
+        Handler(f, "txtSearchInvoice_KeyDown", New KeyEventArgs(Keys.Enter))
+        Assert.Equal(invoice, f.invoice_id)
+        Assert.Equal("2.15", f.txtTotal.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ASaleTakesItsQuantitiesOffTheStockAndAReturnPutsThemBack()
+        Dim onHand = Function(upc As String) CDbl(db.Scalar("SELECT ISNULL(OnHand, 0) FROM Inventory WHERE UPCCode = @ID", New SqlParameter("@ID", upc)))
+        Dim soda = onHand("12"), chips = onHand("31")
+        Dim f = OpenRegister()
+        f.txtQuantity.Text = "2"
+        Key(f, "12")
+        f.cmdTouch_Spare1.PerformClick()
+        Key(f, "31")
+        Answer(Of frmTender)(Function(t)
+                                 If Not t.txtChange.Visible Then Return False
+                                 t.cmdOK.PerformClick()
+                                 Return True
+                             End Function)
+        f.C1DockingTab1.SelectedTab = f.DockClassic
+        f.cmdCash.PerformClick()
+        f.Close()
+        Assert.Equal(soda - 2, onHand("12"))
+        Assert.Equal(chips + 1, onHand("31"))
+    End Sub
+
+    <Fact>
+    Public Sub ACustomerPickedAtTheRegisterIsTheSalesCustomer()
+        ' As when a work order converted on the dashboard opens this register with the touch register set.
+        CalneLix.My.MySettings.Default.RegisterSetupClassicMode = False
+        Dim customer = CInt(db.Scalar("INSERT INTO Customers (CompanyName, CustomerNumber) VALUES ('Acme Feed', '5550100'); SELECT SCOPE_IDENTITY()"))
+        Dim f = OpenRegister()
+        Key(f, "12")
+        Answer(Of frmCustomerList)(Function(c)
+                                       c.txtWildCard.Text = "Acme Feed"
+                                       If c.C1TrueDBGrid1.RowCount = 0 Then Return False
+                                       c.C1TrueDBGrid1.Row = 0
+                                       c.cmdselect.PerformClick()
+                                       Return True
+                                   End Function)
+        Handler(f, "lblHeaderCustomer_Click", EventArgs.Empty)
+        Assert.Equal(customer.ToString, f.lblCustomerID.Text)
+        Assert.Equal("Acme Feed", f.lblHeaderCustomer.Text)
+        Assert.Equal(customer, CInt(Value("SELECT CustomerID FROM Invoices WHERE InvoiceID = @ID", f.invoice_id)))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AWorkOrderTurnedIntoASaleBringsItsItemsAndCustomer()
+        Dim customer = CInt(db.Scalar("INSERT INTO Customers (CompanyName) VALUES ('Repair Shop'); SELECT SCOPE_IDENTITY()"))
+        Dim order = CInt(db.Scalar("INSERT INTO WorkOrder (UserID, OrderDate, CustomerID) VALUES ('1', GETDATE(), @ID); SELECT SCOPE_IDENTITY()", New SqlParameter("@ID", customer)))
+        Value("INSERT INTO WorkOrderDetails (OrderID, ProductID, ItemDescription, Qty, UnitPrice) VALUES (@ID, '12', 'Soda', 2, 1.99)", order)
+        Dim f = OpenRegister()
+        f.GetWoItem(order.ToString)
+        Assert.Equal(2, f.flexGridInvoice.Rows.Count)
+        Assert.Equal(customer.ToString, f.lblCustomerID.Text)
+        Assert.Equal(customer, CInt(Value("SELECT CustomerID FROM Invoices WHERE InvoiceID = @ID", f.invoice_id)))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ASerializedItemIsRungUpWithTheSerialPickedAndMarkedSold()
+        db.Scalar("IF NOT EXISTS (SELECT * FROM Inventory WHERE UPCCode = '61') INSERT INTO Inventory (UPCCode, ItemDescription, DepartmentID, Price, Cost, Taxed, ManualPrice, UseMixandMatch, FoodStamp, Scale, ItemType) VALUES ('61', 'Radio', 'Grocery', 20, 10, 0, 0, 0, 0, 0, 'Serialized')")
+        db.Scalar("INSERT INTO Serial (UPCCode, SerialID, DateAdded, Sold) VALUES ('61', 'RAD-77', GETDATE(), 0)")
+        Dim f = OpenRegister()
+        Dim asked As String = Nothing
+        Answer(Of frmSerial)(Function(s)
+                                 asked = s.lblItem.Text
+                                 s.cmboSerial.Text = "RAD-77"
+                                 s.cmdupdate.PerformClick()
+                                 Return True
+                             End Function)
+        Key(f, "61")
+        Assert.Equal("61-Radio", asked)
+        Assert.Equal(2, f.flexGridInvoice.Rows.Count)
+        Assert.True(CBool(db.Scalar("SELECT Sold FROM Serial WHERE SerialID = 'RAD-77'")))
+        ' Closing the serial prompt without a serial leaves the item out of the sale.
+        Answer(Of frmSerial)(Function(s)
+                                 s.cmdCancel.PerformClick()
+                                 Return True
+                             End Function)
+        Key(f, "61")
+        Assert.Equal(2, f.flexGridInvoice.Rows.Count)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AnItemNotFoundIsAddedWithItsCodeAndTheItemScreenClosesOnSave()
+        Dim code As String = Nothing
+        Answer(Of frmNotFound)(Function(n)
+                                   n.cmdadditem.PerformClick()
+                                   Return True
+                               End Function)
+        Answer(Of frmInventoryInput)(Function(i)
+                                         code = i.txtUPCCode.Text
+                                         i.txtItemDescription.Text = "Lamp Oil"
+                                         i.cmboDepartment.Text = "Grocery"
+                                         i.cmboDepartment.DataBindings(0).WriteValue()
+                                         CType(i.MetroNavigation1.Controls.Find("NavUpdate", True)(0), Button).PerformClick()
+                                         Return True
+                                     End Function)
+        ' The not-found screen as the register's item lookup opens it for a code it doesn't know.
+        Using nf As New frmNotFound With {.UPCCode = "7701"}
+            nf.ShowDialog()
+        End Using
+        Assert.Equal("7701", code)
+        Assert.Equal("Lamp Oil", db.Scalar("SELECT ItemDescription FROM Inventory WHERE UPCCode = '7701'"))
+        Assert.False(Application.OpenForms.OfType(Of frmInventoryInput)().Any())
     End Sub
 
     <Fact>

@@ -20,7 +20,7 @@ Public Class TouchRegisterTests
         Me.db = db
         openBefore.AddRange(Application.OpenForms.Cast(Of Form)())
         For Each name In {"RegisterSetupClassicMode", "RegisterSetup_LastUserID", "RegisterSetup_LastUserPassword", "ShowOrderType", "TouchServer_Show_DineIn", "TouchServer_Show_TakeOut",
-                          "TouchServe_Setup_PageRow", "TouchServe_Setup_PageColumn", "TouchServe_Setup_MenuRow", "TouchServe_Setup_MenuColumn", "UseOPOS", "ReceiptSetup_UseReport1", "PrinterSetupPrinter1"}
+                          "TouchServe_Setup_PageRow", "TouchServe_Setup_PageColumn", "TouchServe_Setup_MenuRow", "TouchServe_Setup_MenuColumn", "UseOPOS", "ReceiptSetup_UseReport1", "PrinterSetupPrinter1", "RegisterSetup_UseSearchForInvoice"}
             saved(name) = CalneLix.My.MySettings.Default(name)
         Next
         CalneLix.My.MySettings.Default.RegisterSetupClassicMode = False
@@ -161,9 +161,92 @@ Public Class TouchRegisterTests
         f.Close()
     End Sub
 
+    <Fact>
+    Public Sub EachNewInvoiceTakesTheDaysNextOrderNumberWhichTheTenderShows()
+        Dim f = OpenRegister()
+        Scan(f, "T2")
+        Dim first As Integer = CInt(InvoiceValue("DailyNumber", f.invoice_id))
+        Assert.Equal("Order # " & first, f.txtOrderNumber.Text)
+        f.cmdHold.PerformClick()
+        Scan(f, "T2")
+        Dim invoice As Integer = f.invoice_id
+        Assert.Equal(first + 1, CInt(InvoiceValue("DailyNumber", invoice)))
+        Dim shown As String = Nothing
+        Answer(Of frmTender)(Function(t)
+                                 t.cmd5.PerformClick()
+                                 If Not t.txtChange.Visible Then Return False
+                                 shown = t.lblOrder.Text
+                                 t.cmdOK.PerformClick()
+                                 Return True
+                             End Function)
+        f.cmdTender.PerformClick()
+        f.Close()
+        Assert.Equal("Order # " & (first + 1), shown)
+        Assert.Equal(first + 1, CInt(InvoiceValue("DailyNumber", invoice)))
+    End Sub
+
+    <Fact>
+    Public Sub TheSearchForInvoiceTileOpensTheSearchBoxWhereANumberRecallsTheInvoice()
+        CalneLix.My.MySettings.Default.RegisterSetup_UseSearchForInvoice = False
+        Dim f = OpenRegister()
+        Scan(f, "T2")
+        Dim invoice As Integer = f.invoice_id
+        f.cmdHold.PerformClick()
+        Assert.False(f.txtSearchInvoice.Enabled)
+        Handler(f, "cmdSearchforInv_ItemClick")
+        Assert.True(f.txtSearchInvoice.Enabled)
+        f.txtSearchInvoice.Text = invoice.ToString
+        Handler(f, "txtSearchInvoice_KeyDown", New KeyEventArgs(Keys.Enter))
+        Assert.Equal(invoice, f.invoice_id)
+        Assert.Equal("2.00", f.txtTotal.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub RecallShowsWhileTheSaleIsEmptyAndHoldOnceItHasLines()
+        Dim f = OpenRegister()
+        Assert.True(f.cmdRecall.Visible)
+        Assert.False(f.cmdHold.Visible)
+        Scan(f, "T2")
+        Assert.False(f.cmdRecall.Visible)
+        Assert.True(f.cmdHold.Visible)
+        f.cmdHold.PerformClick()
+        Assert.True(f.cmdRecall.Visible)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub TheDrawerCountTakesOffTheChangeGivenWhichTheInvoiceKeeps()
+        Dim counted As New List(Of Double)
+        Dim f = OpenRegister()
+        For Each sale In {False, True}
+            If sale Then
+                Scan(f, "T2")
+                Dim invoice As Integer = f.invoice_id
+                Answer(Of frmTender)(Function(t)
+                                         t.cmd5.PerformClick()
+                                         If Not t.txtChange.Visible Then Return False
+                                         t.cmdOK.PerformClick()
+                                         Return True
+                                     End Function)
+                f.cmdTender.PerformClick()
+                Assert.Equal(3D, CDec(InvoiceValue("Change", invoice)))
+            End If
+            Answer(Of frmShiftBalance)(Function(b)
+                                           counted.Add(b.ShiftTotal)
+                                           b.Close()
+                                           Return True
+                                       End Function)
+            Handler(f, "cmdShiftReport_ItemClick")
+        Next
+        f.Close()
+        ' 5.00 tendered for 2.00, 3.00 given back: the drawer holds 2.00 more.
+        Assert.Equal(2.0, Math.Round(counted(1) - counted(0), 2))
+    End Sub
+
     ''' <summary>Runs a handler of the register, as its control's click does.</summary>
-    Private Shared Sub Handler(f As FrmInvoiceTouch, name As String)
-        GetType(FrmInvoiceTouch).GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {f, EventArgs.Empty})
+    Private Shared Sub Handler(f As FrmInvoiceTouch, name As String, Optional e As EventArgs = Nothing)
+        GetType(FrmInvoiceTouch).GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {f, e})
     End Sub
 
     ''' <summary>Answers the modal dialog of type T once act returns True, while the code waits on it.</summary>

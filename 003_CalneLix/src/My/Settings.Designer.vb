@@ -678,13 +678,16 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
-        Public ReadOnly Property LastDailyNumber() As String
+        Public Property LastDailyNumber() As String
             Get
                 Return CType(Me("LastDailyNumber"),String)
             End Get
+            Set
+                Me("LastDailyNumber") = value
+            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _

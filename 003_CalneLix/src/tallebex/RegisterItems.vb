@@ -4,8 +4,8 @@ Imports Microsoft.ApplicationBlocks.Data
 Namespace tallebex
     ''' <summary>
     ''' What both registers do as an item is rung up: find it (or add it at the not-found screen),
-    ''' verify the customer's age, show the low-stock prompt (ShowLowQtyMsg) and the item's own
-    ''' message, work out the line's taxes and take the number of a new invoice.
+    ''' verify the customer's age, show the low-stock prompt (ShowLowQtyMsg), the item's own
+    ''' message and the serial prompt, work out the line's taxes and take the number of a new invoice.
     ''' </summary>
     Module RegisterItems
         ''' <summary>The item of a code at a price level; Nothing when it still isn't found after the not-found screen.</summary>
@@ -34,7 +34,7 @@ Namespace tallebex
             Return verified
         End Function
 
-        ''' <summary>False when the cashier stops the item at the low-stock prompt.</summary>
+        ''' <summary>False when the cashier stops the item at the low-stock prompt or gives no serial.</summary>
         Function ItemNotices(ByVal invoice_item As InvoiceItem, ByVal UPCCode As String, ByVal Qty As Double) As Boolean
             If My.Settings.ShowLowQtyMsg AndAlso Val(invoice_item.OnHand) - Qty < invoice_item.MinQty Then
                 Dim oh As New frmOnhand
@@ -51,6 +51,16 @@ Namespace tallebex
                 im.MessageID = invoice_item.MessageId
                 im.ShowDialog()
                 im.Dispose()
+            End If
+            ' A serialized item is sold by its serial, which frmSerial marks sold; without one it isn't rung up.
+            If (invoice_item.ItemType & "").Trim = "Serialized" Then
+                Dim sf As New frmSerial
+                sf.UPCCode = UPCCode
+                sf.ItemDescription = invoice_item.description
+                sf.ShowDialog()
+                Dim serial As String = sf.SerialId
+                sf.Dispose()
+                If String.IsNullOrEmpty(serial) Then Return False
             End If
             Return True
         End Function
@@ -72,16 +82,29 @@ Namespace tallebex
         End Function
 
         ''' <summary>
-        ''' Takes the number of a new invoice: an Invoices row that the tender completes.
+        ''' Takes the number of a new invoice: an Invoices row that the tender completes. It takes the
+        ''' day's next order number (DailyNumber: 1, 2, ... from the day's first invoice).
         ''' </summary>
         Function NewInvoice(ByVal CustomerID As Integer) As Integer
-            Dim strSQL As String = "INSERT INTO Invoices (UserID, OrderDate, OrderTime, OnHold, Type, TerminalID, CustomerID, OrderSubTotal, OrderTax, OrderTotal) " & _
-                "VALUES (@UserID, @OrderDate, @OrderDate, 0, N'Sale', @TerminalID, @CustomerID, 0, 0, 0); SELECT SCOPE_IDENTITY()"
+            Dim strSQL As String = "INSERT INTO Invoices (UserID, OrderDate, OrderTime, OnHold, Type, TerminalID, CustomerID, OrderSubTotal, OrderTax, OrderTotal, DailyNumber) " & _
+                "VALUES (@UserID, @OrderDate, @OrderDate, 0, N'Sale', @TerminalID, @CustomerID, 0, 0, 0, @DailyNumber); SELECT SCOPE_IDENTITY()"
+            Dim dailySQL As String = "SELECT COALESCE(MAX(DailyNumber), 0) + 1 FROM Invoices WHERE OrderDate >= @Today"
+            Dim today As New SqlParameter("@Today", Date.Today)
+            Dim daily As Object = If(My.Settings.Offline, dbConnection.ExecuteOffline(dailySQL, today).Rows(0)(0), SqlHelper.ExecuteScalar(My.Settings.POSConnectionString, CommandType.Text, dailySQL, today))
             Dim pars() As SqlParameter = {New SqlParameter("@UserID", My.Settings.RegisterSetup_LastUserID), _
-                New SqlParameter("@OrderDate", DateTime.Now), New SqlParameter("@TerminalID", My.Settings.RegisterSetupTerminalNumber), New SqlParameter("@CustomerID", CustomerID)}
+                New SqlParameter("@OrderDate", DateTime.Now), New SqlParameter("@TerminalID", My.Settings.RegisterSetupTerminalNumber), New SqlParameter("@CustomerID", CustomerID), _
+                New SqlParameter("@DailyNumber", CInt(daily))}
             ' Offline, the sale is kept in the local copy, where the tender saves it.
             If My.Settings.Offline Then Return CInt(dbConnection.ExecuteOffline(strSQL.Split(";"c)(0), pars).Rows(0)(0))
             Return CInt(SqlHelper.ExecuteScalar(My.Settings.POSConnectionString, CommandType.Text, strSQL, pars))
+        End Function
+
+        ''' <summary>The day's order number of an invoice, which the tender and the receipts show.</summary>
+        Function DailyNumber(ByVal InvoiceID As Integer) As String
+            Dim strSQL As String = "SELECT DailyNumber FROM Invoices WHERE InvoiceID = @InvoiceID"
+            Dim id As New SqlParameter("@InvoiceID", InvoiceID)
+            If My.Settings.Offline Then Return dbConnection.ExecuteOffline(strSQL, id).Rows(0)(0).ToString
+            Return SqlHelper.ExecuteScalar(My.Settings.POSConnectionString, CommandType.Text, strSQL, id) & ""
         End Function
     End Module
 End Namespace

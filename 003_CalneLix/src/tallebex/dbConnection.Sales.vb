@@ -27,7 +27,8 @@ Partial Public NotInheritable Class dbConnection
             {"Type", InvoiceType}, {"SalesRep", SalesRep}, {"[Return]", Returned}, {"ReturnAmount", ReturnAmount}, {"BalanceDue", BalanceDue},
             {"TenderAmount", TenderAmount}, {"PaidOut", PaidOut}, {"SafeDrop", SafeDrop}, {"SafeLoan", SafeLoan}, {"PaidIn", PaidIn}, {"PONumber", PONumber}, {"ReturnCash", US_Cash},
             {"ReturnCredit", US_Credit}, {"ReturnDebit", US_Debit}, {"ReturnCheck", US_Check}, {"ReturnFoodStamp", US_FoodStamp}, {"ReturnHouseAccount", US_HouseAccount}, {"ReturnAmountTax", ReturnAmountTax}, {"ReturnGiftCard", US_GiftCard}, {"TaxExempt", TaxExempt},
-            {"OrderStatus", OrderStatus}, {"Comments", Comments}, {"WIC", WIC}, {"CashBack", CashBack}, {"WICAmount", WICAmount}, {"EBTCash", EBTCash}, {"ControlCounter", ControlCounter}, {"EndTransactionHeader", EndTransactionHeader}, {"FoodStampTax", FoodStampTax}}
+            {"OrderStatus", OrderStatus}, {"Comments", Comments}, {"WIC", WIC}, {"CashBack", CashBack}, {"WICAmount", WICAmount}, {"EBTCash", EBTCash}, {"ControlCounter", ControlCounter}, {"EndTransactionHeader", EndTransactionHeader}, {"FoodStampTax", FoodStampTax},
+            {"Change", If(BalanceDue < 0, -BalanceDue, 0)}}
         Try
             Dim strSQL As String = "UPDATE Invoices SET " & String.Join(", ", values.Keys.Select(Function(k, i) k & " = @p" & i)) & " WHERE InvoiceID = @InvoiceID"
             ' Offline, the register took the row in the local copy.
@@ -35,9 +36,16 @@ Partial Public NotInheritable Class dbConnection
                 ExecuteOffline(strSQL, InvoiceParameters(values, OrderID))
                 Return True
             End If
+            ' A sale not tendered before takes its quantities off the stock; a return's negative quantity puts them back.
+            Dim tendered As Object = SqlHelper.ExecuteScalar(SqlConn, CommandType.Text, "SELECT TenderAmount FROM Invoices WHERE InvoiceID = @InvoiceID", New SqlParameter("@InvoiceID", OrderID))
             If SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, strSQL, InvoiceParameters(values, OrderID)) = 0 Then
                 strSQL = "SET IDENTITY_INSERT Invoices ON; INSERT INTO Invoices (InvoiceID, " & String.Join(", ", values.Keys) & ") VALUES (@InvoiceID, " & String.Join(", ", values.Keys.Select(Function(k, i) "@p" & i)) & "); SET IDENTITY_INSERT Invoices OFF"
                 SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, strSQL, InvoiceParameters(values, OrderID))
+            End If
+            If tendered Is Nothing OrElse IsDBNull(tendered) Then
+                For Each line As DataRow In SqlHelper.ExecuteDataset(SqlConn, CommandType.Text, "SELECT ProductID, Qty FROM InvoiceDetails WHERE OrderID = @InvoiceID AND ProductID <> ''", New SqlParameter("@InvoiceID", OrderID)).Tables(0).Rows
+                    UpdateOnHand(line("ProductID").ToString, -Val(line("Qty").ToString))
+                Next
             End If
             CloseSqlConn()
             Return True

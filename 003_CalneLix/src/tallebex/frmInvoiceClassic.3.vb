@@ -378,6 +378,8 @@ Partial Public Class frmInvoiceClassic
             Btn_cmdToshiba_13 = New System.Text.StringBuilder : Btn_cmdToshiba_14 = New System.Text.StringBuilder : Btn_cmdToshiba_15 = New System.Text.StringBuilder : Btn_cmdToshiba_16 = New System.Text.StringBuilder : Btn_cmdToshiba_17 = New System.Text.StringBuilder : Btn_cmdToshiba_18 = New System.Text.StringBuilder : Btn_cmdToshiba_19 = New System.Text.StringBuilder : Btn_cmdToshiba_20 = New System.Text.StringBuilder : Btn_cmdToshiba_21 = New System.Text.StringBuilder : Btn_cmdToshiba_22 = New System.Text.StringBuilder : Btn_cmdToshiba_23 = New System.Text.StringBuilder : Btn_cmdToshiba_24 = New System.Text.StringBuilder
             If Not My.Settings.Offline Then Me.SalesRepsTableAdapter.Fill(Me.POSDataSet.SalesReps)
             lblUserName.Text = My.Settings.RegisterSetup_LastUserName
+            ' Settings' Use Search for Invoice opens the invoice number box.
+            txtSearchInvoice.Enabled = My.Settings.RegisterSetup_UseSearchForInvoice
             If My.Settings.RegisterSetup_ClassicV3 Then
                 loadToshibakeybaord()
                 C1DockingTab1.SelectedTab = C1DockingTabToshiba
@@ -703,6 +705,7 @@ Partial Public Class frmInvoiceClassic
         f.FormClassic = Me
         f.UsingTouch = False
         f.InvoiceNumber = invoice_id.ToString
+        f.InvoiceDailyNumber = DailyNumber(invoice_id)
         f.InvoiceSubTotal = invoice_SubTotal
         f.InvoiceTax = Invoice_Tax
         f.InvoiceTotal = Invoice_total
@@ -745,11 +748,16 @@ Partial Public Class frmInvoiceClassic
     End Sub
 
     ''' <summary>
-    ''' Rings up the lines of a work order converted to an invoice.
+    ''' Rings up the lines of a work order converted to an invoice, for the work order's customer.
     ''' </summary>
     Public Sub GetWoItem(ByVal WorkOrderID As String)
         Try
-            For Each row As DataRow In dbConnection.GetWODetailID(WorkOrderID).Rows
+            Dim lines As DataTable = dbConnection.GetWODetailID(WorkOrderID)
+            If lines.Rows.Count > 0 AndAlso Val(lines.Rows(0)("CustomerID").ToString) > 1 Then
+                lblCustomerID.Text = lines.Rows(0)("CustomerID").ToString
+                lblHeaderCustomer.Text = "Customer " & lblCustomerID.Text
+            End If
+            For Each row As DataRow In lines.Rows
                 Dim wo As InvoiceItem = dbConnection.GetWorkOrderItem(row("InvoiceDetailID").ToString)
                 AddItem(wo.WOUPCCode, wo.WOQTY)
             Next
@@ -1061,7 +1069,9 @@ Partial Public Class frmInvoiceClassic
         f.OldPrice = CDbl(flexGridInvoice(r, "price"))
         f.ShowDialog()
         If Not f.Canceled Then
-            SetLinePrice(r, If(f.ChangePrice, f.NewPrice, f.OldPrice), If(f.NewQty = 0, f.CurrentQTY, f.NewQty))
+            SetLinePrice(r, f.NewPrice, If(f.NewQty = 0, f.CurrentQTY, f.NewQty))
+            ' Permanently also changes the item's price at the sale's price level.
+            If f.ChangePrice Then dbConnection.UpdateInventoryPrice(f.UpcCode, f.NewPrice, CustomerPriceLevel)
         End If
         f.Dispose()
     End Sub
@@ -1181,12 +1191,12 @@ Partial Public Class frmInvoiceClassic
     End Sub
 
     ''' <summary>
-    ''' The cashier's (or, at close of day, every cashier's) cash of today is counted against
-    ''' the drawer.
+    ''' The cashier's (or, at close of day, every cashier's) cash of today, less the change and cash
+    ''' back given, is counted against the drawer.
     ''' </summary>
     Private Sub cmdShiftReport_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.TileItemEventArgs) Handles cmdShiftReport.ItemClick, cmdCloseDay.ItemClick
         If Not Allowed(19) Then Exit Sub
-        Dim strSQL As String = "SELECT SUM(Cash) - SUM(ISNULL(CashBack, 0)) FROM Invoices WHERE OnHold = 0 AND OrderDate >= @Today" & If(sender Is cmdShiftReport, " AND UserID = @UserID", "")
+        Dim strSQL As String = "SELECT SUM(Cash) - SUM(ISNULL(CashBack, 0)) - SUM(ISNULL(Change, 0)) FROM Invoices WHERE OnHold = 0 AND OrderDate >= @Today" & If(sender Is cmdShiftReport, " AND UserID = @UserID", "")
         Dim cash As Object = SqlHelper.ExecuteScalar(dbConnection.SqlConn, CommandType.Text, strSQL, New SqlParameter("@Today", Date.Today), New SqlParameter("@UserID", My.Settings.RegisterSetup_LastUserID))
         CloseConnection()
         Dim f As New frmShiftBalance
@@ -1222,6 +1232,16 @@ Partial Public Class frmInvoiceClassic
     End Sub
 
     Private Sub cmdWorkOrder_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.TileItemEventArgs) Handles cmdWorkOrder.ItemClick
+        ' Work orders need edition 2 or 3 and permission 85, as on the dashboard's tile.
+        If My.Settings.LicensedVersion = 1 Then
+            Dim frm1 As New frmVersionRestriction
+            frm1.V2 = True
+            frm1.V3 = True
+            frm1.ShowDialog()
+            frm1.Dispose()
+            Exit Sub
+        End If
+        If Not Allowed(85) Then Exit Sub
         Dim frm As New ucWorkOrder
         frm.mainform1 = Me
         frm.ReturntoPOS = True

@@ -237,6 +237,8 @@ Partial Public Class FrmInvoiceTouch
             C1DockingTab2.ShowTabs = False
             C1DockingTab3.ShowTabs = False
             lblUserName.Text = My.Settings.RegisterSetup_LastUserName
+            ' Settings' Use Search for Invoice opens the invoice number box.
+            txtSearchInvoice.Enabled = My.Settings.RegisterSetup_UseSearchForInvoice
             ' The order type tiles show only the types the touch setup turns on.
             Panel8.Visible = My.Settings.ShowOrderType
             cmdHere.Visible = My.Settings.TouchServer_Show_DineIn
@@ -570,7 +572,10 @@ Partial Public Class FrmInvoiceTouch
         txtTotal.Text = Invoice_total.ToString("0.00")
         txtItemQty.Text = qty.ToString("0.0")
         txtInvoiceNumber.Text = If(invoice_id = 0, "", invoice_id.ToString)
-        txtOrderNumber.Text = If(invoice_id = 0, "", "Order # " & invoice_id)
+        txtOrderNumber.Text = If(invoice_id = 0, "", "Order # " & DailyNumber(invoice_id))
+        ' Recall and Hold share a place: Recall while the sale is empty, Hold once it has lines.
+        cmdRecall.Visible = flexGridInvoice.Rows.Count < 2
+        cmdHold.Visible = Not cmdRecall.Visible
     End Sub
 
     ''' <summary>
@@ -890,7 +895,7 @@ Partial Public Class FrmInvoiceTouch
         f.formTouch = Me
         f.UsingTouch = True
         f.InvoiceNumber = invoice_id.ToString
-        f.InvoiceDailyNumber = invoice_id.ToString
+        f.InvoiceDailyNumber = DailyNumber(invoice_id)
         f.InvoiceSubTotal = invoice_SubTotal
         f.InvoiceTax = Invoice_Tax
         f.InvoiceTotal = Invoice_total
@@ -1046,7 +1051,9 @@ Partial Public Class FrmInvoiceTouch
         f.OldPrice = CDbl(flexGridInvoice(r, "price"))
         f.ShowDialog()
         If Not f.Canceled Then
-            SetLinePrice(r, If(f.ChangePrice, f.NewPrice, f.OldPrice), If(f.NewQty = 0, f.CurrentQTY, f.NewQty))
+            SetLinePrice(r, f.NewPrice, If(f.NewQty = 0, f.CurrentQTY, f.NewQty))
+            ' Permanently also changes the item's price at the sale's price level.
+            If f.ChangePrice Then dbConnection.UpdateInventoryPrice(f.UpcCode, f.NewPrice, CustomerPriceLevel)
         End If
         f.Dispose()
     End Sub
@@ -1283,6 +1290,7 @@ Partial Public Class FrmInvoiceTouch
 
     Private Sub cmdSearchforInv_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.TileItemEventArgs) Handles cmdSearchforInv.ItemClick
         C1DockingTab3.SelectedTab = C1DockingTabMain
+        txtSearchInvoice.Enabled = True
         txtSearchInvoice.Focus()
     End Sub
 
@@ -1295,12 +1303,12 @@ Partial Public Class FrmInvoiceTouch
     End Sub
 
     ''' <summary>
-    ''' The cashier's (or, at close of day, every cashier's) cash of today is counted against
-    ''' the drawer.
+    ''' The cashier's (or, at close of day, every cashier's) cash of today, less the change and cash
+    ''' back given, is counted against the drawer.
     ''' </summary>
     Private Sub cmdShiftReport_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.TileItemEventArgs) Handles cmdShiftReport.ItemClick, cmdCloseDay.ItemClick
         If Not Allowed(19) Then Exit Sub
-        Dim strSQL As String = "SELECT SUM(Cash) - SUM(ISNULL(CashBack, 0)) FROM Invoices WHERE OnHold = 0 AND OrderDate >= @Today" & If(sender Is cmdShiftReport, " AND UserID = @UserID", "")
+        Dim strSQL As String = "SELECT SUM(Cash) - SUM(ISNULL(CashBack, 0)) - SUM(ISNULL(Change, 0)) FROM Invoices WHERE OnHold = 0 AND OrderDate >= @Today" & If(sender Is cmdShiftReport, " AND UserID = @UserID", "")
         Dim cash As Object = Microsoft.ApplicationBlocks.Data.SqlHelper.ExecuteScalar(My.Settings.POSConnectionString, CommandType.Text, strSQL, New System.Data.SqlClient.SqlParameter("@Today", Date.Today), New System.Data.SqlClient.SqlParameter("@UserID", My.Settings.RegisterSetup_LastUserID))
         Dim f As New frmShiftBalance
         f.ShiftTotal = Val(cash & "")
@@ -1336,6 +1344,16 @@ Partial Public Class FrmInvoiceTouch
     End Sub
 
     Private Sub cmdWorkOrder_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.TileItemEventArgs) Handles cmdWorkOrder.ItemClick
+        ' Work orders need edition 2 or 3 and permission 85, as on the dashboard's tile.
+        If My.Settings.LicensedVersion = 1 Then
+            Dim frm1 As New frmVersionRestriction
+            frm1.V2 = True
+            frm1.V3 = True
+            frm1.ShowDialog()
+            frm1.Dispose()
+            Exit Sub
+        End If
+        If Not Allowed(85) Then Exit Sub
         Dim frm As New ucWorkOrder
         frm.mainform_Touch = Me
         frm.ReturntoPOS = True

@@ -260,6 +260,7 @@ Partial Public Class frmTender
             My.Settings.LastInvoiceReportName = My.Settings.InvoiceSetupTemplate
             My.Settings.LastInvoicePrinter = PrinterString
             My.Settings.LastInvoiceNumber = InvoiceNumber
+            My.Settings.LastDailyNumber = InvoiceDailyNumber
             ' OverrideKitchen is a String compared with Boolean values. It must hold text that VB
             ' converts to a Boolean, or the comparison throws.
             If OverrideKitchen = False Then
