@@ -11,10 +11,25 @@ install() {
   command -v mono >/dev/null || need+=(mono-complete)
   command -v Xvfb >/dev/null || need+=(xvfb)
   [ -e /usr/lib/mono/4.5/Mono.Data.Sqlite.dll ] || need+=(libmono-sqlite4.0-cil)
-  if [ ${#need[@]} -gt 0 ]; then
+  # The printer: a PDF printer from Debian's packages (CUPS, without the network printer finders it recommends).
+  local print=()
+  command -v cupsd >/dev/null || print+=(cups)
+  [ -e /usr/lib/cups/backend/cups-pdf ] || print+=(printer-driver-cups-pdf)
+  if [ $((${#need[@]} + ${#print[@]})) -gt 0 ]; then
     apt-get update -qq
-    DEBIAN_FRONTEND=noninteractive apt-get install -y -qq "${need[@]}" >/dev/null
+    [ ${#need[@]} -eq 0 ] || DEBIAN_FRONTEND=noninteractive apt-get install -y -qq "${need[@]}" >/dev/null
+    [ ${#print[@]} -eq 0 ] || DEBIAN_FRONTEND=noninteractive apt-get install -y -qq --no-install-recommends "${print[@]}" >/dev/null
   fi
+}
+
+# Starts CUPS when it isn't running and adds the PDF printer (printouts land in ~/PDF) as the default when there is none.
+printer() {
+  running() { lpstat -r 2>/dev/null | grep -q "scheduler is running"; }
+  running || /usr/sbin/cupsd
+  for _ in $(seq 50); do running && break; sleep 0.1; done
+  lpstat -d 2>/dev/null | grep -q "destination:" && return
+  lpadmin -p PDF -v cups-pdf:/ -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd -E 2>/dev/null
+  lpadmin -d PDF
 }
 
 build() { dotnet build CalneLix.sln -v q -nologo -clp:NoSummary; }
@@ -23,7 +38,7 @@ display() {
   if [ -z "${DISPLAY:-}" ]; then
     # A display of this run's own: Xvfb picks a free number and writes it to the file.
     local f; f=$(mktemp)
-    Xvfb -displayfd 5 -noreset -screen 0 1366x768x24 5>"$f" >/dev/null 2>&1 &
+    Xvfb -displayfd 5 -noreset -screen 0 1920x1200x24 5>"$f" >/dev/null 2>&1 &
     XVFB_PID=$!
     for _ in $(seq 300); do [ -s "$f" ] && break; sleep 0.1; done
     export DISPLAY=":$(tr -dc 0-9 < "$f")"
@@ -55,7 +70,8 @@ runone() {
   HOME=$home documents
   rm -f "$out"
   # The results are judged from the XML: Mono's WinForms finalizers may fail as the runner exits, after it wrote it.
-  HOME=$home mono "$runner" "$dll" -noshadow -noappdomain -xml "$out" ${3:+-class "$3"} || true
+  # A class whose dialog never answers is stopped after 10 minutes and counts as failed.
+  HOME=$home timeout 600 mono "$runner" "$dll" -noshadow -noappdomain -xml "$out" ${3:+-class "$3"} || true
   rm -rf "$home"
   if [ ! -s "$out" ]; then echo "$(basename "$out"): no results"; p=0; f=1; return 1; fi
   read -r p f < <(python3 -c "import sys,xml.etree.ElementTree as E;a=E.parse(sys.argv[1]).getroot().find('assembly');g=lambda k:int(a.get(k) or 0) if a is not None else 0;print(g('passed'),g('failed')+g('errors'))" "$out")
@@ -96,11 +112,14 @@ runtests() {
 }
 
 case "${1:-test}" in
-  test) install; build; runtests ;;
+  test) install; printer; build; runtests ;;
   start)
-    install; build; display; documents
+    install; printer; build; display; documents
     case "${2:-CalneLix}" in
-      CalneLix) sqlserver; exec mono 003_CalneLix/src/bin/Debug/CalneLix.exe ;;
+      CalneLix) sqlserver
+        # The D&H XML stand-in on 127.0.0.1:8090, where DandHXMLUrl points, unless something listens there already.
+        (exec 3<>/dev/tcp/127.0.0.1/8090) 2>/dev/null || { mono stubs/DandH/bin/Debug/DandH.exe 8090 .data/dandh >/dev/null 2>&1 & }
+        exec mono 003_CalneLix/src/bin/Debug/CalneLix.exe ;;
       DualScreen) exec mono 002_DualScreen/src/bin/Debug/DualScreen.exe ;;
       updater) shift 2; exec mono 003_CalneLix/src/bin/Debug/updater.exe "$@" ;;
       *) echo "unknown program: $2" >&2; exit 2 ;;

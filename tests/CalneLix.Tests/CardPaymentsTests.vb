@@ -14,7 +14,6 @@ Public Class CardPaymentsTests
     Private ReadOnly db As Database
     Private ReadOnly saved As New Dictionary(Of String, Object)
     Private ReadOnly openBefore As New List(Of Form)
-    Private Const Swipe As String = "%B4111111111111111^TESTER/PAT^2512101000000000?;4111111111111111=25121010000000000000?"
     Private Const Track2 As String = "4111111111111111=25121010000000000000"
 
     Public Sub New(db As Database)
@@ -145,6 +144,30 @@ Public Class CardPaymentsTests
         Assert.Equal(12.5D, CDec(Invoice(id, "DebitCard")))
         Assert.Equal(20D, CDec(Invoice(id, "CashBack")))
         Assert.Equal(32.5, CDbl(Card(id, "PurchaseAmount")))
+    End Sub
+
+    ''' <summary>With no PIN fed, the pin pad shows its keypad; the customer keys the PIN there and the debit sale goes through.</summary>
+    <Fact>
+    Public Sub ADebitSaleTakesThePinKeyedOnThePinPad()
+        CalneLix.My.MySettings.Default.TenderSetting_Debit_UseTender = True
+        VER1000XLib.Ver1000X.Pin = ""
+        Dim keyed As Boolean = False
+        Dim id As Integer
+        Using dialogs As New DialogCloser()
+            OnCardScreen(Of frmCreditCardMercury)(dialogs, AddressOf SwipeCard)
+            dialogs.OnOpen(Of VER1000XLib.PinKeypad)(Function(pad)
+                                                         If keyed Then Return False
+                                                         keyed = True
+                                                         For Each digit In {"1", "2", "3", "4", "Enter"}
+                                                             pad.Controls.OfType(Of Button)().Single(Function(b) b.Text = digit).PerformClick()
+                                                         Next
+                                                         Return False
+                                                     End Function)
+            id = Sale(dialogs, Sub(t) t.cmdDebit.PerformClick(), "41")
+        End Using
+        Assert.True(keyed)
+        Assert.Equal(12.5D, CDec(Invoice(id, "DebitCard")))
+        Assert.Equal("Sale", Card(id, "Response"))
     End Sub
 
     <Fact>

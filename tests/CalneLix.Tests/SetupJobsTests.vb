@@ -64,12 +64,6 @@ Public Class SetupJobsTests
         Return owner.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.IgnoreCase).GetValue(owner)
     End Function
 
-    ''' <summary>Raises a control's Click the way a user's click does.</summary>
-    Private Shared Sub Click(c As Object)
-        c.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-        Application.DoEvents()
-    End Sub
-
     ''' <summary>Presses a button of a record navigator (C1 InputDataNavigator) by its caption.</summary>
     Private Shared Sub Nav(nav As Control, caption As String)
         CType(nav.Controls(0), ToolStrip).Items.OfType(Of ToolStripButton)().First(Function(b) b.Text = caption).PerformClick()
@@ -141,12 +135,15 @@ Public Class SetupJobsTests
         Assert.Equal("Corner Shop", Value("SELECT LocationName FROM LocationInfo"))
         CType(uc.ReceiptSetupBindingSource.Current, DataRowView)("DepartmentSortFrom") = "General"
         Field(uc, "txtCopies1").Text = "2"
-        Field(uc, "Printer1").Text = "Front printer"
+        ' The printer boxes list the installed printers: the PDF printer that build.sh adds.
+        Field(uc, "Printer1").SelectedItem = "PDF"
+        Field(uc, "Printer14").Text = "Invoice printer 4"
         Click(Field(uc, "cmdReceiptSetupUpdate"))
         Assert.Empty(closer.Shown)
         Assert.Equal("General", Value("SELECT DepartmentSortFrom FROM ReceiptSetup WHERE ReportID = 1"))
         Assert.Equal(2, CInt(CalneLix.My.MySettings.Default.ReceiptSetup_Copies1))
-        Assert.Equal("Front printer", CalneLix.My.MySettings.Default.PrinterSetupPrinter1)
+        Assert.Equal("PDF", CalneLix.My.MySettings.Default.PrinterSetupPrinter1)
+        Assert.Equal("Invoice printer 4", CalneLix.My.MySettings.Default.PrinterSetupPrinter14)
     End Sub
 
     <Fact>
