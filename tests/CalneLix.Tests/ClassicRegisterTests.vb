@@ -177,8 +177,8 @@ Public Class ClassicRegisterTests
     End Sub
 
     ''' <summary>Runs a handler of the register, as its control's click does.</summary>
-    Private Shared Sub Handler(f As frmInvoiceClassic, name As String, Optional e As EventArgs = Nothing)
-        GetType(frmInvoiceClassic).GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {f, e})
+    Private Shared Sub Handler(f As frmInvoiceClassic, name As String)
+        GetType(frmInvoiceClassic).GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {f, Nothing})
     End Sub
 
     Private Function Value(sql As String, key As Object) As Object
@@ -217,7 +217,7 @@ Public Class ClassicRegisterTests
                                          a.cmdUpdate.PerformClick()
                                          Return True
                                      End Function)
-            Handler(f, "contextEditItem_Click", EventArgs.Empty)
+            Handler(f, "contextEditItem_Click")
         Next
         Assert.Equal(1.5, CDbl(f.flexGridInvoice(1, "price")))
         Assert.Equal(1.5D, CDec(Value("SELECT UnitPrice FROM InvoiceDetails WHERE OrderID = @ID AND ProductID = '12'", invoice)))
@@ -236,7 +236,7 @@ Public Class ClassicRegisterTests
         Dim invoice As Integer = f.invoice_id
         f.cmdHold.PerformClick()
         f.txtSearchInvoice.Text = invoice.ToString
-        Handler(f, "txtSearchInvoice_KeyDown", New KeyEventArgs(Keys.Enter))
+        TestUi.Key(f, "txtSearchInvoice_KeyDown", f.txtSearchInvoice, Keys.Enter)
         Assert.Equal(invoice, f.invoice_id)
         Assert.Equal("2.15", f.txtTotal.Text)
         f.Close()
@@ -277,7 +277,7 @@ Public Class ClassicRegisterTests
                                        c.cmdselect.PerformClick()
                                        Return True
                                    End Function)
-        Handler(f, "lblHeaderCustomer_Click", EventArgs.Empty)
+        Click(f.lblHeaderCustomer)
         Assert.Equal(customer.ToString, f.lblCustomerID.Text)
         Assert.Equal("Acme Feed", f.lblHeaderCustomer.Text)
         Assert.Equal(customer, CInt(Value("SELECT CustomerID FROM Invoices WHERE InvoiceID = @ID", f.invoice_id)))
@@ -333,8 +333,7 @@ Public Class ClassicRegisterTests
         Answer(Of frmInventoryInput)(Function(i)
                                          code = i.txtUPCCode.Text
                                          i.txtItemDescription.Text = "Lamp Oil"
-                                         i.cmboDepartment.Text = "Grocery"
-                                         i.cmboDepartment.DataBindings(0).WriteValue()
+                                         Enter(i.cmboDepartment, "Grocery")
                                          CType(i.MetroNavigation1.Controls.Find("NavUpdate", True)(0), Button).PerformClick()
                                          Return True
                                      End Function)

@@ -224,7 +224,7 @@ Public Class TouchRegisterTests
         Handler(f, "cmdSearchforInv_ItemClick")
         Assert.True(f.txtSearchInvoice.Enabled)
         f.txtSearchInvoice.Text = invoice.ToString
-        Handler(f, "txtSearchInvoice_KeyDown", New KeyEventArgs(Keys.Enter))
+        Key(f, "txtSearchInvoice_KeyDown", f.txtSearchInvoice, Keys.Enter)
         Assert.Equal(invoice, f.invoice_id)
         Assert.Equal("2.00", f.txtTotal.Text)
         f.Close()
@@ -273,8 +273,8 @@ Public Class TouchRegisterTests
     End Sub
 
     ''' <summary>Runs a handler of the register, as its control's click does.</summary>
-    Private Shared Sub Handler(f As FrmInvoiceTouch, name As String, Optional e As EventArgs = Nothing)
-        GetType(FrmInvoiceTouch).GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {f, e})
+    Private Shared Sub Handler(f As FrmInvoiceTouch, name As String)
+        GetType(FrmInvoiceTouch).GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {f, Nothing})
     End Sub
 
     ''' <summary>Answers the modal dialog of type T once act returns True, while the code waits on it.</summary>
