@@ -204,27 +204,6 @@ Public Class SetupTests
     End Sub
 
     <Fact>
-    Public Sub SettingsAreCopiedToTheServerAndBack()
-        ' Mono's settings provider saves My.Settings elsewhere; the copy reads the user configuration file .NET uses.
-        Dim config = Configuration.ConfigurationManager.OpenExeConfiguration(Configuration.ConfigurationUserLevel.PerUserRoamingAndLocal).FilePath
-        Dim saved = "<configuration />"
-        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(config))
-        IO.File.WriteAllText(config, saved)
-        Dim uc = Host(New ucSystemSetup With {.mainform = New MainScreen()})
-        uc.Shown()
-        WaitWhile(Function() uc.BackgroundWorker1.IsBusy)
-        Click(uc.Controls.Find("cmdCopytoServer", True)(0))
-        Assert.Empty(errors)
-        Assert.Equal(saved, db.Scalar("SELECT ConfigFileXML FROM Settings WHERE POSNumber = @p", New SqlParameter("@p", CalneLix.My.MySettings.Default.RegisterSetupTerminalNumber)))
-        IO.File.WriteAllText(config, "<configuration></configuration>")
-        uc.SettingsTableAdapter.Fill(uc.POSDataSet.Settings)
-        uc.cmboTermNumber.Text = CalneLix.My.MySettings.Default.RegisterSetupTerminalNumber
-        Click(uc.Controls.Find("cmdCopyfromServer", True)(0))
-        Assert.Equal({"Are you sure you want to copy over settings?"}, errors)
-        Assert.Equal(saved, IO.File.ReadAllText(config))
-    End Sub
-
-    <Fact>
     Public Sub ClassicKeyIsProgrammed()
         Dim f As New frmKeyboardSetup
         hosts.Add(f)

@@ -103,7 +103,11 @@ Namespace tallebex
         Function DailyNumber(ByVal InvoiceID As Integer) As String
             Dim strSQL As String = "SELECT DailyNumber FROM Invoices WHERE InvoiceID = @InvoiceID"
             Dim id As New SqlParameter("@InvoiceID", InvoiceID)
-            If My.Settings.Offline Then Return dbConnection.ExecuteOffline(strSQL, id).Rows(0)(0).ToString
+            ' A cancelled sale has no row any more: no number, as on the server.
+            If My.Settings.Offline Then
+                Dim rows As DataRowCollection = dbConnection.ExecuteOffline(strSQL, id).Rows
+                Return If(rows.Count = 0, "", rows(0)(0).ToString)
+            End If
             Return SqlHelper.ExecuteScalar(My.Settings.POSConnectionString, CommandType.Text, strSQL, id) & ""
         End Function
     End Module
