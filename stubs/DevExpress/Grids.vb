@@ -142,6 +142,8 @@ Namespace DevExpress.XtraGrid
                 If Not c.AppearanceCell.ForeColor.IsEmpty Then col.DefaultCellStyle.ForeColor = c.AppearanceCell.ForeColor
                 If c.DisplayFormat.FormatType = FormatType.Numeric Then col.DefaultCellStyle.Format = "N2"
                 Columns.Add(col)
+                ' Mono's cells draw no text in a row lower than their font needs.
+                RowTemplate.Height = Math.Max(RowTemplate.Height, If(col.DefaultCellStyle.Font, Font).Height + 8)
             Next
             ColumnHeadersVisible = v.OptionsView.ShowColumnHeaders
             AutoSizeColumnsMode = If(v.OptionsView.ColumnAutoWidth, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.None)

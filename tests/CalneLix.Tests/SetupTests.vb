@@ -230,4 +230,28 @@ Public Class SetupTests
         Assert.Equal("10.80", uc.txtTotal.Text)
         Assert.Equal(1, uc.POSDataSet.DualMonitor.Rows.Count)
     End Sub
+
+    <Fact>
+    Public Sub CashierMonitorGridShowsEachLine()
+        Dim inv = CInt(db.Scalar("INSERT INTO Invoices (UserID, OrderTotal, OrderTax, OrderSubTotal, Discount) VALUES (1, 13, 0, 13, 0); SELECT SCOPE_IDENTITY()"))
+        db.Scalar("INSERT INTO Inventory (UPCCode, ItemDescription, Price) VALUES ('CM2', 'Milk', 3); INSERT INTO Inventory (UPCCode, ItemDescription, Price) VALUES ('CM3', 'Eggs', 7)")
+        db.Scalar("INSERT INTO InvoiceDetails (OrderID, ProductID, Qty, UnitPrice) VALUES (@i, 'CM2', 2, 3); INSERT INTO InvoiceDetails (OrderID, ProductID, Qty, UnitPrice) VALUES (@i, 'CM3', 1, 7)", New SqlParameter("@i", inv))
+        db.Scalar("INSERT INTO CashierMonitoring (InvoiceID, TenderAmount, Change) VALUES (@i, 0, 0)", New SqlParameter("@i", inv))
+        Dim uc = Host(New ucCashierMonitoring With {.mainform = New MainScreen()})
+        uc.Shown()
+        uc.C1Combo1.SelectedIndex = 0
+        Click(uc.Controls.Find("C1Button1", True)(0))
+        WaitWhile(Function() uc.txtOrderID.Text <> CStr(inv))
+        ' The first line (not the selected one) as the grid paints it: its description and its amount hold ink.
+        Dim grid = CType(uc.Controls.Find("GridControlA", True)(0), DataGridView)
+        Assert.Equal(2, grid.Rows.Count)
+        Using picture As New Bitmap(grid.Width, grid.Height)
+            grid.DrawToBitmap(picture, New Rectangle(Point.Empty, grid.Size))
+            For Each column In {"bandedGridColumn2", "bandedGridColumn3"}
+                Dim cell = grid.GetCellDisplayRectangle(grid.Columns(column).Index, 0, False)
+                cell.Inflate(-2, -2)
+                Assert.Contains(Enumerable.Range(cell.Left, cell.Width).SelectMany(Function(x) Enumerable.Range(cell.Top, cell.Height).Select(Function(y) picture.GetPixel(x, y))), Function(c) c.ToArgb() <> Color.White.ToArgb())
+            Next
+        End Using
+    End Sub
 End Class
