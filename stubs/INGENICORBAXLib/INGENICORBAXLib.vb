@@ -3,7 +3,7 @@
 ' Track2, the PIN and the signature. Each request is answered from those: Init succeeds,
 ' DoTransaction gives the tender type asked, the track and, with a PIN, a PIN block and key
 ' serial, GetSignature gives the signature fed. A debit or EBT transaction with no PIN fed shows
-' the pad's keypad on screen and takes the PIN keyed there (an error when the customer cancels).
+' the pad's keypad on screen (the VeriFone stand-in's) and takes the PIN keyed there (an error when the customer cancels).
 Imports System.Xml
 
 Namespace INGENICORBAXLib
@@ -32,7 +32,7 @@ Namespace INGENICORBAXLib
                     Dim account As String = If(doc.SelectSingleNode("//AccountNo")?.InnerText, Track2.Split("="c)(0))
                     Dim keyed As String = Pin
                     If keyed = "" AndAlso {"Debit", "EBTCash", "EBTFood"}.Contains(tranType) Then
-                        keyed = PinKeypad.Ask(If(doc.SelectSingleNode("//Purchase")?.InnerText, ""))
+                        keyed = VER1000XLib.PinKeypad.Ask(If(doc.SelectSingleNode("//Purchase")?.InnerText, ""))
                         If keyed = "" Then Return Answer("Error", "<TextResponse>Cancelled</TextResponse>")
                     End If
                     Dim pinFields As String = PinBlock(keyed, account)
@@ -59,49 +59,6 @@ Namespace INGENICORBAXLib
             Return "<?xml version=""1.0""?>" & vbCrLf & "<ResponseStream><ResponseOrigin>Client</ResponseOrigin>" &
                 "<CmdStatus>" & status & "</CmdStatus>" & fields & "</ResponseStream>"
         End Function
-    End Class
-
-    ''' <summary>The pad's own keypad, shown on screen: the customer keys the PIN and presses Enter, or Cancel.</summary>
-    Public Class PinKeypad
-        Inherits Form
-        Private ReadOnly _entry As New TextBox With {.PasswordChar = "*"c, .MaxLength = 12, .Font = New Font(FontFamily.GenericSansSerif, 16), .Bounds = New Rectangle(8, 48, 230, 30)}
-
-        Private Sub New(ByVal amount As String)
-            Text = "PIN Pad"
-            FormBorderStyle = FormBorderStyle.FixedDialog
-            StartPosition = FormStartPosition.CenterScreen
-            ControlBox = False
-            TopMost = True
-            ClientSize = New Size(246, 340)
-            Controls.Add(New Label With {.Text = "Amount " & amount & vbCrLf & "Enter PIN", .Bounds = New Rectangle(8, 6, 230, 40)})
-            Controls.Add(_entry)
-            Dim keys As String() = {"1", "2", "3", "4", "5", "6", "7", "8", "9", "Cancel", "0", "Enter"}
-            For i As Integer = 0 To keys.Length - 1
-                Dim b As New Button With {.Text = keys(i), .Bounds = New Rectangle(8 + (i Mod 3) * 78, 86 + (i \ 3) * 62, 74, 58)}
-                AddHandler b.Click, AddressOf Key_Click
-                Controls.Add(b)
-                If keys(i) = "Enter" Then AcceptButton = b
-            Next
-        End Sub
-
-        ''' <summary>The PIN keyed on the pad, or "" when the customer cancelled.</summary>
-        Public Shared Function Ask(ByVal amount As String) As String
-            Using pad As New PinKeypad(amount)
-                Return If(pad.ShowDialog() = DialogResult.OK, pad._entry.Text, "")
-            End Using
-        End Function
-
-        Private Sub Key_Click(ByVal sender As Object, ByVal e As EventArgs)
-            Dim key As String = CType(sender, Button).Text
-            If key = "Cancel" Then
-                DialogResult = DialogResult.Cancel
-            ElseIf key = "Enter" Then
-                ' A PIN has 4 to 12 digits.
-                If _entry.Text.Length >= 4 AndAlso _entry.Text.All(AddressOf Char.IsDigit) Then DialogResult = DialogResult.OK
-            Else
-                _entry.AppendText(key)
-            End If
-        End Sub
     End Class
 
 End Namespace
