@@ -60,19 +60,9 @@ Public Class ClassicRegisterTests
         Return f
     End Function
 
-    ''' <summary>Answers the modal dialog of type T once act returns True, while the code waits on it.</summary>
+    ''' <summary>TestUi.Answer, with its timer stopped when the test ends.</summary>
     Private Sub Answer(Of T As Form)(act As Func(Of T, Boolean))
-        Dim tm As New Timer With {.Interval = 300}
-        timers.Add(tm)
-        AddHandler tm.Tick, Sub()
-                                For Each frm As Form In Application.OpenForms
-                                    If TypeOf frm Is T AndAlso frm.Visible AndAlso act(CType(frm, T)) Then
-                                        tm.Stop()
-                                        Exit For
-                                    End If
-                                Next
-                            End Sub
-        tm.Start()
+        timers.Add(TestUi.Answer(act))
     End Sub
 
     Private Function Key(f As frmInvoiceClassic, text As String) As frmInvoiceClassic

@@ -71,8 +71,8 @@ Module TestUi
         Next
     End Sub
 
-    ''' <summary>Runs act on a shown form of type T from a timer until act returns True, as a user answers a dialog.</summary>
-    Sub Answer(Of T As Form)(act As Func(Of T, Boolean))
+    ''' <summary>Runs act on a shown form of type T from a timer (returned) until act returns True, as a user answers a dialog.</summary>
+    Function Answer(Of T As Form)(act As Func(Of T, Boolean)) As Timer
         Dim tm As New Timer With {.Interval = 200}
         AddHandler tm.Tick, Sub()
                                 For Each frm In Application.OpenForms.OfType(Of T)().ToList()
@@ -84,7 +84,8 @@ Module TestUi
                                 Next
                             End Sub
         tm.Start()
-    End Sub
+        Return tm
+    End Function
 End Module
 
 ''' <summary>Disposes the forms TestUi.Host made once each test is over.</summary>
