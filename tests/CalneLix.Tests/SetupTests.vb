@@ -216,10 +216,10 @@ Public Class SetupTests
     End Sub
 
     <Fact>
-    Public Sub CashierMonitorShowsTheCashiersLastSale()
+    Public Sub CashierMonitorShowsTheCashiersLastSaleWithEachLine()
         Dim inv = CInt(db.Scalar("INSERT INTO Invoices (UserID, OrderTotal, OrderTax, OrderSubTotal, Discount) VALUES (1, 10.8, 0.8, 10, 0); SELECT SCOPE_IDENTITY()"))
-        db.Scalar("INSERT INTO Inventory (UPCCode, ItemDescription, Price) VALUES ('CM1', 'Bread', 5)")
-        db.Scalar("INSERT INTO InvoiceDetails (OrderID, ProductID, Qty, UnitPrice) VALUES (@i, 'CM1', 2, 5)", New SqlParameter("@i", inv))
+        db.Scalar("INSERT INTO Inventory (UPCCode, ItemDescription, Price) VALUES ('CM1', 'Bread', 4); INSERT INTO Inventory (UPCCode, ItemDescription, Price) VALUES ('CM2', 'Milk', 3)")
+        db.Scalar("INSERT INTO InvoiceDetails (OrderID, ProductID, Qty, UnitPrice) VALUES (@i, 'CM1', 1, 4); INSERT INTO InvoiceDetails (OrderID, ProductID, Qty, UnitPrice) VALUES (@i, 'CM2', 2, 3)", New SqlParameter("@i", inv))
         db.Scalar("INSERT INTO CashierMonitoring (InvoiceID, TenderAmount, Change) VALUES (@i, 20, 9.2)", New SqlParameter("@i", inv))
         Dim uc = Host(New ucCashierMonitoring With {.mainform = New MainScreen()})
         uc.Shown()
@@ -228,20 +228,7 @@ Public Class SetupTests
         WaitWhile(Function() uc.txtChange.Text <> "9.20")
         Assert.Equal(CStr(inv), uc.txtOrderID.Text)
         Assert.Equal("10.80", uc.txtTotal.Text)
-        Assert.Equal(1, uc.POSDataSet.DualMonitor.Rows.Count)
-    End Sub
-
-    <Fact>
-    Public Sub CashierMonitorGridShowsEachLine()
-        Dim inv = CInt(db.Scalar("INSERT INTO Invoices (UserID, OrderTotal, OrderTax, OrderSubTotal, Discount) VALUES (1, 13, 0, 13, 0); SELECT SCOPE_IDENTITY()"))
-        db.Scalar("INSERT INTO Inventory (UPCCode, ItemDescription, Price) VALUES ('CM2', 'Milk', 3); INSERT INTO Inventory (UPCCode, ItemDescription, Price) VALUES ('CM3', 'Eggs', 7)")
-        db.Scalar("INSERT INTO InvoiceDetails (OrderID, ProductID, Qty, UnitPrice) VALUES (@i, 'CM2', 2, 3); INSERT INTO InvoiceDetails (OrderID, ProductID, Qty, UnitPrice) VALUES (@i, 'CM3', 1, 7)", New SqlParameter("@i", inv))
-        db.Scalar("INSERT INTO CashierMonitoring (InvoiceID, TenderAmount, Change) VALUES (@i, 0, 0)", New SqlParameter("@i", inv))
-        Dim uc = Host(New ucCashierMonitoring With {.mainform = New MainScreen()})
-        uc.Shown()
-        uc.C1Combo1.SelectedIndex = 0
-        Click(uc.Controls.Find("C1Button1", True)(0))
-        WaitWhile(Function() uc.txtOrderID.Text <> CStr(inv))
+        Assert.Equal(2, uc.POSDataSet.DualMonitor.Rows.Count)
         ' The first line (not the selected one) as the grid paints it: its description and its amount hold ink.
         Dim grid = CType(uc.Controls.Find("GridControlA", True)(0), DataGridView)
         Assert.Equal(2, grid.Rows.Count)
