@@ -873,7 +873,6 @@ Partial Class ucReceiving
         Me.Panel2.Name = "Panel2"
         Me.Panel2.Size = New System.Drawing.Size(1244, 176)
         Me.Panel5.Controls.Add(Me.Panel2)
-        Me.Panel5.Controls.SetChildIndex(Me.Panel2, 1)
         Me.C1FlexGrid1.BringToFront()
         Me.Panel2.Controls.Add(Me.Label6)
         Me.Panel2.Controls.Add(Me.cmboVendor)

@@ -386,4 +386,20 @@ Public Class CustomersVendorsTests
         Assert.Equal(1.75D, CDec(db.Scalar("SELECT Cost FROM Receiving_Items WHERE PLU = '2810001' AND QTY = 8")))
         Assert.Equal(10.0, CDbl(db.Scalar("SELECT OnHand FROM Inventory WHERE UPCCode = '2810001'")))
     End Sub
+
+    <Fact>
+    Public Sub AReceivingLeftUnsavedOpensFromTheListWithItsLineBelowTheEntryBoxes()
+        ' New writes the header, Add Item the line; leaving without saving sets no quantity or BOL date.
+        db.Scalar("INSERT INTO Inventory (UPCCode, ItemDescription, Price, Cost, Cost2, OnHand) VALUES ('2811001', 'Test Jam', 3.00, 1.50, 0, 0)")
+        Dim received = db.Scalar("INSERT INTO Receiving (ReceivedDate, RecordStatus) VALUES (GETDATE(), 0); SELECT SCOPE_IDENTITY()").ToString
+        db.Scalar("INSERT INTO Receiving_Items (IDReceived, PLU, QTY, Price, Cost, Cost2, AvgCost) VALUES (@r, '2811001', 5, 3, 1.5, 0, 1.5)", New SqlParameter("@r", received))
+        Dim uc = Host(New CalneLix.ucReceiving With {.mainform = New CalneLix.MainScreen})
+        uc.Shown()
+        WaitWhile(Function() uc.BackgroundWorker1.IsBusy)
+        uc.C1TrueDBGrid1.Row = Row(uc.C1TrueDBGrid1, "IDReceived", received)
+        uc.cmdedit.PerformClick()
+        WaitWhile(Function() uc.BackgroundWorker1.IsBusy)
+        Assert.Equal("2811001", uc.C1FlexGrid2(1, "PLU").ToString)
+        Assert.False(uc.C1FlexGrid2.Bounds.IntersectsWith(uc.Panel2.Bounds))
+    End Sub
 End Class

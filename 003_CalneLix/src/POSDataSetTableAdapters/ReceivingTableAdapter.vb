@@ -151,7 +151,7 @@ Namespace POSDataSetTableAdapters
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT [IDReceived], [VendorID], [UserID], [ReceivedDate], [InvoiceNumber], [PO], [POInvoi" & _
-                "ceID], [ItemQty], [Total], [VendorName] AS [Name], [ReceivedDate] AS [Date], [ItemQty] AS [TotalQTY], [BOL], [BOLDate], [Carrier] FROM [Receiving]"
+                "ceID], [ItemQty], [Total], [VendorName] AS [Name], [ReceivedDate] AS [Date], ISNULL([ItemQty], 0) AS [TotalQTY], [BOL], ISNULL([BOLDate], [ReceivedDate]) AS [BOLDate], [Carrier] FROM [Receiving]"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
 
