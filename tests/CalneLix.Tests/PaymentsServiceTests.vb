@@ -161,6 +161,28 @@ Public Class PaymentsServiceTests
     End Sub
 
     <Fact>
+    Public Sub AWorkOrderLineIsEditedToANewQuantity()
+        db.Scalar("INSERT INTO Inventory (UPCCode, ItemDescription, DepartmentID, Price, Cost, Taxed, ManualPrice, UseMixandMatch, FoodStamp, Scale) VALUES ('WO-EDIT', 'Bench part', 'General', 2.5, 1, 0, 0, 0, 0, 0)")
+        Dim order As Integer = CInt(db.Scalar("INSERT INTO WorkOrder (OrderDate, CustomerID, ItemQty) VALUES (GETDATE(), '1', 0); SELECT SCOPE_IDENTITY()"))
+        Dim uc As New ucWorkOrder With {.mainform = New MainScreen}
+        Using frm As Form = Host(uc).FindForm()
+            uc.Shown()
+            For r As Integer = 0 To uc.C1TrueDBGrid1.RowCount - 1
+                If CStr(uc.C1TrueDBGrid1(r, "InvoiceId")) = order.ToString Then uc.C1TrueDBGrid1.Row = r
+            Next
+            uc.cmdedit.PerformClick()
+            uc.txtItemNumber.Text = "WO-EDIT"
+            Key(uc, "txtItemNumber_KeyDown", uc.txtItemNumber, Keys.Enter)
+            uc.txtQty.Text = "2"
+            uc.GetType().GetMethod("cmdAddItem_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(uc, {uc, EventArgs.Empty})
+            Click(uc.cmdEditItem)
+            uc.txtQtyE.Text = "3"
+            uc.GetType().GetMethod("cmsaveAppointment_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(uc, {uc, EventArgs.Empty})
+        End Using
+        Assert.Equal(3.0, CDbl(db.Scalar("SELECT Qty FROM WorkOrderDetails WHERE OrderID = @o AND ProductID = 'WO-EDIT'", New SqlClient.SqlParameter("@o", order))))
+    End Sub
+
+    <Fact>
     Public Sub AServiceTicketIsOpenedAndItsDiagnosticSaved()
         Dim cust As Integer = CInt(db.Scalar("INSERT INTO Customers (CompanyName, Phone) VALUES ('Repair Tester', '555-0111'); SELECT SCOPE_IDENTITY()"))
         Dim code As Integer = CInt(db.Scalar("INSERT INTO ServiceDeptDiagCodes (Diagnostic) VALUES ('Fan replaced'); SELECT SCOPE_IDENTITY()"))

@@ -16,7 +16,7 @@ Partial Public NotInheritable Class dbConnection
     End Function
 
     Public Shared Sub SaveWorkOrderItem(ByVal OrderID As String, ByVal ProductID As String, ByVal Qty As Double, ByVal UnitPrice As Double, ByVal Cost As Double, ByVal Tax As Double, ByVal ItemDescription As String)
-        Dim strSQL As String = "INSERT INTO WorkOrderDetails (OrderID, ProductID, Qty, UnitPrice, Cost, Tax, ItemDescription) VALUES (@OrderID, @ProductID, @Qty, @UnitPrice, @Cost, @Tax, @ItemDescription)"
+        Dim strSQL As String = "INSERT INTO WorkOrderDetails (OrderID, ProductID, Qty, UnitPrice, Cost, Tax, ItemDescription, DepartmentID) VALUES (@OrderID, @ProductID, @Qty, @UnitPrice, @Cost, @Tax, @ItemDescription, (SELECT MIN(DepartmentID) FROM Inventory WHERE UPCCode = @ProductID))"
         SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, strSQL, NewTextParameter("@OrderID", OrderID), NewTextParameter("@ProductID", ProductID), New SqlParameter("@Qty", Qty), New SqlParameter("@UnitPrice", UnitPrice), _
             New SqlParameter("@Cost", Cost), New SqlParameter("@Tax", Tax), NewTextParameter("@ItemDescription", ItemDescription))
         CloseSqlConn()
