@@ -124,6 +124,19 @@ Public Class SetupTests
     End Sub
 
     <Fact>
+    Public Sub BillingCustomersTabShowsTheHouseAccountBalance()
+        Dim cust = db.Scalar("INSERT INTO Customers (CompanyName, CustomerBalance) VALUES ('Balance Co', 0); SELECT SCOPE_IDENTITY()")
+        CalneLix.tallebex.dbConnection.UpdateCustomer(18.25, CInt(cust), 0)
+        Dim uc = Host(New ucBilling With {.mainform = New MainScreen(), .FirstTimeLoad = True})
+        uc.Shown()
+        WaitWhile(Function() uc.BackgroundWorker1.IsBusy)
+        uc.RibbonTabCustomers.Selected = True
+        Application.DoEvents()
+        Dim row = uc.BillingCustomersBindingSource.Find("CustomerID", cust)
+        Assert.Equal(18.25D, CDec(uc.GridCustomers(row, "Balance")))
+    End Sub
+
+    <Fact>
     Public Sub BankReconciliationCarriesTheBalanceAndAddsCashFromTheBank()
         db.Scalar("INSERT INTO Bank_Recon VALUES (@d, 0, 50, @d, @d)", New SqlParameter("@d", Date.Today))
         Dim uc = Host(New ucBank With {.mainform = New MainScreen()})

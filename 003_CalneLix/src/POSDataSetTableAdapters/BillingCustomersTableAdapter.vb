@@ -114,7 +114,7 @@ Namespace POSDataSetTableAdapters
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT CustomerID, CustomerNumber, CompanyName, Phone, Balance FROM Customers ORDER BY Com" & _
+            Me._commandCollection(0).CommandText = "SELECT CustomerID, CustomerNumber, CompanyName, Phone, CustomerBalance AS Balance FROM Customers ORDER BY Com" & _
                 "panyName"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
