@@ -4,6 +4,9 @@
 ''' </summary>
 Public Class ucElectronicJournal
     Public mainform As MainScreen
+    ' Set when a register opens the journal over its sale: the back button returns to it.
+    Public mainform1 As CalneLix.tallebex.frmInvoiceClassic
+    Public mainform_Touch As CalneLix.tallebex.FrmInvoiceTouch
     Dim xy As New ErrorMsg
 
     Sub New()
@@ -50,6 +53,12 @@ Public Class ucElectronicJournal
     End Sub
 
     Private Sub UserControl11_Click(sender As System.Object, e As System.EventArgs) Handles UserControl11.Click
-        mainform.returntomain()
+        If mainform1 IsNot Nothing Then
+            mainform1.returntomain()
+        ElseIf mainform_Touch IsNot Nothing Then
+            mainform_Touch.returntomain()
+        Else
+            mainform.returntomain()
+        End If
     End Sub
 End Class

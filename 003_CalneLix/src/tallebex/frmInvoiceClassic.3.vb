@@ -394,6 +394,8 @@ Partial Public Class frmInvoiceClassic
             ElseIf My.Settings.RegisterSetup_ClassicV2 Then
                 PanelGridHybrid.Controls.Add(panelInvoiceClassic)
             End If
+            ' The tender prints its receipt on the POS printer, opened here as Init Device opens it.
+            If My.Settings.UseOPOS Then cmdInitDevice_ItemClick(Nothing, Nothing)
             TimerClock.Start()
             NewSale()
         Catch ex As Exception
@@ -1095,6 +1097,7 @@ Partial Public Class frmInvoiceClassic
 
     Private Sub cmdPriceCheck_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdPriceCheck.Click
         Dim f As New frmPriceCheck
+        f.classic = Me
         f.customerpricelevel = CustomerPriceLevel
         f.ShowDialog()
         f.Dispose()
@@ -1197,7 +1200,13 @@ Partial Public Class frmInvoiceClassic
         Dim f As New frmTender
         f.FormClassic = Me
         f.InvoiceNumber = My.Settings.LastInvoiceNumber
+        ' The POS printer prints the lines of the tender's register: a register not shown holds the last invoice's.
+        If My.Settings.UseOPOS Then
+            f.FormClassic = New frmInvoiceClassic With {.m_Printer = m_Printer}
+            f.LoadInvoice(f.FormClassic.flexGridInvoice)
+        End If
         f.cmdPrintLast_LinkClicked(Nothing, Nothing)
+        If f.FormClassic IsNot Me Then f.FormClassic.Dispose()
         f.Dispose()
     End Sub
 
@@ -1233,9 +1242,11 @@ Partial Public Class frmInvoiceClassic
     End Sub
 
     Private Sub cmdElectronicJournal_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.TileItemEventArgs) Handles cmdElectronicJournal.ItemClick
-        Dim f As New frmRecallTouch
-        f.ShowDialog()
-        f.Dispose()
+        Dim frm As New ucElectronicJournal
+        frm.mainform = mainform
+        frm.mainform1 = Me
+        ShowPanel(frm)
+        frm.Shown()
     End Sub
 
     Private Sub cmdFinancials_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.TileItemEventArgs) Handles cmdFinancials.ItemClick
@@ -1262,6 +1273,7 @@ Partial Public Class frmInvoiceClassic
         End If
         If Not Allowed(85) Then Exit Sub
         Dim frm As New ucWorkOrder
+        frm.mainform = mainform
         frm.mainform1 = Me
         frm.ReturntoPOS = True
         frm.Usetouch = False

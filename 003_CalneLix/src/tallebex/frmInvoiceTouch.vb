@@ -1301,7 +1301,13 @@ Partial Public Class FrmInvoiceTouch
         f.formTouch = Me
         f.UsingTouch = True
         f.InvoiceNumber = My.Settings.LastInvoiceNumber
+        ' The POS printer prints the lines of the tender's register: a register not shown holds the last invoice's.
+        If My.Settings.UseOPOS Then
+            f.formTouch = New FrmInvoiceTouch With {.m_Printer = m_Printer}
+            f.LoadInvoice(f.formTouch.flexGridInvoice)
+        End If
         f.cmdPrintLast_LinkClicked(Nothing, Nothing)
+        If f.formTouch IsNot Me Then f.formTouch.Dispose()
         f.Dispose()
     End Sub
 
@@ -1343,9 +1349,11 @@ Partial Public Class FrmInvoiceTouch
 
     Private Sub cmdElectronicJournal_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.TileItemEventArgs) Handles cmdElectronicJournal.ItemClick
         If Not Allowed(24) Then Exit Sub
-        Dim f As New frmRecallTouch
-        f.ShowDialog()
-        f.Dispose()
+        Dim frm As New ucElectronicJournal
+        frm.mainform = mainform
+        frm.mainform_Touch = Me
+        ShowModal(frm)
+        frm.Shown()
     End Sub
 
     Private Sub cmdFinancials_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.TileItemEventArgs) Handles cmdFinancials.ItemClick
@@ -1372,6 +1380,7 @@ Partial Public Class FrmInvoiceTouch
         End If
         If Not Allowed(85) Then Exit Sub
         Dim frm As New ucWorkOrder
+        frm.mainform = mainform
         frm.mainform_Touch = Me
         frm.ReturntoPOS = True
         frm.Usetouch = True

@@ -39,6 +39,44 @@ Partial Public Class frmTender
         panelopos.Visible = False
     End Sub
 
+    ''' <summary>
+    ''' Brings the saved invoice InvoiceNumber into what the POS printer prints: its lines into grid,
+    ''' the invoice grid of a register not shown, and its totals and tenders into this tender.
+    ''' </summary>
+    Friend Sub LoadInvoice(ByVal grid As C1.Win.C1FlexGrid.C1FlexGrid)
+        Dim id As Integer = CInt(Val(InvoiceNumber))
+        Dim inv As DataTable = Microsoft.ApplicationBlocks.Data.SqlHelper.ExecuteDataset(My.Settings.POSConnectionString, CommandType.Text, "SELECT * FROM Invoices WHERE InvoiceID = @InvoiceID", New SqlParameter("@InvoiceID", id)).Tables(0)
+        If inv.Rows.Count = 0 Then Exit Sub
+        Dim row As DataRow = inv.Rows(0)
+        Tender_Cash = Val(row("Cash").ToString)
+        Tender_Credit = Val(row("CreditCard").ToString)
+        Tender_Debit = Val(row("DebitCard").ToString)
+        Tender_Check = Val(row("Check").ToString)
+        Tender_EBTFood = Val(row("FoodStamp").ToString)
+        Tender_EBTCash = Val(row("EBTCash").ToString)
+        Tender_GiftCard = Val(row("GiftCard").ToString)
+        Tender_HouseAccount = Val(row("HouseAccount").ToString)
+        CashBack = Val(row("CashBack").ToString)
+        InvoiceTax = Val(row("OrderTax").ToString)
+        InvoiceTotal = Val(row("OrderTotal").ToString)
+        InvoiceDailyNumber = row("DailyNumber").ToString
+        InvoicesOrderStatus = row("OrderStatus").ToString
+        txtTenderedAmount.Text = Format(Val(row("TenderAmount").ToString), "0.00")
+        txtChange.Text = Format(Val(row("Change").ToString), "0.00")
+        Dim lines As DataTable = Microsoft.ApplicationBlocks.Data.SqlHelper.ExecuteDataset(My.Settings.POSConnectionString, CommandType.Text, "SELECT InvoiceDetails.*, Inventory.FoodStamp, Inventory.Scale FROM InvoiceDetails LEFT JOIN Inventory ON Inventory.UPCCode = InvoiceDetails.ProductID WHERE OrderID = @InvoiceID ORDER BY InvoiceDetailID", New SqlParameter("@InvoiceID", id)).Tables(0)
+        For Each line As DataRow In lines.Rows
+            Dim r As Integer = grid.Rows.Count
+            grid.Rows.Add()
+            grid(r, "description") = line("ItemDescription").ToString
+            grid(r, "quantity") = Val(line("Qty").ToString)
+            grid(r, "price") = Val(line("UnitPrice").ToString)
+            grid(r, "subtotal") = Val(line("Qty").ToString) * Val(line("UnitPrice").ToString)
+            grid(r, "tax") = Val(line("Tax").ToString)
+            grid(r, "FS") = line("FoodStamp").ToString
+            grid(r, "Scale") = line("Scale").ToString.ToLower
+        Next
+    End Sub
+
     Friend Sub cmdPrintLast_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles cmdPrintLast.LinkClicked
 
 
