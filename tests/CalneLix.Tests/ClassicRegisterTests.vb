@@ -432,4 +432,83 @@ Public Class ClassicRegisterTests
             db.Scalar("DELETE FROM WICPriceGroup WHERE FoodItemNbr = 4102")
         End Try
     End Sub
+
+    ' ---- Issue 48: the Work Order tile, price check and POS printer of the classic register ----
+
+    ''' <summary>Sets a setting for the test; Dispose puts it back.</summary>
+    Private Sub UseSetting(name As String, value As Object)
+        If Not saved.ContainsKey(name) Then saved(name) = CalneLix.My.MySettings.Default(name)
+        CalneLix.My.MySettings.Default(name) = value
+    End Sub
+
+    ''' <summary>Closes the error dialogs and message boxes a job shows; returns their texts.</summary>
+    Private Function Messages() As List(Of String)
+        Dim shown As New List(Of String)
+        Answer(Of Form)(Function(m)
+                            If TypeOf m Is CalneLix.frmError Then
+                                shown.Add(CType(m, CalneLix.frmError).message)
+                            ElseIf m.GetType().Name = "MessageBoxForm" Then
+                                shown.Add(m.Text)
+                            Else
+                                Return False
+                            End If
+                            m.Close()
+                            Return False
+                        End Function)
+        Return shown
+    End Function
+
+    <Fact>
+    Public Sub TheWorkOrderTileAtEditionTwoOpensItsPanelOverTheSaleWithoutAnError()
+        CalneLix.My.MySettings.Default.LicensedVersion = 2
+        Dim f = OpenRegister()
+        f.mainform = New MainScreen
+        Dim shown = Messages()
+        Handler(f, "cmdWorkOrder_ItemClick")
+        Assert.IsType(Of CalneLix.ucWorkOrder)(GetType(frmInvoiceClassic).GetField("z", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f))
+        Assert.Empty(shown)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PriceCheckShowsTheItemsPrice()
+        Dim f = OpenRegister()
+        Dim shown = Messages()
+        Dim price As String = Nothing
+        Answer(Of CalneLix.frmPriceCheck)(Function(p)
+                                              p.txtFilter.Text = "12"
+                                              TestUi.Key(p, "txtFilter_KeyDown", p.txtFilter, Keys.Enter)
+                                              price = p.txtPrice.Text
+                                              p.Close()
+                                              Return True
+                                          End Function)
+        f.cmdPriceCheck.PerformClick()
+        Assert.Equal("1.99", price)
+        Assert.Empty(shown)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub WithOPOSTheSalesReceiptPrintsOnThePosPrinterWithoutInitDevice()
+        UseSetting("UseOPOS", True)
+        UseSetting("ReceiptSetup_UseReport1", True)
+        UseSetting("PrinterSetupPrinter1", "ClassicRegisterTest")
+        Dim receipt As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "ClassicRegisterTest.txt")
+        If IO.File.Exists(receipt) Then IO.File.Delete(receipt)
+        Dim f = OpenRegister()
+        Dim shown = Messages()
+        Key(f, "12")
+        Dim invoice As Integer = f.invoice_id
+        Answer(Of frmTender)(Function(t)
+                                 If Not t.txtChange.Visible Then Return False
+                                 t.cmdOK.PerformClick()
+                                 Return True
+                             End Function)
+        f.C1DockingTab1.SelectedTab = f.DockClassic
+        f.cmdCash.PerformClick()
+        f.Close()
+        Assert.Empty(shown)
+        Assert.Contains("INVOICE # " & invoice, IO.File.ReadAllText(receipt))
+        Assert.Contains("Soda", IO.File.ReadAllText(receipt))
+    End Sub
 End Class
