@@ -433,7 +433,7 @@ Public Class ClassicRegisterTests
         End Try
     End Sub
 
-    ' ---- Issue 48: the Work Order tile, price check and POS printer of the classic register ----
+    ' ---- Issue 48: the Work Order tile, price check, POS printer and Print Last Invoice of the classic register ----
 
     ''' <summary>Sets a setting for the test; Dispose puts it back.</summary>
     Private Sub UseSetting(name As String, value As Object)
@@ -488,15 +488,16 @@ Public Class ClassicRegisterTests
         f.Close()
     End Sub
 
-    <Fact>
-    Public Sub WithOPOSTheSalesReceiptPrintsOnThePosPrinterWithoutInitDevice()
+    ''' <summary>The register with its receipts printed on the POS printer (their text in Receipt).</summary>
+    Private Function OpenOPOSRegister() As frmInvoiceClassic
         UseSetting("UseOPOS", True)
         UseSetting("ReceiptSetup_UseReport1", True)
         UseSetting("PrinterSetupPrinter1", "ClassicRegisterTest")
-        Dim receipt As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "ClassicRegisterTest.txt")
-        If IO.File.Exists(receipt) Then IO.File.Delete(receipt)
-        Dim f = OpenRegister()
-        Dim shown = Messages()
+        Return OpenRegister()
+    End Function
+
+    ''' <summary>Sells the soda in exact cash; returns its invoice number.</summary>
+    Private Function CashSale(f As frmInvoiceClassic) As Integer
         Key(f, "12")
         Dim invoice As Integer = f.invoice_id
         Answer(Of frmTender)(Function(t)
@@ -506,9 +507,41 @@ Public Class ClassicRegisterTests
                              End Function)
         f.C1DockingTab1.SelectedTab = f.DockClassic
         f.cmdCash.PerformClick()
+        Return invoice
+    End Function
+
+    Private ReadOnly Property Receipt As String
+        Get
+            Return IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "ClassicRegisterTest.txt")
+        End Get
+    End Property
+
+    <Fact>
+    Public Sub WithOPOSTheSalesReceiptPrintsOnThePosPrinterWithoutInitDevice()
+        If IO.File.Exists(Receipt) Then IO.File.Delete(Receipt)
+        Dim f = OpenOPOSRegister()
+        Dim shown = Messages()
+        Dim invoice = CashSale(f)
         f.Close()
         Assert.Empty(shown)
-        Assert.Contains("INVOICE # " & invoice, IO.File.ReadAllText(receipt))
-        Assert.Contains("Soda", IO.File.ReadAllText(receipt))
+        Assert.Contains("INVOICE # " & invoice, IO.File.ReadAllText(Receipt))
+        Assert.Contains("Soda", IO.File.ReadAllText(Receipt))
+    End Sub
+
+    <Fact>
+    Public Sub PrintLastInvoiceOnThePosPrinterPrintsTheLastSaleNotTheOneBeingRung()
+        Dim f = OpenOPOSRegister()
+        Dim invoice = CashSale(f)
+        Key(f, "31")
+        If IO.File.Exists(Receipt) Then IO.File.Delete(Receipt)
+        Handler(f, "cmdPrintLastInv_ItemClick")
+        f.Close()
+        Dim printed = IO.File.ReadAllText(Receipt)
+        Assert.Contains("INVOICE # " & invoice, printed)
+        ' The sale's line comes first under the header.
+        Assert.Contains(ChrW(27) & "|200uFSoda", printed)
+        Assert.DoesNotContain("Chips A", printed)
+        Assert.Matches("Cash +\$2\.15", printed)
+        Assert.Matches("Total +\$2\.15", printed)
     End Sub
 End Class

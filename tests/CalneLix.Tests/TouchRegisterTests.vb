@@ -282,11 +282,13 @@ Public Class TouchRegisterTests
         timers.Add(TestUi.Answer(act))
     End Sub
 
-    ' ---- Issue 48: Print Last Invoice and the Electronic Journal tile of the touch register ----
+    ' ---- Issue 48: the Electronic Journal tile of the touch register ----
 
-    ''' <summary>Sells the item of code for a five paid in cash; returns its invoice number.</summary>
-    Private Function CashSale(f As FrmInvoiceTouch, code As String) As Integer
-        Scan(f, code)
+    <Fact>
+    Public Sub TheElectronicJournalTileListsTodaysSalesOverTheRegisterAndItsBackKeyReturns()
+        Dim f = OpenRegister()
+        f.mainform = New MainScreen
+        Scan(f, "T2")
         Dim invoice As Integer = f.invoice_id
         Answer(Of frmTender)(Function(t)
                                  t.cmd5.PerformClick()
@@ -295,33 +297,6 @@ Public Class TouchRegisterTests
                                  Return True
                              End Function)
         f.cmdTender.PerformClick()
-        Return invoice
-    End Function
-
-    <Fact>
-    Public Sub PrintLastInvoiceOnThePosPrinterPrintsTheLastSaleNotTheOneBeingRung()
-        CalneLix.My.MySettings.Default.UseOPOS = True
-        CalneLix.My.MySettings.Default.PrinterSetupPrinter1 = "TouchRegisterTest"
-        Dim receipt As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "TouchRegisterTest.txt")
-        Dim f = OpenRegister()
-        Dim invoice = CashSale(f, "T2")
-        Scan(f, "T1")
-        If File.Exists(receipt) Then File.Delete(receipt)
-        Handler(f, "cmdPrintLastInv_ItemClick")
-        f.Close()
-        Dim printed = File.ReadAllText(receipt)
-        Assert.Contains("INVOICE # " & invoice, printed)
-        Assert.Contains("Muffin", printed)
-        Assert.DoesNotContain("Coffee", printed)
-        Assert.Matches("Cash +\$5\.00", printed)
-        Assert.Matches("Total +\$2\.00", printed)
-    End Sub
-
-    <Fact>
-    Public Sub TheElectronicJournalTileListsTodaysSalesOverTheRegisterAndItsBackKeyReturns()
-        Dim f = OpenRegister()
-        f.mainform = New MainScreen
-        Dim invoice = CashSale(f, "T2")
         Dim recall As Boolean
         Answer(Of frmRecallTouch)(Function(r)
                                       recall = True

@@ -64,6 +64,8 @@ Partial Public Class frmTender
         txtTenderedAmount.Text = Format(Val(row("TenderAmount").ToString), "0.00")
         txtChange.Text = Format(Val(row("Change").ToString), "0.00")
         Dim lines As DataTable = Microsoft.ApplicationBlocks.Data.SqlHelper.ExecuteDataset(My.Settings.POSConnectionString, CommandType.Text, "SELECT InvoiceDetails.*, Inventory.FoodStamp, Inventory.Scale FROM InvoiceDetails LEFT JOIN Inventory ON Inventory.UPCCode = InvoiceDetails.ProductID WHERE OrderID = @InvoiceID ORDER BY InvoiceDetailID", New SqlParameter("@InvoiceID", id)).Tables(0)
+        ' Only the header row stays of the empty rows the grid is made with.
+        grid.Rows.Count = 1
         For Each line As DataRow In lines.Rows
             Dim r As Integer = grid.Rows.Count
             grid.Rows.Add()
