@@ -281,4 +281,35 @@ Public Class TouchRegisterTests
     Private Sub Answer(Of T As Form)(act As Func(Of T, Boolean))
         timers.Add(TestUi.Answer(act))
     End Sub
+
+    ' ---- Issue 48: the Electronic Journal tile of the touch register ----
+
+    <Fact>
+    Public Sub TheElectronicJournalTileListsTodaysSalesOverTheRegisterAndItsBackKeyReturns()
+        Dim f = OpenRegister()
+        f.mainform = New MainScreen
+        Scan(f, "T2")
+        Dim invoice As Integer = f.invoice_id
+        Answer(Of frmTender)(Function(t)
+                                 t.cmd5.PerformClick()
+                                 If Not t.txtChange.Visible Then Return False
+                                 t.cmdOK.PerformClick()
+                                 Return True
+                             End Function)
+        f.cmdTender.PerformClick()
+        Dim recall As Boolean
+        Answer(Of frmRecallTouch)(Function(r)
+                                      recall = True
+                                      r.Close()
+                                      Return True
+                                  End Function)
+        Handler(f, "cmdElectronicJournal_ItemClick")
+        Assert.False(recall)
+        Dim z = GetType(FrmInvoiceTouch).GetField("z", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        Dim journal = Assert.IsType(Of CalneLix.ucElectronicJournal)(z.GetValue(f))
+        Assert.Contains(invoice, Enumerable.Range(0, journal.C1TrueDBGrid1.Rows.Count).Select(Function(i) CInt(journal.C1TrueDBGrid1.Item(i, "InvoiceID"))))
+        Click(journal.UserControl11)
+        Assert.Null(z.GetValue(f))
+        f.Close()
+    End Sub
 End Class
