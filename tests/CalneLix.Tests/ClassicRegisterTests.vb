@@ -432,4 +432,93 @@ Public Class ClassicRegisterTests
             db.Scalar("DELETE FROM WICPriceGroup WHERE FoodItemNbr = 4102")
         End Try
     End Sub
+
+    ' Issue 48, items 2, 3 and 9.
+
+    <Fact>
+    Public Sub AWorkOrderTurnedIntoASaleIsChargedToTheCustomersHouseAccount()
+        Dim customer = CInt(db.Scalar("INSERT INTO Customers (CompanyName, CreditLimit, CustomerBalance) VALUES ('Ranch Supply', 500, 0); SELECT SCOPE_IDENTITY()"))
+        Dim order = CInt(db.Scalar("INSERT INTO WorkOrder (UserID, OrderDate, CustomerID) VALUES ('1', GETDATE(), @ID); SELECT SCOPE_IDENTITY()", New SqlParameter("@ID", customer)))
+        Value("INSERT INTO WorkOrderDetails (OrderID, ProductID, ItemDescription, Qty, UnitPrice) VALUES (@ID, '12', 'Soda', 2, 1.99)", order)
+        Dim f = OpenRegister()
+        f.GetWoItem(order.ToString)
+        Dim invoice As Integer = f.invoice_id
+        Dim header As String = f.lblHeaderCustomer.Text
+        Using dialogs As New DialogCloser()
+            ' A refusal's message is closed, and then the tender, as the cashier would.
+            dialogs.OnOpen(Of Form)(Function(m) True, GetType(MessageBox).GetNestedType("MessageBoxForm", Reflection.BindingFlags.NonPublic))
+            dialogs.OnOpen(Of frmTender)(Function(t)
+                                             If t.txtChange.Visible Then
+                                                 t.cmdOK.PerformClick()
+                                                 Return True
+                                             End If
+                                             If t.Tag Is Nothing Then
+                                                 t.Tag = "charging"
+                                                 t.BeginInvoke(New MethodInvoker(Sub()
+                                                                                     Click(t.cmdHouseAccount)
+                                                                                     t.Tag = "charged"
+                                                                                 End Sub))
+                                             End If
+                                             Return "charged".Equals(t.Tag)
+                                         End Function)
+            f.cmdTender.PerformClick()
+        End Using
+        f.Close()
+        ' 2 x 1.99 taxed at 8.25%.
+        Assert.Equal(4.31D, CDec(Value("SELECT HouseAccount FROM Invoices WHERE InvoiceID = @ID AND OnHold = 0", invoice)))
+        Assert.Equal("Ranch Supply", header)
+    End Sub
+
+    <Fact>
+    Public Sub ACustomerRefusedForAgeIsAskedAgainOnTheNextItem()
+        db.Scalar("IF NOT EXISTS (SELECT * FROM Department WHERE Name = 'Beer') INSERT INTO Department (Name, AgeVerify, Age, [Tax Rate1]) VALUES ('Beer', 1, '21', '1')")
+        For Each upc In {"71", "72"}
+            db.Scalar("IF NOT EXISTS (SELECT * FROM Inventory WHERE UPCCode = @UPC) INSERT INTO Inventory (UPCCode, ItemDescription, DepartmentID, Price, Cost, Taxed, ManualPrice, UseMixandMatch, FoodStamp, Scale) VALUES (@UPC, 'Lager', 'Beer', 8, 4, 1, 0, 0, 0, 0)", New SqlParameter("@UPC", upc))
+        Next
+        Dim asked As Integer = 0
+        Dim f = OpenRegister()
+        Using dialogs As New DialogCloser()
+            ' Born three days short of 21 years ago: under age ("Under Age 21" is closed by the closer).
+            dialogs.OnOpen(Of frmVerifyage)(Function(v)
+                                                If v.Tag Is Nothing Then
+                                                    v.Tag = "asked"
+                                                    asked += 1
+                                                    v.txtDate.Text = Today.AddYears(-21).AddDays(3).ToString("MM/dd/yyyy")
+                                                    v.BeginInvoke(New MethodInvoker(AddressOf v.cmdVerify.PerformClick))
+                                                End If
+                                                Return False
+                                            End Function)
+            Key(f, "71")
+            Key(f, "72")
+        End Using
+        Assert.Equal(2, asked)
+        Assert.Equal(1, f.flexGridInvoice.Rows.Count)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ARecalledSaleKeepsItsFoodStampItemsForTheTender()
+        db.Scalar("IF NOT EXISTS (SELECT * FROM Inventory WHERE UPCCode = '81') INSERT INTO Inventory (UPCCode, ItemDescription, DepartmentID, Price, Cost, Taxed, ManualPrice, UseMixandMatch, FoodStamp, Scale) VALUES ('81', 'Milk', 'Grocery', 3.25, 2, 0, 0, 0, 1, 0)")
+        Dim before = CalneLix.My.MySettings.Default.TenderSetting_FoodStamp_UseTender
+        CalneLix.My.MySettings.Default.TenderSetting_FoodStamp_UseTender = True
+        Try
+            Dim f = OpenRegister()
+            Key(f, "81")
+            Key(f, "12")
+            Dim invoice As Integer = f.invoice_id
+            f.cmdHold.PerformClick()
+            f.RecallInvoice(invoice.ToString)
+            Dim foodStamps As String = Nothing
+            Answer(Of frmTender)(Function(t)
+                                     foodStamps = t.txtFoodStampTotal.Text
+                                     t.cmdclose.PerformClick()
+                                     Return True
+                                 End Function)
+            f.cmdTender.PerformClick()
+            Assert.Equal(3.25, Val(foodStamps))
+            f.Close()
+        Finally
+            CalneLix.My.MySettings.Default.TenderSetting_FoodStamp_UseTender = before
+        End Try
+    End Sub
 End Class

@@ -281,4 +281,31 @@ Public Class TouchRegisterTests
     Private Sub Answer(Of T As Form)(act As Func(Of T, Boolean))
         timers.Add(TestUi.Answer(act))
     End Sub
+
+    ' Issue 48, item 10.
+
+    <Fact>
+    Public Sub ACustomerPickedFirstIsSoldToAtThePriceOfTheirLevel()
+        AddItem("T3", "Bagel", 3, False)
+        db.Scalar("UPDATE Inventory SET PriceTwo = 2.5 WHERE UPCCode = 'T3'")
+        ' The price level as the Customers screen saves it.
+        db.Scalar("INSERT INTO Customers (CompanyName, PriceLevel) VALUES ('Level Two Diner', '2')")
+        Dim f = OpenRegister()
+        Answer(Of frmCustomerList)(Function(c)
+                                       c.txtWildCard.Text = "Level Two Diner"
+                                       If c.C1TrueDBGrid1.RowCount = 0 Then Return False
+                                       c.C1TrueDBGrid1.Row = 0
+                                       c.cmdselect.PerformClick()
+                                       Return True
+                                   End Function)
+        Click(f.lblHeaderCustomer)
+        Using dialogs As New DialogCloser()
+            ' A lookup's error and the not-found screen are closed.
+            dialogs.OnOpen(Of Form)(Function(m) True, GetType(MessageBox).GetNestedType("MessageBoxForm", Reflection.BindingFlags.NonPublic))
+            dialogs.OnOpen(Of frmNotFound)(Function(n) True)
+            Scan(f, "T3")
+        End Using
+        Assert.Equal("2.50", f.txtTotal.Text)
+        f.Close()
+    End Sub
 End Class

@@ -20,8 +20,8 @@ Namespace tallebex
         End Function
 
         ''' <summary>
-        ''' False when the item needs an age the customer isn't verified for; the age entered is kept
-        ''' in CustomerAge for the rest of the sale.
+        ''' False when the item needs an age the customer isn't verified for; the age of a verified
+        ''' customer is kept in CustomerAge for the rest of the sale.
         ''' </summary>
         Function AgeVerified(ByVal invoice_item As InvoiceItem, ByRef CustomerAge As String) As Boolean
             If Not invoice_item.AgeVerify OrElse Val(CustomerAge) >= invoice_item.age Then Return True
@@ -29,7 +29,7 @@ Namespace tallebex
             va.AgeToVerify = invoice_item.age
             va.ShowDialog()
             Dim verified As Boolean = va.AgeVerified
-            CustomerAge = va.CustomerAge
+            If verified Then CustomerAge = va.CustomerAge
             va.Dispose()
             Return verified
         End Function

@@ -14,6 +14,8 @@ Namespace tallebex
         ''' </summary>
         Public Shared Function GetInvoiceItem(UPCCode As String, CustomerPriceLevel As String) As InvoiceItem
             Dim RV As InvoiceItem
+            ' A customer's level "1" to "10" (as the Customers screen saves it) names its price column.
+            CustomerPriceLevel = PriceColumn(CustomerPriceLevel)
 
             Try
                 RV = New InvoiceItem
@@ -28,8 +30,7 @@ Namespace tallebex
                 End If
 
                 ' The price level names a column, so it cannot be passed as a parameter and is
-                ' spliced into the SQL. Each "]" is doubled so the value stays inside one
-                ' bracketed identifier: a level of "A]B" becomes [A]]B].
+                ' spliced into the SQL, bracketed.
                 Dim cmdString As String = "SELECT     Inventory.UPCCode, Inventory.ItemDescription, Inventory.DepartmentID, Inventory.[" & CustomerPriceLevel.Replace("]", "]]") & "] , Inventory.Taxed, Inventory.ReturnCode, Inventory.PmtByWIC, " & _
                 "Inventory.TX, Inventory.PriceQty, Inventory.ManualPrice, Inventory.Cost, Inventory.Cost2, Inventory.PackSize, Inventory.Points, Inventory.OnHand, " & _
                 "Inventory.FoodStamp, Inventory.PromDescrip, Inventory.Scale, Inventory.PriceEmbedded, Inventory.SubMenu1, Inventory.SubMenu2, Inventory.UsePromo, " & _

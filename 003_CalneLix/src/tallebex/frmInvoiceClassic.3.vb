@@ -573,7 +573,7 @@ Partial Public Class frmInvoiceClassic
         Dim number As Integer
         If Not Integer.TryParse(txtSearchInvoice.Text.Trim, number) Then Exit Sub
         Dim inv As DataTable = SqlHelper.ExecuteDataset(dbConnection.SqlConn, CommandType.Text, "SELECT InvoiceID, OrderDate, CustomerID, OrderTotal, ItemQty, HouseAccount FROM Invoices WHERE InvoiceID = @InvoiceID", New SqlParameter("@InvoiceID", number)).Tables(0)
-        Dim lines As DataTable = SqlHelper.ExecuteDataset(dbConnection.SqlConn, CommandType.Text, "SELECT * FROM InvoiceDetails WHERE OrderID = @InvoiceID ORDER BY InvoiceDetailID", New SqlParameter("@InvoiceID", number)).Tables(0)
+        Dim lines As DataTable = SqlHelper.ExecuteDataset(dbConnection.SqlConn, CommandType.Text, "SELECT InvoiceDetails.*, Inventory.FoodStamp FROM InvoiceDetails LEFT JOIN Inventory ON Inventory.UPCCode = InvoiceDetails.ProductID WHERE OrderID = @InvoiceID ORDER BY InvoiceDetailID", New SqlParameter("@InvoiceID", number)).Tables(0)
         CloseConnection()
         If inv.Rows.Count = 0 Then
             xy.ShowError("Invoice " & number & " Not Found", "Search Invoice")
@@ -612,7 +612,7 @@ Partial Public Class frmInvoiceClassic
             flexGridInvoice(r, "total") = qty * price + Val(line("Tax").ToString)
             flexGridInvoice(r, "Cost") = Val(line("Cost").ToString)
             flexGridInvoice(r, "Department") = line("DeptID").ToString
-            flexGridInvoice(r, "FS") = False
+            flexGridInvoice(r, "FS") = Not IsDBNull(line("FoodStamp")) AndAlso CBool(line("FoodStamp"))
             flexGridInvoice(r, "Scale") = "false"
             flexGridInvoice(r, "mix") = False
             flexGridInvoice(r, "ReturnItem") = qty < 0
@@ -771,8 +771,18 @@ Partial Public Class frmInvoiceClassic
         Try
             Dim lines As DataTable = dbConnection.GetWODetailID(WorkOrderID)
             If lines.Rows.Count > 0 AndAlso Val(lines.Rows(0)("CustomerID").ToString) > 1 Then
+                ' The customer comes as the customer list hands a pick over: name, balance, credit
+                ' limit (read by the house account tender) and price level.
+                Dim customer As DataRow = SqlHelper.ExecuteDataset(dbConnection.SqlConn, CommandType.Text, "SELECT CompanyName, CustomerBalance, CreditLimit, PriceLevel FROM Customers WHERE CustomerID = @CustomerID", New SqlParameter("@CustomerID", lines.Rows(0)("CustomerID"))).Tables(0).Rows(0)
+                CloseConnection()
+                EnableShipBill()
                 lblCustomerID.Text = lines.Rows(0)("CustomerID").ToString
-                lblHeaderCustomer.Text = "Customer " & lblCustomerID.Text
+                lblHeaderCustomer.Text = customer("CompanyName").ToString
+                lblCompanyName.Text = customer("CompanyName").ToString
+                lblCustomerBalance.Text = customer("CustomerBalance").ToString
+                lblCreditLimit.Text = customer("CreditLimit").ToString
+                lblLevel.Text = customer("PriceLevel").ToString
+                If lblLevel.Text <> String.Empty Then CustomerPriceLevel = lblLevel.Text
             End If
             For Each row As DataRow In lines.Rows
                 Dim wo As InvoiceItem = dbConnection.GetWorkOrderItem(row("InvoiceDetailID").ToString)
