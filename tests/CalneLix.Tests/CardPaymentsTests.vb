@@ -359,4 +359,45 @@ Public Class CardPaymentsTests
         Assert.Contains(shown, Function(m) m.Contains("Gift Card Balance: 15.00"))
         Assert.DoesNotContain(shown, Function(m) m.Contains("Object reference"))
     End Sub
+
+    ' Issue 48, item 8.
+
+    <Fact>
+    Public Sub AGiftCardRedeemedThroughPCChargePaysTheSale()
+        CalneLix.My.MySettings.Default.RegisterSetupUseMercuryPay = False
+        CalneLix.My.MySettings.Default.RegisterSetupUsePCCharge = True
+        Dim load As New PSCharge.Gift With {.Action = "0E", .Card = "6035000000004103", .Amount = "13.00"}
+        load.Send()
+        Dim f As New frmInvoiceClassic
+        f.Show()
+        f.txtItemNumber.Text = "41"
+        f.cmdTouch.PerformClick()
+        Dim id As Integer = f.invoice_id
+        Using dialogs As New DialogCloser()
+            ' The swipe's note on the gift processor set up is closed.
+            dialogs.OnOpen(Of Form)(Function(m) True, GetType(MessageBox).GetNestedType("MessageBoxForm", Reflection.BindingFlags.NonPublic))
+            OnCardScreen(Of frmGiftCard)(dialogs, Sub(g)
+                                                      SwipeInto(g, "txtCard_KeyPress", g.txtCard, "%B6035000000004103^GIFT/CARD^2512101000000000?;6035000000004103=25121010000000000000?")
+                                                      g.cmdProcess.PerformClick()
+                                                  End Sub)
+            ' A sale still due once the card is charged is left, as the cashier would.
+            dialogs.OnOpen(Of frmTender)(Function(t)
+                                             If t.txtChange.Visible Then
+                                                 t.cmdOK.PerformClick()
+                                                 Return True
+                                             End If
+                                             If t.Tag Is Nothing Then
+                                                 t.Tag = "paying"
+                                                 t.BeginInvoke(New MethodInvoker(Sub()
+                                                                                     Click(t.cmdGiftCard)
+                                                                                     t.Tag = "paid"
+                                                                                 End Sub))
+                                             End If
+                                             Return "paid".Equals(t.Tag)
+                                         End Function)
+            f.cmdTender.PerformClick()
+        End Using
+        f.Close()
+        Assert.Equal(12.5D, CDec(Invoice(id, "GiftCard")))
+    End Sub
 End Class

@@ -481,6 +481,7 @@ Partial Public Class frmTender
                             reset_tender()
                             Exit Sub
                         End If
+                        Call AddTendertoGrid("GiftCard", dblamount, "")
                     ElseIf My.Settings.RegisterSetupUseMercuryPay = True Then
                         Dim frmGiftCardMercury As New frmGiftCardMercury()
                         txtGiftCard.Enabled = True
