@@ -90,9 +90,12 @@ Namespace C1.C1Report
         Implements ISupportInitialize
 
         Private Const LinesPerPortraitPage As Integer = 60
+        ' Characters of a line in 8 pt monospace that fit within the margins of the preview's and the printer's page.
+        Private Const LineWidth As Integer = 80
         Private _definition As String
         Private _reportName As String
         Private _pages As List(Of String())
+        Private _renderedFrom As String
         Private WithEvents _document As PrintDocument
         Private _printPage As Integer
 
@@ -170,7 +173,7 @@ Namespace C1.C1Report
             IsBusy = True
             Cancel = False
             Try
-                Dim lines As New List(Of String) From {_reportName, New String("="c, Math.Max(10, If(_reportName, "").Length))}
+                Dim lines As New List(Of String) From {If(_reportName, ""), New String("="c, Math.Max(10, If(_reportName, "").Length))}
                 For Each f In Fields
                     If f.Visible AndAlso f.Value IsNot Nothing AndAlso f.Subreport Is Nothing Then lines.Add(f.Name & ": " & f.Value.ToString())
                 Next
@@ -183,11 +186,13 @@ Namespace C1.C1Report
                         f.Subreport.AddRows(lines)
                     End If
                 Next
+                lines = lines.SelectMany(Function(l) Enumerable.Range(0, Math.Max(1, (l.Length + LineWidth - 1) \ LineWidth)).Select(Function(i) l.Substring(i * LineWidth, Math.Min(LineWidth, l.Length - i * LineWidth)))).ToList()
                 Dim perPage = If(Layout.Orientation = OrientationEnum.Landscape, LinesPerPortraitPage * 2 \ 3, LinesPerPortraitPage)
                 _pages = New List(Of String())
                 For i = 0 To lines.Count - 1 Step perPage
                     _pages.Add(lines.Skip(i).Take(perPage).ToArray())
                 Next
+                _renderedFrom = Source()
             Finally
                 IsBusy = False
             End Try
@@ -206,11 +211,24 @@ Namespace C1.C1Report
                 End Try
             End If
             Dim cells = rows.Select(Function(r) r.ItemArray.Select(AddressOf CellText).ToArray()).ToList()
-            Dim widths = table.Columns.Cast(Of DataColumn)().Select(Function(c, i) Math.Min(40, Math.Max(c.ColumnName.Length, cells.Select(Function(r) r(i).Length).DefaultIfEmpty(0).Max()))).ToArray()
-            lines.Add(String.Join("  ", table.Columns.Cast(Of DataColumn)().Select(Function(c, i) c.ColumnName.PadRight(widths(i)))))
+            Dim names = table.Columns.Cast(Of DataColumn)().Select(Function(c) c.ColumnName).ToArray()
+            Dim widths = names.Select(Function(n, i) Math.Min(40, Math.Max(n.Length, cells.Select(Function(r) r(i).Length).DefaultIfEmpty(0).Max()))).ToArray()
+            Dim shown = Enumerable.Range(0, names.Length).ToList()
+            ' A record wider than the page: the columns holding one value in every row go on top as "name: value" lines,
+            ' and the others are wrapped onto as many lines a record as the page's width asks.
+            If widths.Sum() + 2 * (widths.Length - 1) > LineWidth AndAlso cells.Count > 0 Then
+                shown.RemoveAll(Function(i) cells.All(Function(r) r(i) = cells(0)(i)))
+                lines.AddRange(Enumerable.Range(0, names.Length).Except(shown).Select(Function(i) names(i) & ": " & cells(0)(i)))
+            End If
+            Dim bands As New List(Of List(Of Integer))
+            For Each i In shown
+                If bands.Count = 0 OrElse bands.Last().Sum(Function(j) widths(j) + 2) + widths(i) > LineWidth Then bands.Add(New List(Of Integer))
+                bands.Last().Add(i)
+            Next
+            lines.AddRange(bands.Select(Function(b) String.Join("  ", b.Select(Function(i) names(i).PadRight(widths(i)))).TrimEnd()))
             For Each r In cells
                 If Cancel Then Exit For
-                lines.Add(String.Join("  ", r.Select(Function(v, i) If(v.Length > widths(i), v.Substring(0, widths(i)), v.PadRight(widths(i))))).TrimEnd())
+                lines.AddRange(bands.Select(Function(b) String.Join("  ", b.Select(Function(i) If(r(i).Length > widths(i), r(i).Substring(0, widths(i)), r(i).PadRight(widths(i))))).TrimEnd()))
             Next
             lines.Add(rows.Length & " row(s)")
         End Sub
@@ -251,6 +269,18 @@ Namespace C1.C1Report
             Return _pages
         End Function
 
+        ''' <summary>The pages rendered last (those a preview shows), or new ones when the report has changed since.</summary>
+        Private Function RenderedPages() As List(Of String())
+            If _pages Is Nothing OrElse _renderedFrom <> Source() Then Render()
+            Return _pages
+        End Function
+
+        ''' <summary>What the pages are made from: definition, data source, layout and field values.</summary>
+        Private Function Source() As String
+            Return String.Join(vbLf, {_reportName, _definition, DataSource.ConnectionString, DataSource.RecordSource, DataSource.Filter, Layout.Orientation.ToString()}.Concat(
+                               Fields.Select(Function(f) f.Name & ":" & f.Visible & ":" & Convert.ToString(f.Value) & If(f.Subreport Is Nothing, "", vbLf & f.Subreport.Source()))))
+        End Function
+
         ''' <summary>A print document that prints the rendered pages.</summary>
         Public ReadOnly Property Document As PrintDocument
             Get
@@ -261,7 +291,7 @@ Namespace C1.C1Report
 
         Private Sub Document_BeginPrint(sender As Object, e As PrintEventArgs) Handles _document.BeginPrint
             _document.DefaultPageSettings.Landscape = Layout.Orientation = OrientationEnum.Landscape
-            RenderPages()
+            RenderedPages()
             _printPage = 0
         End Sub
 
@@ -293,7 +323,7 @@ Namespace C1.C1Report
 
         ''' <summary>Writes the rendered pages in the given format: text, HTML, PDF, RTF, an Excel XML workbook, or an image.</summary>
         Public Sub RenderToFile(fileName As String, format As FileFormatEnum)
-            Dim pages = RenderPages()
+            Dim pages = RenderedPages()
             Dim lines = pages.SelectMany(Function(p) p).ToList()
             Select Case format
                 Case FileFormatEnum.HTML To FileFormatEnum.XHTML

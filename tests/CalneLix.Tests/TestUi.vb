@@ -71,6 +71,19 @@ Module TestUi
         Next
     End Sub
 
+    ''' <summary>The text (pdftotext) of the first printout that the PDF printer (build.sh) writes from <paramref name="since"/> on,
+    ''' into PDF in the home folder of the user's passwd entry; "" if none comes within 30 s.</summary>
+    Function PrintedText(since As Date) As String
+        Dim pdfs = IO.Path.Combine(IO.File.ReadLines("/etc/passwd").Select(Function(l) l.Split(":"c)).First(Function(p) p(0) = Environment.UserName)(5), "PDF")
+        Dim pdf = Function() If(IO.Directory.Exists(pdfs), IO.Directory.GetFiles(pdfs, "*.pdf").FirstOrDefault(Function(p) IO.File.GetLastWriteTime(p) >= since), Nothing)
+        WaitWhile(Function() pdf() Is Nothing)
+        If pdf() Is Nothing Then Return ""
+        Threading.Thread.Sleep(500)
+        Using p = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & pdf() & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Return p.StandardOutput.ReadToEnd()
+        End Using
+    End Function
+
     ''' <summary>Runs act on a shown form of type T from a timer (returned) until act returns True, as a user answers a dialog.</summary>
     Function Answer(Of T As Form)(act As Func(Of T, Boolean)) As Timer
         Dim tm As New Timer With {.Interval = 200}

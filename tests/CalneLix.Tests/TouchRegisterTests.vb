@@ -20,7 +20,7 @@ Public Class TouchRegisterTests
         Me.db = db
         openBefore.AddRange(Application.OpenForms.Cast(Of Form)())
         For Each name In {"RegisterSetupClassicMode", "RegisterSetup_LastUserID", "RegisterSetup_LastUserPassword", "ShowOrderType", "TouchServer_Show_DineIn", "TouchServer_Show_TakeOut",
-                          "TouchServe_Setup_PageRow", "TouchServe_Setup_PageColumn", "TouchServe_Setup_MenuRow", "TouchServe_Setup_MenuColumn", "UseOPOS", "ReceiptSetup_UseReport1", "PrinterSetupPrinter1", "RegisterSetup_UseSearchForInvoice"}
+                          "TouchServe_Setup_PageRow", "TouchServe_Setup_PageColumn", "TouchServe_Setup_MenuRow", "TouchServe_Setup_MenuColumn", "UseOPOS", "ReceiptSetup_UseReport1", "PrinterSetupPrinter1", "RegisterSetup_UseSearchForInvoice", "InvoiceSetupTemplate"}
             saved(name) = CalneLix.My.MySettings.Default(name)
         Next
         CalneLix.My.MySettings.Default.RegisterSetupClassicMode = False
@@ -129,10 +129,8 @@ Public Class TouchRegisterTests
         CalneLix.My.MySettings.Default.UseOPOS = False
         CalneLix.My.MySettings.Default.ReceiptSetup_UseReport1 = True
         CalneLix.My.MySettings.Default.PrinterSetupPrinter1 = "PDF"
-        ' The PDF printer (build.sh) writes into PDF in the home folder that the user's passwd entry names.
-        Dim pdfs = Path.Combine(File.ReadLines("/etc/passwd").Select(Function(l) l.Split(":"c)).First(Function(p) p(0) = Environment.UserName)(5), "PDF")
+        CalneLix.My.MySettings.Default.InvoiceSetupTemplate = "CashReceipt1"
         Dim started = Date.Now
-        Dim printed = Function() Directory.Exists(pdfs) AndAlso Directory.GetFiles(pdfs, "*.pdf").Any(Function(p) File.GetLastWriteTime(p) >= started)
         Dim f = OpenRegister()
         Scan(f, "T2")
         Answer(Of frmTender)(Function(t)
@@ -148,8 +146,10 @@ Public Class TouchRegisterTests
                         End Function)
         f.cmdTender.PerformClick()
         f.Close()
-        WaitWhile(Function() Not printed())
-        Assert.True(printed())
+        ' The receipt's day number and every amount are on the page.
+        Dim receipt = PrintedText(started)
+        Assert.Contains("DailyNumber: ", receipt)
+        Assert.Contains("Change: 3.00", receipt)
     End Sub
 
     <Fact>
