@@ -673,6 +673,8 @@ Namespace C1.Win.C1FlexGrid
         Friend ReadOnly Property DataRowCount As Integer
             Get
                 If MyBase.Columns.Count = 0 AndAlso DataSource Is Nothing Then Return _pendingRows
+                ' A bound grid on a page not shown yet may not have bound to its source yet (Mono binds it when shown).
+                If DataSource IsNot Nothing AndAlso MyBase.Columns.Count = 0 AndAlso BindingContext IsNot Nothing Then OnBindingContextChanged(EventArgs.Empty)
                 Return MyBase.Rows.Count - If(AllowUserToAddRows AndAlso MyBase.Rows.Count > 0, 1, 0)
             End Get
         End Property

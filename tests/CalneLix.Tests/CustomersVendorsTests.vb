@@ -257,6 +257,26 @@ Public Class CustomersVendorsTests
     End Sub
 
     <Fact>
+    Public Sub AnOpenedPurchaseOrderShowsItsTotalsAndIsSavedWithItsQuantity()
+        db.Scalar("INSERT INTO Vendors (Name) VALUES ('Test Barley Mill')")
+        Dim order = db.Scalar("INSERT INTO PurchaseOrder (VendorID, OrderDate, PO, Received) VALUES ((SELECT VendorID FROM Vendors WHERE Name = 'Test Barley Mill'), GETDATE(), 'PO-2811', 0); SELECT SCOPE_IDENTITY()").ToString
+        db.Scalar("INSERT INTO PurchaseOrderDetails (OrderID, ProductID, ItemDescription, Qty, Cost, UnitPrice, Tax, AvgCost) VALUES (@o, '2811001', 'Test Barley', 3, 2.5, 4, 0, 2.5)", New SqlParameter("@o", order))
+        ' Opened a second time on the same form, as the dashboard tile does.
+        Dim first = Host(New CalneLix.ucPurchaseOrder With {.mainform = New CalneLix.MainScreen})
+        first.Shown()
+        Dim form = first.Parent
+        form.Controls.Remove(first)
+        Dim uc As New CalneLix.ucPurchaseOrder With {.mainform = New CalneLix.MainScreen, .Dock = DockStyle.Fill}
+        form.Controls.Add(uc)
+        uc.Shown()
+        uc.C1TrueDBGrid1.Row = Row(uc.C1TrueDBGrid1, "InvoiceId", order)
+        uc.cmdedit.PerformClick()
+        Assert.Equal({"3", "12.00"}, {uc.txtQty11.Text, uc.txtTotalPrice.Text})
+        uc.cmdSave.PerformClick()
+        Assert.Equal(3.0, CDbl(db.Scalar("SELECT ItemQty FROM PurchaseOrder WHERE InvoiceID = " & order)))
+    End Sub
+
+    <Fact>
     Public Sub ANewPurchaseOrdersTwoLinesAreListedAndSavedWithItsQuantityAndTotal()
         db.Scalar("INSERT INTO Vendors (Name) VALUES ('Test Rice Mill')")
         db.Scalar("INSERT INTO Inventory (UPCCode, ItemDescription, Price, Cost, OnHand, Taxed) VALUES ('281011111111', 'Test Rice', 3.25, 1.25, 4, 0)")
