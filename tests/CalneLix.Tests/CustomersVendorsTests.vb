@@ -259,7 +259,7 @@ Public Class CustomersVendorsTests
     <Fact>
     Public Sub AnOpenedPurchaseOrderShowsItsTotalsAndIsSavedWithItsQuantity()
         db.Scalar("INSERT INTO Vendors (Name) VALUES ('Test Barley Mill')")
-        Dim order = db.Scalar("INSERT INTO PurchaseOrder (VendorID, OrderDate, PO, Received) VALUES ((SELECT VendorID FROM Vendors WHERE Name = 'Test Barley Mill'), GETDATE(), 'PO-2811', 0); SELECT SCOPE_IDENTITY()").ToString
+        Dim order = db.Scalar("INSERT INTO PurchaseOrder (VendorID, OrderDate, PO, ItemQty, OrderTotal, Received) VALUES ((SELECT VendorID FROM Vendors WHERE Name = 'Test Barley Mill'), GETDATE(), 'PO-2811', 1, 4, 0); SELECT SCOPE_IDENTITY()").ToString
         db.Scalar("INSERT INTO PurchaseOrderDetails (OrderID, ProductID, ItemDescription, Qty, Cost, UnitPrice, Tax, AvgCost) VALUES (@o, '2811001', 'Test Barley', 3, 2.5, 4, 0, 2.5)", New SqlParameter("@o", order))
         ' Opened a second time on the same form, as the dashboard tile does.
         Dim first = Host(New CalneLix.ucPurchaseOrder With {.mainform = New CalneLix.MainScreen})
