@@ -884,6 +884,17 @@ Namespace C1.Win.C1FlexGrid
             End Set
         End Property
 
+        ''' <summary>Text colour of the grid's cells.</summary>
+        Public Overrides Property ForeColor As Color
+            Get
+                Return MyBase.ForeColor
+            End Get
+            Set(value As Color)
+                MyBase.ForeColor = value
+                DefaultCellStyle.ForeColor = value
+            End Set
+        End Property
+
         ''' <summary>Columns and captions, as "count,fixed,...,Columns:i{Name:"x";Caption:"y";Width:n;...}" separated by tabs;
         ''' Nothing leaves the columns to the data source.</summary>
         <Browsable(False)> Public Property ColumnInfo As String

@@ -1,4 +1,5 @@
 Imports System.Data.SqlClient
+Imports System.Drawing
 Imports System.IO
 Imports System.Windows.Forms
 Imports CalneLix.tallebex
@@ -19,6 +20,8 @@ Public Class OfflineTests
     Private ReadOnly answer As New Timer With {.Interval = 300}
     Private ReadOnly dialogs As New List(Of String)
     Private paid As Boolean
+    ' Of the import window's listed tables, how many show white text (its grid's fore colour) when it is done.
+    Private importRowsShown, importRows As Integer
 
     Public Sub New(db As Database)
         Dim root = Path.GetDirectoryName(GetType(OfflineTests).Assembly.Location)
@@ -47,7 +50,16 @@ Public Class OfflineTests
                                                 tender.BeginInvoke(New MethodInvoker(AddressOf tender.cmd5.PerformClick))
                                             End If
                                         ElseIf import IsNot Nothing Then
-                                            If Not import.Timer1.Enabled Then import.Close()
+                                            If Not import.Timer1.Enabled Then
+                                                Dim grid = import.Controls.OfType(Of C1.Win.C1FlexGrid.C1FlexGrid)().Single()
+                                                Using shot As New Bitmap(grid.Width, grid.Height)
+                                                    grid.DrawToBitmap(shot, New Rectangle(Point.Empty, grid.Size))
+                                                    importRows = grid.Rows.Count - 1
+                                                    importRowsShown = Enumerable.Range(0, importRows).Select(Function(r) grid.GetRowDisplayRectangle(r, True)).Count(
+                                                        Function(band) Enumerable.Range(band.Left, band.Width).Any(Function(x) Enumerable.Range(band.Top, band.Height).Any(Function(y) shot.GetPixel(x, y).GetBrightness() > 0.95)))
+                                                End Using
+                                                import.Close()
+                                            End If
                                         ElseIf frm.Modal AndAlso frm.Visible Then
                                             dialogs.Add(frm.Text)
                                             frm.Close()
@@ -90,6 +102,8 @@ Public Class OfflineTests
         Using menu As New frmMainMenu
             menu.Show()
             menu.cmdLoadOfflineData.PerformClick()
+            Assert.True(importRows > 1)
+            Assert.Equal(importRows, importRowsShown)
             menu.cmdMode.PerformClick()
         End Using
         Assert.True(CalneLix.My.MySettings.Default.Offline)
