@@ -27,7 +27,7 @@ Namespace C1.Win.C1Sizer
             If container.IsHandleCreated Then Capture()
         End Sub
 
-        Private Sub Capture()
+        Friend Sub Capture()
             If _baseSize.Width > 0 Then Return
             _baseSize = _container.ClientSize
             Record(_container)
@@ -69,8 +69,10 @@ Namespace C1.Win.C1Sizer
         Inherits Panel
         Implements ISupportInitialize
 
+        Private ReadOnly _layout As ProportionalLayout
+
         Public Sub New()
-            Dim layout As New ProportionalLayout(Me, False)
+            _layout = New ProportionalLayout(Me, False)
         End Sub
 
         ''' <summary>Row and column sizes in percent ("rows;..." tab "columns;..."); Nothing keeps the controls as placed.</summary>
@@ -81,7 +83,9 @@ Namespace C1.Win.C1Sizer
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 
+        ''' <summary>The designed size and places are the ones kept in proportion, before a dock or layout changes the size.</summary>
         Public Sub EndInit() Implements ISupportInitialize.EndInit
+            _layout.Capture()
         End Sub
     End Class
 

@@ -117,6 +117,8 @@ Public Class SetupTests
         Click(uc.cmdPostPayment)
         uc.C1List1.SetSelected(0, True)
         Click(uc.cmdMakePayment)
+        ' The payment page's keys and tenders (Check and Debit too) lie within it.
+        Assert.All(uc.C1Sizer2.Controls.Cast(Of Control)(), Sub(c) Assert.True(uc.C1Sizer2.ClientRectangle.Contains(c.Bounds), c.Name))
         Click(uc.cmdCash)
         Assert.Equal(DBNull.Value, outstanding())
         Assert.Equal(42.5D, CDec(db.Scalar("SELECT Cash FROM BillingPayments WHERE OrderID = 9001")))
