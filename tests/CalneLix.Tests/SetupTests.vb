@@ -107,7 +107,12 @@ Public Class SetupTests
         Dim cust = db.Scalar("INSERT INTO Customers (CompanyName, CustomerBalance) VALUES ('House Co', 0); SELECT SCOPE_IDENTITY()")
         CalneLix.tallebex.dbConnection.AddBillingInvoice(CInt(cust), "9001", "", 42.5, Now, Now.AddDays(30), "0", 0, "", "", 0)
         CalneLix.tallebex.dbConnection.UpdateCustomer(42.5, CInt(cust), 0)
-        Dim uc = Host(New ucBilling With {.mainform = New MainScreen(), .FirstTimeLoad = True})
+        ' On a screen of 1400x770, whose payment page is lower than the page's design.
+        Dim uc As New ucBilling With {.mainform = New MainScreen(), .FirstTimeLoad = True, .Dock = DockStyle.Fill}
+        Dim screen As New Form With {.Size = New Drawing.Size(1400, 770)}
+        Hosts.Add(screen)
+        screen.Controls.Add(uc)
+        screen.Show()
         uc.Shown()
         WaitWhile(Function() uc.BackgroundWorker1.IsBusy)
         Dim outstanding = Function() db.Scalar("SELECT SUM(Amount) FROM BillingInvoices WHERE PaidInFull = 0 AND CustID = @c", New SqlParameter("@c", cust))
