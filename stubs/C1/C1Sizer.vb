@@ -10,7 +10,7 @@ Namespace C1.Win.C1Sizer
         Proportional
     End Enum
 
-    ''' <summary>Scales the controls inside a container in proportion to the container's size at the first layout.</summary>
+    ''' <summary>Scales the controls inside a container in proportion to the container's size at the first layout (a sizer's: as designed).</summary>
     Friend Class ProportionalLayout
         Private ReadOnly _container As Control
         Private ReadOnly _withFonts As Boolean
