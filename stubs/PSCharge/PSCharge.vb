@@ -238,7 +238,7 @@ Namespace PSCharge
         Private Shared ReadOnly Balances As New Dictionary(Of String, Decimal)
         Private _balance As String = ""
 
-        ' Actions: 18 balance, 25 redemption, 27 add value, 28 activate, 0E activate or reload (adds to what is held), 29 void, 0A deactivate, 0B refund, 0T cash out.
+        ' Actions: 18 balance, 25 redemption, 27 add value and 0E activate or reload (add to what is held; a card not held is issued), 28 activate, 29 void, 0A deactivate, 0B refund, 0T cash out.
         Protected Overrides Sub Answer()
             _balance = ""
             Dim key As String = If(Card.Trim <> "", Card.Trim, Track.Split("="c)(0).Trim(";"c, " "c))
@@ -257,9 +257,9 @@ Namespace PSCharge
             Select Case Action.Trim
                 Case "28"
                     held = amt
-                Case "0E"
+                Case "0E", "27"
                     held += amt
-                Case "27", "0B"
+                Case "0B"
                     If Not active Then Failed(3, "Card not active") : Return
                     held += amt
                 Case "25", "0T"

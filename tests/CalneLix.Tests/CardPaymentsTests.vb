@@ -359,4 +359,47 @@ Public Class CardPaymentsTests
         Assert.Contains(shown, Function(m) m.Contains("Gift Card Balance: 15.00"))
         Assert.DoesNotContain(shown, Function(m) m.Contains("Object reference"))
     End Sub
+
+    <Fact>
+    Public Sub ValueAddedToANewGiftCardThroughPCChargeIsPutOnTheCardAtTender()
+        CalneLix.My.MySettings.Default.RegisterSetupUseMercuryPay = False
+        CalneLix.My.MySettings.Default.RegisterSetupUsePCCharge = True
+        Dim f As New frmInvoiceClassic
+        f.Show()
+        f.txtItemNumber.Text = "41"
+        f.cmdTouch.PerformClick()
+        Using dialogs As New DialogCloser()
+            ' Gift Card key, then Add Value: 10.00 keyed on the amount pad.
+            OnCardScreen(Of frmGiftCardMain)(dialogs, Sub(m) m.C1Button5.PerformClick())
+            dialogs.OnOpen(Of frmGiftCardAmount)(Function(a)
+                                                     For Each key As Button In {a.btn1, a.btn0, a.btn0, a.btn0, a.cmdOK}
+                                                         key.PerformClick()
+                                                     Next
+                                                     Return False
+                                                 End Function)
+            f.cmdGiftCard.PerformClick()
+            ' Paid by credit card; the tender adds the 10.00 to a card PC Charge doesn't hold yet, swiped on its screen
+            ' (past its warning about the gift processor).
+            dialogs.OnOpen(Of Form)(Function(m) True, GetType(MessageBox).GetNestedType("MessageBoxForm", Reflection.BindingFlags.NonPublic))
+            OnCardScreen(Of frmCreditCardScan)(dialogs, Sub(s) SwipeInto(s, "txtCard_KeyPress", s.txtCard, Swipe))
+            OnCardScreen(Of frmGiftCard)(dialogs, Sub(g)
+                                                      SwipeInto(g, "txtCard_KeyPress", g.txtCard, "%B6035000000004103^GIFT/CARD^2512101000000000?;6035000000004103=25121010000000000000?")
+                                                      g.cmdProcess.PerformClick()
+                                                  End Sub)
+            dialogs.OnOpen(Of frmTender)(Function(t)
+                                             If t.txtChange.Visible Then
+                                                 t.cmdOK.PerformClick()
+                                                 Return True
+                                             End If
+                                             If t.Tag Is Nothing Then
+                                                 t.Tag = "paid"
+                                                 t.BeginInvoke(New MethodInvoker(AddressOf t.cmdCreditCard.PerformClick))
+                                             End If
+                                             Return False
+                                         End Function)
+            f.cmdTender.PerformClick()
+        End Using
+        f.Close()
+        Assert.Equal(10D, CDec(db.Scalar("SELECT Balance FROM GiftCardTransactionDetails WHERE CardNumber = '6035000000004103'")))
+    End Sub
 End Class
