@@ -1,7 +1,8 @@
 ' Stand-in for the Datacap/Mercury DSIClientX payment control (COM): only the members the project calls or its designer files set.
 ' No payment processor is reached from here: each request is answered from what it holds. A sale
-' is approved for the amount it asks, prepaid (gift) and EBT cards keep their balance here, and a
-' batch summary or close reports the approved transactions since the last close. Setting
+' is approved for the amount it asks, prepaid (gift) and EBT cards keep their balance here (opened
+' from CardBalances.txt beside it), and a batch summary or close reports the approved transactions
+' since the last close. Setting
 ' DeclineWith makes every transaction come back declined with that text.
 Imports System.Security.SecurityElement
 Imports System.Xml
@@ -15,11 +16,25 @@ Namespace DSICLIENTXLib
         ' When not empty, every transaction is declined with this text.
         Public Shared Property DeclineWith As String = ""
 
-        ' What prepaid (gift) and EBT cards hold, by account number; a run puts a card's balance here.
-        Public Shared ReadOnly Balances As New Dictionary(Of String, Decimal)
+        ' What prepaid (gift) and EBT cards hold, by account number: opened from CardBalances.txt beside this library
+        ' (a card number and its balance a line); a card not in it holds 0. A run can put a card's balance here too.
+        Public Shared ReadOnly Balances As Dictionary(Of String, Decimal) = Opened()
         Private Shared ReadOnly _batch As New List(Of KeyValuePair(Of String, Decimal))
         Private Shared _refNo As Integer
         Private Shared _batchNo As Integer = 1
+
+        Private Shared Function Opened() As Dictionary(Of String, Decimal)
+            Dim held As New Dictionary(Of String, Decimal)
+            Dim file As String = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(DSICLientX).Assembly.Location), "CardBalances.txt")
+            If IO.File.Exists(file) Then
+                For Each line As String In IO.File.ReadAllLines(file)
+                    Dim parts() As String = line.Split(New Char() {" "c, vbTab(0)}, StringSplitOptions.RemoveEmptyEntries)
+                    Dim balance As Decimal
+                    If parts.Length = 2 AndAlso Decimal.TryParse(parts(1), Globalization.NumberStyles.Number, Globalization.CultureInfo.InvariantCulture, balance) Then held(parts(0)) = balance
+                Next
+            End If
+            Return held
+        End Function
 
         Public Sub SetConnectTimeout(ByVal seconds As Short)
             _timeout = seconds

@@ -194,6 +194,23 @@ Public Class CardPaymentsTests
     End Sub
 
     <Fact>
+    Public Sub TheEBTBalanceOfACardIsWhatTheCardBalancesFileHoldsForIt()
+        VER1000XLib.Ver1000X.Pin = "1234"
+        Dim shown As String = Nothing
+        Using dialogs As New DialogCloser(), balance As New frmEBTBalance
+            ' Food balance, then the sample card of CardBalances.txt swiped on the card screen.
+            dialogs.OnOpen(Of frmCreditCardMercury)(Function(m)
+                                                        SwipeInto(m, "frmCreditCardMercury_KeyPress", Nothing, "%B5077000000000001^EBT/CARD^2512101000000000?;5077000000000001=25121010000000000000?" & vbCr)
+                                                        shown = m.Status.Text
+                                                        Return True
+                                                    End Function)
+            balance.Show()
+            balance.MetroButton1.PerformClick()
+        End Using
+        Assert.Contains("Balance: 100.00", shown)
+    End Sub
+
+    <Fact>
     Public Sub AKeyedSaleAndAPhoneAuthorizationAreApproved()
         Using dialogs As New DialogCloser()
             ' Keyed: the manual screen takes the card number and expiry.
