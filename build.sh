@@ -50,7 +50,7 @@ display() {
 
 # The program reads its report definitions from the user's documents folder ($HOME under Mono).
 documents() {
-  mkdir -p "$HOME/DraleVik Corp/Reports" "$HOME/DraleVik Corp/MSA" "$HOME/DraleVik Corp/DandH"
+  mkdir -p "$HOME/DraleVik Corp/Reports" "$HOME/DraleVik Corp/MSA" "$HOME/DraleVik Corp/DandH" "$HOME/DraleVik Corp/SQL"
   cp -n 003_CalneLix/src/Reports/*.xml "$HOME/DraleVik Corp/Reports/"
 }
 
