@@ -11,6 +11,8 @@ install() {
   command -v mono >/dev/null || need+=(mono-complete)
   command -v Xvfb >/dev/null || need+=(xvfb)
   [ -e /usr/lib/mono/4.5/Mono.Data.Sqlite.dll ] || need+=(libmono-sqlite4.0-cil)
+  # The tests read the PDF printer's printouts with pdftotext.
+  command -v pdftotext >/dev/null || need+=(poppler-utils)
   # The printer: a PDF printer from Debian's packages (CUPS, without the network printer finders it recommends).
   local print=()
   command -v cupsd >/dev/null || print+=(cups)
@@ -50,7 +52,7 @@ display() {
 
 # The program reads its report definitions from the user's documents folder ($HOME under Mono).
 documents() {
-  mkdir -p "$HOME/DraleVik Corp/Reports" "$HOME/DraleVik Corp/MSA" "$HOME/DraleVik Corp/DandH"
+  mkdir -p "$HOME/DraleVik Corp/Reports" "$HOME/DraleVik Corp/MSA" "$HOME/DraleVik Corp/DandH" "$HOME/DraleVik Corp/SQL"
   cp -n 003_CalneLix/src/Reports/*.xml "$HOME/DraleVik Corp/Reports/"
 }
 
