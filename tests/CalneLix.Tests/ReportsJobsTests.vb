@@ -134,6 +134,30 @@ Public Class ReportsJobsTests
     End Sub
 
     <Fact>
+    Public Sub WhosInListsAnEmployeeUntilHeClocksOut()
+        Dim punch = Host(New ucTimeCardPunch With {.ReturntoMain = False})
+        punch.Shown()
+        Dim clock = Sub()
+                        For Each digit In "1234"
+                            Click(punch.Controls.Find("btn" & digit, True)(0))
+                        Next
+                        Click(punch.cmdClock)
+                    End Sub
+        Dim main = Host(New ucTimeCardMain With {.mainform = New MainScreen()})
+        main.Shown()
+        ' The list refreshes on the panel's timer.
+        Dim whosIn = Function()
+                         main.GetType().GetMethod("TimerUpdate_Tick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(main, {main, EventArgs.Empty})
+                         Return main.C1TrueDBGrid2.RowCount
+                     End Function
+        clock()
+        Assert.Equal(1, whosIn())
+        clock()
+        Assert.Equal(0, whosIn())
+        Assert.Empty(dialogs.Shown)
+    End Sub
+
+    <Fact>
     Public Sub TimeCardsSearchedWithNoPayPeriodStopAtTheMessage()
         Dim uc = Host(New ucTimeCardMain With {.mainform = New MainScreen()})
         uc.Shown()

@@ -116,7 +116,7 @@ Namespace POSDataSetTableAdapters
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT Users.IDNumber, Users.Name, Users.LastName, TimeClock.date_timein, TimeClock.time_t" & _
                 "imein FROM TimeClock INNER JOIN Users ON TimeClock.IDNumber = Users.IDNumber WHERE (TimeCl" & _
-                "ock.date_timein = @date_timein)"
+                "ock.date_timein = @date_timein) AND (TimeClock.time_timeout IS NULL)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@date_timein", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "date_timein", Global.System.Data.DataRowVersion.Current, False, Nothing, "", "", ""))
         End Sub
