@@ -106,10 +106,13 @@ Namespace C1.Win.C1InputPanel
             End Set
         End Property
 
-        ''' <summary>The value a Binding on "BoundValue" reads and writes.</summary>
+        ''' <summary>The value a Binding on "BoundValue" reads and writes; an empty box bound to a column that isn't text holds none (the column's null).</summary>
         <Bindable(True)>
         Public Overridable Property BoundValue As Object
             Get
+                Dim b = DataBindings("BoundValue")
+                Dim column = If(b?.BindingManagerBase Is Nothing, Nothing, b.BindingManagerBase.GetItemProperties().Find(b.BindingMemberInfo.BindingField, True))
+                If Editor.Text = "" AndAlso column IsNot Nothing AndAlso column.PropertyType IsNot GetType(String) Then Return Nothing
                 Return Editor.Text
             End Get
             Set(value As Object)

@@ -337,6 +337,33 @@ Public Class ClassicRegisterTests
     End Sub
 
     <Fact>
+    Public Sub AnItemSavedWithItsMinimumQtyLeftEmptyIsSold()
+        Answer(Of frmNotFound)(Function(n)
+                                   n.cmdadditem.PerformClick()
+                                   Return True
+                               End Function)
+        Answer(Of frmInventoryInput)(Function(i)
+                                         i.txtItemDescription.Text = "Wick"
+                                         Enter(i.cmboDepartment, "Grocery")
+                                         i.txtMinimumQty.Text = "" ' passed through, left empty
+                                         CType(i.MetroNavigation1.Controls.Find("NavUpdate", True)(0), Button).PerformClick()
+                                         Return True
+                                     End Function)
+        Using nf As New frmNotFound With {.UPCCode = "7702"}
+            nf.ShowDialog()
+        End Using
+        ' A lookup that fails shows its message, then Item Not Found: both are closed, and the line is left out.
+        Answer(Of Form)(Function(m)
+                            If m.GetType().Name = "MessageBoxForm" OrElse TypeOf m Is frmNotFound Then m.Close()
+                            Return False
+                        End Function)
+        Dim f = OpenRegister()
+        Key(f, "7702")
+        Key(f, "12")
+        Assert.Equal(3, f.flexGridInvoice.Rows.Count) ' the heading and both lines
+    End Sub
+
+    <Fact>
     Public Sub ACardCannotBeChargedMoreThanIsDue()
         Dim t As New frmTender
         t.InvoiceTotal = 10

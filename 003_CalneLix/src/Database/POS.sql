@@ -306,7 +306,7 @@ CREATE TABLE [Inventory] (
     [MSA] bit NULL DEFAULT (0),
     [MSA2] bit NULL DEFAULT (0),
     [ImagePath] nvarchar(255) NULL,
-    [MinimumQty] nvarchar(255) NULL,
+    [MinimumQty] float NULL,
     [SubMenu1] bit NULL DEFAULT (0),
     [SubMenu2] bit NULL DEFAULT (0),
     [PrintKitchen] bit NULL DEFAULT (0),
