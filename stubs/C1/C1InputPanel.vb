@@ -425,13 +425,54 @@ Namespace C1.Win.C1InputPanel
         End Function
     End Class
 
+    ''' <summary>A combo whose list is the rows of its DataSource: it shows the value its Text binding gives (blank
+    ''' when no row has it) or the one picked, and doesn't follow the list's current row.</summary>
     Public Class InputComboBox
         Inherits InputComponent
         Public Event ChangeCommitted As EventHandler
+        Private _source As Object
+        Private _value As String = ""
+        Private _showing As Boolean
 
         Public Sub New()
             MyBase.New(New ComboBox(), BreakType.Row)
             AddHandler Box.SelectionChangeCommitted, Sub(s, e) RaiseEvent ChangeCommitted(Me, e)
+            AddHandler Box.TextChanged, Sub() If Not _showing Then _value = Box.Text
+        End Sub
+
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(value As String)
+                MyBase.Text = value
+                ShowValue()
+            End Set
+        End Property
+
+        ''' <summary>Shows the value on its row of the list; one that no row has shows blank.</summary>
+        Private Sub ShowValue()
+            If Box.Items.Count = 0 OrElse _source Is Nothing Then Return
+            _showing = True
+            Box.SelectedIndex = Box.FindStringExact(_value)
+            If Box.SelectedIndex < 0 Then Box.Text = ""
+            _showing = False
+        End Sub
+
+        ''' <summary>Fills the list from the DataSource's rows again, keeping the value shown.</summary>
+        Private Sub Refill(sender As Object, e As EventArgs)
+            Dim value = _value
+            _showing = True
+            Box.Items.Clear()
+            Dim rows = TryCast(If(TryCast(_source, IListSource)?.GetList(), _source), IEnumerable)
+            If rows IsNot Nothing Then
+                For Each row In rows
+                    Box.Items.Add(row)
+                Next
+            End If
+            _showing = False
+            _value = value
+            ShowValue()
         End Sub
 
         Private ReadOnly Property Box As ComboBox
@@ -448,10 +489,13 @@ Namespace C1.Win.C1InputPanel
 
         Public Property DataSource As Object
             Get
-                Return Box.DataSource
+                Return _source
             End Get
             Set(value As Object)
-                Box.DataSource = value
+                If TypeOf _source Is IBindingList Then RemoveHandler DirectCast(_source, IBindingList).ListChanged, AddressOf Refill
+                _source = value
+                If TypeOf _source Is IBindingList Then AddHandler DirectCast(_source, IBindingList).ListChanged, AddressOf Refill
+                Refill(Me, EventArgs.Empty)
             End Set
         End Property
 
@@ -461,6 +505,7 @@ Namespace C1.Win.C1InputPanel
             End Get
             Set(value As String)
                 Box.DisplayMember = value
+                ShowValue()
             End Set
         End Property
 
