@@ -203,6 +203,17 @@ Namespace C1.Win.C1List
             End Get
         End Property
 
+        ''' <summary>Text that no row has leaves no row picked, so that picking any row (the first too) gives its text.</summary>
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(value As String)
+                If FindStringExact(If(value, "")) < 0 Then SelectedIndex = -1
+                MyBase.Text = value
+            End Set
+        End Property
+
         ''' <summary>Casing of typed text (the combo keeps it for what is typed).</summary>
         Public Property CharacterCasing As CharacterCasing
 
@@ -215,17 +226,20 @@ Namespace C1.Win.C1List
         End Sub
 
         ''' <summary>Mono can leave the combo without its list when it gets its binding context after its data source
-        ''' (a panel moved onto a shown form): it binds again when it shows empty or out of step.</summary>
+        ''' (a panel moved onto a shown form): it binds again when it shows empty or out of step, and keeps showing
+        ''' its value (blank when no row has it), not the list's first row.</summary>
         Protected Overrides Sub OnVisibleChanged(e As EventArgs)
             MyBase.OnVisibleChanged(e)
             Dim src = DataSource
             If Not Visible OrElse src Is Nothing OrElse BindingContext Is Nothing Then Return
             If Items.Count > 0 AndAlso Items.Count = BindingContext(src).Count Then Return
-            Dim display = DisplayMember, value = ValueMember
+            Dim display = DisplayMember, value = ValueMember, shown = Text
             DataSource = Nothing
             DataSource = src
             DisplayMember = display
             ValueMember = value
+            SelectedIndex = FindStringExact(shown)
+            If SelectedIndex < 0 Then Text = ""
         End Sub
 
         Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
