@@ -318,8 +318,36 @@ Namespace C1.Win.C1TrueDBGrid
             If e.ListChangedType <> ListChangedType.Reset OrElse Not IsHandleCreated OrElse BindingContext Is Nothing Then Return
             BeginInvoke(Sub()
                             If DataSource Is _listSource AndAlso MyBase.Rows.Cast(Of DataGridViewRow)().All(Function(r) r.IsNewRow) AndAlso BindingContext(DataSource, DataMember).Count > 0 Then OnBindingContextChanged(EventArgs.Empty)
+                            ' The current row is the first row once the list has rows, not none or the add-new line.
+                            If (CurrentCell Is Nothing OrElse CurrentCell.OwningRow.IsNewRow) AndAlso MyBase.Rows.Count > 0 AndAlso Not MyBase.Rows(0).IsNewRow Then MoveTo(0, 0)
                         End Sub)
         End Sub
+
+        ' Mono adds a row to the data as soon as the add-new line becomes current, also when a refill of the list moves
+        ' the current row there before the grid has its rows: a row is added only from the user's mouse or keys.
+        Private _userInput As Boolean
+
+        Protected Overrides Sub OnUserAddedRow(e As DataGridViewRowEventArgs)
+            If _userInput Then MyBase.OnUserAddedRow(e)
+        End Sub
+
+        Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+            _userInput = True
+            Try
+                MyBase.OnMouseDown(e)
+            Finally
+                _userInput = False
+            End Try
+        End Sub
+
+        Protected Overrides Function ProcessDataGridViewKey(e As KeyEventArgs) As Boolean
+            _userInput = True
+            Try
+                Return MyBase.ProcessDataGridViewKey(e)
+            Finally
+                _userInput = False
+            End Try
+        End Function
 
         ' Mono's BindingSource drops a DataMember that its source, a binding source not yet given its DataSet in the
         ' designer's order, can't resolve: it is found again from the designer's name for the binding source.
@@ -434,9 +462,11 @@ Namespace C1.Win.C1TrueDBGrid
             End Set
         End Property
 
-        ''' <summary>Current row (display row; the same number is its bookmark).</summary>
+        ''' <summary>Current row (display row; the same number is its bookmark): the first row, once the grid has rows,
+        ''' until another is picked.</summary>
         <Browsable(False)> Public Property Row As Integer
             Get
+                If CurrentCellAddress.Y < 0 AndAlso MyBase.Rows.Count > 0 AndAlso Not MyBase.Rows(0).IsNewRow Then MoveTo(0, 0)
                 Return CurrentCellAddress.Y
             End Get
             Set(value As Integer)

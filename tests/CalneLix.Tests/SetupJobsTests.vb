@@ -284,11 +284,13 @@ Public Class SetupJobsTests
     Public Sub ALevelTakenOffAFormIsRefusedItsTileBehindTheOverride()
         Dim hash = Cryptography.ComputeHash("clerk123", "MD5", Nothing)
         Dim id = CInt(db.Scalar("INSERT INTO Users (Name, Password, Level, Terminated, Locked, AttemptLogin) VALUES ('Clerk2', @p, '2', 0, 0, 0); SELECT SCOPE_IDENTITY()", New SqlParameter("@p", hash)))
+        Dim levels = CInt(db.Scalar("SELECT COUNT(*) FROM SecurityLevels"))
         Dim uc = Host(New ucSecurityLevels With {.mainform = New MainScreen()})
         Dim row = CType(uc.SecurityLevelsBindingSource(uc.SecurityLevelsBindingSource.Find("IDForm", 4)), DataRowView)
         row("SecurityLevelTwo") = False
         Click(uc.cmdedit)
         Assert.False(CBool(db.Scalar("SELECT SecurityLevelTwo FROM SecurityLevels WHERE IDForm = 4")))
+        Assert.Equal(levels, CInt(db.Scalar("SELECT COUNT(*) FROM SecurityLevels"))) ' no empty row saved
         CalneLix.My.MySettings.Default.RegisterSetup_LastUserID = id.ToString
         CalneLix.My.MySettings.Default.RegisterSetup_LastUserPassword = "clerk123"
         Dim refused As String = Nothing
