@@ -620,12 +620,48 @@ Namespace DevComponents.DotNetBar
                     Return
                 End If
                 If _menu IsNot Nothing Then _menu.Dispose()
-                _menu = New ContextMenuStrip
+                _menu = New KeyMenu With {.Radial = Me}
                 AddEntries(_menu.Items, Items)
                 Dim p As Point = If(MenuLocation.IsEmpty, PointToScreen(New Point(0, Height)), MenuLocation)
                 _menu.Show(p)
             End Set
         End Property
+        ''' <summary>The open menu's drop-down. Mono gives it the keyboard, where the real menu leaves the keys with the
+        ''' control that has the focus: a typed character closes the menu and starts the edit of that grid's current cell.</summary>
+        Private Class KeyMenu
+            Inherits ContextMenuStrip
+            Friend Radial As RadialMenu
+            Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
+                Dim k As Keys = keyData And Keys.KeyCode, shift As Boolean = (keyData And Keys.Shift) <> 0
+                Dim ch As String = Nothing
+                If (keyData And (Keys.Control Or Keys.Alt)) <> 0 Then
+                ElseIf k >= Keys.A AndAlso k <= Keys.Z Then
+                    ch = If(shift, ChrW(k), Char.ToLower(ChrW(k)))
+                ElseIf k >= Keys.D0 AndAlso k <= Keys.D9 AndAlso Not shift Then
+                    ch = ChrW(k)
+                ElseIf k >= Keys.NumPad0 AndAlso k <= Keys.NumPad9 Then
+                    ch = ChrW(k - Keys.NumPad0 + 48)
+                ElseIf k = Keys.Decimal OrElse k = Keys.OemPeriod Then
+                    ch = "."
+                ElseIf k = Keys.Subtract OrElse k = Keys.OemMinus Then
+                    ch = "-"
+                ElseIf k = Keys.Space Then
+                    ch = " "
+                End If
+                If ch Is Nothing Then Return MyBase.ProcessCmdKey(msg, keyData)
+                ProcessDialogKey(Keys.Escape) ' closed as Escape closes it, which hands the keyboard back
+                Dim target As Control = Radial.FindForm()
+                Do While TypeOf target Is ContainerControl AndAlso CType(target, ContainerControl).ActiveControl IsNot Nothing
+                    target = CType(target, ContainerControl).ActiveControl
+                Loop
+                Dim grid = TryCast(target, DataGridView)
+                If grid IsNot Nothing AndAlso grid.BeginEdit(False) Then
+                    grid.EditingControl.Text = ch
+                    TryCast(grid.EditingControl, TextBox)?.Select(ch.Length, 0)
+                End If
+                Return True
+            End Function
+        End Class
         Private Shared Sub AddEntries(ByVal target As ToolStripItemCollection, ByVal source As SubItemsCollection)
             For Each it As BaseItem In source
                 If Not it.Visible Then Continue For
