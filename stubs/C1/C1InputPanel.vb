@@ -738,8 +738,21 @@ Namespace C1.Win.C1InputPanel
         End Sub
 
         Private Sub Press(kind As InputNavigatorButton)
-            ' The tool strip takes no focus, so the box being typed into is left here: its text reaches its row first.
+            ' The tool strip takes no focus, so the box being typed into is left here: its text reaches its row first. The
+            ' form validates its editor alone, so the item holding it writes its bindings.
             FindForm()?.Validate()
+            Dim typed As Control = FindForm()
+            Do While TypeOf typed Is ContainerControl
+                typed = CType(typed, ContainerControl).ActiveControl
+            Loop
+            Do Until typed Is Nothing OrElse TypeOf typed Is InputComponent
+                typed = typed.Parent
+            Loop
+            If typed IsNot Nothing Then
+                For Each b As Binding In typed.DataBindings
+                    b.WriteValue()
+                Next
+            End If
             If _source IsNot Nothing Then
                 Select Case kind
                     Case InputNavigatorButton.MoveFirst : _source.MoveFirst()

@@ -381,6 +381,22 @@ Public Class SetupJobsTests
     End Sub
 
     <Fact>
+    Public Sub AReasonTypedAndSavedWithoutLeavingItsBoxIsStored()
+        Try
+            Dim reasons = Host(New ucReasonCode With {.mainform = New MainScreen()})
+            Nav(reasons.navReasonCodes, "+")
+            ' Typed into the box, which is not left before Save.
+            Dim box = reasons.txtReason.Controls(0)
+            box.Focus()
+            box.Text = "Scratched"
+            Nav(reasons.navReasonCodes, "Save")
+            Assert.Equal("Scratched", Value("SELECT Reason FROM ReasonCodes"))
+        Finally
+            db.Scalar("DELETE FROM ReasonCodes")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ASlideShowImageIsAdded()
         Dim uc = Setup()
         closer.OnOpen(Of frmSlideShow)(Function(f)
