@@ -738,14 +738,13 @@ Namespace C1.Win.C1InputPanel
         End Sub
 
         Private Sub Press(kind As InputNavigatorButton)
-            ' The tool strip takes no focus, so the box being typed into is left here: its text reaches its row first. The
-            ' form validates its editor alone, so the item holding it writes its bindings.
-            FindForm()?.Validate()
+            ' The tool strip takes no focus, so the box being typed into is left here: its text reaches its row first. Mono's
+            ' ContainerControl.Validate does nothing, so the item holding the focused editor writes its bindings.
             Dim typed As Control = FindForm()
             Do While TypeOf typed Is ContainerControl
                 typed = CType(typed, ContainerControl).ActiveControl
             Loop
-            Do Until typed Is Nothing OrElse TypeOf typed Is InputComponent
+            Do Until typed Is Nothing OrElse typed.DataBindings.Count > 0
                 typed = typed.Parent
             Loop
             If typed IsNot Nothing Then
