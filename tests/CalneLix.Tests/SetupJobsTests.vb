@@ -284,11 +284,13 @@ Public Class SetupJobsTests
     Public Sub ALevelTakenOffAFormIsRefusedItsTileBehindTheOverride()
         Dim hash = Cryptography.ComputeHash("clerk123", "MD5", Nothing)
         Dim id = CInt(db.Scalar("INSERT INTO Users (Name, Password, Level, Terminated, Locked, AttemptLogin) VALUES ('Clerk2', @p, '2', 0, 0, 0); SELECT SCOPE_IDENTITY()", New SqlParameter("@p", hash)))
+        Dim levels = CInt(db.Scalar("SELECT COUNT(*) FROM SecurityLevels"))
         Dim uc = Host(New ucSecurityLevels With {.mainform = New MainScreen()})
         Dim row = CType(uc.SecurityLevelsBindingSource(uc.SecurityLevelsBindingSource.Find("IDForm", 4)), DataRowView)
         row("SecurityLevelTwo") = False
         Click(uc.cmdedit)
         Assert.False(CBool(db.Scalar("SELECT SecurityLevelTwo FROM SecurityLevels WHERE IDForm = 4")))
+        Assert.Equal(levels, CInt(db.Scalar("SELECT COUNT(*) FROM SecurityLevels"))) ' no empty row saved
         CalneLix.My.MySettings.Default.RegisterSetup_LastUserID = id.ToString
         CalneLix.My.MySettings.Default.RegisterSetup_LastUserPassword = "clerk123"
         Dim refused As String = Nothing
@@ -373,6 +375,22 @@ Public Class SetupJobsTests
             Next
             Nav(reasons.navReasonCodes, "Save")
             Assert.Equal(3, CInt(db.Scalar("SELECT COUNT(DISTINCT Reason) FROM ReasonCodes WHERE Reason IN ('Expired', 'Too small', 'Damaged')")))
+        Finally
+            db.Scalar("DELETE FROM ReasonCodes")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AReasonTypedAndSavedWithoutLeavingItsBoxIsStored()
+        Try
+            Dim reasons = Host(New ucReasonCode With {.mainform = New MainScreen()})
+            Nav(reasons.navReasonCodes, "+")
+            ' Typed into the box, which is not left before Save.
+            Dim box = reasons.txtReason.Controls(0)
+            box.Focus()
+            box.Text = "Scratched"
+            Nav(reasons.navReasonCodes, "Save")
+            Assert.Equal("Scratched", Value("SELECT Reason FROM ReasonCodes"))
         Finally
             db.Scalar("DELETE FROM ReasonCodes")
         End Try
