@@ -441,7 +441,7 @@ Public Class CardPaymentsTests
             dialogs.OnOpen(Of Form)(Function(m) True, GetType(MessageBox).GetNestedType("MessageBoxForm", Reflection.BindingFlags.NonPublic))
             OnCardScreen(Of frmCreditCardScan)(dialogs, Sub(s) SwipeInto(s, "txtCard_KeyPress", s.txtCard, Swipe))
             OnCardScreen(Of frmGiftCard)(dialogs, Sub(g)
-                                                      SwipeInto(g, "txtCard_KeyPress", g.txtCard, "%B6035000000004103^GIFT/CARD^2512101000000000?;6035000000004103=25121010000000000000?")
+                                                      SwipeInto(g, "txtCard_KeyPress", g.txtCard, "%B6035000000004104^GIFT/CARD^2512101000000000?;6035000000004104=25121010000000000000?")
                                                       g.cmdProcess.PerformClick()
                                                   End Sub)
             dialogs.OnOpen(Of frmTender)(Function(t)
@@ -458,6 +458,6 @@ Public Class CardPaymentsTests
             f.cmdTender.PerformClick()
         End Using
         f.Close()
-        Assert.Equal(10D, CDec(db.Scalar("SELECT Balance FROM GiftCardTransactionDetails WHERE CardNumber = '6035000000004103'")))
+        Assert.Equal(10D, CDec(db.Scalar("SELECT Balance FROM GiftCardTransactionDetails WHERE CardNumber = '6035000000004104'")))
     End Sub
 End Class
