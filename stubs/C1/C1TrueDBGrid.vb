@@ -466,7 +466,7 @@ Namespace C1.Win.C1TrueDBGrid
         ''' until another is picked.</summary>
         <Browsable(False)> Public Property Row As Integer
             Get
-                If CurrentCellAddress.Y < 0 AndAlso MyBase.Rows.Count > 0 AndAlso Not MyBase.Rows(0).IsNewRow Then MoveTo(0, 0)
+                If CurrentCellAddress.Y < 0 AndAlso MyBase.Rows.Count > 0 AndAlso Not MyBase.Rows(0).IsNewRow Then Return 0
                 Return CurrentCellAddress.Y
             End Get
             Set(value As Integer)
