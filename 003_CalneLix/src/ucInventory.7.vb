@@ -559,6 +559,13 @@ Partial Public Class ucInventory
         End Try
     End Sub
 
+    ' Each price box is enabled with its option: an amount, a percent or a fixed price.
+    Private Sub RadioButton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged, RadioButton2.CheckedChanged, RadioButton3.CheckedChanged
+        txtPrice.Enabled = RadioButton1.Checked
+        txtPercent.Enabled = RadioButton2.Checked
+        txtFixed.Enabled = RadioButton3.Checked
+    End Sub
+
     Private Sub cmdSaveDepartmentName_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSaveDepartmentName.Click
         Try
             Dim upc As String
