@@ -581,6 +581,7 @@ Partial Class ucMenuSetup
         '
         'C1TrueDBGrid1
         '
+        Me.C1TrueDBGrid1.AllowAddNew = True
         Me.C1TrueDBGrid1.BackColor = System.Drawing.Color.White
         Me.C1TrueDBGrid1.BackgroundImage = CType(resources.GetObject("C1TrueDBGrid1.BackgroundImage"), System.Drawing.Image)
         Me.C1TrueDBGrid1.BorderStyle = System.Windows.Forms.BorderStyle.None

@@ -324,29 +324,39 @@ Namespace C1.Win.C1TrueDBGrid
         End Sub
 
         ' Mono adds a row to the data as soon as the add-new line becomes current, also when a refill of the list moves
-        ' the current row there before the grid has its rows: a row is added only from the user's mouse or keys.
-        Private _userInput As Boolean
+        ' the current row there, and, bound, removes the line with a cell of it current, which cancels the new row so
+        ' that the add enters the line again and adds a second. As the real grid, a row is added once, when an edit
+        ' begins on the add-new line: its cell is left first, and the new row's current cell is kept in that column.
+        Private _addCol As Integer = -1
 
         Protected Overrides Sub OnUserAddedRow(e As DataGridViewRowEventArgs)
-            If _userInput Then MyBase.OnUserAddedRow(e)
+            If _addCol >= 0 Then MyBase.OnUserAddedRow(e)
         End Sub
 
-        Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
-            _userInput = True
-            Try
-                MyBase.OnMouseDown(e)
-            Finally
-                _userInput = False
-            End Try
-        End Sub
+        Public Overrides Function BeginEdit(selectAll As Boolean) As Boolean
+            Dim c = CurrentCell
+            If c IsNot Nothing AndAlso _addCol < 0 AndAlso c.OwningRow.IsNewRow AndAlso c.OwningRow.DataBoundItem Is Nothing Then
+                _addCol = c.ColumnIndex
+                Try
+                    CurrentCell = Nothing
+                    OnUserAddedRow(New DataGridViewRowEventArgs(c.OwningRow))
+                    If CurrentCell Is Nothing Then CurrentCell = MyBase.Rows(NewRowIndex).Cells(_addCol)
+                Finally
+                    _addCol = -1
+                End Try
+            End If
+            Return MyBase.BeginEdit(selectAll)
+        End Function
 
-        Protected Overrides Function ProcessDataGridViewKey(e As KeyEventArgs) As Boolean
-            _userInput = True
-            Try
-                Return MyBase.ProcessDataGridViewKey(e)
-            Finally
-                _userInput = False
-            End Try
+        Protected Overrides Function SetCurrentCellAddressCore(columnIndex As Integer, rowIndex As Integer, setAnchorCellAddress As Boolean, validateCurrentCell As Boolean, throughMouseClick As Boolean) As Boolean
+            If _addCol >= 0 AndAlso rowIndex >= 0 Then columnIndex = _addCol
+            ' Mono sets the list's position to the add-new line's, which the list clips to its last row, moving the current
+            ' cell there when the list was elsewhere: the list is put on its last row first.
+            If rowIndex >= 0 AndAlso rowIndex = NewRowIndex AndAlso MyBase.Rows(rowIndex).DataBoundItem Is Nothing AndAlso DataSource IsNot Nothing Then
+                Dim list = BindingContext(DataSource, DataMember)
+                If list.Count > 0 AndAlso list.Position <> list.Count - 1 Then list.Position = list.Count - 1
+            End If
+            Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
         End Function
 
         ' Mono's BindingSource drops a DataMember that its source, a binding source not yet given its DataSet in the

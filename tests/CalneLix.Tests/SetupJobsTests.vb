@@ -460,6 +460,23 @@ Public Class SetupJobsTests
     End Sub
 
     <Fact>
+    Public Sub ASubMenuTypedIntoTheSubMenuGridsNewRowIsSaved()
+        Dim before = CInt(Value("SELECT COUNT(*) FROM SubMenu"))
+        Dim uc = Host(New ucMenuSetup With {.mainform = New MainScreen()})
+        Click(uc.cmdSubSetup)
+        ' The user clicks the grid's add-new line under the Description heading and types.
+        Dim g As DataGridView = uc.C1TrueDBGrid1
+        g.Focus()
+        g.CurrentCell = g.Rows(g.NewRowIndex).Cells(g.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = "Description").Index)
+        g.BeginEdit(True)
+        g.EditingControl.Text = "Syrups"
+        g.EndEdit()
+        Click(uc.cmdUpdateSubMenu)
+        Assert.Equal(before + 1, CInt(Value("SELECT COUNT(*) FROM SubMenu")))
+        Assert.Equal("1", Value("SELECT COUNT(*) FROM SubMenu WHERE Description = 'Syrups'"))
+    End Sub
+
+    <Fact>
     Public Sub AMenuKeyOpensASubMenuSetUpOnTheSubMenuPageAtTheTouchRegister()
         Dim uc = Host(New ucMenuSetup With {.mainform = New MainScreen()})
         Click(uc.cmdSubSetup)
