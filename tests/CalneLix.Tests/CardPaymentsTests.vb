@@ -105,6 +105,21 @@ Public Class CardPaymentsTests
                              End Function)
     End Sub
 
+    ''' <summary>Pays the sale at the tender with its Credit Card key once, then closes the change screen.</summary>
+    Private Shared Sub PayByCreditCard(ByVal dialogs As DialogCloser)
+        dialogs.OnOpen(Of frmTender)(Function(t)
+                                         If t.txtChange.Visible Then
+                                             t.cmdOK.PerformClick()
+                                             Return True
+                                         End If
+                                         If t.Tag Is Nothing Then
+                                             t.Tag = "paid"
+                                             t.BeginInvoke(New MethodInvoker(AddressOf t.cmdCreditCard.PerformClick))
+                                         End If
+                                         Return False
+                                     End Function)
+    End Sub
+
     ''' <summary>Answers the input box Visual Basic shows (a plain form with a text box) with the text given.</summary>
     Private Shared Sub AnswerInputBox(ByVal dialogs As DialogCloser, ByVal answer As Func(Of String))
         dialogs.OnOpen(Of Form)(Function(f)
@@ -329,17 +344,7 @@ Public Class CardPaymentsTests
             ' Paid by credit card; the tender issues the gift card for 10.00, swiped on its Mercury screen.
             OnCardScreen(Of frmCreditCardMercury)(dialogs, AddressOf SwipeCard)
             OnCardScreen(Of frmGiftCardMercury)(dialogs, Sub(m) SwipeInto(m, "frmGiftCardMercury_KeyPress", Nothing, GiftSwipe & vbCr))
-            dialogs.OnOpen(Of frmTender)(Function(t)
-                                             If t.txtChange.Visible Then
-                                                 t.cmdOK.PerformClick()
-                                                 Return True
-                                             End If
-                                             If t.Tag Is Nothing Then
-                                                 t.Tag = "paid"
-                                                 t.BeginInvoke(New MethodInvoker(AddressOf t.cmdCreditCard.PerformClick))
-                                             End If
-                                             Return False
-                                         End Function)
+            PayByCreditCard(dialogs)
             f.cmdTender.PerformClick()
         End Using
         f.Close()
@@ -444,17 +449,7 @@ Public Class CardPaymentsTests
                                                       SwipeInto(g, "txtCard_KeyPress", g.txtCard, "%B6035000000004104^GIFT/CARD^2512101000000000?;6035000000004104=25121010000000000000?")
                                                       g.cmdProcess.PerformClick()
                                                   End Sub)
-            dialogs.OnOpen(Of frmTender)(Function(t)
-                                             If t.txtChange.Visible Then
-                                                 t.cmdOK.PerformClick()
-                                                 Return True
-                                             End If
-                                             If t.Tag Is Nothing Then
-                                                 t.Tag = "paid"
-                                                 t.BeginInvoke(New MethodInvoker(AddressOf t.cmdCreditCard.PerformClick))
-                                             End If
-                                             Return False
-                                         End Function)
+            PayByCreditCard(dialogs)
             f.cmdTender.PerformClick()
         End Using
         f.Close()

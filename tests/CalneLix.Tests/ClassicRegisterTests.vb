@@ -107,15 +107,7 @@ Public Class ClassicRegisterTests
     <Fact>
     Public Sub TheCashKeySettlesTheSaleOnceInExactCash()
         Dim f = OpenRegister()
-        Key(f, "12")
-        Dim invoice As Integer = f.invoice_id
-        Answer(Of frmTender)(Function(t)
-                                 If Not t.txtChange.Visible Then Return False
-                                 t.cmdOK.PerformClick()
-                                 Return True
-                             End Function)
-        f.C1DockingTab1.SelectedTab = f.DockClassic
-        f.cmdCash.PerformClick()
+        Dim invoice As Integer = CashSale(f)
         f.Close()
         Assert.Equal(2.15D, CDec(db.Scalar("SELECT Cash FROM Invoices WHERE InvoiceID = @ID", New SqlParameter("@ID", invoice))))
         ' Saved once: a second save would record the sale to the cashier (and the customer) twice.
