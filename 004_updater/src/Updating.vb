@@ -35,12 +35,15 @@ Public Class Updating
     ''' </summary>
     Private Function CalneLixProcesses() As Process()
         Dim exe As String = Path.Combine(My.Application.Info.DirectoryPath, "CalneLix.exe")
-        Return Process.GetProcesses().Where(Function(p) p.ProcessName = "CalneLix" OrElse (p.ProcessName.StartsWith("mono") AndAlso Maps(p.Id, exe))).ToArray()
+        Return Process.GetProcesses().Where(Function(p) Runs(p, exe)).ToArray()
     End Function
 
-    Private Shared Function Maps(ByVal id As Integer, ByVal file As String) As Boolean
+    ''' <summary>
+    ''' Whether a process runs the program; one that ended meanwhile doesn't.
+    ''' </summary>
+    Private Shared Function Runs(ByVal p As Process, ByVal file As String) As Boolean
         Try
-            Return System.IO.File.ReadAllText("/proc/" & id & "/maps").Contains(file)
+            Return p.ProcessName = "CalneLix" OrElse (p.ProcessName.StartsWith("mono") AndAlso System.IO.File.ReadAllText("/proc/" & p.Id & "/maps").Contains(file))
         Catch ex As Exception
             Return False
         End Try

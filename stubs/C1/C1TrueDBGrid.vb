@@ -339,7 +339,15 @@ Namespace C1.Win.C1TrueDBGrid
                 _addCol = c.ColumnIndex
                 Try
                     CurrentCell = Nothing
-                    OnUserAddedRow(New DataGridViewRowEventArgs(c.OwningRow))
+                    ' Mono's grid shows the row added before once more when the next add commits it, and then takes the
+                    ' new row for another: that row is committed first, and the grid bound again.
+                    Dim list = BoundList()
+                    Dim pending = If(list Is Nothing OrElse list.Count = 0, Nothing, TryCast(list(list.Count - 1), DataRowView))
+                    If pending IsNot Nothing AndAlso pending.IsNew Then
+                        pending.EndEdit()
+                        OnBindingContextChanged(EventArgs.Empty)
+                    End If
+                    OnUserAddedRow(New DataGridViewRowEventArgs(MyBase.Rows(NewRowIndex)))
                     If CurrentCell Is Nothing Then CurrentCell = MyBase.Rows(NewRowIndex).Cells(_addCol)
                 Finally
                     _addCol = -1
@@ -409,9 +417,16 @@ Namespace C1.Win.C1TrueDBGrid
             End Get
         End Property
 
+        ''' <summary>The item of a row; while the grid has made no rows (its page not shown yet), the bound list's.</summary>
         Friend Function BoundItem(row As Integer) As Object
-            If row < 0 OrElse row >= MyBase.Rows.Count Then Return Nothing
-            Return MyBase.Rows(row).DataBoundItem
+            If row >= 0 AndAlso row < MyBase.Rows.Count Then Return MyBase.Rows(row).DataBoundItem
+            Dim list = If(MyBase.Rows.Count = 0, BoundList(), Nothing)
+            If row < 0 OrElse list Is Nothing OrElse row >= list.Count Then Return Nothing
+            Return list(row)
+        End Function
+
+        Private Function BoundList() As IList
+            Return If(DataSource Is Nothing, Nothing, TryCast(ListBindingHelper.GetList(DataSource, DataMember), IList))
         End Function
 
         Friend Function FindColumn(name As String) As DataGridViewColumn
@@ -425,8 +440,8 @@ Namespace C1.Win.C1TrueDBGrid
         End Function
 
         Friend Function GetValue(row As Integer, col As DataGridViewColumn, field As String) As Object
-            If row < 0 OrElse row >= MyBase.Rows.Count Then Throw New IndexOutOfRangeException("No row " & row)
             Dim item = BoundItem(row)
+            If item Is Nothing AndAlso (row < 0 OrElse row >= MyBase.Rows.Count) Then Throw New IndexOutOfRangeException("No row " & row)
             Dim drv = TryCast(item, DataRowView)
             If drv IsNot Nothing Then
                 If col IsNot Nothing AndAlso col.DataPropertyName <> "" Then field = col.DataPropertyName
@@ -472,11 +487,11 @@ Namespace C1.Win.C1TrueDBGrid
             End Set
         End Property
 
-        ''' <summary>Current row (display row; the same number is its bookmark): the first row, once the grid has rows,
-        ''' until another is picked.</summary>
+        ''' <summary>Current row (display row; the same number is its bookmark): the first row, once the list has rows
+        ''' (shown or not), until another is picked.</summary>
         <Browsable(False)> Public Property Row As Integer
             Get
-                If CurrentCellAddress.Y < 0 AndAlso MyBase.Rows.Count > 0 AndAlso Not MyBase.Rows(0).IsNewRow Then Return 0
+                If CurrentCellAddress.Y < 0 AndAlso ((MyBase.Rows.Count > 0 AndAlso Not MyBase.Rows(0).IsNewRow) OrElse BoundItem(0) IsNot Nothing) Then Return 0
                 Return CurrentCellAddress.Y
             End Get
             Set(value As Integer)

@@ -252,13 +252,7 @@ Public Class ClassicRegisterTests
         Dim customer = CInt(db.Scalar("INSERT INTO Customers (CompanyName, CustomerNumber) VALUES ('Acme Feed', '5550100'); SELECT SCOPE_IDENTITY()"))
         Dim f = OpenRegister()
         Key(f, "12")
-        Answer(Of frmCustomerList)(Function(c)
-                                       c.txtWildCard.Text = "Acme Feed"
-                                       If c.C1TrueDBGrid1.RowCount = 0 Then Return False
-                                       c.C1TrueDBGrid1.Row = 0
-                                       c.cmdselect.PerformClick()
-                                       Return True
-                                   End Function)
+        timers.Add(PickCustomer("Acme Feed"))
         Click(f.lblHeaderCustomer)
         Assert.Equal(customer.ToString, f.lblCustomerID.Text)
         Assert.Equal("Acme Feed", f.lblHeaderCustomer.Text)
@@ -575,6 +569,15 @@ Public Class ClassicRegisterTests
         f.GetWoItem(order.ToString)
         Dim invoice As Integer = f.invoice_id
         Dim header As String = f.lblHeaderCustomer.Text
+        ChargeHouseAccount(f)
+        f.Close()
+        ' 2 x 1.99 taxed at 8.25%.
+        Assert.Equal(4.31D, CDec(Value("SELECT HouseAccount FROM Invoices WHERE InvoiceID = @ID AND OnHold = 0", invoice)))
+        Assert.Equal("Ranch Supply", header)
+    End Sub
+
+    ''' <summary>Tenders the sale on House Account.</summary>
+    Private Sub ChargeHouseAccount(f As frmInvoiceClassic)
         Using dialogs As New DialogCloser()
             ' A refusal's message is closed, and then the tender, as the cashier would.
             dialogs.OnOpen(Of Form)(Function(m) True, GetType(MessageBox).GetNestedType("MessageBoxForm", Reflection.BindingFlags.NonPublic))
@@ -594,10 +597,6 @@ Public Class ClassicRegisterTests
                                          End Function)
             f.cmdTender.PerformClick()
         End Using
-        f.Close()
-        ' 2 x 1.99 taxed at 8.25%.
-        Assert.Equal(4.31D, CDec(Value("SELECT HouseAccount FROM Invoices WHERE InvoiceID = @ID AND OnHold = 0", invoice)))
-        Assert.Equal("Ranch Supply", header)
     End Sub
 
     <Fact>
@@ -651,5 +650,26 @@ Public Class ClassicRegisterTests
         Finally
             CalneLix.My.MySettings.Default.TenderSetting_FoodStamp_UseTender = before
         End Try
+    End Sub
+
+    ' Issue 53, item 1.
+
+    <Fact>
+    Public Sub ASaleRecalledByItsNumberIsChargedToItsCustomersHouseAccount()
+        CalneLix.My.MySettings.Default.RegisterSetup_UseSearchForInvoice = True
+        Dim customer = CInt(db.Scalar("INSERT INTO Customers (CompanyName, CreditLimit, CustomerBalance) VALUES ('Hill Farm', 300, 40); SELECT SCOPE_IDENTITY()"))
+        Dim f = OpenRegister()
+        Key(f, "12")
+        timers.Add(PickCustomer("Hill Farm"))
+        Click(f.lblHeaderCustomer)
+        Dim invoice As Integer = f.invoice_id
+        f.cmdHold.PerformClick()
+        f.txtSearchInvoice.Text = invoice.ToString
+        TestUi.Key(f, "txtSearchInvoice_KeyDown", f.txtSearchInvoice, Keys.Enter)
+        Assert.Equal("Hill Farm", f.lblHeaderCustomer.Text)
+        ChargeHouseAccount(f)
+        f.Close()
+        Assert.Equal(2.15D, CDec(Value("SELECT HouseAccount FROM Invoices WHERE InvoiceID = @ID AND OnHold = 0", invoice)))
+        Assert.Equal(42.15D, CDec(Value("SELECT CustomerBalance FROM Customers WHERE CustomerID = @ID", customer)))
     End Sub
 End Class

@@ -204,6 +204,33 @@ Public Class PaymentsServiceTests
         Assert.Equal(code, CInt(db.Scalar("SELECT DiagCode FROM ServiceDeptDiagnostic WHERE ServiceID = @t AND Other = 'Noisy fan'", New SqlClient.SqlParameter("@t", ticket))))
     End Sub
 
+    ' Issue 53, item 3.
+
+    <Fact>
+    Public Sub CompleteTicketWithNoTicketPickedCompletesTheFirstPendingTicket()
+        db.Scalar("UPDATE ServiceDept SET Completed = 1")
+        Dim cust As Integer = CInt(db.Scalar("INSERT INTO Customers (CompanyName) VALUES ('Pending Tester'); SELECT SCOPE_IDENTITY()"))
+        Dim user = CalneLix.My.MySettings.Default.RegisterSetup_LastUserID
+        CalneLix.My.MySettings.Default.RegisterSetup_LastUserID = "1"
+        Dim uc As New ucServiceDept With {.MainForm = New MainScreen}
+        Using dialogs As New DialogCloser(), frm As Form = Host(uc).FindForm()
+            dialogs.No.AddRange({"Print Service Order", "create an Invoice"})
+            uc.Shown()
+            WaitWhile(Function() uc.BackgroundWorker1.IsBusy)
+            ' Two tickets made in this visit; the pending list's page is not shown.
+            For Each make In {"Acme", "Zeta"}
+                uc.txtCustID.Text = cust.ToString
+                uc.txtCustName.Text = "Pending Tester"
+                uc.txtMake.Text = make
+                Click(uc.cmdSaveServiceTicket)
+            Next
+            Click(uc.cmdcompleteticket)
+        End Using
+        CalneLix.My.MySettings.Default.RegisterSetup_LastUserID = user
+        Assert.True(CBool(db.Scalar("SELECT Completed FROM ServiceDept WHERE CustID = @c AND SystemMake = 'Acme'", New SqlClient.SqlParameter("@c", cust))))
+        Assert.False(CBool(db.Scalar("SELECT Completed FROM ServiceDept WHERE CustID = @c AND SystemMake = 'Zeta'", New SqlClient.SqlParameter("@c", cust))))
+    End Sub
+
     <Fact>
     Public Sub AnInvoiceEnteredOnATicketIsSavedOnHoldAndLinkedToIt()
         db.Scalar("INSERT INTO Inventory (UPCCode, ItemDescription, DepartmentID, Price, Cost, Taxed, ManualPrice, UseMixandMatch, FoodStamp, Scale) VALUES ('SVC-PART', 'Power supply', 'General', 39.99, 20, 0, 0, 0, 0, 0)")

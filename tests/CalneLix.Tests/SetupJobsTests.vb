@@ -476,6 +476,35 @@ Public Class SetupJobsTests
         Assert.Equal("1", Value("SELECT COUNT(*) FROM SubMenu WHERE Description = 'Syrups'"))
     End Sub
 
+    ' Issue 53, item 4.
+
+    <Fact>
+    Public Sub UpdateGridWithTheAddNewLineCurrentSavesTheNewRowsAndShowsThem()
+        Dim faults As New List(Of Exception)
+        Dim record As New Threading.ThreadExceptionEventHandler(Sub(s, e) faults.Add(e.Exception))
+        AddHandler Application.ThreadException, record
+        Try
+            Dim uc = Host(New ucMenuSetup With {.mainform = New MainScreen()})
+            Click(uc.cmdSubSetup)
+            Dim g As DataGridView = uc.C1TrueDBGrid1
+            g.Focus()
+            ' Each row is typed on the add-new line and ended with Enter, which leaves the add-new line current.
+            For Each name In {"Teas", "Juices"}
+                g.CurrentCell = g.Rows(g.NewRowIndex).Cells(g.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = "Description").Index)
+                g.BeginEdit(True)
+                g.EditingControl.Text = name
+                GetType(DataGridView).GetMethod("ProcessEnterKey", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(g, {Keys.Enter})
+                Application.DoEvents()
+            Next
+            Click(uc.cmdUpdateSubMenu)
+            Assert.Equal("2", Value("SELECT COUNT(*) FROM SubMenu WHERE Description IN ('Teas', 'Juices')"))
+            Assert.Equal(uc.POSDataSet.SubMenu.Rows.Count, g.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
+            Assert.Empty(faults)
+        Finally
+            RemoveHandler Application.ThreadException, record
+        End Try
+    End Sub
+
     <Fact>
     Public Sub AMenuKeyOpensASubMenuSetUpOnTheSubMenuPageAtTheTouchRegister()
         Dim uc = Host(New ucMenuSetup With {.mainform = New MainScreen()})

@@ -84,6 +84,17 @@ Module TestUi
         End Using
     End Function
 
+    ''' <summary>Answers the customer list (a timer, as Answer) by picking the customer of that name, as the cashier does.</summary>
+    Function PickCustomer(name As String) As Timer
+        Return Answer(Of CalneLix.frmCustomerList)(Function(c)
+                                                       c.txtWildCard.Text = name
+                                                       If c.C1TrueDBGrid1.RowCount = 0 Then Return False
+                                                       c.C1TrueDBGrid1.Row = 0
+                                                       c.cmdselect.PerformClick()
+                                                       Return True
+                                                   End Function)
+    End Function
+
     ''' <summary>Runs act on a shown form of type T from a timer (returned) until act returns True, as a user answers a dialog.</summary>
     Function Answer(Of T As Form)(act As Func(Of T, Boolean)) As Timer
         Dim tm As New Timer With {.Interval = 200}

@@ -20,7 +20,7 @@ Public Class TouchRegisterTests
         Me.db = db
         openBefore.AddRange(Application.OpenForms.Cast(Of Form)())
         For Each name In {"RegisterSetupClassicMode", "RegisterSetup_LastUserID", "RegisterSetup_LastUserPassword", "ShowOrderType", "TouchServer_Show_DineIn", "TouchServer_Show_TakeOut",
-                          "TouchServe_Setup_PageRow", "TouchServe_Setup_PageColumn", "TouchServe_Setup_MenuRow", "TouchServe_Setup_MenuColumn", "UseOPOS", "ReceiptSetup_UseReport1", "PrinterSetupPrinter1", "RegisterSetup_UseSearchForInvoice", "InvoiceSetupTemplate"}
+                          "TouchServe_Setup_PageRow", "TouchServe_Setup_PageColumn", "TouchServe_Setup_MenuRow", "TouchServe_Setup_MenuColumn", "UseOPOS", "ReceiptSetup_UseReport1", "PrinterSetupPrinter1", "RegisterSetup_UseSearchForInvoice", "InvoiceSetupTemplate", "TenderSetting_FoodStamp_UseTender"}
             saved(name) = CalneLix.My.MySettings.Default(name)
         Next
         CalneLix.My.MySettings.Default.RegisterSetupClassicMode = False
@@ -322,13 +322,7 @@ Public Class TouchRegisterTests
         ' The price level as the Customers screen saves it.
         db.Scalar("INSERT INTO Customers (CompanyName, PriceLevel) VALUES ('Level Two Diner', '2')")
         Dim f = OpenRegister()
-        Answer(Of frmCustomerList)(Function(c)
-                                       c.txtWildCard.Text = "Level Two Diner"
-                                       If c.C1TrueDBGrid1.RowCount = 0 Then Return False
-                                       c.C1TrueDBGrid1.Row = 0
-                                       c.cmdselect.PerformClick()
-                                       Return True
-                                   End Function)
+        timers.Add(PickCustomer("Level Two Diner"))
         Click(f.lblHeaderCustomer)
         Using dialogs As New DialogCloser()
             ' A lookup's error and the not-found screen are closed.
@@ -337,6 +331,35 @@ Public Class TouchRegisterTests
             Scan(f, "T3")
         End Using
         Assert.Equal("2.50", f.txtTotal.Text)
+        f.Close()
+    End Sub
+
+    ' Issue 53, items 1 and 2.
+
+    <Fact>
+    Public Sub ARecalledSaleKeepsItsCustomerAndItsFoodStampItemsForTheTender()
+        AddItem("T5", "Milk", 3.25, False)
+        db.Scalar("UPDATE Inventory SET FoodStamp = 1 WHERE UPCCode = 'T5'")
+        db.Scalar("INSERT INTO Customers (CompanyName, CreditLimit, CustomerBalance) VALUES ('Corner Deli', 300, 40)")
+        CalneLix.My.MySettings.Default.TenderSetting_FoodStamp_UseTender = True
+        Dim f = OpenRegister()
+        timers.Add(PickCustomer("Corner Deli"))
+        Click(f.lblHeaderCustomer)
+        Scan(f, "T5")
+        Scan(f, "T2")
+        Dim invoice As Integer = f.invoice_id
+        f.cmdHold.PerformClick()
+        f.RecallInvoice(invoice.ToString)
+        Assert.Equal("Corner Deli", f.lblHeaderCustomer.Text)
+        Assert.Equal("300", Val(f.lblCreditLimit.Text).ToString)
+        Dim foodStamps As String = Nothing
+        Answer(Of frmTender)(Function(t)
+                                 foodStamps = t.txtFoodStampTotal.Text
+                                 t.cmdclose.PerformClick()
+                                 Return True
+                             End Function)
+        f.cmdTender.PerformClick()
+        Assert.Equal(3.25, Val(foodStamps))
         f.Close()
     End Sub
 End Class

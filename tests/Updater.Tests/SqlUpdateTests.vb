@@ -65,9 +65,15 @@ Public Class SqlUpdateTests
         Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM Kept")))
     End Sub
 
-    ''' <summary>The running programs (mono processes under Mono) that map a file.</summary>
+    ''' <summary>The running programs (mono processes under Mono) that map a file; a process that ends meanwhile is skipped.</summary>
     Private Shared Function Running(exe As String) As List(Of Integer)
-        Return Process.GetProcesses().Where(Function(p) p.ProcessName.StartsWith("mono") AndAlso File.Exists("/proc/" & p.Id & "/maps") AndAlso File.ReadAllText("/proc/" & p.Id & "/maps").Contains(exe)).Select(Function(p) p.Id).ToList()
+        Return Process.GetProcesses().Where(Function(p)
+                                                Try
+                                                    Return p.ProcessName.StartsWith("mono") AndAlso File.ReadAllText("/proc/" & p.Id & "/maps").Contains(exe)
+                                                Catch ex As Exception When TypeOf ex Is InvalidOperationException OrElse TypeOf ex Is IOException
+                                                    Return False
+                                                End Try
+                                            End Function).Select(Function(p) p.Id).ToList()
     End Function
 
     <Fact>

@@ -589,13 +589,10 @@ Partial Public Class frmInvoiceClassic
         RecalledInvoiceTotal = Val(inv.Rows(0)("OrderTotal").ToString)
         RecalledInvoiceQty = Val(inv.Rows(0)("ItemQty").ToString)
         RecalledHouseAccountAmount = Val(inv.Rows(0)("HouseAccount").ToString)
-        If Val(inv.Rows(0)("CustomerID").ToString) > 1 Then
-            lblCustomerID.Text = inv.Rows(0)("CustomerID").ToString
-            lblHeaderCustomer.Text = "Customer " & lblCustomerID.Text
-        End If
         ' A recalled house-account charge comes off the customer's balance; the tender charges
         ' it again.
-        If RecalledHouseAccountAmount <> 0 Then dbConnection.ResetHouseAccountOnRecall(number.ToString, lblCustomerID.Text)
+        If RecalledHouseAccountAmount <> 0 Then dbConnection.ResetHouseAccountOnRecall(number.ToString, inv.Rows(0)("CustomerID").ToString)
+        If Val(inv.Rows(0)("CustomerID").ToString) > 1 Then LoadCustomer(inv.Rows(0)("CustomerID"))
         For Each line As DataRow In lines.Rows
             Dim r As Integer = flexGridInvoice.Rows.Count
             Dim qty As Double = Val(line("Qty").ToString)
@@ -772,20 +769,7 @@ Partial Public Class frmInvoiceClassic
     Public Sub GetWoItem(ByVal WorkOrderID As String)
         Try
             Dim lines As DataTable = dbConnection.GetWODetailID(WorkOrderID)
-            If lines.Rows.Count > 0 AndAlso Val(lines.Rows(0)("CustomerID").ToString) > 1 Then
-                ' The customer comes as the customer list hands a pick over: name, balance, credit
-                ' limit (read by the house account tender) and price level.
-                Dim customer As DataRow = SqlHelper.ExecuteDataset(dbConnection.SqlConn, CommandType.Text, "SELECT CompanyName, CustomerBalance, CreditLimit, PriceLevel FROM Customers WHERE CustomerID = @CustomerID", New SqlParameter("@CustomerID", lines.Rows(0)("CustomerID"))).Tables(0).Rows(0)
-                CloseConnection()
-                EnableShipBill()
-                lblCustomerID.Text = lines.Rows(0)("CustomerID").ToString
-                lblHeaderCustomer.Text = customer("CompanyName").ToString
-                lblCompanyName.Text = customer("CompanyName").ToString
-                lblCustomerBalance.Text = customer("CustomerBalance").ToString
-                lblCreditLimit.Text = customer("CreditLimit").ToString
-                lblLevel.Text = customer("PriceLevel").ToString
-                If lblLevel.Text <> String.Empty Then CustomerPriceLevel = lblLevel.Text
-            End If
+            If lines.Rows.Count > 0 AndAlso Val(lines.Rows(0)("CustomerID").ToString) > 1 Then LoadCustomer(lines.Rows(0)("CustomerID"))
             For Each row As DataRow In lines.Rows
                 Dim wo As InvoiceItem = dbConnection.GetWorkOrderItem(row("InvoiceDetailID").ToString)
                 AddItem(wo.WOUPCCode, wo.WOQTY)
@@ -793,6 +777,23 @@ Partial Public Class frmInvoiceClassic
         Catch ex As Exception
             xy.ShowError(ex.Message, "Work Order")
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Makes a customer the sale's as the customer list hands a pick over: name, balance, credit
+    ''' limit (read by the house account tender) and price level.
+    ''' </summary>
+    Private Sub LoadCustomer(ByVal CustomerID As Object)
+        Dim customer As DataRow = SqlHelper.ExecuteDataset(dbConnection.SqlConn, CommandType.Text, "SELECT CompanyName, CustomerBalance, CreditLimit, PriceLevel FROM Customers WHERE CustomerID = @CustomerID", New SqlParameter("@CustomerID", CustomerID)).Tables(0).Rows(0)
+        CloseConnection()
+        EnableShipBill()
+        lblCustomerID.Text = CustomerID.ToString
+        lblHeaderCustomer.Text = customer("CompanyName").ToString
+        lblCompanyName.Text = customer("CompanyName").ToString
+        lblCustomerBalance.Text = customer("CustomerBalance").ToString
+        lblCreditLimit.Text = customer("CreditLimit").ToString
+        lblLevel.Text = customer("PriceLevel").ToString
+        If lblLevel.Text <> String.Empty Then CustomerPriceLevel = lblLevel.Text
     End Sub
 
     ''' <summary>

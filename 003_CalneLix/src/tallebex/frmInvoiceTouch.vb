@@ -781,7 +781,7 @@ Partial Public Class FrmInvoiceTouch
         Dim number As Integer
         If Not Integer.TryParse(txtSearchInvoice.Text.Trim, number) Then Exit Sub
         Dim inv As DataTable = SqlHelper.ExecuteDataset(My.Settings.POSConnectionString, CommandType.Text, "SELECT InvoiceID, OrderDate, CustomerID, OrderTotal, ItemQty, HouseAccount, OrderStatus, Comments FROM Invoices WHERE InvoiceID = @InvoiceID", New SqlParameter("@InvoiceID", number)).Tables(0)
-        Dim lines As DataTable = SqlHelper.ExecuteDataset(My.Settings.POSConnectionString, CommandType.Text, "SELECT * FROM InvoiceDetails WHERE OrderID = @InvoiceID ORDER BY InvoiceDetailID", New SqlParameter("@InvoiceID", number)).Tables(0)
+        Dim lines As DataTable = SqlHelper.ExecuteDataset(My.Settings.POSConnectionString, CommandType.Text, "SELECT InvoiceDetails.*, Inventory.FoodStamp FROM InvoiceDetails LEFT JOIN Inventory ON Inventory.UPCCode = InvoiceDetails.ProductID WHERE OrderID = @InvoiceID ORDER BY InvoiceDetailID", New SqlParameter("@InvoiceID", number)).Tables(0)
         If inv.Rows.Count = 0 Then
             xy.ShowError("Invoice " & number & " Not Found", "Search Invoice")
             Exit Sub
@@ -797,13 +797,10 @@ Partial Public Class FrmInvoiceTouch
         RecalledHouseAccountAmount = Val(inv.Rows(0)("HouseAccount").ToString)
         InvoiceOrderStatus = inv.Rows(0)("OrderStatus").ToString
         InvoiceComments = inv.Rows(0)("Comments").ToString
-        If Val(inv.Rows(0)("CustomerID").ToString) > 1 Then
-            lblCustomerID.Text = inv.Rows(0)("CustomerID").ToString
-            lblHeaderCustomer.Text = "Customer " & lblCustomerID.Text
-        End If
         ' A recalled house-account charge comes off the customer's balance; the tender charges
         ' it again.
-        If RecalledHouseAccountAmount <> 0 Then dbConnection.ResetHouseAccountOnRecall(number.ToString, lblCustomerID.Text)
+        If RecalledHouseAccountAmount <> 0 Then dbConnection.ResetHouseAccountOnRecall(number.ToString, inv.Rows(0)("CustomerID").ToString)
+        If Val(inv.Rows(0)("CustomerID").ToString) > 1 Then LoadCustomer(inv.Rows(0)("CustomerID"))
         For Each line As DataRow In lines.Rows
             Dim tax(3) As Double
             For t As Integer = 0 To 3
@@ -812,10 +809,27 @@ Partial Public Class FrmInvoiceTouch
             Dim r As Integer = AddLine(CInt(line("InvoiceDetailID")), line("ProductID").ToString, line("ItemDescription").ToString, Val(line("Qty").ToString), Val(line("UnitPrice").ToString), tax)
             flexGridInvoice(r, "Cost") = Val(line("Cost").ToString)
             flexGridInvoice(r, "Department") = line("DeptID").ToString
+            flexGridInvoice(r, "FS") = Not IsDBNull(line("FoodStamp")) AndAlso CBool(line("FoodStamp"))
             tagItemsList.Add(line("ProductID").ToString)
         Next
         UpdateTotals()
         cmdClearSearchInv.Visible = True
+    End Sub
+
+    ''' <summary>
+    ''' Makes a customer the sale's as the customer list hands a pick over: name, balance, credit
+    ''' limit (read by the house account tender) and price level.
+    ''' </summary>
+    Private Sub LoadCustomer(ByVal CustomerID As Object)
+        Dim customer As DataRow = SqlHelper.ExecuteDataset(My.Settings.POSConnectionString, CommandType.Text, "SELECT CompanyName, CustomerBalance, CreditLimit, PriceLevel FROM Customers WHERE CustomerID = @CustomerID", New SqlParameter("@CustomerID", CustomerID)).Tables(0).Rows(0)
+        EnableShipBill()
+        lblCustomerID.Text = CustomerID.ToString
+        lblHeaderCustomer.Text = customer("CompanyName").ToString
+        lblCompanyName.Text = customer("CompanyName").ToString
+        lblCustomerBalance.Text = customer("CustomerBalance").ToString
+        lblCreditLimit.Text = customer("CreditLimit").ToString
+        lblLevel.Text = customer("PriceLevel").ToString
+        If lblLevel.Text <> String.Empty Then CustomerPriceLevel = lblLevel.Text
     End Sub
 
     ''' <summary>
