@@ -459,7 +459,7 @@ Namespace C1.Win.C1TrueDBGrid
             If col IsNot Nothing AndAlso col.DataPropertyName <> "" Then field = col.DataPropertyName
             If drv IsNot Nothing AndAlso drv.DataView.Table.Columns.Contains(field) Then
                 drv(field) = If(value Is Nothing OrElse (TypeOf value Is String AndAlso CStr(value) = "" AndAlso drv.DataView.Table.Columns(field).DataType IsNot GetType(String)), DBNull.Value, value)
-                InvalidateRow(row)
+                If row < MyBase.Rows.Count Then InvalidateRow(row)
             ElseIf col IsNot Nothing Then
                 MyBase.Rows(row).Cells(col.Index).Value = value
             Else
