@@ -403,20 +403,7 @@ Public Class CardPaymentsTests
                                                       g.cmdProcess.PerformClick()
                                                   End Sub)
             ' A sale still due once the card is charged is left, as the cashier would.
-            dialogs.OnOpen(Of frmTender)(Function(t)
-                                             If t.txtChange.Visible Then
-                                                 t.cmdOK.PerformClick()
-                                                 Return True
-                                             End If
-                                             If t.Tag Is Nothing Then
-                                                 t.Tag = "paying"
-                                                 t.BeginInvoke(New MethodInvoker(Sub()
-                                                                                     Click(t.cmdGiftCard)
-                                                                                     t.Tag = "paid"
-                                                                                 End Sub))
-                                             End If
-                                             Return "paid".Equals(t.Tag)
-                                         End Function)
+            dialogs.PayWith(Function(t) t.cmdGiftCard)
             f.cmdTender.PerformClick()
         End Using
         f.Close()

@@ -581,20 +581,7 @@ Public Class ClassicRegisterTests
         Using dialogs As New DialogCloser()
             ' A refusal's message is closed, and then the tender, as the cashier would.
             dialogs.OnOpen(Of Form)(Function(m) True, GetType(MessageBox).GetNestedType("MessageBoxForm", Reflection.BindingFlags.NonPublic))
-            dialogs.OnOpen(Of frmTender)(Function(t)
-                                             If t.txtChange.Visible Then
-                                                 t.cmdOK.PerformClick()
-                                                 Return True
-                                             End If
-                                             If t.Tag Is Nothing Then
-                                                 t.Tag = "charging"
-                                                 t.BeginInvoke(New MethodInvoker(Sub()
-                                                                                     Click(t.cmdHouseAccount)
-                                                                                     t.Tag = "charged"
-                                                                                 End Sub))
-                                             End If
-                                             Return "charged".Equals(t.Tag)
-                                         End Function)
+            dialogs.PayWith(Function(t) t.cmdHouseAccount)
             f.cmdTender.PerformClick()
         End Using
     End Sub
@@ -638,14 +625,7 @@ Public Class ClassicRegisterTests
             Dim invoice As Integer = f.invoice_id
             f.cmdHold.PerformClick()
             f.RecallInvoice(invoice.ToString)
-            Dim foodStamps As String = Nothing
-            Answer(Of frmTender)(Function(t)
-                                     foodStamps = t.txtFoodStampTotal.Text
-                                     t.cmdclose.PerformClick()
-                                     Return True
-                                 End Function)
-            f.cmdTender.PerformClick()
-            Assert.Equal(3.25, Val(foodStamps))
+            Assert.Equal(3.25, FoodStampTotal(f.cmdTender))
             f.Close()
         Finally
             CalneLix.My.MySettings.Default.TenderSetting_FoodStamp_UseTender = before

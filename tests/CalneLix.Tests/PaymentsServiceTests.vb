@@ -351,6 +351,25 @@ Public Class DialogCloser
         handlers(If(type, GetType(T))) = Function(f) act(CType(f, T))
     End Sub
 
+    ''' <summary>Has the tender pay the sale with one of its keys, once; it closes on the change screen, or with the sale
+    ''' still due after the key, as the cashier would.</summary>
+    Public Sub PayWith(ByVal key As Func(Of CalneLix.tallebex.frmTender, Button))
+        OnOpen(Of CalneLix.tallebex.frmTender)(Function(t)
+                                                   If t.txtChange.Visible Then
+                                                       t.cmdOK.PerformClick()
+                                                       Return True
+                                                   End If
+                                                   If t.Tag Is Nothing Then
+                                                       t.Tag = "paying"
+                                                       t.BeginInvoke(New MethodInvoker(Sub()
+                                                                                           Click(key(t))
+                                                                                           t.Tag = "paid"
+                                                                                       End Sub))
+                                                   End If
+                                                   Return "paid".Equals(t.Tag)
+                                               End Function)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         timer.Dispose()
     End Sub

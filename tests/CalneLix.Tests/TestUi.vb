@@ -95,6 +95,19 @@ Module TestUi
                                                    End Function)
     End Function
 
+    ''' <summary>The Food Stamp Total the tender shows when the key opens it; the tender is closed unpaid.</summary>
+    Function FoodStampTotal(tender As Button) As Double
+        Dim total As String = Nothing
+        Using Answer(Of CalneLix.tallebex.frmTender)(Function(t)
+                                                         total = t.txtFoodStampTotal.Text
+                                                         t.cmdclose.PerformClick()
+                                                         Return True
+                                                     End Function)
+            tender.PerformClick()
+        End Using
+        Return Val(total)
+    End Function
+
     ''' <summary>Runs act on a shown form of type T from a timer (returned) until act returns True, as a user answers a dialog.</summary>
     Function Answer(Of T As Form)(act As Func(Of T, Boolean)) As Timer
         Dim tm As New Timer With {.Interval = 200}

@@ -352,14 +352,7 @@ Public Class TouchRegisterTests
         f.RecallInvoice(invoice.ToString)
         Assert.Equal("Corner Deli", f.lblHeaderCustomer.Text)
         Assert.Equal("300", Val(f.lblCreditLimit.Text).ToString)
-        Dim foodStamps As String = Nothing
-        Answer(Of frmTender)(Function(t)
-                                 foodStamps = t.txtFoodStampTotal.Text
-                                 t.cmdclose.PerformClick()
-                                 Return True
-                             End Function)
-        f.cmdTender.PerformClick()
-        Assert.Equal(3.25, Val(foodStamps))
+        Assert.Equal(3.25, FoodStampTotal(f.cmdTender))
         f.Close()
     End Sub
 End Class
