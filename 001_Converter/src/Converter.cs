@@ -29,16 +29,13 @@ namespace Converter
 		public static string HexToText(string Hex)
 		{
 			string text = string.Empty;
-			Hex = Hex.Replace(" ", "");
-			Hex = Hex.Replace("\n\t", "");
-			Hex = Hex.Trim();
 			int limit = Hex.Length;
 			for (int i = 0; (i < limit); i++)
 			{
 				string join = Hex.Substring(i, 1);
 				char letter = join.ToCharArray(0, 1)[0];
-				// Codes are lowercase without padding, so '\n' gives "a", not "0a".
-				string value = Convert.ToString((int)letter, 16);
+				// Codes are lowercase and padded to two digits, so '\n' gives "0a", not "a".
+				string value = Convert.ToString((int)letter, 16).PadLeft(2, '0');
 				text = (text + value + " ");
 			}
 			return text;

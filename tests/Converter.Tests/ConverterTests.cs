@@ -13,7 +13,8 @@ namespace Converter.Tests
         [Fact]
         public void HexToTextEncodesCharactersAsLowercaseCodes()
         {
-            Assert.Equal("53 69 a 67 ", Converter.HexToText("Si\ng"));
+            Assert.Equal("53 69 0a 67 ", Converter.HexToText("Si\ng"));
+            Assert.Equal(" a b\n", Converter.TextToHex(Converter.HexToText(" a b\n")));
         }
     }
 }
