@@ -53,13 +53,13 @@ display() {
 # The program reads its report definitions from the user's documents folder ($HOME under Mono).
 documents() {
   mkdir -p "$HOME/DraleVik Corp/Reports" "$HOME/DraleVik Corp/MSA" "$HOME/DraleVik Corp/DandH" "$HOME/DraleVik Corp/SQL"
-  cp -n 003_CalneLix/src/Reports/*.xml "$HOME/DraleVik Corp/Reports/"
+  cp -n CalneLix/src/Reports/*.xml "$HOME/DraleVik Corp/Reports/"
 }
 
 # The SQL Server stand-in on 127.0.0.1:1433, where the settings point, unless something listens there already.
 sqlserver() {
   (exec 3<>/dev/tcp/127.0.0.1/1433) 2>/dev/null && return
-  mono stubs/SqlServer/bin/Debug/SqlServer.exe 1433 .data/sql 003_CalneLix/src/Database >/dev/null 2>&1 &
+  mono stubs/SqlServer/bin/Debug/SqlServer.exe 1433 .data/sql CalneLix/src/Database >/dev/null 2>&1 &
   for _ in $(seq 30); do (exec 3<>/dev/tcp/127.0.0.1/1433) 2>/dev/null && return; sleep 1; done
 }
 
@@ -121,9 +121,9 @@ case "${1:-test}" in
       CalneLix) sqlserver
         # The D&H XML stand-in on 127.0.0.1:8090, where DandHXMLUrl points, unless something listens there already.
         (exec 3<>/dev/tcp/127.0.0.1/8090) 2>/dev/null || { mono stubs/DandH/bin/Debug/DandH.exe 8090 .data/dandh >/dev/null 2>&1 & }
-        exec mono 003_CalneLix/src/bin/Debug/CalneLix.exe ;;
-      DualScreen) exec mono 002_DualScreen/src/bin/Debug/DualScreen.exe ;;
-      updater) shift 2; exec mono 003_CalneLix/src/bin/Debug/updater.exe "$@" ;;
+        exec mono CalneLix/src/bin/Debug/CalneLix.exe ;;
+      DualScreen) exec mono DualScreen/src/bin/Debug/DualScreen.exe ;;
+      updater) shift 2; exec mono CalneLix/src/bin/Debug/updater.exe "$@" ;;
       *) echo "unknown program: $2" >&2; exit 2 ;;
     esac ;;
   *) echo "usage: ./build.sh [test | start CalneLix|DualScreen|updater]" >&2; exit 2 ;;

@@ -18,7 +18,7 @@ Public Class Database
         Do Until File.Exists(Path.Combine(root, "CalneLix.sln"))
             root = Path.GetDirectoryName(root)
         Loop
-        Server = New SqlServer.Server(0, Folder, Path.Combine(root, "003_CalneLix", "src", "Database"))
+        Server = New SqlServer.Server(0, Folder, Path.Combine(root, "CalneLix", "src", "Database"))
         CalneLix.My.MySettings.Default("POSConnectionString") = ConnectionString
     End Sub
 

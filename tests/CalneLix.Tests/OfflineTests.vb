@@ -28,7 +28,7 @@ Public Class OfflineTests
         Do Until File.Exists(Path.Combine(root, "CalneLix.sln"))
             root = Path.GetDirectoryName(root)
         Loop
-        scripts = Path.Combine(root, "003_CalneLix", "src", "Database")
+        scripts = Path.Combine(root, "CalneLix", "src", "Database")
         server = New SqlServer.Server(0, folder, scripts)
         For Each name In {"POSConnectionString", "Offline", "RegisterSetup_LastUserID", "RegisterSetup_LastUserName", "RegisterSetup_LastUserPassword",
                           "TouchServe_Setup_PageRow", "TouchServe_Setup_PageColumn", "TouchServe_Setup_MenuRow", "TouchServe_Setup_MenuColumn"}

@@ -8,7 +8,7 @@ Imports Xunit
 ''' The Reports and Dash Board panels as MainScreen opens them: each report button's first click opens
 ''' the filter, Run Report (rbtnSelectFilter) replays it and the preview shows the rows; the charts and
 ''' the dashboard show the sales. Needs the report definitions under the documents folder (the start
-''' step copies 003_CalneLix/src/Reports there).
+''' step copies CalneLix/src/Reports there).
 ''' </summary>
 <Collection("Database")>
 Public Class ReportsTests

@@ -13,7 +13,7 @@ Public Class CustomerDisplayTests
         Do Until File.Exists(Path.Combine(root, "CalneLix.sln"))
             root = Path.GetDirectoryName(root)
         Loop
-        server = New SqlServer.Server(0, folder, Path.Combine(root, "003_CalneLix", "src", "Database"))
+        server = New SqlServer.Server(0, folder, Path.Combine(root, "CalneLix", "src", "Database"))
         DualScreen.Class1.SaveConnection("Data Source=127.0.0.1," & server.Port & ";Initial Catalog=POS;User ID=sa;Password=sa")
     End Sub
 

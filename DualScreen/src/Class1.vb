@@ -1,5 +1,5 @@
 ''' <summary>
-''' What 003_CalneLix calls to drive the customer display: one display form, opened on the
+''' What CalneLix calls to drive the customer display: one display form, opened on the
 ''' configured monitor and switched between its closed, sale and change screens.
 ''' </summary>
 Public Class Class1
