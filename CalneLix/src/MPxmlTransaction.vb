@@ -1092,11 +1092,11 @@ Public Class MPxmlTransaction
                 Dim x As String = String.Empty
                 Dim r As String
                 ' Only the first two characters of each part go through
-                ' Converter.Converter.TextToHex, and the rest is appended unchanged. A
+                ' Converter.Converter.HexToText, and the rest is appended unchanged. A
                 ' one-character part becomes empty.
                 If len >= 2 Then
                     r = Sigparts(i).Substring(0, 2)
-                    x = Converter.Converter.TextToHex(r)
+                    x = Converter.Converter.HexToText(r)
                 End If
                 If len > 2 Then
                     x = x & Sigparts(i).Substring(2)

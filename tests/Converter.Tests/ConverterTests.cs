@@ -5,16 +5,16 @@ namespace Converter.Tests
     public class ConverterTests
     {
         [Fact]
-        public void TextToHexDecodesHexPairsIntoCharacters()
+        public void HexToTextDecodesHexPairsIntoCharacters()
         {
-            Assert.Equal("Sig1", Converter.TextToHex("53 69 67 31"));
+            Assert.Equal("Sig1", Converter.HexToText("53 69 67 31"));
         }
 
         [Fact]
-        public void HexToTextEncodesCharactersAsLowercaseCodes()
+        public void TextToHexEncodesCharactersAsLowercaseCodes()
         {
-            Assert.Equal("53 69 0a 67 ", Converter.HexToText("Si\ng"));
-            Assert.Equal(" a b\n", Converter.TextToHex(Converter.HexToText(" a b\n")));
+            Assert.Equal("53 69 0a 67 ", Converter.TextToHex("Si\ng"));
+            Assert.Equal(" a b\n", Converter.HexToText(Converter.TextToHex(" a b\n")));
         }
     }
 }
