@@ -10,7 +10,7 @@ End Module
 
 Namespace Config
     ''' <summary>
-    ''' The name tb/frmTender.13 reaches the report connection string by.
+    ''' The name frmTender.DelayedPrintAndHover.vb reaches the report connection string by.
     ''' </summary>
     Public Module ConnectionString
         Public Function GetConnectionStringreport() As String
