@@ -382,8 +382,6 @@ Public Class CardPaymentsTests
         Assert.DoesNotContain(shown, Function(m) m.Contains("Object reference"))
     End Sub
 
-    ' Issue 48, item 8.
-
     <Fact>
     Public Sub AGiftCardRedeemedThroughPCChargePaysTheSale()
         CalneLix.My.MySettings.Default.RegisterSetupUseMercuryPay = False

@@ -446,7 +446,7 @@ Public Class ClassicRegisterTests
         End Try
     End Sub
 
-    ' ---- Issue 48: the Work Order tile, price check, POS printer and Print Last Invoice of the classic register ----
+    ' ---- The Work Order tile, price check, POS printer and Print Last Invoice of the classic register ----
 
     ''' <summary>Sets a setting for the test; Dispose puts it back.</summary>
     Private Sub UseSetting(name As String, value As Object)
@@ -558,8 +558,6 @@ Public Class ClassicRegisterTests
         Assert.Matches("Total +\$2\.15", printed)
     End Sub
 
-    ' Issue 48, items 2, 3 and 9.
-
     <Fact>
     Public Sub AWorkOrderTurnedIntoASaleIsChargedToTheCustomersHouseAccount()
         Dim customer = CInt(db.Scalar("INSERT INTO Customers (CompanyName, CreditLimit, CustomerBalance) VALUES ('Ranch Supply', 500, 0); SELECT SCOPE_IDENTITY()"))
@@ -631,8 +629,6 @@ Public Class ClassicRegisterTests
             CalneLix.My.MySettings.Default.TenderSetting_FoodStamp_UseTender = before
         End Try
     End Sub
-
-    ' Issue 53, item 1.
 
     <Fact>
     Public Sub ASaleRecalledByItsNumberIsChargedToItsCustomersHouseAccount()

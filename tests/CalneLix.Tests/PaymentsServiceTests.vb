@@ -204,8 +204,6 @@ Public Class PaymentsServiceTests
         Assert.Equal(code, CInt(db.Scalar("SELECT DiagCode FROM ServiceDeptDiagnostic WHERE ServiceID = @t AND Other = 'Noisy fan'", New SqlClient.SqlParameter("@t", ticket))))
     End Sub
 
-    ' Issue 53, item 3.
-
     <Fact>
     Public Sub CompleteTicketWithNoTicketPickedCompletesTheFirstPendingTicket()
         db.Scalar("UPDATE ServiceDept SET Completed = 1")

@@ -476,8 +476,6 @@ Public Class SetupJobsTests
         Assert.Equal("1", Value("SELECT COUNT(*) FROM SubMenu WHERE Description = 'Syrups'"))
     End Sub
 
-    ' Issue 53, item 4.
-
     <Fact>
     Public Sub UpdateGridWithTheAddNewLineCurrentSavesTheNewRowsAndShowsThem()
         Dim faults As New List(Of Exception)

@@ -282,7 +282,7 @@ Public Class TouchRegisterTests
         timers.Add(TestUi.Answer(act))
     End Sub
 
-    ' ---- Issue 48: the Electronic Journal tile of the touch register ----
+    ' ---- The Electronic Journal tile of the touch register ----
 
     <Fact>
     Public Sub TheElectronicJournalTileListsTodaysSalesOverTheRegisterAndItsBackKeyReturns()
@@ -313,8 +313,6 @@ Public Class TouchRegisterTests
         f.Close()
     End Sub
 
-    ' Issue 48, item 10.
-
     <Fact>
     Public Sub ACustomerPickedFirstIsSoldToAtThePriceOfTheirLevel()
         AddItem("T3", "Bagel", 3, False)
@@ -333,8 +331,6 @@ Public Class TouchRegisterTests
         Assert.Equal("2.50", f.txtTotal.Text)
         f.Close()
     End Sub
-
-    ' Issue 53, items 1 and 2.
 
     <Fact>
     Public Sub ARecalledSaleKeepsItsCustomerAndItsFoodStampItemsForTheTender()

@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports Xunit
 
 <Collection("Database")>
-Public Class StoreJobs2Tests
+Public Class DealsWicAndGiftCardTests
     Implements IDisposable
     Private ReadOnly db As Database
 
