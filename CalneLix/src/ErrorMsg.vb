@@ -12,7 +12,7 @@ Public Class ErrorMsg
         f = Nothing
     End Sub
 
-    Function f(ByVal msg As String, ByVal header As String) As Boolean
+    Function Confirm(ByVal msg As String, ByVal header As String) As Boolean
         Dim frm As New frmError
         ' Preset to True, so True is returned unless frmError changes Result while the dialog is
         ' open.
@@ -22,7 +22,7 @@ Public Class ErrorMsg
         frm.ShowDialog()
 
         ' Read Result before the Dispose below.
-        f = frm.Result
+        Confirm = frm.Result
 
         frm.Dispose()
         frm = Nothing

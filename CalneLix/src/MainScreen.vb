@@ -23,7 +23,7 @@ Public Class MainScreen
     ''' <summary>
     ''' Shows the error dialog for every Catch block in this form.
     ''' </summary>
-    Dim xy As New ErrorMsg
+    Dim dialogs As New ErrorMsg
 
 
     ''' <summary>
@@ -82,7 +82,7 @@ Public Class MainScreen
                 frmnewforminvoiceTouch = Nothing
             End If
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
 
     End Sub
@@ -110,7 +110,7 @@ Public Class MainScreen
             ' Closes the wait form that most tile handlers show before building their panel.
             closeWaitingForm()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -244,7 +244,7 @@ Public Class MainScreen
                 End If
             End If
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
     ''' <summary>
@@ -282,7 +282,7 @@ Public Class MainScreen
             ' keyboard.
             Me.KeyPreview = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -326,7 +326,7 @@ Public Class MainScreen
             frmLogin.shown()
             Me.KeyPreview = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
 
     End Sub
@@ -346,7 +346,7 @@ Public Class MainScreen
             MetroShell1.Enabled = False
             ShowModalPanel(frm, DevComponents.DotNetBar.Controls.eSlideSide.Right)
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
     Public Sub ShowWaitingForm()
@@ -377,7 +377,7 @@ Public Class MainScreen
             frm.Shown()
             Me.KeyPreview = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -416,7 +416,7 @@ Public Class MainScreen
             frm.Shown()
             Me.KeyPreview = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -446,7 +446,7 @@ Public Class MainScreen
             frm.Shown()
             Me.KeyPreview = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -484,7 +484,7 @@ Public Class MainScreen
             frm.Shown()
             Me.KeyPreview = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
     ''' <summary>
@@ -513,7 +513,7 @@ Public Class MainScreen
             frm.Shown()
             Me.KeyPreview = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -578,7 +578,7 @@ Public Class MainScreen
             UseSmallDualScreen = My.Settings.UseSmallDualScreen
             DualScreen.Class1.DualScreenOpen(DualScreenComments, TerminalNumber, Dual_UseSlideShow, Dual_UseImages, UseListImage, CustomerZip, My.Settings.RegisterSetupDualMonitorNumber, UseSmallDualScreen)
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
     ''' <summary>
@@ -712,7 +712,7 @@ Public Class MainScreen
             frm.Shown()
             Me.KeyPreview = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
     ''' <summary>
@@ -741,7 +741,7 @@ Public Class MainScreen
             frm.Shown()
             Me.KeyPreview = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -780,7 +780,7 @@ Public Class MainScreen
             frm.Shown()
             Me.KeyPreview = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -819,7 +819,7 @@ Public Class MainScreen
             frm.Shown()
             Me.KeyPreview = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -858,7 +858,7 @@ Public Class MainScreen
             frm.Shown()
             Me.KeyPreview = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -896,7 +896,7 @@ Public Class MainScreen
             frm.Shown()
             Me.KeyPreview = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -935,7 +935,7 @@ Public Class MainScreen
             frm.Shown()
             Me.KeyPreview = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -965,7 +965,7 @@ Public Class MainScreen
             frm.Shown()
             Me.KeyPreview = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -995,7 +995,7 @@ Public Class MainScreen
             frm.Shown()
             Me.KeyPreview = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -1076,7 +1076,7 @@ Public Class MainScreen
             frm.Shown()
             Me.KeyPreview = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -1115,7 +1115,7 @@ Public Class MainScreen
             frm.Shown()
             Me.KeyPreview = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -1154,7 +1154,7 @@ Public Class MainScreen
             frm.Shown()
             Me.KeyPreview = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -1192,7 +1192,7 @@ Public Class MainScreen
             frm.Shown()
             Me.KeyPreview = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -1230,7 +1230,7 @@ Public Class MainScreen
             frm.Shown()
             Me.KeyPreview = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -1268,7 +1268,7 @@ Public Class MainScreen
             frm.Shown()
             Me.KeyPreview = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -1307,7 +1307,7 @@ Public Class MainScreen
             frm.Shown()
             Me.KeyPreview = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -1346,7 +1346,7 @@ Public Class MainScreen
             frm.Shown()
             Me.KeyPreview = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -1385,7 +1385,7 @@ Public Class MainScreen
             frm.Shown()
             Me.KeyPreview = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -1424,7 +1424,7 @@ Public Class MainScreen
             frm.Shown()
             Me.KeyPreview = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -1454,7 +1454,7 @@ Public Class MainScreen
             frm.Shown()
             Me.KeyPreview = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -1501,7 +1501,7 @@ Public Class MainScreen
             frm.Shown()
             Me.KeyPreview = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 

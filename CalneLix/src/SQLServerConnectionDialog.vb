@@ -8,7 +8,7 @@ Public Class SQLServerConnectionDialog
     Dim conn As SqlConnectionStringBuilder = New SqlConnectionStringBuilder
     Public RootPath As String = ""
     Public Cancel As Boolean = False
-    Dim xy As New ErrorMsg
+    Dim dialogs As New ErrorMsg
     Dim Final As Boolean = False
     Dim TripleDes As New System.Security.Cryptography.TripleDESCryptoServiceProvider
 
@@ -65,7 +65,7 @@ Public Class SQLServerConnectionDialog
                 cbServer.Items.Add(sourceName)
             Next row
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
         Cursor.Current = Cursors.Default
     End Sub
@@ -104,7 +104,7 @@ Public Class SQLServerConnectionDialog
             End Using
         Catch ex As Exception
 
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
 
         End Try
 
@@ -117,9 +117,9 @@ Public Class SQLServerConnectionDialog
             Dim SqlConn As New SqlConnection(conn.ConnectionString)
             SqlConn.Open()
             SqlConn.Close()
-            xy.ShowToast("Successful connection!!!", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
+            dialogs.ShowToast("Successful connection!!!", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 

@@ -656,7 +656,7 @@ Partial Public Class Updater
     End Sub
 
     Private Sub ShowError(ByVal message As String, ByVal header As String)
-        xy.ShowError(message, header)
+        dialogs.ShowError(message, header)
     End Sub
 
     ''' <summary>

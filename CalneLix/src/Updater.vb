@@ -106,7 +106,7 @@ Partial Class Updater
     Friend WithEvents TabRegisterSoftware As C1.Win.C1Command.C1DockingTabPage
     Friend WithEvents MetroButton1 As MetroFramework.Controls.MetroButton
 
-    Dim xy As New ErrorMsg
+    Dim dialogs As New ErrorMsg
     ''' <summary>
     ''' A new TripleDESCryptoServiceProvider creates a random Key and IV when they are first read
     ''' without being set. Data encrypted with one instance can only be decrypted by code that sets

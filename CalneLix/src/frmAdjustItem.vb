@@ -11,7 +11,7 @@ Public Class frmAdjustItem
     Public PriceAdjusted As Int32 = 0
     Public ChangePrice As Boolean = False
     Public Canceled As Boolean = False
-    Dim xy As New ErrorMsg
+    Dim dialogs As New ErrorMsg
     Private Sub frmAdjustItem_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = Keys.Enter Then
             ' Enter runs Update. Suppressing the key keeps the focused field from also handling
@@ -81,7 +81,7 @@ Public Class frmAdjustItem
         Catch ex As Exception
             ' A parse failure lands here and the form stays open, though fields set before the
             ' failing line keep their new values.
-            xy.ShowError(ex.Message, "QualaTiaPOS")
+            dialogs.ShowError(ex.Message, "QualaTiaPOS")
         End Try
 
     End Sub

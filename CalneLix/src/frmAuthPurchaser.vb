@@ -1,7 +1,7 @@
 Imports System.Management
 Imports System.Drawing.Printing
 Public Class frmAuthPurchaser
-    Dim xy As New ErrorMsg
+    Dim dialogs As New ErrorMsg
     ''' <summary>
     ''' Set by the caller before Load to filter purchasers; Select replaces it with the chosen
     ''' purchaser, Close leaves it as passed in.
@@ -19,7 +19,7 @@ Public Class frmAuthPurchaser
             custid = CStr(C1TrueDBGrid2.Item(C1TrueDBGrid2.RowBookmark(C1TrueDBGrid2.Row), "AuthorizedPurcahser"))
             Me.Close()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 

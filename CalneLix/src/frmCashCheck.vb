@@ -10,7 +10,7 @@ Public Class frmCashCheck
     Public amount As Double
     Public tender As tallebex.frmTender
     Public orderid As String
-    Dim xy As New ErrorMsg
+    Dim dialogs As New ErrorMsg
 
     Private Sub frmCashCheck_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' A check stays declined unless it is looked up and accepted.
@@ -30,7 +30,7 @@ Public Class frmCashCheck
             End If
             cmdAccept.Enabled = True
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -42,7 +42,7 @@ Public Class frmCashCheck
             If Not tender Is Nothing Then tender.cancelcheck = False
             Me.Close()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 

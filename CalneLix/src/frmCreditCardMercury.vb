@@ -18,7 +18,7 @@ Public Class frmCreditCardMercury
     Public BalanceInquiryType As String
     Public BalanceInquiry As Boolean = False
     Public isBilling As Boolean = False
-    Dim xy As New ErrorMsg
+    Dim dialogs As New ErrorMsg
     ''' <summary>
     ''' The Integer 0 becomes the string "0", which stays the value until an approval stores
     ''' CaptureStatus.
@@ -51,12 +51,12 @@ Public Class frmCreditCardMercury
         Me.Cursor = Cursors.Default
         GoTo Done
 L1:
-        xy.ShowError(Err.Description, "Transaction Error")
+        dialogs.ShowError(Err.Description, "Transaction Error")
         Me.Cursor = Cursors.Default
         GoTo Done
 baddata:
         'This occurs when keyboard buffer can't keep up with the swipe
-        xy.ShowError("swipe error: try again", "Bad Swipe")
+        dialogs.ShowError("swipe error: try again", "Bad Swipe")
         swipe = ""
         GoTo Done
 
@@ -118,7 +118,7 @@ Done:
                 If Len(RefNum) = 4 Then
                     t.refno = RefNum
                 Else
-                    xy.ShowError("You must supply a 4 digit reference number to complete this transaction.", "")
+                    dialogs.ShowError("You must supply a 4 digit reference number to complete this transaction.", "")
                     Exit Sub
                 End If
             Case MPxmlTransaction.trancodeenum.tvoiceauth, MPxmlTransaction.trancodeenum.tpreauthcapture
@@ -126,7 +126,7 @@ Done:
                 If Len(auth) > 0 Then
                     t.authcode = auth
                 Else
-                    xy.ShowError("no auth code provided. no transaction performed", "QualaTiaPOS")
+                    dialogs.ShowError("no auth code provided. no transaction performed", "QualaTiaPOS")
                     Exit Sub
                 End If
         End Select
@@ -265,7 +265,7 @@ ErrorHandler:
         ServerList = t.Item(Gserverlist)
         ' When no servers are found, the error is shown but the form stays open.
         If ServerList = 0 Then
-            xy.ShowError("No Processing Servers found. Check your Internet Connection", "")
+            dialogs.ShowError("No Processing Servers found. Check your Internet Connection", "")
         Else
             Status.Text = "Found " & ServerList & " good servers "
         End If
@@ -310,7 +310,7 @@ ErrorHandler:
         End If
         Exit Sub
 locateproblem:
-        xy.ShowError(Err.Description, "Error configuring payment servers ")
+        dialogs.ShowError(Err.Description, "Error configuring payment servers ")
 
     End Sub
 
@@ -366,7 +366,7 @@ locateproblem:
                 If Len(auth) > 0 Then
                     t.authcode = auth
                 Else
-                    xy.ShowError("no auth code provided. no transaction performed", "")
+                    dialogs.ShowError("no auth code provided. no transaction performed", "")
                     Exit Sub
                 End If
 
@@ -472,7 +472,7 @@ locateproblem:
 lp:
 
         Me.Cursor = Cursors.Default
-        xy.ShowError(Err.Description, "Error")
+        dialogs.ShowError(Err.Description, "Error")
 
     End Sub
 
@@ -496,7 +496,7 @@ lp:
 
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
         Me.Close()
 
@@ -565,7 +565,7 @@ lp:
             ' Canceled is set before Close so the caller can tell a cancel from an approval.
             Canceled = True
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
         Me.Close()
     End Sub

@@ -26,7 +26,7 @@ Partial Public Class frmCustomerInput
             txtAmount_BuyDown.Text = ""
             txtItemDescription_BuyDown.Text = ""
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
     Private Sub C1FlexGrid1_DoubleClick(sender As Object, e As System.EventArgs) Handles C1FlexGrid1.DoubleClick
@@ -38,7 +38,7 @@ Partial Public Class frmCustomerInput
             C1FlexGrid1.TopRow = C1FlexGrid1.Rows.Count - 1
             Me.txtAmount_BuyDown.Focus()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
     Private Sub numBalance_DoubleClick(sender As System.Object, e As System.EventArgs) Handles numBalance.DoubleClick

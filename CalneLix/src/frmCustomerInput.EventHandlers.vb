@@ -146,7 +146,7 @@ Partial Public Class frmCustomerInput
             Me.AuthPurchaserTableAdapter.FillByCustomerId(Me.POSDataSet.AuthPurchaser, customerid)
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
 
     End Sub
@@ -164,7 +164,7 @@ Partial Public Class frmCustomerInput
             Me.AuthPurchaserTableAdapter.FillByCustomerId(Me.POSDataSet.AuthPurchaser, customerid)
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
 
     End Sub
@@ -192,7 +192,7 @@ Partial Public Class frmCustomerInput
 
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
 
     End Sub
@@ -207,7 +207,7 @@ Partial Public Class frmCustomerInput
             Me.PONumbersTableAdapter.FillByCustId(Me.POSDataSet.PONumbers, customerid)
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
 
 
@@ -228,7 +228,7 @@ Partial Public Class frmCustomerInput
             ' With an empty id the message shows, but the fill below still runs with that empty
             ' id.
             If customerid = String.Empty Then
-                xy.ShowError("Please select a customer record", "Software Error")
+                dialogs.ShowError("Please select a customer record", "Software Error")
                 C1DockingCustInput.Visible = True
             End If
 
@@ -243,7 +243,7 @@ Partial Public Class frmCustomerInput
 
             customerid = numCustomerID.Text
             If customerid = String.Empty Then
-                xy.ShowError("Please select a customer record", "Software Error")
+                dialogs.ShowError("Please select a customer record", "Software Error")
                 C1DockingCustInput.Visible = True
             End If
 
@@ -303,11 +303,11 @@ Partial Public Class frmCustomerInput
                 ' MSA customers must have a promotion answer and a class of trade before saving.
                 If chkMSA.Checked Then
                     If cmbAcceptPromo.Text = String.Empty Then
-                        xy.ShowError("You Must Select if customer accepts Promotions.", "User Message")
+                        dialogs.ShowError("You Must Select if customer accepts Promotions.", "User Message")
                         Exit Sub
                     End If
                     If cmbClassofTrade.Text = String.Empty Then
-                        xy.ShowError("You Must Select class of trade.", "User Message")
+                        dialogs.ShowError("You Must Select class of trade.", "User Message")
                         Exit Sub
 
                     End If
@@ -334,7 +334,7 @@ Partial Public Class frmCustomerInput
                 Me.CustomersBindingSource.EndEdit()
                 ' The table is refilled after Update so the grid shows the stored rows.
                 Me.CustomersTableAdapter.Update(Me.POSDataSet.Customers)
-                xy.ShowToast("Record Added / Updated", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
+                dialogs.ShowToast("Record Added / Updated", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
                 Me.CustomersBindingSource.CancelEdit()
                 Me.CustomersTableAdapter.Fill(Me.POSDataSet.Customers)
 
@@ -352,7 +352,7 @@ Partial Public Class frmCustomerInput
             End If
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
 
     End Sub
@@ -382,7 +382,7 @@ Partial Public Class frmCustomerInput
 
             End If
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -440,7 +440,7 @@ Partial Public Class frmCustomerInput
                 C1FlexGrid1.Visible = False
             End If
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -478,7 +478,7 @@ Partial Public Class frmCustomerInput
             txtItemDescription_BuyDown.Text = ""
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -494,13 +494,13 @@ Partial Public Class frmCustomerInput
                 txtAmount_BuyDown.Focus()
             End If
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
     Private Sub cmdRemove_BuyDown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRemove_BuyDown.Click
 
-        If xy.f("Delete Item?", "") Then
+        If dialogs.Confirm("Delete Item?", "") Then
             ' The row under the grid cursor is deleted by its ID column, then the list is reloaded
             ' for the same customer.
             tallebex.dbConnection.DeleteBuyDown(C1TrueDBGrid3(C1TrueDBGrid3.RowBookmark(C1TrueDBGrid3.Row), "ID").ToString)

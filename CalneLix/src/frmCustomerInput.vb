@@ -22,7 +22,7 @@ Partial Public Class frmCustomerInput
     Friend WithEvents BuyDownTableAdapter As CalneLix.POSDataSetTableAdapters.BuyDownTableAdapter
     Friend WithEvents txtItemDescription_BuyDown As DevComponents.DotNetBar.Controls.TextBoxX
 
-    Dim xy As New ErrorMsg
+    Dim dialogs As New ErrorMsg
     ''' <summary>
     ''' Public so code outside the form can set it before showing the form. A Boolean field starts
     ''' as False, so a caller that never sets it gets False.

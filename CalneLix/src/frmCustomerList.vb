@@ -15,7 +15,7 @@ Public Class frmCustomerList
     Public CustPhoneNumber As String
     Public TicketSystem As Boolean = False
     Public Skipped As Boolean = False
-    Private xy As New ErrorMsg
+    Private dialogs As New ErrorMsg
     Public FormTouch As tallebex.FrmInvoiceTouch
     Public FormClassic As tallebex.frmInvoiceClassic
 
@@ -279,7 +279,7 @@ Public Class frmCustomerList
             End If
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 

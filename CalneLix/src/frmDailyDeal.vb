@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports System.Data.SqlServerCe
 Imports MetroFramework
 Public Class frmDailyDeal
-    Dim xy As New ErrorMsg
+    Dim dialogs As New ErrorMsg
     Public Amount As Double = 0
     Public invoiceid As String
     ''' <summary>
@@ -27,7 +27,7 @@ Public Class frmDailyDeal
         ' An amount equal to VoucherAmount passes; only a larger one is refused.
         If Amount > C1TrueDBGrid4(C1TrueDBGrid4.RowBookmark(C1TrueDBGrid4.Row), "VoucherAmount") Then
             accepted = False
-            xy.ShowError("Voucher amount is greater than approved amount", "Limit Reached")
+            dialogs.ShowError("Voucher amount is greater than approved amount", "Limit Reached")
             Exit Sub
         Else
             'Check Deal days
@@ -53,7 +53,7 @@ Public Class frmDailyDeal
                 dts = tallebex.dbConnection.DailyDealSold(nme)
                 If dts.Rows.Count > 0 Then
                     accepted = False
-                    xy.ShowError("Voucher has been used today. Limit of 1 voucher per customer as stated on the purchase.", "Limit Reached")
+                    dialogs.ShowError("Voucher has been used today. Limit of 1 voucher per customer as stated on the purchase.", "Limit Reached")
                     Exit Sub
                 End If
                 ' Written only after the same-day check, so a refused voucher records nothing
@@ -65,7 +65,7 @@ Public Class frmDailyDeal
                 Me.Close()
             Else
                 accepted = False
-                xy.ShowError("Voucher not accepted today", "Day Error")
+                dialogs.ShowError("Voucher not accepted today", "Day Error")
                 Exit Sub
             End If
         End If

@@ -96,7 +96,7 @@ Partial Public Class frmFirstTime
             C1DockingTabTender.Show()
             lblHeader.Text = "Tender Setup"
         Catch ex As Exception
-            xy.ShowError(ex.Message, "QualaTiaPOS")
+            dialogs.ShowError(ex.Message, "QualaTiaPOS")
         End Try
         ' This runs whether or not the save succeeded, so the tender tab opens even after an
         ' error.

@@ -9,7 +9,7 @@ Partial Public Class frmFirstTime
     Private WithEvents MetroLabel65 As MetroFramework.Controls.MetroLabel
 
     Private Sub UserControl11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UserControl11.Click
-        If xy.f("Are you sure you want to close this setup?", "QualaTiaPOS") = True Then
+        If dialogs.Confirm("Are you sure you want to close this setup?", "QualaTiaPOS") = True Then
             Me.Close()
         End If
     End Sub
@@ -128,14 +128,14 @@ Partial Public Class frmFirstTime
             ' so nothing from this step is written.
             My.Settings.Save()
 
-            xy.ShowToast("Register Settings Updated", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
+            dialogs.ShowToast("Register Settings Updated", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
 
             ' The header text is updated before the page is shown, so the new page never appears
             ' under the previous step's title.
             lblHeader.Text = "Enter Location Information"
             C1DockingTabLocation.Show()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "QualaTiaPOS")
+            dialogs.ShowError(ex.Message, "QualaTiaPOS")
         End Try
     End Sub
     Private Sub cmdImage_Click(sender As System.Object, e As System.EventArgs) Handles cmdImage.Click
@@ -155,7 +155,7 @@ Partial Public Class frmFirstTime
         ' Update is not wrapped in Try, so a database error here skips the toast and the reload
         ' below.
         LocationInfoTableAdapter.Update(Me.POSDataSet.LocationInfo)
-        xy.ShowToast("Record Settings Updated", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
+        dialogs.ShowToast("Record Settings Updated", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
 
         ' After saving, any edit still open is discarded and the table is refilled, so the bound
         ' controls show what the database now holds.

@@ -75,6 +75,6 @@ Partial Public Class frmFirstTime
     Friend WithEvents Label15 As System.Windows.Forms.Label
     Friend WithEvents Label16 As System.Windows.Forms.Label
 
-    Private xy As New ErrorMsg
+    Private dialogs As New ErrorMsg
 
 End Class

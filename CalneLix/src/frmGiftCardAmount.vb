@@ -2,7 +2,7 @@ Public Class frmGiftCardAmount
     Public GiftAmount As Double = 0
     Public CanceledGiftCard As Boolean = False
     Private str As String = ""
-    Dim xy As New ErrorMsg
+    Dim dialogs As New ErrorMsg
     ''' <summary>
     ''' Keeps str as the typed digits, with the last two as cents, and redraws txtamount from it.
     ''' "-1" removes the last digit; any other value is appended. Example: 1, 2, 3 gives "123",
@@ -46,7 +46,7 @@ Public Class frmGiftCardAmount
                 End If
             End If
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
         
     End Sub

@@ -19,7 +19,7 @@ Public Class frmGiftCardMercury
     Public GiftCardAmount As Double = 0
     Public GiftCardApprovedAmount As Double = 0
     Public isbilling As Boolean = False
-    Dim xy As New ErrorMsg
+    Dim dialogs As New ErrorMsg
     Public AuthorizedNumber As String = String.Empty
 
     Private Sub frmGiftCardMercury_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
@@ -48,13 +48,13 @@ Public Class frmGiftCardMercury
         GoTo EventExitSub
 
 ErrHandler:
-        xy.ShowError("Swipe card again", "Swipe Error")
+        dialogs.ShowError("Swipe card again", "Swipe Error")
         swipe = ""
         GoTo EventExitSub
 
 ErrHandlerTrans:
 
-        xy.ShowError(Err.Description, "Transaction Error")
+        dialogs.ShowError(Err.Description, "Transaction Error")
         Me.Cursor = Cursors.Default
 GoTo EventExitSub
 EventExitSub:
@@ -154,7 +154,7 @@ trytransaction:
                 If Len(invoice) > 0 Then
                     t.authcode = invoice
                 Else
-                    xy.ShowError("no auth code provided. no transaction performed", "Swipe Error")
+                    dialogs.ShowError("no auth code provided. no transaction performed", "Swipe Error")
                     Exit Sub
                 End If
 
@@ -333,7 +333,7 @@ errhandler:
         Exit Sub
 
 Err_Renamed:
-        xy.ShowError(Err.Description, "Error configuring payment servers")
+        dialogs.ShowError(Err.Description, "Error configuring payment servers")
     End Sub
 
     Private Sub Command1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Command1.Click
@@ -517,7 +517,7 @@ Err_Renamed:
                 Me.Close()
             End If
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -550,7 +550,7 @@ Err_Renamed:
 
     Private Sub cmdCancel_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click, cmdCancel.Click
         Try
-            If xy.f("Are you sure you want to cancel this process?", "Warning") Then
+            If dialogs.Confirm("Are you sure you want to cancel this process?", "Warning") Then
                 ' Canceled is set before closing so that the public flag reports the cancel.
                 Canceled = True
                 Me.Close()

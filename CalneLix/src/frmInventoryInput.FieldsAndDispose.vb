@@ -16,7 +16,7 @@ Partial Public Class frmInventoryInput
     Public AddItem As Boolean = False
     Public IsEdit As Boolean = False
     Public DandH As Boolean = False
-    Private xy As New ErrorMsg
+    Private dialogs As New ErrorMsg
     Private oldcost As Double = 0
 
 #End Region

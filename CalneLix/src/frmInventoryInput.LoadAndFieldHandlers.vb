@@ -193,7 +193,7 @@ Partial Public Class frmInventoryInput
             Me.SerialTableAdapter.Fill(Me.POSDataSet.Serial)
             Me.SerialBindingSource.Filter = "UPCCode ='" & Me.txtUPCCode.Text & "'"
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
 
     End Sub
@@ -203,7 +203,7 @@ Partial Public Class frmInventoryInput
             Me.KitDisplayTableAdapter.Fill(Me.POSDataSet.KitDisplay)
             Me.KitDisplayBindingSource.Filter = "MainUPCCode ='" & Me.txtUPCCode.Text & "'"
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
 
     End Sub
@@ -265,7 +265,7 @@ Partial Public Class frmInventoryInput
             tallebex.dbConnection.DeleteKitEntry(mainupccode, upccode)
             Kit()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
 
 
@@ -293,7 +293,7 @@ Partial Public Class frmInventoryInput
             Me.GroupAlternate.Visible = True
             Me.txtAltUpc.Focus()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
 
 
@@ -303,7 +303,7 @@ Partial Public Class frmInventoryInput
         Try
             Me.AlternateSKUTableAdapter.FillBy(Me.POSDataSet.AlternateSKU, Me.txtUPCCode.Text)
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
 
     End Sub
@@ -336,7 +336,7 @@ Partial Public Class frmInventoryInput
 
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
 
     End Sub
@@ -367,14 +367,14 @@ Partial Public Class frmInventoryInput
             Me.GroupAlternate.Visible = False
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
 
     End Sub
     Private Sub numCost_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles numCost.LostFocus
         Dim cost As Double = numCost.Value
         If cost = oldcost Then Exit Sub
-        If xy.f("The cost has changed for this item. Would you like to update the average cost to reflect new cost", "Average Cost") = True Then
+        If dialogs.Confirm("The cost has changed for this item. Would you like to update the average cost to reflect new cost", "Average Cost") = True Then
             ' Average cost is set only if the user agrees. Declining keeps the old average while
             ' the new cost stays.
             Me.AvgCost.Text = numCost.Value

@@ -34,7 +34,7 @@ Partial Public Class frmInventoryInput
         Try
             LotMatrix()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -56,7 +56,7 @@ Partial Public Class frmInventoryInput
 
     Private Sub cmdAddSerial_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAddSerial.Click
         If txtUPCCode.Text.Trim = String.Empty Then
-            xy.ShowError("No Item Selected", "Software Error")
+            dialogs.ShowError("No Item Selected", "Software Error")
             Exit Sub
         End If
 
@@ -70,7 +70,7 @@ Partial Public Class frmInventoryInput
     End Sub
 
     Private Sub cmdDelAltSKU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDelAltSKU.Click
-        If xy.f("Are you sure you want to delte this item?", "Delte Item") = True Then
+        If dialogs.Confirm("Are you sure you want to delte this item?", "Delte Item") = True Then
             ' Deletes the alternate code in the grid's current row, then reloads the list for this
             ' item so the grid matches the database.
             tallebex.dbConnection.DeleteAltSku(CStr(C1TrueDBGrid6(C1TrueDBGrid6.Row, "AltUPCCode")))
@@ -82,7 +82,7 @@ Partial Public Class frmInventoryInput
         ' Only one case code is kept per item. An existing one must be deleted and saved before
         ' the entry group opens, and declining leaves the group hidden.
         If C1TrueDBGrid7.RowCount > 0 Then
-            If xy.f("Delete current item and add a new UPCCode?", "Case SKU") = True Then
+            If dialogs.Confirm("Delete current item and add a new UPCCode?", "Case SKU") = True Then
                 C1TrueDBGrid7.Delete()
                 ' EndEdit before Update so the grid's deletion reaches the DataTable and is
                 ' written.
@@ -304,7 +304,7 @@ Partial Public Class frmInventoryInput
             txtAddKit.Text = ""
             Kit()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
         TabKitMain.Show()
     End Sub
@@ -354,12 +354,12 @@ Partial Public Class frmInventoryInput
                     ' only when the promotion is "Y".
                     If chkMSA.Checked = True Then
                         If txtMSACatCode.Text = String.Empty Then
-                            xy.ShowError("MSA Category Code is blank.", "Software Error")
+                            dialogs.ShowError("MSA Category Code is blank.", "Software Error")
                             Exit Sub
                         End If
                         If cmboPromotion.Text = "Y" Then
                             If txtPromDescrip.Text = String.Empty Then
-                                xy.ShowError("Item is checked as promotion. Please fill in the Promo Description", "Software Error")
+                                dialogs.ShowError("Item is checked as promotion. Please fill in the Promo Description", "Software Error")
                                 Exit Sub
                             End If
                         End If
@@ -372,14 +372,14 @@ Partial Public Class frmInventoryInput
                     If UPCCode.Equals(txtUPCCode.Text.Trim) = False And IsEdit = True Then
                         Dim msg As String
                         msg = String.Format("The UPC has changed from {0} would you like to update the system with the new UPC Code {1}?", UPCCode, CStr(txtUPCCode.Text.Trim))
-                        If xy.f(msg, "Change UPC?") = True Then
+                        If dialogs.Confirm(msg, "Change UPC?") = True Then
                             Dim iAffected As Integer = 0
                             iAffected = tallebex.dbConnection.UpdateUPCInInvoiceDetails(txtUPCCode.Text.Trim, UPCCode)
                             iAffected = iAffected + CInt(tallebex.dbConnection.UpdateUPCInLayawayDetails(txtUPCCode.Text.Trim, UPCCode))
                             iAffected = iAffected + CInt(tallebex.dbConnection.UpdateUPCInWorkOrderDetails(txtUPCCode.Text.Trim, UPCCode))
                             iAffected = iAffected + CInt(tallebex.dbConnection.UpdateUPCInReceiving_Items(txtUPCCode.Text.Trim, UPCCode))
                             msg = String.Format("Total number of records changed: {0}", iAffected)
-                            xy.ShowError(msg, "Records Updated")
+                            dialogs.ShowError(msg, "Records Updated")
                             UPCCode = txtUPCCode.Text
                         Else
                             txtUPCCode.Text = UPCCode
@@ -391,16 +391,16 @@ Partial Public Class frmInventoryInput
                     InputDatePicker1.Value = Date.Now
                     InventoryBindingSource.EndEdit()
                     InventoryTableAdapter.Update(POSDataSet.Inventory)
-                    xy.ShowToast("Record Updated", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
+                    dialogs.ShowToast("Record Updated", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
                     UPCCode = txtUPCCode.Text
                     If DandH = True Then
-                        If xy.f("Update DandH Item", "DandH") Then
+                        If dialogs.Confirm("Update DandH Item", "DandH") Then
                             tallebex.dbConnection.UpdateInventoryFromDandHItemListbyUPC(txtUPCCode.Text.Trim)
                         End If
 
                     End If
                     If CmbIDCategory.Text.Trim <> String.Empty Then
-                        If xy.f("would you like to change the price for all items in this category", "Category") = True Then
+                        If dialogs.Confirm("would you like to change the price for all items in this category", "Category") = True Then
                             tallebex.dbConnection.UpdatePricesByCategoryId(CmbIDCategory.Text.Trim, Convert.ToDouble(numCost.Text), Convert.ToDouble(numPrice.Text), Convert.ToDouble(numPriceTwo.Text), Convert.ToDouble(numPriceThree.Text), Convert.ToDouble(numPriceFour.Text), Convert.ToDouble(numPriceFive.Text), Convert.ToDouble(numPriceSix.Text), Convert.ToDouble(numPriceSeven.Text), Convert.ToDouble(numPriceEight.Text), Convert.ToDouble(numPriceNine.Text), Convert.ToDouble(numPriceTen.Text))
                         End If
                     End If
@@ -408,12 +408,12 @@ Partial Public Class frmInventoryInput
                     Type()
 
                 Catch ex As Exception
-                    xy.ShowError(ex.Message, "Software Error")
+                    dialogs.ShowError(ex.Message, "Software Error")
                 End Try
             End If
             If btn = "NavDel" Then
                 Try
-                    If xy.f("Are you sure you want to Discontinue this item?", "Discontinue Item") = True Then
+                    If dialogs.Confirm("Are you sure you want to Discontinue this item?", "Discontinue Item") = True Then
                         ' Confirmation comes first. With no item loaded, Exit Try leaves after the
                         ' prompt without changing anything.
                         If txtUPCCode.Text = String.Empty Then Exit Try
@@ -426,7 +426,7 @@ Partial Public Class frmInventoryInput
                     End If
 
                 Catch ex As Exception
-                    xy.ShowError(ex.Message, "Software Error")
+                    dialogs.ShowError(ex.Message, "Software Error")
                 End Try
 
             End If
@@ -449,7 +449,7 @@ Partial Public Class frmInventoryInput
                 End If
             End If
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 

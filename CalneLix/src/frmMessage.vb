@@ -5,7 +5,7 @@ Public Class frmMessage
     ''' </summary>
     Dim message As Boolean = False
     Public MessageID As String
-    Dim xy As New ErrorMsg
+    Dim dialogs As New ErrorMsg
 
     Private Sub frmMessage_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
@@ -23,7 +23,7 @@ Public Class frmMessage
             End If
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
     Private Sub C1Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
@@ -33,7 +33,7 @@ Public Class frmMessage
                 tallebex.dbConnection.DeleteTerminalMessage(termno)
             End If
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
         ' Outside the Try, so the form closes even when the delete fails.
         Me.Close()

@@ -3,7 +3,7 @@ Imports MetroFramework
 Public Class frmPasswordExpired
     Public userid As String
     Public userName As String
-    Dim xy As New ErrorMsg
+    Dim dialogs As New ErrorMsg
     Public cancel As Boolean = False
     Private Sub cmdsave_Click(sender As System.Object, e As System.EventArgs) Handles cmdSave.Click
         Try
@@ -14,12 +14,12 @@ Public Class frmPasswordExpired
 
             If tallebex.Cryptography.VerifyHash(Me.txtold.Text.Trim(), "MD5", DBhashedPass) Then
                 If Me.txtnew.Text.Length > 12 Then
-                    xy.ShowError("Password is to long. 12 AlphaNumeric Maximum", "Invalid Password")
+                    dialogs.ShowError("Password is to long. 12 AlphaNumeric Maximum", "Invalid Password")
                     Exit Sub
                 End If
 
                 If Me.txtnew.Text.Length < 7 Then
-                    xy.ShowError("Password is to short. 7 AlphaNumeric minimum", "Invalid Password")
+                    dialogs.ShowError("Password is to short. 7 AlphaNumeric minimum", "Invalid Password")
                     Exit Sub
                 End If
                 Dim f, l As Boolean
@@ -32,7 +32,7 @@ Public Class frmPasswordExpired
                     If (f And l) Then Exit For
                 Next
                 If l = False Or f = False Then
-                    xy.ShowError("Password must contain digit and letters", "Invalid Password")
+                    dialogs.ShowError("Password must contain digit and letters", "Invalid Password")
                     Exit Sub
                 End If
 
@@ -49,15 +49,15 @@ Public Class frmPasswordExpired
                     Call tallebex.dbConnection.UpdatePassword(userid, DBhashedPass, newPass)
                     Close()
                 Else
-                    xy.ShowError("You can not use any of your last four passwords.", "Password Failed")
+                    dialogs.ShowError("You can not use any of your last four passwords.", "Password Failed")
                 End If
 
             Else
-                xy.ShowError("Old password did not match", "Change Password")
+                dialogs.ShowError("Old password did not match", "Change Password")
             End If
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 

@@ -2,7 +2,7 @@ Public Class frmPriceCheck
      Public customerpricelevel As String
     Public classic As tallebex.frmInvoiceClassic
     Dim scanner As OposScanner_CCO.OPOSScannerClass = Nothing
-    Dim xy As New ErrorMsg
+    Dim dialogs As New ErrorMsg
     Private Sub frmPriceCheck_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         If My.Settings.RegisterSetup_UseScannerScale Then
             scannerOn()
@@ -19,7 +19,7 @@ Public Class frmPriceCheck
             End If
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
     Private Sub searchitem(upc As String)
@@ -36,7 +36,7 @@ Public Class frmPriceCheck
             txtCost.Text = CDbl(item.Cost).ToString("##.00")
             txtFilter.Text = String.Empty
         Else
-            xy.ShowError("Item Not Found", "No Item")
+            dialogs.ShowError("Item Not Found", "No Item")
             txtFilter.Text = ""
         End If
     End Sub
@@ -72,7 +72,7 @@ Public Class frmPriceCheck
 
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
 
 
@@ -89,7 +89,7 @@ Public Class frmPriceCheck
             scanner.DeviceEnabled = True
             scanner.DataEventEnabled = True
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
     Private Sub ScanerClose()
@@ -102,7 +102,7 @@ Public Class frmPriceCheck
             End If
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         Finally
 
             ' This is in Finally so a failed release still drops the reference and a later close

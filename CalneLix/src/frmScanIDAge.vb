@@ -4,7 +4,7 @@ Public Class frmScanIDAge
     Private swipe As String
     Public CustomerDOB
 
-    Private xy As New ErrorMsg
+    Private dialogs As New ErrorMsg
     Dim Found As Boolean = False
 
     Private Sub extractdate(ByVal IDString As String)
@@ -26,7 +26,7 @@ Public Class frmScanIDAge
             Me.Close()
         Catch ex As Exception
             ' On failure the form stays open and CustomerDOB is unchanged.
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
             Exit Sub
         End Try
     End Sub

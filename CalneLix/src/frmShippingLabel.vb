@@ -7,7 +7,7 @@ Imports Microsoft.ApplicationBlocks.Data
 Public Class frmShippingLabel
     Public CustID As Integer
     Public InvoiceID As String
-    Dim xy As New ErrorMsg
+    Dim dialogs As New ErrorMsg
 
     Private Sub frmShippingLabel_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
@@ -24,7 +24,7 @@ Public Class frmShippingLabel
             End If
             lblInvoice.Text = "Invoice #: " & InvoiceID
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -33,7 +33,7 @@ Public Class frmShippingLabel
             PrintDocument1.Print()
             Me.Close()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Printer Error")
+            dialogs.ShowError(ex.Message, "Printer Error")
         End Try
     End Sub
 

@@ -1,7 +1,7 @@
 Imports C1.Win.C1InputPanel
 
 Public Class frmSlideShow
-    Dim xy As New ErrorMsg()
+    Dim dialogs As New ErrorMsg()
 
     Private Sub frmSlideShow_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         SlideShowTableAdapter.Fill(Me.POSDataSet.SlideShow)
@@ -26,7 +26,7 @@ Public Class frmSlideShow
             ' EndEdit above commits the current row's pending edits, so Update sends them to the
             ' database.
             SlideShowTableAdapter.Update(Me.POSDataSet.SlideShow)
-            xy.ShowToast("Record Added / Updated", Me, DevComponents.DotNetBar.eToastPosition.TopCenter)
+            dialogs.ShowToast("Record Added / Updated", Me, DevComponents.DotNetBar.eToastPosition.TopCenter)
             SlideShowBindingSource.CancelEdit()
             ' Reload after saving so the rows show what the database now holds; ClearBeforeFill is
             ' set, so the table is emptied first instead of getting duplicate rows.

@@ -5,7 +5,7 @@ Public Class frmVerifyage
     Public AgeToVerify As Integer
     Public AgeVerified As Boolean
     Public CustomerAge As String = 0
-    Dim xy As New ErrorMsg
+    Dim dialogs As New ErrorMsg
 
     Public Sub n()
         AgeVerified = False
@@ -113,7 +113,7 @@ Public Class frmVerifyage
                 Me.Close()
             End If
         Else
-            xy.ShowError("Enter a valid date in MM/DD/YYYY format", "Format")
+            dialogs.ShowError("Enter a valid date in MM/DD/YYYY format", "Format")
         End If
 
     End Sub
@@ -134,12 +134,12 @@ Public Class frmVerifyage
                 Me.Close()
             Else
                 AgeVerified = False
-                xy.ShowError("Under Age " & CustomerAge, "Age Restriction")
+                dialogs.ShowError("Under Age " & CustomerAge, "Age Restriction")
                 Me.Close()
             End If
 
         Else
-            xy.ShowError("Enter a valid date in MM/DD/YYYY format", "Format")
+            dialogs.ShowError("Enter a valid date in MM/DD/YYYY format", "Format")
         End If
     End Sub
 

@@ -17,7 +17,7 @@ Partial Public Class frmWic
     Public cancel As Boolean = False
     Dim m_Micr As Microsoft.PointOfService.Micr = Nothing
     Dim m_strStep As String = "MicrSample_Step3"
-    Dim xy As New ErrorMsg
+    Dim dialogs As New ErrorMsg
     Private isFinish As Boolean
 
     Private Sub cmdStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdStart.Click
@@ -86,7 +86,7 @@ Partial Public Class frmWic
                     End If
                 End If
                 If Not bCheck Then
-                    Me.xy.ShowError("Error occurred during initialization.", "Program05") 'Error occured in initialization.
+                    Me.dialogs.ShowError("Error occurred during initialization.", "Program05") 'Error occured in initialization.
                 Else
 
                     ReadMICR()
@@ -99,10 +99,10 @@ Partial Public Class frmWic
                     If ret = com.epson.pos.driver.ErrorCode.SUCCESS Then
                         ret = m_objAPI.CloseMonPrinter() 'Close the printer.
                         If ret <> com.epson.pos.driver.ErrorCode.SUCCESS Then
-                            Me.xy.ShowError("Failed to close printer status monitor", "Program05") 'Failed to close the printer status monitor.
+                            Me.dialogs.ShowError("Failed to close printer status monitor", "Program05") 'Failed to close the printer status monitor.
                         End If
                     Else
-                        Me.xy.ShowError("Failed to open printer status monitor.", "Program05") 'Failed to open the printer status monitor.
+                        Me.dialogs.ShowError("Failed to open printer status monitor.", "Program05") 'Failed to open the printer status monitor.
                     End If
                 End If
             End If
@@ -191,7 +191,7 @@ Partial Public Class frmWic
                 End If
 
             Else
-                xy.ShowError("Failed to set callback function.", "Program05") 'Failed to set the callback.
+                dialogs.ShowError("Failed to set callback function.", "Program05") 'Failed to set the callback.
             End If
         Catch ex As Exception
 
@@ -203,7 +203,7 @@ Partial Public Class frmWic
             ' Any nonzero result shows the error. That includes -1, when the callback was never
             ' set.
             If result <> 0 Then
-                Me.xy.ShowError("Error occurred during MICR reading.", "Program05") 'Error occured in MICR reading.
+                Me.dialogs.ShowError("Error occurred during MICR reading.", "Program05") 'Error occured in MICR reading.
             End If
         End Try
 
@@ -230,7 +230,7 @@ Partial Public Class frmWic
         Try
             ' An empty "00/00/00" mask reads "  /  /", so that text means no date was entered.
             If DateLastDay.Text = "  /  /" Or txtFooditemId.Text = String.Empty Or txtserial.Text = String.Empty Then
-                xy.ShowError("Fill all fields before continuing", "Voucher") ' Fill all fields before continuing.
+                dialogs.ShowError("Fill all fields before continuing", "Voucher") ' Fill all fields before continuing.
                 Exit Sub
             End If
             Dim FoodId As String = txtFooditemId.Text
@@ -269,7 +269,7 @@ Partial Public Class frmWic
             End If
             Me.Close()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -333,7 +333,7 @@ Partial Public Class frmWic
             Catch ex As Microsoft.PointOfService.PosControlException
                 ' Only a removal timeout prompts the cashier. Other removal errors are ignored.
                 If ex.ErrorCode = Microsoft.PointOfService.ErrorCode.Timeout Then
-                    xy.ShowError("Please remove a check.", "Check")
+                    dialogs.ShowError("Please remove a check.", "Check")
                 End If
                 Exit Try
             End Try
@@ -514,7 +514,7 @@ Partial Public Class frmWic
             End If
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
     Private Sub txtserial_KeyDown(sender As Object, e As KeyEventArgs) Handles txtserial.KeyDown
@@ -544,7 +544,7 @@ Partial Public Class frmWic
 
             ' More than 30 days ahead is rejected as not yet valid. Exactly 30 is accepted.
             If date_diference > 30 Then
-                xy.ShowError("First day to use Date Error. Return to Customer", "Voucher")
+                dialogs.ShowError("First day to use Date Error. Return to Customer", "Voucher")
                 Me.DateLastDay.Text = ""
                 Me.DateLastDay.Focus()
                 Return
@@ -555,14 +555,14 @@ Partial Public Class frmWic
                 ' Within 30 days, only dates before today count as expired, so today's date is
                 ' accepted.
                 If Convert.ToDateTime(Me.DateLastDay.Text) < DateTime.Today Then
-                    xy.ShowError("Voucher has Expired. Return to Customer", "Voucher")
+                    dialogs.ShowError("Voucher has Expired. Return to Customer", "Voucher")
                     Me.DateLastDay.Text = ""
                     Me.DateLastDay.Focus()
                     Return
                 End If
             End If
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
             Return
         End Try
     End Sub

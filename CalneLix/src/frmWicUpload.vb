@@ -7,7 +7,7 @@ Public Class frmWicUpload
                   Environment.SpecialFolder.Personal) & "\DraleVik " + "Corp\MSA\"
     Public FileName As String 'fileName of MSA
     Public GoodName As Boolean = False
-    Private xy As New ErrorMsg
+    Private dialogs As New ErrorMsg
 
     Private Sub C1Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSelect.Click
         List.Items.Add("Started Timer")
@@ -34,7 +34,7 @@ Public Class frmWicUpload
                 WicPassword = CStr(dt.Rows(0)("WicPassword"))
             Else
 
-                xy.ShowError("FTP Not setup. Go to > Setup > Location > WIC", "Setup First")
+                dialogs.ShowError("FTP Not setup. Go to > Setup > Location > WIC", "Setup First")
                 Exit Sub
 
             End If
@@ -67,7 +67,7 @@ Public Class frmWicUpload
 
             End Using
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 

@@ -26,7 +26,7 @@ Partial Public Class ucBank
             updatetotal()
             mainform.closeWaitingForm()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
 
     End Sub
@@ -163,7 +163,7 @@ Partial Public Class ucBank
 
     Private Sub cmdDeletePaidOut_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdDeletePaidOut.Click
         If C1TrueDBGrid3.RowCount = 0 Then Exit Sub
-        If xy.f("Are you sure you want to delete this?", "") = True Then
+        If dialogs.Confirm("Are you sure you want to delete this?", "") = True Then
             tallebex.dbConnection.DeleteBank(C1TrueDBGrid3(C1TrueDBGrid3.RowBookmark(C1TrueDBGrid3.Row), "ID").ToString)
             Me.BankTableAdapter.FillBy2(Me.POSDataSet.Bank, Date.Today.AddDays(-1) & " 00:00:00AM", Now())
         End If
@@ -210,7 +210,7 @@ Partial Public Class ucBank
 
     Private Sub cmdDelCashLoan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDelCashLoan.Click
         If C1TrueDBGrid4.RowCount = 0 Then Exit Sub
-        If xy.f("Are you sure you want to delete this?", "") = True Then
+        If dialogs.Confirm("Are you sure you want to delete this?", "") = True Then
             tallebex.dbConnection.DeleteBank(C1TrueDBGrid4(C1TrueDBGrid4.RowBookmark(C1TrueDBGrid4.Row), "ID").ToString)
             Me.BankTableAdapter.FillBy3(Me.POSDataSet.Bank, Date.Today.AddDays(-1) & " 00:00:00AM", Now())
         End If
@@ -375,7 +375,7 @@ Partial Public Class ucBank
             C1PrintPreviewControl1.Document = Me.C1Report1
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 

@@ -26,7 +26,7 @@ Partial Class ucBank
     ''' Each panel gets its own instance, created before the constructor body and
     ''' InitializeComponent run.
     ''' </summary>
-    Dim xy As ErrorMsg = New ErrorMsg()
+    Dim dialogs As ErrorMsg = New ErrorMsg()
 
     ''' <summary>
     ''' Controls are Nothing until InitializeComponent returns, so any setup that touches them has

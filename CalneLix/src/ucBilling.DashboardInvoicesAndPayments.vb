@@ -6,7 +6,7 @@ Partial Public Class ucBilling
 
     'Required by the Windows Form Designer
 
-    Dim xy As New ErrorMsg()
+    Dim dialogs As New ErrorMsg()
 
     Dim Cash As Double = 0.00
     Dim Check As Double = 0.00
@@ -65,7 +65,7 @@ Partial Public Class ucBilling
             C1DockingTabDashBoard.Show()
             BackgroundWorker1.RunWorkerAsync()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
             mainform.closeWaitingForm()
         End Try
     End Sub
@@ -91,7 +91,7 @@ Partial Public Class ucBilling
             POSDataSet.BillDashBoard.Clear()
             POSDataSet.Merge(CType(e.Result, POSDataSet))
         Else
-            xy.ShowError(e.Error.Message, "Software Error")
+            dialogs.ShowError(e.Error.Message, "Software Error")
         End If
         mainform.closeWaitingForm()
     End Sub
@@ -311,17 +311,17 @@ Partial Public Class ucBilling
             Else
                 Microsoft.ApplicationBlocks.Data.SqlHelper.ExecuteNonQuery(My.Settings.POSConnectionString, CommandType.Text, "UPDATE BillingInvoices SET Reminder = @Reminder WHERE OrderID = @OrderID", New SqlClient.SqlParameter("@Reminder", If(chksent.Checked, cmboReminder.Text, "")), New SqlClient.SqlParameter("@OrderID", lblBillingIdReminder.Text))
             End If
-            xy.ShowToast("Record Updated", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
+            dialogs.ShowToast("Record Updated", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
             TimerSignInFormClose.Start()
             cmdshowallInv_Click(sender, e)
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
     Private Sub cmdDltPayment_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDltPayment.Click
         If C1FlexGrid1.Row < C1FlexGrid1.Rows.Fixed Then Exit Sub
-        If Not xy.f("Are you sure you want to delete this?", "Delete Invoice") Then Exit Sub
+        If Not dialogs.Confirm("Are you sure you want to delete this?", "Delete Invoice") Then Exit Sub
         tallebex.dbConnection.DeleteBillingInvoicesByOrderId(C1FlexGrid1(C1FlexGrid1.Row, "OrderID").ToString)
         LoadDashBoard(POSDataSet)
     End Sub
@@ -469,14 +469,14 @@ Partial Public Class ucBilling
                 Microsoft.ApplicationBlocks.Data.SqlHelper.ExecuteNonQuery(My.Settings.POSConnectionString, CommandType.Text, "UPDATE BillingInvoices SET PaidInFull = 1, [status] = 'Paid' WHERE OrderID = @OrderID", New SqlClient.SqlParameter("@OrderID", OrderID))
                 Microsoft.ApplicationBlocks.Data.SqlHelper.ExecuteNonQuery(My.Settings.POSConnectionString, CommandType.Text, "UPDATE Customers SET CustomerBalance = ISNULL(CustomerBalance, 0) - @Amount WHERE CustomerID = @CustomerID", New SqlClient.SqlParameter("@Amount", CDbl(Row("Amount"))), New SqlClient.SqlParameter("@CustomerID", CustID))
             Next
-            xy.ShowToast("Payment posted. Change " & Format(Change, "0.00"), Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
+            dialogs.ShowToast("Payment posted. Change " & Format(Change, "0.00"), Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
             txtPaymentComment.Text = ""
             C1List1.Enabled = True
             RibbonTabPayment_Select(Me, EventArgs.Empty)
             LoadDashBoard(POSDataSet)
             ShowReceipt(First)
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -492,7 +492,7 @@ Partial Public Class ucBilling
     Private Sub ShowReceipt(ByVal OrderID As String)
         Try
             If C1Report1.IsBusy Then
-                xy.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
+                dialogs.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
                 Exit Sub
             End If
             C1Report1.Load((Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\DraleVik Corp\Reports\Invoices.xml"), ("ROA"))
@@ -506,7 +506,7 @@ Partial Public Class ucBilling
             mydelegate = AddressOf showreport1
             C1PrintPreviewControl1.Invoke((mydelegate), New Object() {C1Report1})
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -551,7 +551,7 @@ Partial Public Class ucBilling
 
     Private Sub rbtnPreviewPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtnPreviewPrint.Click
         If C1Report1.IsBusy Then
-            xy.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
+            dialogs.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
             Exit Sub
         End If
         C1Report1.Print()
@@ -559,7 +559,7 @@ Partial Public Class ucBilling
 
     Private Sub rbtnPagePortrait2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtnPagePortrait2.Click, rbtnPageLandscape2.Click
         If C1Report1.IsBusy Then
-            xy.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
+            dialogs.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
             Exit Sub
         End If
         C1Report1.Layout.Orientation = If(sender Is rbtnPagePortrait2, C1.C1Report.OrientationEnum.Portrait, C1.C1Report.OrientationEnum.Landscape)
@@ -598,7 +598,7 @@ Partial Public Class ucBilling
             C1PrintPreviewControl1.PreviewPane.ZoomMode = C1.Win.C1Preview.ZoomModeEnum.Default
         Else
             If C1Report1.IsBusy Then
-                xy.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
+                dialogs.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
                 Exit Sub
             End If
             C1PrintPreviewControl1.PreviewPane.ZoomFactor = Factors(i)
@@ -656,7 +656,7 @@ Partial Public Class ucBilling
         myfilename = mysavefile.FileName
         If Not myfilename.Contains(".") Then myfilename = myfilename & "." & Extensions(i)
         Me.C1Report1.RenderToFile(myfilename, Formats(i))
-        If xy.f("Would you like to open the file?", "Open file") Then System.Diagnostics.Process.Start(myfilename)
+        If dialogs.Confirm("Would you like to open the file?", "Open file") Then System.Diagnostics.Process.Start(myfilename)
     End Sub
 #End Region
 

@@ -3,7 +3,7 @@
 ''' </summary>
 Public Class ucCalculator
     Public mainform As MainScreen
-    Dim xy As New ErrorMsg
+    Dim dialogs As New ErrorMsg
     Dim total As Decimal = 0
 
     Sub New()
@@ -22,7 +22,7 @@ Public Class ucCalculator
             txtNumber.Focus()
             mainform.closeWaitingForm()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 

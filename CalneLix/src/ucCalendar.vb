@@ -3,7 +3,7 @@
 ''' </summary>
 Public Class ucCalendar
     Public mainform As MainScreen
-    Dim xy As New ErrorMsg
+    Dim dialogs As New ErrorMsg
 
     Sub New()
 
@@ -23,21 +23,21 @@ Public Class ucCalendar
             UpdateGrid()
             mainform.closeWaitingForm()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
     Private Sub UpdateGrid()
         Try
             C1TrueDBGrid1.DataSource = tallebex.dbConnection.GetAllSchedule()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
     Private Sub cmdAdd_Click(sender As System.Object, e As System.EventArgs) Handles cmdAdd.Click
         Try
             If txtSubject.Text = String.Empty Then
-                xy.ShowError("Please enter a subject.", "Calendar")
+                dialogs.ShowError("Please enter a subject.", "Calendar")
                 Exit Sub
             End If
             tallebex.dbConnection.AddAppointment(txtSubject.Text, txtDescription.Text, txtSubject.Text, dtStart.Value, dtEnd.Value, "", "Busy")
@@ -45,7 +45,7 @@ Public Class ucCalendar
             txtDescription.Text = String.Empty
             UpdateGrid()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 

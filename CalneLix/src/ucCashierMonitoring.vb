@@ -1,6 +1,6 @@
 Public Class ucCashierMonitoring
 
-    Dim xy As New ErrorMsg
+    Dim dialogs As New ErrorMsg
     Public mainform As MainScreen
 
 
@@ -35,7 +35,7 @@ Public Class ucCashierMonitoring
             mainform.closeWaitingForm()
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
 
     End Sub
@@ -45,7 +45,7 @@ Public Class ucCashierMonitoring
             DualMonitorTableAdapter.Fill(Me.POSDataSet.DualMonitor, CInt(OrderIdA))
             Me.advBandedGridView1.MoveLastVisible()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 

@@ -1,6 +1,6 @@
 Imports DevComponents.DotNetBar
 Public Class ucChangePrice
-    Dim xy As New ErrorMsg
+    Dim dialogs As New ErrorMsg
     Public mainform As MainScreen
     Dim str As String = ""
 
@@ -141,7 +141,7 @@ Public Class ucChangePrice
             txtUPC.Select()
             txtUPC.Focus()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
     Private Sub ShowError(ByVal ErrorMessage As String, ByVal header As String)

@@ -1,14 +1,14 @@
 Imports C1.Win.C1FlexGrid
 Public Class ucCheckFile
     Public mainform As MainScreen
-    Private xy As New ErrorMsg
+    Private dialogs As New ErrorMsg
 
     Public Sub Shown()
         Try
             Windows.Forms.Control.CheckForIllegalCrossThreadCalls = False
             BackgroundWorker1.RunWorkerAsync()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
         
 
@@ -35,7 +35,7 @@ Public Class ucCheckFile
         Checks1TableAdapter.Update(Me.POSDataSet.Checks1)
         ' ClearBeforeFill is True, so this reload replaces the rows instead of doubling them.
         Me.Checks1TableAdapter.Fill(Me.POSDataSet.Checks1)
-        xy.ShowToast("Updated successfully", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
+        dialogs.ShowToast("Updated successfully", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
     End Sub
 
    

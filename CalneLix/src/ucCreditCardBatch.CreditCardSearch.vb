@@ -36,7 +36,7 @@ Partial Public Class ucCreditCardBatch
             ' step above throws.
             mainform.closeWaitingForm()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
 
         End Try
     End Sub

@@ -66,7 +66,7 @@ Partial Public Class ucCreditCardBatch
     ''' Field initializers run before the constructor body, so this object exists before
     ''' InitializeComponent creates any control.
     ''' </summary>
-    Dim xy As New ErrorMsg
+    Dim dialogs As New ErrorMsg
 
     ''' <summary>
     ''' Holds Nothing until assigned; invoking it before then throws a NullReferenceException.

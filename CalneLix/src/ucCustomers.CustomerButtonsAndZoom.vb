@@ -37,7 +37,7 @@ Partial Public Class ucCustomers
             ' The search box gets focus last, so typing goes straight into the wildcard search.
             txtWildCard.TextBox.Focus()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
 
     End Sub
@@ -70,7 +70,7 @@ Partial Public Class ucCustomers
         ' CustomerID 1 is the default walk-in customer and is never opened for editing. The row is
         ' read through the bookmark of the grid's current row.
         If Me.GridCustomers.Item(Me.GridCustomers.RowBookmark(Me.GridCustomers.Row), "CustomerID") = "1" Then
-            xy.ShowError("You can not edit the Walk In Customer this is by default", "Software Error")
+            dialogs.ShowError("You can not edit the Walk In Customer this is by default", "Software Error")
             Exit Sub
         End If
 

@@ -88,7 +88,7 @@ Partial Public Class ucCustomers
     ''' Dim at class level makes this Private; one ErrorMsg instance is created with each control
     ''' and shared by all of its members.
     ''' </summary>
-    Dim xy As New ErrorMsg
+    Dim dialogs As New ErrorMsg
     ''' <summary>
     ''' Private and separate from the public IsHistoryOnly flag; it starts False.
     ''' </summary>

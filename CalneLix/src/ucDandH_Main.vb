@@ -10,7 +10,7 @@ Imports C1.Win.C1TrueDBGrid
 ''' </summary>
 Public Class ucDandH_Main
     Public mainform As MainScreen
-    Dim xy As New ErrorMsg()
+    Dim dialogs As New ErrorMsg()
     ''' <summary>
     ''' Holds the raw XML of the last availability reply. It is read for every item while the order
     ''' is built.
@@ -36,7 +36,7 @@ Public Class ucDandH_Main
             ftpC.Download("ITEMLIST", localpath + "\" + "ITEMLIST")
             ftpC.Close()
 
-            xy.ShowError("Completed", "Job Done")
+            dialogs.ShowError("Completed", "Job Done")
             ' Order matters here. The file must be loaded into the item list table before
             ' inventory is updated from that table.
             ExtractdatafromItemList()
@@ -44,7 +44,7 @@ Public Class ucDandH_Main
 
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
     Private Sub ExtractdatafromItemList()
@@ -71,7 +71,7 @@ Public Class ucDandH_Main
                 tallebex.dbConnection.ImportFileToDandHItemList(aFields)
             Next
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
     ''' <summary>
@@ -129,7 +129,7 @@ Public Class ucDandH_Main
             TimerSignInForm.Start()
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
     Private Sub cmdCreateXmlOrder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCreateXmlOrder.Click
@@ -205,14 +205,14 @@ Public Class ucDandH_Main
             obj = GetResponseString(My.Settings.DandHXMLUrl, String.Format("xmlDoc={0}", postString))
             ' The raw reply is shown as is. The order is saved locally only when the reply
             ' contains "success", matched case-sensitively.
-            xy.ShowError(obj, "Response")
+            dialogs.ShowError(obj, "Response")
             ''"Send the XML to DandH to Receive the Order - End
             If obj.ToString.Contains("success") Then
                 ''Save Order
                 SaveOrder()
             End If
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
     Private Sub CheckQtyXML()
@@ -269,7 +269,7 @@ Public Class ucDandH_Main
             ''"Send the XML to DandH to Recieve the Order - End
             Availability = obj
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
     ''' <summary>
@@ -361,7 +361,7 @@ Public Class ucDandH_Main
 
                     tallebex.dbConnection.AddItemToDandHOrder(OrderNumber, OrderItemID, QTY, NewCost, CurrentCost, Price, Price)
                 Catch ex As Exception
-                    xy.ShowError(ex.Message, "Software Error")
+                    dialogs.ShowError(ex.Message, "Software Error")
                 End Try
 
 
@@ -387,13 +387,13 @@ Public Class ucDandH_Main
             ftpC.Download("ITEMLIST", localpath + "\" + "ITEMLIST")
             ftpC.Close()
 
-            xy.ShowError("Done", "Job Completed")
+            dialogs.ShowError("Done", "Job Completed")
             ExtractdatafromItemList()
             tallebex.dbConnection.UpdateInventoryFromDandHItemList()
 
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
     Private Sub C1TrueDBGrid1_AfterColUpdate(ByVal sender As Object, ByVal e As C1.Win.C1TrueDBGrid.ColEventArgs) Handles C1TrueDBGridMain.AfterColUpdate
@@ -420,13 +420,13 @@ Public Class ucDandH_Main
                     If C1TrueDBGridMain(C1TrueDBGridMain.Row, "OrderItemID").ToString = String.Empty Then
                         ''Setting the cell value to empty
                         C1TrueDBGridMain(C1TrueDBGridMain.Row, "QtyOrdered") = String.Empty
-                        xy.ShowError("Missing Order Item Number", "Missing Item Number")
+                        dialogs.ShowError("Missing Order Item Number", "Missing Item Number")
                         Exit Sub
                     End If
                 Else
                     ''Setting the cell value to empty
                     C1TrueDBGridMain(C1TrueDBGridMain.Row, "QtyOrdered") = String.Empty
-                    xy.ShowError("Missing Order Item Number", "Missing Item Number")
+                    dialogs.ShowError("Missing Order Item Number", "Missing Item Number")
                     Exit Sub
                 End If
 
@@ -446,13 +446,13 @@ Public Class ucDandH_Main
                 ' must type a new amount.
                 If OrderedQty > AvailableQty Then
                     C1TrueDBGridMain(C1TrueDBGridMain.Row, "QtyOrdered") = String.Empty
-                    xy.ShowError("Out of Stock or Low Stock", "Low Stock")
+                    dialogs.ShowError("Out of Stock or Low Stock", "Low Stock")
                     Exit Sub
                 End If
             End If
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
 
     End Sub
@@ -468,7 +468,7 @@ Public Class ucDandH_Main
             End If
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -501,7 +501,7 @@ Public Class ucDandH_Main
                 C1TrueDBGridMain.Rows.Add(dr)
             Next
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
     ''' <summary>
@@ -522,7 +522,7 @@ Public Class ucDandH_Main
             PanelSide.Height = C1DockingTabMain.Height + 20
             PanelSide.Left = Me.Width + 50
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
     Private Sub UserControl11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UserControl11.Click

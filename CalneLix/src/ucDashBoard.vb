@@ -8,7 +8,7 @@ Imports MetroFramework
 
 Public Class ucDashBoard
     Public mainform As MainScreen
-    Dim xy As ErrorMsg = New ErrorMsg
+    Dim dialogs As ErrorMsg = New ErrorMsg
     Private Sub UserControl11_Click(sender As System.Object, e As System.EventArgs) Handles UserControl11.Click
         mainform.returntomain()
 
@@ -32,7 +32,7 @@ Public Class ucDashBoard
             C1DockingTab1.ShowTabs = False
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
 
     End Sub

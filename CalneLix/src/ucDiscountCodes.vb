@@ -1,6 +1,6 @@
 Public Class ucDiscountCodes
     Public mainform As MainScreen
-Dim xy As New ErrorMsg
+Dim dialogs As New ErrorMsg
 
     Public Sub Shown()
         Try
@@ -10,18 +10,18 @@ Dim xy As New ErrorMsg
             ' Runs only when Fill succeeds; mainform must be assigned before Shown is called.
             mainform.closeWaitingForm()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
     Private Sub navDiscountDescription_ButtonClick(ByVal sender As Object, ByVal e As C1.Win.C1InputPanel.InputNavigatorClickEventArgs) Handles navDiscountDescription.ButtonClick
         If e.Button = C1.Win.C1InputPanel.InputNavigatorButton.Delete Then
-            If xy.f("Are you sure you want to delete record", "Delete Record?") = True Then
+            If dialogs.Confirm("Are you sure you want to delete record", "Delete Record?") = True Then
                 ' EndEdit commits the pending panel edit to the row so Update sends it to the
                 ' database.
                 Me.DiscountDescriptionBindingSource.EndEdit()
                 Me.DiscountDescriptionTableAdapter.Update(Me.POSDataSet.DiscountDescription)
-                xy.ShowToast("Updated Successfully", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
+                dialogs.ShowToast("Updated Successfully", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
                 Me.DiscountDescriptionBindingSource.CancelEdit()
                 ' Reloads so the grid and panel show what the database now holds.
                 Me.DiscountDescriptionTableAdapter.Fill(Me.POSDataSet.DiscountDescription)
@@ -32,7 +32,7 @@ Dim xy As New ErrorMsg
 
             Me.DiscountDescriptionBindingSource.EndEdit()
             Me.DiscountDescriptionTableAdapter.Update(Me.POSDataSet.DiscountDescription)
-            xy.ShowToast("Updated Successfully", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
+            dialogs.ShowToast("Updated Successfully", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
             Me.DiscountDescriptionBindingSource.CancelEdit()
             Me.DiscountDescriptionTableAdapter.Fill(Me.POSDataSet.DiscountDescription)
         End If

@@ -7,7 +7,7 @@ Public Class ucElectronicJournal
     ' Set when a register opens the journal over its sale: the back button returns to it.
     Public mainform1 As CalneLix.tallebex.frmInvoiceClassic
     Public mainform_Touch As CalneLix.tallebex.FrmInvoiceTouch
-    Dim xy As New ErrorMsg
+    Dim dialogs As New ErrorMsg
 
     Sub New()
 
@@ -27,7 +27,7 @@ Public Class ucElectronicJournal
             UpdateGrid()
             mainform.closeWaitingForm()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
     ''' <summary>
@@ -44,7 +44,7 @@ Public Class ucElectronicJournal
                 Me.ElectronicJournalBindingSource.Filter = String.Format("CONVERT(InvoiceID, 'System.String') LIKE '%{0}%' OR CompanyName LIKE '%{0}%' OR Name LIKE '%{0}%'", text)
             End If
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 

@@ -4,7 +4,7 @@ Partial Public Class ucInventory
     'Required by the Windows Form Designer
 
     Dim DeparmentName As String = String.Empty
-    Private xy As ErrorMsg = New ErrorMsg()
+    Private dialogs As ErrorMsg = New ErrorMsg()
     Dim str As String = ""
     ''' <summary>
     ''' -1 marks that no grid row is being edited, since grid row indexes start at 0.

@@ -156,7 +156,7 @@ Partial Public Class ucInventory
             ' exception reaches the Catch and is shown as an error.
             BackgroundWorker1.RunWorkerAsync()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -208,7 +208,7 @@ Partial Public Class ucInventory
             End Select
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -227,7 +227,7 @@ Partial Public Class ucInventory
             History = True
             BackgroundWorker1.RunWorkerAsync()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -241,7 +241,7 @@ Partial Public Class ucInventory
             History = True
             BackgroundWorker1.RunWorkerAsync()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -255,7 +255,7 @@ Partial Public Class ucInventory
             History = True
             BackgroundWorker1.RunWorkerAsync()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -270,7 +270,7 @@ Partial Public Class ucInventory
             History = True
             BackgroundWorker1.RunWorkerAsync()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -285,7 +285,7 @@ Partial Public Class ucInventory
             History = True
             BackgroundWorker1.RunWorkerAsync()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -299,7 +299,7 @@ Partial Public Class ucInventory
             History = True
             BackgroundWorker1.RunWorkerAsync()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -313,7 +313,7 @@ Partial Public Class ucInventory
             History = True
             BackgroundWorker1.RunWorkerAsync()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -332,7 +332,7 @@ Partial Public Class ucInventory
             ' A report cannot be reloaded while it is still rendering, so the request is refused
             ' until rendering ends.
             If C1Report1.IsBusy = True Then
-                xy.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
+                dialogs.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
                 Exit Sub
             End If
             Dim reportfilter As String
@@ -366,7 +366,7 @@ Partial Public Class ucInventory
             Me.C1PrintPreviewControl1.Invoke(mydelegate, C1Report1)
             mainform.closeWaitingForm()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
 
     End Sub
@@ -387,7 +387,7 @@ Partial Public Class ucInventory
     Private Sub rbtnPreviewPrint_Click(sender As System.Object, e As System.EventArgs) Handles rbtnPreviewPrint.Click
         ' Printing is refused while the report is rendering.
         If C1Report1.IsBusy = True Then
-            xy.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
+            dialogs.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
             Exit Sub
         End If
         C1Report1.Print()
@@ -395,7 +395,7 @@ Partial Public Class ucInventory
 
     Private Sub rbtnPagePortrait2_Click(sender As System.Object, e As System.EventArgs) Handles rbtnPagePortrait2.Click
         If C1Report1.IsBusy = True Then
-            xy.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
+            dialogs.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
             Exit Sub
         End If
 
@@ -409,7 +409,7 @@ Partial Public Class ucInventory
 
     Private Sub rbtnPageLandscape2_Click(sender As System.Object, e As System.EventArgs) Handles rbtnPageLandscape2.Click
         If C1Report1.IsBusy = True Then
-            xy.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
+            dialogs.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
             Exit Sub
         End If
         C1Report1.Layout.Orientation = OrientationEnum.Landscape

@@ -61,7 +61,7 @@ Partial Public Class ucInventory
         Catch ex As Exception
             ' Shows the inner exception when there is one, else the exception itself. ToString
             ' includes the stack trace.
-            xy.ShowError(If(ex.InnerException, ex).ToString, "Error1")
+            dialogs.ShowError(If(ex.InnerException, ex).ToString, "Error1")
         End Try
 
     End Sub
@@ -109,7 +109,7 @@ Partial Public Class ucInventory
             BackgroundWorker1.RunWorkerAsync()
 
         Catch mess As Exception
-            xy.ShowError(mess.Message, "Software Error")
+            dialogs.ShowError(mess.Message, "Software Error")
         End Try
     End Sub
     ''' <summary>
@@ -185,7 +185,7 @@ Partial Public Class ucInventory
             End If
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -220,7 +220,7 @@ Partial Public Class ucInventory
             frm = Nothing
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -261,7 +261,7 @@ Partial Public Class ucInventory
             InventoryTableAdapter.FillNoImage(Me.POSDataSet.Inventory)
             mainform.closeWaitingForm()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -272,7 +272,7 @@ Partial Public Class ucInventory
             InventoryTableAdapter.FillNoImage(Me.POSDataSet.Inventory)
             mainform.closeWaitingForm()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -299,7 +299,7 @@ Partial Public Class ucInventory
             e.Handled = True
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 

@@ -78,11 +78,11 @@ Partial Public Class ucInventory
     End Function
 
     Private Sub ShowError(ByVal msg As String, ByVal header As String)
-        xy.ShowError(msg, header)
+        dialogs.ShowError(msg, header)
     End Sub
 
     Private Sub ShowToast(ByVal t_message As String, ByVal p_form As Control, ByVal t_location As eToastPosition)
-        xy.ShowToast(t_message, p_form, t_location)
+        dialogs.ShowToast(t_message, p_form, t_location)
     End Sub
 
     Private Sub txtWildCard_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtWildCard.TextChanged
@@ -123,7 +123,7 @@ Partial Public Class ucInventory
                 DepartmentTableAdapter.Fill(Me.POSDataSet.Department)
             End If
             If msg = "NavDel" Then
-                If xy.f("Are you sure you want to delete this item?", "Delete") Then
+                If dialogs.Confirm("Are you sure you want to delete this item?", "Delete") Then
                     ' RemoveCurrent only marks the row deleted in the dataset. The delete reaches
                     ' the database on the Update two lines down.
                     DepartmentBindingSource.RemoveCurrent()
@@ -163,7 +163,7 @@ Partial Public Class ucInventory
                 ItemMessagesTableAdapter.Fill(Me.POSDataSet.ItemMessages)
             End If
             If msg = "NavDel" Then
-                If xy.f("Are you sure you want to delete this item?", "Delete") Then
+                If dialogs.Confirm("Are you sure you want to delete this item?", "Delete") Then
                     ItemMessagesBindingSource.RemoveCurrent()
                     ItemMessagesBindingSource.EndEdit()
                     ItemMessagesTableAdapter.Update(Me.POSDataSet.ItemMessages)
@@ -199,7 +199,7 @@ Partial Public Class ucInventory
                 PriceGroupTableAdapter.Fill(Me.POSDataSet.PriceGroup)
             End If
             If msg = "NavDel" Then
-                If xy.f("Are you sure you want to delete this item?", "Delete") Then
+                If dialogs.Confirm("Are you sure you want to delete this item?", "Delete") Then
                     PriceGroupBindingSource.RemoveCurrent()
                     PriceGroupBindingSource.EndEdit()
                     PriceGroupTableAdapter.Update(Me.POSDataSet.PriceGroup)
@@ -235,7 +235,7 @@ Partial Public Class ucInventory
                 MixandMatchTableAdapter.Fill(Me.POSDataSet.MixandMatch)
             End If
             If msg = "NavDel" Then
-                If xy.f("Are you sure you want to delete this item?", "Delete") Then
+                If dialogs.Confirm("Are you sure you want to delete this item?", "Delete") Then
                     MixandMatchBindingSource.RemoveCurrent()
                     MixandMatchBindingSource.EndEdit()
                     MixandMatchTableAdapter.Update(Me.POSDataSet.MixandMatch)
@@ -271,7 +271,7 @@ Partial Public Class ucInventory
                 CategoryTableAdapter.Fill(Me.POSDataSet.Category)
             End If
             If msg = "NavDel" Then
-                If xy.f("Are you sure you want to delete this item?", "Delete") Then
+                If dialogs.Confirm("Are you sure you want to delete this item?", "Delete") Then
                     CategoryBindingSource.RemoveCurrent()
                     CategoryBindingSource.EndEdit()
                     CategoryTableAdapter.Update(Me.POSDataSet.Category)
@@ -307,7 +307,7 @@ Partial Public Class ucInventory
                 ReturnCodeTableAdapter.Fill(Me.POSDataSet.ReturnCode)
             End If
             If msg = "NavDel" Then
-                If xy.f("Are you sure you want to delete this item?", "Delete") Then
+                If dialogs.Confirm("Are you sure you want to delete this item?", "Delete") Then
                     ReturnCodeBindingSource.RemoveCurrent()
                     ReturnCodeBindingSource.EndEdit()
                     ReturnCodeTableAdapter.Update(Me.POSDataSet.ReturnCode)

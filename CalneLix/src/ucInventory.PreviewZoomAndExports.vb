@@ -90,7 +90,7 @@ Partial Public Class ucInventory
     Private Sub rbtnZoom101_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtnZoom101.Click
         Try
             If C1Report1.IsBusy = True Then
-                xy.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
+                dialogs.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
                 Exit Sub
             End If
             ' A ZoomFactor of 0.1 is 10 percent of the page's actual size. 1 is actual size, and 5
@@ -113,7 +113,7 @@ Partial Public Class ucInventory
             rbtnZoom2001.Pressed = False
             rbtnZoom5001.Pressed = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -123,7 +123,7 @@ Partial Public Class ucInventory
     Private Sub rbtnZoom251_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtnZoom251.Click
         Try
             If C1Report1.IsBusy = True Then
-                xy.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
+                dialogs.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
                 Exit Sub
             End If
             C1PrintPreviewControl1.PreviewPane.ZoomFactor = 0.25
@@ -138,7 +138,7 @@ Partial Public Class ucInventory
             rbtnZoom2001.Pressed = False
             rbtnZoom5001.Pressed = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -148,7 +148,7 @@ Partial Public Class ucInventory
     Private Sub rbtnZoom501_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtnZoom501.Click
         Try
             If C1Report1.IsBusy = True Then
-                xy.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
+                dialogs.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
                 Exit Sub
             End If
             C1PrintPreviewControl1.PreviewPane.ZoomFactor = 0.5
@@ -163,7 +163,7 @@ Partial Public Class ucInventory
             rbtnZoom2001.Pressed = False
             rbtnZoom5001.Pressed = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -173,7 +173,7 @@ Partial Public Class ucInventory
     Private Sub rbtnZoom751_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtnZoom751.Click
         Try
             If C1Report1.IsBusy = True Then
-                xy.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
+                dialogs.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
                 Exit Sub
             End If
             C1PrintPreviewControl1.PreviewPane.ZoomFactor = 0.75
@@ -188,7 +188,7 @@ Partial Public Class ucInventory
             rbtnZoom2001.Pressed = False
             rbtnZoom5001.Pressed = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -198,7 +198,7 @@ Partial Public Class ucInventory
     Private Sub rbtnZoom1001_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtnZoom1001.Click
         Try
             If C1Report1.IsBusy = True Then
-                xy.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
+                dialogs.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
                 Exit Sub
             End If
             C1PrintPreviewControl1.PreviewPane.ZoomFactor = 1
@@ -213,7 +213,7 @@ Partial Public Class ucInventory
             rbtnZoom2001.Pressed = False
             rbtnZoom5001.Pressed = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -223,7 +223,7 @@ Partial Public Class ucInventory
     Private Sub rbtnZoom1251_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtnZoom1251.Click
         Try
             If C1Report1.IsBusy = True Then
-                xy.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
+                dialogs.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
                 Exit Sub
             End If
             C1PrintPreviewControl1.PreviewPane.ZoomFactor = 1.25
@@ -238,7 +238,7 @@ Partial Public Class ucInventory
             rbtnZoom2001.Pressed = False
             rbtnZoom5001.Pressed = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -248,7 +248,7 @@ Partial Public Class ucInventory
     Private Sub rbtnZoom1501_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtnZoom1501.Click
         Try
             If C1Report1.IsBusy = True Then
-                xy.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
+                dialogs.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
                 Exit Sub
             End If
             C1PrintPreviewControl1.PreviewPane.ZoomFactor = 1.5
@@ -263,7 +263,7 @@ Partial Public Class ucInventory
             rbtnZoom2001.Pressed = False
             rbtnZoom5001.Pressed = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -273,7 +273,7 @@ Partial Public Class ucInventory
     Private Sub rbtnZoom2001_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtnZoom2001.Click
         Try
             If C1Report1.IsBusy = True Then
-                xy.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
+                dialogs.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
                 Exit Sub
             End If
             C1PrintPreviewControl1.PreviewPane.ZoomFactor = 2
@@ -288,7 +288,7 @@ Partial Public Class ucInventory
             rbtnZoom1501.Pressed = False
             rbtnZoom5001.Pressed = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -298,7 +298,7 @@ Partial Public Class ucInventory
     Private Sub rbtnZoom5001_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtnZoom5001.Click
         Try
             If C1Report1.IsBusy = True Then
-                xy.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
+                dialogs.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
                 Exit Sub
             End If
             C1PrintPreviewControl1.PreviewPane.ZoomFactor = 5
@@ -313,7 +313,7 @@ Partial Public Class ucInventory
             rbtnZoom1501.Pressed = False
             rbtnZoom2001.Pressed = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 

@@ -32,7 +32,7 @@ Partial Public Class ucInventory
             txtStockfinder.Focus()
         Else
 
-            xy.ShowError("Item Not Found", "Stock Level")
+            dialogs.ShowError("Item Not Found", "Stock Level")
             txtStockfinder.Focus()
 
         End If
@@ -52,13 +52,13 @@ Partial Public Class ucInventory
                 txtAmountQPC.Focus()
             Else
 
-                xy.ShowError("Item Not Found", "Quick Price Change")
+                dialogs.ShowError("Item Not Found", "Quick Price Change")
                 txtUPCQPC.Text = String.Empty
                 txtUPCQPC.Focus()
             End If
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -139,7 +139,7 @@ Partial Public Class ucInventory
             End If
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -150,7 +150,7 @@ Partial Public Class ucInventory
             ' handler.
             e.Handled = True
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -245,7 +245,7 @@ Partial Public Class ucInventory
             Dim table As DataTable = tallebex.dbConnection.GetInventoryItemDetails(mUPC)
 
             If table.Rows.Count > 0 Then
-                xy.ShowError("Item already exists with this UPC Code", "Quick Add Item")
+                dialogs.ShowError("Item already exists with this UPC Code", "Quick Add Item")
                 txtUPCQA.Text = ""
                 txtUPCQA.Focus()
                 ' Unchecking raises CheckedChanged, which cancels the new row and locks the
@@ -255,7 +255,7 @@ Partial Public Class ucInventory
             End If
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -272,7 +272,7 @@ Partial Public Class ucInventory
             If chkAddQuickitem.Checked = True Then
                 QuickItemAddBindingSource.EndEdit()
                 QuickItemAddTableAdapter.Update(Me.POSDataSet.QuickItemAdd)
-                xy.ShowError("Item " & txtDescriptionQA.Text, "Quick Add Item")
+                dialogs.ShowError("Item " & txtDescriptionQA.Text, "Quick Add Item")
                 DisableQA()
                 InventoryBindingSource.EndEdit()
                 InventoryTableAdapter.Update(Me.POSDataSet.Inventory)
@@ -283,7 +283,7 @@ Partial Public Class ucInventory
 
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 

@@ -9,7 +9,7 @@ Public Class ucLogIn
     Public UserNumber As String
     Public UserName As String
 
-    Dim xy As ErrorMsg = New ErrorMsg
+    Dim dialogs As ErrorMsg = New ErrorMsg
     Public Event MyKeyDownEvent(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
 
     Dim StrUser As String
@@ -94,7 +94,7 @@ Public Class ucLogIn
             End If
             Me.Refresh()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
         Try
             Me.Refresh()
@@ -104,7 +104,7 @@ Public Class ucLogIn
             TileControl1.Focus()
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
 
     End Sub
@@ -124,7 +124,7 @@ Public Class ucLogIn
     End Sub
     Private Sub TileitemClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.TileItemEventArgs)
         If e.Item.Tag.ToString = "Exit" Then
-            If xy.f("Are you sure you want to exit the software?", "Exit software") Then
+            If dialogs.Confirm("Are you sure you want to exit the software?", "Exit software") Then
                 If My.Settings.RegisterSetupUseDualMonitor = True Then
                     DualScreen.Class1.close()
                 End If
@@ -280,7 +280,7 @@ Public Class ucLogIn
                 PanelSignIn.Left -= 40
             End If
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -305,7 +305,7 @@ Public Class ucLogIn
                 PanelSignIn.Left += 40
             End If
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
     Private Sub cmdSignInBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSignInBack.Click
@@ -346,7 +346,7 @@ Public Class ucLogIn
             Dim userhash As String = tallebex.dbConnection.GetHashedPassword(userid)
             If Not tallebex.Cryptography.VerifyHash(txtPassword.Text.Trim, "MD5", userhash) Then
                 If My.Settings.Offline Then
-                    xy.ShowToast("Invalid Password Please Try Again.....", Me, CType(4, DevComponents.DotNetBar.eToastPosition))
+                    dialogs.ShowToast("Invalid Password Please Try Again.....", Me, CType(4, DevComponents.DotNetBar.eToastPosition))
 
                     txtPassword.Text = ""
                     Exit Sub
@@ -513,12 +513,12 @@ Public Class ucLogIn
             End If
             tallebex.dbConnection.Audit(id, id, "Logged In Failed", CInt("0"))
 
-            xy.ShowToast("Invalid Password Please Try Again.....", Me, CType(4, DevComponents.DotNetBar.eToastPosition))
+            dialogs.ShowToast("Invalid Password Please Try Again.....", Me, CType(4, DevComponents.DotNetBar.eToastPosition))
             txtPassword.Text = ""
 
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
 
 
@@ -567,7 +567,7 @@ Public Class ucLogIn
             OPOSDual.Close()
             My.Settings.Save()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
 
     End Sub

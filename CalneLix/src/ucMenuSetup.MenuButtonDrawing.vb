@@ -49,7 +49,7 @@ Partial Public Class ucMenuSetup
             Call mainform.closeWaitingForm()
 
         Catch ex As Exception
-            xy.ShowError(ex.Message(), "Software Error")
+            dialogs.ShowError(ex.Message(), "Software Error")
         End Try
     End Sub
 
@@ -87,7 +87,7 @@ Partial Public Class ucMenuSetup
         My.Settings.TouchServe_Setup_PageRow = txtPageRow.Text
         My.Settings.TouchServe_Setup_PageColumn = txtPageColumn.Text
         My.Settings.Save()
-        xy.ShowToast("Touch Serve Settings Updated", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
+        dialogs.ShowToast("Touch Serve Settings Updated", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
 
         'FOR PAGE BUTTONS
         Call mainform.ShowWaitingForm()
@@ -166,7 +166,7 @@ Partial Public Class ucMenuSetup
             Me.Panel1.BringToFront()
 
         Catch ex As Exception
-            xy.ShowError(ex.Message(), "Software Error")
+            dialogs.ShowError(ex.Message(), "Software Error")
         End Try
     End Sub
 

@@ -78,7 +78,7 @@ Partial Public Class ucMenuSetup
             LoadButtonFromDB(MenuId, Header)
             C1DockingTabSubMewnuSetup.Show()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 

@@ -84,7 +84,7 @@ Partial Public Class ucMenuSetup
     ''' img, ImagePath, cb1 and FirstPage start as Nothing until code assigns them.
     ''' </summary>
     Dim img As Image
-    Dim xy As New ErrorMsg
+    Dim dialogs As New ErrorMsg
     Dim mtroPanel As New List(Of MetroTilePanel)
     Dim mtroGroup1 As New List(Of ItemContainer)
     Private FirstPage As String

@@ -1,6 +1,6 @@
 Public Class ucMessaging
     Public mainform As MainScreen
-    Dim xy As New ErrorMsg
+    Dim dialogs As New ErrorMsg
     ''' <summary>
     ''' mainform must be assigned before this runs. The wait form closes only after both tables
     ''' load; any exception skips that and shows the error.
@@ -15,7 +15,7 @@ Public Class ucMessaging
             mainform.closeWaitingForm()
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
 
         End Try
     End Sub
@@ -44,7 +44,7 @@ Public Class ucMessaging
             Me.TerminalTableAdapter.Fill(Me.POSDataSet.Terminal)
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
 
         End Try
     End Sub
@@ -54,7 +54,7 @@ Public Class ucMessaging
         Dim st As String = Me.C1TrueDBGrid1(Me.C1TrueDBGrid1.RowBookmark(Me.C1TrueDBGrid1.Row), "ID").ToString()
         Call tallebex.dbConnection.DeleteTerminalMessage1(st)
         Me.TerminalMessageTableAdapter.Fill(Me.POSDataSet.TerminalMessage)
-        xy.ShowToast("Record Updated", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
+        dialogs.ShowToast("Record Updated", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
     End Sub
 
     Private Sub UserControl11_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles UserControl11.Click

@@ -75,7 +75,7 @@ Partial Public Class ucPurchaseOrder
     Public Ereceiveid As String
     Public ECost As Double = 0.0
     Public Etax As Double = 0.0
-    Dim xy As New ErrorMsg
+    Dim dialogs As New ErrorMsg
     Private mydelegate As printreport1
 #End Region
 

@@ -286,11 +286,11 @@ Partial Public Class ucReceiving
     Public Delegate Sub printreport1(ByVal c1report As C1.C1Report.C1Report)
 
     Private Sub ShowError(ByVal ErrorMessage As String, ByVal header As String)
-        xy.ShowError(ErrorMessage, header)
+        dialogs.ShowError(ErrorMessage, header)
     End Sub
 
     Private Function ErrorMsg(ByVal msg As String, ByVal header As String) As Boolean
-        Return xy.f(msg, header)
+        Return dialogs.Confirm(msg, header)
     End Function
 
     ''' <summary>

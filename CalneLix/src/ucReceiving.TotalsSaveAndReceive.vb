@@ -122,7 +122,7 @@ Partial Public Class ucReceiving
             txtQty11.Text = Qty
 
         Catch Ex As Exception
-            xy.ShowError(Ex.Message, "Software Error")
+            dialogs.ShowError(Ex.Message, "Software Error")
         End Try
 
     End Sub
@@ -133,13 +133,13 @@ Partial Public Class ucReceiving
             'Check grid for rows
             If C1FlexGrid2.Rows.Count = 1 Then
                 MessageBox.Show("No Item Selected")
-                xy.ShowError("No Item selected", "Software Error")
+                dialogs.ShowError("No Item selected", "Software Error")
                 Exit Sub
             End If
             'Check mandatory fields
             If cmboVendor.Text = String.Empty Or C1DateEdit1.Text = String.Empty Then
 
-                xy.ShowError("Vendor or Date missing", "Software Error")
+                dialogs.ShowError("Vendor or Date missing", "Software Error")
                 Exit Sub
 
             End If
@@ -170,7 +170,7 @@ Partial Public Class ucReceiving
 
             showreport(txtIDReceived.Text)
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
 
         End Try
     End Sub
@@ -185,7 +185,7 @@ Partial Public Class ucReceiving
             End If
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
 
     End Sub
@@ -195,7 +195,7 @@ Partial Public Class ucReceiving
 
             If cmboVendor.Text = String.Empty Or C1DateEdit1.Text = String.Empty Then
 
-                xy.ShowError("Vendor or Date missing", "Software Error")
+                dialogs.ShowError("Vendor or Date missing", "Software Error")
                 Exit Sub
 
             End If
@@ -230,7 +230,7 @@ Partial Public Class ucReceiving
                 tallebex.dbConnection.UpdateOnHand(ItemCode, QTY)
                 tallebex.dbConnection.UpdateCostAndPrice(ItemCode, Cost, Cost2, Price, AvgCost)
             Next
-            xy.ShowToast("Order Saved", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
+            dialogs.ShowToast("Order Saved", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
             If PO = True Then
                 tallebex.dbConnection.UpdatePOReceived(POInvoiceID)
 
@@ -239,7 +239,7 @@ Partial Public Class ucReceiving
             showreport(txtIDReceived.Text)
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
 
         End Try
     End Sub
@@ -451,7 +451,7 @@ Partial Public Class ucReceiving
             ' select active sheet
             _tab.SelectedIndex = _book.Sheets.SelectedIndex
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
 
     End Sub

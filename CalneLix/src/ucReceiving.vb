@@ -123,7 +123,7 @@ Partial Public Class ucReceiving
     ''' behaviour that depends on it.
     ''' </summary>
     Public ReturnToMain As Boolean = True
-    Dim xy As New ErrorMsg
+    Dim dialogs As New ErrorMsg
     Dim bypass As Boolean = False
     Dim CaseSku As Boolean = False
     ''' <summary>

@@ -2,13 +2,13 @@ Imports CalneLix.POSDataSet
 Imports System.Data.SqlClient
 Public Class ucSecurityLevels
     Public mainform As MainScreen
-    Dim xy As New ErrorMsg
+    Dim dialogs As New ErrorMsg
     Public Sub Shown()
         Try
             Me.SecurityLevelsTableAdapter.Fill(Me.POSDataSet.SecurityLevels)
             mainform.closeWaitingForm()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -22,6 +22,6 @@ Public Class ucSecurityLevels
         Me.SecurityLevelsTableAdapter.Update(Me.POSDataSet.SecurityLevels)
         ' ClearBeforeFill is True, so the table is rebuilt from the database after saving.
         Me.SecurityLevelsTableAdapter.Fill(Me.POSDataSet.SecurityLevels)
-        xy.ShowToast("Record Updated", Me, CType(4, DevComponents.DotNetBar.eToastPosition))
+        dialogs.ShowToast("Record Updated", Me, CType(4, DevComponents.DotNetBar.eToastPosition))
     End Sub
 End Class

@@ -34,7 +34,7 @@ Partial Public Class ucServiceDept
     Private Sub cmdUpdateDiag1_Click(sender As System.Object, e As System.EventArgs) Handles cmdUpdateDiag1.Click
         ' lblServiceID is the only record of the selected ticket, so empty means none was picked.
         If lblServiceID.Text = String.Empty Then
-            xy.ShowError("You must select a Service Ticket", "DraleVik")
+            dialogs.ShowError("You must select a Service Ticket", "DraleVik")
             Exit Sub
         End If
 
@@ -57,13 +57,13 @@ Partial Public Class ucServiceDept
 
         ' Choosing an invoice jumps to the invoice page and skips both the print offer and the
         ' logon prompt.
-        If xy.f("Would you Like to create an Invoice?", "DraleVik") Then
+        If dialogs.Confirm("Would you Like to create an Invoice?", "DraleVik") Then
             RibbonTab3.Selected = True
             ' The handler is called directly so the invoice page and its grids load now.
             RibbonTab3_Select_1(sender, e)
 
         Else
-            If xy.f("Would you Like to Print Service Order?", "DraleVik") Then
+            If dialogs.Confirm("Would you Like to Print Service Order?", "DraleVik") Then
 
                 PrintSO()
                 blnSkip = True
@@ -226,7 +226,7 @@ Partial Public Class ucServiceDept
     Private Sub cmdPrint17_Click(sender As System.Object, e As System.EventArgs) Handles cmdPrint17.Click
 
         If lblServiceID.Text = String.Empty Then
-            xy.ShowError("No Service Order Selected", "DraleVik")
+            dialogs.ShowError("No Service Order Selected", "DraleVik")
             Exit Sub
         End If
 
@@ -250,7 +250,7 @@ Partial Public Class ucServiceDept
 
     Private Sub cmddltDiag_Click(sender As System.Object, e As System.EventArgs)
 
-        If xy.f("Are you sure you want to delete this item", "Delete Diagnosis") = True Then
+        If dialogs.Confirm("Are you sure you want to delete this item", "Delete Diagnosis") = True Then
             dbConnection.DeleteDiag(C1TrueDBGrid2.Item(C1TrueDBGrid2.RowBookmark(C1TrueDBGrid2.Row), "ID").ToString)
         End If
     End Sub
@@ -331,14 +331,14 @@ Partial Public Class ucServiceDept
     End Sub
     Private Sub cmdDeleteDiag_Click(sender As System.Object, e As System.EventArgs) Handles cmdDeleteDiag.Click
         Try
-            If xy.f("Are you sure you want to delete this item", "Delete Diagnosis") = True Then
+            If dialogs.Confirm("Are you sure you want to delete this item", "Delete Diagnosis") = True Then
                 dbConnection.DeleteDiag(C1TrueDBGrid2.Item(C1TrueDBGrid2.RowBookmark(C1TrueDBGrid2.Row), "ID").ToString)
                 ' Reloads the diagnoses for the ticket so the deleted row disappears.
                 ServiceDeptDiagnosticTableAdapter.Fill(POSDataSet.ServiceDeptDiagnostic, lblServiceID.Text.ToString.Trim)
             End If
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
     Private Sub RibbonTab1_Select_1(sender As System.Object, e As System.EventArgs) Handles RibbonTab1.Select
@@ -403,11 +403,11 @@ Partial Public Class ucServiceDept
 
         ' "Select Item..." is the combo's prompt text and is rejected like an empty choice.
         If ComboBox1.Text = "Select Item..." Then
-            xy.ShowError("Please select item", "Software Error")
+            dialogs.ShowError("Please select item", "Software Error")
             Exit Sub
         End If
         If ComboBox1.Text = "" Then
-            xy.ShowError("Please select item", "Software Error")
+            dialogs.ShowError("Please select item", "Software Error")
             Exit Sub
         End If
 
@@ -498,7 +498,7 @@ Partial Public Class ucServiceDept
             txtADDPhone.Text = ""
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
 
     End Sub
@@ -517,11 +517,11 @@ Partial Public Class ucServiceDept
                 End If
             End If
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
     Private Sub cmdcompleteticket_Click(sender As System.Object, e As System.EventArgs) Handles cmdcompleteticket.Click
-        If xy.f("Set service order as complete?", "Completed") = True Then
+        If dialogs.Confirm("Set service order as complete?", "Completed") = True Then
             ' Acts on the highlighted row of the open-ticket grid, not on lblServiceID.
             dbConnection.UpdateSO(C1TrueDBGrid1.Item(C1TrueDBGrid1.RowBookmark(C1TrueDBGrid1.Row), "ID").ToString)
 
@@ -613,7 +613,7 @@ Partial Public Class ucServiceDept
     End Sub
 
     Private Sub cmdUnSave_Click(sender As System.Object, e As System.EventArgs) Handles cmdUnSave.Click
-        If xy.f("Convert Ticket Back to Pending?", "Convert Ticket") = True Then
+        If dialogs.Confirm("Convert Ticket Back to Pending?", "Convert Ticket") = True Then
             ' Acts on the highlighted row of the completed-ticket grid, not on lblServiceID.
             dbConnection.UpdateSOPending(C1TrueDBGrid8.Item(C1TrueDBGrid8.RowBookmark(C1TrueDBGrid8.Row), "ID").ToString)
             ServiceDeptTableAdapter.Fill(POSDataSet.ServiceDept)

@@ -22,7 +22,7 @@ Partial Public Class ucServiceDept
         Try
             BackgroundWorker1.RunWorkerAsync()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -108,7 +108,7 @@ Partial Public Class ucServiceDept
     Private Sub cmdSaveServiceTicket_Click(sender As System.Object, e As System.EventArgs) Handles cmdSaveServiceTicket.Click
         Try
             If txtCustID.Text.Trim = String.Empty Then
-                xy.ShowError("You must select a Customer", "DraleVik")
+                dialogs.ShowError("You must select a Customer", "DraleVik")
                 Exit Sub
             End If
             Dim strSQL As String = "INSERT INTO ServiceDept (Closed, Completed, CreatedDate, CustID, UserID, DeleteFiles, PowerSupply, Warranty, AntiVirus, Operational, SoftwareError, Conflicts, BackupFiles, CustomerRepaired, Password1, Password2, SystemMake, SystemModel, SystemSerialTag, TicketNotes, PickUpDate) " & _
@@ -128,11 +128,11 @@ Partial Public Class ucServiceDept
             lblCustomerName.Text = txtCustName.Text.Trim
             lblCustPhone.Text = txtCustPhone.Text.Trim
             ServiceDeptTableAdapter.Fill(POSDataSet.ServiceDept)
-            If xy.f("Would you Like to Print Service Order?", "DraleVik") Then
+            If dialogs.Confirm("Would you Like to Print Service Order?", "DraleVik") Then
                 PrintSO()
             End If
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -147,7 +147,7 @@ Partial Public Class ucServiceDept
 
     Private Sub cmdCreateChecklst_Click(sender As System.Object, e As System.EventArgs) Handles cmdCreateChecklst.Click
         If lblServiceID.Text = String.Empty Then
-            xy.ShowError("You must select a Service Ticket", "DraleVik")
+            dialogs.ShowError("You must select a Service Ticket", "DraleVik")
             Exit Sub
         End If
         Dim row As DataRowView = CType(ServiceDeptCheckListBindingSource.AddNew(), DataRowView)
@@ -164,7 +164,7 @@ Partial Public Class ucServiceDept
             SqlHelper.ExecuteNonQuery(My.Settings.POSConnectionString, CommandType.Text, "UPDATE ServiceDept SET Closed = 1 WHERE ID = @ID", New SqlParameter("@ID", CInt(lblServiceID.Text.Trim)))
             ServiceDeptTableAdapter.Fill(POSDataSet.ServiceDept)
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -181,7 +181,7 @@ Partial Public Class ucServiceDept
         Dim r As Integer = gridInvoiceEntry.Row
         Dim item As InvoiceItem = dbConnection.GetInvoiceItem(Convert.ToString(gridInvoiceEntry(r, "UPCCode")).Trim, "Price")
         If item Is Nothing Then
-            xy.ShowError("Item not found", "DraleVik")
+            dialogs.ShowError("Item not found", "DraleVik")
             Exit Sub
         End If
         gridInvoiceEntry(r, "Description") = item.description
@@ -196,7 +196,7 @@ Partial Public Class ucServiceDept
     Private Sub cmdSaveInvoice1_Click(sender As System.Object, e As System.EventArgs) Handles cmdSaveInvoice1.Click
         Try
             If lblServiceID.Text = String.Empty Then
-                xy.ShowError("You must select a Service Ticket", "DraleVik")
+                dialogs.ShowError("You must select a Service Ticket", "DraleVik")
                 Exit Sub
             End If
             Dim total As Double = 0
@@ -219,7 +219,7 @@ Partial Public Class ucServiceDept
             gridInvoiceEntry.SetDataBinding()
             updateinvoicegrids()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 

@@ -90,7 +90,7 @@ Partial Public Class ucServiceDept
     ''' <summary>
     ''' Dim at class level declares a Private field.
     ''' </summary>
-    Dim xy As New ErrorMsg
+    Dim dialogs As New ErrorMsg
     ''' <summary>
     ''' Public so other screens can set it. It is Nothing until assigned, not an empty string, so
     ''' emptiness checks must cover both.

@@ -16,7 +16,7 @@ Partial Public Class ucShelfLabels
             mainform.closeWaitingForm()
             txtUPC.Focus()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -56,7 +56,7 @@ Partial Public Class ucShelfLabels
             txtUPC.Focus()
             str = ""
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -100,7 +100,7 @@ Partial Public Class ucShelfLabels
                 txtUPC.Focus()
             End If
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -139,7 +139,7 @@ Partial Public Class ucShelfLabels
                 C1FlexGrid1.Visible = False
             End If
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -208,7 +208,7 @@ Partial Public Class ucShelfLabels
                 txtPrice.Text = str.Substring(0, str.Length - 2) & "." & str.Substring(str.Length - 2)
             End If
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -220,7 +220,7 @@ Partial Public Class ucShelfLabels
         Try
             e.Handled = True
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -276,7 +276,7 @@ Partial Public Class ucShelfLabels
     Private Sub cmdprintselected_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdprintselected.Click
         Try
             If C1DropDownControl1.Text = String.Empty Then
-                xy.ShowError("You must select a template", "Template missing")
+                dialogs.ShowError("You must select a template", "Template missing")
                 Exit Sub
             End If
             Dim bind_src As BindingSource = CType(C1List1.DataSource, BindingSource)
@@ -295,7 +295,7 @@ Partial Public Class ucShelfLabels
             C1Report1.Load(System.Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\DraleVik Corp\Reports\Labels.xml", C1DropDownControl1.Text)
             C1Report1.DataSource.ConnectionString = ConnectionString.GetConnectionStringreport()
             If C1Report1.IsBusy Then
-                xy.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
+                dialogs.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
                 Exit Sub
             End If
             mainform.ShowWaitingForm()
@@ -311,7 +311,7 @@ Partial Public Class ucShelfLabels
                 dbConnection.UpdateLabels(l_id, 0)
             Next
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -354,7 +354,7 @@ Partial Public Class ucShelfLabels
                 txtDescription.Focus()
             End If
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 

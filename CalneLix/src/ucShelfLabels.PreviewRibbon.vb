@@ -19,7 +19,7 @@ Partial Public Class ucShelfLabels
         ' Printing is refused while C1Report1 is still rendering. The user gets a message and
         ' nothing is sent to the printer.
         If C1Report1.IsBusy Then
-            xy.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
+            dialogs.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
             Exit Sub
         End If
         C1Report1.Print()
@@ -30,7 +30,7 @@ Partial Public Class ucShelfLabels
         ' The orientation is left unchanged while rendering is in progress. Only the message is
         ' shown.
         If C1Report1.IsBusy Then
-            xy.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
+            dialogs.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
             Exit Sub
         End If
         C1Report1.Layout.Orientation = OrientationEnum.Portrait
@@ -45,7 +45,7 @@ Partial Public Class ucShelfLabels
 
     Private Sub rbtnPageLandscape2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbtnPageLandscape2.Click
         If C1Report1.IsBusy Then
-            xy.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
+            dialogs.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
             Exit Sub
         End If
         C1Report1.Layout.Orientation = OrientationEnum.Landscape
@@ -144,7 +144,7 @@ Partial Public Class ucShelfLabels
         ' as a message. Without the Try, an error would escape the click handler.
         Try
             If C1Report1.IsBusy Then
-                xy.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
+                dialogs.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
                 Exit Sub
             End If
             ' ZoomFactor is a fraction of actual size, so 0.1 shows pages at 10%. The mode is then
@@ -162,14 +162,14 @@ Partial Public Class ucShelfLabels
             rbtnZoom2001.Pressed = False
             rbtnZoom5001.Pressed = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
     Private Sub rbtnZoom251_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbtnZoom251.Click
         Try
             If C1Report1.IsBusy Then
-                xy.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
+                dialogs.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
                 Exit Sub
             End If
             ' 0.25 shows pages at 25% of actual size.
@@ -184,14 +184,14 @@ Partial Public Class ucShelfLabels
             rbtnZoom2001.Pressed = False
             rbtnZoom5001.Pressed = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
     Private Sub rbtnZoom501_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbtnZoom501.Click
         Try
             If C1Report1.IsBusy Then
-                xy.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
+                dialogs.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
                 Exit Sub
             End If
             ' 0.5 shows pages at half size.
@@ -206,14 +206,14 @@ Partial Public Class ucShelfLabels
             rbtnZoom2001.Pressed = False
             rbtnZoom5001.Pressed = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
     Private Sub rbtnZoom751_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbtnZoom751.Click
         Try
             If C1Report1.IsBusy Then
-                xy.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
+                dialogs.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
                 Exit Sub
             End If
             ' 0.75 shows pages at 75%.
@@ -228,14 +228,14 @@ Partial Public Class ucShelfLabels
             rbtnZoom2001.Pressed = False
             rbtnZoom5001.Pressed = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
     Private Sub rbtnZoom1001_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbtnZoom1001.Click
         Try
             If C1Report1.IsBusy Then
-                xy.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
+                dialogs.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
                 Exit Sub
             End If
             ' A factor of 1 shows pages at actual size.
@@ -250,14 +250,14 @@ Partial Public Class ucShelfLabels
             rbtnZoom2001.Pressed = False
             rbtnZoom5001.Pressed = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
     Private Sub rbtnZoom1251_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbtnZoom1251.Click
         Try
             If C1Report1.IsBusy Then
-                xy.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
+                dialogs.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
                 Exit Sub
             End If
             ' 1.25 enlarges pages to 125%.
@@ -272,14 +272,14 @@ Partial Public Class ucShelfLabels
             rbtnZoom2001.Pressed = False
             rbtnZoom5001.Pressed = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
     Private Sub rbtnZoom1501_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbtnZoom1501.Click
         Try
             If C1Report1.IsBusy Then
-                xy.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
+                dialogs.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
                 Exit Sub
             End If
             ' 1.5 enlarges pages to 150%.
@@ -294,7 +294,7 @@ Partial Public Class ucShelfLabels
             rbtnZoom2001.Pressed = False
             rbtnZoom5001.Pressed = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
 
     End Sub
@@ -302,7 +302,7 @@ Partial Public Class ucShelfLabels
     Private Sub rbtnZoom2001_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbtnZoom2001.Click
         Try
             If C1Report1.IsBusy Then
-                xy.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
+                dialogs.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
                 Exit Sub
             End If
             ' 2 shows pages at double size.
@@ -317,14 +317,14 @@ Partial Public Class ucShelfLabels
             rbtnZoom1501.Pressed = False
             rbtnZoom5001.Pressed = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
     Private Sub rbtnZoom5001_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbtnZoom5001.Click
         Try
             If C1Report1.IsBusy Then
-                xy.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
+                dialogs.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
                 Exit Sub
             End If
             ' 5 shows pages at five times actual size.
@@ -339,7 +339,7 @@ Partial Public Class ucShelfLabels
             rbtnZoom1501.Pressed = False
             rbtnZoom2001.Pressed = False
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
 
     End Sub

@@ -13,7 +13,7 @@ Partial Public Class ucShelfLabels
     ''' use before then must expect Nothing.
     ''' </summary>
     Public mainform As CalneLix.MainScreen
-    Dim xy As New ErrorMsg
+    Dim dialogs As New ErrorMsg
     Dim str As String = ""
     Private mydelegate As printreport1
 

@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class ucSystemInfo
     Public mainform As MainScreen
-    Dim xy As New ErrorMsg
+    Dim dialogs As New ErrorMsg
 
     Sub New()
 
@@ -29,7 +29,7 @@ Public Class ucSystemInfo
                 ", Program memory (MB): " & (Process.GetCurrentProcess().WorkingSet64 \ 1048576) & ", Program version: " & Application.ProductVersion & _
                 ", Runtime: " & Environment.Version.ToString)
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
         If Not mainform Is Nothing Then mainform.closeWaitingForm()
     End Sub

@@ -31,10 +31,10 @@ Partial Public Class ucSystemSetup
             ' reads whichever terminal is picked in cmboTermNumber.
             tallebex.dbConnection.InsertSettings(My.Settings.RegisterSetupTerminalNumber, copysettgins)
             fs.Close()
-            xy.ShowToast("User settings saved", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
+            dialogs.ShowToast("User settings saved", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -51,7 +51,7 @@ Partial Public Class ucSystemSetup
 
     Private Sub cmdCopyfromServer_Click(sender As System.Object, e As System.EventArgs) Handles cmdCopyfromServer.Click
         Try
-            If Not xy.f("Are you sure you want to copy over settings?", "Copy Settings") Then Exit Sub
+            If Not dialogs.Confirm("Are you sure you want to copy over settings?", "Copy Settings") Then Exit Sub
             Dim xcommonconfig As Configuration = ConfigurationManager.OpenExeConfiguration(ConfigurationUserLevel.PerUserRoamingAndLocal)
             Dim mypa As String = UserConfigPath(xcommonconfig)
 
@@ -64,9 +64,9 @@ Partial Public Class ucSystemSetup
                 fs.Write(results)
                 fs.Close()
             End If
-            xy.ShowToast("User settings saved", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
+            dialogs.ShowToast("User settings saved", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -103,7 +103,7 @@ Partial Public Class ucSystemSetup
         My.Settings.OnlineOrderShowOrderPOP = chkShowOrderPopup.Checked
         ' This writes to the same user.config file that the copy buttons transfer.
         My.Settings.Save()
-        xy.ShowToast("Register Settings Updated", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
+        dialogs.ShowToast("Register Settings Updated", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
     End Sub
 
     Private Sub UserControl11_Click(sender As System.Object, e As System.EventArgs) Handles UserControl11.Click
@@ -126,7 +126,7 @@ Partial Public Class ucSystemSetup
         My.Settings.PoleDisplayPort = cmboPoleDsiplay.Text
         My.Settings.KB500Keyboard = chkKB500.Checked
         My.Settings.Save()
-        xy.ShowToast("Register Settings Updated", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
+        dialogs.ShowToast("Register Settings Updated", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
     End Sub
 
     Private Sub MetroButton1_Click(sender As System.Object, e As System.EventArgs) Handles MetroButton1.Click
@@ -134,7 +134,7 @@ Partial Public Class ucSystemSetup
             objDrawer = New CashDrawer
             objDrawer.OpenDrawer(txtMMFDrawer.Text)
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -144,7 +144,7 @@ Partial Public Class ucSystemSetup
             objDrawer = New CashDrawer
             objDrawer.OpenLogicControlDrawer()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -156,7 +156,7 @@ Partial Public Class ucSystemSetup
                 PoleDisplay.Close()
             End Using
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -166,7 +166,7 @@ Partial Public Class ucSystemSetup
         My.Settings.RegisterSetupGiveCashBack = Chckusecashback.Checked
         My.Settings.RegisterSetup_VerifyLastFourCredit = chkLastFour.Checked
         My.Settings.Save()
-        xy.ShowToast("Register Settings Updated", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
+        dialogs.ShowToast("Register Settings Updated", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
     End Sub
 
     Private Sub CmdManager_Click(sender As System.Object, e As System.EventArgs) Handles CmdManager.Click
@@ -190,7 +190,7 @@ Partial Public Class ucSystemSetup
         My.Settings.Dual_UseItemImage = chkDualProductImage.Checked
         My.Settings.UseSmallDualScreen = chkUseSmallLCD.Checked
         My.Settings.Save()
-        xy.ShowToast("Register Settings Updated", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
+        dialogs.ShowToast("Register Settings Updated", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
     End Sub
 
     Private Sub MetroButton5_Click(sender As System.Object, e As System.EventArgs) Handles MetroButton5.Click
@@ -213,7 +213,7 @@ Partial Public Class ucSystemSetup
         My.Settings.BackUPSun = CheckSun.Checked
         My.Settings.BackUPTime = ComboHour.Text
         My.Settings.Save()
-        xy.ShowToast("Register Settings Updated", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
+        dialogs.ShowToast("Register Settings Updated", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
     End Sub
 
     ''' <summary>

@@ -262,7 +262,7 @@ Partial Public Class ucSystemSetup
         Catch ex As Exception
             ' Only the message is shown and the exception is not rethrown. The worker completes
             ' without an error, and controls after the failing line keep their previous values.
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
             mainform.closeWaitingForm()
         End Try
         ' This line sits outside the Try. It runs after either branch, once the waiting form is

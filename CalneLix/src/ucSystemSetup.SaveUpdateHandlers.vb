@@ -109,10 +109,10 @@ Partial Public Class ucSystemSetup
             My.Settings.Save()
 
             ' Reached only after Save succeeds, so the toast means the settings were written.
-            xy.ShowToast("Register Settings Updated", Me, eToastPosition.MiddleCenter)
+            dialogs.ShowToast("Register Settings Updated", Me, eToastPosition.MiddleCenter)
 
         Catch exp As Exception
-            xy.ShowError(exp.Message, "QualaTiaPOS")
+            dialogs.ShowError(exp.Message, "QualaTiaPOS")
         End Try
 
     End Sub
@@ -121,7 +121,7 @@ Partial Public Class ucSystemSetup
         TaxInfoBindingSource.EndEdit()
         Me.TaxInfoTableAdapter.Update(POSDataSet.TaxInfo)
 
-        xy.ShowToast("Record Updated", Me, eToastPosition.MiddleCenter)
+        dialogs.ShowToast("Record Updated", Me, eToastPosition.MiddleCenter)
 
         TaxInfoBindingSource.CancelEdit()
         Me.TaxInfoTableAdapter.Fill(Me.POSDataSet.TaxInfo)
@@ -136,7 +136,7 @@ Partial Public Class ucSystemSetup
 
         LocationInfoBindingSource.EndEdit()
         Me.LocationInfoTableAdapter.Update(POSDataSet.LocationInfo)
-        xy.ShowToast("Record Settings Updated", Me, eToastPosition.MiddleCenter)
+        dialogs.ShowToast("Record Settings Updated", Me, eToastPosition.MiddleCenter)
         LocationInfoBindingSource.CancelEdit()
         ' Reloading after the update replaces local rows with what the database now holds.
         Me.LocationInfoTableAdapter.Fill(Me.POSDataSet.LocationInfo)
@@ -193,7 +193,7 @@ Partial Public Class ucSystemSetup
 
         My.Settings.Save()
 
-        xy.ShowToast("Register Settings Updated", Me, eToastPosition.MiddleCenter)
+        dialogs.ShowToast("Register Settings Updated", Me, eToastPosition.MiddleCenter)
 
     End Sub
 
@@ -304,7 +304,7 @@ Partial Public Class ucSystemSetup
         ' one.
         My.Settings.Save()
 
-        xy.ShowToast("Register Settings Updated", Me, eToastPosition.MiddleCenter)
+        dialogs.ShowToast("Register Settings Updated", Me, eToastPosition.MiddleCenter)
     End Sub
 
     Private Sub cmboTerminalNumber_Click(sender As Object, e As EventArgs) Handles cmboTerminalNumber.Click
@@ -358,7 +358,7 @@ Partial Public Class ucSystemSetup
             Dim TerminalName As String = txtTerminal.Text.Replace("'", "''")
             tallebex.dbConnection.UpdateTerminalWithIP(TID, ip, 1, TerminalName)
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
 
         ' This block runs even when the database update above failed, so the local settings can
@@ -368,10 +368,10 @@ Partial Public Class ucSystemSetup
             My.Settings.RegisterSetupTerminalDescription = txtTerminal.Text
             My.Settings.RegisterSetupTerminalNumber = cmboTerminalNumber.Text
             My.Settings.Save()
-            xy.ShowToast("Register Settings Updated", Me, eToastPosition.MiddleCenter)
+            dialogs.ShowToast("Register Settings Updated", Me, eToastPosition.MiddleCenter)
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
 
 

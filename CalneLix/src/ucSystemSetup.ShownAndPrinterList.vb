@@ -53,7 +53,7 @@ Partial Public Class ucSystemSetup
             CheckForIllegalCrossThreadCalls = False
             Timer1.Start()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
 
     End Sub

@@ -83,5 +83,5 @@ Partial Public Class ucSystemSetup
     ''' NullReferenceException.
     ''' </summary>
     Public mainform As MainScreen
-    Dim xy As New ErrorMsg
+    Dim dialogs As New ErrorMsg
 End Class

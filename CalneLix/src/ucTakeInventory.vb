@@ -7,7 +7,7 @@ Imports Microsoft.ApplicationBlocks.Data
 ''' </summary>
 Public Class ucTakeInventory
     Public mainform As MainScreen
-    Dim xy As New ErrorMsg
+    Dim dialogs As New ErrorMsg
 
     Sub New()
 
@@ -25,7 +25,7 @@ Public Class ucTakeInventory
             UpdateGrid()
             mainform.closeWaitingForm()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
     Private Sub UpdateGrid()
@@ -39,7 +39,7 @@ Public Class ucTakeInventory
                 col.ReadOnly = col.ColumnName <> "OnHand"
             Next
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -56,9 +56,9 @@ Public Class ucTakeInventory
                 End If
             Next
             Me.POSDataSet.TakeInventory.AcceptChanges()
-            xy.ShowToast("Inventory counts saved", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
+            dialogs.ShowToast("Inventory counts saved", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 

@@ -5,7 +5,7 @@ Public Class ucTimeCardMain
     Public mainform1 As Form
     Public IsInvoiceClassic As Boolean = False
     Public UserID As String
-    Dim xy As New ErrorMsg
+    Dim dialogs As New ErrorMsg
 
 
     Private Sub UserControl11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UserControl11.Click
@@ -37,7 +37,7 @@ Public Class ucTimeCardMain
             ' The waiting form is closed only after the users and report dates have loaded.
             mainform.closeWaitingForm()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -99,7 +99,7 @@ Public Class ucTimeCardMain
             enddatedate = dt.Rows(0)("EndDate")
 
         Else
-            xy.ShowError("No Dates Selected", "Wrong Date")
+            dialogs.ShowError("No Dates Selected", "Wrong Date")
             Exit Sub
         End If
 
@@ -114,7 +114,7 @@ Public Class ucTimeCardMain
             ' EndEdit commits any cell still being edited in the grid, so Update writes it too.
             EditClockInBindingSource.EndEdit()
             EditClockInTableAdapter.Update(POSDataSet.EditClockIn)
-            xy.ShowToast("Record Updated", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
+            dialogs.ShowToast("Record Updated", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
             Dim y As String = cmboPeriod.Columns(0).Text
             Dim dt As DataTable
             Dim startdatetime, enddatedate As New Date
@@ -125,14 +125,14 @@ Public Class ucTimeCardMain
                 startdatetime = dt.Rows(0)("StartDate")
                 enddatedate = dt.Rows(0)("EndDate")
             Else
-                xy.ShowError("No Dates Selected", "Wrong Date")
+                dialogs.ShowError("No Dates Selected", "Wrong Date")
             End If
 
 
             ' This reloads the period after saving, so the grid shows what is now stored.
             EditClockInTableAdapter.Fill(POSDataSet.EditClockIn, startdatetime, enddatedate, UserID)
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
 
         End Try
     End Sub
@@ -161,14 +161,14 @@ Public Class ucTimeCardMain
                 enddatedate = dt.Rows(0)("EndDate")
 
             Else
-                xy.ShowError("No Dates Selected", "Wrong Date")
+                dialogs.ShowError("No Dates Selected", "Wrong Date")
 
             End If
 
             ' A report that is still rendering is not reloaded. The user is asked to try again
             ' instead.
             If C1Report1.IsBusy Then
-                xy.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
+                dialogs.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
 
                 Return
             End If
@@ -188,7 +188,7 @@ Public Class ucTimeCardMain
             C1PrintPreviewControl1.Document = C1Report1
             Me.Cursor = Cursors.Arrow
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         Finally
 
         End Try

@@ -9,7 +9,7 @@ Public Class ucTimeCardPunch
     Dim userid As String
     Dim StartDate As Date = Today, EndDate As Date = Today
     Dim CurrentWeek As Integer = 0
-    Dim xy As New ErrorMsg
+    Dim dialogs As New ErrorMsg
 
     Public Sub Shown()
         Try
@@ -36,7 +36,7 @@ Public Class ucTimeCardPunch
                 End If
             End If
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -57,7 +57,7 @@ Public Class ucTimeCardPunch
             Me.txtpass.Text = Me.txtpass.Text & xy1.Text
             checkpassword()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -221,7 +221,7 @@ Public Class ucTimeCardPunch
             cmdClock.Visible = False
             refreshgrids()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 

@@ -1,6 +1,6 @@
 Public Class ucTotes
     Public mainform As MainScreen
-    Dim xy As New ErrorMsg
+    Dim dialogs As New ErrorMsg
     Sub New()
 
         ' This call is required by the designer.
@@ -20,7 +20,7 @@ Public Class ucTotes
             mainform.closeWaitingForm()
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
     Private Sub UpdateGrid()
@@ -42,7 +42,7 @@ Public Class ucTotes
                 C1TrueDBGrid1.Rows.Add(row)
             Next
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
 
         End Try
     End Sub

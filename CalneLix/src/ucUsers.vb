@@ -1,19 +1,19 @@
 Public Class ucUsers
     Public mainform As MainScreen
-    Dim xy As New ErrorMsg
+    Dim dialogs As New ErrorMsg
     Sub Shown()
         Try
             MetroNavigation1.Bind = UsersBindingSource
             UsersTableAdapter.Fill(Me.POSDataSet.Users)
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
     Private Sub cmdupdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         UsersBindingSource.EndEdit()
         UsersTableAdapter.Update(Me.POSDataSet.Users)
-        xy.ShowToast("Record Updated", Me, 4)
+        dialogs.ShowToast("Record Updated", Me, 4)
         UsersBindingSource.CancelEdit()
         UsersTableAdapter.Fill(Me.POSDataSet.Users)
     End Sub
@@ -23,7 +23,7 @@ Public Class ucUsers
         txtAttemptLogin.Text = 0
         UsersBindingSource.EndEdit()
         UsersTableAdapter.Update(Me.POSDataSet.Users)
-        xy.ShowToast("Record Updated", Me, 4)
+        dialogs.ShowToast("Record Updated", Me, 4)
         UsersBindingSource.CancelEdit()
     End Sub
 
@@ -54,10 +54,10 @@ Public Class ucUsers
 
                 If chkUpdatePassword.Checked Then
                     If txtPassword.Text.Length > 12 And chkUpdatePassword.Checked Then
-                        xy.ShowError("Password is to long. 12 AlphaNumeric Maximum", "Invalid Password")
+                        dialogs.ShowError("Password is to long. 12 AlphaNumeric Maximum", "Invalid Password")
                         Exit Sub
                     ElseIf txtPassword.Text.Length < 7 And chkUpdatePassword.Checked Then
-                        xy.ShowError("Password is to short. 7 AlphaNumeric minimum", "Invalid Password")
+                        dialogs.ShowError("Password is to short. 7 AlphaNumeric minimum", "Invalid Password")
                         Exit Sub
                     End If
                     Dim isDigt As Boolean = False
@@ -77,24 +77,24 @@ Public Class ucUsers
                         End If
                     Next
                     If isLetter = False Or isDigt = False Then
-                        xy.ShowError("Password must contain digit and letters", "Invalid Password")
+                        dialogs.ShowError("Password must contain digit and letters", "Invalid Password")
                         Exit Sub
                     End If
                     txtPassword.Text = tallebex.Cryptography.ComputeHash(txtPassword.Text.Trim, "MD5", Nothing)
                 End If
                 UsersBindingSource.EndEdit()
                 UsersTableAdapter.Update(Me.POSDataSet.Users)
-                xy.ShowToast("Record Updated", Me, 4)
+                dialogs.ShowToast("Record Updated", Me, 4)
                 UsersBindingSource.CancelEdit()
                 UsersTableAdapter.Fill(Me.POSDataSet.Users)
 
             End If
             If selectedbutton = "NavDel" Then
-                If xy.f("Are you sure you want to delete record", "Delete Record?") = True Then
+                If dialogs.Confirm("Are you sure you want to delete record", "Delete Record?") = True Then
                     tallebex.dbConnection.TerminateUser(numIDNumber.Text)
                     UsersBindingSource.EndEdit()
                     UsersTableAdapter.Update(Me.POSDataSet.Users)
-                    xy.ShowToast("Record Updated", Me, 4)
+                    dialogs.ShowToast("Record Updated", Me, 4)
                     UsersBindingSource.CancelEdit()
                     UsersTableAdapter.Fill(Me.POSDataSet.Users)
                 End If

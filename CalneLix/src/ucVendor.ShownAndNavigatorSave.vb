@@ -37,7 +37,7 @@ Partial Public Class ucVendor
         Catch ex As Exception 'Program error
             ' Any failure above skips the remaining steps and is shown in a message dialog
             ' instead.
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
 
         End Try
 
@@ -104,7 +104,7 @@ Partial Public Class ucVendor
                 ' without it, Update would not send the row being edited.
                 VendorsBindingSource.EndEdit()
                 VendorsTableAdapter.Update(POSDataSet.Vendors)
-                xy.ShowToast("Record Updated", Me, eToastPosition.MiddleCenter)
+                dialogs.ShowToast("Record Updated", Me, eToastPosition.MiddleCenter)
                 ' The table is reloaded after saving so that the grid shows the rows as the
                 ' database now holds them.
                 VendorsTableAdapter.Fill(POSDataSet.Vendors)
@@ -116,14 +116,14 @@ Partial Public Class ucVendor
 
             If dirname = "NavDel" Then
                 ' The row is removed and saved only when this call returns True.
-                If xy.f("Are you sure you want to delete this Vendor?", "Delete Vendor") Then
+                If dialogs.Confirm("Are you sure you want to delete this Vendor?", "Delete Vendor") Then
                     ' RemoveCurrent only marks the row in the dataset; the delete reaches the
                     ' database through the Update that follows.
                     VendorsBindingSource.RemoveCurrent()
 
                     VendorsBindingSource.EndEdit()
                     VendorsTableAdapter.Update(POSDataSet.Vendors)
-                    xy.ShowToast("Record Updated", Me, eToastPosition.MiddleCenter)
+                    dialogs.ShowToast("Record Updated", Me, eToastPosition.MiddleCenter)
                     VendorsBindingSource.CancelEdit()
                     VendorsTableAdapter.Fill(POSDataSet.Vendors)
                 End If
@@ -140,7 +140,7 @@ Partial Public Class ucVendor
 
 
         Catch ex As Exception 'Program error
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
 
         End Try
     End Sub
@@ -161,12 +161,12 @@ Partial Public Class ucVendor
             End If
 
             If dirname = "NavDel" Then
-                If xy.f("Are you sure you want to delete this Rep?", "Delete Rep") Then
+                If dialogs.Confirm("Are you sure you want to delete this Rep?", "Delete Rep") Then
                     SalesRepsBindingSource.RemoveCurrent()
 
                     SalesRepsBindingSource.EndEdit()
                     SalesRepsTableAdapter.Update(POSDataSet.SalesReps)
-                    xy.ShowToast("Record Updated", Me, eToastPosition.MiddleCenter)
+                    dialogs.ShowToast("Record Updated", Me, eToastPosition.MiddleCenter)
                     SalesRepsBindingSource.CancelEdit()
                     SalesRepsTableAdapter.Fill(POSDataSet.SalesReps)
                 End If
@@ -177,7 +177,7 @@ Partial Public Class ucVendor
             If dirname = "NavUpdate" Then
                 SalesRepsBindingSource.EndEdit()
                 SalesRepsTableAdapter.Update(POSDataSet.SalesReps)
-                xy.ShowToast("Record Updated", Me, eToastPosition.MiddleCenter)
+                dialogs.ShowToast("Record Updated", Me, eToastPosition.MiddleCenter)
                 SalesRepsBindingSource.CancelEdit()
                 SalesRepsTableAdapter.Fill(POSDataSet.SalesReps)
             End If
@@ -193,7 +193,7 @@ Partial Public Class ucVendor
 
 
         Catch ex As Exception 'Program error
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
 
         End Try
     End Sub

@@ -13,7 +13,7 @@ Partial Public Class ucVendor
     ''' can reach them. They are not WithEvents, so no handler can bind to their events with a
     ''' Handles clause.
     ''' </summary>
-    Dim xy As New ErrorMsg
+    Dim dialogs As New ErrorMsg
     ''' <summary>
     ''' This field is Public and holds Nothing until some code assigns it. Any member reached
     ''' through it before that assignment throws a NullReferenceException.

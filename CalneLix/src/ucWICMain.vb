@@ -7,7 +7,7 @@ Imports System.IO.Ports
 Imports System.Security.Cryptography
 Public Class ucWICMain
     Public mainform As MainScreen
-    Private xy As ErrorMsg = New ErrorMsg
+    Private dialogs As ErrorMsg = New ErrorMsg
     Private Sub UserControl11_Click(sender As System.Object, e As System.EventArgs) Handles UserControl11.Click
         mainform.returntomain()
     End Sub
@@ -17,7 +17,7 @@ Public Class ucWICMain
             WICPriceGroupTableAdapter.Fill(POSDataSet.WICPriceGroup)
             mainform.closeWaitingForm()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -72,7 +72,7 @@ Public Class ucWICMain
             End If
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -102,7 +102,7 @@ Public Class ucWICMain
             Next
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -116,14 +116,14 @@ Public Class ucWICMain
     Private Sub insertSerial()
         Try
             If txtSerial.Text.Trim = String.Empty Then
-                xy.ShowError("You can not add an empty Serial", "Serial Error")
+                dialogs.ShowError("You can not add an empty Serial", "Serial Error")
                 txtSerial.Text = ""
                 Exit Sub
             End If
 
             ' Exactly 10 characters after trimming are required; longer serials are rejected too.
             If txtSerial.Text.Trim.Length <> 10 Then
-                xy.ShowError("Serial Length too short", "Serial Error")
+                dialogs.ShowError("Serial Length too short", "Serial Error")
                 txtSerial.Text = ""
                 Exit Sub
             End If
@@ -131,7 +131,7 @@ Public Class ucWICMain
             ' Duplicates are checked against the database, not the list on screen.
             Dim dt As DataTable = tallebex.dbConnection.GetWICSerialFTP(txtSerial.Text.Trim)
             If dt.Rows.Count > 0 Then
-                xy.ShowError("Serial Already Added", "Serial Error")
+                dialogs.ShowError("Serial Already Added", "Serial Error")
                 txtSerial.Text = ""
                 Exit Sub
             End If
@@ -144,7 +144,7 @@ Public Class ucWICMain
             txtSerial.Focus()
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -215,7 +215,7 @@ Public Class ucWICMain
     Private Sub cmdSend_Click(sender As System.Object, e As System.EventArgs) Handles cmdSend.Click
         Try
             If C1List1.SelectedIndices.Count < 1 Then
-                xy.ShowError("You must select an item to send", "Serial Error")
+                dialogs.ShowError("You must select an item to send", "Serial Error")
                 Exit Sub
             End If
             Dim now As Date = Date.Today
@@ -258,7 +258,7 @@ Public Class ucWICMain
             sw.WriteLine(footer)
             ' Closed before the file is shown or uploaded so both see the full content.
             sw.Close()
-            If xy.f("Would you like to view the current WIC File...", "MSA") = True Then
+            If dialogs.Confirm("Would you like to view the current WIC File...", "MSA") = True Then
                 Shell("notepad """ & Environment.GetFolderPath(Environment.SpecialFolder.Personal) & "\DraleVik Corp\MSA\" & file2save & """", AppWinStyle.NormalFocus)
             End If
             Dim frm As New frmWicUpload
@@ -271,7 +271,7 @@ Public Class ucWICMain
 
             WICFTPTableAdapter.Fill(POSDataSet.WICFTP)
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 

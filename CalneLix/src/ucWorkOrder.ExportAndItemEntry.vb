@@ -367,7 +367,7 @@ Partial Public Class ucWorkOrder
         Else
             ' When no row is found, the user can open frmInventoryInput with the typed code
             ' already filled in. Otherwise the fields are cleared.
-            If xy.f("Item not found. Would you like to add it now?", "Add Item") Then
+            If dialogs.Confirm("Item not found. Would you like to add it now?", "Add Item") Then
                 Dim iForm As frmInventoryInput = New frmInventoryInput
                 iForm.AddItem = True
                 iForm.UPC = txtItemNumber.Text
@@ -459,7 +459,7 @@ errhnadler:
                 C1FlexGrid1.Visible = False
             End If
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
 
     End Sub
@@ -476,7 +476,7 @@ errhnadler:
                 txtQty.Focus()
             End If
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
 
     End Sub
@@ -636,7 +636,7 @@ errhnadler:
             txtItemNumber.Focus()
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
 
     End Sub
@@ -676,7 +676,7 @@ errhnadler:
 
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
 
     End Sub
@@ -701,7 +701,7 @@ errhnadler:
 
     Private Sub cmdDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDelete.Click
         Try
-            If xy.f("Are you sure you want to delete this order?", "Work Order Delete") Then
+            If dialogs.Confirm("Are you sure you want to delete this order?", "Work Order Delete") Then
                 ' The order's lines are deleted before the order itself, so no lines are left for
                 ' a removed order.
                 dbConnection.DeleteWorkOrderItemsbyOrderID(OrderID)
@@ -712,7 +712,7 @@ errhnadler:
             txtItemNumber.Focus()
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
 
     End Sub

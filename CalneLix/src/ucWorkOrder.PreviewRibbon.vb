@@ -8,7 +8,7 @@ Partial Public Class ucWorkOrder
     Private WithEvents MetroLabel6 As MetroFramework.Controls.MetroLabel
 
     Private Sub ShowError(ByVal ErrorMessage As String, ByVal header As String)
-        xy.ShowError(ErrorMessage, header)
+        dialogs.ShowError(ErrorMessage, header)
     End Sub
 
     Public Sub Shown()

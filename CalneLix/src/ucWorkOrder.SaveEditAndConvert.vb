@@ -33,7 +33,7 @@
             Me.WorkOrderMainTableAdapter.Fill(Me.POSDataSet.WorkOrderMain)
             showreport(OrderID)
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
             Exit Sub
         End Try
     End Sub
@@ -42,7 +42,7 @@
             ' This guard stops a new definition being loaded while the previous report is still
             ' rendering.
             If C1Report1.IsBusy Then
-                xy.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
+                dialogs.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
                 Exit Sub
             End If
             Me.C1DockingTabReport.Show()
@@ -64,7 +64,7 @@
             Me.C1PrintPreviewControl1.Invoke(Me.mydelegate, New Object() {Me.C1Report1})
             mainform.closeWaitingForm()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
             Exit Sub
         End Try
     End Sub
@@ -74,7 +74,7 @@
             ' Marking every key as handled blocks all typing into the price box.
             e.Handled = True
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
             Exit Sub
         End Try
     End Sub
@@ -100,7 +100,7 @@
     Private Sub cmsaveAppointment_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmsaveEditPrice.Click
         Try
             If txtQtyE.Text = String.Empty Or txtNewPriceE.Text = String.Empty Then
-                xy.ShowError("Empty fields detected", "Software Error")
+                dialogs.ShowError("Empty fields detected", "Software Error")
                 Exit Sub
             End If
             Dim TaxAmount As Double = 0.0
@@ -142,7 +142,7 @@
 
 
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
         ' The items are reloaded after the Try block, even when the update failed, so the grid
         ' always shows what is stored.
@@ -156,7 +156,7 @@
     Private Sub cmdDeleteOrder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDeleteOrder.Click
 
         Try
-            If xy.f("Are you sure you want to delete this order?", "Work Order Delete") = True Then
+            If dialogs.Confirm("Are you sure you want to delete this order?", "Work Order Delete") = True Then
 
                 ' The items are deleted before the order, so if the first call fails, nothing is
                 ' removed.
@@ -166,7 +166,7 @@
                 Me.WorkOrderMainTableAdapter.Fill(Me.POSDataSet.WorkOrderMain)
             End If
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
             Exit Sub
         End Try
 

@@ -31,7 +31,7 @@ Partial Public Class ucWorkOrder
     Public mainform_Touch As CalneLix.tallebex.FrmInvoiceTouch
     Public Usetouch As Boolean = False
     Public ReturntoPOS As Boolean = False
-    Dim xy As New ErrorMsg
+    Dim dialogs As New ErrorMsg
     ''' <summary>
     ''' mydelegate stays Nothing until an instance is assigned, so invoking it earlier throws
     ''' NullReferenceException.

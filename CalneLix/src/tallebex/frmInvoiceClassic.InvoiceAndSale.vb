@@ -365,7 +365,7 @@ Partial Public Class frmInvoiceClassic
 
     Private Sub frmInvoiceClassic_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            xy = New ErrorMsg
+            dialogs = New ErrorMsg
             tagItems = New Hashtable
             tagItemsList = New ArrayList
             qtyHash = New Hashtable
@@ -399,7 +399,7 @@ Partial Public Class frmInvoiceClassic
             TimerClock.Start()
             NewSale()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -578,7 +578,7 @@ Partial Public Class frmInvoiceClassic
         Dim lines As DataTable = SqlHelper.ExecuteDataset(dbConnection.SqlConn, CommandType.Text, "SELECT InvoiceDetails.*, Inventory.FoodStamp FROM InvoiceDetails LEFT JOIN Inventory ON Inventory.UPCCode = InvoiceDetails.ProductID WHERE OrderID = @InvoiceID ORDER BY InvoiceDetailID", New SqlParameter("@InvoiceID", number)).Tables(0)
         CloseConnection()
         If inv.Rows.Count = 0 Then
-            xy.ShowError("Invoice " & number & " Not Found", "Search Invoice")
+            dialogs.ShowError("Invoice " & number & " Not Found", "Search Invoice")
             Exit Sub
         End If
         Dim search As String = txtSearchInvoice.Text.Trim
@@ -684,7 +684,7 @@ Partial Public Class frmInvoiceClassic
     Private Sub OpenTender(ByVal Quick As Boolean, ByVal Denomination As Double)
         If invoice_id = 0 Or flexGridInvoice.Rows.Count < 2 Then Exit Sub
         If My.Settings.RegisterSetupDoNotTenderonWalkin AndAlso lblHeaderCustomer.Text = "Walk In Customer" Then
-            xy.ShowError("Select a Customer before Tender", "Tender")
+            dialogs.ShowError("Select a Customer before Tender", "Tender")
             Exit Sub
         End If
         Dim rates(3), fsTotal, fsTax, returned, returnedTax, points As Double
@@ -707,7 +707,7 @@ Partial Public Class frmInvoiceClassic
         If lblWICMode.Visible Then
             ' The WIC check pays up to its maximum; a larger sale only where its price group lets the rest be tendered.
             If Invoice_total > WicMaxAmount AndAlso Not AlowWicOT Then
-                xy.ShowError("The WIC check pays at most " & WicMaxAmount.ToString("0.00"), "WIC")
+                dialogs.ShowError("The WIC check pays at most " & WicMaxAmount.ToString("0.00"), "WIC")
                 Exit Sub
             End If
             WICTendredAmount = Math.Min(Invoice_total, WicMaxAmount)
@@ -775,7 +775,7 @@ Partial Public Class frmInvoiceClassic
                 AddItem(wo.WOUPCCode, wo.WOQTY)
             Next
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Work Order")
+            dialogs.ShowError(ex.Message, "Work Order")
         End Try
     End Sub
 
@@ -810,7 +810,7 @@ Partial Public Class frmInvoiceClassic
             End If
             txtItemNumber.Focus()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -891,7 +891,7 @@ Partial Public Class frmInvoiceClassic
             txtQuantity.Text = ""
             txtItemNumber.Focus()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -1027,7 +1027,7 @@ Partial Public Class frmInvoiceClassic
     End Sub
 
     Private Sub cmdCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
-        If flexGridInvoice.Rows.Count > 1 AndAlso Not xy.f("Cancel this Invoice?", "Cancel") Then Exit Sub
+        If flexGridInvoice.Rows.Count > 1 AndAlso Not dialogs.Confirm("Cancel this Invoice?", "Cancel") Then Exit Sub
         CancelInvoice()
     End Sub
 
@@ -1307,7 +1307,7 @@ Partial Public Class frmInvoiceClassic
                 m_Printer.PrintNormal(Microsoft.PointOfService.PrinterStation.Receipt, "OPOS Test " & DateTime.Now & vbCrLf)
             End If
         Catch ex As Exception
-            xy.ShowError(ex.Message, "OPOS")
+            dialogs.ShowError(ex.Message, "OPOS")
         End Try
     End Sub
 

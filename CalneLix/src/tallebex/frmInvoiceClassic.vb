@@ -102,7 +102,7 @@ Namespace tallebex
         Public mainform As MainScreen
 
         Dim z As System.Windows.Forms.UserControl
-        Dim xy As ErrorMsg
+        Dim dialogs As ErrorMsg
 
 
         Public bDataReceived As Boolean

@@ -62,7 +62,7 @@ Partial Public Class FrmInvoiceTouch
     Public mainform As MainScreen
 
     Dim z As UserControl
-    Private xy As ErrorMsg
+    Private dialogs As ErrorMsg
     Public invoice_id As Integer
     Public invoice_item As InvoiceItem
     ''' <summary>
@@ -220,7 +220,7 @@ Partial Public Class FrmInvoiceTouch
 
     Private Sub FrmInvoiceTouch_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            xy = New ErrorMsg
+            dialogs = New ErrorMsg
             tagItems = New Hashtable
             tagItemsList = New ArrayList
             qtyHash = New Hashtable
@@ -262,7 +262,7 @@ Partial Public Class FrmInvoiceTouch
             TimerClock.Start()
             NewSale()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -277,7 +277,7 @@ Partial Public Class FrmInvoiceTouch
             m_Printer.Claim(1000)
             m_Printer.DeviceEnabled = True
         Catch ex As Exception
-            xy.ShowError(ex.Message, "OPOS")
+            dialogs.ShowError(ex.Message, "OPOS")
         End Try
     End Sub
 
@@ -399,7 +399,7 @@ Partial Public Class FrmInvoiceTouch
                 AddItem(tile.Tag.ToString, Quantity())
             End If
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -783,7 +783,7 @@ Partial Public Class FrmInvoiceTouch
         Dim inv As DataTable = SqlHelper.ExecuteDataset(My.Settings.POSConnectionString, CommandType.Text, "SELECT InvoiceID, OrderDate, CustomerID, OrderTotal, ItemQty, HouseAccount, OrderStatus, Comments FROM Invoices WHERE InvoiceID = @InvoiceID", New SqlParameter("@InvoiceID", number)).Tables(0)
         Dim lines As DataTable = SqlHelper.ExecuteDataset(My.Settings.POSConnectionString, CommandType.Text, "SELECT InvoiceDetails.*, Inventory.FoodStamp FROM InvoiceDetails LEFT JOIN Inventory ON Inventory.UPCCode = InvoiceDetails.ProductID WHERE OrderID = @InvoiceID ORDER BY InvoiceDetailID", New SqlParameter("@InvoiceID", number)).Tables(0)
         If inv.Rows.Count = 0 Then
-            xy.ShowError("Invoice " & number & " Not Found", "Search Invoice")
+            dialogs.ShowError("Invoice " & number & " Not Found", "Search Invoice")
             Exit Sub
         End If
         Dim search As String = txtSearchInvoice.Text.Trim
@@ -907,7 +907,7 @@ Partial Public Class FrmInvoiceTouch
     Private Sub OpenTender()
         If invoice_id = 0 Or flexGridInvoice.Rows.Count < 2 Then Exit Sub
         If My.Settings.RegisterSetupDoNotTenderonWalkin AndAlso lblHeaderCustomer.Text = "Walk In Customer" Then
-            xy.ShowError("Select a Customer before Tender", "Tender")
+            dialogs.ShowError("Select a Customer before Tender", "Tender")
             Exit Sub
         End If
         Dim rates(3), fsTotal, fsTax, points As Double
@@ -1005,7 +1005,7 @@ Partial Public Class FrmInvoiceTouch
             If code <> String.Empty Then AddItem(code, qty)
             txtItemNumber.Focus()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
@@ -1244,7 +1244,7 @@ Partial Public Class FrmInvoiceTouch
     End Sub
 
     Private Sub cmdCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
-        If flexGridInvoice.Rows.Count > 1 AndAlso Not xy.f("Cancel this Invoice?", "Cancel") Then Exit Sub
+        If flexGridInvoice.Rows.Count > 1 AndAlso Not dialogs.Confirm("Cancel this Invoice?", "Cancel") Then Exit Sub
         CancelInvoice()
     End Sub
 
@@ -1520,7 +1520,7 @@ Partial Public Class FrmInvoiceTouch
             End If
             txtItemNumber.Focus()
         Catch ex As Exception
-            xy.ShowError(ex.Message, "Software Error")
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 
