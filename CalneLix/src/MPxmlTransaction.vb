@@ -114,7 +114,7 @@ Public Class MPxmlTransaction
     ''' </summary>
     Public comport As String = My.Settings.MercuryPayPinComport
     Public SigFile As String
-    Private HexValueOfSig As String = String.Empty
+    Private decodedSig As String = String.Empty
     Public newImage As Image
     Dim transType As String
     Property voucherno() As String
@@ -1055,7 +1055,7 @@ Public Class MPxmlTransaction
         myResp = PinPAD.ProcessRequest(myXml, 0)
         If myResp.Contains("Error") Then
             ' Each Yes reinitialises the device and recurses with no limit. When the inner call
-            ' returns, this call still runs XMLtoHEX on the current SigFile.
+            ' returns, this call still runs DecodeSignature on the current SigFile.
             If MessageBox.Show("The Device could not Initialize. Initialize Device Again?", "PinPad Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = Windows.Forms.DialogResult.Yes Then
                 InitI6550Device()
                 GetSignature()
@@ -1078,10 +1078,10 @@ Public Class MPxmlTransaction
                 End If
             End If
         End If
-        XMLtoHEX()
+        DecodeSignature()
 
     End Sub
-    Public Sub XMLtoHEX()
+    Public Sub DecodeSignature()
         On Error Resume Next
         ' The pad returns the signature as "|"-separated parts. Empty parts are dropped, so "||"
         ' adds nothing.
@@ -1104,9 +1104,9 @@ Public Class MPxmlTransaction
                 Sigparts(i) = x
             Next
             ' The parts are joined with no separator, so the decoder sees one continuous byte run.
-            HexValueOfSig = String.Empty
+            decodedSig = String.Empty
             For x As Integer = 0 To Sigparts.Length - 1
-                HexValueOfSig = HexValueOfSig & Sigparts(x)
+                decodedSig = decodedSig & Sigparts(x)
             Next
         End If
         ConvertToSignature()
@@ -1114,7 +1114,7 @@ Public Class MPxmlTransaction
     Private Sub ConvertToSignature()
         On Error Resume Next
         ' The decoder reads the converted signature text byte by byte as ASCII.
-        Dim ms As New IO.MemoryStream(Encoding.ASCII.GetBytes(HexValueOfSig))
+        Dim ms As New IO.MemoryStream(Encoding.ASCII.GetBytes(decodedSig))
         Dim bit(0) As Byte 'Holds the current Byte being analyzed
         Dim lstbytes As New List(Of Byte)
         'Write the pixel data to a stream

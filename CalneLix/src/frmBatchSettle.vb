@@ -1,7 +1,7 @@
 Imports System.Xml
 
 Public Class frmBatchSettle
-    Dim Global1 As New frmCreditCardConfig
+    Dim cardConfig As New frmCreditCardConfig
     Public NoError As String = False
 
     Dim steps As Integer = 0
@@ -10,8 +10,8 @@ Public Class frmBatchSettle
         ' The timer is enabled in the designer, so it is stopped here to keep the bar still until
         ' the close-day process starts.
         Timer_Progress.Stop()
-        txtProc.Text = Global1.glbCProcessor
-        txtMerchant.Text = Global1.glbCMerchantNum
+        txtProc.Text = cardConfig.glbCProcessor
+        txtMerchant.Text = cardConfig.glbCMerchantNum
 
         ' With Maximum 300 and Step 10, thirty steps fill the bar. The tick loop runs steps + 1
         ' times, so 31 steps reach 310 and the bar stops at 300.
@@ -27,7 +27,7 @@ Public Class frmBatchSettle
             With a
                 ' A comm setting of 0 selects file transfer through the PCCharge path. Any other
                 ' value uses TCP/IP.
-                If Global1.glbComm = 0 Then
+                If cardConfig.glbComm = 0 Then
                     .CommMethod = PSCharge.CommMethod.File_Transfer
                     .Path = My.Settings.PCChargePath
                     ' When PccSysExists is true the batch is not sent. The caller still closes the
@@ -38,14 +38,14 @@ Public Class frmBatchSettle
                     End If
                 Else
                     .CommMethod = PSCharge.CommMethod.TCPIP
-                    .IPAddress = Global1.glbIP
-                    .Port = Global1.glbPort
-                    .EnableSSL = Global1.glbSSL
+                    .IPAddress = cardConfig.glbIP
+                    .Port = cardConfig.glbPort
+                    .EnableSSL = cardConfig.glbSSL
                 End If
 
                 'Set parameters
-                .User = Global1.glbUserID
-                .TimeOut = Global1.glbSTimeout
+                .User = cardConfig.glbUserID
+                .TimeOut = cardConfig.glbSTimeout
                 If cboTrans.Text = "" Then
                     ShowError("Please enter a Transaction Type", "PCCharge Error")
 

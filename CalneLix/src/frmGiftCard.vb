@@ -14,7 +14,7 @@ Public Class frmGiftCard
     ''' This is a separate config instance from the one cmdProcess_Click creates. Swipe parsing
     ''' reads the gift processor from this one.
     ''' </summary>
-    Dim Global1 As frmCreditCardConfig = New frmCreditCardConfig
+    Dim cardConfig As frmCreditCardConfig = New frmCreditCardConfig
     Dim Balance As String
     Public GiftCardAmount As Double = 0.0
     Public Canceled As Boolean
@@ -293,7 +293,7 @@ err_Keypress:
                 End If
                 'find just the card number (everything before the equal sign)
                 ' = is used to find and parse out exp date and mag-strip data
-                If Global1.glbGProcessor = "SMTS" Then
+                If cardConfig.glbGProcessor = "SMTS" Then
                     idx = CardInfo.IndexOf("=")
                     strMRData = CardInfo.Substring(0, idx)
                     TrackData = CardInfo
@@ -317,11 +317,11 @@ err_Keypress:
                     txtCard.Text = ""
                     txtCard.Text = strMRData
                     ' VTEC requests are sent without an expiry.
-                    If Global1.glbGProcessor = "VTEC" Then
+                    If cardConfig.glbGProcessor = "VTEC" Then
                         ExpDate = ""
                     End If
                     txtExpDate.Text = ExpDate
-                    If Global1.glbGProcessor = "VLNK" Then
+                    If cardConfig.glbGProcessor = "VLNK" Then
                         Dim Cardholder1 As String = ""
                         Dim Cardholder2 As String = ""
                         Dim Cardholder3 As String = ""

@@ -70,7 +70,7 @@ EventExitSub:
         Dim p As MPxmlParse
         Dim wait As Single
         Dim finished As Single
-        Dim str As MPStripe
+        Dim SwipedCard As MPStripe
 
 trytransaction:
 
@@ -100,10 +100,10 @@ trytransaction:
         End If
 
         t.swipetype = MPxmlTransaction.swipetypeenum.swiped
-        str = New MPStripe
-        str.stripe = swipe
-        t.track2 = str.track2
-        t.name = str.name
+        SwipedCard = New MPStripe
+        SwipedCard.stripe = swipe
+        t.track2 = SwipedCard.track2
+        t.name = SwipedCard.name
 
         ' CBool of CheckState is True for both Checked and Indeterminate.
         t.duplicate = CBool(override.CheckState)
@@ -312,7 +312,6 @@ errhandler:
 
     Private Sub frmGiftCardMercury_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         Dim i As Short
-        Dim str As MPxmlTransaction
 
         ' With the tab strip hidden, the Swipe and Manual pages are changed only by the buttons on
         ' them.

@@ -7,7 +7,7 @@ Public Class frmVerifyage
     Public CustomerAge As String = 0
     Dim dialogs As New ErrorMsg
 
-    Public Sub n()
+    Public Sub ResetAgeVerified()
         AgeVerified = False
     End Sub
 

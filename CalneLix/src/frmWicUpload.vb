@@ -11,10 +11,10 @@ Public Class frmWicUpload
 
     Private Sub C1Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSelect.Click
         List.Items.Add("Started Timer")
-        adm("Starting to Process File" + filepath)
+        AddStatus("Starting to Process File" + filepath)
         getFile(filepath, FileName)
     End Sub
-    Private Sub adm(ByVal Message As String)
+    Private Sub AddStatus(ByVal Message As String)
         List.Items.Add(Message)
         ' Selecting the last item scrolls the list to the newest message.
         List.SelectedIndex = List.Items.Count - 1
@@ -22,7 +22,7 @@ Public Class frmWicUpload
 
     Private Sub getFile(ByVal filepath As String, ByVal FileName As String)
         Try
-            adm("Starting Upload Process")
+            AddStatus("Starting Upload Process")
             Dim Found As Boolean = False
             Dim dt As DataTable = CalneLix.tallebex.dbConnection.GetHID()
 
@@ -63,7 +63,7 @@ Public Class frmWicUpload
                              CType(11, AlexPilotti.FTPS.Client.ESSLSupportMode))
                 FTP2.PutFile(filepath & RenameFile, RenameFile)
                 FTP2.Close()
-                adm("The file has been sent " + FileName)
+                AddStatus("The file has been sent " + FileName)
 
             End Using
         Catch ex As Exception

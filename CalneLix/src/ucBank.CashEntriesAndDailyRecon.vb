@@ -55,20 +55,20 @@ Partial Public Class ucBank
 
     Private Sub cmdAddBank_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAddBank.Click
 
-        Dim findqty As New frmManualPrice
-        findqty.Text = "Enter Amount"
+        Dim amountEntry As New frmManualPrice
+        amountEntry.Text = "Enter Amount"
         Dim amount As Double
-        findqty.ShowDialog()
-        If findqty.DialogResult = Windows.Forms.DialogResult.Cancel Then
-            findqty.Dispose()
-            findqty = Nothing
+        amountEntry.ShowDialog()
+        If amountEntry.DialogResult = Windows.Forms.DialogResult.Cancel Then
+            amountEntry.Dispose()
+            amountEntry = Nothing
             Exit Sub
         End If
         ' The typed text is converted to Double on assignment, so text that is not a number throws
         ' here, after the dialog has closed.
-        amount = findqty.txtAmount.Text
-        findqty.Dispose()
-        findqty = Nothing
+        amount = amountEntry.txtAmount.Text
+        amountEntry.Dispose()
+        amountEntry = Nothing
 
         ' Only the cash-from-bank amount is non-zero, so this row adds to CashFromBank and to no
         ' other sum in calculateTodayCash.
@@ -107,19 +107,19 @@ Partial Public Class ucBank
     Private Sub cmdAddCashierto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAddCashierto.Click
         Dim user As String
         user = CmboUser.Columns.Item(0).Text
-        Dim findqty As New frmManualPrice
+        Dim amountEntry As New frmManualPrice
         Dim amount As Double
-        findqty.Text = "Enter Amount"
+        amountEntry.Text = "Enter Amount"
 
-        findqty.ShowDialog()
-        If findqty.DialogResult = Windows.Forms.DialogResult.Cancel Then
-            findqty.Dispose()
-            findqty = Nothing
+        amountEntry.ShowDialog()
+        If amountEntry.DialogResult = Windows.Forms.DialogResult.Cancel Then
+            amountEntry.Dispose()
+            amountEntry = Nothing
             Exit Sub
         End If
-        amount = findqty.txtAmount.Text
-        findqty.Dispose()
-        findqty = Nothing
+        amount = amountEntry.txtAmount.Text
+        amountEntry.Dispose()
+        amountEntry = Nothing
 
         ' The amount and user go in the cash-to-cashier slots. calculateTodayCash does not sum
         ' this column, so it never changes the drawer total.
@@ -171,24 +171,24 @@ Partial Public Class ucBank
 
     Private Sub cmdAddPaidOut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAddPaidOut.Click
 
-        Dim findqty As New frmManualPrice
+        Dim amountEntry As New frmManualPrice
         Dim amount As Double
         Dim comment As String
         Dim users As String
         users = CmboUser.Columns.Item(0).Text
 
-        findqty.Text = "Enter Amount"
-        findqty.Comment = True
-        findqty.ShowDialog()
-        If findqty.DialogResult = Windows.Forms.DialogResult.Cancel Then
-            findqty.Dispose()
-            findqty = Nothing
+        amountEntry.Text = "Enter Amount"
+        amountEntry.Comment = True
+        amountEntry.ShowDialog()
+        If amountEntry.DialogResult = Windows.Forms.DialogResult.Cancel Then
+            amountEntry.Dispose()
+            amountEntry = Nothing
             Exit Sub
         End If
-        amount = findqty.txtAmount.Text
-        comment = findqty.txtComment.Text.Trim
-        findqty.Dispose()
-        findqty = Nothing
+        amount = amountEntry.txtAmount.Text
+        comment = amountEntry.txtComment.Text.Trim
+        amountEntry.Dispose()
+        amountEntry = Nothing
 
         ' A paid-out goes in the paid-out slots with its trimmed comment and is later subtracted
         ' from the drawer.
@@ -217,24 +217,24 @@ Partial Public Class ucBank
     End Sub
 
     Private Sub cmdAddCashLoan_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdAddCashLoan.Click
-        Dim findqty As New frmManualPrice
+        Dim amountEntry As New frmManualPrice
         Dim amount As Double
         Dim comment As String
         Dim users As String
         users = CmboUser.Columns.Item(0).Text
 
-        findqty.Text = "Enter Amount"
-        findqty.Comment = True
-        findqty.ShowDialog()
-        If findqty.DialogResult = Windows.Forms.DialogResult.Cancel Then
-            findqty.Dispose()
-            findqty = Nothing
+        amountEntry.Text = "Enter Amount"
+        amountEntry.Comment = True
+        amountEntry.ShowDialog()
+        If amountEntry.DialogResult = Windows.Forms.DialogResult.Cancel Then
+            amountEntry.Dispose()
+            amountEntry = Nothing
             Exit Sub
         End If
-        amount = findqty.txtAmount.Text
-        comment = findqty.txtComment.Text.Trim
-        findqty.Dispose()
-        findqty = Nothing
+        amount = amountEntry.txtAmount.Text
+        comment = amountEntry.txtComment.Text.Trim
+        amountEntry.Dispose()
+        amountEntry = Nothing
 
 
         ' A cash loan goes in the loan slots with its comment and is later added to the drawer.

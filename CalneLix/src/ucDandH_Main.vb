@@ -477,11 +477,11 @@ Public Class ucDandH_Main
     End Sub
     Private Sub cmdNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNewItem.Click
         Try
-            Dim NewCustomer As New frmInventoryInput
-            NewCustomer.AddItem = True
-            NewCustomer.DandH = True
-            NewCustomer.ShowDialog()
-            Dim UPCCode As String = NewCustomer.txtUPCCode.Text.Trim
+            Dim newItemForm As New frmInventoryInput
+            newItemForm.AddItem = True
+            newItemForm.DandH = True
+            newItemForm.ShowDialog()
+            Dim UPCCode As String = newItemForm.txtUPCCode.Text.Trim
             Dim dt As DataTable = tallebex.dbConnection.GetInventoryDataByUPCCode(UPCCode)
             Dim i As Integer
             For i = 0 To dt.Rows.Count - 1

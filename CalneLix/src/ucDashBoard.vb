@@ -51,7 +51,7 @@ Public Class ucDashBoard
         pivotGridControl.BeginUpdate()
 
         ' Initialize a dataset and bind it to the grid. 
-        pivotGridControl.DataSource = tallebex.dbConnection.GetdASHbOARD(start, endstr)
+        pivotGridControl.DataSource = tallebex.dbConnection.GetDashBoard(start, endstr)
         pivotGridControl.EndUpdate()
 
     End Sub

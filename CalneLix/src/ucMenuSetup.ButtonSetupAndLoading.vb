@@ -279,7 +279,7 @@ Partial Public Class ucMenuSetup
     Private Sub LoadMenuButtons(ByVal PageNumber As String)
         Try
             Dim P401Terminal As String = My.Settings.RegisterSetupTerminalNumber
-            Dim dt As DataTable = tallebex.dbConnection.GetMenuRowsColumns1(P401Terminal, Convert.ToInt32(PageNumber))
+            Dim dt As DataTable = tallebex.dbConnection.GetMenuPageButtons(P401Terminal, Convert.ToInt32(PageNumber))
 
             ' Tiles are filled by position, so the table must have at least MenuRows * MenuCols
             ' rows. For example, 4 rows by 5 columns reads rows 0 to 19. A shorter table throws,

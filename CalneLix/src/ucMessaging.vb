@@ -52,7 +52,7 @@ Public Class ucMessaging
     Private Sub cmdreport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdreport.Click
         ' The grid allows a single selection, so only the current row's ID is deleted.
         Dim st As String = Me.C1TrueDBGrid1(Me.C1TrueDBGrid1.RowBookmark(Me.C1TrueDBGrid1.Row), "ID").ToString()
-        Call tallebex.dbConnection.DeleteTerminalMessage1(st)
+        Call tallebex.dbConnection.DeleteTerminalMessageById(st)
         Me.TerminalMessageTableAdapter.Fill(Me.POSDataSet.TerminalMessage)
         dialogs.ShowToast("Record Updated", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
     End Sub

@@ -30,7 +30,7 @@ Partial Public Class ucServiceDept
     ''' Matches the EventHandler signature, so it can be attached to any standard event. The sender
     ''' and e it receives are passed on unchanged to the leave handler.
     ''' </summary>
-    Sub Dyno(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Sub FillDymoLabelText(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         ' Replaces the whole editable text, so any earlier edits in ObjectDataEdit are lost. The
         ' result is three lines separated by CR LF: the fixed shop heading, then the ticket number

@@ -48,10 +48,10 @@ Public Class ucTimeCardMain
     End Sub
     Private Sub TimerUpdate_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerUpdate.Tick
 
-        UPdateScreen()
+        UpdateScreen()
     End Sub
 
-    Private Sub UPdateScreen()
+    Private Sub UpdateScreen()
 
         WhoIsInTableAdapter.Fill(Me.POSDataSet.WhoIsIn, Now.ToShortDateString)
 

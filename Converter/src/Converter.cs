@@ -14,8 +14,8 @@ namespace Converter
 			{
 				// Odd-length input throws here, since Substring needs two characters at the last
 				// index.
-				string join = hex.Substring(i, 2);
-				int value = Convert.ToInt32(join, 16);
+				string pair = hex.Substring(i, 2);
+				int value = Convert.ToInt32(pair, 16);
 				char letter = (char)value;
 				text = (text + letter.ToString());
 			}
@@ -28,8 +28,7 @@ namespace Converter
 			int limit = text.Length;
 			for (int i = 0; (i < limit); i++)
 			{
-				string join = text.Substring(i, 1);
-				char letter = join.ToCharArray(0, 1)[0];
+				char letter = text[i];
 				// Codes are lowercase and padded to two digits, so '\n' gives "0a", not "a".
 				string value = Convert.ToString((int)letter, 16).PadLeft(2, '0');
 				hex = (hex + value + " ");

@@ -179,7 +179,7 @@ Public Class ClassicRegisterTests
                                          End Function)
         Handler(f, "cmdWorkOrder_ItemClick")
         Assert.True(restricted)
-        Assert.Null(GetType(frmInvoiceClassic).GetField("z", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f))
+        Assert.Null(GetType(frmInvoiceClassic).GetField("openPanel", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f))
         f.Close()
     End Sub
 
@@ -478,7 +478,7 @@ Public Class ClassicRegisterTests
         f.mainform = New MainScreen
         Dim shown = Messages()
         Handler(f, "cmdWorkOrder_ItemClick")
-        Assert.IsType(Of CalneLix.ucWorkOrder)(GetType(frmInvoiceClassic).GetField("z", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f))
+        Assert.IsType(Of CalneLix.ucWorkOrder)(GetType(frmInvoiceClassic).GetField("openPanel", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f))
         Assert.Empty(shown)
         f.Close()
     End Sub

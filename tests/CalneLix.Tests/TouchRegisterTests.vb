@@ -37,7 +37,7 @@ Public Class TouchRegisterTests
         AddItem("T1", "Coffee", 1.5, True)
         AddItem("T2", "Muffin", 2, False)
         ' The first key of the first menu page sells the coffee, set up as the touch setup screen does.
-        Dim keys As DataTable = dbConnection.GetMenuRowsColumns1(CalneLix.My.MySettings.Default.RegisterSetupTerminalNumber, 0)
+        Dim keys As DataTable = dbConnection.GetMenuPageButtons(CalneLix.My.MySettings.Default.RegisterSetupTerminalNumber, 0)
         dbConnection.UpdateMenuButtonDetails("", CInt(keys.Rows(0)("IDNum")), "T1", "Coffee", "", "", "14", "", "", "", "", "", "Arial", "0", "0", "14", "0", "0", 1, "", "", "", Nothing, False, "", "", "", "")
     End Sub
 
@@ -305,7 +305,7 @@ Public Class TouchRegisterTests
                                   End Function)
         Handler(f, "cmdElectronicJournal_ItemClick")
         Assert.False(recall)
-        Dim z = GetType(FrmInvoiceTouch).GetField("z", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        Dim z = GetType(FrmInvoiceTouch).GetField("openPanel", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
         Dim journal = Assert.IsType(Of CalneLix.ucElectronicJournal)(z.GetValue(f))
         Assert.Contains(invoice, Enumerable.Range(0, journal.C1TrueDBGrid1.Rows.Count).Select(Function(i) CInt(journal.C1TrueDBGrid1.Item(i, "InvoiceID"))))
         Click(journal.UserControl11)

@@ -47,7 +47,7 @@ Partial Public NotInheritable Class dbConnection
     ''' Sales by department between the first day of StartYear and the last day of EndYear, for
     ''' the dashboard pivot grid (fields CategoryName, Extended Price, OrderDate).
     ''' </summary>
-    Public Shared Function GetdASHbOARD(ByVal StartYear As String, ByVal EndYear As String) As DataTable
+    Public Shared Function GetDashBoard(ByVal StartYear As String, ByVal EndYear As String) As DataTable
         Dim strSQL As String = "SELECT Inventory.DepartmentID AS CategoryName, InvoiceDetails.Qty * InvoiceDetails.UnitPrice AS [Extended Price], Invoices.OrderDate " & _
             "FROM Invoices INNER JOIN InvoiceDetails ON Invoices.InvoiceID = InvoiceDetails.OrderID INNER JOIN Inventory ON InvoiceDetails.ProductID = Inventory.UPCCode " & _
             "WHERE Invoices.Type = N'Sale' AND Invoices.OnHold = 0 AND Invoices.OrderDate >= @Start AND Invoices.OrderDate < @End"

@@ -49,7 +49,7 @@ Partial Public NotInheritable Class dbConnection
     ''' The menu buttons of one page of the terminal in button order, with the price of the item each
     ''' sells, first adding blank buttons up to the rows times columns of the touch setup.
     ''' </summary>
-    Public Shared Function GetMenuRowsColumns1(ByVal TerminalID As String, ByVal PageNumber As Integer) As DataTable
+    Public Shared Function GetMenuPageButtons(ByVal TerminalID As String, ByVal PageNumber As Integer) As DataTable
         Dim strSQL As String = "SELECT MenuButtons.*, Inventory.Price FROM MenuButtons LEFT JOIN Inventory ON Inventory.UPCCode = MenuButtons.PLU WHERE MenuButtons.TerminalID = @TerminalID AND MenuButtons.PageNumber = @PageNumber ORDER BY MenuButtons.ButtonId"
         Dim dt As DataTable = ButtonRows(strSQL, NewTextParameter("@TerminalID", TerminalID), New SqlParameter("@PageNumber", PageNumber))
         Dim wanted As Integer = CInt(Val(My.Settings.TouchServe_Setup_MenuRow) * Val(My.Settings.TouchServe_Setup_MenuColumn))

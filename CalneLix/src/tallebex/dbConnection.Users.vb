@@ -147,7 +147,7 @@ Partial Public NotInheritable Class dbConnection
         CloseSqlConn()
     End Sub
 
-    Public Shared Sub DeleteTerminalMessage1(ByVal ID As String)
+    Public Shared Sub DeleteTerminalMessageById(ByVal ID As String)
         SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, "DELETE FROM TerminalMessage WHERE ID = @ID", NewTextParameter("@ID", ID))
         CloseSqlConn()
     End Sub

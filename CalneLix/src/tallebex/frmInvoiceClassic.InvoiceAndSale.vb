@@ -803,10 +803,10 @@ Partial Public Class frmInvoiceClassic
     Public Sub returntomain()
         Try
             Me.KeyPreview = True
-            CloseModalPanel(Me.z, DevComponents.DotNetBar.Controls.eSlideSide.Left)
-            If Not z Is Nothing Then
-                z.Dispose()
-                z = Nothing
+            CloseModalPanel(Me.openPanel, DevComponents.DotNetBar.Controls.eSlideSide.Left)
+            If Not openPanel Is Nothing Then
+                openPanel.Dispose()
+                openPanel = Nothing
             End If
             txtItemNumber.Focus()
         Catch ex As Exception
@@ -820,7 +820,7 @@ Partial Public Class frmInvoiceClassic
 
     Private Sub ShowPanel(ByVal panel As System.Windows.Forms.UserControl)
         panel.Dock = DockStyle.Fill
-        Me.z = panel
+        Me.openPanel = panel
         ShowModalPanel(panel, DevComponents.DotNetBar.Controls.eSlideSide.Right)
         Me.KeyPreview = False
     End Sub

@@ -101,7 +101,7 @@ Namespace tallebex
         Public m_bConverSensor As Boolean
         Public mainform As MainScreen
 
-        Dim z As System.Windows.Forms.UserControl
+        Dim openPanel As System.Windows.Forms.UserControl
         Dim dialogs As ErrorMsg
 
 

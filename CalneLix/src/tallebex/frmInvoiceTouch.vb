@@ -61,7 +61,7 @@ Partial Public Class FrmInvoiceTouch
 
     Public mainform As MainScreen
 
-    Dim z As UserControl
+    Dim openPanel As UserControl
     Private dialogs As ErrorMsg
     Public invoice_id As Integer
     Public invoice_item As InvoiceItem
@@ -326,7 +326,7 @@ Partial Public Class FrmInvoiceTouch
         panelList(page) = pnl
         mtroPanel(page) = mtro
         mtroGroup1(page) = group
-        Dim dt As DataTable = dbConnection.GetMenuRowsColumns1(terminal, page)
+        Dim dt As DataTable = dbConnection.GetMenuPageButtons(terminal, page)
         Dim w As Integer = Math.Max(60, (Panel4.Width - 10) \ Math.Max(1, MenuCols) - 4)
         Dim h As Integer = Math.Max(40, (Panel4.Height - 50) \ Math.Max(1, MenuRows) - 4)
         For i As Integer = 0 To Math.Min(MenuRows * MenuCols, dt.Rows.Count) - 1
@@ -1501,7 +1501,7 @@ Partial Public Class FrmInvoiceTouch
 
     Private Sub ShowModal(ByVal panel As System.Windows.Forms.UserControl)
         panel.Dock = DockStyle.Fill
-        Me.z = panel
+        Me.openPanel = panel
         ShowModalPanel(panel, DevComponents.DotNetBar.Controls.eSlideSide.Right)
         Me.KeyPreview = False
     End Sub
@@ -1513,10 +1513,10 @@ Partial Public Class FrmInvoiceTouch
     Public Sub returntomain()
         Try
             Me.KeyPreview = True
-            CloseModalPanel(Me.z, DevComponents.DotNetBar.Controls.eSlideSide.Left)
-            If Not z Is Nothing Then
-                z.Dispose()
-                z = Nothing
+            CloseModalPanel(Me.openPanel, DevComponents.DotNetBar.Controls.eSlideSide.Left)
+            If Not openPanel Is Nothing Then
+                openPanel.Dispose()
+                openPanel = Nothing
             End If
             txtItemNumber.Focus()
         Catch ex As Exception

@@ -174,27 +174,27 @@ Partial Public Class frmTender
                     Exit Sub
                 End If
                 If My.Settings.RegisterSetupUsePCCharge Then
-                    Dim cCreditCardFInix As New frmCreditCardScan
-                    cCreditCardFInix.txtTicket.Text = InvoiceNumber
+                    Dim cCreditCardPCCharge As New frmCreditCardScan
+                    cCreditCardPCCharge.txtTicket.Text = InvoiceNumber
                     txtCredit.Enabled = True
                     ' The card screen gets a plain number, with "$", parentheses and commas
                     ' stripped. The sign is passed separately through the transaction type below.
-                    cCreditCardFInix.txtAmount.Text = txtCredit.Text.Replace("$", "").Replace("(", "").Replace(")", "").Replace(",", "").Trim
+                    cCreditCardPCCharge.txtAmount.Text = txtCredit.Text.Replace("$", "").Replace("(", "").Replace(")", "").Replace(",", "").Trim
                     txtCredit.Enabled = False
                     If txtCredit.Text.Contains("(") Then
-                        cCreditCardFInix.cboTrans.Text = "2   CREDIT"
+                        cCreditCardPCCharge.cboTrans.Text = "2   CREDIT"
                     End If
 
-                    cCreditCardFInix.txtCard.Focus()
-                    cCreditCardFInix.ShowDialog()
+                    cCreditCardPCCharge.txtCard.Focus()
+                    cCreditCardPCCharge.ShowDialog()
                     ' Cancel resets every tender field. If nothing was captured, the method then
                     ' leaves without adding a grid row.
-                    If cCreditCardFInix.Canceled Then
+                    If cCreditCardPCCharge.Canceled Then
                         reset_tender()
                     End If
-                    If cCreditCardFInix.Captured = False Then
+                    If cCreditCardPCCharge.Captured = False Then
                         Exit Sub
-                    ElseIf cCreditCardFInix.Captured = True Then
+                    ElseIf cCreditCardPCCharge.Captured = True Then
                         ' A captured charge is recorded, then falls through to the shared tail
                         ' below, which recomputes totals and calls Tender.
                         AddTendertoGrid("Credit", AmountDue, "")

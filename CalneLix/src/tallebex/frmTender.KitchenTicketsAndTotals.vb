@@ -113,14 +113,14 @@ Partial Public Class frmTender
     Public Sub Tender(ByVal Sender As Object, ByVal e As System.EventArgs)
 
         Try
-            Dim intremaining As Double = Convert.ToDouble(txtRemaining.Text)
-            Dim inttotal As Double = Convert.ToDouble(txtInvoiceTotal.Text)
+            Dim remainingDue As Double = Convert.ToDouble(txtRemaining.Text)
+            Dim invoiceTotalDue As Double = Convert.ToDouble(txtInvoiceTotal.Text)
             If txtInvoiceTotal.Text.Contains("(") Then
-                If intremaining < inttotal Or intremaining = "0" Or intremaining = inttotal Then
+                If remainingDue < invoiceTotalDue Or remainingDue = "0" Or remainingDue = invoiceTotalDue Then
                     Me.cmdSave_Click()
                 End If
             Else
-                If intremaining > inttotal Or intremaining = "0" Or intremaining < 0 Then
+                If remainingDue > invoiceTotalDue Or remainingDue = "0" Or remainingDue < 0 Then
 
                     Me.cmdSave_Click()
                 End If

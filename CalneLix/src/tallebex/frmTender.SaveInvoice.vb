@@ -425,14 +425,14 @@ Partial Public Class frmTender
             End If
 
             If My.Settings.UseMMFDrawer = True Then
-                Dim cJournaal As New CashDrawer
+                Dim drawer As New CashDrawer
                 Dim cashdrawerID As String = My.Settings.MMFDrawerID
-                cJournaal.OpenDrawer(cashdrawerID)
+                drawer.OpenDrawer(cashdrawerID)
             End If
 
             If My.Settings.UseLogicControlDrawer = True Then
-                Dim cJournaal As New CashDrawer
-                cJournaal.OpenLogicControlDrawer()
+                Dim drawer As New CashDrawer
+                drawer.OpenLogicControlDrawer()
             End If
             If My.Settings.UseToshibaDrawerOPOS = True Then
                 Dim objChk As OPOSDRWLib.OPOSDRW
