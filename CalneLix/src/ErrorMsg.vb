@@ -29,11 +29,7 @@ Public Class ErrorMsg
     End Function
 
     Sub ShowToast(ByVal t_message As String, ByVal p_form As Control, ByVal t_location As eToastPosition)
-        Dim GC As eToastGlowColor = eToastGlowColor.Blue
-
-        GC = eToastGlowColor.Blue
-
         ' Shown for 3000 ms with no image.
-        ToastNotification.Show(p_form, t_message, Nothing, 3000, GC, t_location)
+        ToastNotification.Show(p_form, t_message, Nothing, 3000, eToastGlowColor.Blue, t_location)
     End Sub
 End Class

@@ -37,7 +37,7 @@ Public Class frmFinancialOperation
 
             ' 48-57 are the top-row digit keys, 96-105 the numeric keypad, 8 backspace and 46
             ' delete; every other key falls through to default handling.
-            If IsNumeric(ch) = True And (((CInt(ch) >= 48) And (CInt(ch) <= 57)) Or ((CInt(ch) >= 96) And (CInt(ch) <= 105)) Or (ch = 8 Or ch = 46)) Then
+            If IsNumeric(ch) = True And (((ch >= 48) And (ch <= 57)) Or ((ch >= 96) And (ch <= 105)) Or (ch = 8 Or ch = 46)) Then
                 e.Handled = True
             Else
                 e.Handled = False
@@ -48,7 +48,7 @@ Public Class frmFinancialOperation
                 str = Microsoft.VisualBasic.Left(str, str.Length - 1)
             ElseIf Not (ch = 8 Or ch = 46) Then
                 'numbers from all keyboards
-                If CInt(ch) >= 96 And CInt(ch) <= 105 Then
+                If ch >= 96 And ch <= 105 Then
                     ' Keypad codes sit 48 above the top-row codes, so 96 becomes 48, the character
                     ' code of "0".
                     ch = ch - 48

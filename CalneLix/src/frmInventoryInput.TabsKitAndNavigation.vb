@@ -371,7 +371,7 @@ Partial Public Class frmInventoryInput
                     ' whole save.
                     If UPCCode.Equals(txtUPCCode.Text.Trim) = False And IsEdit = True Then
                         Dim msg As String
-                        msg = String.Format("The UPC has changed from {0} would you like to update the system with the new UPC Code {1}?", UPCCode, CStr(txtUPCCode.Text.Trim))
+                        msg = String.Format("The UPC has changed from {0} would you like to update the system with the new UPC Code {1}?", UPCCode, txtUPCCode.Text.Trim)
                         If dialogs.Confirm(msg, "Change UPC?") = True Then
                             Dim iAffected As Integer = 0
                             iAffected = tallebex.dbConnection.UpdateUPCInInvoiceDetails(txtUPCCode.Text.Trim, UPCCode)

@@ -56,10 +56,10 @@ Public Class frmShiftBalance
         totalmistake3 = CDbl(txtItem3.Text)
         totalmistake4 = CDbl(txtItem4.Text)
 
-        mistake1 = CDbl(totalmistake1)
-        mistake2 = CDbl(totalmistake2)
-        mistake3 = CDbl(totalmistake3)
-        mistake4 = CDbl(totalmistake4)
+        mistake1 = totalmistake1
+        mistake2 = totalmistake2
+        mistake3 = totalmistake3
+        mistake4 = totalmistake4
         TotalMistake = mistake1 + mistake2 + mistake3 + mistake4
         ' The four correction amounts are added to the coin and note value, not subtracted. For
         ' example, 3 quarters, 2 twenties and an item of 1.25 give 0.75 + 40 + 1.25 = 42.00.

@@ -585,7 +585,7 @@ Partial Public Class ucCreditCardBatch
             myfrommesg.message = "Would you like to open the file?"
             myfrommesg.Header = "Open file"
             myfrommesg.ShowDialog()
-            If myfrommesg.Result = 0 Then
+            If myfrommesg.Result = False Then
                 myfrommesg.Dispose()
                 myfrommesg = Nothing
             Else
@@ -616,7 +616,7 @@ Partial Public Class ucCreditCardBatch
             myfrommsg.message = "Would you like to open the file?"
             myfrommsg.Header = "Open file"
             myfrommsg.ShowDialog()
-            If myfrommsg.Result = 0 Then
+            If myfrommsg.Result = False Then
                 myfrommsg.Dispose()
                 myfrommsg = Nothing
             Else
@@ -650,7 +650,7 @@ Partial Public Class ucCreditCardBatch
             myfrommsg.message = "Would you like to open the file?"
             myfrommsg.Header = "Open file"
             myfrommsg.ShowDialog()
-            If myfrommsg.Result = 0 Then
+            If myfrommsg.Result = False Then
                 myfrommsg.Dispose()
                 myfrommsg = Nothing
             Else

@@ -45,7 +45,7 @@ Public Class ucLogIn
         On Error Resume Next
         Dim txt As String
         Dim chrkey As Char
-        If e.KeyCode >= 96 And e.KeyCode <= 105 Then
+        If e.KeyCode >= Keys.NumPad0 And e.KeyCode <= Keys.NumPad9 Then
             chrkey = Convert.ToChar(e.KeyCode - 48)
             txt = chrkey
             If checkNumber(txt) = True Then
@@ -508,7 +508,7 @@ Public Class ucLogIn
 
             'green set because of start up needing an id
             Dim id As Integer = 1
-            If CType(My.Settings.RegisterSetup_LastUserID, String) <> String.Empty Then
+            If My.Settings.RegisterSetup_LastUserID <> String.Empty Then
                 id = CType(My.Settings.RegisterSetup_LastUserID, Integer)
             End If
             tallebex.dbConnection.Audit(id, id, "Logged In Failed", CInt("0"))

@@ -227,8 +227,7 @@ Partial Public Class ucSystemSetup
             chkUseKDS.Checked = My.Settings.UseKDS
             txtKDSDumpPath.Text = My.Settings.KDSdumpPath
             Chckusecashback.Checked = My.Settings.RegisterSetupGiveCashBack
-            ' CStr formats CheckOTAmount with the current culture.
-            txtCheckOT.Text = CStr(My.Settings.CheckOTAmount)
+            txtCheckOT.Text = My.Settings.CheckOTAmount
             chkOnHoldCloseDay.Checked = My.Settings.CloseDayWithOnHoldInvoices
             chkOPOSPrint.Checked = My.Settings.PrintOPOSDemand
             ' Backup tab 

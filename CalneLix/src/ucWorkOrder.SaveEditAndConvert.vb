@@ -186,7 +186,7 @@
         Me.receiveid = Me.C1TrueDBGrid1.Item(Me.C1TrueDBGrid1.RowBookmark(Me.C1TrueDBGrid1.Row), "InvoiceId").ToString
         Me.OrderID = Me.C1TrueDBGrid1.Item(Me.C1TrueDBGrid1.RowBookmark(Me.C1TrueDBGrid1.Row), "InvoiceId").ToString
         Me.CustomerID = Me.C1TrueDBGrid1.Item(Me.C1TrueDBGrid1.RowBookmark(Me.C1TrueDBGrid1.Row), "CustomerID").ToString
-        Me.PO = CType(Me.C1TrueDBGrid1.Item(Me.C1TrueDBGrid1.RowBookmark(Me.C1TrueDBGrid1.Row), "PO").ToString, String)
+        Me.PO = Me.C1TrueDBGrid1.Item(Me.C1TrueDBGrid1.RowBookmark(Me.C1TrueDBGrid1.Row), "PO").ToString
         ' From here on, any error is ignored and execution continues with the next statement.
         On Error Resume Next
         txtPO.Text = Me.PO

@@ -847,7 +847,7 @@ Partial Public Class frmInvoiceClassic
     ''' An item line: description, then the line total at the right edge.
     ''' </summary>
     Public Function MakePrintString(ByVal iRecLineChars As Integer, ByVal strBuf As String, ByVal strPrice As String, ByVal strScale As String, ByVal strFS As String, ByVal strTax As String, ByVal strQty As String, ByVal strUnitPrice As String) As String
-        Dim flags As String = If(CStr(strFS) = "True", " F", "") & If(Val(strTax) <> 0, " T", "")
+        Dim flags As String = If(strFS = "True", " F", "") & If(Val(strTax) <> 0, " T", "")
         Return MakePrintString3(iRecLineChars, strBuf, strPrice & flags)
     End Function
 

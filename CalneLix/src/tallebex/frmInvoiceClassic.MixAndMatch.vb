@@ -72,7 +72,7 @@ Namespace tallebex
                                         ' charged as a flat amount for the whole line, whatever
                                         ' its quantity.
                                         If item.TaxTypePercent1 = True Then
-                                            Tax1 = (Convert.ToDouble(invoice_item.TaxRate1) / 100) * flexGridInvoice(i, "SubTotal")
+                                            Tax1 = (invoice_item.TaxRate1 / 100) * flexGridInvoice(i, "SubTotal")
 
                                             objcustomerTax.IsFixed1 = False
                                             objcustomerTax.TaxRate1 = Convert.ToDouble(invoice_item.Taxed)
@@ -94,12 +94,12 @@ Namespace tallebex
                                         ' A percent rate of 8 on a subtotal of 10.00 gives 0.80. A
                                         ' fixed value of 0.50 gives 0.50 no matter the subtotal.
                                         If item.TaxTypePercent2 = True Then
-                                            Tax2 = (Convert.ToDouble(item.TaxRate2) / 100) * flexGridInvoice(i, "SubTotal")
+                                            Tax2 = (item.TaxRate2 / 100) * flexGridInvoice(i, "SubTotal")
                                             objcustomerTax.IsFixed2 = False
-                                            objcustomerTax.TaxRate2 = Convert.ToDouble(item.TaxRate2)
+                                            objcustomerTax.TaxRate2 = item.TaxRate2
 
                                         Else
-                                            Tax2 = Convert.ToDouble(item.TaxRate2)
+                                            Tax2 = item.TaxRate2
                                             objcustomerTax.IsFixed2 = True
                                             objcustomerTax.TaxRate2 = Tax2
 
@@ -112,12 +112,12 @@ Namespace tallebex
                                     ' Begin tax 3 
                                     If Not item.TaxRate3 = 0 Then
                                         If item.TaxTypePercent3 = True Then
-                                            Tax3 = (Convert.ToDouble(item.TaxRate3) / 100) * flexGridInvoice(i, "SubTotal")
+                                            Tax3 = (item.TaxRate3 / 100) * flexGridInvoice(i, "SubTotal")
                                             objcustomerTax.IsFixed3 = False
-                                            objcustomerTax.TaxRate3 = Convert.ToDouble(item.TaxRate3)
+                                            objcustomerTax.TaxRate3 = item.TaxRate3
 
                                         Else
-                                            Tax3 = Convert.ToDouble(item.TaxRate3)
+                                            Tax3 = item.TaxRate3
                                             objcustomerTax.IsFixed3 = True
                                             objcustomerTax.TaxRate3 = Tax3
 
@@ -131,12 +131,12 @@ Namespace tallebex
                                     ' Begin tax 4 
                                     If Not item.TaxRate4 = 0 Then
                                         If item.TaxTypePercent4 = True Then
-                                            Tax4 = (Convert.ToDouble(item.TaxRate4) / 100) * flexGridInvoice(i, "SubTotal")
+                                            Tax4 = (item.TaxRate4 / 100) * flexGridInvoice(i, "SubTotal")
                                             objcustomerTax.IsFixed4 = False
-                                            objcustomerTax.TaxRate4 = Convert.ToDouble(item.TaxRate4)
+                                            objcustomerTax.TaxRate4 = item.TaxRate4
 
                                         Else
-                                            Tax4 = Convert.ToDouble(item.TaxRate4)
+                                            Tax4 = item.TaxRate4
                                             objcustomerTax.IsFixed4 = True
                                             objcustomerTax.TaxRate4 = Tax4
 
@@ -179,7 +179,7 @@ Namespace tallebex
                                     ' Begin tax 1
                                     If Not item.TaxRate1 = 0 Then
                                         If item.TaxTypePercent1 = True Then
-                                            Tax1 = (Convert.ToDouble(invoice_item.TaxRate1) / 100) * flexGridInvoice(i, "SubTotal")
+                                            Tax1 = (invoice_item.TaxRate1 / 100) * flexGridInvoice(i, "SubTotal")
 
                                             objcustomerTax.IsFixed1 = False
                                             objcustomerTax.TaxRate1 = Convert.ToDouble(invoice_item.Taxed)
@@ -195,12 +195,12 @@ Namespace tallebex
                                     ' Begin tax 2
                                     If Not item.TaxRate2 = 0 Then
                                         If item.TaxTypePercent2 = True Then
-                                            Tax2 = (Convert.ToDouble(item.TaxRate2) / 100) * flexGridInvoice(i, "SubTotal")
+                                            Tax2 = (item.TaxRate2 / 100) * flexGridInvoice(i, "SubTotal")
                                             objcustomerTax.IsFixed2 = False
-                                            objcustomerTax.TaxRate2 = Convert.ToDouble(item.TaxRate2)
+                                            objcustomerTax.TaxRate2 = item.TaxRate2
 
                                         Else
-                                            Tax2 = Convert.ToDouble(item.TaxRate2)
+                                            Tax2 = item.TaxRate2
                                             objcustomerTax.IsFixed2 = True
                                             objcustomerTax.TaxRate2 = Tax2
 
@@ -210,13 +210,13 @@ Namespace tallebex
                                     ' Begin tax 3 
                                     If Not item.TaxRate3 = 0 Then
                                         If item.TaxTypePercent3 = True Then
-                                            Tax3 = (Convert.ToDouble(item.TaxRate3) / 100) * flexGridInvoice(i, "SubTotal")
+                                            Tax3 = (item.TaxRate3 / 100) * flexGridInvoice(i, "SubTotal")
 
                                             objcustomerTax.IsFixed3 = False
-                                            objcustomerTax.TaxRate3 = Convert.ToDouble(item.TaxRate3)
+                                            objcustomerTax.TaxRate3 = item.TaxRate3
 
                                         Else
-                                            Tax3 = Convert.ToDouble(item.TaxRate3)
+                                            Tax3 = item.TaxRate3
                                             objcustomerTax.IsFixed3 = True
                                             objcustomerTax.TaxRate3 = Tax3
 
@@ -227,12 +227,12 @@ Namespace tallebex
                                     ' Begin tax 4 
                                     If Not item.TaxRate4 = 0 Then
                                         If item.TaxTypePercent4 = True Then
-                                            Tax4 = (Convert.ToDouble(item.TaxRate4) / 100) * flexGridInvoice(i, "SubTotal")
+                                            Tax4 = (item.TaxRate4 / 100) * flexGridInvoice(i, "SubTotal")
                                             objcustomerTax.IsFixed4 = False
-                                            objcustomerTax.TaxRate4 = Convert.ToDouble(item.TaxRate4)
+                                            objcustomerTax.TaxRate4 = item.TaxRate4
 
                                         Else
-                                            Tax4 = Convert.ToDouble(item.TaxRate4)
+                                            Tax4 = item.TaxRate4
                                             objcustomerTax.IsFixed4 = True
                                             objcustomerTax.TaxRate4 = Tax4
 
@@ -277,7 +277,7 @@ Namespace tallebex
                                         If item.TaxTypePercent1 = True Then
                                             ' Percent taxes on the leftover row use its own
                                             ' subtotal, which is at the original price.
-                                            Tax1 = (Convert.ToDouble(invoice_item.TaxRate1) / 100) * flexGridInvoice(flexGridInvoice.Rows.Count - 1, "SubTotal")
+                                            Tax1 = (invoice_item.TaxRate1 / 100) * flexGridInvoice(flexGridInvoice.Rows.Count - 1, "SubTotal")
                                             objcustomerTax.IsFixed1 = False
                                             objcustomerTax.TaxRate1 = Convert.ToDouble(invoice_item.Taxed)
                                         Else
@@ -293,12 +293,12 @@ Namespace tallebex
                                     ' Begin tax 2
                                     If Not item.TaxRate2 = 0 Then
                                         If item.TaxTypePercent2 = True Then
-                                            Tax2 = (Convert.ToDouble(item.TaxRate2) / 100) * flexGridInvoice(flexGridInvoice.Rows.Count - 1, "SubTotal")
+                                            Tax2 = (item.TaxRate2 / 100) * flexGridInvoice(flexGridInvoice.Rows.Count - 1, "SubTotal")
                                             objcustomerTax.IsFixed2 = False
-                                            objcustomerTax.TaxRate2 = Convert.ToDouble(item.TaxRate2)
+                                            objcustomerTax.TaxRate2 = item.TaxRate2
 
                                         Else
-                                            Tax2 = Convert.ToDouble(item.TaxRate2)
+                                            Tax2 = item.TaxRate2
                                             objcustomerTax.IsFixed2 = True
                                             objcustomerTax.TaxRate2 = Tax2
 
@@ -310,12 +310,12 @@ Namespace tallebex
                                     ' Begin tax 3 
                                     If Not item.TaxRate3 = 0 Then
                                         If item.TaxTypePercent3 = True Then
-                                            Tax3 = (Convert.ToDouble(item.TaxRate3) / 100) * flexGridInvoice(flexGridInvoice.Rows.Count - 1, "SubTotal")
+                                            Tax3 = (item.TaxRate3 / 100) * flexGridInvoice(flexGridInvoice.Rows.Count - 1, "SubTotal")
                                             objcustomerTax.IsFixed3 = False
-                                            objcustomerTax.TaxRate3 = Convert.ToDouble(item.TaxRate3)
+                                            objcustomerTax.TaxRate3 = item.TaxRate3
 
                                         Else
-                                            Tax3 = Convert.ToDouble(item.TaxRate3)
+                                            Tax3 = item.TaxRate3
                                             objcustomerTax.IsFixed3 = True
                                             objcustomerTax.TaxRate3 = Tax3
 
@@ -327,12 +327,12 @@ Namespace tallebex
                                     ' Begin tax 4 
                                     If Not item.TaxRate4 = 0 Then
                                         If item.TaxTypePercent4 = True Then
-                                            Tax4 = (Convert.ToDouble(item.TaxRate4) / 100) * flexGridInvoice(flexGridInvoice.Rows.Count - 1, "SubTotal")
+                                            Tax4 = (item.TaxRate4 / 100) * flexGridInvoice(flexGridInvoice.Rows.Count - 1, "SubTotal")
                                             objcustomerTax.IsFixed4 = False
-                                            objcustomerTax.TaxRate4 = Convert.ToDouble(item.TaxRate4)
+                                            objcustomerTax.TaxRate4 = item.TaxRate4
 
                                         Else
-                                            Tax4 = Convert.ToDouble(item.TaxRate4)
+                                            Tax4 = item.TaxRate4
                                             objcustomerTax.IsFixed4 = True
                                             objcustomerTax.TaxRate4 = Tax4
 
@@ -403,7 +403,7 @@ Namespace tallebex
 
 
                                                     If item.TaxTypePercent1 = True Then
-                                                        Tax1 = (Convert.ToDouble(invoice_item.TaxRate1) / 100) * flexGridInvoice(i, "SubTotal")
+                                                        Tax1 = (invoice_item.TaxRate1 / 100) * flexGridInvoice(i, "SubTotal")
                                                         objcustomerTax.IsFixed1 = False
                                                         objcustomerTax.TaxRate1 = Convert.ToDouble(invoice_item.Taxed)
                                                     Else
@@ -418,12 +418,12 @@ Namespace tallebex
                                                 ' Begin tax 2
                                                 If Not item.TaxRate2 = 0 Then
                                                     If item.TaxTypePercent2 = True Then
-                                                        Tax2 = (Convert.ToDouble(item.TaxRate2) / 100) * flexGridInvoice(i, "SubTotal")
+                                                        Tax2 = (item.TaxRate2 / 100) * flexGridInvoice(i, "SubTotal")
                                                         objcustomerTax.IsFixed2 = False
-                                                        objcustomerTax.TaxRate2 = Convert.ToDouble(item.TaxRate2)
+                                                        objcustomerTax.TaxRate2 = item.TaxRate2
 
                                                     Else
-                                                        Tax2 = Convert.ToDouble(item.TaxRate2)
+                                                        Tax2 = item.TaxRate2
                                                         objcustomerTax.IsFixed2 = True
                                                         objcustomerTax.TaxRate2 = Tax2
 
@@ -436,12 +436,12 @@ Namespace tallebex
                                                 ' Begin tax 3 
                                                 If Not item.TaxRate3 = 0 Then
                                                     If item.TaxTypePercent3 = True Then
-                                                        Tax3 = (Convert.ToDouble(item.TaxRate3) / 100) * flexGridInvoice(i, "SubTotal")
+                                                        Tax3 = (item.TaxRate3 / 100) * flexGridInvoice(i, "SubTotal")
                                                         objcustomerTax.IsFixed3 = False
-                                                        objcustomerTax.TaxRate3 = Convert.ToDouble(item.TaxRate3)
+                                                        objcustomerTax.TaxRate3 = item.TaxRate3
 
                                                     Else
-                                                        Tax3 = Convert.ToDouble(item.TaxRate3)
+                                                        Tax3 = item.TaxRate3
                                                         objcustomerTax.IsFixed3 = True
                                                         objcustomerTax.TaxRate3 = Tax3
 
@@ -454,12 +454,12 @@ Namespace tallebex
                                                 ' Begin tax 4 
                                                 If Not item.TaxRate4 = 0 Then
                                                     If item.TaxTypePercent4 = True Then
-                                                        Tax4 = (Convert.ToDouble(item.TaxRate4) / 100) * flexGridInvoice(i, "SubTotal")
+                                                        Tax4 = (item.TaxRate4 / 100) * flexGridInvoice(i, "SubTotal")
                                                         objcustomerTax.IsFixed4 = False
-                                                        objcustomerTax.TaxRate4 = Convert.ToDouble(item.TaxRate4)
+                                                        objcustomerTax.TaxRate4 = item.TaxRate4
 
                                                     Else
-                                                        Tax4 = Convert.ToDouble(item.TaxRate4)
+                                                        Tax4 = item.TaxRate4
                                                         objcustomerTax.IsFixed4 = True
                                                         objcustomerTax.TaxRate4 = Tax4
 
@@ -515,7 +515,7 @@ Namespace tallebex
                                                 objcustomerTax = New Taxes
                                                 If Not item.TaxRate1 = 0 Then
                                                     If item.TaxTypePercent1 = True Then
-                                                        Tax1 = (Convert.ToDouble(invoice_item.TaxRate1) / 100) * flexGridInvoice(i, "SubTotal")
+                                                        Tax1 = (invoice_item.TaxRate1 / 100) * flexGridInvoice(i, "SubTotal")
 
                                                         objcustomerTax.IsFixed1 = False
                                                         objcustomerTax.TaxRate1 = Convert.ToDouble(invoice_item.Taxed)
@@ -531,12 +531,12 @@ Namespace tallebex
                                                 ' Begin tax 2
                                                 If Not item.TaxRate2 = 0 Then
                                                     If item.TaxTypePercent2 = True Then
-                                                        Tax2 = (Convert.ToDouble(item.TaxRate2) / 100) * flexGridInvoice(i, "SubTotal")
+                                                        Tax2 = (item.TaxRate2 / 100) * flexGridInvoice(i, "SubTotal")
                                                         objcustomerTax.IsFixed2 = False
-                                                        objcustomerTax.TaxRate2 = Convert.ToDouble(item.TaxRate2)
+                                                        objcustomerTax.TaxRate2 = item.TaxRate2
 
                                                     Else
-                                                        Tax2 = Convert.ToDouble(item.TaxRate2)
+                                                        Tax2 = item.TaxRate2
                                                         objcustomerTax.IsFixed2 = True
                                                         objcustomerTax.TaxRate2 = Tax2
 
@@ -548,12 +548,12 @@ Namespace tallebex
                                                 ' Begin tax 3 
                                                 If Not item.TaxRate3 = 0 Then
                                                     If item.TaxTypePercent3 = True Then
-                                                        Tax3 = (Convert.ToDouble(item.TaxRate3) / 100) * flexGridInvoice(i, "SubTotal")
+                                                        Tax3 = (item.TaxRate3 / 100) * flexGridInvoice(i, "SubTotal")
                                                         objcustomerTax.IsFixed3 = False
-                                                        objcustomerTax.TaxRate3 = Convert.ToDouble(item.TaxRate3)
+                                                        objcustomerTax.TaxRate3 = item.TaxRate3
 
                                                     Else
-                                                        Tax3 = Convert.ToDouble(item.TaxRate3)
+                                                        Tax3 = item.TaxRate3
                                                         objcustomerTax.IsFixed3 = True
                                                         objcustomerTax.TaxRate3 = Tax3
 
@@ -565,12 +565,12 @@ Namespace tallebex
                                                 ' Begin tax 4 
                                                 If Not item.TaxRate4 = 0 Then
                                                     If item.TaxTypePercent4 = True Then
-                                                        Tax4 = (Convert.ToDouble(item.TaxRate4) / 100) * flexGridInvoice(i, "SubTotal")
+                                                        Tax4 = (item.TaxRate4 / 100) * flexGridInvoice(i, "SubTotal")
                                                         objcustomerTax.IsFixed4 = False
-                                                        objcustomerTax.TaxRate4 = Convert.ToDouble(item.TaxRate4)
+                                                        objcustomerTax.TaxRate4 = item.TaxRate4
 
                                                     Else
-                                                        Tax4 = Convert.ToDouble(item.TaxRate4)
+                                                        Tax4 = item.TaxRate4
                                                         objcustomerTax.IsFixed4 = True
                                                         objcustomerTax.TaxRate4 = Tax4
 
@@ -597,7 +597,7 @@ Namespace tallebex
 
                                                 If Not item.TaxRate1 = 0 Then
                                                     If item.TaxTypePercent1 = True Then
-                                                        Tax1 = (Convert.ToDouble(invoice_item.TaxRate1) / 100) * flexGridInvoice(j, "SubTotal")
+                                                        Tax1 = (invoice_item.TaxRate1 / 100) * flexGridInvoice(j, "SubTotal")
 
                                                         objcustomerTax.IsFixed1 = False
                                                         objcustomerTax.TaxRate1 = Convert.ToDouble(invoice_item.Taxed)
@@ -615,12 +615,12 @@ Namespace tallebex
                                                 ' Begin tax 2
                                                 If Not item.TaxRate2 = 0 Then
                                                     If item.TaxTypePercent2 = True Then
-                                                        Tax2 = (Convert.ToDouble(item.TaxRate2) / 100) * flexGridInvoice(j, "SubTotal")
+                                                        Tax2 = (item.TaxRate2 / 100) * flexGridInvoice(j, "SubTotal")
                                                         objcustomerTax.IsFixed2 = False
-                                                        objcustomerTax.TaxRate2 = Convert.ToDouble(item.TaxRate2)
+                                                        objcustomerTax.TaxRate2 = item.TaxRate2
 
                                                     Else
-                                                        Tax2 = Convert.ToDouble(item.TaxRate2)
+                                                        Tax2 = item.TaxRate2
                                                         objcustomerTax.IsFixed2 = True
                                                         objcustomerTax.TaxRate2 = Tax2
 
@@ -632,12 +632,12 @@ Namespace tallebex
                                                 ' Begin tax 3 
                                                 If Not item.TaxRate3 = 0 Then
                                                     If item.TaxTypePercent3 = True Then
-                                                        Tax3 = (Convert.ToDouble(item.TaxRate3) / 100) * flexGridInvoice(j, "SubTotal")
+                                                        Tax3 = (item.TaxRate3 / 100) * flexGridInvoice(j, "SubTotal")
                                                         objcustomerTax.IsFixed3 = False
-                                                        objcustomerTax.TaxRate3 = Convert.ToDouble(item.TaxRate3)
+                                                        objcustomerTax.TaxRate3 = item.TaxRate3
 
                                                     Else
-                                                        Tax3 = Convert.ToDouble(item.TaxRate3)
+                                                        Tax3 = item.TaxRate3
                                                         objcustomerTax.IsFixed3 = True
                                                         objcustomerTax.TaxRate3 = Tax3
 
@@ -649,12 +649,12 @@ Namespace tallebex
                                                 ' Begin tax 4 
                                                 If Not item.TaxRate4 = 0 Then
                                                     If item.TaxTypePercent4 = True Then
-                                                        Tax4 = (Convert.ToDouble(item.TaxRate4) / 100) * flexGridInvoice(j, "SubTotal")
+                                                        Tax4 = (item.TaxRate4 / 100) * flexGridInvoice(j, "SubTotal")
                                                         objcustomerTax.IsFixed4 = False
-                                                        objcustomerTax.TaxRate4 = Convert.ToDouble(item.TaxRate4)
+                                                        objcustomerTax.TaxRate4 = item.TaxRate4
 
                                                     Else
-                                                        Tax4 = Convert.ToDouble(item.TaxRate4)
+                                                        Tax4 = item.TaxRate4
                                                         objcustomerTax.IsFixed4 = True
                                                         objcustomerTax.TaxRate4 = Tax4
 

@@ -525,7 +525,7 @@ Partial Public Class frmTender
             Dim keyNumeric As Integer = e.KeyValue
             ' Codes 48–57 are the top-row digits and 96–105 the numeric keypad. Any other key
             ' returns here and leaves str unchanged.
-            If IsNumeric(keyNumeric) And (keyNumeric >= 48 And keyNumeric <= 57 Or (keyNumeric >= 96 And keyNumeric <= 105) Or (keyNumeric = Keys.Back Or keyNumeric = Keys.Delete)) Then
+            If IsNumeric(keyNumeric) And (keyNumeric >= Keys.D0 And keyNumeric <= Keys.D9 Or (keyNumeric >= Keys.NumPad0 And keyNumeric <= Keys.NumPad9) Or (keyNumeric = Keys.Back Or keyNumeric = Keys.Delete)) Then
                 e.Handled = True
             Else
                 e.Handled = False
@@ -538,7 +538,7 @@ Partial Public Class frmTender
 
             ElseIf Not (keyNumeric = Keys.Back Or keyNumeric = Keys.Delete) Then
 
-                If (keyNumeric >= 96 And keyNumeric <= 105) Then
+                If (keyNumeric >= Keys.NumPad0 And keyNumeric <= Keys.NumPad9) Then
                     ' A keypad code minus 48 gives the same character code as the top-row digit,
                     ' e.g. 101 (keypad 5) becomes 53, which is "5".
                     keyNumeric = keyNumeric - 48

@@ -17,7 +17,6 @@ Partial Public Class frmTender
         Dim iCharDiff As Integer = 0
         Dim i As Integer
         Dim spaces As String = ""
-        Dim ss As String
 
         iCharDiff = iRecLineChars - (strBuf.Length + strPrice.Length)
 
@@ -25,9 +24,7 @@ Partial Public Class frmTender
             spaces = spaces & " "
         Next
 
-        ss = strBuf & spaces & strPrice
-
-        Return ss
+        Return strBuf & spaces & strPrice
 
     End Function
 
@@ -109,7 +106,7 @@ Partial Public Class frmTender
 
 
                 If My.Settings.InvoiceSetupUseLogo = True Then
-                    C1Report1.Fields("Logo").Picture = CType(My.Settings.InvoiceSetupLogoPath, String)
+                    C1Report1.Fields("Logo").Picture = My.Settings.InvoiceSetupLogoPath
                 End If
 
                 ' Load rereads the report definition on every click, so the "?" placeholder is
@@ -353,7 +350,7 @@ Partial Public Class frmTender
                     Y = Y + 1
                     ' The check number line prints only when the check file setting is on.
                     If My.Settings.RegisterSetupUseCheckFile = True Then
-                        Dim check_account As String = CType(DBConnection.GetCheckAccount(invoice_id), String)
+                        Dim check_account As String = DBConnection.GetCheckAccount(invoice_id)
                         sPrint = sPrint & blank & "Check#  " & check_account & vbCrLf
                         Y = Y + 1
                     End If
