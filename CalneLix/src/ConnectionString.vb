@@ -10,7 +10,7 @@ End Module
 
 Namespace Config
     ''' <summary>
-    ''' The name frmTender.DelayedPrintAndHover.vb reaches the report connection string by.
+    ''' The name by which frmTender's delayed print (frmTender.DelayedPrintAndHover.vb) reaches the report connection string.
     ''' </summary>
     Public Module ConnectionString
         Public Function GetConnectionStringreport() As String
