@@ -113,15 +113,15 @@ Friend Class frmDualScreen
         If SmallForm = True Then
             Me.TabTendSmall.Show()
 
-            ' "#.00" drops a zero integer part. For example, 0.5 shows as "$ .50" and 0 shows as
-            ' "$ .00".
-            Me.TextBox2.Text = "$ " & Format(Tendered, "#.00")
-            Me.TextBox1.Text = "$ " & Format(change, "#.00")
+            ' "0.00" keeps a zero integer part. For example, 0.5 shows as "$ 0.50" and 0 shows as
+            ' "$ 0.00".
+            Me.TextBox2.Text = "$ " & Format(Tendered, "0.00")
+            Me.TextBox1.Text = "$ " & Format(change, "0.00")
             Timerstartaftertender.Start()
         Else
             Me.C1DockingTabPage6.Show()
-            Me.txtTendered.Text = "$ " & Format(Tendered, "#.00")
-            Me.txtChange.Text = "$ " & Format(change, "#.00")
+            Me.txtTendered.Text = "$ " & Format(Tendered, "0.00")
+            Me.txtChange.Text = "$ " & Format(change, "0.00")
             Timerstartaftertender.Start()
         End If
     End Sub
@@ -131,10 +131,10 @@ Friend Class frmDualScreen
             If SmallForm = True Then
                 ' Scrolls to the newest line of the sale.
                 Me.C1TrueDBGrid2.MoveLast()
-                Me.lblTotalSmall.Text = "$" & Format(OrderTotal, "#.00")
+                Me.lblTotalSmall.Text = "$" & Format(OrderTotal, "0.00")
             Else
                 Me.C1TrueDBGrid1.MoveLast()
-                Me.txtTotal.Text = "$" & Format(OrderTotal, "#.00")
+                Me.txtTotal.Text = "$" & Format(OrderTotal, "0.00")
                 If UseImage = True Then
                     Me.C1DockingTabPage5.Show()
                 End If
