@@ -31,12 +31,14 @@ Public Class CashDrawer
         TxBuffer(0) = 7
 
         comPort.Open()
-        comPort.Write(TxBuffer, 0, TxBuffer.Length)
+        Try
+            comPort.Write(TxBuffer, 0, TxBuffer.Length)
 
-        ' The pause lets the kick byte leave the port before Close releases it.
-        System.Threading.Thread.Sleep(100)
-
-        comPort.Close()
+            ' The pause lets the kick byte leave the port before Close releases it.
+            System.Threading.Thread.Sleep(100)
+        Finally
+            comPort.Close()
+        End Try
 
     End Sub
 End Class
