@@ -34,7 +34,8 @@ Public Class DataHelper
 	End Property
 
 	Friend Shared Sub CreateWmiService()
-		If wmiService_Renamed Is Nothing Then
+		If wmiService_Renamed Is Nothing AndAlso Not worker.IsBusy Then
+			RemoveHandler worker.DoWork, AddressOf worker_DoWork
 			AddHandler worker.DoWork, AddressOf worker_DoWork
 			worker.RunWorkerAsync()
 		End If
