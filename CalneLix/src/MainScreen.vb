@@ -176,15 +176,15 @@ Public Class MainScreen
     ''' </summary>
     Public Function Version() As String
         Dim myFileVersionInfo As FileVersionInfo = FileVersionInfo.GetVersionInfo(System.Reflection.Assembly.GetExecutingAssembly().Location)
-        Return (myFileVersionInfo.FileMajorPart) & "." & (myFileVersionInfo.FileMinorPart) & (myFileVersionInfo.FileBuildPart)
+        Return (myFileVersionInfo.FileMajorPart) & "." & (myFileVersionInfo.FileMinorPart) & "." & (myFileVersionInfo.FileBuildPart)
     End Function
     ''' <summary>
     ''' Runs on a thread-pool thread. Timer1 is stopped while the refresh runs and restarted in
     ''' RunWorkerCompleted. RunWorkerAsync throws if it is called while the worker is still busy.
     ''' </summary>
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
-        Timer1.Stop()
-        UpdateTileReports()
+        Me.Invoke(New MethodInvoker(AddressOf Timer1.Stop))
+        Me.Invoke(New MethodInvoker(AddressOf UpdateTileReports))
         ' On the time clock server only, rolls the pay period forward once the stored end date has
         ' passed.
         If My.Settings.TimeClockServer = True Then
@@ -227,13 +227,15 @@ Public Class MainScreen
             Str = "OrderDate >= '" & Today & " 00:00AM'And OrderDate <= '" & Date.Now & "'"
             Dim dt As DataTable = tallebex.dbConnection.CloseDayOPOSMain(Str)
             Dim SubTotal, Discount, ReturnAmount As Object
-            ' When no orders match, the Todays Sales value keeps whatever text it had before.
+            ' When no orders match, the Todays Sales value shows $0.00.
             If dt.Rows.Count > 0 Then
                 SubTotal = dt.Compute("Sum(ordersubtotal)", "")
                 Discount = dt.Compute("Sum(Discount)", "")
                 ReturnAmount = dt.Compute("Sum(ReturnAmount)", "")
-                ' Sum over a column whose values are all null returns DBNull. Only SubTotal is
-                ' tested before the arithmetic.
+                If IsDBNull(Discount) Then Discount = 0
+                If IsDBNull(ReturnAmount) Then ReturnAmount = 0
+                ' Sum over a column whose values are all null returns DBNull. Discount and
+                ' returns count as zero then, and SubTotal is tested before the arithmetic.
                 If IsDBNull(SubTotal) = False Then
                     ' Computed as subtotal plus discount minus returns. Example: 100.00, 5.00 and
                     ' 20.00 give 85.00.
@@ -242,6 +244,8 @@ Public Class MainScreen
                 Else
                     TileReports.Frames(2).Elements(1).Text = "<size=14>$0.00</size>"
                 End If
+            Else
+                TileReports.Frames(2).Elements(1).Text = "<size=14>$0.00</size>"
             End If
         Catch ex As Exception
             dialogs.ShowError(ex.Message, "Software Error")
@@ -625,7 +629,7 @@ Public Class MainScreen
         If Not tallebex.dbConnection.CheckSecurity(67, My.Settings.RegisterSetup_LastUserPassword, True, Message, My.Settings.RegisterSetup_LastUserID) Then
             Dim Valid As New frmSecurityOverride
             Valid.SecurityMessage = Message
-            Valid.FormId = 21
+            Valid.FormId = 67
             Valid.ShowDialog()
             If Valid.Authorized = False Then
                 Exit Sub
@@ -660,7 +664,7 @@ Public Class MainScreen
         If Not tallebex.dbConnection.CheckSecurity(3, My.Settings.RegisterSetup_LastUserPassword, True, Message, My.Settings.RegisterSetup_LastUserID) Then
             Dim Valid As New frmSecurityOverride
             Valid.SecurityMessage = Message
-            Valid.FormId = 21
+            Valid.FormId = 3
             Valid.ShowDialog()
             If Valid.Authorized = False Then
                 Exit Sub
@@ -1026,7 +1030,7 @@ Public Class MainScreen
                 Me.KeyPreview = False
             End If
         Else
-            tallebex.dbConnection.Audit(My.Settings.RegisterSetup_LastUserID, My.Settings.RegisterSetup_LastUserID, "Access To Users Denied", "0")
+            tallebex.dbConnection.Audit(My.Settings.RegisterSetup_LastUserID, My.Settings.RegisterSetup_LastUserID, "Access To Users Granted", "0")
             ' This branch shows no wait form. closeWaitingForm tolerates that on return.
             Dim frm As New ucUsers
             StyleManagerAmbient1.SetEnableAmbientSettings(frm, CType(4, eAmbientSettings))

@@ -173,6 +173,8 @@ Public Class ReportsJobsTests
         Sale(3, 0, 25)
         Dim total = CDec(db.Scalar("SELECT SUM(OrderTotal) FROM Invoices WHERE Type = 'Sale' AND OnHold = 0"))
         Dim main As New MainScreen()
+        ' The program shows the main screen before its worker runs, and the worker hands the tiles to the screen's thread.
+        Dim handle = main.Handle
         main.BackgroundWorker1.RunWorkerAsync()
         WaitWhile(Function() main.BackgroundWorker1.IsBusy)
         Assert.Equal("<size=14>" & total.ToString("0.00") & "</size>", main.TileReports.Frames(1).Elements(1).Text)
@@ -184,6 +186,8 @@ Public Class ReportsJobsTests
         CalneLix.My.MySettings.Default.TimeClockServer = True
         CalneLix.My.MySettings.Default.TimeClockEndDate = Date.Today.AddDays(-2)
         Dim main As New MainScreen()
+        ' The program shows the main screen before its worker runs, and the worker hands the tiles to the screen's thread.
+        Dim handle = main.Handle
         main.BackgroundWorker1.RunWorkerAsync()
         WaitWhile(Function() main.BackgroundWorker1.IsBusy)
         Assert.Equal(Date.Today.AddDays(13), CalneLix.My.MySettings.Default.TimeClockEndDate)
