@@ -15,16 +15,16 @@ Namespace My
                 DevExpress.Skins.SkinManager.EnableFormSkins()
                 DevExpress.LookAndFeel.LookAndFeelHelper.ForceDefaultLookAndFeelChanged()
                 Dim frmUpdater As New Updater
-                frmUpdater.ShowDialog()
                 frmUpdater.TopMost = True
+                frmUpdater.ShowDialog()
                 frmUpdater.Dispose()
                 frmUpdater = Nothing
 
                 'First-Time Screen that has the User Login Restore and the Membership Restore.
                 If My.Settings.FirstTimeScreen = True Then
                     Dim newFrm As New frmFirstTime
-                    newFrm.ShowDialog()
                     newFrm.TopMost = True
+                    newFrm.ShowDialog()
                     newFrm.Dispose()
                     newFrm = Nothing
                 End If
@@ -168,6 +168,7 @@ Namespace My
                 ConfigurationManager.RefreshSection("connectionStrings")
                 My.Settings("POSConnectionString") = strConn
                 My.Settings.Save()
+                Return True
             End If
         End Function
 
@@ -235,6 +236,7 @@ Namespace My
                 'return the decrypted array of bytes and convert them to a string.
                 retVal = System.Text.Encoding.Unicode.GetString(ms.ToArray)
             Catch ex As Exception
+                Throw
 
             End Try
             Return retVal
