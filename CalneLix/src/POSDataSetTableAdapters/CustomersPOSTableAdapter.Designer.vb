@@ -173,8 +173,8 @@ Namespace POSDataSetTableAdapters
                 "pCodeShip = 1 AND [ZipCodeShip] IS NULL) OR ([ZipCodeShip] = @Original_ZipCodeSh"& _ 
                 "ip)) AND ((@IsNull_CityShip = 1 AND [CityShip] IS NULL) OR ([CityShip] = @Origin"& _ 
                 "al_CityShip)) AND ((@IsNull_StateShip = 1 AND [StateShip] IS NULL) OR ([StateShi"& _ 
-                "p] = @Original_StateShip)) AND ((@IsNull_TALLEBEX = 1 AND [TALLEBEX] IS NULL) OR ([SSP"& _ 
-                "OS] = @Original_TALLEBEX)))"
+                "p] = @Original_StateShip)) AND ((@IsNull_TALLEBEX = 1 AND [TALLEBEX] IS NULL) OR ([TAL"& _ 
+                "LEBEX] = @Original_TALLEBEX)))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_CustomerID", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "CustomerID", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_CustomerNumber", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "CustomerNumber", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
