@@ -60,7 +60,13 @@ Partial Public Class Updater
             Dim response As System.Net.HttpWebResponse
             response = CType(request.GetResponse, System.Net.HttpWebResponse)
             Dim sr As StreamReader = New StreamReader(response.GetResponseStream)
-            Dim xmlText As String = sr.ReadToEnd
+            Dim xmlText As String
+            Try
+                xmlText = sr.ReadToEnd
+            Finally
+                sr.Close()
+                response.Close()
+            End Try
 
 
             Dim nodeXML As XmlDocument = New XmlDocument()
@@ -152,17 +158,20 @@ Partial Public Class Updater
             Ftp1.UserName = "<FTP_USERNAME>"
             Ftp1.Password = "<FTP_PASSWORD>"
             Ftp1.Connect()
-            Ftp1.ChangeWorkingDirectory("TALLEBEX_PUBLISH/8/")
-            'Get current size of file
-            Dim FileSize As Integer
-            FileSize = Ftp1.GetSize("Updater.zip")
-            Dim CurrentPath As String = Directory.GetParent(Application.StartupPath).ToString
+            Try
+                Ftp1.ChangeWorkingDirectory("TALLEBEX_PUBLISH/8/")
+                'Get current size of file
+                Dim FileSize As Integer
+                FileSize = Ftp1.GetSize("Updater.zip")
+                Dim CurrentPath As String = Directory.GetParent(Application.StartupPath).ToString
 
-            ProgUpdater.Maximum = FileSize
-            AddHandler Ftp1.BytesTransferred, AddressOf UpdateProgressUpdater
-            Application.DoEvents()
-            Ftp1.DownloadFile(CurrentPath & "\Updater.zip", "Updater.zip")
-            Ftp1.Close()
+                ProgUpdater.Maximum = FileSize
+                AddHandler Ftp1.BytesTransferred, AddressOf UpdateProgressUpdater
+                Application.DoEvents()
+                Ftp1.DownloadFile(CurrentPath & "\Updater.zip", "Updater.zip")
+            Finally
+                Ftp1.Close()
+            End Try
 
             Application.DoEvents()
 
@@ -181,16 +190,19 @@ Partial Public Class Updater
             Ftp1.UserName = "<FTP_USERNAME>"
             Ftp1.Password = "<FTP_PASSWORD>"
             Ftp1.Connect()
-            Ftp1.ChangeWorkingDirectory("TALLEBEX_PUBLISH/8/")
-            'Get current size of file
-            Dim FileSize As Integer
-            FileSize = Ftp1.GetSize("TALLEBEXNet.zip")
-            Dim CurrentPath As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\DraleVik Corp\TALLEBEXNet"
-            ProgTALLEBEX.Properties.Maximum = FileSize
-            AddHandler Ftp1.BytesTransferred, AddressOf UpdateProgressSSPOSNET
-            Application.DoEvents()
-            Ftp1.DownloadFile(CurrentPath & "\TALLEBEXNet.zip", "TALLEBEXNet.zip")
-            Ftp1.Close()
+            Try
+                Ftp1.ChangeWorkingDirectory("TALLEBEX_PUBLISH/8/")
+                'Get current size of file
+                Dim FileSize As Integer
+                FileSize = Ftp1.GetSize("TALLEBEXNet.zip")
+                Dim CurrentPath As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\DraleVik Corp\TALLEBEXNet"
+                ProgTALLEBEX.Properties.Maximum = FileSize
+                AddHandler Ftp1.BytesTransferred, AddressOf UpdateProgressSSPOSNET
+                Application.DoEvents()
+                Ftp1.DownloadFile(CurrentPath & "\TALLEBEXNet.zip", "TALLEBEXNet.zip")
+            Finally
+                Ftp1.Close()
+            End Try
 
             Application.DoEvents()
 
@@ -210,16 +222,19 @@ Partial Public Class Updater
             Ftp1.UserName = "<FTP_USERNAME>"
             Ftp1.Password = "<FTP_PASSWORD>"
             Ftp1.Connect()
-            Ftp1.ChangeWorkingDirectory("TALLEBEX_PUBLISH/8/")
-            'Get current size of file
-            Dim FileSize As Integer
-            FileSize = Ftp1.GetSize("DevExpress.zip")
-            Dim CurrentPath As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\DraleVik Corp\TALLEBEXNet"
-            ProgDevexpress.Properties.Maximum = FileSize
-            AddHandler Ftp1.BytesTransferred, AddressOf UpdateProgressDevExpress
-            Application.DoEvents()
-            Ftp1.DownloadFile(CurrentPath & "\DevExpress.zip", "DevExpress.zip")
-            Ftp1.Close()
+            Try
+                Ftp1.ChangeWorkingDirectory("TALLEBEX_PUBLISH/8/")
+                'Get current size of file
+                Dim FileSize As Integer
+                FileSize = Ftp1.GetSize("DevExpress.zip")
+                Dim CurrentPath As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\DraleVik Corp\TALLEBEXNet"
+                ProgDevexpress.Properties.Maximum = FileSize
+                AddHandler Ftp1.BytesTransferred, AddressOf UpdateProgressDevExpress
+                Application.DoEvents()
+                Ftp1.DownloadFile(CurrentPath & "\DevExpress.zip", "DevExpress.zip")
+            Finally
+                Ftp1.Close()
+            End Try
 
             Application.DoEvents()
             lblStatus.Text = "Downloading Devexpress.zip"
@@ -238,17 +253,20 @@ Partial Public Class Updater
             Ftp1.UserName = "<FTP_USERNAME>"
             Ftp1.Password = "<FTP_PASSWORD>"
             Ftp1.Connect()
-            Ftp1.ChangeWorkingDirectory("TALLEBEX_PUBLISH/8/")
+            Try
+                Ftp1.ChangeWorkingDirectory("TALLEBEX_PUBLISH/8/")
 
-            'Get current size of file
-            Dim FileSize As Integer
-            FileSize = Ftp1.GetSize("C1.zip")
-            Dim CurrentPath As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\DraleVik Corp\TALLEBEXNet"
-            ProgC1.Properties.Maximum = FileSize
-            AddHandler Ftp1.BytesTransferred, AddressOf UpdateProgressC1
-            Application.DoEvents()
-            Ftp1.DownloadFile(CurrentPath & "\C1.zip", "C1.zip")
-            Ftp1.Close()
+                'Get current size of file
+                Dim FileSize As Integer
+                FileSize = Ftp1.GetSize("C1.zip")
+                Dim CurrentPath As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\DraleVik Corp\TALLEBEXNet"
+                ProgC1.Properties.Maximum = FileSize
+                AddHandler Ftp1.BytesTransferred, AddressOf UpdateProgressC1
+                Application.DoEvents()
+                Ftp1.DownloadFile(CurrentPath & "\C1.zip", "C1.zip")
+            Finally
+                Ftp1.Close()
+            End Try
 
 
             Application.DoEvents()
@@ -270,16 +288,19 @@ Partial Public Class Updater
             Ftp1.UserName = "<FTP_USERNAME>"
             Ftp1.Password = "<FTP_PASSWORD>"
             Ftp1.Connect()
-            Ftp1.ChangeWorkingDirectory("TALLEBEX_PUBLISH/8/")
-            'Get current size of file
-            Dim FileSize As Integer
-            FileSize = Ftp1.GetSize("Reports.zip")
-            Dim CurrentPath As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\DraleVik Corp\TALLEBEXNet"
-            ProgReports.Properties.Maximum = FileSize
-            AddHandler Ftp1.BytesTransferred, AddressOf UpdateProgressReports
-            Application.DoEvents()
-            Ftp1.DownloadFile(CurrentPath & "\Reports.zip", "Reports.zip")
-            Ftp1.Close()
+            Try
+                Ftp1.ChangeWorkingDirectory("TALLEBEX_PUBLISH/8/")
+                'Get current size of file
+                Dim FileSize As Integer
+                FileSize = Ftp1.GetSize("Reports.zip")
+                Dim CurrentPath As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\DraleVik Corp\TALLEBEXNet"
+                ProgReports.Properties.Maximum = FileSize
+                AddHandler Ftp1.BytesTransferred, AddressOf UpdateProgressReports
+                Application.DoEvents()
+                Ftp1.DownloadFile(CurrentPath & "\Reports.zip", "Reports.zip")
+            Finally
+                Ftp1.Close()
+            End Try
 
             Application.DoEvents()
         Catch ex As Exception
@@ -296,17 +317,20 @@ Partial Public Class Updater
             Ftp1.UserName = "<FTP_USERNAME>"
             Ftp1.Password = "<FTP_PASSWORD>"
             Ftp1.Connect()
-            Ftp1.ChangeWorkingDirectory("TALLEBEX_PUBLISH/8/")
+            Try
+                Ftp1.ChangeWorkingDirectory("TALLEBEX_PUBLISH/8/")
 
-            'Get current size of file
-            Dim FileSize As Integer
-            FileSize = Ftp1.GetSize("References.zip")
-            Dim CurrentPath As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\DraleVik Corp\TALLEBEXNet"
-            ProgressReferences.Properties.Maximum = FileSize
-            AddHandler Ftp1.BytesTransferred, AddressOf UpdateProgressResources
-            Application.DoEvents()
-            Ftp1.DownloadFile(CurrentPath & "\References.zip", "References.zip")
-            Ftp1.Close()
+                'Get current size of file
+                Dim FileSize As Integer
+                FileSize = Ftp1.GetSize("References.zip")
+                Dim CurrentPath As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\DraleVik Corp\TALLEBEXNet"
+                ProgressReferences.Properties.Maximum = FileSize
+                AddHandler Ftp1.BytesTransferred, AddressOf UpdateProgressResources
+                Application.DoEvents()
+                Ftp1.DownloadFile(CurrentPath & "\References.zip", "References.zip")
+            Finally
+                Ftp1.Close()
+            End Try
             Application.DoEvents()
         Catch ex As Exception
             ErrorMessage(ex.Message & "- Error source ResourcesDownload 1351")
@@ -323,16 +347,19 @@ Partial Public Class Updater
             Ftp1.UserName = "<FTP_USERNAME>"
             Ftp1.Password = "<FTP_PASSWORD>"
             Ftp1.Connect()
-            Ftp1.ChangeWorkingDirectory("TALLEBEX_PUBLISH/8/")
-            'Get current size of file
-            Dim FileSize As Integer
-            FileSize = Ftp1.GetSize("SQL.zip")
-            Dim CurrentPath As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\DraleVik Corp\TALLEBEXNet"
-            ProgSQL.Properties.Maximum = FileSize
-            AddHandler Ftp1.BytesTransferred, AddressOf UpdateProgressferences
-            Application.DoEvents()
-            Ftp1.DownloadFile(CurrentPath & "\SQL.zip", "SQL.zip")
-            Ftp1.Close()
+            Try
+                Ftp1.ChangeWorkingDirectory("TALLEBEX_PUBLISH/8/")
+                'Get current size of file
+                Dim FileSize As Integer
+                FileSize = Ftp1.GetSize("SQL.zip")
+                Dim CurrentPath As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\DraleVik Corp\TALLEBEXNet"
+                ProgSQL.Properties.Maximum = FileSize
+                AddHandler Ftp1.BytesTransferred, AddressOf UpdateProgressferences
+                Application.DoEvents()
+                Ftp1.DownloadFile(CurrentPath & "\SQL.zip", "SQL.zip")
+            Finally
+                Ftp1.Close()
+            End Try
             Application.DoEvents()
 
         Catch ex As Exception
@@ -353,16 +380,19 @@ Partial Public Class Updater
             Ftp1.UserName = "<FTP_USERNAME>"
             Ftp1.Password = "<FTP_PASSWORD>"
             Ftp1.Connect()
-            Ftp1.ChangeWorkingDirectory("TALLEBEX_PUBLISH/8/")
-            'Get current size of file
-            Dim FileSize As Integer
-            FileSize = Ftp1.GetSize("POS-DATABASE.zip")
-            Dim CurrentPath As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\DraleVik Corp\TALLEBEXNet"
-            ProgressBarDatabase.Maximum = FileSize
-            AddHandler Ftp1.BytesTransferred, AddressOf UpdateProgressDATABASE
-            Application.DoEvents()
-            Ftp1.DownloadFile(CurrentPath & "\POS-DATABASE.zip", "POS-DATABASE.zip")
-            Ftp1.Close()
+            Try
+                Ftp1.ChangeWorkingDirectory("TALLEBEX_PUBLISH/8/")
+                'Get current size of file
+                Dim FileSize As Integer
+                FileSize = Ftp1.GetSize("POS-DATABASE.zip")
+                Dim CurrentPath As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\DraleVik Corp\TALLEBEXNet"
+                ProgressBarDatabase.Maximum = FileSize
+                AddHandler Ftp1.BytesTransferred, AddressOf UpdateProgressDATABASE
+                Application.DoEvents()
+                Ftp1.DownloadFile(CurrentPath & "\POS-DATABASE.zip", "POS-DATABASE.zip")
+            Finally
+                Ftp1.Close()
+            End Try
             Application.DoEvents()
 
         Catch ex As Exception
