@@ -48,6 +48,7 @@ Public Class frmBatchSettle
                 .TimeOut = cardConfig.glbSTimeout
                 If cboTrans.Text = "" Then
                     ShowError("Please enter a Transaction Type", "PCCharge Error")
+                    Exit Sub
 
                 Else
 
