@@ -32,6 +32,12 @@ Public Class frmCreditCardConfig
 
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
 
+        Dim intCheck As Integer
+        If Not Integer.TryParse(txtPort.Text.Trim, intCheck) OrElse Not Integer.TryParse(txtTimeout.Text, intCheck) Then
+            MessageBox.Show("Port and timeout must be whole numbers.")
+            Exit Sub
+        End If
+
         ' These go to My.Settings, not to the database row.
         My.Settings.PCChargeUser = TxtUserRegistry.Text.Trim
         My.Settings.PCChargePath = txtPathRegistry.Text.Trim
@@ -57,9 +63,11 @@ Public Class frmCreditCardConfig
         End If
 
 
-        ' Port and timeout must be whole numbers, or Convert.ToInt32 throws here. By then the
-        ' PCCharge user and path above are already saved, but the database row is not. optService
-        ' is the field set in SetGlobals, so its Text is the service that was checked at load.
+        ' Port and timeout were checked as whole numbers above, before anything was saved. optService
+        ' is found again here, so its Text is the service that is checked now.
+        For Each optService In fraService.Controls
+            If optService.Checked = True Then Exit For
+        Next
         tallebex.dbConnection.UpdateCreditCardConfig(intIP, txtPath.Text, txtIP.Text, Convert.ToInt32(txtPort.Text.Trim), intSSL, txtUserID.Text, txtCProc.Text, txtCMerch.Text, txtDProc.Text, txtDMerch.Text, txtEProc.Text, txtEMerch.Text, txtGProc.Text, txtGMerch.Text, txtChProc.Text, txtChMerch.Text, txtLVD.Text, Convert.ToInt32(txtTimeout.Text), txtSettlement.Text, Nothing, optService.Text)
 
         MessageBox.Show("Configuration Saved")
