@@ -16,6 +16,7 @@ Partial Public Class frmCustomerInput
             frm.IsBuyDown = True
             frm.CustomerID = numCustomerID.Text
             frm.ShowDialog()
+            frm.Dispose()
             frm = Nothing
             ' ShowDialog blocks, so this refill runs after the order form closes and picks up any
             ' buy-down rows it saved for this customer.
@@ -58,6 +59,7 @@ Partial Public Class frmCustomerInput
             If frm.Authorized = True Then
                 numCustomerBalance.ReadOnly = False
             End If
+            frm.Dispose()
         Else
             numCustomerBalance.ReadOnly = False
         End If
