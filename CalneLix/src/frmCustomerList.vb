@@ -33,10 +33,10 @@ Public Class frmCustomerList
         ' RunWorkerCompleted.
         SplashScreenManager1.ShowWaitForm()
         ' This turns off the WinForms check that throws when controls are touched from another
-        ' thread. DoWork fills the table bound to the grid on the worker thread, so the setting
-        ' must be in place before RunWorkerAsync.
+        ' thread. DoWork fills a detached copy of the table, which is merged into the bound
+        ' table on the UI thread in RunWorkerCompleted.
         CheckForIllegalCrossThreadCalls = False
-        Me.BackgroundWorker1.RunWorkerAsync()
+        Me.BackgroundWorker1.RunWorkerAsync(Me.POSDataSet.Customers.Clone())
 
         If billing = True Then
             ' Adding customers is hidden in billing mode.
@@ -269,10 +269,11 @@ Public Class frmCustomerList
                 FormTouch.skipalll = False
 
                 ' As in the classic branch, the header and slide panel are overridden for
-                ' CustomerID "1", but ship/bill stays enabled here.
+                ' CustomerID "1", and ship/bill is disabled.
                 If C1TrueDBGrid1(C1TrueDBGrid1.Row, "CustomerID") = "1" Then
                     FormTouch.lblHeaderCustomer.Text = "Walk In Customer"
                     FormTouch.SlidePanel1.IsOpen = False
+                    FormTouch.DisableShipBill()
 
                 End If
                 Me.Close()
@@ -305,13 +306,19 @@ Public Class frmCustomerList
     End Sub
 
     Private Sub BackgroundWorker1_DoWork(sender As System.Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
-        Me.CustomersTableAdapter.Fill(Me.POSDataSet.Customers)
+        Me.CustomersTableAdapter.Fill(e.Argument)
+        e.Result = e.Argument
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As System.Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         ' Any error from closing the wait form is ignored so the dialog still becomes usable.
         On Error Resume Next
         SplashScreenManager1.CloseWaitForm()
+        If e.Error IsNot Nothing Then
+            dialogs.ShowError(e.Error.Message, "Software Error")
+        Else
+            Me.POSDataSet.Customers.Merge(CType(e.Result, DataTable))
+        End If
     End Sub
 
     Private Sub frmCustomerList_Shown(sender As System.Object, e As System.EventArgs) Handles Me.Shown
