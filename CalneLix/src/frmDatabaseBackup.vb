@@ -33,6 +33,8 @@ Public Class frmDatabaseBackup
             Timer2.Start()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+        Finally
+            cmdClose.Enabled = True
         End Try
     End Sub
 
@@ -106,13 +108,16 @@ Public Class frmDatabaseBackup
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Software Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            cmdClose.Enabled = True
+            Timer2.Start()
         End Try
     End Sub
 
     Private Sub MoveFile(ByVal filename As String)
         Try
             ' A backslash is added here, so BackDPPath2 is expected without a trailing separator.
-            My.Computer.FileSystem.MoveFile(filename, My.Settings.BackDPPath2 & "\POS" & Today.Date.Month & Today.Date.Day & Today.Date.Year & ".bak")
+            My.Computer.FileSystem.MoveFile(filename, My.Settings.BackDPPath2 & "\POS" & Today.Date.Month & Today.Date.Day & Today.Date.Year & ".bak", True)
             txtSuccess.Text = txtSuccess.Text & vbCrLf & "Database successfully moved to:" & My.Settings.BackDPPath2
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Software Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
