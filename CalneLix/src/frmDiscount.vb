@@ -23,10 +23,10 @@ Public Class frmDiscount
         If btnPercent.Checked Then
             Percent = True
             ' Amount is converted from the shown text, so "12.34" gives 12.34 in both modes.
-            Amount = txtDiscount.Text
+            Double.TryParse(txtDiscount.Text, System.Globalization.NumberStyles.Number, System.Globalization.CultureInfo.InvariantCulture, Amount)
         Else
             Percent = False
-            Amount = txtDiscount.Text
+            Double.TryParse(txtDiscount.Text, System.Globalization.NumberStyles.Number, System.Globalization.CultureInfo.InvariantCulture, Amount)
         End If
         Me.Close()
     End Sub
