@@ -57,6 +57,9 @@ Public Class frmError
                 combined.Union(ctl.Bounds)
             Next
             .Region = combined
+            ' Recompute the clip whenever the band is moved or resized.
+            AddHandler .Panel1.LocationChanged, AddressOf UpdateBandRegion
+            AddHandler .Panel1.SizeChanged, AddressOf UpdateBandRegion
             frmError2.lblMessage.Text = message
             frmError2.lblMainError.Text = Header
             If Not Result Then
@@ -71,6 +74,14 @@ Public Class frmError
         End With
     End Sub
 
+    Private Sub UpdateBandRegion(sender As Object, e As EventArgs)
+        Dim combined As New Region(Rectangle.Empty)
+        For Each ctl As Control In frmError2.Controls
+            combined.Union(ctl.Bounds)
+        Next
+        frmError2.Region = combined
+    End Sub
+
     Private Sub frmError_SizeOrLocationChanged(sender As Object, e As EventArgs) Handles Me.SizeChanged, Me.Move, Me.Load
         ' Offset from window corner to client origin; subtracting it places frmError2 over the
         ' client area.
@@ -80,9 +91,9 @@ Public Class frmError
             .Left = Me.Left - screenLocation.X
             .Top = Me.Top - screenLocation.Y
             .Size = Me.ClientSize
-            frmError2.Panel1.Location = New Point(Me.Width / 2 - frmError2.Panel1.Width / 2, Me.Height / 2 - frmError2.Panel1.Height / 2)
             ' Wider than the form so the band runs past both edges.
             frmError2.Panel1.Width = Me.Width + 50
+            frmError2.Panel1.Location = New Point(Me.Width / 2 - frmError2.Panel1.Width / 2, Me.Height / 2 - frmError2.Panel1.Height / 2)
 
         End With
     End Sub
