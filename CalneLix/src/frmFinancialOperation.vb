@@ -253,17 +253,22 @@ Public Class frmFinancialOperation
     End Sub
 
     Private Sub cmdCheck_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCheck.Click
-        TenderCheck = CDbl(txtAmount.Text)
+        If txtAmount.Text.Trim = "" Then Exit Sub
+        TenderCheck = Val(txtAmount.Text)
+        TenderCash = TenderCheck
         save()
     End Sub
 
     Private Sub cmdCreditCard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCreditCard.Click
-        TenderCreditCard = CDbl(txtAmount.Text)
+        If txtAmount.Text.Trim = "" Then Exit Sub
+        TenderCreditCard = Val(txtAmount.Text)
+        TenderCash = TenderCreditCard
         save()
     End Sub
 
     Private Sub cmdCash_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCash.Click
-        TenderCash = CDbl(txtAmount.Text)
+        If txtAmount.Text.Trim = "" Then Exit Sub
+        TenderCash = Val(txtAmount.Text)
         save()
     End Sub
 
