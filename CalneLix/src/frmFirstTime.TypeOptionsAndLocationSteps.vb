@@ -143,7 +143,11 @@ Partial Public Class frmFirstTime
         OpenFileDialog1.RestoreDirectory = True
         If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             strFilename = Me.OpenFileDialog1.FileName
-            imgLogo.Image = Image.FromFile(strFilename)
+            Dim oldImage As Image = imgLogo.Image
+            Using loaded As Image = Image.FromFile(strFilename)
+                imgLogo.Image = New Bitmap(loaded)
+            End Using
+            If oldImage IsNot Nothing Then oldImage.Dispose()
         End If
 
     End Sub
