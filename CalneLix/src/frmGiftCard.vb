@@ -75,6 +75,7 @@ Public Class frmGiftCard
                 .TimeOut = config.glbTimeout
                 If cboTrans.Text = "" Then
                     MessageBox.Show("Please enter a Transaction Type", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Exit Sub
                 Else
                     ' The action code is the first two characters of the item text. For example,
                     ' "25  REDEMPTION/SALE" gives "25" and "0B  REFUND" gives "0B".
@@ -223,11 +224,15 @@ Public Class frmGiftCard
             ' Handled keeps the final '?' out of the text box, so the parser never sees it.
             e.Handled = True
             GetParseData()
+            Tracks = 0
+            QuestCount = 0
         End If
 
         If Tracks <> 2 And QuestCount = 1 Then
             e.Handled = True
             GetParseData()
+            Tracks = 0
+            QuestCount = 0
         End If
 
         Exit Sub
@@ -235,6 +240,8 @@ Public Class frmGiftCard
 err_Keypress:
         ' Any parse error, such as a Substring past the end, is reported here as a bad swipe.
         MessageBox.Show("Bad Swipe, Bad Card or Gift Processor Setup incorrectly" & vbLf & "Please Try to Swipe another card", "Error")
+        Tracks = 0
+        QuestCount = 0
 
     End Sub
     ''' <summary>
@@ -278,8 +285,8 @@ err_Keypress:
                 End Try
             End If
             If CardInfo.Length > 0 Then
-                CardInfo.Replace(";", "")
-                CardInfo.Replace("?", "")
+                CardInfo = CardInfo.Replace(";", "")
+                CardInfo = CardInfo.Replace("?", "")
                 'if no expiration date is in track data then treat as manually entered
                 If InStr(CardInfo, "=") = 0 Then
                     ' The whole text is taken as the card number, and the expiry is not read.
