@@ -33,8 +33,10 @@ Public Class frmGiftCardMain
                 giftCard.cboTrans.Text = "0E  ACTIVATE"
                 giftCard.ShowDialog()
                 GiftCardAmount = giftCard.GiftCardAmount
+                giftCard.Dispose()
                 Me.Close()
             End If
+            frmgiftCardAmount.Dispose()
         End If
 
     End Sub
@@ -44,11 +46,13 @@ Public Class frmGiftCardMain
             Dim giftCard As New frmGiftCard
             giftCard.cboTrans.Text = "18  BALANCE INQUIRY"
             giftCard.ShowDialog()
+            giftCard.Dispose()
             Me.Close()
         Else
             Dim giftCardMerc As New frmGiftCardMercury
             giftCardMerc.transactionType.Text = "Balance"
             giftCardMerc.ShowDialog()
+            giftCardMerc.Dispose()
             Me.Close()
 
         End If
@@ -81,6 +85,7 @@ Public Class frmGiftCardMain
             Dim giftCard As New frmGiftCard
             giftCard.cboTrans.Text = "29  VOID"
             giftCard.ShowDialog()
+            giftCard.Dispose()
             Me.Close()
         End If
 
@@ -92,6 +97,7 @@ Public Class frmGiftCardMain
             Dim giftCard As New frmGiftCard
             giftCard.cboTrans.Text = "0A  DEACTIVATE"
             giftCard.ShowDialog()
+            giftCard.Dispose()
             Me.Close()
         End If
 
