@@ -145,6 +145,8 @@ Partial Public Class frmInventoryInput
             lblLotMatrix.Visible = False
             lblKit.Visible = False
             lblSerial.Visible = False
+            Me.TabCaseSku.TabVisible = False
+            Me.lblCaseSKU.Visible = False
         ElseIf ItemType.Text = "Matrix" Then
             Me.TabLotMatrix.TabVisible = True
             Me.lblLotMatrix.Visible = True
@@ -153,6 +155,8 @@ Partial Public Class frmInventoryInput
             Me.lblLotMatrix.Visible = True
             Me.lblKit.Visible = False
             Me.lblSerial.Visible = False
+            Me.TabCaseSku.TabVisible = False
+            Me.lblCaseSKU.Visible = False
             LotMatrix()
         ElseIf ItemType.Text = "Kit" Then
             Me.TabKit.TabVisible = True
@@ -161,6 +165,8 @@ Partial Public Class frmInventoryInput
             Me.lblLotMatrix.Visible = False
             Me.lblKit.Visible = True
             Me.lblSerial.Visible = False
+            Me.TabCaseSku.TabVisible = False
+            Me.lblCaseSKU.Visible = False
             Kit()
         ElseIf ItemType.Text = "Serialized" Then
             Me.TabSerial.TabVisible = True
@@ -169,6 +175,8 @@ Partial Public Class frmInventoryInput
             Me.lblLotMatrix.Visible = False
             Me.lblKit.Visible = False
             Me.lblSerial.Visible = True
+            Me.TabCaseSku.TabVisible = False
+            Me.lblCaseSKU.Visible = False
             Serialized()
 
         ElseIf ItemType.Text = "CaseSKU" Then
@@ -238,7 +246,7 @@ Partial Public Class frmInventoryInput
             Me.txtItemDescription.Focus()
         End If
         Catch ex As Exception
-
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
 
         Me.txtSKU.Text = Me.txtUPCCode.Text
@@ -284,7 +292,9 @@ Partial Public Class frmInventoryInput
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             file = OpenFileDialog1.FileName
             Me.txtImagePath.Text = file
-            Me.ItemImage.Image = Image.FromFile(file)
+            Using loaded As Image = Image.FromFile(file)
+                Me.ItemImage.Image = New Bitmap(loaded)
+            End Using
         End If
     End Sub
 
