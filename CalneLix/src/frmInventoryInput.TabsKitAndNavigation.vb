@@ -70,6 +70,7 @@ Partial Public Class frmInventoryInput
     End Sub
 
     Private Sub cmdDelAltSKU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDelAltSKU.Click
+        If C1TrueDBGrid6.RowCount = 0 Then Exit Sub
         If dialogs.Confirm("Are you sure you want to delte this item?", "Delte Item") = True Then
             ' Deletes the alternate code in the grid's current row, then reloads the list for this
             ' item so the grid matches the database.
