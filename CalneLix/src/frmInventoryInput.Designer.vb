@@ -1699,6 +1699,7 @@ Partial Class frmInventoryInput
         '
         Me.InputComboBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "Vendor2", True))
         Me.InputComboBox2.DataSource = Me.VendorName2BindingSource
+        Me.InputComboBox2.DisplayMember = "Name"
         Me.InputComboBox2.Name = "InputComboBox2"
         Me.InputComboBox2.Width = 200
         '
@@ -1754,7 +1755,7 @@ Partial Class frmInventoryInput
         '
         Me.InputComboBox8.AutoCompleteMode = C1.Win.C1InputPanel.InputAutoCompleteMode.Suggest
         Me.InputComboBox8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "KDSCategory", True))
-        Me.InputComboBox8.DataSource = Me.InventoryBindingSource
+        Me.InputComboBox8.DataSource = New System.Windows.Forms.BindingSource(Me.POSDataSet, "Inventory")
         Me.InputComboBox8.DisplayMember = "KDSCategory"
         Me.InputComboBox8.Name = "InputComboBox8"
         Me.InputComboBox8.Width = 198
@@ -1768,7 +1769,7 @@ Partial Class frmInventoryInput
         'InputComboBox9
         '
         Me.InputComboBox9.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "KDSMonitor", True))
-        Me.InputComboBox9.DataSource = Me.InventoryBindingSource
+        Me.InputComboBox9.DataSource = New System.Windows.Forms.BindingSource(Me.POSDataSet, "Inventory")
         Me.InputComboBox9.DisplayMember = "KDSMonitor"
         Me.InputComboBox9.Name = "InputComboBox9"
         Me.InputComboBox9.Width = 198
