@@ -21,13 +21,15 @@ Public Class frmInventoryList
     End Sub
 
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
-        Me.InventoryTableAdapter.Fill(Me.POSDataSet.Inventory)
+        Dim table As System.Data.DataTable = CType(e.Argument, System.Data.DataTable)
+        Me.InventoryTableAdapter.Fill(table)
+        e.Result = table
     End Sub
 
     Private Sub frmInventoryList_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         SplashScreenManager1.ShowWaitForm()
         CheckForIllegalCrossThreadCalls = False
-        BackgroundWorker1.RunWorkerAsync()
+        BackgroundWorker1.RunWorkerAsync(Me.POSDataSet.Inventory.Clone())
     End Sub
 
     Private Sub frmInventoryList_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Shown
@@ -48,6 +50,11 @@ Public Class frmInventoryList
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         On Error Resume Next
         SplashScreenManager1.CloseWaitForm()
+        If e.Error IsNot Nothing Then
+            MessageBox.Show(e.Error.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Else
+            Me.POSDataSet.Inventory.Merge(CType(e.Result, System.Data.DataTable))
+        End If
     End Sub
 
     Private Sub txtWildCard_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtWildCard.KeyDown
