@@ -21,24 +21,26 @@ Public Class frmKeyboardSetup
     End Sub
 
     Private Sub btnColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnColor.Click
-        ' The dialog result is not checked, so Cancel applies whatever colour the dialog last
-        ' held. This dialog is shared with the text colour button, so it opens on the last colour
-        ' picked by either.
-        ColorDialog1.ShowDialog()
-        btnSample.BackColor = ColorDialog1.Color
-        btnSample.Refresh()
+        ' The colour is applied only when the dialog returns OK. This dialog is shared with the
+        ' text colour button, so it opens on the last colour picked by either.
+        If ColorDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            btnSample.BackColor = ColorDialog1.Color
+            btnSample.Refresh()
+        End If
     End Sub
 
     Private Sub btntxtColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btntxtColor.Click
-        ColorDialog1.ShowDialog()
-        btnSample.ForeColor = ColorDialog1.Color
-        btnSample.Refresh()
+        If ColorDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            btnSample.ForeColor = ColorDialog1.Color
+            btnSample.Refresh()
+        End If
     End Sub
 
     Private Sub cmdtxtSize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdtxtSize.Click
-        ' As with the colour dialogs, Cancel still applies the dialog's current font.
-        FontDialog1.ShowDialog()
-        btnSample.Font = FontDialog1.Font
+        ' As with the colour dialogs, the font is applied only when the dialog returns OK.
+        If FontDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            btnSample.Font = FontDialog1.Font
+        End If
 
         btnSample.Refresh()
     End Sub
@@ -97,21 +99,15 @@ Public Class frmKeyboardSetup
             Dim btn As Button = newarraylist(i)
             If Not btn Is Nothing Then
                 btn.Text = dtkeyboardsetting.Rows(i)("Text")
-                Dim fontstyle As System.Drawing.Font
-                ' Only one style is applied, checked in the order Bold, Italic, Strikeout,
-                ' Underline. A row saved as bold and italic loads as bold only.
-                If Convert.ToBoolean(dtkeyboardsetting.Rows(i)("Bold")) Then
-                    fontstyle = New System.Drawing.Font(dtkeyboardsetting.Rows(i)("Font").ToString(), CType(dtkeyboardsetting.Rows(i)("Size"), Single), System.Drawing.FontStyle.Bold)
-                ElseIf Convert.ToBoolean(dtkeyboardsetting.Rows(i)("Italic")) Then
-                    fontstyle = New System.Drawing.Font(dtkeyboardsetting.Rows(i)("Font").ToString(), CType(dtkeyboardsetting.Rows(i)("Size"), Single), System.Drawing.FontStyle.Italic)
-                ElseIf Convert.ToBoolean(dtkeyboardsetting.Rows(i)("Strikeout")) Then
-                    fontstyle = New System.Drawing.Font(dtkeyboardsetting.Rows(i)("Font").ToString(), CType(dtkeyboardsetting.Rows(i)("Size"), Single), System.Drawing.FontStyle.Strikeout)
-                ElseIf Convert.ToBoolean(dtkeyboardsetting.Rows(i)("Underline")) Then
-                    fontstyle = New System.Drawing.Font(dtkeyboardsetting.Rows(i)("Font").ToString(), CType(dtkeyboardsetting.Rows(i)("Size"), Single), System.Drawing.FontStyle.Underline)
-                Else
-                    fontstyle = New System.Drawing.Font(dtkeyboardsetting.Rows(i)("Font").ToString(), CType(dtkeyboardsetting.Rows(i)("Size"), Single), System.Drawing.FontStyle.Regular)
-                End If
-                btn.Font = fontstyle
+                Dim fontstyle As System.Drawing.Font = Nothing
+                ' All saved styles are combined, so a row saved as bold and italic loads as both.
+                Dim style As System.Drawing.FontStyle = System.Drawing.FontStyle.Regular
+                If Convert.ToBoolean(dtkeyboardsetting.Rows(i)("Bold")) Then style = style Or System.Drawing.FontStyle.Bold
+                If Convert.ToBoolean(dtkeyboardsetting.Rows(i)("Italic")) Then style = style Or System.Drawing.FontStyle.Italic
+                If Convert.ToBoolean(dtkeyboardsetting.Rows(i)("Strikeout")) Then style = style Or System.Drawing.FontStyle.Strikeout
+                If Convert.ToBoolean(dtkeyboardsetting.Rows(i)("Underline")) Then style = style Or System.Drawing.FontStyle.Underline
+                fontstyle = New System.Drawing.Font(dtkeyboardsetting.Rows(i)("Font").ToString(), CType(dtkeyboardsetting.Rows(i)("Size"), Single), style)
+                If Not fontstyle Is Nothing Then btn.Font = fontstyle
                 ' Colours are stored as signed ARGB integers. White is -1 and opaque black is
                 ' -16777216.
                 btn.ForeColor = Drawing.Color.FromArgb(CInt(dtkeyboardsetting.Rows(i)("TextColor")))
@@ -259,8 +255,7 @@ Public Class frmKeyboardSetup
             Dim under As Integer
             under = 0
 
-            ' All four style flags are saved, even though loadbuttons applies only the first one
-            ' set.
+            ' All four style flags are saved, and loadbuttons applies them together.
             If btnSample.Font.Bold = True Then
                 bold = 1
             End If
