@@ -18,6 +18,9 @@ Public Class frmLayawayAudit
 
     Private Sub C1TrueDBGrid1_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C1TrueDBGrid1.DoubleClick
         Try
+            ' Deletions not yet saved by Update are dropped along with their balance changes.
+            deletedItems.Clear()
+            Me.POSDataSet1.Layaway.RejectChanges()
             LayawayDetailsTableAdapter.Fill(Me.POSDataSet1.LayawayDetails)
             ' Details and payments are loaded in full, then filtered to the selected layaway's
             ' InvoiceID.
@@ -90,18 +93,19 @@ Public Class frmLayawayAudit
                 ' 0.40 + 0 + 0 + 0 gives 10.40.
                 LineTotal = Qty * UnitPrice + Tax1 + Tax2 + Tax3 + Tax4
 
-                C1TrueDBGrid1(C1TrueDBGrid1.Row, "RemainingAmount") = Convert.ToDouble(C1TrueDBGrid1(C1TrueDBGrid1.Row, "RemainingAmount")) - LineTotal
-
                 'Return Product
                 Dim deletedItem As New Item
                 deletedItem.UpcCode = C1FlexGrid3(C1FlexGrid3.Row, "ProductId")
                 deletedItem.Qty = Qty
+
+                C1TrueDBGrid1(C1TrueDBGrid1.Row, "RemainingAmount") = Convert.ToDouble(C1TrueDBGrid1(C1TrueDBGrid1.Row, "RemainingAmount")) - LineTotal
+
                 deletedItems.Add(deletedItem)
 
 
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 End Class
