@@ -78,7 +78,7 @@ Public Class frmMercurySetup
             Me.Close()
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
