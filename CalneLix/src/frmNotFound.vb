@@ -22,6 +22,7 @@ Public Class frmNotFound
                                                            If btn.ToString.EndsWith(".NavUpdate") AndAlso tallebex.dbConnection.GetInventoryItemDetails(y.txtUPCCode.Text.Trim).Rows.Count > 0 Then y.Close()
                                                        End Sub
         y.ShowDialog()
+        y.Dispose()
         ' Closes once the inventory dialog returns, whatever its result.
         Me.Close()
     End Sub
