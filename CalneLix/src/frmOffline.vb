@@ -44,6 +44,7 @@ Public Class frmOffline
         ConfigurationManager.RefreshSection("connectionStrings")
         My.Settings.Default("POSConnectionString") = strConn
         My.Settings.Save()
+        Return True
     End Function
 #End Region
 End Class
