@@ -27,11 +27,9 @@ Public Class frmOfflineImport
                 _flex.Refresh()
                 tn = _flex.Rows(i)("TableName").ToString
                 Dim loader As New d(AddressOf dbConnection.GetOfflineData)
-                Dim result As IAsyncResult = loader.BeginInvoke(tn, _flex.Rows(i), Nothing, Nothing)
-
-                ' Waits for each table to finish before the next, so tables go one at a time in
-                ' grid order.
-                loader.EndInvoke(_flex.Rows(i), result)
+                ' Runs on the UI thread, which owns the grid row, and waits for each table to
+                ' finish before the next, so tables go one at a time in grid order.
+                loader.Invoke(tn, _flex.Rows(i))
                 _flex.Refresh()
             Next
         Catch ex As Exception
