@@ -18,7 +18,7 @@ Public Class frmOrderForm
         ' Buy-down mode opens the category tab with the category box focused.
         If IsBuyDown Then
             C1DockingTabPage3.Show()
-            cmboCat.Focus()
+            Me.ActiveControl = cmboCat
         End If
     End Sub
 
