@@ -13,12 +13,12 @@ Public Class frmPasswordExpired
             Dim DBhashedPass As String = tallebex.dbConnection.GetHashedPassword(userid)
 
             If tallebex.Cryptography.VerifyHash(Me.txtold.Text.Trim(), "MD5", DBhashedPass) Then
-                If Me.txtnew.Text.Length > 12 Then
+                If Me.txtnew.Text.Trim().Length > 12 Then
                     dialogs.ShowError("Password is to long. 12 AlphaNumeric Maximum", "Invalid Password")
                     Exit Sub
                 End If
 
-                If Me.txtnew.Text.Length < 7 Then
+                If Me.txtnew.Text.Trim().Length < 7 Then
                     dialogs.ShowError("Password is to short. 7 AlphaNumeric minimum", "Invalid Password")
                     Exit Sub
                 End If
