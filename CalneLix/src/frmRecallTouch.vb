@@ -104,7 +104,9 @@ Public Class frmRecallTouch
             MsgBox(ex.Message)
         End Try
         ' This is set even when the customer lookup above raised an error.
-        Me.ReturnedInvoiceNumber = Me.C1TrueDBGrid1(Me.C1TrueDBGrid1.Row, "InvoiceID")
+        If Me.C1TrueDBGrid1.RowCount <> 0 Then
+            Me.ReturnedInvoiceNumber = Me.C1TrueDBGrid1(Me.C1TrueDBGrid1.Row, "InvoiceID")
+        End If
 
         Me.Close()
     End Sub
