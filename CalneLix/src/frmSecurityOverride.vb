@@ -288,8 +288,10 @@ Partial Public Class frmSecurityOverride
             End If
             swip = New swipelock
             swip.ShowDialog()
+            Dim passMatches As Boolean = (swip.XPass = managerN)
+            swip.Dispose()
 
-            If swip.XPass = managerN Then
+            If passMatches Then
                 cmboUserId.Text = userN
                 If dbConnection.CheckSecurityManagerCard(FormId, managerN, True, SecurityMessage, userN) = True Then
                     If My.Settings.RegisterSetup_UseScannerScale = True Then
