@@ -246,6 +246,7 @@ Public Class frmShiftBalance
     ''' rather than count, for example 7 pennies gives 0.07.
     ''' </summary>
     Private Sub cmdClose_Click(sender As System.Object, e As System.EventArgs) Handles cmdClose.Click
+        On Error Resume Next
         PenT = CDbl(txtPen.Text) * 0.01
         nickT = CDbl(txtNick.Text) * 0.05
         DimeT = CDbl(txtDime.Text) * 0.1
