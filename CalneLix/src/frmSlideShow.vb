@@ -15,7 +15,7 @@ Public Class frmSlideShow
 
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             fileName = OpenFileDialog1.FileName
-            imgimage.Image = System.Drawing.Image.FromFile(fileName)
+            imgimage.Image = System.Drawing.Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(fileName)))
         End If
     End Sub
 
