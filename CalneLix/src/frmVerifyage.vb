@@ -1,4 +1,5 @@
 Imports System.Windows.Forms
+Imports System.Globalization
 
 Public Class frmVerifyage
 
@@ -98,9 +99,10 @@ Public Class frmVerifyage
 
         If DateTime.TryParse(CustomerDOB, UserAge) = True Then
             Dim span As TimeSpan = DateTime.Now.Subtract(CDate(CustomerDOB))
-            ' Days divided by 365, rounded to the nearest whole number: 7,600 days gives 20.8,
-            ' stored as "21".
-            CustomerAge = Convert.ToInt32(span.TotalDays / 365)
+            ' Whole years completed since the birth date, counting back from today.
+            Dim years As Integer = DateTime.Today.Year - UserAge.Year
+            If UserAge.Date > DateTime.Today.AddYears(-years) Then years -= 1
+            CustomerAge = years
 
             ' Passes when the birth date is on or before the same day AgeToVerify years ago, so a
             ' birthday falling today counts as old enough.
@@ -122,12 +124,13 @@ Public Class frmVerifyage
         Dim UserAge As Date
         Dim MinDate As Date
 
-        ' Parsed with the current culture, so the MM/DD order holds only where that culture reads
-        ' month first.
-        If DateTime.TryParse(txtDate.Text, UserAge) = True Then
+        ' Parsed with the invariant culture, so the MM/DD order holds whatever the machine culture.
+        If DateTime.TryParse(txtDate.Text, CultureInfo.InvariantCulture, DateTimeStyles.None, UserAge) = True Then
             MinDate = System.DateTime.Now.AddYears(-AgeToVerify)
-            Dim span As TimeSpan = DateTime.Now.Subtract(CDate(txtDate.Text))
-            CustomerAge = Convert.ToInt32(span.TotalDays / 365)
+            Dim span As TimeSpan = DateTime.Now.Subtract(UserAge)
+            Dim years As Integer = DateTime.Today.Year - UserAge.Year
+            If UserAge.Date > DateTime.Today.AddYears(-years) Then years -= 1
+            CustomerAge = years
 
             If DateTime.Compare(UserAge, MinDate) <= 0 Then
                 AgeVerified = True
