@@ -53,6 +53,7 @@ Public Class frmWicUpload
                 ' The counter is already saved, so a failed rename or upload still uses up that
                 ' number.
                 My.Computer.FileSystem.RenameFile(filepath & FileName, RenameFile)
+                Me.FileName = RenameFile
             End If
             ' When GoodName is True, the file is sent under its current name.
             If RenameFile = String.Empty Then RenameFile = FileName
