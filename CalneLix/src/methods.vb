@@ -41,7 +41,7 @@ Class methods
             Case "+" : tbText = (part1 + part1 * (part2 / 100)).ToString()
             Case "-" : tbText = (part1 - part1 * (part2 / 100)).ToString()
             Case "/" : tbText = (part1 / (part1 * (part2 / 100))).ToString()
-            Case "*" : tbText = (part1 * (part1 * (part2 / 100))).ToString()
+            Case "X", "*" : tbText = (part1 * (part1 * (part2 / 100))).ToString()
         End Select
         ' Returns the percentage flag unchanged.
         Return percentage
@@ -59,7 +59,7 @@ Class methods
             Case "+" : part1 -= part2
             Case "-" : part1 += part2
             Case "/" : part1 *= part2
-            Case "*" : part1 /= part2
+            Case "X", "*" : part1 /= part2
         End Select
     End Sub
     ''' <summary>
