@@ -40,11 +40,11 @@ Partial Public NotInheritable Class dbConnection
     End Function
 
     Public Shared Function GetAllUsersLogin() As DataTable
-        ' Leaves out the five IDNumbers with the latest CloseShiftDate, counted over all users,
-        ' terminated or not. Together with GetTopFiveUsers this fills the login screen.
-        Dim strSQL As String = "SELECT IDNumber, Name, CloseShiftDate, Image FROM Users Where Terminated=0 AND IDNUMBER not in (select top 5 IDNumber FROM Users ORDER BY CloseShiftDate DESC )"
+        ' Leaves out the five IDNumbers with the latest CloseShiftDate, counted over active users
+        ' only. Together with GetTopFiveUsers this fills the login screen.
+        Dim strSQL As String = "SELECT IDNumber, Name, CloseShiftDate, Image FROM Users Where Terminated=0 AND IDNUMBER not in (select top 5 IDNumber FROM Users Where Terminated=0 ORDER BY CloseShiftDate DESC )"
         If My.Settings.Offline Then
-            Dim top As List(Of String) = FirstRows(ExecuteOffline("SELECT IDNumber FROM Users ORDER BY CloseShiftDate DESC"), 5).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString).ToList()
+            Dim top As List(Of String) = FirstRows(ExecuteOffline("SELECT IDNumber FROM Users Where Terminated=0 ORDER BY CloseShiftDate DESC"), 5).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString).ToList()
             Dim all As DataTable = ExecuteOffline("SELECT IDNumber, Name, CloseShiftDate, Image FROM Users Where Terminated=0")
             For Each r As DataRow In all.Select().Where(Function(u) top.Contains(u(0).ToString))
                 all.Rows.Remove(r)
@@ -70,9 +70,9 @@ Partial Public NotInheritable Class dbConnection
 
     Public Shared Function AddAppointment(ByVal subject As String, ByVal description As String, ByVal tooltip As String, ByVal starttime As DateTime, ByVal enddate As DateTime, ByVal categorycolor As String, ByVal timemarkedas As String) As Boolean
         Dim strSQL As String = "INSERT INTO Schedule VALUES(@subject, @description, @tooltip, '{0}', '{1}',@categorycolor,@timemarkedas)"
-        ' The two dates are written into the SQL text using the current culture's default DateTime
-        ' format, which the server must be able to parse. The text fields go through parameters.
-        strSQL = String.Format(strSQL, starttime, enddate)
+        ' The two dates are written into the SQL text in the culture-independent sortable format.
+        ' The text fields go through parameters.
+        strSQL = String.Format(strSQL, starttime.ToString("s", System.Globalization.CultureInfo.InvariantCulture), enddate.ToString("s", System.Globalization.CultureInfo.InvariantCulture))
         SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, strSQL, NewTextParameter("@subject", subject), NewTextParameter("@description", description), NewTextParameter("@tooltip", tooltip), NewTextParameter("@categorycolor", categorycolor), NewTextParameter("@timemarkedas", timemarkedas))
         Return True
     End Function
@@ -139,7 +139,7 @@ Partial Public NotInheritable Class dbConnection
     Public Shared Function NewReportDates(ByVal StartDate As DateTime, ByVal EndDate As DateTime) As Integer
         ' The insert and the identity read run in one batch, so SCOPE_IDENTITY returns the Id of
         ' this row. It comes back as a decimal and is narrowed to Integer.
-        Dim strSQL As String = String.Format("INSERT INTO ReportDates VALUES('{0}', '{1}')SELECT SCOPE_IDENTITY()", StartDate, EndDate)
+        Dim strSQL As String = String.Format("INSERT INTO ReportDates VALUES('{0}', '{1}')SELECT SCOPE_IDENTITY()", StartDate.ToString("s", System.Globalization.CultureInfo.InvariantCulture), EndDate.ToString("s", System.Globalization.CultureInfo.InvariantCulture))
         Dim ResponseValue As Integer
         ResponseValue = SqlHelper.ExecuteScalar(SqlConn, CommandType.Text, strSQL)
         Return ResponseValue
@@ -159,9 +159,9 @@ Partial Public NotInheritable Class dbConnection
         End If
         strSQL = "INSERT INTO TimeClock(IDNumber, date_timein, time_timein, time_timeout, time_LunchOut, time_LunchIn, RegularHours, OT1, Total, Company) VALUES (@IDNumber, '{0}', " & _
                "'{1}', '{2}', @time_LunchOut, @time_LunchIn, @RegularHours, @OT1, @Total, @Company)"
-        ' The three DateTime values are written into the SQL text using the current culture's
-        ' default format. The rest go through parameters.
-        strSQL = String.Format(strSQL, date_timein, time_timein, time_timeout)
+        ' The three DateTime values are written into the SQL text in the culture-independent
+        ' sortable format. The rest go through parameters.
+        strSQL = String.Format(strSQL, date_timein.ToString("s", System.Globalization.CultureInfo.InvariantCulture), time_timein.ToString("s", System.Globalization.CultureInfo.InvariantCulture), time_timeout.ToString("s", System.Globalization.CultureInfo.InvariantCulture))
 
         SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, strSQL, NewTextParameter("@IDNumber", IDNumber), New SqlParameter("@time_LunchOut", lunchOut), New SqlParameter("@time_LunchIn", lunchIn), _
                                   NewTextParameter("@RegularHours", RegularHours), NewTextParameter("@OT1", OT1), NewTextParameter("@Total", Total), NewTextParameter("@Company", compName))
