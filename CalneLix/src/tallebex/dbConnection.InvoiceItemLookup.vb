@@ -11,12 +11,12 @@ Partial Public NotInheritable Class dbConnection
         Try
             Dim Query As String = "SELECT     Inventory.UPCCode, Inventory.ItemDescription, Inventory.DepartmentID, Inventory." & CustomerPriceLevel & " , Inventory.Taxed, Inventory.ReturnCode, Inventory.PmtByWIC, Inventory.TX, Inventory.PriceQty, Inventory.ManualPrice, Inventory.Cost, Inventory.Cost2, Inventory.PackSize, Inventory.Points, Inventory.OnHand, Inventory.FoodStamp, Inventory.PromDescrip, Inventory.Scale, Inventory.PriceEmbedded, Inventory.SubMenu1, Inventory.SubMenu2, Inventory.UsePromo, Inventory.PromoPrice, Inventory.PromoStartDate, Inventory.PromoStartTime, Inventory.PromoEndDate, Inventory.PromoEndTime, Inventory.UseMixandMatch, Inventory.MixandMatchID, Inventory.ItemType, Inventory.Discontinued, Inventory.SubMenuPage2, Inventory.SubMenuPage3, Inventory.SubMenuPage4, Inventory.Tuesday, Inventory.Wednesday, Inventory.Thursday, Inventory.Friday, Inventory.Saturday, Inventory.Sunday, Inventory.AvgCost, Department.Name, Department.IDNumber, Department.AgeVerify, Department.Age, Department.[Tax Rate1], Department.[Tax Rate2], Department.[Tax Rate3], Department.[Tax Rate4], Department.UseTimeRestrict, Department.TimeRestrict_Start, Department.TimeRestrict_Stop, Inventory.Units, Inventory.MessageID, Inventory.MinimumQty, Inventory.Category, Inventory.SubMenuPage1, Inventory.UseHappyHour, Inventory.HappyHourStartTime, Inventory.HappyHourEndTime, Inventory.Monday, Inventory.Discount FROM Inventory INNER JOIN Department ON Inventory.DepartmentID = Department.Name WHERE Inventory.UPCCode = @UPCCode"
 
-            Dim con As SqlCeConnection = New SqlCeConnection(SqlCEConnStr)
+            Using con As SqlCeConnection = New SqlCeConnection(SqlCEConnStr)
             Dim cmd = con.CreateCommand
             con.Open()
             cmd.CommandText = Query
             cmd.Parameters.AddWithValue("@UPCCode", If(UPCCode, ""))
-            Dim reader As SqlCeDataReader = cmd.ExecuteReader()
+            Using reader As SqlCeDataReader = cmd.ExecuteReader()
             Dim PromoStartTempTime, PromoEndTempTime, PromoStartDateTime, PromoEndDateTime As DateTime
             Dim PromoStartTime, PromoEndTime As TimeSpan
             If reader.Read() Then
@@ -113,7 +113,7 @@ Partial Public NotInheritable Class dbConnection
                         invoice_item.UsePromo = 1
                     End If
                 End If
-                If reader("taxed") IsNot Nothing Then
+                If Not Convert.IsDBNull(reader("taxed")) Then
                     If Convert.ToBoolean(reader("taxed")) = True Then
                         invoice_item.Taxed = True
                     End If
@@ -272,6 +272,8 @@ Partial Public NotInheritable Class dbConnection
                 Return invoice_item
             End If
             reader.Close()
+            End Using
+            End Using
 
 
             Return Nothing
@@ -306,7 +308,7 @@ Partial Public NotInheritable Class dbConnection
             invoice_item.price = Convert.ToDouble(dr("UnitPrice"))
             invoice_item.UsePromo = 0
 
-            If dr("taxed") IsNot Nothing Then
+            If Not Convert.IsDBNull(dr("taxed")) Then
                 If Convert.ToBoolean(dr("taxed")) = True Then
                     invoice_item.Taxed = True
                 End If
@@ -345,9 +347,9 @@ Partial Public NotInheritable Class dbConnection
     End Function
 
     Public Shared Sub RecallHouseAccount(ByVal invoiceId As String, ByVal CustomerId As String, ByVal CustAmount As Double)
-        Dim SqlQuery As String = String.Format("UPDATE Customers SET CustomerBalance = CustomerBalance + '{0}' WHERE CustomerID = @CustomerID", CustAmount)
+        Dim SqlQuery As String = String.Format("UPDATE Customers SET CustomerBalance = CustomerBalance + '{0}' WHERE CustomerID = @CustomerID", CustAmount.ToString(System.Globalization.CultureInfo.InvariantCulture))
         SqlHelper.ExecuteNonQuery(SqlConn, System.Data.CommandType.Text, SqlQuery, New SqlParameter("@CustomerID", If(CustomerId, "")))
-        SqlQuery = String.Format("UPDATE Invoices SET HouseAccount = '{0}' WHERE InvoiceId = @InvoiceID", CustAmount)
+        SqlQuery = String.Format("UPDATE Invoices SET HouseAccount = '{0}' WHERE InvoiceId = @InvoiceID", CustAmount.ToString(System.Globalization.CultureInfo.InvariantCulture))
         SqlHelper.ExecuteNonQuery(SqlConn, System.Data.CommandType.Text, SqlQuery, New SqlParameter("@InvoiceID", If(invoiceId, "")))
         If SqlConn.State = ConnectionState.Open Then
             SqlConn.Close()
