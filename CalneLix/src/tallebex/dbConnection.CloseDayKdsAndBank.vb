@@ -17,11 +17,14 @@ Partial Public NotInheritable Class dbConnection
             If My.Settings.Offline = False Then
                 ds = SqlHelper.ExecuteDataset(SqlConn, CommandType.Text, sql)
             Else
-                Dim mySqlConn As New SqlCeConnection(SqlCEConnStr)
-                Dim cmd As SqlCeCommand = mySqlConn.CreateCommand()
-                cmd.CommandText = sql
-                Dim da As New SqlCeDataAdapter(cmd)
-                da.Fill(ds)
+                Using mySqlConn As New SqlCeConnection(SqlCEConnStr)
+                    Using cmd As SqlCeCommand = mySqlConn.CreateCommand()
+                        cmd.CommandText = sql
+                        Using da As New SqlCeDataAdapter(cmd)
+                            da.Fill(ds)
+                        End Using
+                    End Using
+                End Using
             End If
 
             Return ds.Tables(0)
@@ -83,7 +86,7 @@ Partial Public NotInheritable Class dbConnection
 
 
         Catch ex As Exception
-            MessageBox.Show(ex.Message)
+            Throw
         End Try
     End Function
 
@@ -173,16 +176,16 @@ Partial Public NotInheritable Class dbConnection
         Try
 
             Dim sql As String = String.Format("SELECT     OrderDate, InvoiceID, Type, Change, Cash, HouseAccount, DebitCard, CreditCard, GiftCard, FoodStamp, [Check], ReturnCash, ReturnCheck, ReturnCredit, ReturnDebit, ReturnFoodStamp, ReturnGiftCard, ReturnHouseAccount, OnHold, WIC, WICAmount, CashBack, EBTCash, UserID, " & _
-                                        "(SELECT        Count(*) FROM Invoices WHERE               Invoices.Type = N'Sale' AND ? AND Invoices.Cash <>0) as CountCash, " &
+                                        "(SELECT        Count(*) FROM Invoices WHERE               Invoices.Type = N'Sale' AND Invoices.OnHold = 0 AND ? AND Invoices.Cash <>0) as CountCash, " &
                                         "(SELECT        Count(*) FROM Invoices WHERE        (Invoices.Type = N'Sale') AND (Invoices.OnHold = 0) AND (Invoices.WIC = 1) AND ? AND  Invoices.WICAmount <>0)as CountWIC," &
                                         " (SELECT        Count(*) FROM Invoices WHERE        Invoices.Type = N'Sale' AND Invoices.OnHold = 0 AND ? AND  Invoices.CashBack <>0) as CountCashBack," &
-                                        " (SELECT        Count(*) FROM Invoices WHERE              Invoices.Type = N'Sale'  AND ? AND Invoices.[Check] <>0) as CountCheck," &
-                                        " (SELECT        Count(*) FROM Invoices WHERE               Invoices.Type = N'Sale' AND ? AND  Invoices.CreditCard <>0) as CountCreditCard," &
-                                        " (SELECT        Count(*) FROM Invoices WHERE               Invoices.Type = N'Sale'  AND ? AND Invoices.DebitCard <>0) as CountDebitCard," &
-                                        " (SELECT        Count(*) FROM Invoices WHERE              Invoices.Type = N'Sale'  AND ? AND Invoices.FoodStamp <>0) as CountFoodStamp," &
-                                        " (SELECT        Count(*) FROM Invoices WHERE               Invoices.Type = N'Sale'  AND ? AND Invoices.EBTCash <>0) as CountEBTCash," &
-                                        " (SELECT        Count(*) FROM Invoices WHERE               Invoices.Type = N'Sale'  AND ? AND Invoices.GiftCard <>0) as CountGiftCard," &
-                                        " (SELECT        Count(*) FROM Invoices WHERE               Invoices.Type = N'Sale'  AND ? AND  Invoices.HouseAccount <>0) as CountHouseAccount" &
+                                        " (SELECT        Count(*) FROM Invoices WHERE              Invoices.Type = N'Sale' AND Invoices.OnHold = 0 AND ? AND Invoices.[Check] <>0) as CountCheck," &
+                                        " (SELECT        Count(*) FROM Invoices WHERE               Invoices.Type = N'Sale' AND Invoices.OnHold = 0 AND ? AND  Invoices.CreditCard <>0) as CountCreditCard," &
+                                        " (SELECT        Count(*) FROM Invoices WHERE               Invoices.Type = N'Sale' AND Invoices.OnHold = 0 AND ? AND Invoices.DebitCard <>0) as CountDebitCard," &
+                                        " (SELECT        Count(*) FROM Invoices WHERE              Invoices.Type = N'Sale' AND Invoices.OnHold = 0 AND ? AND Invoices.FoodStamp <>0) as CountFoodStamp," &
+                                        " (SELECT        Count(*) FROM Invoices WHERE               Invoices.Type = N'Sale' AND Invoices.OnHold = 0 AND ? AND Invoices.EBTCash <>0) as CountEBTCash," &
+                                        " (SELECT        Count(*) FROM Invoices WHERE               Invoices.Type = N'Sale' AND Invoices.OnHold = 0 AND ? AND Invoices.GiftCard <>0) as CountGiftCard," &
+                                        " (SELECT        Count(*) FROM Invoices WHERE               Invoices.Type = N'Sale' AND Invoices.OnHold = 0 AND ? AND  Invoices.HouseAccount <>0) as CountHouseAccount" &
                                         " FROM            Invoices WHERE (Invoices.Type = N'Sale') AND (Invoices.OnHold = 0) AND ? ")
             Dim sql1 = sql.ToString.Replace("?", Filter)
             Dim ds As DataSet
@@ -249,7 +252,7 @@ Partial Public NotInheritable Class dbConnection
 
         Try
 
-            Dim sql As String = String.Format("SELECT     VoucherID, Name, Sold, InvoiceID, After2Only, DateSold FROM DailyDeal WHERE Name = @Name AND DateSold >= '" & CDate(Date.Today) & " 00:00AM' And DateSold <= '" & CDate(Date.Today) & " 11:59PM'")
+            Dim sql As String = String.Format("SELECT     VoucherID, Name, Sold, InvoiceID, After2Only, DateSold FROM DailyDeal WHERE Name = @Name AND DateSold >= '" & CDate(Date.Today) & " 00:00AM' And DateSold < '" & CDate(Date.Today.AddDays(1)) & " 00:00AM'")
             Dim ds As DataSet
             ds = SqlHelper.ExecuteDataset(SqlConn, CommandType.Text, sql, New SqlParameter("@Name", If(name, String.Empty)))
 
@@ -271,7 +274,7 @@ Partial Public NotInheritable Class dbConnection
             Else
                 DateEntered = DateAdd("d", -1 - Weekday(Now), Now).Date
             End If
-            Dim sql = String.Format("SELECT ID, CustID, SoldDate, InvoiceID FROM FreeMealsDetails WHERE (CustID = @CustID) AND SoldDate >= '" & DateEntered & " 00:00AM' And SoldDate <= '" & CDate(Date.Today) & " 11:59PM'")
+            Dim sql = String.Format("SELECT ID, CustID, SoldDate, InvoiceID FROM FreeMealsDetails WHERE (CustID = @CustID) AND SoldDate >= '" & DateEntered & " 00:00AM' And SoldDate < '" & CDate(Date.Today.AddDays(1)) & " 00:00AM'")
             Dim ds As DataSet
             ds = SqlHelper.ExecuteDataset(SqlConn, CommandType.Text, sql, New SqlParameter("@CustID", CustID))
 
@@ -353,7 +356,7 @@ Partial Public NotInheritable Class dbConnection
 
             Dim sql As String = String.Format("SELECT  DatePart(month, Invoices.OrderDate) As InvoiceDate,sum(OrderTotal) as Total" &
                                      " FROM  Invoices" &
-                                     " WHERE (Invoices.Type = N'Sale') AND (OnHold = 0) AND ? group by OrderDate")
+                                     " WHERE (Invoices.Type = N'Sale') AND (OnHold = 0) AND ? group by DatePart(month, Invoices.OrderDate)")
             Dim sql1 = sql.ToString.Replace("?", Filter)
             Dim ds As DataSet
 
@@ -383,12 +386,15 @@ Partial Public NotInheritable Class dbConnection
                 ds = SqlHelper.ExecuteDataset(SqlConn, CommandType.Text, sql, New SqlParameter("@InvoiceNumber", InvoiceNumber))
             Else
 
-                Dim mySqlConn As New SqlCeConnection(SqlCEConnStr)
-                Dim cmd As SqlCeCommand = mySqlConn.CreateCommand()
-                cmd.CommandText = sql
-                cmd.Parameters.AddWithValue("@InvoiceNumber", InvoiceNumber)
-                Dim da As New SqlCeDataAdapter(cmd)
-                da.Fill(ds)
+                Using mySqlConn As New SqlCeConnection(SqlCEConnStr)
+                    Using cmd As SqlCeCommand = mySqlConn.CreateCommand()
+                        cmd.CommandText = sql
+                        cmd.Parameters.AddWithValue("@InvoiceNumber", InvoiceNumber)
+                        Using da As New SqlCeDataAdapter(cmd)
+                            da.Fill(ds)
+                        End Using
+                    End Using
+                End Using
             End If
             Return ds.Tables(0)
 
@@ -449,7 +455,7 @@ Partial Public NotInheritable Class dbConnection
     End Function
     Public Shared Sub InsertBankTransaction(ByVal InsertedDate As Date, ByVal Cashfrombank As Double, ByVal cashfromcasheir As Double, ByVal cashloanfromother As Double, ByVal cashloanfromotherDesc As String, ByVal cashtocashier As Double, ByVal cashierid As String, ByVal paidoutamount As Double, ByVal paidoutto As String)
 
-        Dim strsql As String = String.Format("INSERT INTO Bank VALUES('{0}', {1}, {2},{3},@LoanDesc,{4},@CashierID,{5},@PaidOutTo)", InsertedDate, Cashfrombank, cashfromcasheir, cashloanfromother, cashtocashier, paidoutamount)
+        Dim strsql As String = String.Format(System.Globalization.CultureInfo.InvariantCulture, "INSERT INTO Bank VALUES('{0}', {1}, {2},{3},@LoanDesc,{4},@CashierID,{5},@PaidOutTo)", InsertedDate, Cashfrombank, cashfromcasheir, cashloanfromother, cashtocashier, paidoutamount)
 
         SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, strsql, New SqlParameter("@LoanDesc", If(cashloanfromotherDesc, String.Empty)), New SqlParameter("@CashierID", If(cashierid, String.Empty)), New SqlParameter("@PaidOutTo", If(paidoutto, String.Empty)))
 
@@ -488,7 +494,7 @@ Partial Public NotInheritable Class dbConnection
     End Function
     Public Shared Sub InsertBankRecon(ByVal InsertedDate As Date, ByVal StartingCasg As Double, ByVal EndingCash As Double, ByVal ReconStartDate As Date, ByVal ReconEndDate As Date)
 
-        Dim strsql As String = String.Format("INSERT INTO Bank_Recon VALUES('{0}', {1}, {2},'{3}','{4}')", InsertedDate, StartingCasg, EndingCash, ReconStartDate, ReconEndDate)
+        Dim strsql As String = String.Format(System.Globalization.CultureInfo.InvariantCulture, "INSERT INTO Bank_Recon VALUES('{0}', {1}, {2},'{3}','{4}')", InsertedDate, StartingCasg, EndingCash, ReconStartDate, ReconEndDate)
 
         SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, strsql)
 
@@ -500,7 +506,7 @@ Partial Public NotInheritable Class dbConnection
     Public Shared Sub UpdateBankRecon(ByVal ReconDate As String, ByVal EndingCash As Double)
 
 
-        Dim strsql = String.Format("UPDATE Bank_Recon SET EndingCash=EndingCash+{0} WHERE ReconDate = @ReconDate ", EndingCash)
+        Dim strsql = String.Format(System.Globalization.CultureInfo.InvariantCulture, "UPDATE Bank_Recon SET EndingCash=EndingCash+{0} WHERE ReconDate = @ReconDate ", EndingCash)
         SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, strsql, New SqlParameter("@ReconDate", If(ReconDate, String.Empty)))
 
         If SqlConn.State = ConnectionState.Open Then
@@ -511,7 +517,7 @@ Partial Public NotInheritable Class dbConnection
     Public Shared Sub UpdateBankReconTakeaway(ByVal ReconDate As String, ByVal EndingCash As Double)
 
 
-        Dim strsql = String.Format("UPDATE Bank_Recon SET EndingCash=EndingCash-{0} WHERE ReconDate = @ReconDate ", EndingCash)
+        Dim strsql = String.Format(System.Globalization.CultureInfo.InvariantCulture, "UPDATE Bank_Recon SET EndingCash=EndingCash-{0} WHERE ReconDate = @ReconDate ", EndingCash)
         SqlHelper.ExecuteNonQuery(SqlConn, CommandType.Text, strsql, New SqlParameter("@ReconDate", If(ReconDate, String.Empty)))
 
         If SqlConn.State = ConnectionState.Open Then
