@@ -149,7 +149,7 @@ Public Class frmCreditCardScan
                         Captured = True
                         Processed = False
 
-                        Dim cardn As String = "XXXXXXXX" & txtCard.Text.Trim.Substring(txtCard.Text.Trim.Length - 4)
+                        Dim cardn As String = "XXXXXXXX" & Microsoft.VisualBasic.Strings.Right(txtCard.Text.Trim, 4)
                         ' CInt(True) is -1 in VB, so a billing transaction is saved with -1, not
                         ' 1.
                         dbConnection.SaveTransactionDetails(txtTicket.Text.Trim, .GetResult, .GetRespCode, .GetTransactionReferenceNumber, .GetTroutD, _
@@ -182,7 +182,7 @@ Public Class frmCreditCardScan
                 End If
 
                 ' Cleanup runs after both error and result paths, but not when an earlier check
-                ' exits or an exception is caught.
+                ' exits. When an exception is caught, the Catch below removes the files.
                 .DeleteUserFiles()
                 .Clear()
                 TrackData = ""
@@ -192,6 +192,13 @@ Public Class frmCreditCardScan
 
 
         Catch ex As Exception
+            If pcc IsNot Nothing Then
+                Try
+                    pcc.DeleteUserFiles()
+                    pcc.Clear()
+                Catch
+                End Try
+            End If
 
             MessageBox.Show(ex.Message)
 
@@ -260,9 +267,9 @@ Public Class frmCreditCardScan
         End If
         txtissuer.Text = pcc.GetCreditCardIssuer(txtCard.Text)
 
-        If pcc.ValidCardLength(txtCard.Text) = True Then
+        If Manual = "1" AndAlso pcc.ValidCardLength(txtCard.Text) = True Then
             ' Checking chkProcess runs cmdProcess_Click through its CheckedChanged handler, so a
-            ' number of valid length is sent without pressing Process. The event fires only when
+            ' parsed swipe of valid length is sent without pressing Process. The event fires only when
             ' the state changes, and Clear does not uncheck it.
             chkProcess.Checked = True
         End If
@@ -270,6 +277,8 @@ Public Class frmCreditCardScan
         Exit Sub
 
 NoCard:
+        QuestCount = 0
+        Tracks = 0
         MessageBox.Show("Bad Swipe or Bad Card" & vbLf & "Please Try to Swipe another card", "Error")
     End Sub
     Public Sub GetParseData()
@@ -334,8 +343,8 @@ NoCard:
             If Track1.Length > 0 Then
 
 
-                Track1.Replace(";", "")
-                Track1.Replace("?", "")
+                Track1 = Track1.Replace(";", "")
+                Track1 = Track1.Replace("?", "")
 
                 ' The card number is the text before "=", and the four characters after it are the
                 ' expiry. With no "=", test is -1 and Substring throws. That exception reaches the
