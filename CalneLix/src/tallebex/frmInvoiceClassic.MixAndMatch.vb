@@ -77,7 +77,7 @@ Namespace tallebex
                                             objcustomerTax.IsFixed1 = False
                                             objcustomerTax.TaxRate1 = Convert.ToDouble(invoice_item.Taxed)
                                         Else
-                                            Tax1 = Convert.ToDouble(invoice_item.Taxed)
+                                            Tax1 = Convert.ToDouble(item.TaxRate1)
                                             objcustomerTax.IsFixed1 = True
                                             objcustomerTax.TaxRate1 = Tax1
 
@@ -184,7 +184,7 @@ Namespace tallebex
                                             objcustomerTax.IsFixed1 = False
                                             objcustomerTax.TaxRate1 = Convert.ToDouble(invoice_item.Taxed)
                                         Else
-                                            Tax1 = Convert.ToDouble(invoice_item.Taxed)
+                                            Tax1 = Convert.ToDouble(item.TaxRate1)
                                             objcustomerTax.IsFixed1 = True
                                             objcustomerTax.TaxRate1 = Tax1
 
@@ -281,7 +281,7 @@ Namespace tallebex
                                             objcustomerTax.IsFixed1 = False
                                             objcustomerTax.TaxRate1 = Convert.ToDouble(invoice_item.Taxed)
                                         Else
-                                            Tax1 = Convert.ToDouble(invoice_item.Taxed)
+                                            Tax1 = Convert.ToDouble(item.TaxRate1)
                                             objcustomerTax.IsFixed1 = True
                                             objcustomerTax.TaxRate1 = Tax1
 
@@ -365,7 +365,7 @@ Namespace tallebex
                                         Exit For
                                     Else
                                         ' Divide the total sum by 2
-                                        If vSum Mod MixAndMatchQty = 0 Then
+                                        If vSum Mod MixAndMatchQty = 0 AndAlso vSum Mod 2 = 0 Then
                                             ' The sum is split evenly between the two rows, and
                                             ' each half is priced at the group rate. Example: 1 +
                                             ' 3 = 4 with a group size of 2 for 3.00 gives 2 units
@@ -407,7 +407,7 @@ Namespace tallebex
                                                         objcustomerTax.IsFixed1 = False
                                                         objcustomerTax.TaxRate1 = Convert.ToDouble(invoice_item.Taxed)
                                                     Else
-                                                        Tax1 = Convert.ToDouble(invoice_item.Taxed)
+                                                        Tax1 = Convert.ToDouble(item.TaxRate1)
                                                         objcustomerTax.IsFixed1 = True
                                                         objcustomerTax.TaxRate1 = Tax1
                                                     End If
@@ -520,7 +520,7 @@ Namespace tallebex
                                                         objcustomerTax.IsFixed1 = False
                                                         objcustomerTax.TaxRate1 = Convert.ToDouble(invoice_item.Taxed)
                                                     Else
-                                                        Tax1 = Convert.ToDouble(invoice_item.Taxed)
+                                                        Tax1 = Convert.ToDouble(item.TaxRate1)
                                                         objcustomerTax.IsFixed1 = True
                                                         objcustomerTax.TaxRate1 = Tax1
 
@@ -602,7 +602,7 @@ Namespace tallebex
                                                         objcustomerTax.IsFixed1 = False
                                                         objcustomerTax.TaxRate1 = Convert.ToDouble(invoice_item.Taxed)
                                                     Else
-                                                        Tax1 = Convert.ToDouble(invoice_item.Taxed)
+                                                        Tax1 = Convert.ToDouble(item.TaxRate1)
                                                         objcustomerTax.IsFixed1 = True
                                                         objcustomerTax.TaxRate1 = Tax1
 
