@@ -94,11 +94,12 @@ Partial Public Class frmTender
           If Not InvoiceDailyNumber = String.Empty Then
             Dim linedaily As String = "Order # " & InvoiceDailyNumber
             formTouch.m_Printer.PrintNormal(PrinterStation.Receipt, sLine & "|bC" & sLine & "|2C" & sLine & "|cA" & linedaily & vbNewLine)
+          Else
+            ' This line prints only when the block above did not print InvoiceDailyNumber, so a
+            ' ticket shows one order line.
+            Dim line1 As String = "Order #" & My.Settings.LastDailyNumber
+            formTouch.m_Printer.PrintNormal(PrinterStation.Receipt, sLine & "|bC" & sLine & "|2C" & sLine & "|cA" & line1 & vbNewLine)
           End If
-          ' This line prints even when the block above already printed InvoiceDailyNumber, so a
-          ' ticket can show two order lines.
-          Dim line1 As String = "Order #" & My.Settings.LastDailyNumber
-          formTouch.m_Printer.PrintNormal(PrinterStation.Receipt, sLine & "|bC" & sLine & "|2C" & sLine & "|cA" & line1 & vbNewLine)
           formTouch.m_Printer.PrintNormal(PrinterStation.Receipt, sLine & "|200uF")
           formTouch.m_Printer.PrintNormal(PrinterStation.Receipt, sLine & "|cA" & fecha & vbNewLine & vbNewLine)
 
@@ -170,9 +171,10 @@ Partial Public Class frmTender
           formTouch.m_Printer.PrintNormal(PrinterStation.Receipt, sLine & "|fP") 'CUT PAPER
           formTouch.m_Printer.TransactionPrint(PrinterStation.Receipt, PrinterTransactionControl.Normal)
         Catch Exception As PosControlException
-          ' Discards the buffered transaction. Execution then continues to the AsyncMode reset, so
-          ' the printer leaves async mode after a print failure too.
+          ' Discards the buffered transaction and shows the error. Execution then continues to the
+          ' AsyncMode reset, so the printer leaves async mode after a print failure too.
           formTouch.m_Printer.ClearOutput()
+          MessageBox.Show(Exception.Message)
         End Try
 
 
@@ -180,7 +182,7 @@ Partial Public Class frmTender
 
       formTouch.m_Printer.AsyncMode = False
     Catch Exception As PosControlException
-
+      MessageBox.Show(Exception.Message)
     End Try
   End Sub
 
