@@ -400,18 +400,17 @@ Partial Public Class frmTender
                     mod_desc = FormClassic.MakePrintString3(FormClassic.m_Printer.RecLineChars, "Tax", "$" + InvoiceTax.ToString("F"))
                     FormClassic.m_Printer.PrintNormal(PrinterStation.Receipt, esc & "|uC" & mod_desc & vbNewLine)
                     ' Total is printed double wide by the |2C sequence, so only half as many
-                    ' characters fit. CInt rounds a half to the even number, giving 21 for a
-                    ' 42-character line and 20 for a 41-character line.
-                    mod_desc = FormClassic.MakePrintString3(CInt(FormClassic.m_Printer.RecLineChars / 2), "Total", "$" + InvoiceTotal.ToString("F"))
+                    ' characters fit. Integer division drops the half, giving 21 for a
+                    ' 42-character line and 21 for a 43-character line.
+                    mod_desc = FormClassic.MakePrintString3(FormClassic.m_Printer.RecLineChars \ 2, "Total", "$" + InvoiceTotal.ToString("F"))
                     FormClassic.m_Printer.PrintNormal(PrinterStation.Receipt, esc & "|2C" & mod_desc & vbNewLine)
 
                     Dim payment As Double
 
-                    ' The text box value ends up in a Double, so the two-decimal formatting does
-                    ' not survive. It is printed without the $ prefix the other amounts get. Empty
-                    ' or non-numeric text throws InvalidCastException, which neither Catch block
-                    ' handles.
-                    payment = Format(txtTenderedAmount.Text, "0.00")
+                    ' The text box value is parsed into a Double, so no two-decimal formatting is
+                    ' kept. It is printed without the $ prefix the other amounts get. Empty
+                    ' or non-numeric text leaves the payment at zero.
+                    Double.TryParse(txtTenderedAmount.Text, payment)
                     mod_desc = FormClassic.MakePrintString3(FormClassic.m_Printer.RecLineChars, "Customer's payment", payment)
                     FormClassic.m_Printer.PrintNormal(PrinterStation.Receipt, mod_desc & vbNewLine)
 
@@ -430,9 +429,9 @@ Partial Public Class frmTender
 
                 Catch ex As PosControlException
                     ' ClearOutput drops the buffered transaction and any queued output, so a
-                    ' failed receipt is not printed in part. The error is then swallowed without a
-                    ' message.
+                    ' failed receipt is not printed in part. The cashier is then shown the error.
                     FormClassic.m_Printer.ClearOutput()
+                    MessageBox.Show(ex.Message, "Receipt printer", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End Try
             End If
             ' This line is also reached after the inner Catch, returning the shared printer to
@@ -440,7 +439,7 @@ Partial Public Class frmTender
             FormClassic.m_Printer.AsyncMode = False
 
         Catch ex As PosControlException
-
+            MessageBox.Show(ex.Message, "Receipt printer", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
