@@ -117,6 +117,7 @@ Partial Public Class frmTender
                 cmdPrintLast.Enabled = True
 
             Catch ex As Exception
+                cmdPrintLast.Enabled = True
                 MessageBox.Show(ex.Message, System.Reflection.MethodBase.GetCurrentMethod.Name, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         Else
@@ -211,7 +212,7 @@ Partial Public Class frmTender
             Dim ESC As String = Chr(27)
             Try
                 ' Each failed BeginInsertion waits up to 5 seconds and throws PosControlException,
-                ' which is caught and retried. The loop ends only once insertion succeeds.
+                ' which is caught, and the user may retry or cancel. The loop ends once insertion succeeds.
                 While True
                     panelopos.Visible = True
                     Try
@@ -219,6 +220,7 @@ Partial Public Class frmTender
                         formTouch.m_Printer.EndInsertion()
                         Exit While
                     Catch ex As Microsoft.PointOfService.PosControlException
+                        If MessageBox.Show(ex.Message, System.Reflection.MethodBase.GetCurrentMethod.Name, MessageBoxButtons.RetryCancel, MessageBoxIcon.Warning) = Windows.Forms.DialogResult.Cancel Then Exit Sub
                     End Try
                 End While
 
@@ -292,6 +294,7 @@ Partial Public Class frmTender
                 sPrint = sPrint & blank & formTouch.MakePrintString3(28, "Total", "$" & InvoiceTotal.ToString("F")) & vbCrLf
                 Y = Y + 1
                 sPrint = sPrint & blank & "     TENDERED AMOUNT" & vbCrLf
+                Y = Y + 1
 
                 If Not Tender_Cash = 0 Then
                     sPrint = sPrint & blank & formTouch.MakePrintString3(28, "Cash", "$" & Tender_Cash.ToString("F")) & vbCrLf
@@ -389,6 +392,8 @@ Partial Public Class frmTender
                 formTouch.m_Printer.EndRemoval()
                 formTouch.m_Printer.ClearOutput()
             Catch ex As Microsoft.PointOfService.PosControlException
+                Cursor.Current = Cursors.Default
+                MessageBox.Show(ex.Message, System.Reflection.MethodBase.GetCurrentMethod.Name, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
 
@@ -415,8 +420,8 @@ Partial Public Class frmTender
                     TimerOPOS.Start()
                     Dim ESC As String = Chr(27)
 
-                    ' Each failed BeginInsertion throws after its 5-second timeout and is retried.
-                    ' The loop ends only once insertion succeeds.
+                    ' Each failed BeginInsertion throws after its 5-second timeout, and the user may
+                    ' retry or cancel. The loop ends once insertion succeeds.
                     While True
                         panelopos.Visible = True
                         Try
@@ -424,6 +429,7 @@ Partial Public Class frmTender
                             FormClassic.m_Printer.EndInsertion()
                             Exit While
                         Catch ex As Microsoft.PointOfService.PosControlException
+                            If MessageBox.Show(ex.Message, System.Reflection.MethodBase.GetCurrentMethod.Name, MessageBoxButtons.RetryCancel, MessageBoxIcon.Warning) = Windows.Forms.DialogResult.Cancel Then Exit Sub
                         End Try
                     End While
 
@@ -478,6 +484,7 @@ Partial Public Class frmTender
                             formTouch.m_Printer.EndInsertion()
                             Exit While
                         Catch ex As Microsoft.PointOfService.PosControlException
+                            If MessageBox.Show(ex.Message, System.Reflection.MethodBase.GetCurrentMethod.Name, MessageBoxButtons.RetryCancel, MessageBoxIcon.Warning) = Windows.Forms.DialogResult.Cancel Then Exit Sub
                         End Try
                     End While
 
@@ -509,7 +516,8 @@ Partial Public Class frmTender
 
             End If
         Catch ex As Microsoft.PointOfService.PosControlException
-
+            Cursor.Current = Cursors.Default
+            MessageBox.Show(ex.Message, System.Reflection.MethodBase.GetCurrentMethod.Name, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
