@@ -153,7 +153,7 @@ Partial Public Class frmTender
             txtDebit.Value = dblamount
             txtDebit.Enabled = False
             ' Without PCCharge or MercuryPay, or for a zero amount, the payment is recorded below
-            ' as "Credit" with an empty authorization number.
+            ' as "Debit" with an empty authorization number.
             If txtDebit.Text <> 0 And (My.Settings.RegisterSetupUsePCCharge = True Or My.Settings.RegisterSetupUseMercuryPay = True) Then
                 txtDebit.Enabled = True  ''textbox should be enabled to make the plug-in
                 txtInvoiceTotal.Enabled = True
@@ -252,7 +252,7 @@ Partial Public Class frmTender
 
                 End If
             Else
-                Call AddTendertoGrid("Credit", dblamount, "")
+                Call AddTendertoGrid("Debit", dblamount, "")
                 txtDebit.Enabled = True
                 txtDebit.Text = "0.00"
                 txtDebit.Value = "0.00"
@@ -440,12 +440,12 @@ Partial Public Class frmTender
             txtGiftCard.Value = dblamount
             txtGiftCard.Enabled = False
             ' Errors in the processor section are shown with a "gift card section" suffix. The
-            ' handler then goes on to recalculate totals and call Tender.
+            ' gift card field is then cleared and nothing is recorded.
             Try
                 If txtGiftCard.Text <> 0 And (My.Settings.RegisterSetupUsePCCharge = True Or My.Settings.RegisterSetupUseMercuryPay = True) Then
                     ' A gift card may not leave change due. On refusal the field is cleared and
                     ' nothing is recorded.
-                    If txtGiftCard.Text > txtAmount.Text Or txtGiftCard.Text > txtRemaining.Text Then
+                    If CDbl(txtGiftCard.Text) > CDbl(txtAmount.Text) Or CDbl(txtGiftCard.Text) > CDbl(txtRemaining.Text) Then
                         MessageBox.Show("you can not have change")
                         txtGiftCard.Enabled = True  ''textbox should be enabled to make the plug-in
                         txtGiftCard.Text = "0.00"
@@ -540,6 +540,15 @@ Partial Public Class frmTender
                 End If
             Catch ex As Exception
                 MessageBox.Show(ex.Message, System.Reflection.MethodBase.GetCurrentMethod().Name & "gift card section", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                txtGiftCard.Enabled = True  ''textbox should be enabled to make the plug-in
+                txtGiftCard.Text = "0.00"
+                txtGiftCard.Value = "0.00"
+                txtGiftCard.Enabled = False
+                Call TenderedAmountTotal()
+                Call RemainingAmount()
+                str = ""
+                txtAmount.Text = "0.00"
+                Exit Sub
             End Try
             Call TenderedAmountTotal()
             Call RemainingAmount()
