@@ -231,7 +231,7 @@ Partial Public Class frmTender
                 cmdDebit.Visible = True
                 txtDebit.Visible = True
             Else
-                PanelDebit.Visible = True
+                PanelDebit.Visible = False
                 cmdDebit.Visible = False
                 txtDebit.Visible = False
             End If
@@ -259,7 +259,7 @@ Partial Public Class frmTender
                 cmdEBTCash.Visible = True
                 txtEBTCash.Visible = True
             Else
-                PanelEBTCash.Visible = True
+                PanelEBTCash.Visible = False
                 cmdEBTCash.Visible = False
                 txtEBTCash.Visible = False
             End If
