@@ -55,7 +55,7 @@ Partial Public Class frmTender
 
                 ' The order message is taken from the first row only.
                 If Not Convert.IsDBNull(ds.Rows(0).Item("NOTES")) Then
-                    Dim kitchenMessage = CType(ds.Rows(0).Item("Notes"), String)
+                    Dim kitchenMessage = System.Security.SecurityElement.Escape(CType(ds.Rows(0).Item("Notes"), String))
                     xmlString &= "<OrderMessages>" & vbCrLf
                     xmlString &= "<Count>1</Count>" & vbCrLf
                     xmlString &= "<S0>" & kitchenMessage & "</S0>" & vbCrLf
@@ -71,7 +71,7 @@ Partial Public Class frmTender
                     End If
 
                     If Not Convert.IsDBNull(ds.Rows(i).Item("KDSDescription")) Then
-                        KDSDescription = CType(ds.Rows(i).Item("KDSDescription"), String)
+                        KDSDescription = System.Security.SecurityElement.Escape(CType(ds.Rows(i).Item("KDSDescription"), String))
                     End If
 
                     If Not Convert.IsDBNull(ds.Rows(i).Item("Category")) Then
@@ -87,7 +87,7 @@ Partial Public Class frmTender
                     End If
 
                     If Not Convert.IsDBNull(ds.Rows(i).Item("Guest")) Then
-                        Guest = CType(ds.Rows(i).Item("Guest"), String)
+                        Guest = System.Security.SecurityElement.Escape(CType(ds.Rows(i).Item("Guest"), String))
                     End If
 
                     ' Only a Standard row with Category "1" opens an Item, and a Standard row with
@@ -311,7 +311,7 @@ Partial Public Class frmTender
 
 
                 If Not Convert.IsDBNull(ds.Rows(0).Item("NOTES")) Then
-                    Dim kitchenMessage = CType(ds.Rows(0).Item("Notes"), String)
+                    Dim kitchenMessage = System.Security.SecurityElement.Escape(CType(ds.Rows(0).Item("Notes"), String))
                     xmlString &= "<OrderMessages>" & vbCrLf
                     xmlString &= "<Count>1</Count>" & vbCrLf
                     xmlString &= "<S0>" & kitchenMessage & "</S0>" & vbCrLf
@@ -325,7 +325,7 @@ Partial Public Class frmTender
                     End If
 
                     If Not Convert.IsDBNull(ds.Rows(i).Item("KDSDescription")) Then
-                        KDSDescription = CType(ds.Rows(i).Item("KDSDescription"), String)
+                        KDSDescription = System.Security.SecurityElement.Escape(CType(ds.Rows(i).Item("KDSDescription"), String))
                     End If
 
                     If Not Convert.IsDBNull(ds.Rows(i).Item("Category")) Then
@@ -338,7 +338,7 @@ Partial Public Class frmTender
 
 
                     If Not Convert.IsDBNull(ds.Rows(i).Item("Guest")) Then
-                        Guest = CType(ds.Rows(i).Item("Guest"), String)
+                        Guest = System.Security.SecurityElement.Escape(CType(ds.Rows(i).Item("Guest"), String))
                     End If
 
                     If Category = "8" Then
