@@ -9,8 +9,8 @@ Partial Public Class frmTender
 #Region "Oposprinter Printing"
     ''' <summary>
     ''' Prints the customer receipt for the current tender on formTouch's OPOS printer, receipt
-    ''' station only. Any PosControlException is caught and discarded, so the caller never learns of
-    ''' a print failure.
+    ''' station only. Any PosControlException is caught and shown to the cashier in a message box;
+    ''' the caller is not notified of a print failure.
     ''' </summary>
     Public Sub OPOSPrintTouch()
         Try
@@ -351,10 +351,9 @@ Partial Public Class frmTender
                     formTouch.m_Printer.PrintNormal(PrinterStation.Receipt, escp & "|uC" & sline + vbCrLf)
 
 
-                    ' Total is printed double-wide, so it is laid out in half the line width. CInt
-                    ' rounds halves to even: 42 columns give 21, 43 columns give 21.5, which
-                    ' rounds to 22.
-                    sline = formTouch.MakePrintString3(CInt(formTouch.m_Printer.RecLineChars / 2), "Total", "$" + InvoiceTotal.ToString("F"))
+                    ' Total is printed double-wide, so it is laid out in half the line width.
+                    ' Integer division drops the half: 42 columns give 21, 43 columns give 21.
+                    sline = formTouch.MakePrintString3(formTouch.m_Printer.RecLineChars \ 2, "Total", "$" + InvoiceTotal.ToString("F"))
                     formTouch.m_Printer.PrintNormal(PrinterStation.Receipt, escp & "|2C" & sline + vbCrLf)
 
                     ' The payment and change lines print the textbox text as typed. Change gets a
@@ -375,10 +374,11 @@ Partial Public Class frmTender
                     formTouch.m_Printer.TransactionPrint(PrinterStation.Receipt, PrinterTransactionControl.Normal)
                 Catch ex As PosControlException
 
-                    ' ClearOutput drops whatever the transaction had buffered. The exception is
-                    ' then swallowed with no message or retry, so the sale carries on with no
+                    ' ClearOutput drops whatever the transaction had buffered. The cashier is
+                    ' then shown the error with no retry, so the sale carries on with no
                     ' receipt.
                     formTouch.m_Printer.ClearOutput()
+                    MessageBox.Show(ex.Message, "Receipt printer", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
                 End Try
             End If
@@ -387,6 +387,7 @@ Partial Public Class frmTender
             formTouch.m_Printer.AsyncMode = False
 
         Catch ex As PosControlException
+            MessageBox.Show(ex.Message, "Receipt printer", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 #End Region
