@@ -59,7 +59,7 @@ Partial Public Class frmTender
                     ModifierText = ModifierText & "<OrderMessages>" & vbNewLine
                     ModifierText = ModifierText & "<Count>1</Count>" & vbNewLine
 
-                    ModifierText = ModifierText & "<S0>" & NOTES & "</S0>" & vbNewLine
+                    ModifierText = ModifierText & "<S0>" & System.Security.SecurityElement.Escape(NOTES) & "</S0>" & vbNewLine
                     ModifierText = ModifierText & "</OrderMessages>" & vbNewLine
                 End If
 
@@ -72,7 +72,7 @@ Partial Public Class frmTender
                         DtlID = KDSTable.Rows(i)("InvoiceDetailID")
                     End If
                     If Not Convert.IsDBNull(KDSTable.Rows(i)("KDSDescription")) Then
-                        KDSDesc = KDSTable.Rows(i)("KDSDescription")
+                        KDSDesc = System.Security.SecurityElement.Escape(CStr(KDSTable.Rows(i)("KDSDescription")))
                     End If
                     If Not Convert.IsDBNull(KDSTable.Rows(i)("Category")) Then
                         Category = KDSTable.Rows(i)("Category")
@@ -105,7 +105,6 @@ Partial Public Class frmTender
                             Call KDSXMLPrep2(KDSTable)
                         End If
 
-                        Call KDSXMLPrep(KDSTable)
                         Exit Sub
                     End If
 
@@ -278,7 +277,7 @@ Partial Public Class frmTender
                 ModifierText = ModifierText & "<ServerName>" & My.Settings.RegisterSetup_LastUserName & "</ServerName>" & vbNewLine
 
                 If Not Convert.IsDBNull(ds.Rows(0)("NOTES")) Then
-                    Dim NOTES As String = ds.Rows(0)("Notes")
+                    Dim NOTES As String = System.Security.SecurityElement.Escape(CStr(ds.Rows(0)("Notes")))
                     ModifierText = ModifierText & "<OrderMessages>" & vbNewLine
                     ModifierText = ModifierText & "<Count>1</Count>" & vbNewLine
                     ModifierText = ModifierText & "<S0>" & NOTES & "</S0>" & vbNewLine
@@ -294,7 +293,7 @@ Partial Public Class frmTender
                         DtlID = ds.Rows(i)("InvoiceDetailID")
                     End If
                     If Not Convert.IsDBNull(ds.Rows(i)("KDSDescription")) Then
-                        KDSDesc = ds.Rows(i)("KDSDescription")
+                        KDSDesc = System.Security.SecurityElement.Escape(CStr(ds.Rows(i)("KDSDescription")))
                     End If
                     If Not Convert.IsDBNull(ds.Rows(i)("Category")) Then
                         Category = ds.Rows(i)("Category")
@@ -307,7 +306,7 @@ Partial Public Class frmTender
                         ItemType = ds.Rows(i)("ItemType")
                     End If
                     If Not Convert.IsDBNull(ds.Rows(i)("Guest")) Then
-                        Guest = ds.Rows(i)("Guest")
+                        Guest = System.Security.SecurityElement.Escape(CStr(ds.Rows(i)("Guest")))
                     End If
 
                     ' Same item and closing rules as the grill, except that every Standard
@@ -539,7 +538,7 @@ Partial Public Class frmTender
                 ModifierText = ModifierText & "<ServerName>" & My.Settings.RegisterSetup_LastUserName & "</ServerName>" & vbNewLine
 
                 If Not Convert.IsDBNull(ds.Rows(0)("NOTES")) Then
-                    Dim NOTES As String = ds.Rows(0)("Notes")
+                    Dim NOTES As String = System.Security.SecurityElement.Escape(CStr(ds.Rows(0)("Notes")))
                     ModifierText = ModifierText & "<OrderMessages>" & vbNewLine
                     ModifierText = ModifierText & "<Count>1</Count>" & vbNewLine
                     ModifierText = ModifierText & "<S0>" & NOTES & "</S0>" & vbNewLine
@@ -555,7 +554,7 @@ Partial Public Class frmTender
                         DtlID = ds.Rows(i)("InvoiceDetailID")
                     End If
                     If Not Convert.IsDBNull(ds.Rows(i)("KDSDescription")) Then
-                        KDSDesc = ds.Rows(i)("KDSDescription")
+                        KDSDesc = System.Security.SecurityElement.Escape(CStr(ds.Rows(i)("KDSDescription")))
                     End If
                     If Not Convert.IsDBNull(ds.Rows(i)("Category")) Then
                         Category = ds.Rows(i)("Category")
@@ -568,7 +567,7 @@ Partial Public Class frmTender
                         ItemType = ds.Rows(i)("ItemType")
                     End If
                     If Not Convert.IsDBNull(ds.Rows(i)("Guest")) Then
-                        Guest = ds.Rows(i)("Guest")
+                        Guest = System.Security.SecurityElement.Escape(CStr(ds.Rows(i)("Guest")))
                     End If
 
                     If ItemType = "Standard" Then 'standard then GUest/Item
