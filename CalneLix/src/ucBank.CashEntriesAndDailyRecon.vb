@@ -308,11 +308,14 @@ Partial Public Class ucBank
         cash = dt.Compute("Sum(Cash)", "")
         change = dt.Compute("Sum(Change)", "")
         cashback = dt.Compute("Sum(CashBack)", "")
+        If IsDBNull(cash) Then cash = 0
+        If IsDBNull(change) Then change = 0
+        If IsDBNull(cashback) Then cashback = 0
 
         If cash <> 0 Then
-            ' Cash and Change are added as stored. Cash 500 with change 20 raises the drawer by
-            ' 520.
-            Dim r As Object = cash + change
+            ' Change handed back is taken off the cash. Cash 500 with change 20 raises the drawer by
+            ' 480.
+            Dim r As Object = cash - change
             AmountInDrawer = Format(AmountInDrawer + r, "0.00")
 
         End If
@@ -407,8 +410,8 @@ Partial Public Class ucBank
 
     Private Sub TimerBank_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerBank.Tick
         ' Only from 23:00 on. The timer stops before the work so a slow calculation is not
-        ' re-entered. If today is already reconciled it exits still stopped, so checks resume only
-        ' when Shown runs again.
+        ' re-entered. If today is already reconciled it restarts the timer and exits, so later
+        ' nights are still checked.
         If Now().Hour >= 23 Then
             TimerBank.Stop()
             Dim transactionsDate As Date
@@ -421,6 +424,7 @@ Partial Public Class ucBank
 
             End If
             If transactionsDate = Date.Today.Date Then
+                TimerBank.Start()
                 Exit Sub
             End If
 
