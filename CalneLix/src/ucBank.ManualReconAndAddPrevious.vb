@@ -45,11 +45,13 @@ Partial Class ucBank
         Cash = dt.Compute("Sum(Cash)", "")
         Change = dt.Compute("Sum(Change)", "")
         CashBack = dt.Compute("Sum(CashBack)", "")
+        If IsDBNull(Cash) Then Cash = 0
+        If IsDBNull(Change) Then Change = 0
+        If IsDBNull(CashBack) Then CashBack = 0
         If Not IsDBNull(Cash) AndAlso Cash <> 0 Then
             Dim deno As Object
-            ' Change is added as stored, not subtracted, so its sign in the tender data decides
-            ' the effect.
-            deno = Cash + Change
+            ' Change handed back is taken off the cash.
+            deno = Cash - Change
             TodayCashBalance = Format(TodayCashBalance + deno, "0.00")
         End If
         If Not IsDBNull(CashBack) AndAlso CashBack <> 0 Then
@@ -147,9 +149,9 @@ Partial Class ucBank
         ' The visible tab decides whether bank entries or paid-out entries are listed for the
         ' chosen day.
         If TabPageBank.Visible Then
-            BankTableAdapter.FillBy(POSDataSet.Bank, CDate(DateTimeMain.Text & " 00:00:00AM"), CDate(DateTimeMain.Text & " 11:59:00PM"))
+            BankTableAdapter.FillBy(POSDataSet.Bank, CDate(DateTimeMain.Text & " 00:00:00AM"), CDate(DateTimeMain.Text & " 11:59:59PM"))
         ElseIf TabPagePaidOut.Visible Then
-            BankTableAdapter.FillBy2(POSDataSet.Bank, CDate(DateTimeMain.Text & " 00:00:00AM"), CDate(DateTimeMain.Text & " 11:59:00PM"))
+            BankTableAdapter.FillBy2(POSDataSet.Bank, CDate(DateTimeMain.Text & " 00:00:00AM"), CDate(DateTimeMain.Text & " 11:59:59PM"))
         End If
     End Sub
 
