@@ -94,12 +94,14 @@ Public Class ucCashierMonitoring
 
                 UpdateGridA()
 
-                ' A nonzero tender switches to the Change page. The tick never switches back to
-                ' Totals, so that page stays up for later orders.
+                ' A nonzero tender switches to the Change page. A zero tender switches back to
+                ' Totals for the next order.
                 If tta <> 0 Then
                     C1DockingChangeA.Show()
                     txtTendered.Text = Format(tta, "#.00")
                     txtChange.Text = Format(cha, "#.00")
+                Else
+                    C1DockingTotalA.Show()
                 End If
             End If
 
@@ -234,6 +236,8 @@ Public Class ucCashierMonitoring
                     txtTenderedb.Text = Format(tta, "#.00")
                     txtChangeB.Text = Format(cha, "#.00")
 
+                Else
+                    C1DockingTotalB.Show()
                 End If
             End If
 
