@@ -92,9 +92,9 @@ Public Class ucChangePrice
                 End If
             End If
 
-            tallebex.dbConnection.UpdatePrices(txtUPC.Text.Trim, txtNewPrice.Text.Trim)
             Dim actualCost As Double 
             actualCost = CDbl(lblCost.Text)
+            tallebex.dbConnection.UpdatePrices(txtUPC.Text.Trim, txtNewPrice.Text.Trim)
             tallebex.dbConnection.AddPriceChangeHistory(txtUPC.Text.Trim, txtNewPrice.Text.Trim, actualCost, "1", Date.Today, My.Settings.RegisterSetup_LastUserID)
             showToast()
             ' This refill must run before txtUPC is cleared, because it filters by that text.
