@@ -19,13 +19,21 @@ Public Class ucCheckFile
     End Sub
 
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
-        Me.Checks1TableAdapter.Fill(Me.POSDataSet.Checks1)
+        Dim loaded As New POSDataSet.Checks1DataTable()
+        Me.Checks1TableAdapter.Fill(loaded)
+        e.Result = loaded
 
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         ' This runs even when Fill throws, so the waiting form still closes.
         mainform.closeWaitingForm()
+        If e.Error IsNot Nothing Then
+            dialogs.ShowError(e.Error.Message, "Software Error")
+        Else
+            Me.POSDataSet.Checks1.Clear()
+            Me.POSDataSet.Checks1.Merge(DirectCast(e.Result, POSDataSet.Checks1DataTable))
+        End If
     End Sub
 
     Private Sub cmdsave_Click(sender As Object, e As EventArgs) Handles cmdsave.Click
