@@ -73,13 +73,13 @@ Partial Public Class ucCreditCardBatch
                     C1DateEdit2.Text = DateTime.Now.AddDays(-1)
                 Case "This week"
                     ' DayOfWeek counts Sunday as 0, so the week starts on Sunday; on a Wednesday
-                    ' (3) this steps back 3 days. The end is the following Sunday, seven days
+                    ' (3) this steps back 3 days. The end is the Saturday, six days
                     ' later.
                     C1DateEdit1.Value = DateTime.Now.AddDays(0 - DateTime.Now.DayOfWeek)
-                    C1DateEdit2.Value = C1DateEdit1.Value.AddDays(7)
+                    C1DateEdit2.Value = C1DateEdit1.Value.AddDays(6)
                 Case "Last week"
                     C1DateEdit1.Value = DateTime.Now.AddDays(0 - DateTime.Now.DayOfWeek).AddDays(-7)
-                    C1DateEdit2.Value = C1DateEdit1.Value.AddDays(7)
+                    C1DateEdit2.Value = C1DateEdit1.Value.AddDays(6)
                 Case "This Month"
                     C1DateEdit1.Value = New DateTime(DateTime.Now.Year, DateTime.Now.Month, 1)
                     ' DaysInMonth returns 28 to 31, so the end date is always a valid last day of
@@ -108,16 +108,21 @@ Partial Public Class ucCreditCardBatch
     Private Sub cmdcreditSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdcreditSearch.Click
         mainform.ShowWaitingForm()
 
-        ' The date is joined to a time as text and converted back to Date using the current
-        ' culture's format, so the start bound is midnight of the first chosen day.
-        Dim wherestart As Date = C1DateEdit1.Value & " 00:00:00 AM "
-        ' The end bound is 11:59 PM of the second chosen day, so a single-day range covers that
-        ' whole day up to that minute.
-        Dim whereend As Date = C1DateEdit2.Value & " 11:59:00 PM "
+        Try
+            ' The time part of the date is dropped, so the start bound is midnight of the first
+            ' chosen day.
+            Dim wherestart As Date = CDate(C1DateEdit1.Value).Date
+            ' The end bound is the last moment of the second chosen day, so a single-day range
+            ' covers that whole day.
+            Dim whereend As Date = CDate(C1DateEdit2.Value).Date.AddDays(1).AddMilliseconds(-3)
 
 
-        Me.CreditCardTableAdapter.Fill(Me.POSDataSet.CreditCard, wherestart, whereend)
-        mainform.closeWaitingForm()
+            Me.CreditCardTableAdapter.Fill(Me.POSDataSet.CreditCard, wherestart, whereend)
+        Catch ex As Exception
+            ShowError(ex.Message, "Software Error")
+        Finally
+            mainform.closeWaitingForm()
+        End Try
     End Sub
 
 
