@@ -34,16 +34,16 @@ Partial Public Class ucCreditCardBatch
                     C1DateEdit4.Text = (DateTime.Now).AddDays(-1)
                 Case "This week"
                     ' The week starts on Sunday, because DayOfWeek counts Sunday as 0. On a
-                    ' Wednesday (3) this steps back 3 days. The end is the start plus 7 days, so
-                    ' the span reaches the following Sunday, and both ends keep the current time
+                    ' Wednesday (3) this steps back 3 days. The end is the start plus 6 days, so
+                    ' the span ends on the Saturday, and both ends keep the current time
                     ' of day.
                     C1DateEdit3.Value = (DateTime.Now).AddDays(0 - DateTime.Now.DayOfWeek)
-                    C1DateEdit4.Value = C1DateEdit3.Value.AddDays(7)
+                    C1DateEdit4.Value = C1DateEdit3.Value.AddDays(6)
                 Case "Last week"
                     ' This is the same Sunday as "This week", moved back 7 days, and the end is
-                    ' again 7 days after that start.
+                    ' again 6 days after that start.
                     C1DateEdit3.Value = (DateTime.Now).AddDays(0 - DateTime.Now.DayOfWeek).AddDays(-7)
-                    C1DateEdit4.Value = C1DateEdit3.Value.AddDays(7)
+                    C1DateEdit4.Value = C1DateEdit3.Value.AddDays(6)
                 Case "This Month"
                     C1DateEdit3.Value = New System.DateTime(System.DateTime.Now.Year, (System.DateTime.Now.Month), 1)
                     ' DaysInMonth gives the last day of the month, for example 29 for February in
@@ -91,13 +91,17 @@ Partial Public Class ucCreditCardBatch
         mainform.ShowWaitingForm()
         Dim myfromdate As Date
         Dim mytodate As Date
-        ' The date value is joined with a time as text and converted back to Date, so the search
-        ' runs from midnight of the start day to 11:59 PM of the end day. The conversion follows
-        ' the current culture's date format.
-        myfromdate = C1DateEdit3.Value & " 00:00:00 AM "
-        mytodate = C1DateEdit4.Value & " 11:59:00 PM "
-        Me.MercuryBatchTableAdapter.Fill(Me.POSDataSet1.MercuryBatch, myfromdate, mytodate)
-        mainform.closeWaitingForm()
+        ' The time part of each date is dropped, so the search runs from midnight of the start day
+        ' to the last moment of the end day.
+        Try
+            myfromdate = CDate(C1DateEdit3.Value).Date
+            mytodate = CDate(C1DateEdit4.Value).Date.AddDays(1).AddMilliseconds(-3)
+            Me.MercuryBatchTableAdapter.Fill(Me.POSDataSet1.MercuryBatch, myfromdate, mytodate)
+            mainform.closeWaitingForm()
+        Catch ex As Exception
+            mainform.closeWaitingForm()
+            ShowError(ex.Message, "Software Error")
+        End Try
     End Sub
 
     Private Sub cmdPrintReceipt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrintReceipt.Click
@@ -280,8 +284,8 @@ Partial Public Class ucCreditCardBatch
         C1PrintPreviewControl1.PreviewPane.Continuous = True
         C1PrintPreviewControl1.PreviewPane.PageLayout = PageLayoutEnum.Continuous
         C1PrintPreviewControl1.PreviewPane.Cols = 4
-        ' Four columns by five rows lays out 20 page slots at once.
-        C1PrintPreviewControl1.PreviewPane.Rows = 5
+        ' Four columns by three rows lays out 12 page slots at once.
+        C1PrintPreviewControl1.PreviewPane.Rows = 3
         rbtnZoomOnePage.Pressed() = False
         rbtnZoomTwoPages.Pressed() = False
         rbtnZoomFourPages.Pressed() = False
@@ -610,7 +614,7 @@ Partial Public Class ucCreditCardBatch
             Else
                 myfilename = mysavefile.FileName.ToString & ".pdf"
             End If
-            Me.C1Report1.RenderToFile(myfilename, FileFormatEnum.Excel)
+            Me.C1Report1.RenderToFile(myfilename, FileFormatEnum.PDF)
             Dim myfrommsg As New frmError
             myfrommsg.Result = True
             myfrommsg.message = "Would you like to open the file?"
