@@ -224,23 +224,23 @@ Partial Public Class ucCreditCardBatch
     End Sub
 
     ''' <summary>
-    ''' Also renders FileFormatEnum.Excel with the .xls filter and default, so its file matches the
-    ''' other two Excel buttons.
+    ''' Renders FileFormatEnum.OpenXml with the .xlsx filter and default, producing an OpenXml
+    ''' workbook.
     ''' </summary>
     Private Sub rbtnExportXlsx_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtnExportXlsx.Click
         Dim fileSave As New System.Windows.Forms.SaveFileDialog
         Dim fileSaveName As String = Nothing
 
-        fileSave.Filter = "Excel Files |*.xls"
+        fileSave.Filter = "Excel Files |*.xlsx"
         fileSave.Title = "Save File"
         fileSave.ShowDialog()
         If fileSave.FileName <> "" Then
             If fileSave.FileName.Contains(".") Then
                 fileSaveName = fileSave.FileName.ToString
             Else
-                fileSaveName = fileSave.FileName.ToString + ".xls"
+                fileSaveName = fileSave.FileName.ToString + ".xlsx"
             End If
-            C1Report1.RenderToFile(fileSaveName, C1.C1Report.FileFormatEnum.Excel)
+            C1Report1.RenderToFile(fileSaveName, C1.C1Report.FileFormatEnum.OpenXml)
             Dim f As New frmError
             f.Result = True
             f.message = "Would you like to open the file?"

@@ -7,6 +7,7 @@ Namespace C1.Win.C1Preview
         Custom
         ActualSize
         PageWidth
+        WholePage
         FitToWidthHeight
         [Default]
         None

@@ -38,6 +38,7 @@ Namespace C1.C1Report
         RTFLabels
         Excel
         XLS
+        OpenXml
         TIFF
         CompressedMetafile
         MetafileCompressed
@@ -337,6 +338,8 @@ Namespace C1.C1Report
                 Case FileFormatEnum.Excel, FileFormatEnum.XLS
                     File.WriteAllText(fileName, "<?xml version=""1.0""?><?mso-application progid=""Excel.Sheet""?><Workbook xmlns=""urn:schemas-microsoft-com:office:spreadsheet"" xmlns:ss=""urn:schemas-microsoft-com:office:spreadsheet""><Worksheet ss:Name=""Report""><Table>" &
                                       String.Concat(lines.Select(Function(l) "<Row><Cell><Data ss:Type=""String"">" & Security.SecurityElement.Escape(l) & "</Data></Cell></Row>")) & "</Table></Worksheet></Workbook>", Encoding.UTF8)
+                Case FileFormatEnum.OpenXml
+                    WriteXlsx(fileName, lines)
                 Case FileFormatEnum.TIFF, FileFormatEnum.CompressedMetafile, FileFormatEnum.MetafileCompressed
                     Using font As New Font(FontFamily.GenericMonospace, 8), bmp As New Bitmap(850, Math.Max(1, lines.Count) * font.Height + 40)
                         Using g = Graphics.FromImage(bmp)
@@ -348,6 +351,25 @@ Namespace C1.C1Report
                 Case Else
                     File.WriteAllText(fileName, String.Join(vbCrLf & vbFormFeed, pages.Select(Function(p) String.Join(vbCrLf, p))), Encoding.UTF8)
             End Select
+        End Sub
+
+        ''' <summary>An OpenXml (.xlsx) package with one sheet, one line of text a row.</summary>
+        Private Shared Sub WriteXlsx(fileName As String, lines As List(Of String))
+            Dim parts As New Dictionary(Of String, String) From {
+                {"[Content_Types].xml", "<Types xmlns=""http://schemas.openxmlformats.org/package/2006/content-types""><Default Extension=""rels"" ContentType=""application/vnd.openxmlformats-package.relationships+xml""/><Default Extension=""xml"" ContentType=""application/xml""/><Override PartName=""/xl/workbook.xml"" ContentType=""application/vnd.openxmlformats-officedocument.spreadsheetml.sheet.main+xml""/><Override PartName=""/xl/worksheets/sheet1.xml"" ContentType=""application/vnd.openxmlformats-officedocument.spreadsheetml.worksheet+xml""/></Types>"},
+                {"_rels/.rels", "<Relationships xmlns=""http://schemas.openxmlformats.org/package/2006/relationships""><Relationship Id=""rId1"" Type=""http://schemas.openxmlformats.org/officeDocument/2006/relationships/officeDocument"" Target=""xl/workbook.xml""/></Relationships>"},
+                {"xl/workbook.xml", "<workbook xmlns=""http://schemas.openxmlformats.org/spreadsheetml/2006/main"" xmlns:r=""http://schemas.openxmlformats.org/officeDocument/2006/relationships""><sheets><sheet name=""Report"" sheetId=""1"" r:id=""rId1""/></sheets></workbook>"},
+                {"xl/_rels/workbook.xml.rels", "<Relationships xmlns=""http://schemas.openxmlformats.org/package/2006/relationships""><Relationship Id=""rId1"" Type=""http://schemas.openxmlformats.org/officeDocument/2006/relationships/worksheet"" Target=""worksheets/sheet1.xml""/></Relationships>"},
+                {"xl/worksheets/sheet1.xml", "<worksheet xmlns=""http://schemas.openxmlformats.org/spreadsheetml/2006/main""><sheetData>" &
+                    String.Concat(lines.Select(Function(l) "<row><c t=""inlineStr""><is><t xml:space=""preserve"">" & Security.SecurityElement.Escape(l) & "</t></is></c></row>")) & "</sheetData></worksheet>"}}
+            File.Delete(fileName)
+            Using zip = IO.Compression.ZipFile.Open(fileName, IO.Compression.ZipArchiveMode.Create)
+                For Each part In parts
+                    Using w As New StreamWriter(zip.CreateEntry(part.Key).Open(), New UTF8Encoding(False))
+                        w.Write(part.Value)
+                    End Using
+                Next
+            End Using
         End Sub
 
         Private Shared Function RtfText(line As String) As String
