@@ -147,9 +147,11 @@ Partial Public Class ucCustomers
         Me.GridCustomers.Styles("Normal").Font = New Font(Me.GridCustomers.Styles("Normal").Font.FontFamily, Me._fontSize * pcnt)
 
         Dim col As C1.Win.C1TrueDBGrid.C1DisplayColumn
-        For Each col In Me.C1TrueDBGrid1.Splits(0).DisplayColumns
-            Me._colWidths.Add(CSng(col.Width))
-        Next
+        If Me._colWidths.Count = 0 Then
+            For Each col In Me.GridCustomers.Splits(0).DisplayColumns
+                Me._colWidths.Add(CSng(col.Width))
+            Next
+        End If
 
         Dim i As Integer
         For i = 0 To Me.GridCustomers.Splits(0).DisplayColumns.Count - 1
@@ -240,7 +242,7 @@ Partial Public Class ucCustomers
         rbtnZoom10.Pressed = False
         rbtnZoomFitToWindow.Pressed = False
 
-        rbtnZoom25.Pressed = False
+        rbtnZoom25.Pressed = True
         rbtnZoom50.Pressed = False
         rbtnZoom75.Pressed = False
         rbtnZoom100.Pressed = False
