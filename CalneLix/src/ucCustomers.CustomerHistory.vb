@@ -4,7 +4,7 @@ Partial Public Class ucCustomers
     Inherits System.Windows.Forms.UserControl
 
     Private Sub GridCustomers_OwnerDrawCell(ByVal sender As Object, ByVal e As C1.Win.C1TrueDBGrid.OwnerDrawCellEventArgs) Handles GridCustomers.OwnerDrawCell
-        Dim BK As New System.Drawing.SolidBrush(Color.FromArgb(250, 2, 60))
+        Using BK As New System.Drawing.SolidBrush(Color.FromArgb(250, 2, 60))
         ' The current row is skipped without setting Handled, so the grid paints it in its own
         ' style. Only the row equal to rowIndex gets the custom fill.
         If GridCustomers.RowBookmark(GridCustomers.Row) = e.Row Then Exit Sub
@@ -14,7 +14,7 @@ Partial Public Class ucCustomers
             e.DrawCellFlags = e.DrawCellFlags - C1.Win.C1TrueDBGrid.Styles.DrawCellFlags.Background
             e.Graphics.FillRectangle(BK, New System.Drawing.Rectangle(e.CellRect.X, e.CellRect.Y, e.CellRect.Width, e.CellRect.Height))
             ' Draw the Text in white
-            e.Graphics.DrawString(e.Text, Me.GridCustomers.Font, New System.Drawing.SolidBrush(Color.White), e.CellRect)
+            e.Graphics.DrawString(e.Text, Me.GridCustomers.Font, System.Drawing.Brushes.White, e.CellRect)
             ' Handled tells the grid the cell is fully drawn, so it does not draw the text a
             ' second time.
             e.Handled = True
@@ -22,6 +22,7 @@ Partial Public Class ucCustomers
             ' Let the Grid Draw the cell. We dont need to do anything
             e.DrawCellFlags = C1.Win.C1TrueDBGrid.Styles.DrawCellFlags.All
         End If
+        End Using
     End Sub
     ''' <summary>
     ''' The radial menu item reuses the edit button's handler, so both behave the same.
@@ -102,20 +103,20 @@ Partial Public Class ucCustomers
                     Me.C1DateEdit1.Text = Date.Now.AddDays(-1)
                     Me.C1DateEdit2.Text = Date.Now.AddDays(-1)
                 ' DayOfWeek counts from Sunday = 0. On a Wednesday (3) the start goes back 3 days
-                ' to Sunday, and the end is the following Sunday. Date.Now keeps the current time
+                ' to Sunday, and the end is the Saturday. Date.Now keeps the current time
                 ' of day on both ends.
                 Case "This week"
                     ' gets the 1st day of the week and assigns it to the start date
                     Me.C1DateEdit1.Value = Date.Now.AddDays(-CInt(Date.Now.DayOfWeek))
-                    ' gets the end date by adding 7 days to the start date
-                    Me.C1DateEdit2.Value = Me.C1DateEdit1.Value.AddDays(7)
+                    ' gets the end date by adding 6 days to the start date
+                    Me.C1DateEdit2.Value = Me.C1DateEdit1.Value.AddDays(6)
                 ' This is one week before "This week": it starts on the previous Sunday and ends
-                ' on this week's Sunday.
+                ' on the Saturday before this week's Sunday.
                 Case "Last week"
                     ' gets the 1st day of the week and assigns it to the start date
                     Me.C1DateEdit1.Value = Date.Now.AddDays(-CInt(Date.Now.DayOfWeek)).AddDays(-7)
-                    ' gets the end date by adding 7 days to the start date
-                    Me.C1DateEdit2.Value = Me.C1DateEdit1.Value.AddDays(7)
+                    ' gets the end date by adding 6 days to the start date
+                    Me.C1DateEdit2.Value = Me.C1DateEdit1.Value.AddDays(6)
                 Case "This Month"
                     Me.C1DateEdit1.Value = New Date(Date.Now.Year, Date.Now.Month, 1)
                     ' DaysInMonth accounts for leap years, so February of a leap year ends on the
@@ -162,8 +163,8 @@ Partial Public Class ucCustomers
             Me.RibbonTabHistory.Selected = True
             ' gets the 1st day of the week and assigns it to the start date
             Me.C1DateEdit1.Value = Date.Now.AddDays(-CInt(Date.Now.DayOfWeek))
-            ' gets the end date by adding 7 days to the start date
-            Me.C1DateEdit2.Value = Me.C1DateEdit1.Value.AddDays(7)
+            ' gets the end date by adding 6 days to the start date
+            Me.C1DateEdit2.Value = Me.C1DateEdit1.Value.AddDays(6)
             History = True
             BackgroundWorker1.RunWorkerAsync()
         Catch ex As Exception
@@ -178,8 +179,8 @@ Partial Public Class ucCustomers
             Me.RibbonTabHistory.Selected = True
             '' gets the 1st day of the week and assigns it to the start date
             Me.C1DateEdit1.Value = Date.Now.AddDays(-CInt(Date.Now.DayOfWeek)).AddDays(-7)
-            '' gets the end date by adding 7 days to the start date
-            Me.C1DateEdit2.Value = Me.C1DateEdit1.Value.AddDays(7)
+            '' gets the end date by adding 6 days to the start date
+            Me.C1DateEdit2.Value = Me.C1DateEdit1.Value.AddDays(6)
             History = True
             BackgroundWorker1.RunWorkerAsync()
         Catch ex As Exception
@@ -248,7 +249,7 @@ Partial Public Class ucCustomers
     End Sub
 
     Private Sub GridHistory_OwnerDrawCell(ByVal sender As Object, ByVal e As C1.Win.C1TrueDBGrid.OwnerDrawCellEventArgs) Handles GridHistory.OwnerDrawCell
-        Dim BK As New System.Drawing.SolidBrush(Color.FromArgb(250, 2, 60))
+        Using BK As New System.Drawing.SolidBrush(Color.FromArgb(250, 2, 60))
         ' The current row is skipped without setting Handled, so the grid paints it in its own
         ' style. Only the row equal to rowIndex gets the custom fill.
         If GridHistory.RowBookmark(GridHistory.Row) = e.Row Then Exit Sub
@@ -256,12 +257,13 @@ Partial Public Class ucCustomers
             e.DrawCellFlags = e.DrawCellFlags - C1.Win.C1TrueDBGrid.Styles.DrawCellFlags.Background
             e.Graphics.FillRectangle(BK, New System.Drawing.Rectangle(e.CellRect.X, e.CellRect.Y, e.CellRect.Width, e.CellRect.Height))
             ' Draw the Text in white
-            e.Graphics.DrawString(e.Text, Me.GridHistory.Font, New System.Drawing.SolidBrush(Color.White), e.CellRect)
+            e.Graphics.DrawString(e.Text, Me.GridHistory.Font, System.Drawing.Brushes.White, e.CellRect)
             e.Handled = True
         Else
             ' Let the Grid Draw the cell. We dont need to do anything
             e.DrawCellFlags = C1.Win.C1TrueDBGrid.Styles.DrawCellFlags.All
         End If
+        End Using
 
 
     End Sub
@@ -272,9 +274,14 @@ Partial Public Class ucCustomers
     ''' GridCustomers row.
     ''' </summary>
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
+        If Me.InvokeRequired Then
+            Me.Invoke(New System.ComponentModel.DoWorkEventHandler(AddressOf BackgroundWorker1_DoWork), sender, e)
+            Exit Sub
+        End If
         If IsHistoryOnly Then
-            ' Both range ends are passed as the date editors' text, not as Date values.
-            Me.CustomerHistoryTableAdapter.Fill(Me.POSDataSet.CustomerHistory, CustomerID, Me.C1DateEdit1.Text, Me.C1DateEdit2.Text)
+            ' The start is the first date editor's text; the end is the last moment of the second
+            ' editor's day.
+            Me.CustomerHistoryTableAdapter.Fill(Me.POSDataSet.CustomerHistory, CustomerID, Me.C1DateEdit1.Text, CDate(Me.C1DateEdit2.Value).Date.AddDays(1).AddMilliseconds(-3))
             For I As Integer = 0 To GridHistory.Columns.Count - 1
                 GridHistory.Splits(0).DisplayColumns(I).ColumnDivider.Style = C1.Win.C1TrueDBGrid.LineStyleEnum.None
             Next
@@ -311,7 +318,7 @@ Partial Public Class ucCustomers
         End If
         ' The customer ID comes from the row current at the moment the worker runs, not when the
         ' button was pressed.
-        Me.CustomerHistoryTableAdapter.Fill(Me.POSDataSet.CustomerHistory, GridCustomers(GridCustomers.RowBookmark(GridCustomers.Row), "ID"), Me.C1DateEdit1.Text, Me.C1DateEdit2.Text)
+        Me.CustomerHistoryTableAdapter.Fill(Me.POSDataSet.CustomerHistory, GridCustomers(GridCustomers.RowBookmark(GridCustomers.Row), "ID"), Me.C1DateEdit1.Text, CDate(Me.C1DateEdit2.Value).Date.AddDays(1).AddMilliseconds(-3))
         For I As Integer = 0 To GridHistory.Columns.Count - 1
             GridHistory.Splits(0).DisplayColumns(I).ColumnDivider.Style = C1.Win.C1TrueDBGrid.LineStyleEnum.None
         Next
