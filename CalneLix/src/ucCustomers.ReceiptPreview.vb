@@ -65,6 +65,7 @@ Partial Public Class ucCustomers
 
     Private Sub cmdPrintReceipt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrintReceipt.Click
         Dim strTemplate As String
+        Dim waitingShown As Boolean = False
         Try
             ' Exits without a message when the current history row has no InvoiceID.
             If GridHistory.Item(GridHistory.RowBookmark(GridHistory.Row), "InvoiceID") = Nothing Then Exit Sub
@@ -107,6 +108,7 @@ Partial Public Class ucCustomers
             TabReports.Show()
 
             mainform.ShowWaitingForm()
+            waitingShown = True
             ' The hand tool is shown pressed each time a receipt is previewed.
             rbtnHandTool.Pressed = True
             ' Wraps showreport1 in the printreport1 delegate so it can be passed to Invoke.
@@ -116,6 +118,7 @@ Partial Public Class ucCustomers
             Me.C1PrintPreviewControl1.Invoke(Me.mydelegate, New Object() {C1Report1})
             mainform.closeWaitingForm()
         Catch ex As Exception
+            If waitingShown Then mainform.closeWaitingForm()
             ShowError(ex.Message, "Software Error")
         End Try
     End Sub
@@ -231,8 +234,8 @@ Partial Public Class ucCustomers
         Me.C1PrintPreviewControl1.PreviewPane.Continuous = True
         Me.C1PrintPreviewControl1.PreviewPane.PageLayout = C1.Win.C1Preview.PageLayoutEnum.SideBySide
         Me.C1PrintPreviewControl1.PreviewPane.Cols = 4
-        ' 4 columns by 5 rows show 20 pages at once.
-        Me.C1PrintPreviewControl1.PreviewPane.Rows = 5
+        ' 4 columns by 3 rows show 12 pages at once.
+        Me.C1PrintPreviewControl1.PreviewPane.Rows = 3
 
 
         rbtnZoomOnePage.Pressed = False
@@ -243,7 +246,7 @@ Partial Public Class ucCustomers
     Private Sub rbtnZoomFitToWindow1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbtnZoomFitToWindow1.Click
         ' Unlike the fixed zoom levels, this handler has no IsBusy check. It clears only the
         ' fixed-zoom buttons.
-        Me.C1PrintPreviewControl1.PreviewPane.ZoomMode = C1.Win.C1Preview.ZoomModeEnum.None
+        Me.C1PrintPreviewControl1.PreviewPane.ZoomMode = C1.Win.C1Preview.ZoomModeEnum.WholePage
 
 
         rbtnZoom101.Pressed = False
