@@ -30,10 +30,11 @@ Partial Public Class ucInventory
                 ' The date range comes from the two date editors' text, and the UPC comes from the
                 ' grid's current row. A non-date text makes CDate throw, which lands in the Catch
                 ' below.
-                ProductSalesHistoryTableAdapter.Fill(POSDataSet.ProductSalesHistory, CDate(C1DateEdit1.Text), CDate(C1DateEdit2.Text), C1TrueDBGrid1.Item(C1TrueDBGrid1.RowBookmark(C1TrueDBGrid1.Row), "UPCCode"))
-                ' Cleared only after a successful Fill, so the next run loads inventory again. If
-                ' the Fill throws, the flag stays set and the next run takes this branch again.
+                ' Cleared before the Fill, so the next run loads inventory again even if the Fill
+                ' throws.
                 History = False
+                Dim keys() As Object = CType(Me.Invoke(New Func(Of Object())(Function() New Object() {C1DateEdit1.Text, C1DateEdit2.Text, C1TrueDBGrid1.Item(C1TrueDBGrid1.RowBookmark(C1TrueDBGrid1.Row), "UPCCode")})), Object())
+                ProductSalesHistoryTableAdapter.Fill(POSDataSet.ProductSalesHistory, CDate(keys(0)), CDate(keys(1)), keys(2))
                 Exit Sub
             End If
             ' The setting chooses the full load or the reduced FillFirstThousand load. chkShowAll
@@ -44,6 +45,7 @@ Partial Public Class ucInventory
             Else
                 InventoryTableAdapter.FillFirstThousand(POSDataSet.Inventory)
             End If
+            Me.Invoke(New System.Windows.Forms.MethodInvoker(Sub()
             C1TrueDBGrid1.FilterActive = True
             C1TrueDBGrid1.Columns("ItemDescription").FilterDropdown = True
             ' Walks Columns by index but styles the display columns of split 0, so both
@@ -58,6 +60,7 @@ Partial Public Class ucInventory
             For Each header As C1.Win.C1TrueDBGrid.C1DisplayColumn In C1TrueDBGrid1.Splits(0).DisplayColumns
                 header.OwnerDraw = True
             Next
+            End Sub))
         Catch ex As Exception
             ' Shows the inner exception when there is one, else the exception itself. ToString
             ' includes the stack trace.
@@ -206,15 +209,18 @@ Partial Public Class ucInventory
                     form.IsEdit = True
                     form.UPC = C1TrueDBGrid1.Item(C1TrueDBGrid1.RowBookmark(C1TrueDBGrid1.Row), "UPCCODE").ToString()
                     form.ShowDialog()
+                    form.Dispose()
 
 
                 End If
+                Dig.Dispose()
 
             Else
                 Dim frmEdit As New frmInventoryInput
                 frmEdit.IsEdit = True
                 frmEdit.UPC = C1TrueDBGrid1.Item(C1TrueDBGrid1.RowBookmark(C1TrueDBGrid1.Row), "UPCCODE").ToString()
                 frmEdit.ShowDialog()
+                frmEdit.Dispose()
             End If
             frm.Dispose()
             frm = Nothing
@@ -261,6 +267,7 @@ Partial Public Class ucInventory
             InventoryTableAdapter.FillNoImage(Me.POSDataSet.Inventory)
             mainform.closeWaitingForm()
         Catch ex As Exception
+            mainform.closeWaitingForm()
             dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
@@ -272,6 +279,7 @@ Partial Public Class ucInventory
             InventoryTableAdapter.FillNoImage(Me.POSDataSet.Inventory)
             mainform.closeWaitingForm()
         Catch ex As Exception
+            mainform.closeWaitingForm()
             dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
