@@ -12,7 +12,7 @@ Partial Public Class ucInventory
 
 
     Private Sub C1TrueDBGrid1_OwnerDrawCell(sender As System.Object, e As C1.Win.C1TrueDBGrid.OwnerDrawCellEventArgs) Handles C1TrueDBGrid1.OwnerDrawCell
-        Dim bg As Brush = New SolidBrush(Color.FromArgb(250, 2, 60))
+        Using bg As Brush = New SolidBrush(Color.FromArgb(250, 2, 60))
         ' The grid's current row is left to the grid's own drawing. Only the row at rowIndex gets
         ' the custom red fill.
         If C1TrueDBGrid1.RowBookmark(C1TrueDBGrid1.Row) = e.Row Then Exit Sub
@@ -22,13 +22,14 @@ Partial Public Class ucInventory
             e.DrawCellFlags -= C1.Win.C1TrueDBGrid.Styles.DrawCellFlags.Background
             Dim r As New Rectangle(e.CellRect.X, e.CellRect.Y, e.CellRect.Width, e.CellRect.Height)
             e.Graphics.FillRectangle(bg, r)
-            e.Graphics.DrawString(e.Text, C1TrueDBGrid1.Font, New SolidBrush(Color.White), e.CellRect)
+            e.Graphics.DrawString(e.Text, C1TrueDBGrid1.Font, Brushes.White, e.CellRect)
             e.Handled = True
         Else
             ' All other rows get every draw flag back, so a row that was red earlier is drawn
             ' normally again.
             e.DrawCellFlags = C1.Win.C1TrueDBGrid.Styles.DrawCellFlags.All
         End If
+        End Using
         Exit Sub
     End Sub
  
@@ -161,6 +162,7 @@ Partial Public Class ucInventory
     End Sub
 
     Private Sub cmdCustHistSearch_Click(sender As System.Object, e As System.EventArgs) Handles cmdCustHistSearch.Click
+        If BackgroundWorker1.IsBusy Then Exit Sub
         History = True
         mainform.ShowWaitingForm()
         BackgroundWorker1.RunWorkerAsync()
