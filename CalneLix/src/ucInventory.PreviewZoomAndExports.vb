@@ -59,7 +59,7 @@ Partial Public Class ucInventory
         C1PrintPreviewControl1.PreviewPane.Continuous = True
         C1PrintPreviewControl1.PreviewPane.PageLayout = C1.Win.C1Preview.PageLayoutEnum.GridLayout
         C1PrintPreviewControl1.PreviewPane.Cols = 4
-        C1PrintPreviewControl1.PreviewPane.Rows = 5
+        C1PrintPreviewControl1.PreviewPane.Rows = 3
         rbtnZoomOnePage.Pressed = False
         rbtnZoomTwoPages.Pressed = False
         rbtnZoomFourPages.Pressed = False
@@ -675,16 +675,16 @@ Partial Public Class ucInventory
     Private Sub rbtnExportXlsx_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtnExportXlsx.Click
         Dim dialog As New SaveFileDialog
         Dim URLPath As String = Nothing
-        dialog.Filter = "Excel Files |*.xls"
+        dialog.Filter = "Excel Files |*.xlsx"
         dialog.Title = "Save File"
         dialog.ShowDialog()
         If dialog.FileName <> "" Then
             If dialog.FileName.Contains(".") = True Then
                 URLPath = dialog.FileName.ToString
             Else
-                URLPath = dialog.FileName.ToString + ".xls"
+                URLPath = dialog.FileName.ToString + ".xlsx"
             End If
-            C1Report1.RenderToFile(URLPath, C1.C1Report.FileFormatEnum.Excel)
+            C1Report1.RenderToFile(URLPath, C1.C1Report.FileFormatEnum.OpenXml)
             Dim promptFlash As frmError = New frmError
             promptFlash.Result = True
             promptFlash.message = "Would you like to open the file?"
