@@ -89,9 +89,21 @@ Partial Public Class ucInventory
         ' Single quotes are doubled so the text stays inside the quoted RowFilter literal. An
         ' empty box gives Like '%%', which matches every non-null code or description, so clearing
         ' the box shows the whole list again.
-        Dim search As String = txtWildCard.Text.Trim().Replace("'", "''")
+        Dim search As String = EscapeLikeText(txtWildCard.Text.Trim()).Replace("'", "''")
         InventoryBindingSource.Filter = "[UPCCode] Like '%" & search & "%' OR [ItemDescription] Like '%" & search & "%'"
     End Sub
+
+    Private Function EscapeLikeText(ByVal value As String) As String
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In value
+            If c = "["c OrElse c = "]"c OrElse c = "*"c OrElse c = "%"c Then
+                sb.Append("[").Append(c).Append("]")
+            Else
+                sb.Append(c)
+            End If
+        Next
+        Return sb.ToString()
+    End Function
 
     Private Sub txtWildCard_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtWildCard.KeyDown
         ' The Down arrow moves focus from the search box into the grid, so results can be browsed
@@ -445,8 +457,8 @@ Partial Public Class ucInventory
             End If
             ' Only "/" is stripped from the short date, so a culture whose short date uses "." or
             ' "-" keeps those characters in the file name. The folder and the file name are joined
-            ' with nothing in between.
-            C1TrueDBGrid1.ExportToExcel(ExportPath & "Inventory" & DateTime.Today.ToShortDateString().Replace("/", "") & ".xls")
+            ' as a path, so the file is written inside the folder.
+            C1TrueDBGrid1.ExportToExcel(System.IO.Path.Combine(ExportPath, "Inventory" & DateTime.Today.ToShortDateString().Replace("/", "") & ".xls"))
             ShowError("File Saved", "Export")
         Catch ex As Exception
             ShowError(ex.Message, "Software Error")
@@ -640,9 +652,10 @@ Partial Public Class ucInventory
     End Sub
 
     Private Sub cmdfolder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdfolder.Click
-        FolderBrowserDialog1.ShowDialog()
+        If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
 
-        txtExportPath.Text = FolderBrowserDialog1.SelectedPath.ToString()
+            txtExportPath.Text = FolderBrowserDialog1.SelectedPath.ToString()
+        End If
     End Sub
 
     Private Sub RibbonGroup2_DialogLauncherClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RibbonGroup2.DialogLauncherClick
