@@ -169,31 +169,37 @@ Partial Public Class ucInventory
     Private Sub cmdSaveQPC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSaveQPC.Click
 
 
-        ' The price is written before the history row, so history is recorded only after the table
-        ' update returns.
-        QuickPriceCahngeBindingSource.EndEdit()
-        QuickPriceCahngeTableAdapter.Update(Me.POSDataSet.QuickPriceCahnge)
+        Try
+            ' CDbl throws on text that is not a number, so both values are read before anything is
+            ' written.
+            Dim mcost As Double = CDbl(txtCostQPC.Text.Trim)
+            Dim mamount As Double = CDbl(txtAmountQPC.Text.Trim)
 
-        ' CDbl throws on text that is not a number; this handler has no Try of its own.
-        Dim mcost As Double = CDbl(txtCostQPC.Text.Trim)
+            ' The price is written before the history row, so history is recorded only after the table
+            ' update returns.
+            QuickPriceCahngeBindingSource.EndEdit()
+            QuickPriceCahngeTableAdapter.Update(Me.POSDataSet.QuickPriceCahnge)
 
-        ' The history row takes the new price, the current cost, the fixed value "1", today's date
-        ' and the last signed-in user ID.
-        tallebex.dbConnection.AddPriceChangeHistory(txtUPCQPC.Text.Trim, CDbl(txtAmountQPC.Text.Trim), mcost, "1", Date.Today, My.Settings.RegisterSetup_LastUserID)
+            ' The history row takes the new price, the current cost, the fixed value "1", today's date
+            ' and the last signed-in user ID.
+            tallebex.dbConnection.AddPriceChangeHistory(txtUPCQPC.Text.Trim, mamount, mcost, "1", Date.Today, My.Settings.RegisterSetup_LastUserID)
 
-        Label13.Visible = True
+            Label13.Visible = True
 
-        QuickPriceCahngeBindingSource.CancelEdit()
-        txtUPCQPC.Text = String.Empty
-        txtItemDescriptionQPC.Text = String.Empty
-        txtAmountQPC.Text = "0.00"
-        txtCostQPC.ReadOnly = False
-        txtCostQPC.Text = "0.00"
-        txtCostQPC.ReadOnly = True
-        cmboDepartmentQPC.Text = String.Empty
-        str = ""
-        txtUPCQPC.Focus()
-        txtUPCQPC.Focus()
+            QuickPriceCahngeBindingSource.CancelEdit()
+            txtUPCQPC.Text = String.Empty
+            txtItemDescriptionQPC.Text = String.Empty
+            txtAmountQPC.Text = "0.00"
+            txtCostQPC.ReadOnly = False
+            txtCostQPC.Text = "0.00"
+            txtCostQPC.ReadOnly = True
+            cmboDepartmentQPC.Text = String.Empty
+            str = ""
+            txtUPCQPC.Focus()
+            txtUPCQPC.Focus()
+        Catch ex As Exception
+            dialogs.ShowError(ex.Message, "Software Error")
+        End Try
     End Sub
 
     Private Sub chkAddQuickitem_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkAddQuickitem.CheckedChanged
@@ -232,9 +238,11 @@ Partial Public Class ucInventory
     End Sub
 
     Private Sub txtUPCQA_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtUPCQA.KeyDown
-        ' The duplicate check runs on every key, using the text as it is before that key takes
-        ' effect.
-        Button1_Click(sender, e)
+        ' The duplicate check runs when Enter is pressed, on the complete code.
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+            Button1_Click(sender, e)
+        End If
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
