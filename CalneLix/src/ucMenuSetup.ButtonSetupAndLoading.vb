@@ -55,11 +55,12 @@ Partial Public Class ucMenuSetup
         Else
             dt = tallebex.dbConnection.GetPageButtonSetup(ButtonId1)
         End If
-        If dt.Rows(0)("Description") IsNot Nothing Then
+        If Not Convert.IsDBNull(dt.Rows(0)("Description")) Then
             Me.btnSample.TitleText = dt.Rows(0)("Description").ToString
             Me.txtDescription.Text = dt.Rows(0)("Description").ToString
             Me.btnSample.TitleTextAlignment = Drawing.ContentAlignment.MiddleCenter
         Else
+            Me.txtDescription.Text = String.Empty
             Me.btnSample.TitleText = dt.Rows(0)("ButtonId").ToString
             Me.btnSample.TitleTextAlignment = Drawing.ContentAlignment.MiddleCenter
         End If
@@ -108,10 +109,14 @@ Partial Public Class ucMenuSetup
         Me.btnSample.TitleTextFont = newFont
         Me.btnSample.TitleTextColor = Drawing.Color.FromArgb(calculated_ColorText)
         Me.ColorPickerButton2.SelectedColor = Drawing.Color.FromArgb(calculated_ColorText)
+        Me.btnSample.Frames.Clear()
         If Not Convert.IsDBNull(dt.Rows(0)("Image")) AndAlso Not dt.Rows(0)("Image") Is Nothing Then
             Dim buffer As Byte() = CType(dt.Rows(0)("Image"), Byte())
             Dim mem As New System.IO.MemoryStream(buffer)
-            Dim bmp As New Bitmap(mem)
+            Dim bmp As Bitmap
+            Using srcBmp As New Bitmap(mem)
+                bmp = New Bitmap(srcBmp)
+            End Using
             Dim frame1 As New MetroTileFrame()
             frame1.TileStyle.BackgroundImage = bmp
             frame1.TileStyle.BackgroundImagePosition = DevComponents.DotNetBar.eStyleBackgroundImage.Center
@@ -209,7 +214,7 @@ Partial Public Class ucMenuSetup
                 ' The page-button id is kept in Tag as a String. Metro_PageButton reads it back
                 ' with Tag.Trim and converts it to an integer.
                 cb.Tag = PageButtonId
-                If dt.Rows(i)("Description") IsNot Nothing Then
+                If Not Convert.IsDBNull(dt.Rows(i)("Description")) Then
                     cb.TitleText = dt.Rows(i)("Description").ToString
                     cb.TitleTextAlignment = Drawing.ContentAlignment.MiddleCenter
                 Else
@@ -268,6 +273,8 @@ Partial Public Class ucMenuSetup
                 End If
                 ' Click switches the visible page, while CheckedChanged opens the page button for
                 ' editing.
+                RemoveHandler cb.Click, AddressOf PageButton_Click
+                RemoveHandler cb.CheckedChanged, AddressOf Metro_PageButton
                 AddHandler cb.Click, AddressOf PageButton_Click
                 AddHandler cb.CheckedChanged, AddressOf Metro_PageButton
             End If
@@ -291,7 +298,8 @@ Partial Public Class ucMenuSetup
                 ' The previous page's background image is cleared first, because a row without a
                 ' Graphic never overwrites it.
                 cb.TileStyle.BackgroundImage = Nothing
-                If dt.Rows(i)("Description") IsNot Nothing Then
+                cb.Frames.Clear()
+                If Not Convert.IsDBNull(dt.Rows(i)("Description")) Then
                     cb.TitleText = dt.Rows(i)("Description").ToString
                     cb.TitleTextAlignment = Drawing.ContentAlignment.MiddleCenter
                 Else
@@ -356,7 +364,10 @@ Partial Public Class ucMenuSetup
                 If Not Convert.IsDBNull(dt.Rows(i)("Image")) AndAlso Not dt.Rows(i)("Image") Is Nothing Then
                     Dim buffer As Byte() = CType(dt.Rows(i)("Image"), Byte())
                     Dim mem As New System.IO.MemoryStream(buffer)
-                    Dim bmp As New Bitmap(mem)
+                    Dim bmp As Bitmap
+                    Using srcBmp As New Bitmap(mem)
+                        bmp = New Bitmap(srcBmp)
+                    End Using
                     Dim frame1 As New MetroTileFrame()
                     frame1.TileStyle.BackgroundImage = bmp
                     frame1.TileStyle.BackgroundImagePosition = DevComponents.DotNetBar.eStyleBackgroundImage.Center
@@ -390,8 +401,10 @@ Partial Public Class ucMenuSetup
                     cb.Text = ""
                 End If
 
-                ' Each call adds another subscription to the same tile, so loading a page again
-                ' runs these handlers once per load.
+                ' Any earlier subscription is removed first, so loading a page again leaves one
+                ' subscription per tile.
+                RemoveHandler cb.CheckedChanged, AddressOf Metro_MouseDown
+                RemoveHandler cb.Click, AddressOf MenuButton_Click
                 AddHandler cb.CheckedChanged, AddressOf Metro_MouseDown
                 AddHandler cb.Click, AddressOf MenuButton_Click
             Next
