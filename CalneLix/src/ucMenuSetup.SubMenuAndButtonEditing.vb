@@ -92,7 +92,7 @@ Partial Public Class ucMenuSetup
                     ' drawn (20 from SubMenu_Draw); a higher index throws into the catch after the
                     ' earlier tiles were already set.
                     Dim btn As MetroTileItem = (CType(mtroGroup1_Sub(0).SubItems(index + 1 - 1), MetroTileItem))
-                    If dtButtons.Rows(index)("Description") IsNot Nothing Then
+                    If Not Convert.IsDBNull(dtButtons.Rows(index)("Description")) Then
                         btn.TitleText = dtButtons.Rows(index)("Description").ToString
                         btn.TitleTextAlignment = Drawing.ContentAlignment.MiddleCenter
                     Else
@@ -153,7 +153,9 @@ Partial Public Class ucMenuSetup
                         If dtButtons.Rows(index)("Image") IsNot Nothing Then
                             Dim bytes As Byte() = CType(dtButtons.Rows(index)("Image"), Byte())
                             Dim ms As New MemoryStream(bytes)
-                            Dim btmap As New Bitmap(ms)
+                            Dim src As New Bitmap(ms)
+                            Dim btmap As New Bitmap(src)
+                            src.Dispose()
                             btn.TileStyle.BackgroundImage = btmap
                             ms.Close()
                         End If
@@ -168,6 +170,8 @@ Partial Public Class ucMenuSetup
                             btn.TileColor = eMetroTileColor.Default
                         End If
                     End If
+                    RemoveHandler btn.Click, AddressOf MenuButton1_Click
+                    RemoveHandler btn.CheckedChanged, AddressOf MenuButton1_MouseDown
                     AddHandler btn.Click, AddressOf MenuButton1_Click
                     AddHandler btn.CheckedChanged, AddressOf MenuButton1_MouseDown
                 Next
@@ -219,8 +223,8 @@ Partial Public Class ucMenuSetup
     End Sub
     Private Sub menuButtonSubSettings_MouseDown(sender As Object, e As MouseEventArgs) Handles menuButtonSubSettings.MouseDown
 
-        If e.Button = MouseButtons.Right Then
-            Dim btn As C1.Win.C1Input.C1Button = CType(sender, C1.Win.C1Input.C1Button)
+        Dim btn As C1.Win.C1Input.C1Button = TryCast(Me.menuButtonSubSettings.SourceControl, C1.Win.C1Input.C1Button)
+        If e.Button = MouseButtons.Right AndAlso btn IsNot Nothing Then
             btn.ContextMenuStrip = Me.menuButtonSubSettings
             ' Show returns at once, so both ids below are set before the user can pick Copy, Paste
             ' or Clear.
@@ -276,11 +280,15 @@ Partial Public Class ucMenuSetup
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ImagePath = OpenFileDialog1.FileName()
 
-            ' Image.FromFile keeps the file open while img is alive; ImagePath and img are both
+            ' The file is read into a copy so it is not held open; ImagePath and img are both
             ' passed on save.
-            img = Image.FromFile(ImagePath)
+            Dim oldImg As Image = img
+            Using fileImg As Image = Image.FromFile(ImagePath)
+                img = New Bitmap(fileImg)
+            End Using
             btnSample.TileStyle.BackgroundImagePosition = DevComponents.DotNetBar.eStyleBackgroundImage.Stretch
             btnSample.TileStyle.BackgroundImage = img
+            If oldImg IsNot Nothing Then oldImg.Dispose()
         End If
 
     End Sub
@@ -352,14 +360,16 @@ Partial Public Class ucMenuSetup
             mainform.closeWaitingForm()
             TimerSignInFormClose.Start()
         Catch ex As Exception
+            mainform.closeWaitingForm()
             MsgBox(ex.Message)
         End Try
     End Sub
 
     Private Sub cmdText_Click(sender As System.Object, e As System.EventArgs) Handles cmdText.Click
-        FontDialog1.ShowDialog()
-        btnSample.TitleTextFont = FontDialog1.Font
-        btnSample.Refresh()
+        If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            btnSample.TitleTextFont = FontDialog1.Font
+            btnSample.Refresh()
+        End If
     End Sub
 
     Private Sub cmdSignInBack_Click(sender As System.Object, e As System.EventArgs) Handles cmdSignInBack.Click
