@@ -162,15 +162,15 @@ Partial Public Class ucPurchaseOrder
         C1PrintPreviewControl1.PreviewPane.Continuous = True
         C1PrintPreviewControl1.PreviewPane.PageLayout = PageLayoutEnum.MultiplePages
         C1PrintPreviewControl1.PreviewPane.Cols = 4
-        C1PrintPreviewControl1.PreviewPane.Rows = 5
+        C1PrintPreviewControl1.PreviewPane.Rows = 3
         rbtnZoomOnePage.Pressed = False
         rbtnZoomTwoPages.Pressed = False
         rbtnZoomFourPages.Pressed = False
         rbtnZoomEightPages.Pressed = False
     End Sub
     Private Sub rbtnZoomFitToWindow1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtnZoomFitToWindow1.Click
-        ' ActualSize replaces any custom factor, so every fixed-zoom toggle is cleared.
-        C1PrintPreviewControl1.PreviewPane.ZoomMode = ZoomModeEnum.ActualSize
+        ' WholePage replaces any custom factor, so every fixed-zoom toggle is cleared.
+        C1PrintPreviewControl1.PreviewPane.ZoomMode = ZoomModeEnum.WholePage
         rbtnZoom101.Pressed = False
         rbtnZoom251.Pressed = False
         rbtnZoom501.Pressed = False
