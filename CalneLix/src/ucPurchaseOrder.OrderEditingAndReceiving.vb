@@ -13,12 +13,12 @@ Partial Public Class ucPurchaseOrder
     Private Sub txtItemNumber_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtItemNumber.TextChanged
         Try
             Dim dtTable As DataTable
-            Dim iParsed As Integer
+            Dim iParsed As Long
 
             ' Searching starts at two characters, and only for text that is not a whole number.
             ' Numeric text leaves the grid as it is, and shorter text hides it.
             If txtItemNumber.Text.Length > 1 Then
-                If Not Integer.TryParse(txtItemNumber.Text.Trim, iParsed) Then
+                If Not Long.TryParse(txtItemNumber.Text.Trim, iParsed) Then
                     dtTable = dbConnection.GetProducts(txtItemNumber.Text.Trim, "1")
 
                     ' With no matches the previous results stay on screen.
@@ -72,6 +72,7 @@ Partial Public Class ucPurchaseOrder
     Private Sub cmdEditItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEditItem.Click
         ' Copies the current line into the edit fields. The E-prefixed values are kept for the
         ' save button, so this must run before cmsaveEditPrice_Click.
+        Try
         txtDescriptionE.Text = C1FlexGrid2.Item(C1FlexGrid2.Row, "ItemDescription")
         txtQtyE.Text = C1FlexGrid2.Item(C1FlexGrid2.Row, "QTY")
         txtNewPriceE.Text = C1FlexGrid2.Item(C1FlexGrid2.Row, "UnitPrice")
@@ -87,6 +88,9 @@ Partial Public Class ucPurchaseOrder
         ' The panel is moved onto the receiving tab so it appears over the order lines.
         PanelSide.Parent = C1DockingTabReceiving
         TimerSignInForm.Start()
+        Catch ex As Exception
+            ShowError(ex.Message, "Software Error")
+        End Try
 
     End Sub
 
@@ -141,7 +145,7 @@ Partial Public Class ucPurchaseOrder
         txtPO.Text = PO
         txtIDReceived.Text = receiveid
         txtQty11.Text = OrderQty
-        If ReceiveDate = "#12:00:00 AM#" Then
+        If ReceiveDate = Date.MinValue.ToString Then
             C1DateEdit1.Value = Date.Now
         Else
             C1DateEdit1.Value = ReceiveDate
@@ -195,10 +199,9 @@ Partial Public Class ucPurchaseOrder
 
             Dim receive = New ucReceiving
             receive.ReturnToMain = False
-            ' The receiving id is found from the vendor and PO of the opened order. POInvoiceID
-            ' and Vendor are read from the grid's current row, so both should point at the same
-            ' order.
-            receive.receiveid = dbConnection.GetReceivedIDPO(VendorID, PO)
+            ' The receiving id is found from the vendor and PO of the grid's current row.
+            ' POInvoiceID and Vendor are read from the same row.
+            receive.receiveid = dbConnection.GetReceivedIDPO(C1TrueDBGrid1.Item(C1TrueDBGrid1.RowBookmark(C1TrueDBGrid1.Row), "VendorID").ToString, C1TrueDBGrid1.Item(C1TrueDBGrid1.RowBookmark(C1TrueDBGrid1.Row), "PO").ToString)
 
 
             receive.POInvoiceID = C1TrueDBGrid1.Item(C1TrueDBGrid1.RowBookmark(C1TrueDBGrid1.Row), "InvoiceId").ToString
