@@ -24,7 +24,8 @@ Partial Public Class ucReceiving
         Try
             If txtItemNumber.Text.Length > 1 Then
                 Dim i As Integer
-                If Int32.TryParse(txtItemNumber.Text.Trim, i) = False Then
+                Dim n As Long
+                If Int64.TryParse(txtItemNumber.Text.Trim, n) = False Then
                     Dim tbl As DataTable = dbConnection.GetProducts(txtItemNumber.Text.Trim, "1")
                     If tbl.Rows.Count > 0 Then
                         ' Row 0 is kept; only the rows below it are removed before refilling.
@@ -32,8 +33,7 @@ Partial Public Class ucReceiving
                             C1FlexGrid1.Rows.Remove(1)
                         End While
                         C1FlexGrid1.Clear(C1.Win.C1FlexGrid.ClearFlags.Content)
-                        ' The counter reuses i from TryParse, which is harmless because the parse
-                        ' has already failed.
+                        ' The counter is i; the parse result is held in n.
                         For i = 0 To tbl.Rows.Count - 1
                             C1FlexGrid1.Rows.Add()
                             C1FlexGrid1.Item(C1FlexGrid1.Rows.Count - 1, "UPCCode") = tbl.Rows(i)("UPCCode").ToString
@@ -96,8 +96,8 @@ Partial Public Class ucReceiving
         Dim tbl As DataTable = dbConnection.GetInventoryItemDetails(UPCCode)
         If tbl.Rows.Count > 0 Then
             If tbl.Rows(0)("ItemType").ToString.Trim = "CaseSKU" Then
-                ' The case lookup uses the item text box contents, not the UPCCode argument.
-                Dim tblCase As DataTable = dbConnection.GetCaseSKUItem(txtItemNumber.Text.Trim)
+                ' The case lookup uses the UPCCode argument.
+                Dim tblCase As DataTable = dbConnection.GetCaseSKUItem(UPCCode)
                 If tblCase.Rows.Count > 0 Then
                     If Not IsDBNull(tblCase.Rows(0)("UPCCode")) Then
                         txtItemNumber.Text = tblCase.Rows(0)("UPCCode").ToString
@@ -153,6 +153,7 @@ Partial Public Class ucReceiving
 
                 newfrm.UPC = txtItemNumber.Text
                 newfrm.ShowDialog()
+                newfrm.Dispose()
             Else
                 clearfields()
                 ' Read by txtItemNumber_KeyDown to return focus to the item field.
@@ -176,6 +177,10 @@ Partial Public Class ucReceiving
         End Try
     End Sub
     Private Sub BackgroundWorker1_DoWork(ByVal sender As Object, ByVal e As DoWorkEventArgs) Handles BackgroundWorker1.DoWork
+        If Me.InvokeRequired Then
+            Me.Invoke(New DoWorkEventHandler(AddressOf BackgroundWorker1_DoWork), sender, e)
+            Exit Sub
+        End If
         ' Set by Shown for a purchase order. It is reset here so the next run loads the receiving
         ' list instead.
         If isEdit = True Then
@@ -269,6 +274,7 @@ Partial Public Class ucReceiving
                     Dim newUp As New frmSerialAdd
                     newUp.UPCCode = txtItemNumber.Text.Trim
                     newUp.ShowDialog()
+                    newUp.Dispose()
                 End If
             End If
             clearfields()
