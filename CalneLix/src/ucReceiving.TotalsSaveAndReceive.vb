@@ -428,7 +428,16 @@ Partial Public Class ucReceiving
 
             ' load the book and display
             _book.Clear()
+            Dim oldPages As New List(Of TabPage)
+            For Each oldPage As TabPage In _tab.TabPages
+                oldPages.Add(oldPage)
+            Next
             _tab.TabPages.Clear()
+            For Each oldPage As TabPage In oldPages
+                If Not oldPage.Contains(_flex) Then
+                    oldPage.Dispose()
+                End If
+            Next
 
             _book.Load(dlg.FileName)
             'end load
@@ -473,9 +482,9 @@ Partial Public Class ucReceiving
                 flex(r, 0) = r
             Next
             For c = 1 To flex.Cols.Count - 1
-                ' Column labels are single characters counted from A, so column 1 is "A" and
-                ' column 26 is "Z".
-                flex(0, c) = [String].Format("{0}", Chr(65 + c - 1))
+                ' Column labels are letters counted from A, so column 1 is "A",
+                ' column 26 is "Z" and column 27 is "AA".
+                flex(0, c) = [String].Format("{0}", ColumnLetter(c))
             Next
         End If
 
@@ -543,6 +552,16 @@ Partial Public Class ucReceiving
         Next
 
     End Sub
+    Private Function ColumnLetter(ByVal n As Integer) As String
+        Dim s As String = String.Empty
+        While n > 0
+            n -= 1
+            s = Chr(65 + (n Mod 26)) & s
+            n \= 26
+        End While
+        Return s
+    End Function
+
     Private Function StyleFromExcel(ByVal flex As C1FlexGrid, ByVal style As XLStyle) As CellStyle
         ' check for no style
         If style Is Nothing Then
