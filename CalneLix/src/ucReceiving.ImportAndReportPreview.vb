@@ -140,6 +140,8 @@ Partial Public Class ucReceiving
             selmyupc = tallebex.dbConnection.GetUPCfromOrderITem(selmyitemid)
             If selmyupc <> String.Empty Then
                 myupc = selmyupc
+            Else
+                myupc = String.Empty
             End If
             Call GetItemDetails(myupc)
 
@@ -363,7 +365,7 @@ Partial Public Class ucReceiving
     End Sub
 
     Private Sub rbtnExportXlsx_Click(sender As System.Object, e As System.EventArgs) Handles rbtnExportXlsx.Click
-        ExportReport("Excel Files |*.xlsx", ".xlsx", C1.C1Report.FileFormatEnum.Excel)
+        ExportReport("Excel Files |*.xlsx", ".xlsx", C1.C1Report.FileFormatEnum.OpenXml)
     End Sub
 
     Private Sub rbtnExportRtf_Click(sender As System.Object, e As System.EventArgs) Handles rbtnExportRtf.Click
@@ -558,7 +560,7 @@ Partial Public Class ucReceiving
         C1PrintPreviewControl1.PreviewPane.Continuous = True
         C1PrintPreviewControl1.PreviewPane.PageLayout = C1.Win.C1Preview.PageLayoutEnum.Grid
         C1PrintPreviewControl1.PreviewPane.Cols = 4
-        C1PrintPreviewControl1.PreviewPane.Rows = 5
+        C1PrintPreviewControl1.PreviewPane.Rows = 3
 
         rbtnZoomOnePage.Pressed = False
         rbtnZoomTwoPages.Pressed = False
