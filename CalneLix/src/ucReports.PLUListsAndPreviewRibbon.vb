@@ -314,7 +314,7 @@ Partial Public Class ucReports
         End Try
     End Sub
     Private Sub rbtnZoomFitToWindow_Click(sender As System.Object, e As System.EventArgs) Handles rbtnZoomFitToWindow.Click
-        C1PrintPreviewControl1.PreviewPane.ZoomMode = ZoomModeEnum.ActualSize
+        C1PrintPreviewControl1.PreviewPane.ZoomMode = ZoomModeEnum.WholePage
         rbtnZoom10.Pressed = False
         rbtnZoom25.Pressed = False
         rbtnZoom50.Pressed = False
@@ -539,7 +539,7 @@ Partial Public Class ucReports
         C1PrintPreviewControl1.PreviewPane.Continuous = True
         C1PrintPreviewControl1.PreviewPane.PageLayout = PageLayoutEnum.Custom
         C1PrintPreviewControl1.PreviewPane.Cols = 4
-        C1PrintPreviewControl1.PreviewPane.Rows = 5
+        C1PrintPreviewControl1.PreviewPane.Rows = 3
         rbtnZoomOnePage.Pressed = False
         rbtnZoomTwoPages.Pressed = False
         rbtnZoomFourPages.Pressed = False
@@ -645,7 +645,7 @@ Partial Public Class ucReports
 
                 Selfile = objSaveFileDialog.FileName.ToString & ".pdf"
             End If
-            C1Report1.RenderToFile(Selfile, FileFormatEnum.Xps)
+            C1Report1.RenderToFile(Selfile, FileFormatEnum.PDF)
             Dim Message As New frmError()
             Message.Result = True
             Message.message = "Would you like to open the file?"
