@@ -38,6 +38,7 @@ Partial Public Class ucReports
     ''' FilterOpen. The next call, with the filter open, writes the file unless CancelReport is set.
     ''' </summary>
     Private Sub InventoryMSA_New_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InventoryMSA_New.Click
+        Dim x As StreamWriter = Nothing
         Try
             If My.Settings.LicensedVersion = 1 Or My.Settings.LicensedVersion = 2 Then
                 Dim frmVersionRestrictionAdd = New frmVersionRestriction
@@ -59,7 +60,6 @@ Partial Public Class ucReports
                 FilterOpen = False
                 If CancelReport <> True Then
 
-                    Dim x As StreamWriter
                     Dim items As DataTable
                     Dim cust As DataTable
                     Dim pur As DataTable
@@ -95,11 +95,10 @@ Partial Public Class ucReports
                     StoreCountry = MakeFixedLenghtRight(cust.Rows(0)("Country"), 3)
                     StoreLastN = MakeFixedLenghtRight(cust.Rows(0)("ContactLast"), 20)
                     StoreFirstN = MakeFixedLenghtRight(cust.Rows(0)("ContactFirst"), 20)
-                    StoreCell = MakeFixedLenghtRight(cust.Rows(0)("ContactNumber"), 10)
-                    ' The regex also strips the padding spaces added above, so this field is 10
-                    ' characters wide only when the stored number holds 10 digits. Every later
-                    ' field in the HID line shifts with it.
-                    StoreCell = System.Text.RegularExpressions.Regex.Replace(StoreCell, "[^0-9]", "")
+                    StoreCell = System.Text.RegularExpressions.Regex.Replace(cust.Rows(0)("ContactNumber").ToString(), "[^0-9]", "")
+                    ' Non-digits are removed first, then the digits are padded or cut to 10
+                    ' characters so every later field in the HID line keeps its position.
+                    StoreCell = MakeFixedLenghtRight(StoreCell, 10)
 
                     ' HID header line. Field order and widths are fixed by position, so any width
                     ' change moves every later field.
@@ -238,9 +237,9 @@ Partial Public Class ucReports
                     Dim TtLActLoc As String = MakeFixedLenghtLeftZero(fTotalNumStores.ToString, 9)
                     Dim TtLTransLoc As String = MakeFixedLenghtLeftZero(fTotalUPC, 9)
                     Dim SumQTY As String = MakeFixedLenghtLeftZero(fTotalQty.ToString, 15)
-                    ' The grand total uses default Double formatting, not the two-decimal form of
-                    ' the PUR totals. A value longer than 15 characters is cut to its first 15.
-                    Dim TtLTrans As String = MakeFixedLenghtLeftZero(fTotalCost.ToString, 15)
+                    ' The grand total uses the two-decimal form of the PUR totals. A value longer
+                    ' than 15 characters is cut to its first 15.
+                    Dim TtLTrans As String = MakeFixedLenghtLeftZero(fTotalCost.ToString("0.00"), 15)
                     Dim TtLUnits As String = MakeFixedLenghtLeftZero(TotalOnHand.ToString, 15)
                     x.WriteLine("TOT" & vxNum & EndDate & TtL1 & TtLActLoc & TtLTransLoc & Space(40) & "001" & SumQTY & "002" & TtLTrans & "003" & TtLUnits)
                     ' The writer must be closed before Notepad opens the file, or buffered lines
@@ -296,6 +295,9 @@ Partial Public Class ucReports
                 End If
             End If
         Catch ex As Exception
+            If x IsNot Nothing Then
+                x.Close()
+            End If
             MsgBox(ex.Message)
         End Try
     End Sub
