@@ -133,6 +133,7 @@ Partial Public Class ucReports
 
                         Dim FilterString As String = String.Empty
                         FilterString = BuildFilterString(FilterString, FilterInvoiceDate)
+                        FilterString = BuildFilterString(FilterString, FilterUser)
                         FilterString = FilterString.Replace("OrderDate", "date_timein")
                         C1Report1.DataSource.ConnectionString = ConnectionString.GetConnectionStringreport()
                         C1Report1.DataSource.CommandTimeOut = 99999999
@@ -554,7 +555,7 @@ Partial Public Class ucReports
             C1DateEdit2.Properties.CalendarView = DirectCast(icbVistaDisplayMode.EditValue, CalendarView)
             C1DateEdit1.DateTime = Date.Today.ToShortDateString
             C1DateEdit2.DateTime = Date.Today.ToShortDateString
-            BackgroundWorker1.RunWorkerAsync()
+            BackgroundWorker1.RunWorkerAsync(LoadGraphs)
             Dim TaskLoadGraph As New Threading.Tasks.Task(AddressOf CalculateGraphs)
             TaskLoadGraph.Start()
         Catch ex As Exception
@@ -589,27 +590,29 @@ Partial Public Class ucReports
 
     Private Sub BackgroundWorker1_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         Try
-            If LoadGraphs = True Then
+            If If(e.Argument Is Nothing, LoadGraphs, CBool(e.Argument)) = True Then
                 Me.DepartmentNameTableAdapter.Fill(POSDataSet.DepartmentName)
                 Me.ReportCustomersCityTableAdapter.Fill(POSDataSet.ReportCustomersCity)
                 Me.CustomersTableAdapter.Fill(POSDataSet.Customers)
                 Me.CategoryTableAdapter.Fill(POSDataSet.Category)
                 Me.UsersTableAdapter.Fill(Me.POSDataSet.Users)
             Else
-                RibbonTab4.Visible = True
-                RibbonTab4.Selected = True
-                TabCustomers.Visible = False
-                TabFinancials.Visible = False
-                TabDepartments.Visible = False
-                TabPricePromo.Visible = False
-                RibbonTab1.Visible = False
-                TabPLU.Visible = False
-                RibbonTab2.Visible = False
-                RibbonTab3.Visible = False
-                RibbonTab5.Visible = False
-                ' Activate the Report.
-                C1DockingTabPageReport.Show()
-                rbtnHandTool.Pressed = True
+                Me.Invoke(New Action(Sub()
+                                         RibbonTab4.Visible = True
+                                         RibbonTab4.Selected = True
+                                         TabCustomers.Visible = False
+                                         TabFinancials.Visible = False
+                                         TabDepartments.Visible = False
+                                         TabPricePromo.Visible = False
+                                         RibbonTab1.Visible = False
+                                         TabPLU.Visible = False
+                                         RibbonTab2.Visible = False
+                                         RibbonTab3.Visible = False
+                                         RibbonTab5.Visible = False
+                                         ' Activate the Report.
+                                         C1DockingTabPageReport.Show()
+                                         rbtnHandTool.Pressed = True
+                                     End Sub))
                 mydelegate = AddressOf showreport1
                 C1PrintPreviewControl1.Invoke(mydelegate, {C1Report1})
             End If
