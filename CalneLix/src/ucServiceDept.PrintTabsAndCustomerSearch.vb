@@ -145,7 +145,7 @@ Partial Public Class ucServiceDept
     Private Sub cmdPrint14_Click(sender As System.Object, e As System.EventArgs) Handles cmdPrint14.Click
 
         ' The ticket id comes from the current row of the closed-ticket grid.
-        Dim id As String = C1TrueDBGrid7.Item(C1TrueDBGrid7.Row, "ID")
+        Dim id As String = C1TrueDBGrid7.Item(C1TrueDBGrid7.RowBookmark(C1TrueDBGrid7.Row), "ID")
 
         C1Report1.Load(Environment.GetFolderPath(System.Environment.SpecialFolder.MyDocuments) & "\DraleVik Corp\Reports\Invoices.xml", "ServiceOrder")
         C1Report1.DataSource.ConnectionString = ConnectionString.GetConnectionStringreport()
@@ -571,6 +571,8 @@ Partial Public Class ucServiceDept
 
     Private Sub BackgroundWorker1_DoWork(sender As System.Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
 
+        ' Bound datasets and controls belong to the UI thread, so the loading runs there.
+        Me.Invoke(New MethodInvoker(Sub()
         ServiceDeptDiagCodesTableAdapter.Fill(POSDataSet.ServiceDeptDiagCodes)
 
         ServiceDeptTableAdapter.Fill(POSDataSet.ServiceDept)
@@ -588,6 +590,7 @@ Partial Public Class ucServiceDept
         CustomersTableAdapter.FillBy(POSDataSet.Customers)
 
         MainForm.closeWaitingForm()
+                                    End Sub))
 
     End Sub
 
