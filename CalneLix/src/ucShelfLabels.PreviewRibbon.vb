@@ -115,9 +115,9 @@ Partial Public Class ucShelfLabels
     Private Sub rbtnZoomTwelvePages_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbtnZoomTwelvePages.Click
         C1PrintPreviewControl1.PreviewPane.Continuous = True
         C1PrintPreviewControl1.PreviewPane.PageLayout = PageLayoutEnum.Grid
-        ' Shows a grid of 4 columns and 5 rows.
+        ' Shows a grid of 4 columns and 3 rows.
         C1PrintPreviewControl1.PreviewPane.Cols = 4
-        C1PrintPreviewControl1.PreviewPane.Rows = 5
+        C1PrintPreviewControl1.PreviewPane.Rows = 3
         rbtnZoomOnePage.Pressed = False
         rbtnZoomTwoPages.Pressed = False
         rbtnZoomFourPages.Pressed = False
@@ -691,21 +691,21 @@ Partial Public Class ucShelfLabels
     End Sub
 
     ''' <summary>
-    ''' Renders with FileFormatEnum.Excel, and a name without a dot gets ".xls" appended.
+    ''' Renders with FileFormatEnum.OpenXml, and a name without a dot gets ".xlsx" appended.
     ''' </summary>
     Private Sub rbtnExportXlsx_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbtnExportXlsx.Click
         Dim kdg As New SaveFileDialog
         Dim fname As String = Nothing
-        kdg.Filter = "Excel Files |*.xls"
+        kdg.Filter = "Excel Files |*.xlsx"
         kdg.Title = "Save File"
         kdg.ShowDialog()
         If kdg.FileName <> "" Then
             If kdg.FileName.Contains(".") Then
                 fname = kdg.FileName.ToString
             Else
-                fname = kdg.FileName.ToString + ".xls"
+                fname = kdg.FileName.ToString + ".xlsx"
             End If
-            C1Report1.RenderToFile(fname, FileFormatEnum.Excel)
+            C1Report1.RenderToFile(fname, FileFormatEnum.OpenXml)
             Dim myerr As New frmError
             myerr.Result = True
             myerr.message = "Would you like to open the file?"
