@@ -21,6 +21,7 @@ Partial Public Class ucSystemSetup
         SettingsTableAdapter.Fill(Me.POSDataSet.Settings)
         ' The Fill call above is outside this Try. An exception there skips the error message and
         ' both closeWaitingForm calls below.
+        Me.Invoke(New System.Windows.Forms.MethodInvoker(Sub()
         Try
             chkKeepCustScreenAlive.Checked = My.Settings.KeepCustomerInfoVisible
             txtLoginid.Text = My.Settings.OnlineOrderLoginId
@@ -267,6 +268,7 @@ Partial Public Class ucSystemSetup
         ' This line sits outside the Try. It runs after either branch, once the waiting form is
         ' already closed, and an exception here is not handled by the Catch above.
         chkUseDriveThru.Checked = My.Settings.UseDriveThruSystem
+        End Sub))
 
     End Sub
 #End Region
