@@ -439,8 +439,8 @@ Partial Class ucTimeCardPunch
         '
         'C1DockingTabPage2
         '
-        Me.C1DockingTabPage2.Controls.Add(Me.Panel2)
         Me.C1DockingTabPage2.Controls.Add(Me.C1TrueDBGrid1)
+        Me.C1DockingTabPage2.Controls.Add(Me.Panel2)
         Me.C1DockingTabPage2.Location = New System.Drawing.Point(1, 24)
         Me.C1DockingTabPage2.Name = "C1DockingTabPage2"
         Me.C1DockingTabPage2.Size = New System.Drawing.Size(1127, 611)
