@@ -77,6 +77,7 @@ Public Class ucTimeCardPunch
 
                 Me.C1DockingTabPage2.Show()
                 ' Timer2 runs 90 seconds, then leaves the screen through UserControl11_Click.
+                Me.Timer2.Stop()
                 Me.Timer2.Start()
             End If
             Me.txtpass.Text = ""
@@ -244,8 +245,8 @@ Public Class ucTimeCardPunch
             Dim InSince As Date
             Dim outSince As Date
             If dt1.Rows.Count > 0 Then
-                InSince = Lunchdt.Rows(0)("time_timeout")
-                outSince = Lunchdt.Rows(0)("time_timein")
+                InSince = dt1.Rows(0)("time_timeout")
+                outSince = dt1.Rows(0)("time_timein")
 
                 Dim d2 As Double = InSince.Subtract(outSince).TotalHours
                 d2 = Format(d2, "0.##")
