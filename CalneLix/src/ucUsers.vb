@@ -100,7 +100,7 @@ Public Class ucUsers
                 End If
             End If
         Catch ex As Exception
-
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
 End Class
