@@ -185,14 +185,14 @@ Partial Public Class ucVendor
         C1PrintPreviewControl1.PreviewPane.Continuous = True
         C1PrintPreviewControl1.PreviewPane.PageLayout = PageLayoutEnum.Spread
         C1PrintPreviewControl1.PreviewPane.Cols = 4
-        C1PrintPreviewControl1.PreviewPane.Rows = 5
+        C1PrintPreviewControl1.PreviewPane.Rows = 3
         rbtnZoomOnePage.Pressed = False
         rbtnZoomTwoPages.Pressed = False
         rbtnZoomFourPages.Pressed = False
         rbtnZoomEightPages.Pressed = False
     End Sub
     Private Sub rbtnZoomFitToWindow1_Click(sender As System.Object, e As System.EventArgs) Handles rbtnZoomFitToWindow1.Click
-        C1PrintPreviewControl1.PreviewPane.ZoomMode = ZoomModeEnum.ActualSize
+        C1PrintPreviewControl1.PreviewPane.ZoomMode = ZoomModeEnum.WholePage
         ' Every custom-zoom button is cleared, so none of them stays shown as pressed after the
         ' mode change.
         rbtnZoom101.Pressed = False
@@ -715,8 +715,8 @@ Partial Public Class ucVendor
     End Sub
 
     ''' <summary>
-    ''' The Excel export buttons all render with FileFormatEnum.XLS and default to the .xls
-    ''' extension.
+    ''' The Excel export buttons render with FileFormatEnum.XLS and default to the .xls
+    ''' extension, except the XLSX button, which uses FileFormatEnum.OpenXml and .xlsx.
     ''' </summary>
     Private Sub rbtnExportXls_Click(ByVal sender As System.Object, e As System.EventArgs) Handles rbtnExportXls.Click
         Dim sfd As SaveFileDialog = New SaveFileDialog()
@@ -791,7 +791,7 @@ Partial Public Class ucVendor
     Private Sub rbtnExportXlsx_Click(ByVal sender As System.Object, e As System.EventArgs) Handles rbtnExportXlsx.Click
         Dim sfd As SaveFileDialog = New SaveFileDialog()
         Dim strFileName As String = Nothing
-        sfd.Filter = "Excel Files |*.xls"
+        sfd.Filter = "Excel Files |*.xlsx"
         sfd.Title = "Save File"
 
         sfd.ShowDialog()
@@ -801,10 +801,10 @@ Partial Public Class ucVendor
             If sfd.FileName.Contains(".") Then
                 strFileName = sfd.FileName.ToString
             Else
-                strFileName = sfd.FileName.ToString & ".xls"
+                strFileName = sfd.FileName.ToString & ".xlsx"
 
             End If
-            C1Report1.RenderToFile(strFileName, C1.C1Report.FileFormatEnum.XLS)
+            C1Report1.RenderToFile(strFileName, C1.C1Report.FileFormatEnum.OpenXml)
             Dim frm As New frmError
             frm.Result = True
             frm.message = "Would you like to open the file?"
