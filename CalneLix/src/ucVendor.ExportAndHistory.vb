@@ -220,8 +220,12 @@ Partial Public Class ucVendor
     Private Sub cmdHistSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdHistSearch.Click
         ' The same flag hand-off as the radial menu items, using whatever dates are already in the
         ' two date boxes.
-        History = True
-        BackgroundWorker1.RunWorkerAsync()
+        Try
+            History = True
+            BackgroundWorker1.RunWorkerAsync()
+        Catch ex As Exception
+            ShowError(ex.Message, "Software Error")
+        End Try
     End Sub
     Private Sub cmdPrintReceipt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrintReceipt.Click
         Try
@@ -251,8 +255,11 @@ Partial Public Class ucVendor
             mydelegate = AddressOf showreport1
             ' showreport1 runs on the preview control's thread with C1Report1 as its argument. The
             ' waiting form stays open until that call returns.
-            C1PrintPreviewControl1.Invoke(mydelegate, New Object() {C1Report1})
-            mainform.closeWaitingForm()
+            Try
+                C1PrintPreviewControl1.Invoke(mydelegate, New Object() {C1Report1})
+            Finally
+                mainform.closeWaitingForm()
+            End Try
         Catch ex As Exception
             ShowError(ex.Message, "Software Error")
         End Try
@@ -275,15 +282,15 @@ Partial Public Class ucVendor
                 Case "This week"
                     ' DayOfWeek counts Sunday as 0, so this steps back to the Sunday starting the
                     ' current week. On a Wednesday (3) it goes back 3 days. The end date is the
-                    ' following Sunday, 7 days later.
+                    ' following Saturday, 6 days later.
                     Me.C1DateEdit1.Value = DateTime.Now.AddDays(0 - DateTime.Now.DayOfWeek)
-                    Me.C1DateEdit2.Value = Me.C1DateEdit1.Value.AddDays(7)
+                    Me.C1DateEdit2.Value = Me.C1DateEdit1.Value.AddDays(6)
                     Exit Sub
                 Case "Last week"
                     ' The same Sunday as "This week", moved 7 days earlier. The end date is that
-                    ' week's Sunday plus 7, which is this week's Sunday.
+                    ' week's Sunday plus 6, the Saturday before this week's Sunday.
                     Me.C1DateEdit1.Value = DateTime.Now.AddDays(0 - DateTime.Now.DayOfWeek).AddDays(-7)
-                    Me.C1DateEdit2.Value = Me.C1DateEdit1.Value.AddDays(7)
+                    Me.C1DateEdit2.Value = Me.C1DateEdit1.Value.AddDays(6)
                     Exit Sub
                 Case "This Month"
                     Me.C1DateEdit1.Value = New Date(DateTime.Now.Year, DateTime.Now.Month, 1)
@@ -383,7 +390,7 @@ Partial Public Class ucVendor
 
             RibbonTabHistory.Selected = True
             Me.C1DateEdit1.Value = DateTime.Now.AddDays(0 - DateTime.Now.DayOfWeek)
-            Me.C1DateEdit2.Value = Me.C1DateEdit1.Value.AddDays(7)
+            Me.C1DateEdit2.Value = Me.C1DateEdit1.Value.AddDays(6)
             History = True
             BackgroundWorker1.RunWorkerAsync()
         Catch ex As Exception
@@ -397,7 +404,7 @@ Partial Public Class ucVendor
 
             RibbonTabHistory.Selected = True
             Me.C1DateEdit1.Value = DateTime.Now.AddDays(0 - DateTime.Now.DayOfWeek).AddDays(-7)
-            Me.C1DateEdit2.Value = Me.C1DateEdit1.Value.AddDays(7)
+            Me.C1DateEdit2.Value = Me.C1DateEdit1.Value.AddDays(6)
             History = True
             BackgroundWorker1.RunWorkerAsync()
         Catch ex As Exception
@@ -465,16 +472,21 @@ Partial Public Class ucVendor
 
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         If History = True Then
-            mainform.ShowWaitingForm()
-            ' Runs off the UI thread and only when a caller set History to True first. The range
-            ' runs from midnight of the first date to 11:59 PM of the second. For example, 3/1 to
-            ' 3/31 loads receipts from 3/1 00:00 through 3/31 23:59. History is cleared
+            ' The fill is handed to the UI thread and runs only when a caller set History to True
+            ' first. The range
+            ' runs from midnight of the first date to the end of the second. For example, 3/1 to
+            ' 3/31 loads receipts from 3/1 00:00 through the whole of 3/31. History is cleared
             ' afterwards, so a run started without setting it loads nothing.
-            Me.VendorHistoryTableAdapter.Fill(Me.POSDataSet.VendorHistory, GridVendor(GridVendor.RowBookmark(GridVendor.Row), "VendorID"), CType(C1DateEdit1.Value & " 00:00:00 AM", Date), CType(C1DateEdit2.Value & " 11:59:00 PM", Date))
+            Me.Invoke(New System.Windows.Forms.MethodInvoker(AddressOf FillVendorHistory))
             History = False
             Exit Sub
 
         End If
+    End Sub
+
+    Private Sub FillVendorHistory()
+        mainform.ShowWaitingForm()
+        Me.VendorHistoryTableAdapter.Fill(Me.POSDataSet.VendorHistory, GridVendor(GridVendor.RowBookmark(GridVendor.Row), "VendorID"), CDate(C1DateEdit1.Value).Date, CDate(C1DateEdit2.Value).Date.AddDays(1).AddMilliseconds(-3))
     End Sub
 
     Private Sub RadialMenuHistory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadialMenuHistory.Click
