@@ -29,6 +29,7 @@ Public Class ucWICMain
                 Dim inputdata As Object, lines(), line() As String
 
                 inputdata = file_reader.ReadToEnd
+                file_reader.Close()
 
                 ' Splitting on CR and LF separately and dropping empty entries also drops blank
                 ' lines and the empty piece between a CR and LF pair.
@@ -40,17 +41,15 @@ Public Class ucWICMain
                 ' header-only file adds no rows.
                 For i = 1 To lines.Length - 1
 
-                    ' Empty fields are removed by this split, so later fields shift left, and a
-                    ' line with fewer than six non-empty fields throws here, leaving earlier rows
-                    ' in the grid.
-                    line = lines(i).Split({","}, StringSplitOptions.RemoveEmptyEntries)
+                    ' Empty fields are kept by this split, so each field stays in its column; a
+                    ' line with fewer than six fields throws here, leaving earlier rows in the grid.
+                    line = lines(i).Split({","}, StringSplitOptions.None)
                     row = C1TrueDBGrid1.NewRow
                     row.Item(0) = line(0)
                     row.Item(1) = line(1)
                     row.Item(2) = line(2)
                     row.Item(3) = line(3)
-                    ' Only a whitespace-only field reaches this check, since empty fields were
-                    ' already removed; it is stored as null.
+                    ' An empty or whitespace-only message field is stored as null.
                     If line(4).ToString.Trim = String.Empty Then
                         row.Item(4) = DBNull.Value
                     Else
@@ -78,8 +77,14 @@ Public Class ucWICMain
 
     Private Sub cmdSaveImport_Click(sender As System.Object, e As System.EventArgs) Handles cmdSaveImport.Click
         Try
-            ' All stored price groups are deleted before any insert; a failing row stops the loop,
-            ' so only rows before it are saved.
+            ' Every row is converted first, so a value that does not parse ends the save before
+            ' the stored price groups are deleted.
+            For i = 0 To C1TrueDBGrid1.Rows.Count - 1
+                Dim checkGroup As Integer = C1TrueDBGrid1.Rows(i).Item(1).ToString
+                Dim checkDate As Date = C1TrueDBGrid1.Rows(i).Item(2).ToString
+                Dim checkAmount As Double = C1TrueDBGrid1.Rows(i).Item(3).ToString
+                Dim checkQty As Double = C1TrueDBGrid1.Rows(i).Item(5).ToString
+            Next
             Call tallebex.dbConnection.DeleteFromWICPriceGroup()
             For i = 0 To C1TrueDBGrid1.Rows.Count - 1
                 Dim id As String = C1TrueDBGrid1.Rows(i).Item(0).ToString
@@ -230,7 +235,7 @@ Public Class ucWICMain
 
             My.Settings.WICRNumber = My.Settings.WICRNumber + 1
             My.Settings.Save()
-            Dim sw As New StreamWriter(Environment.GetFolderPath(Environment.SpecialFolder.Personal) & "\DraleVik Corp\MSA\" & file2save, False)
+            Using sw As New StreamWriter(Environment.GetFolderPath(Environment.SpecialFolder.Personal) & "\DraleVik Corp\MSA\" & file2save, False)
 
             sw.WriteLine("MVWIX")
 
@@ -257,7 +262,7 @@ Public Class ucWICMain
             Dim footer As String = "T" + C1List1.SelectedIndices.Count.ToString.PadLeft(7, "0")
             sw.WriteLine(footer)
             ' Closed before the file is shown or uploaded so both see the full content.
-            sw.Close()
+            End Using
             If dialogs.Confirm("Would you like to view the current WIC File...", "MSA") = True Then
                 Shell("notepad """ & Environment.GetFolderPath(Environment.SpecialFolder.Personal) & "\DraleVik Corp\MSA\" & file2save & """", AppWinStyle.NormalFocus)
             End If
@@ -288,7 +293,9 @@ Public Class ucWICMain
         On Error Resume Next
         With txtSerial
             .AppendText([text])
-            insertSerial()
+            If .Text.Trim.Length >= 10 Then
+                insertSerial()
+            End If
         End With
     End Sub
 End Class
