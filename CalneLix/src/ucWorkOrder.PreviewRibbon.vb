@@ -193,9 +193,9 @@ Partial Public Class ucWorkOrder
     Private Sub rbtnZoomTwelvePages_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtnZoomTwelvePages.Click
         C1PrintPreviewControl1.PreviewPane.Continuous = True
         C1PrintPreviewControl1.PreviewPane.PageLayout = C1.Win.C1Preview.PageLayoutEnum.Grid
-        ' Four columns in five rows.
+        ' Four columns in three rows.
         C1PrintPreviewControl1.PreviewPane.Cols = 4
-        C1PrintPreviewControl1.PreviewPane.Rows = 5
+        C1PrintPreviewControl1.PreviewPane.Rows = 3
 
         rbtnZoomOnePage.Pressed = False
         rbtnZoomTwoPages.Pressed = False
