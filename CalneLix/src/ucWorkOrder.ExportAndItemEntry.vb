@@ -112,22 +112,22 @@ Partial Public Class ucWorkOrder
     End Sub
 
     ''' <summary>
-    ''' This handler writes the same Excel format and .xls extension as rbtnExportXls.
+    ''' This handler writes the OpenXml Excel format with an .xlsx extension.
     ''' </summary>
     Private Sub rbtnExportXlsx_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtnExportXlsx.Click
         Dim sddfile As New SaveFileDialog
         Dim filename As String = Nothing
-        sddfile.Filter = "Excel Files |*.xls"
+        sddfile.Filter = "Excel Files |*.xlsx"
         sddfile.Title = "Save File"
         sddfile.ShowDialog()
         If Not sddfile.FileName = "" Then
             If sddfile.FileName.Contains(".") Then
                 filename = sddfile.FileName.ToString
             Else
-                filename = sddfile.FileName.ToString & ".xls"
+                filename = sddfile.FileName.ToString & ".xlsx"
             End If
 
-            C1Report1.RenderToFile(filename, C1.C1Report.FileFormatEnum.Excel)
+            C1Report1.RenderToFile(filename, C1.C1Report.FileFormatEnum.OpenXml)
             Dim Form As New frmError
             Form.Result = True
             Form.message = "Would you like to open the file?"
@@ -603,6 +603,7 @@ errhnadler:
 
                                 If Convert.ToBoolean(drtb("TypeFixed")) Then
                                     totaltax = Convert.ToDouble(drtb("Value"))
+                                    Tax1 = Format(totaltax, "#.00")
                                     taxrate.IsFixed1 = True
                                     taxrate.TaxRate1 = totaltax
                                 ElseIf Convert.ToBoolean(drtb("TypePercent")) Then
@@ -694,7 +695,7 @@ errhnadler:
             txtQty11.Text = Qty
             txtItemNumber.Focus()
         Catch ex As Exception
-
+            dialogs.ShowError(ex.Message, "Software Error")
         End Try
 
     End Sub
