@@ -11,7 +11,7 @@ Module utility
         Dim i As Short
         i = 1
         l2 = Len(s)
-        While i < l2
+        While i <= l2
             If Mid(s, i, 1) = vbTab Then
                 ' Example: "a" & Tab & "b" becomes "a    b" and l2 grows from 3 to 6. The inserted
                 ' spaces are scanned next, but they are not tabs.
