@@ -161,6 +161,19 @@ Public Class CardPaymentsTests
         Assert.Equal(32.5, CDbl(Card(id, "PurchaseAmount")))
     End Sub
 
+    ''' <summary>With no card processor set up, the Debit key still saves the sale as debit.</summary>
+    <Fact>
+    Public Sub ADebitSaleWithNoCardProcessorIsSavedAsDebit()
+        CalneLix.My.MySettings.Default.TenderSetting_Debit_UseTender = True
+        CalneLix.My.MySettings.Default.RegisterSetupUseMercuryPay = False
+        CalneLix.My.MySettings.Default.RegisterSetupUsePCCharge = False
+        Dim id As Integer
+        Using dialogs As New DialogCloser()
+            id = Sale(dialogs, Sub(t) t.cmdDebit.PerformClick(), "41")
+        End Using
+        Assert.Equal(12.5D, CDec(Invoice(id, "DebitCard")))
+    End Sub
+
     ''' <summary>With no PIN fed, the pin pad shows its keypad; the customer keys the PIN there and the debit sale goes through.</summary>
     <Fact>
     Public Sub ADebitSaleTakesThePinKeyedOnThePinPad()
