@@ -21,7 +21,7 @@ Partial Public Class ucCustomers
         '**** The following code handles where we want the file to be save to. **********************************
         '********************************************************************************************************
 
-        saveFileDialog1.Filter = "Excel Files |*.xls"
+        saveFileDialog1.Filter = "Excel Files |*.xlsx"
         saveFileDialog1.Title = "Save File"
 
         ' The dialog result is not read. A new dialog starts with an empty FileName, and
@@ -44,14 +44,14 @@ Partial Public Class ucCustomers
 
             Else
                 ' A name with no dot gets the format's extension. For example,
-                ' C:\Reports\customers becomes C:\Reports\customers.xls.
-                strFileName = saveFileDialog1.FileName.ToString + ".xls"
+                ' C:\Reports\customers becomes C:\Reports\customers.xlsx.
+                strFileName = saveFileDialog1.FileName.ToString + ".xlsx"
 
             End If
 
             '*** This renders the file contents into the file being created. ***********************************************************
 
-            C1Report1.RenderToFile(strFileName, C1.C1Report.FileFormatEnum.Excel)
+            C1Report1.RenderToFile(strFileName, C1.C1Report.FileFormatEnum.OpenXml)
 
             Dim f As New frmError
             ' Result is set to True before the form is shown, so the file is opened unless

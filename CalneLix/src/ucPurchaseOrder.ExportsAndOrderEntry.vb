@@ -84,16 +84,16 @@ Partial Public Class ucPurchaseOrder
     Private Sub rbtnExportXlsx_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbtnExportXlsx.Click
         Dim saveDialog As New SaveFileDialog()
         Dim saveFileName As String = Nothing
-        saveDialog.Filter = "Excel Files |*.xls"
+        saveDialog.Filter = "Excel Files |*.xlsx"
         saveDialog.Title = "Save File"
         saveDialog.ShowDialog()
         If saveDialog.FileName <> "" Then
             If saveDialog.FileName.Contains(".") Then
                 saveFileName = saveDialog.FileName.ToString()
             Else
-                saveFileName = saveDialog.FileName.ToString() & ".xls"
+                saveFileName = saveDialog.FileName.ToString() & ".xlsx"
             End If
-            C1Report1.RenderToFile(saveFileName, C1.C1Report.FileFormatEnum.Excel)
+            C1Report1.RenderToFile(saveFileName, C1.C1Report.FileFormatEnum.OpenXml)
             Dim frm As New frmError
             frm.Result = True
             frm.message = "Would you like to open the file?"

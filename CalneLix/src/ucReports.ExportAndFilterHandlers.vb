@@ -136,16 +136,16 @@ Partial Public Class ucReports
     Private Sub rbtnExportXlsx_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtnExportXlsx.Click
         Dim svFile As New SaveFileDialog
         Dim ReportResult As String = Nothing
-        svFile.Filter = "Excel Files |*.xls"
+        svFile.Filter = "Excel Files |*.xlsx"
         svFile.Title = "Save File"
         svFile.ShowDialog()
         If svFile.FileName <> "" Then
             If svFile.FileName.Contains(".") Then
                 ReportResult = svFile.FileName.ToString
             Else
-                ReportResult = svFile.FileName.ToString & ".xls"
+                ReportResult = svFile.FileName.ToString & ".xlsx"
             End If
-            C1Report1.RenderToFile(ReportResult, FileFormatEnum.Excel)
+            C1Report1.RenderToFile(ReportResult, FileFormatEnum.OpenXml)
             Dim frmOpen As New frmError
             With frmOpen
                 .Result = True

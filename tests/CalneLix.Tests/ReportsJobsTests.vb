@@ -220,6 +220,12 @@ Public Class ReportsJobsTests
         For Each export In {(uc.rbtnExportPdf, "day.pdf", "%PDF"), (uc.rbtnExportXlsx, "day.xlsx", gross), (uc.rbtnExportHtml, "day.html", "<html"), (uc.rbtnExportText, "day.txt", "Day Report")}
             Dim file = SaveAs(export.Item2)
             Click(export.Item1)
+            If file.EndsWith(".xlsx") Then
+                Using xlsx = IO.Compression.ZipFile.OpenRead(file), sheet As New IO.StreamReader(xlsx.GetEntry("xl/worksheets/sheet1.xml").Open())
+                    Assert.Contains(export.Item3, sheet.ReadToEnd())
+                End Using
+                Continue For
+            End If
             Assert.Contains(export.Item3, IO.File.ReadAllText(file))
         Next
         Assert.Equal({"Would you like to open the file?"}, dialogs.Shown.Distinct())
