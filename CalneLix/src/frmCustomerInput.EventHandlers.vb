@@ -400,14 +400,13 @@ Partial Public Class frmCustomerInput
         Try
 
 
-            ' Text that parses as Integer is taken as a UPC and waits for Enter, so "12345" lists
-            ' nothing while "cola" searches. A 12-digit UPC is above Integer.MaxValue
-            ' (2147483647), fails TryParse and is searched as text.
+            ' Text that parses as a whole number, a 12-digit UPC too, is taken as a UPC and waits
+            ' for Enter, so "12345" lists nothing while "cola" searches.
             If txtUPC_BuyDown.Text.Length > 1 Then
 
-                Dim i As Integer
+                Dim i As Long
 
-                If Not Integer.TryParse(txtUPC_BuyDown.Text.Trim, i) Then
+                If Not Long.TryParse(txtUPC_BuyDown.Text.Trim, i) Then
 
                     Dim dt As DataTable
 

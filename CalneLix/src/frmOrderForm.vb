@@ -40,10 +40,10 @@ Public Class frmOrderForm
     Private Sub txtItemDescription_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtItemDescription.TextChanged
         ' The search starts from two characters. The length is taken before trimming.
         If txtItemDescription.Text.Length > 1 Then
-            Dim v As Integer
-            ' Text that parses as a whole number, such as "123", starts no search here. Only text
-            ' like "ab" queries products.
-            Dim f As Boolean = Integer.TryParse(txtItemDescription.Text.Trim, v)
+            Dim v As Long
+            ' Text that parses as a whole number, such as "123" or a 12-digit UPC, starts no search
+            ' here. Only text like "ab" queries products.
+            Dim f As Boolean = Long.TryParse(txtItemDescription.Text.Trim, v)
             If f = False Then
                 Dim upcc As String = txtItemDescription.Text.Trim
                 Dim precdt As DataTable = tallebex.dbConnection.GetProducts(upcc)

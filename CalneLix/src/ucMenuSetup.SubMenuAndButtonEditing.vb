@@ -386,12 +386,11 @@ Partial Public Class ucMenuSetup
 
     Private Sub txtUPC_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtUPC.TextChanged
         Try
-            ' Searches only for two or more characters that don't parse as an Int32; "ABC"
-            ' searches, "12345" does not, and "12345678901" does because it is too large for
-            ' Int32.
+            ' Searches only for two or more characters that don't parse as a whole number; "ABC"
+            ' searches, while "12345" and a 12-digit UPC do not.
             If txtUPC.Text.Length > 1 Then
-                Dim intNum As Integer
-                If Int32.TryParse(Me.txtUPC.Text.Trim, intNum) = False Then
+                Dim intNum As Long
+                If Int64.TryParse(Me.txtUPC.Text.Trim, intNum) = False Then
                     Dim dtItems As DataTable = tallebex.dbConnection.GetProducts(Me.txtUPC.Text.Trim, "1")
 
                     ' With no match the grid keeps its previous rows and visibility.

@@ -107,10 +107,10 @@ Partial Public Class ucShelfLabels
     Private Sub txtUPC_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtUPC.TextChanged
         Try
             If txtUPC.Text.Length > 1 Then
-                Dim test As Integer
-                ' Only text that fits an Int32 is treated as a scanned number and skips the name
-                ' search. A 12-digit barcode is larger than Int32 and is searched by name.
-                If Int32.TryParse(txtUPC.Text.Trim, test) Then
+                Dim test As Long
+                ' Text that parses as a whole number, a 12-digit barcode too, is treated as a
+                ' scanned number and skips the name search.
+                If Int64.TryParse(txtUPC.Text.Trim, test) Then
                     Exit Sub
                 Else
                     Dim dt As DataTable = dbConnection.GetProducts(txtUPC.Text.Trim(), "1")

@@ -428,13 +428,12 @@ errhnadler:
 
     Private Sub txtItemNumber_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtItemNumber.TextChanged
         Try
-            ' A single character does not trigger a search. Text that parses as an Integer is
-            ' taken as a code and gets no name search. A code longer than Int32 allows, such as a
-            ' 12-digit UPC, fails the parse and is searched like a name.
+            ' A single character does not trigger a search. Text that parses as a whole number,
+            ' such as a 12-digit UPC, is taken as a code and gets no name search.
             If txtItemNumber.Text.Length > 1 Then
-                Dim num As Integer
+                Dim num As Long
 
-                If Not Integer.TryParse(txtItemNumber.Text.Trim, num) Then
+                If Not Long.TryParse(txtItemNumber.Text.Trim, num) Then
                     Dim dtb As DataTable = dbConnection.GetProducts(txtItemNumber.Text.Trim, "1")
                     If dtb.Rows.Count > 0 Then
                         ' Rows are removed down to one so that the header row stays in place.
