@@ -252,7 +252,9 @@ Partial Public Class ucSystemSetup
 
     Private Sub InputButton1_Click(sender As System.Object, e As System.EventArgs) Handles InputButton1.Click
         If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
-        ItemImage.Image = Image.FromFile(OpenFileDialog1.FileName)
+        Using loaded As Image = Image.FromFile(OpenFileDialog1.FileName)
+            ItemImage.Image = New Bitmap(loaded)
+        End Using
     End Sub
 
     ''' <summary>
