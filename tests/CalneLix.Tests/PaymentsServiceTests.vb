@@ -183,6 +183,27 @@ Public Class PaymentsServiceTests
     End Sub
 
     <Fact>
+    Public Sub AWorkOrderLineOfAFixedTaxDepartmentCarriesTheTax()
+        Dim tax As Integer = CInt(db.Scalar("INSERT INTO TaxInfo (TaxName, Value, TypePercent, TypeFixed) VALUES ('Bottle fee', 0.25, 0, 1); SELECT SCOPE_IDENTITY()"))
+        db.Scalar("INSERT INTO Department (Name, [Tax Rate1]) VALUES ('WO-FIXED', @t)", New SqlClient.SqlParameter("@t", tax.ToString))
+        db.Scalar("INSERT INTO Inventory (UPCCode, ItemDescription, DepartmentID, Price, Cost, Taxed, ManualPrice, UseMixandMatch, FoodStamp, Scale) VALUES ('WO-FIX', 'Bottled water', 'WO-FIXED', 1.5, 1, 1, 0, 0, 0, 0)")
+        Dim order As Integer = CInt(db.Scalar("INSERT INTO WorkOrder (OrderDate, CustomerID, ItemQty) VALUES (GETDATE(), '1', 0); SELECT SCOPE_IDENTITY()"))
+        Dim uc As New ucWorkOrder With {.mainform = New MainScreen}
+        Using frm As Form = Host(uc).FindForm()
+            uc.Shown()
+            For r As Integer = 0 To uc.C1TrueDBGrid1.RowCount - 1
+                If CStr(uc.C1TrueDBGrid1(r, "InvoiceId")) = order.ToString Then uc.C1TrueDBGrid1.Row = r
+            Next
+            uc.cmdedit.PerformClick()
+            uc.txtItemNumber.Text = "WO-FIX"
+            Key(uc, "txtItemNumber_KeyDown", uc.txtItemNumber, Keys.Enter)
+            uc.txtQty.Text = "1"
+            uc.GetType().GetMethod("cmdAddItem_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(uc, {uc, EventArgs.Empty})
+        End Using
+        Assert.Equal(0.25, CDbl(db.Scalar("SELECT Tax FROM WorkOrderDetails WHERE OrderID = @o AND ProductID = 'WO-FIX'", New SqlClient.SqlParameter("@o", order))))
+    End Sub
+
+    <Fact>
     Public Sub AServiceTicketIsOpenedAndItsDiagnosticSaved()
         Dim cust As Integer = CInt(db.Scalar("INSERT INTO Customers (CompanyName, Phone) VALUES ('Repair Tester', '555-0111'); SELECT SCOPE_IDENTITY()"))
         Dim code As Integer = CInt(db.Scalar("INSERT INTO ServiceDeptDiagCodes (Diagnostic) VALUES ('Fan replaced'); SELECT SCOPE_IDENTITY()"))
