@@ -295,15 +295,14 @@ Partial Public Class ucMenuSetup
 
         objButtonDetails = tallebex.dbConnection.GetSubMenu1ButtonDetails(subid, ButtonId1)
 
-        ' Rows(0) throws when the query returns no row. Nothing in this method catches that. A
-        ' null field comes back as DBNull rather than Nothing, so it passes this test and ToString
-        ' gives an empty title.
-        If Not objButtonDetails.Rows(0)("Description") Is Nothing Then
+        ' Rows(0) throws when the query returns no row. Nothing in this method catches that.
+        If Not Convert.IsDBNull(objButtonDetails.Rows(0)("Description")) Then
             strDescription = objButtonDetails.Rows(0)("Description").ToString()
             btnSample.TitleText = strDescription
             btnSample.TitleTextAlignment = System.Drawing.ContentAlignment.MiddleCenter
             txtDescription.Text = objButtonDetails.Rows(0)("Description").ToString()
         Else
+            txtDescription.Text = String.Empty
             btnSample.Text = objButtonDetails.Rows(0)("ButtonId").ToString()
         End If
 

@@ -519,6 +519,7 @@ Partial Public Class ucPurchaseOrder
                             If sqlTax.Read() Then
                                 If Convert.ToBoolean(sqlTax.Item("TypeFixed")) Then
                                     TotalTax = Convert.ToDouble(sqlTax.Item("Value"))
+                                    Newtax = Format(TotalTax, "#.00")
                                     TaxClass.IsFixed1 = True
                                     TaxClass.TaxRate1 = TotalTax
                                 ElseIf Convert.ToBoolean(sqlTax.Item("TypePercent")) Then

@@ -390,7 +390,7 @@ Partial Public Class ucReports
                 ' Any other separator the culture uses stays in the name. False overwrites an
                 ' earlier file for the same range. StreamWriter throws if the MSA folder does not
                 ' exist.
-                Dim objSw As StreamWriter = New StreamWriter(Environment.GetFolderPath(Environment.SpecialFolder.Personal) & "\DraleVik Corp\MSA\" & Me.C1DateEdit1.Text.ToString.Replace("/", "") & "TO" & Me.C1DateEdit2.Text.ToString.Replace("/", "") & ".txt", False)
+                Using objSw As StreamWriter = New StreamWriter(Environment.GetFolderPath(Environment.SpecialFolder.Personal) & "\DraleVik Corp\MSA\" & Me.C1DateEdit1.Text.ToString.Replace("/", "") & "TO" & Me.C1DateEdit2.Text.ToString.Replace("/", "") & ".txt", False)
                 ' File layout: one MVWIX header line, one H line with the vendor ID, one D line
                 ' per serial, then a T trailer with the serial count.
                 objSw.WriteLine("MVWIX")
@@ -412,7 +412,7 @@ Partial Public Class ucReports
                 DeviceInEachInvoiceInsaid = "T" & SerialsAll.Rows.Count.ToString.PadLeft(7, "0"c)
                 objSw.WriteLine(DeviceInEachInvoiceInsaid)
                 ' The file must be closed before notepad or the upload form opens it.
-                objSw.Close()
+                End Using
 
 
                 If MessageBox.Show("Would you like to view the current WIC File...", "MSA", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then

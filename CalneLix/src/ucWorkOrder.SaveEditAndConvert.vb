@@ -121,6 +121,7 @@
                     If reader.Read Then
                         If Convert.ToBoolean(reader.Item("TypeFixed")) = True Then
                             TaxRate = Convert.ToDouble(reader.Item("Value"))
+                            TaxAmount = CType(Format(TaxRate, "#.00"), Double)
                             SelectedDepartment.IsFixed1 = True
                             SelectedDepartment.TaxRate1 = TaxRate
                         ElseIf Convert.ToBoolean(reader.Item("TypePercent")) = True Then

@@ -367,8 +367,8 @@ Partial Public Class FrmInvoiceTouch
             tile.TileStyle.BackColor2 = tile.TileStyle.BackColor
         End If
         If row.Table.Columns.Contains("Image") AndAlso Not IsDBNull(row("Image")) Then
-            Using ms As New System.IO.MemoryStream(CType(row("Image"), Byte()))
-                tile.TileStyle.BackgroundImage = New Bitmap(ms)
+            Using ms As New System.IO.MemoryStream(CType(row("Image"), Byte())), src As New Bitmap(ms)
+                tile.TileStyle.BackgroundImage = New Bitmap(src)
             End Using
             tile.TileStyle.BackgroundImagePosition = eStyleBackgroundImage.Center
         End If
