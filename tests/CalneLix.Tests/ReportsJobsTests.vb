@@ -345,4 +345,19 @@ Public Class ReportsJobsTests
         Assert.Contains("144.75", text)
         Assert.Empty(dialogs.Shown)
     End Sub
+    <Fact>
+    Public Sub TheReconciliationTakesTheChangeGivenBackOffTheCashTaken()
+        ' The last reconciliation ended ten days ago; then a 15.00 sale was paid with 20.00, 5.00 given back.
+        Dim ended = Date.Today.AddDays(-10).AddHours(3)
+        db.Scalar("INSERT INTO Bank_Recon (ReconDate, StartingCash, EndingCash, ReconStartDateTime, ReconEndDateTime) VALUES (@d, 0, 0, @d, @e)", New SqlParameter("@d", ended.Date), New SqlParameter("@e", ended))
+        db.Scalar("INSERT INTO Invoices (UserID, OrderDate, OrderSubTotal, OrderTax, OrderTotal, Cash, Change, Discount, ReturnAmount, Type, OnHold) VALUES (1, @o, 15, 0, 15, 20, 5, 0, 0, 'Sale', 0)", New SqlParameter("@o", ended.AddMinutes(1)))
+        Dim uc = Host(New ucBank With {.mainform = New MainScreen()})
+        uc.TabPageManual.Show()
+        uc.DateTimePicker1.Value = ended.AddMinutes(10)
+        uc.DateTimePicker2.Value = ended.AddMinutes(10)
+        Click(uc.C1Button1)
+        Dim ending = CDec(db.Scalar("SELECT EndingCash FROM Bank_Recon WHERE ID = (SELECT MAX(ID) FROM Bank_Recon)"))
+        db.Scalar("DELETE FROM Bank_Recon; DELETE FROM Invoices WHERE OrderDate = @o", New SqlParameter("@o", ended.AddMinutes(1)))
+        Assert.Equal(15D, ending)
+    End Sub
 End Class
