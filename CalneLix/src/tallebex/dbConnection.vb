@@ -179,7 +179,7 @@ Namespace tallebex
                             RV.UsePromo = 1
                         End If
                     End If
-                    If reader("taxed") IsNot Nothing Then
+                    If Not Convert.IsDBNull(reader("taxed")) Then
                         If Convert.ToBoolean(reader("taxed")) Then
                             RV.Taxed = True
                         End If
