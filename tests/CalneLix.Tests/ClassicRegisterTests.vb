@@ -115,6 +115,21 @@ Public Class ClassicRegisterTests
     End Sub
 
     <Fact>
+    Public Sub APaidOutTakenByCheckIsSavedWithItsAmount()
+        Dim f = OpenRegister()
+        Answer(Of frmFinancialOperation)(Function(o)
+                                             o.cmdPaidOut.PerformClick()
+                                             For Each key As Button In {o.btn4, o.btn3, o.btn2, o.btn1, o.cmdCheck}
+                                                 key.PerformClick()
+                                             Next
+                                             Return True
+                                         End Function)
+        Handler(f, "cmdFinancials_ItemClick")
+        f.Close()
+        Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM Invoices WHERE Type = 'Financial' AND PaidOut = 43.21")))
+    End Sub
+
+    <Fact>
     Public Sub AReturnRungAfterPickingAReasonIsSavedNegativeWithItsCode()
         CalneLix.My.MySettings.Default.UseReasonCodes = True
         Dim f = OpenRegister()
