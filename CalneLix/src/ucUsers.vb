@@ -53,10 +53,10 @@ Public Class ucUsers
             If selectedbutton = "NavUpdate" Then
 
                 If chkUpdatePassword.Checked Then
-                    If txtPassword.Text.Length > 12 And chkUpdatePassword.Checked Then
+                    If txtPassword.Text.Trim().Length > 12 And chkUpdatePassword.Checked Then
                         dialogs.ShowError("Password is to long. 12 AlphaNumeric Maximum", "Invalid Password")
                         Exit Sub
-                    ElseIf txtPassword.Text.Length < 7 And chkUpdatePassword.Checked Then
+                    ElseIf txtPassword.Text.Trim().Length < 7 And chkUpdatePassword.Checked Then
                         dialogs.ShowError("Password is to short. 7 AlphaNumeric minimum", "Invalid Password")
                         Exit Sub
                     End If
