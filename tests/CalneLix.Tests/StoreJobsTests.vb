@@ -47,6 +47,21 @@ Public Class StoreJobsTests
     End Sub
 
     <Fact>
+    Public Sub ACustomerTwoMonthsShortOfTheAgeIsRecordedAtTheYearsCompleted()
+        Using closer As New DialogCloser()
+            Dim va As New frmVerifyage
+            va.AgeToVerify = 21
+            va.Show()
+            va.txtDate.Text = Today.AddYears(-21).AddMonths(2).ToString("MMddyyyy")
+            va.cmdVerify.PerformClick()
+            Assert.False(va.AgeVerified)
+            Assert.Equal("20", va.CustomerAge)
+            Assert.Equal("Under Age 20", String.Join(";", closer.Shown))
+            va.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ALayawayAuditRemovesAnItemLowersTheBalanceAndReturnsTheStock()
         db.Scalar("INSERT INTO Inventory (UPCCode, ItemDescription, OnHand) VALUES ('LW9141', 'Layaway item', 3)")
         db.Scalar("INSERT INTO Layaway (InvoiceID, OrderTotal, RemainingAmount, Paid) VALUES (9141, 60, 50, 0)")
