@@ -98,8 +98,8 @@ Public Class ucCashierMonitoring
                 ' Totals for the next order.
                 If tta <> 0 Then
                     C1DockingChangeA.Show()
-                    txtTendered.Text = Format(tta, "#.00")
-                    txtChange.Text = Format(cha, "#.00")
+                    txtTendered.Text = Format(tta, "0.00")
+                    txtChange.Text = Format(cha, "0.00")
                 Else
                     C1DockingTotalA.Show()
                 End If
@@ -233,8 +233,8 @@ Public Class ucCashierMonitoring
 
                 If tta <> 0 Then
                     C1DockingChangeB.Show()
-                    txtTenderedb.Text = Format(tta, "#.00")
-                    txtChangeB.Text = Format(cha, "#.00")
+                    txtTenderedb.Text = Format(tta, "0.00")
+                    txtChangeB.Text = Format(cha, "0.00")
 
                 Else
                     C1DockingTotalB.Show()

@@ -477,8 +477,8 @@ Partial Public Class frmTender
                 End If
             Next
 
-            ' "#.00" shows a zero total as ".00". CDbl in RemainingAmount still reads that as 0.
-            txtTenderedAmount.Text = Format(PayCash + PayCredit + PayCheck + PayDebit + PayGiftCert + PayEBTCash + PayEBTFood + PayHA, "#.00")
+            ' "0.00" shows a zero total as "0.00", which CDbl in RemainingAmount reads as 0.
+            txtTenderedAmount.Text = Format(PayCash + PayCredit + PayCheck + PayDebit + PayGiftCert + PayEBTCash + PayEBTFood + PayHA, "0.00")
             ' The public Tender_ fields are overwritten with fresh sums on every call.
             Tender_Cash = PayCash
             Tender_Check = PayCheck
