@@ -164,21 +164,11 @@ Public Class PaymentsServiceTests
     Public Sub AWorkOrderLineIsEditedToANewQuantity()
         db.Scalar("INSERT INTO Inventory (UPCCode, ItemDescription, DepartmentID, Price, Cost, Taxed, ManualPrice, UseMixandMatch, FoodStamp, Scale) VALUES ('WO-EDIT', 'Bench part', 'General', 2.5, 1, 0, 0, 0, 0, 0)")
         Dim order As Integer = CInt(db.Scalar("INSERT INTO WorkOrder (OrderDate, CustomerID, ItemQty) VALUES (GETDATE(), '1', 0); SELECT SCOPE_IDENTITY()"))
-        Dim uc As New ucWorkOrder With {.mainform = New MainScreen}
-        Using frm As Form = Host(uc).FindForm()
-            uc.Shown()
-            For r As Integer = 0 To uc.C1TrueDBGrid1.RowCount - 1
-                If CStr(uc.C1TrueDBGrid1(r, "InvoiceId")) = order.ToString Then uc.C1TrueDBGrid1.Row = r
-            Next
-            uc.cmdedit.PerformClick()
-            uc.txtItemNumber.Text = "WO-EDIT"
-            Key(uc, "txtItemNumber_KeyDown", uc.txtItemNumber, Keys.Enter)
-            uc.txtQty.Text = "2"
-            uc.GetType().GetMethod("cmdAddItem_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(uc, {uc, EventArgs.Empty})
-            Click(uc.cmdEditItem)
-            uc.txtQtyE.Text = "3"
-            uc.GetType().GetMethod("cmsaveAppointment_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(uc, {uc, EventArgs.Empty})
-        End Using
+        AddToWorkOrder(order, "WO-EDIT", "2", Sub(uc)
+                                                  Click(uc.cmdEditItem)
+                                                  uc.txtQtyE.Text = "3"
+                                                  uc.GetType().GetMethod("cmsaveAppointment_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(uc, {uc, EventArgs.Empty})
+                                              End Sub)
         Assert.Equal(3.0, CDbl(db.Scalar("SELECT Qty FROM WorkOrderDetails WHERE OrderID = @o AND ProductID = 'WO-EDIT'", New SqlClient.SqlParameter("@o", order))))
     End Sub
 
@@ -188,6 +178,12 @@ Public Class PaymentsServiceTests
         db.Scalar("INSERT INTO Department (Name, [Tax Rate1]) VALUES ('WO-FIXED', @t)", New SqlClient.SqlParameter("@t", tax.ToString))
         db.Scalar("INSERT INTO Inventory (UPCCode, ItemDescription, DepartmentID, Price, Cost, Taxed, ManualPrice, UseMixandMatch, FoodStamp, Scale) VALUES ('WO-FIX', 'Bottled water', 'WO-FIXED', 1.5, 1, 1, 0, 0, 0, 0)")
         Dim order As Integer = CInt(db.Scalar("INSERT INTO WorkOrder (OrderDate, CustomerID, ItemQty) VALUES (GETDATE(), '1', 0); SELECT SCOPE_IDENTITY()"))
+        AddToWorkOrder(order, "WO-FIX", "1")
+        Assert.Equal(0.25, CDbl(db.Scalar("SELECT Tax FROM WorkOrderDetails WHERE OrderID = @o AND ProductID = 'WO-FIX'", New SqlClient.SqlParameter("@o", order))))
+    End Sub
+
+    ''' <summary>Opens the work order with Edit and adds the item by its code and quantity, as Enter and Add do on the screen; <paramref name="more"/> then goes on while the screen is open.</summary>
+    Private Sub AddToWorkOrder(order As Integer, upc As String, qty As String, Optional more As Action(Of ucWorkOrder) = Nothing)
         Dim uc As New ucWorkOrder With {.mainform = New MainScreen}
         Using frm As Form = Host(uc).FindForm()
             uc.Shown()
@@ -195,12 +191,12 @@ Public Class PaymentsServiceTests
                 If CStr(uc.C1TrueDBGrid1(r, "InvoiceId")) = order.ToString Then uc.C1TrueDBGrid1.Row = r
             Next
             uc.cmdedit.PerformClick()
-            uc.txtItemNumber.Text = "WO-FIX"
+            uc.txtItemNumber.Text = upc
             Key(uc, "txtItemNumber_KeyDown", uc.txtItemNumber, Keys.Enter)
-            uc.txtQty.Text = "1"
+            uc.txtQty.Text = qty
             uc.GetType().GetMethod("cmdAddItem_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(uc, {uc, EventArgs.Empty})
+            more?.Invoke(uc)
         End Using
-        Assert.Equal(0.25, CDbl(db.Scalar("SELECT Tax FROM WorkOrderDetails WHERE OrderID = @o AND ProductID = 'WO-FIX'", New SqlClient.SqlParameter("@o", order))))
     End Sub
 
     <Fact>
