@@ -412,7 +412,9 @@ Partial Public Class Updater
         strError = String.Empty
 
         Try
-
+            Dim b As New SqlConnectionStringBuilder(My.Settings.POSConnectionString)
+            b.InitialCatalog = "master"
+            ConStr = b.ConnectionString
         Catch ex As Exception
             ErrorMessage(ex.Message & "- Error source ManualDBAttach 1515")
         End Try
