@@ -288,12 +288,14 @@ Public Class ucDandH_Main
         If ds.Tables.Count > 0 Then
             Dim i As Integer
             Dim ItemID As String = ""
-            For i = 0 To ds.Tables("ITEM").Rows.Count
+            For i = 0 To ds.Tables("ITEM").Rows.Count - 1
                 If ds.Tables("ITEM").Rows(i)("PARTNUM").ToString.ToLower.Trim.Equals(ItemNumber.ToLower.Trim) Then
                     ItemID = ds.Tables("ITEM").Rows(i)("ITEM_Id").ToString
                     Exit For
                 End If
             Next
+            ' A part the reply doesn't list has no branch.
+            If ItemID = "" Then Return String.Empty
             Dim dView As DataView = ds.Tables("BRANCHQTY").DefaultView
             Dim Filter As Object = "ITEM_Id = " & ItemID
             dView.RowFilter = Filter
