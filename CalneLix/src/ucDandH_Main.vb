@@ -305,25 +305,25 @@ Public Class ucDandH_Main
             If dView.Count > 0 Then
                 dView.RowFilter = Filter & " AND BRANCH = 'California'"
                 If dView.Count > 0 Then
-                    If dView(0)("QTY") >= QTY Then
+                    If CDbl(dView(0)("QTY")) >= CDbl(QTY) Then
                         Return "California"
                     End If
                 End If
                 dView.RowFilter = Filter & " AND BRANCH = 'Chicago'"
                 If dView.Count > 0 Then
-                    If dView(0)("QTY") >= QTY Then
+                    If CDbl(dView(0)("QTY")) >= CDbl(QTY) Then
                         Return "Chicago"
                     End If
                 End If
                 dView.RowFilter = Filter & " AND BRANCH = 'Atlanta'"
                 If dView.Count > 0 Then
-                    If dView(0)("QTY") >= QTY Then
+                    If CDbl(dView(0)("QTY")) >= CDbl(QTY) Then
                         Return "Atlanta"
                     End If
                 End If
                 dView.RowFilter = Filter & " AND BRANCH = 'Harrisburg'"
                 If dView.Count > 0 Then
-                    If dView(0)("QTY") >= QTY Then
+                    If CDbl(dView(0)("QTY")) >= CDbl(QTY) Then
                         Return "Harrisburg"
                     End If
                 End If
