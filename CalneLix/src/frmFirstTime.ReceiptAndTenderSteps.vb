@@ -146,8 +146,8 @@ Partial Public Class frmFirstTime
         Next
     End Function
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
-        ' DoWork runs on the worker's thread, not the UI thread.
-        PopulateListControlWithPrinters()
+        ' DoWork runs on the worker's thread, so the boxes are filled on the form's thread.
+        Me.Invoke(New MethodInvoker(AddressOf PopulateListControlWithPrinters))
     End Sub
     Private Sub MetroButton7_Click(sender As Object, e As EventArgs) Handles MetroButton7.Click
 
