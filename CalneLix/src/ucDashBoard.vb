@@ -64,7 +64,7 @@ Public Class ucDashBoard
     End Sub
 
     Private Sub Chkyr2_CheckedChanged(sender As Object, e As System.EventArgs) Handles Chkyr2.CheckedChanged
-        Me.BackgroundWorker1.RunWorkerAsync()
+        If Not Me.BackgroundWorker1.IsBusy Then Me.BackgroundWorker1.RunWorkerAsync()
     End Sub
     Private Sub Chkyr3_CheckedChanged(sender As Object, e As System.EventArgs) Handles Chkyr3.CheckedChanged
 
@@ -87,8 +87,8 @@ Public Class ucDashBoard
             imin = lblYr1.Text
             imax = lblYr3.Text
             ' The range from the first to the third year takes in the middle year, so its toggle
-            ' is turned on to match.
-            Chkyr2.Checked = True
+            ' is turned on to match, on the screen's thread; the load it asks for is this one.
+            Me.Invoke(New MethodInvoker(Sub() Chkyr2.Checked = True))
         End If
         If Chkyr2.Checked = True And Chkyr3.Checked = True And Chkyr1.Checked = False Then
             imin = lblYr2.Text
@@ -106,7 +106,7 @@ Public Class ucDashBoard
             imax = lblYr3.Text
         End If
 
-        InitPivotGrid(imin, imax)
+        Me.Invoke(New MethodInvoker(Sub() InitPivotGrid(imin, imax)))
 
     End Sub
 

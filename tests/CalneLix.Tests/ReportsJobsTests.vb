@@ -182,6 +182,22 @@ Public Class ReportsJobsTests
     End Sub
 
     <Fact>
+    Public Sub TheDashboardOfTheFirstAndThirdYearsTurnsOnTheSecondAndShowsTheFirstYearsSales()
+        db.Scalar("INSERT INTO Inventory (UPCCode, ItemDescription, Price, OnHand, DepartmentID) VALUES ('DASH1', 'Lamp oil', 4, 10, 'Hardware')")
+        Dim invoice = db.Scalar("INSERT INTO Invoices (UserID, OrderDate, OrderTotal, Cash, Type, OnHold) VALUES (1, @d, 8, 8, 'Sale', 0); SELECT SCOPE_IDENTITY()", New SqlParameter("@d", New Date(Date.Today.Year - 2, 6, 1)))
+        db.Scalar("INSERT INTO InvoiceDetails (OrderID, ProductID, Qty, UnitPrice) VALUES (@i, 'DASH1', 2, 4)", New SqlParameter("@i", invoice))
+        Dim uc = Host(New ucDashBoard With {.mainform = New MainScreen()})
+        uc.Shown()
+        WaitFor(uc)
+        ' The third year is on when the panel opens; the first is turned on with it.
+        uc.Chkyr1.Checked = True
+        WaitFor(uc)
+        Assert.True(uc.Chkyr2.Checked)
+        Dim pivot = CType(uc.Controls.Find("pivotGridControl", True)(0), DevExpress.XtraPivotGrid.PivotGridControl)
+        Assert.Contains(CType(pivot.DataSource, DataTable).Rows.Cast(Of DataRow)(), Function(r) CDate(r("OrderDate")).Year = Date.Today.Year - 2)
+    End Sub
+
+    <Fact>
     Public Sub ThePayPeriodRollsOverOnTheTimeClockServerOnceItsEndHasPassed()
         CalneLix.My.MySettings.Default.TimeClockServer = True
         CalneLix.My.MySettings.Default.TimeClockEndDate = Date.Today.AddDays(-2)
