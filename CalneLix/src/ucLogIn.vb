@@ -186,7 +186,8 @@ Public Class ucLogIn
             item.Elements.Add(tile1)
         Next
         g1.Text = "Last Users to login"
-        TileControl1.Groups.Add(g1)
+        ' The tiles are built on the worker's thread and handed to the screen's thread to show.
+        Me.Invoke(New MethodInvoker(Sub() TileControl1.Groups.Add(g1)))
 
         Dim g2 As New DevExpress.XtraEditors.TileGroup()
         dt = tallebex.dbConnection.GetAllUsersLogin
@@ -216,7 +217,7 @@ Public Class ucLogIn
 
         g2.Text = "All Users"
 
-        TileControl1.Groups.Add(g2)
+        Me.Invoke(New MethodInvoker(Sub() TileControl1.Groups.Add(g2)))
 
         Dim g3 As New DevExpress.XtraEditors.TileGroup()
 
@@ -251,6 +252,7 @@ Public Class ucLogIn
         g3.Text = "Settings"
         g3.Items.Add(itm3)
 
+        Me.Invoke(New MethodInvoker(Sub()
         TileControl1.Groups.Add(g3)
         Application.DoEvents()
 
@@ -260,6 +262,7 @@ Public Class ucLogIn
         Me.Refresh()
         Me.Refresh()
         Me.Refresh()
+                                    End Sub))
     End Sub
     Private Sub TimerSignInForm_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerSignInForm.Tick
         PanelSignIn.BringToFront()
