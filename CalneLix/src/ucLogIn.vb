@@ -88,6 +88,8 @@ Public Class ucLogIn
 
     Public Sub shown()
         Try
+            ' The worker hands its tiles to this screen's thread, so the screen needs its handle first.
+            If Not IsHandleCreated Then CreateHandle()
             BackgroundWorker1.RunWorkerAsync()
             If My.Settings.HideTaskBar = True Then
                 TaskBarHwnd = FindWindow("Shell_traywnd", "")

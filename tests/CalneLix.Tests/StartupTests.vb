@@ -45,6 +45,20 @@ Public Class StartupTests
         Assert.Equal(before + 1, CInt(db.Scalar("SELECT COUNT(*) FROM Audit WHERE Description = 'Logged In Failed'")))
     End Sub
 
+    ''' <summary>The sign-in of each sale (ucServiceDept) starts the panel's worker before its form is shown; the user tiles still come.</summary>
+    <Fact>
+    Public Sub TheSignInPanelStartedBeforeItsFormIsShownStillGetsItsUserTiles()
+        Using frm As New Form
+            Dim login As New ucLogIn With {.ReturnToMain = False}
+            frm.Controls.Add(login)
+            login.shown()
+            Threading.Thread.Sleep(2000)
+            frm.Show()
+            WaitWhile(Function() login.TileControl1.Groups.Count < 3)
+            Assert.Equal(3, login.TileControl1.Groups.Count)
+        End Using
+    End Sub
+
     ''' <summary>
     ''' After sign-in the focus is back on the dashboard, so F1 reaches it there (its KeyPreview) and
     ''' opens the register.
