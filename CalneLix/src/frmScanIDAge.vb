@@ -25,8 +25,10 @@ Public Class frmScanIDAge
             CustomerDOB = DayString & "/" & MonthString & "/" & YearString
             Me.Close()
         Catch ex As Exception
-            ' On failure the form stays open and CustomerDOB is unchanged.
+            ' On failure the form stays open and CustomerDOB is unchanged; the box is emptied so the
+            ' next swipe is read alone.
             dialogs.ShowError(ex.Message, "Software Error")
+            txtID.Text = String.Empty
             Exit Sub
         End Try
     End Sub

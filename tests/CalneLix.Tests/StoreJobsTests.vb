@@ -62,6 +62,35 @@ Public Class StoreJobsTests
     End Sub
 
     <Fact>
+    Public Sub ALicenceSwipedAgainAfterAShortSwipeIsReadFromTheNewSwipe()
+        Using closer As New DialogCloser()
+            Dim va As New frmVerifyage
+            va.AgeToVerify = 21
+            va.Show()
+            Dim tick As Reflection.MethodInfo = GetType(frmScanIDAge).GetMethod("Timer1_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Dim swiped As Boolean = False
+            ' A swipe cut short is refused; the card is swiped again, born in 1987.
+            closer.OnOpen(Of frmScanIDAge)(Function(f)
+                                               If Not swiped Then
+                                                   swiped = True
+                                                   f.BeginInvoke(New Action(Sub()
+                                                                                f.txtID.AppendText("%CATESTER^PAT?;6360100462172082009=2101")
+                                                                                tick.Invoke(f, New Object() {f, EventArgs.Empty})
+                                                                                f.txtID.AppendText("%CATESTER^PAT?;6360100462172082009=210119870908?")
+                                                                                tick.Invoke(f, New Object() {f, EventArgs.Empty})
+                                                                            End Sub))
+                                               End If
+                                               Return False
+                                           End Function)
+            va.cmdScanID.PerformClick()
+            Assert.Equal(1, closer.Shown.Count)
+            Assert.True(va.AgeVerified)
+            Assert.True(CInt(va.CustomerAge) >= 38)
+            va.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ALayawayAuditRemovesAnItemLowersTheBalanceAndReturnsTheStock()
         db.Scalar("INSERT INTO Inventory (UPCCode, ItemDescription, OnHand) VALUES ('LW9141', 'Layaway item', 3)")
         db.Scalar("INSERT INTO Layaway (InvoiceID, OrderTotal, RemainingAmount, Paid) VALUES (9141, 60, 50, 0)")
