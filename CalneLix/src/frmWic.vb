@@ -31,8 +31,8 @@ Partial Public Class frmWic
             TimerOPOS.Start()
 
             ' A timeout ends insertion, starts removal and leaves the Sub. Any other
-            ' PosControlException retries BeginInsertion at once, with no limit. Success falls
-            ' through to EndInsertion.
+            ' PosControlException is shown and leaves the Sub. Success falls through to
+            ' EndInsertion.
             Do While True
                 Try
                     m_Micr.BeginInsertion(8000)
@@ -48,7 +48,8 @@ Partial Public Class frmWic
                         ' This exit happens whether or not the removal call succeeded.
                         Exit Sub
                     Else
-                        Continue Do
+                        dialogs.ShowError(ex.Message, "Software Error")
+                        Exit Sub
                     End If
                 End Try
                 Exit Do

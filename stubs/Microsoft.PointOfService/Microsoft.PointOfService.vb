@@ -15,6 +15,7 @@ Namespace Microsoft.PointOfService
 
     Public Enum ErrorCode
         Timeout
+        Disabled
     End Enum
 
     Public Class PosControlException
@@ -89,10 +90,10 @@ Namespace Microsoft.PointOfService
         End Sub
     End Class
 
-    ' A check reader. A run feeds it the MICR line of the check the cashier would insert (Check):
-    ' with none each wait for a check times out; an inserted check is read once insertion ends and
-    ' handed on in a DataEvent, its account number the on-us field (after the last transit mark T,
-    ' before the on-us mark O).
+    ' A check reader; one not enabled refuses to wait for a check. A run feeds it the MICR line of
+    ' the check the cashier would insert (Check): with none each wait for a check times out; an
+    ' inserted check is read once insertion ends and handed on in a DataEvent, its account number
+    ' the on-us field (after the last transit mark T, before the on-us mark O).
     Public Class Micr
         Inherits PosCommon
 
@@ -104,6 +105,7 @@ Namespace Microsoft.PointOfService
         Public ReadOnly Property AccountNumber As String = ""
 
         Public Sub BeginInsertion(ByVal timeout As Integer)
+            If Not DeviceEnabled Then Throw New PosControlException("The device is not enabled.", ErrorCode.Disabled)
             If Check = "" Then Throw New PosControlException("No check was inserted.", ErrorCode.Timeout)
             _inserted = Check
         End Sub

@@ -171,6 +171,28 @@ Public Class DealsWicAndGiftCardTests
     End Sub
 
     <Fact>
+    Public Sub StartWithTheMICRNotClaimedShowsItsErrorOnce()
+        Dim names As String() = {"UseOPOS", "OPOSEpson"}
+        Dim saved As Object() = names.Select(Function(n) CalneLix.My.MySettings.Default(n)).ToArray()
+        For Each n As String In names
+            CalneLix.My.MySettings.Default(n) = True
+        Next
+        Try
+            Using dialogs As New DialogCloser(), f As New frmWic
+                f.Show()
+                ' The MICR released, as when its claim fails while the form loads.
+                CType(GetType(frmWic).GetField("m_Micr", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), Microsoft.PointOfService.Micr).Release()
+                f.cmdStart.PerformClick()
+                Assert.Equal("The device is not enabled.", String.Join(";", dialogs.Shown))
+            End Using
+        Finally
+            For i As Integer = 0 To names.Length - 1
+                CalneLix.My.MySettings.Default(names(i)) = saved(i)
+            Next
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub WICPriceGroupsAreImportedFromAFileAndSaved()
         Dim csv As String = IO.Path.GetTempFileName()
         IO.File.WriteAllText(csv, "PeerGroup,FoodItemNbr,CurMARDate,CurMAR,FutMARDate,FutMAR" & vbCrLf & "B,4201,01/15/2026,3.25,02/01/2026,3.50" & vbCrLf)
