@@ -19,10 +19,11 @@ Public Class frmScanIDAge
             SwipedData = IDString.Substring(IDString.IndexOf("=") + 1, 12)
             IDNo = SwipedData.Substring(2)
             YearString = IDNo.Substring(2, 4)
-            MonthString = IDNo.Substring(8, 2)
-            DayString = IDNo.Substring(0, 2)
-            ' In IDNo, day is 0-1, year 2-5, month 8-9: "0119850003" gives "01/03/1985".
-            CustomerDOB = DayString & "/" & MonthString & "/" & YearString
+            MonthString = IDNo.Substring(6, 2)
+            DayString = IDNo.Substring(8, 2)
+            ' IDNo is the expiry month, then the birth date as CCYYMMDD: "0119870908" gives
+            ' "09/08/1987".
+            CustomerDOB = MonthString & "/" & DayString & "/" & YearString
             Me.Close()
         Catch ex As Exception
             ' On failure the form stays open and CustomerDOB is unchanged; the box is emptied so the

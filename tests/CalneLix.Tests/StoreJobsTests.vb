@@ -91,6 +91,26 @@ Public Class StoreJobsTests
     End Sub
 
     <Fact>
+    Public Sub ASwipedLicenceIsReadByItsBirthDateNotItsExpiryMonth()
+        Using closer As New DialogCloser()
+            Dim va As New frmVerifyage
+            va.AgeToVerify = 21
+            va.Show()
+            ' Born 31 January 1987; the licence expires in February 2028.
+            closer.OnOpen(Of frmScanIDAge)(Function(f)
+                                               f.txtID.Text = "%CATESTER^PAT?;6360100462172082009=280219870131?"
+                                               GetType(frmScanIDAge).GetMethod("Timer1_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, New Object() {f, EventArgs.Empty})
+                                               Return False
+                                           End Function)
+            va.cmdScanID.PerformClick()
+            Assert.Equal("", String.Join(";", closer.Shown))
+            Assert.True(va.AgeVerified)
+            Assert.True(CInt(va.CustomerAge) >= 39)
+            va.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ALayawayAuditRemovesAnItemLowersTheBalanceAndReturnsTheStock()
         db.Scalar("INSERT INTO Inventory (UPCCode, ItemDescription, OnHand) VALUES ('LW9141', 'Layaway item', 3)")
         db.Scalar("INSERT INTO Layaway (InvoiceID, OrderTotal, RemainingAmount, Paid) VALUES (9141, 60, 50, 0)")
