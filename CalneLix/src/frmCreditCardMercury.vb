@@ -433,13 +433,13 @@ locateproblem:
                 End If
 
                 REM Set payment type for BELOW
-                If (t.track2.ToString.StartsWith("4")) Then
+                If (t.account.ToString.StartsWith("4")) Then
                     str3 = "VISA"
-                ElseIf (t.track2.ToString.StartsWith("5")) Then
+                ElseIf (t.account.ToString.StartsWith("5")) Then
                     str3 = "MC"
-                ElseIf (t.track2.ToString.StartsWith("6")) Then
+                ElseIf (t.account.ToString.StartsWith("6")) Then
                     str3 = "DISCOVERY"
-                ElseIf t.track2.ToString.StartsWith("3") Then
+                ElseIf t.account.ToString.StartsWith("3") Then
                     str3 = "AMEX"
                 End If
 

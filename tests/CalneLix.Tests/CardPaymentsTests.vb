@@ -267,6 +267,20 @@ Public Class CardPaymentsTests
     End Sub
 
     <Fact>
+    Public Sub AKeyedSaleIsSavedWithTheCardBrandOfTheNumberTyped()
+        Using dialogs As New DialogCloser()
+            OnCardScreen(Of frmCreditCardMercury)(dialogs, Sub(m)
+                                      m.cmdManualTran.PerformClick()
+                                      m.account.Text = "5454545454545454"
+                                      m.expiration.Text = "1225"
+                                      m.Command1.PerformClick()
+                                  End Sub)
+            Dim keyed As Integer = Sale(dialogs, Sub(t) t.cmdCreditCard.PerformClick(), "41")
+            Assert.Equal("MC", Card(keyed, "CardType"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AReturnIsRefundedToTheCardAndASaleIsVoidedByItsReference()
         Using dialogs As New DialogCloser()
             OnCardScreen(Of frmCreditCardMercury)(dialogs, AddressOf SwipeCard)
