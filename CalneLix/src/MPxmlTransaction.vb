@@ -1363,10 +1363,10 @@ Public Class MPxmlTransaction
 
             Dim TransNode As XmlNode = nodesTrans.Item(0)
             If TransNode.ChildNodes.Item(1).InnerText.Trim.Equals("Success") Then
-                ' In this reply the PIN block and key sit at positions 3 and 4, not 2 and 3 as in
-                ' the GetPin reply.
-                tpin = TransNode.ChildNodes.Item(3).InnerText.Trim
-                tpinkey = TransNode.ChildNodes.Item(4).InnerText.Trim
+                ' In this reply the TranType and Track2 come first, so the PIN block and key sit at
+                ' positions 4 and 5, not 2 and 3 as in the GetPin reply.
+                tpin = TransNode.ChildNodes.Item(4).InnerText.Trim
+                tpinkey = TransNode.ChildNodes.Item(5).InnerText.Trim
                 myResp = String.Empty
 
             End If

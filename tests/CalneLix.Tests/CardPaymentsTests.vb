@@ -198,6 +198,35 @@ Public Class CardPaymentsTests
         Assert.Equal("Sale", Card(id, "Response"))
     End Sub
 
+    ''' <summary>The customer cancels on the pin pad, the card is swiped on the reader instead, and the PIN keyed on the pad then goes out as its PIN block.</summary>
+    <Fact>
+    Public Sub ADebitSaleSwipedAfterThePinPadWasCancelledSendsThePinBlockOfThePinKeyed()
+        CalneLix.My.MySettings.Default.TenderSetting_Debit_UseTender = True
+        CalneLix.My.MySettings.Default.MercurySetupUseI6550 = True
+        INGENICORBAXLib.IngenicoRBAX.Track2 = Track2
+        INGENICORBAXLib.IngenicoRBAX.Pin = ""
+        Dim asked As Integer = 0
+        Dim pin As String = Nothing
+        Dim id As Integer
+        Using dialogs As New DialogCloser()
+            dialogs.OnOpen(Of VER1000XLib.PinKeypad)(Function(pad)
+                                                         asked += 1
+                                                         For Each digit In If(asked = 1, {"Cancel"}, {"1", "2", "3", "4", "Enter"})
+                                                             pad.Controls.OfType(Of Button)().Single(Function(b) b.Text = digit).PerformClick()
+                                                         Next
+                                                         Return False
+                                                     End Function)
+            OnCardScreen(Of frmCreditCardMercury)(dialogs, Sub(m)
+                                                               SwipeCard(m)
+                                                               pin = m.t.tpin
+                                                           End Sub)
+            id = Sale(dialogs, Sub(t) t.cmdDebit.PerformClick(), "41")
+        End Using
+        ' PIN 1234 in ISO format 0 with the card's account digits.
+        Assert.Equal("041225EEEEEEEEEE", pin)
+        Assert.Equal(12.5D, CDec(Invoice(id, "DebitCard")))
+    End Sub
+
     <Fact>
     Public Sub FoodStampsAndEBTCashWithCashBackArePaidFromTheEBTCardWithThePin()
         CalneLix.My.MySettings.Default.TenderSetting_FoodStamp_UseTender = True
