@@ -7,9 +7,10 @@ Dim dialogs As New ErrorMsg
             ' ClearBeforeFill is set in the designer, so this replaces the table's rows rather
             ' than appending to them.
             Me.DiscountDescriptionTableAdapter.Fill(Me.POSDataSet.DiscountDescription)
-            ' Runs only when Fill succeeds; mainform must be assigned before Shown is called.
+            ' mainform must be assigned before Shown is called.
             mainform.closeWaitingForm()
         Catch ex As Exception
+            mainform.closeWaitingForm()
             dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub

@@ -2,8 +2,8 @@ Public Class ucMessaging
     Public mainform As MainScreen
     Dim dialogs As New ErrorMsg
     ''' <summary>
-    ''' mainform must be assigned before this runs. The wait form closes only after both tables
-    ''' load; any exception skips that and shows the error.
+    ''' mainform must be assigned before this runs. The wait form closes after both tables load,
+    ''' or before the error is shown when either fails.
     ''' </summary>
     Public Sub Shown()
         Try
@@ -15,6 +15,7 @@ Public Class ucMessaging
             mainform.closeWaitingForm()
 
         Catch ex As Exception
+            mainform.closeWaitingForm()
             dialogs.ShowError(ex.Message, "Software Error")
 
         End Try

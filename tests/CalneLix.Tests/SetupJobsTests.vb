@@ -553,6 +553,19 @@ Public Class SetupJobsTests
     End Sub
 
     <Fact>
+    Public Sub TheDiscountCodeAndMessagingScreensCloseTheirWaitFormWhenTheDatabaseCannotBeReached()
+        Dim main As New MainScreen()
+        CalneLix.My.MySettings.Default("POSConnectionString") = "Data Source=127.0.0.1,1;Initial Catalog=POS;User ID=sa;Password=sa;Connect Timeout=2"
+        main.ShowWaitingForm()
+        Host(New ucDiscountCodes With {.mainform = main})
+        Assert.Empty(Application.OpenForms.OfType(Of WaitForm1)())
+        main.ShowWaitingForm()
+        Host(New ucMessaging With {.mainform = main})
+        Assert.Empty(Application.OpenForms.OfType(Of WaitForm1)())
+        Assert.Equal(2, closer.Shown.Count)
+    End Sub
+
+    <Fact>
     Public Sub TheFirstTimeWizardSavesTheRegisterTypeLocationAndTendersThenIsNotShownAgain()
         ' A first start (no user.config) shows the wizard.
         Assert.Equal("True", CStr(CalneLix.My.MySettings.Default.Properties("FirstTimeScreen").DefaultValue))
