@@ -51,11 +51,15 @@ Public Class ucMessaging
     End Sub
 
     Private Sub cmdreport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdreport.Click
-        ' The grid allows a single selection, so only the current row's ID is deleted.
-        Dim st As String = Me.C1TrueDBGrid1(Me.C1TrueDBGrid1.RowBookmark(Me.C1TrueDBGrid1.Row), "ID").ToString()
-        Call tallebex.dbConnection.DeleteTerminalMessageById(st)
-        Me.TerminalMessageTableAdapter.Fill(Me.POSDataSet.TerminalMessage)
-        dialogs.ShowToast("Record Updated", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
+        Try
+            ' The grid allows a single selection, so only the current row's ID is deleted.
+            Dim st As String = Me.C1TrueDBGrid1(Me.C1TrueDBGrid1.RowBookmark(Me.C1TrueDBGrid1.Row), "ID").ToString()
+            Call tallebex.dbConnection.DeleteTerminalMessageById(st)
+            Me.TerminalMessageTableAdapter.Fill(Me.POSDataSet.TerminalMessage)
+            dialogs.ShowToast("Record Updated", Me, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
+        Catch ex As Exception
+            dialogs.ShowError(ex.Message, "Software Error")
+        End Try
     End Sub
 
     Private Sub UserControl11_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles UserControl11.Click

@@ -553,6 +553,20 @@ Public Class SetupJobsTests
     End Sub
 
     <Fact>
+    Public Sub DeletingAMessageWhenNoneIsListedOrSavingADiscountCodeWithTheDatabaseUnreachableShowsTheError()
+        db.Scalar("DELETE FROM TerminalMessage")
+        Dim uc = Host(New ucMessaging With {.mainform = New MainScreen()})
+        Click(uc.cmdreport)
+        Assert.Equal(1, closer.Shown.Count)
+        Dim discounts = Host(New ucDiscountCodes With {.mainform = New MainScreen()})
+        Nav(discounts.navDiscountDescription, "+")
+        discounts.txtDiscountDescription.Text = "Staff"
+        discounts.DiscountDescriptionTableAdapter.Connection.ConnectionString = "Data Source=127.0.0.1,1;Initial Catalog=POS;User ID=sa;Password=sa;Connect Timeout=2"
+        Nav(discounts.navDiscountDescription, "Save")
+        Assert.Equal(2, closer.Shown.Count)
+    End Sub
+
+    <Fact>
     Public Sub TheDiscountCodeAndMessagingScreensCloseTheirWaitFormWhenTheDatabaseCannotBeReached()
         Dim main As New MainScreen()
         CalneLix.My.MySettings.Default("POSConnectionString") = "Data Source=127.0.0.1,1;Initial Catalog=POS;User ID=sa;Password=sa;Connect Timeout=2"
