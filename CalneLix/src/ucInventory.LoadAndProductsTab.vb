@@ -34,16 +34,17 @@ Partial Public Class ucInventory
                 ' throws.
                 History = False
                 Dim keys() As Object = CType(Me.Invoke(New Func(Of Object())(Function() New Object() {C1DateEdit1.Text, C1DateEdit2.Text, C1TrueDBGrid1.Item(C1TrueDBGrid1.RowBookmark(C1TrueDBGrid1.Row), "UPCCode")})), Object())
-                ProductSalesHistoryTableAdapter.Fill(POSDataSet.ProductSalesHistory, CDate(keys(0)), CDate(keys(1)), keys(2))
+                Me.Invoke(New System.Windows.Forms.MethodInvoker(Sub() ProductSalesHistoryTableAdapter.Fill(POSDataSet.ProductSalesHistory, CDate(keys(0)), CDate(keys(1)), keys(2))))
                 Exit Sub
             End If
             ' The setting chooses the full load or the reduced FillFirstThousand load. chkShowAll
             ' mirrors this same setting.
+            ' The grid is bound to Inventory, so the table is filled on the screen's thread.
             If My.Settings.InventoryFormShowAllData Then
-                InventoryTableAdapter.FillNoImage(POSDataSet.Inventory) ' should always be latest data
+                Me.Invoke(New System.Windows.Forms.MethodInvoker(Sub() InventoryTableAdapter.FillNoImage(POSDataSet.Inventory))) ' should always be latest data
 
             Else
-                InventoryTableAdapter.FillFirstThousand(POSDataSet.Inventory)
+                Me.Invoke(New System.Windows.Forms.MethodInvoker(Sub() InventoryTableAdapter.FillFirstThousand(POSDataSet.Inventory)))
             End If
             Me.Invoke(New System.Windows.Forms.MethodInvoker(Sub()
             C1TrueDBGrid1.FilterActive = True
