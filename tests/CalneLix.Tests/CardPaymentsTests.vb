@@ -86,6 +86,13 @@ Public Class CardPaymentsTests
         Return invoice
     End Function
 
+    ''' <summary>Opens the card screen's manual entry and types a card number with the expiry 1225.</summary>
+    Private Shared Sub KeyIn(ByVal frm As frmCreditCardMercury, ByVal account As String)
+        frm.cmdManualTran.PerformClick()
+        frm.account.Text = account
+        frm.expiration.Text = "1225"
+    End Sub
+
     ''' <summary>Swipes the test card into the card screen, key by key, as the reader types it.</summary>
     Private Shared Sub SwipeCard(ByVal frm As frmCreditCardMercury)
         Dim press As Reflection.MethodInfo = GetType(frmCreditCardMercury).GetMethod("frmCreditCardMercury_KeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
@@ -272,9 +279,7 @@ Public Class CardPaymentsTests
         Using dialogs As New DialogCloser()
             ' Keyed: the manual screen takes the card number and expiry.
             OnCardScreen(Of frmCreditCardMercury)(dialogs, Sub(m)
-                                      m.cmdManualTran.PerformClick()
-                                      m.account.Text = "4111111111111111"
-                                      m.expiration.Text = "1225"
+                                      KeyIn(m, "4111111111111111")
                                       m.Command1.PerformClick()
                                   End Sub)
             Dim keyed As Integer = Sale(dialogs, Sub(t) t.cmdCreditCard.PerformClick(), "41")
@@ -282,9 +287,7 @@ Public Class CardPaymentsTests
             Assert.Equal(12.5D, CDec(Invoice(keyed, "CreditCard")))
             ' By phone: the authorization code the issuer gave is asked for.
             OnCardScreen(Of frmCreditCardMercury)(dialogs, Sub(m)
-                                      m.cmdManualTran.PerformClick()
-                                      m.account.Text = "4111111111111111"
-                                      m.expiration.Text = "1225"
+                                      KeyIn(m, "4111111111111111")
                                       m.cmdPhoneAuth.PerformClick()
                                   End Sub)
             AnswerInputBox(dialogs, Function() "PH0NE1")
@@ -299,9 +302,7 @@ Public Class CardPaymentsTests
     Public Sub AKeyedSaleIsSavedWithTheCardBrandOfTheNumberTyped()
         Using dialogs As New DialogCloser()
             OnCardScreen(Of frmCreditCardMercury)(dialogs, Sub(m)
-                                      m.cmdManualTran.PerformClick()
-                                      m.account.Text = "5454545454545454"
-                                      m.expiration.Text = "1225"
+                                      KeyIn(m, "5454545454545454")
                                       m.Command1.PerformClick()
                                   End Sub)
             Dim keyed As Integer = Sale(dialogs, Sub(t) t.cmdCreditCard.PerformClick(), "41")

@@ -417,11 +417,7 @@ Public Class ClassicRegisterTests
         db.Scalar("INSERT INTO WICPriceGroup (FoodItemNbr, PeerGroup, CurMARDate, CurMAR, FutMARDate, FutMAR, AllowSplitTender) VALUES (4102, 'A', DATEADD(day, -10, GETDATE()), 4.5, '1900-01-01', 0, 1)")
         ' The check in the Epson MICR (POS for .NET): its on-us field is the WIC serial.
         Microsoft.PointOfService.Micr.Check = "T122000661T 0004102001O 1001"
-        Dim names As String() = {"UseOPOS", "OPOSEpson"}
-        Dim before As Object() = names.Select(Function(n) CalneLix.My.MySettings.Default(n)).ToArray()
-        For Each n As String In names
-            CalneLix.My.MySettings.Default(n) = True
-        Next
+        Dim settings As New SettingsOn("UseOPOS", "OPOSEpson")
         Try
             Dim f = OpenRegister()
             f.txtQuantity.Text = "2"
@@ -453,9 +449,7 @@ Public Class ClassicRegisterTests
             Assert.True(CBool(saved("WIC")))
             Assert.Equal("0004102001", saved("WicSerial").ToString)
         Finally
-            For i As Integer = 0 To names.Length - 1
-                CalneLix.My.MySettings.Default(names(i)) = before(i)
-            Next
+            settings.Dispose()
             Microsoft.PointOfService.Micr.Check = ""
             db.Scalar("DELETE FROM WICPriceGroup WHERE FoodItemNbr = 4102")
         End Try

@@ -135,13 +135,8 @@ Public Class DealsWicAndGiftCardTests
         ' The check in the MICR reader: transit, on-us (the WIC serial) and check number fields.
         Microsoft.PointOfService.Micr.Check = "T122000661T 0001234567O 1001"
         ' The Epson MICR through POS for .NET, at the register as the Register tile opens it (its keys on show).
-        Dim names As String() = {"UseOPOS", "OPOSEpson", "RegisterSetupClassicMode", "RegisterSetup_ClassicV2"}
-        Dim saved As Object() = names.Select(Function(n) CalneLix.My.MySettings.Default(n)).ToArray()
-        For Each n As String In names
-            CalneLix.My.MySettings.Default(n) = True
-        Next
         Dim serial As String = Nothing
-        Try
+        Using settings As New SettingsOn("UseOPOS", "OPOSEpson", "RegisterSetupClassicMode", "RegisterSetup_ClassicV2")
             Using dialogs As New DialogCloser(), register As New tallebex.frmInvoiceClassic
                 register.Show()
                 ' Read, dated and given its food item as the cashier does, after this tick.
@@ -163,21 +158,12 @@ Public Class DealsWicAndGiftCardTests
                 Assert.True(register.AlowWicOT)
                 Assert.True(register.lblWICMode.Visible)
             End Using
-        Finally
-            For i As Integer = 0 To names.Length - 1
-                CalneLix.My.MySettings.Default(names(i)) = saved(i)
-            Next
-        End Try
+        End Using
     End Sub
 
     <Fact>
     Public Sub StartWithTheMICRNotClaimedShowsItsErrorOnce()
-        Dim names As String() = {"UseOPOS", "OPOSEpson"}
-        Dim saved As Object() = names.Select(Function(n) CalneLix.My.MySettings.Default(n)).ToArray()
-        For Each n As String In names
-            CalneLix.My.MySettings.Default(n) = True
-        Next
-        Try
+        Using settings As New SettingsOn("UseOPOS", "OPOSEpson")
             Using dialogs As New DialogCloser(), f As New frmWic
                 f.Show()
                 ' The MICR released, as when its claim fails while the form loads.
@@ -185,11 +171,7 @@ Public Class DealsWicAndGiftCardTests
                 f.cmdStart.PerformClick()
                 Assert.Equal("The device is not enabled.", String.Join(";", dialogs.Shown))
             End Using
-        Finally
-            For i As Integer = 0 To names.Length - 1
-                CalneLix.My.MySettings.Default(names(i)) = saved(i)
-            Next
-        End Try
+        End Using
     End Sub
 
     <Fact>

@@ -125,6 +125,27 @@ Module TestUi
     End Function
 End Module
 
+''' <summary>Turns the named settings on until disposed, then puts back what they held.</summary>
+Public Class SettingsOn
+    Implements IDisposable
+    Private ReadOnly names As String()
+    Private ReadOnly saved As Object()
+
+    Public Sub New(ParamArray names As String())
+        Me.names = names
+        saved = names.Select(Function(n) CalneLix.My.MySettings.Default(n)).ToArray()
+        For Each n As String In names
+            CalneLix.My.MySettings.Default(n) = True
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For i As Integer = 0 To names.Length - 1
+            CalneLix.My.MySettings.Default(names(i)) = saved(i)
+        Next
+    End Sub
+End Class
+
 ''' <summary>Disposes the forms TestUi.Host made once each test is over.</summary>
 Public Class HostsClosed
     Inherits Xunit.Sdk.BeforeAfterTestAttribute
