@@ -36,7 +36,8 @@ Partial Public Class ucVendor
 
         Catch ex As Exception 'Program error
             ' Any failure above skips the remaining steps and is shown in a message dialog
-            ' instead.
+            ' instead, once the waiting form is closed.
+            mainform.closeWaitingForm()
             dialogs.ShowError(ex.Message, "Software Error")
 
         End Try

@@ -567,7 +567,7 @@ Public Class SetupJobsTests
     End Sub
 
     <Fact>
-    Public Sub TheDiscountCodeAndMessagingScreensCloseTheirWaitFormWhenTheDatabaseCannotBeReached()
+    Public Sub TheSetupScreensCloseTheirWaitFormWhenTheDatabaseCannotBeReached()
         Dim main As New MainScreen()
         CalneLix.My.MySettings.Default("POSConnectionString") = "Data Source=127.0.0.1,1;Initial Catalog=POS;User ID=sa;Password=sa;Connect Timeout=2"
         main.ShowWaitingForm()
@@ -576,7 +576,15 @@ Public Class SetupJobsTests
         main.ShowWaitingForm()
         Host(New ucMessaging With {.mainform = main})
         Assert.Empty(Application.OpenForms.OfType(Of WaitForm1)())
-        Assert.Equal(2, closer.Shown.Count)
+        main.ShowWaitingForm()
+        Dim levels = Host(New ucSecurityLevels With {.mainform = main})
+        Assert.Empty(Application.OpenForms.OfType(Of WaitForm1)())
+        main.ShowWaitingForm()
+        Host(New ucVendor With {.mainform = main})
+        Assert.Empty(Application.OpenForms.OfType(Of WaitForm1)())
+        ' Saving the levels shows the error too.
+        Click(levels.cmdedit)
+        Assert.Equal(5, closer.Shown.Count)
     End Sub
 
     <Fact>
