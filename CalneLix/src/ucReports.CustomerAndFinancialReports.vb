@@ -262,9 +262,7 @@ Partial Public Class ucReports
                 ' Subreports carry their own data source, so each needs the connection string set
                 ' too. Otherwise it keeps whatever connection was stored in the layout file.
                 C1Report1.Fields("subTaxTotal").Subreport.DataSource.ConnectionString = GetConnectionStringreport()
-                ' The main record source has already had its "?" replaced on the line above, so
-                ' this second Replace finds no "?" and the assigned text is the same.
-                C1Report1.Fields("subTaxTotal").Subreport.DataSource.RecordSource = C1Report1.DataSource.RecordSource.Replace("?", FilterInvoiceDate)
+                C1Report1.Fields("subTaxTotal").Subreport.DataSource.RecordSource = C1Report1.Fields("subTaxTotal").Subreport.DataSource.RecordSource.Replace("?", FilterInvoiceDate)
                 C1Report1.DataSource.Filter = FilterBuilder
                 C1Report1.Fields("DateFrom").Value = ReportInvoiceDate
                 BackgroundWorker1.RunWorkerAsync()

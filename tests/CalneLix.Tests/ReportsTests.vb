@@ -108,12 +108,15 @@ Public Class ReportsTests
     End Sub
 
     <Fact>
-    Public Sub TheInvoiceReportListsTheDaysSaleAndEachLabelSheetShowsItsOwnFilter()
+    Public Sub TheInvoiceAndTaxReportsListTheDaysSaleAndEachLabelSheetShowsItsOwnFilter()
         SaleOf("INVREPDEPT", 12.34)
         CalneLix.My.MySettings.Default.LicensedVersion = 3
         Dim uc = OpenReports()
         Try
             Assert.Contains("12.34", Run(uc, uc.InvoiceReport))
+            ' The tax summary's total part runs its own query over the same days.
+            Dim tax = Run(uc, uc.finanTaxSum)
+            Assert.Contains("Invoices", tax.Substring(tax.IndexOf("-- subTaxTotal --")))
             ' Each label sheet opens its filter first, so the next sheet runs its own report.
             Assert.StartsWith("5162" & vbCrLf, Run(uc, uc.cust5162))
             Assert.StartsWith("5163" & vbCrLf, Run(uc, uc.cust5163))
