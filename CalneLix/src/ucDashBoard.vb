@@ -9,6 +9,7 @@ Imports MetroFramework
 Public Class ucDashBoard
     Public mainform As MainScreen
     Dim dialogs As ErrorMsg = New ErrorMsg
+    Dim reloadWhenDone As Boolean
     Private Sub UserControl11_Click(sender As System.Object, e As System.EventArgs) Handles UserControl11.Click
         mainform.returntomain()
 
@@ -60,7 +61,8 @@ Public Class ucDashBoard
     End Sub
 
     Private Sub Chkyr1_CheckedChanged(sender As Object, e As System.EventArgs) Handles Chkyr1.CheckedChanged
-        Me.BackgroundWorker1.RunWorkerAsync()
+        ' A toggle made while a load runs is loaded once that load ends.
+        If Me.BackgroundWorker1.IsBusy Then reloadWhenDone = True Else Me.BackgroundWorker1.RunWorkerAsync()
     End Sub
 
     Private Sub Chkyr2_CheckedChanged(sender As Object, e As System.EventArgs) Handles Chkyr2.CheckedChanged
@@ -117,5 +119,9 @@ Public Class ucDashBoard
         mainform.closeWaitingForm()
         SetSelection()
         BindChart()
+        If reloadWhenDone Then
+            reloadWhenDone = False
+            Me.BackgroundWorker1.RunWorkerAsync()
+        End If
     End Sub
 End Class

@@ -188,8 +188,7 @@ Public Class ReportsJobsTests
         db.Scalar("INSERT INTO InvoiceDetails (OrderID, ProductID, Qty, UnitPrice) VALUES (@i, 'DASH1', 2, 4)", New SqlParameter("@i", invoice))
         Dim uc = Host(New ucDashBoard With {.mainform = New MainScreen()})
         uc.Shown()
-        WaitFor(uc)
-        ' The third year is on when the panel opens; the first is turned on with it.
+        ' The third year is on when the panel opens; the first is turned on with it while that load still runs.
         uc.Chkyr1.Checked = True
         WaitFor(uc)
         Assert.True(uc.Chkyr2.Checked)
