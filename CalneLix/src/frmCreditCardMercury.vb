@@ -114,11 +114,13 @@ Done:
             Case MPxmlTransaction.trancodeenum.tvoid, MPxmlTransaction.trancodeenum.tadjust
                 RefNum = InputBox("Please enter original four digit reference number for this transaction")
                 ' Only the length is checked, and exactly 4 characters are required. Cancelling
-                ' the InputBox returns an empty string, which aborts here.
+                ' the InputBox returns an empty string, which aborts here and empties the swipe
+                ' buffer for the next swipe.
                 If Len(RefNum) = 4 Then
                     t.refno = RefNum
                 Else
                     dialogs.ShowError("You must supply a 4 digit reference number to complete this transaction.", "")
+                    swipe = ""
                     Exit Sub
                 End If
             Case MPxmlTransaction.trancodeenum.tvoiceauth, MPxmlTransaction.trancodeenum.tpreauthcapture
@@ -127,6 +129,7 @@ Done:
                     t.authcode = auth
                 Else
                     dialogs.ShowError("no auth code provided. no transaction performed", "QualaTiaPOS")
+                    swipe = ""
                     Exit Sub
                 End If
         End Select

@@ -318,14 +318,21 @@ Public Class CardPaymentsTests
             Dim refund As Integer = Sale(dialogs, Sub(t) t.cmdCreditCard.PerformClick(), "-41")
             Assert.Equal("Return", Card(refund, "Response"))
             Assert.Equal(-12.5D, CDec(Invoice(refund, "CreditCard")))
-            ' The next return voids the sale instead: its reference number is asked for.
+            ' The next return voids the sale instead: its reference number is asked for. Another
+            ' card is swiped first and its prompt left empty, then the sale's card is swiped.
             OnCardScreen(Of frmCreditCardMercury)(dialogs, Sub(m)
                                       m.transactionType.Text = "voidSale"
+                                      SwipeInto(m, "frmCreditCardMercury_KeyPress", Nothing, "%B5454545454545454^MC/CARD^2512101000000000?;5454545454545454=25121010000000000000?" & vbCr)
                                       SwipeCard(m)
                                   End Sub)
-            AnswerInputBox(dialogs, Function() CStr(Card(sold, "Reference")))
+            Dim asked As Integer = 0
+            AnswerInputBox(dialogs, Function()
+                                        asked += 1
+                                        Return If(asked = 1, "", CStr(Card(sold, "Reference")))
+                                    End Function)
             Dim voided As Integer = Sale(dialogs, Sub(t) t.cmdCreditCard.PerformClick(), "-41")
             Assert.Equal("VoidSale", Card(voided, "Response"))
+            Assert.Equal(Card(sold, "CardNumber"), Card(voided, "CardNumber"))
         End Using
     End Sub
     <Fact>
