@@ -23,6 +23,11 @@ Partial Public Class frmWic
     Private Sub cmdStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdStart.Click
         ' The OPOS path needs both settings. Otherwise the Epson StatusAPI path is used.
         If My.Settings.UseOPOS = True And My.Settings.OPOSEpson = True Then
+            ' m_Micr is Nothing when the device lookup failed in Load; the serial is then typed.
+            If m_Micr Is Nothing Then
+                dialogs.ShowError("The check reader was not found.", "Software Error")
+                Exit Sub
+            End If
             panelopos.Visible = True
             panelopos.Visible = True
             panelopos.Visible = True

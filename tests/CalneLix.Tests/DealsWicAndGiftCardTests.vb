@@ -162,14 +162,18 @@ Public Class DealsWicAndGiftCardTests
     End Sub
 
     <Fact>
-    Public Sub StartWithTheMICRNotClaimedShowsItsErrorOnce()
+    Public Sub StartWithTheMICRNotClaimedOrNotFoundShowsItsErrorOnce()
+        Dim micr = GetType(frmWic).GetField("m_Micr", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         Using settings As New SettingsOn("UseOPOS", "OPOSEpson")
             Using dialogs As New DialogCloser(), f As New frmWic
                 f.Show()
                 ' The MICR released, as when its claim fails while the form loads.
-                CType(GetType(frmWic).GetField("m_Micr", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), Microsoft.PointOfService.Micr).Release()
+                CType(micr.GetValue(f), Microsoft.PointOfService.Micr).Release()
                 f.cmdStart.PerformClick()
-                Assert.Equal("The device is not enabled.", String.Join(";", dialogs.Shown))
+                ' No MICR, as when its lookup fails while the form loads.
+                micr.SetValue(f, Nothing)
+                f.cmdStart.PerformClick()
+                Assert.Equal("The device is not enabled.;The check reader was not found.", String.Join(";", dialogs.Shown))
             End Using
         End Using
     End Sub
