@@ -23,7 +23,7 @@ Public Class SqlUpdateTests
         File.WriteAllText(Path.Combine(docs, "Updater", "TALLEBEXSettings.xml"), "<updates><update><a>1</a><b>1</b><c>1</c><d>1</d><e>1</e><f>1</f><g>1</g></update></updates>")
     End Sub
 
-    Private Sub ApplySqlPackage(script As String, version As String)
+    Private Sub ApplySqlPackage(script As String, version As String, Optional connectionString As String = Nothing)
         Using zip As New ZipOutputStream(File.Create(Path.Combine(docs, "TALLEBEXNet", "SQL.zip")))
             zip.PutNextEntry(New ZipEntry("update.sql"))
             Dim bytes = Text.Encoding.UTF8.GetBytes(script)
@@ -31,7 +31,7 @@ Public Class SqlUpdateTests
         End Using
         Dim form As New updater.Updating
         Dim flags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
-        GetType(updater.Updating).GetField("ConStr", flags).SetValue(form, connection)
+        GetType(updater.Updating).GetField("ConStr", flags).SetValue(form, If(connectionString, connection))
         GetType(updater.Updating).GetField("SQLupdateVerion", flags).SetValue(form, version)
         GetType(updater.Updating).GetMethod("SqlUpdates", flags).Invoke(form, Nothing)
         form.Dispose()
@@ -63,6 +63,14 @@ Public Class SqlUpdateTests
         ApplySqlPackage("CREATE TABLE Kept (ID int)" & vbLf & "GO" & vbLf, "1")
         ApplySqlPackage("INSERT INTO Kept (ID) VALUES (1)" & vbLf & "GO" & vbLf & "INSERT INTO NoSuchTable (ID) VALUES (1)" & vbLf & "GO" & vbLf, "2")
         Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM Kept")))
+    End Sub
+
+    <Fact>
+    Public Sub ScriptIsKeptWhenTheServerCannotBeReached()
+        Dim script = Path.Combine(docs, "SQL", "update.sql")
+        ApplySqlPackage("CREATE TABLE Later (ID int)" & vbLf, "3", "Data Source=127.0.0.1,1;Initial Catalog=POS;User ID=sa;Password=sa;Connect Timeout=2")
+        Assert.True(File.Exists(script))
+        File.Delete(script)
     End Sub
 
     ''' <summary>The running programs (mono processes under Mono) that map a file; a process that ends meanwhile is skipped.</summary>

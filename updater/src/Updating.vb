@@ -377,7 +377,10 @@ Public Class Updating
 
             End If
         Catch ex As Exception
-            File.Delete(FullFileNameDelete)
+            ' A script that the server refused is dropped and the rest are run. When the server
+            ' can't be reached (class 20 and up) the scripts are kept for the next update.
+            Dim refused As Boolean = TypeOf ex Is SqlException AndAlso CType(ex, SqlException).Class < 20
+            If refused Then File.Delete(FullFileNameDelete)
 
             If Not System.IO.Directory.Exists(System.Windows.Forms.Application.StartupPath + "\Errors\") Then System.IO.Directory.CreateDirectory(System.Windows.Forms.Application.StartupPath + "\Errors\")
             Dim fs As New FileStream(System.Windows.Forms.Application.StartupPath + "\Errors\errlog.txt", FileMode.OpenOrCreate, FileAccess.ReadWrite)
@@ -393,7 +396,7 @@ Public Class Updating
             sw2.Write("===========================================================================================" & vbNewLine)
             sw2.Close()
             fs2.Close()
-            GoTo 30
+            If refused Then GoTo 30
         End Try
     End Sub
 
