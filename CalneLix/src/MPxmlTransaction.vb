@@ -1289,7 +1289,7 @@ Public Class MPxmlTransaction
             myxml &= "<Purchase>" & Amount & "</Purchase>" & Chr(13) & Chr(10)
             myxml &= "</Amount>" & Chr(13) & Chr(10)
             myxml &= "<TranType>" & TransType & "</TranType>" & Chr(13) & Chr(10)
-            myxml &= "<Timeout>" & TransType & "</Timeout>" & Chr(13) & Chr(10)
+            myxml &= "<Timeout>30</Timeout>" & Chr(13) & Chr(10)
             myxml &= "</RequestStream>" & Chr(13) & Chr(10)
             myResp = PinPAD.ProcessRequest(myxml, 0)
             tpin = ""
