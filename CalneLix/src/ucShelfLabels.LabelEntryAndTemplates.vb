@@ -282,6 +282,10 @@ Partial Public Class ucShelfLabels
             Dim bind_src As BindingSource = CType(C1List1.DataSource, BindingSource)
             Dim dview As DataView = CType(bind_src.List, DataView)
             Dim l_id As String
+            If C1Report1.IsBusy Then
+                dialogs.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
+                Exit Sub
+            End If
             For i As Integer = 0 To C1List1.SelectedIndices.Count - 1
                 ' Selected indices are resolved through the bound DataView, so they follow the
                 ' list's current sort and filter.
@@ -294,10 +298,6 @@ Partial Public Class ucShelfLabels
             ' The dropdown text is used as the report name inside Labels.xml.
             C1Report1.Load(System.Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\DraleVik Corp\Reports\Labels.xml", C1DropDownControl1.Text)
             C1Report1.DataSource.ConnectionString = ConnectionString.GetConnectionStringreport()
-            If C1Report1.IsBusy Then
-                dialogs.ShowError("The report is busy rendering. Please try again later", "Report is busy rendering")
-                Exit Sub
-            End If
             mainform.ShowWaitingForm()
             RibbonTabPreview.Selected = True
             C1DockingTabReport.Show()
