@@ -277,14 +277,16 @@ Public Class CardPaymentsTests
     <Fact>
     Public Sub AKeyedSaleAndAPhoneAuthorizationAreApproved()
         Using dialogs As New DialogCloser()
-            ' Keyed: the manual screen takes the card number and expiry.
+            ' Keyed: the manual screen takes the card number and expiry, and the sale is saved with
+            ' the brand of the number typed.
             OnCardScreen(Of frmCreditCardMercury)(dialogs, Sub(m)
-                                      KeyIn(m, "4111111111111111")
+                                      KeyIn(m, "5454545454545454")
                                       m.Command1.PerformClick()
                                   End Sub)
             Dim keyed As Integer = Sale(dialogs, Sub(t) t.cmdCreditCard.PerformClick(), "41")
             Assert.Equal("Sale", Card(keyed, "Response"))
             Assert.Equal(12.5D, CDec(Invoice(keyed, "CreditCard")))
+            Assert.Equal("MC", Card(keyed, "CardType"))
             ' By phone: the authorization code the issuer gave is asked for.
             OnCardScreen(Of frmCreditCardMercury)(dialogs, Sub(m)
                                       KeyIn(m, "4111111111111111")
@@ -296,18 +298,6 @@ Public Class CardPaymentsTests
             Assert.Equal(12.5D, CDec(Invoice(phoned, "CreditCard")))
         End Using
         Assert.True(CInt(db.Scalar("SELECT COUNT(*) FROM Audit WHERE Description = 'Manual Transaction Mode'")) >= 2)
-    End Sub
-
-    <Fact>
-    Public Sub AKeyedSaleIsSavedWithTheCardBrandOfTheNumberTyped()
-        Using dialogs As New DialogCloser()
-            OnCardScreen(Of frmCreditCardMercury)(dialogs, Sub(m)
-                                      KeyIn(m, "5454545454545454")
-                                      m.Command1.PerformClick()
-                                  End Sub)
-            Dim keyed As Integer = Sale(dialogs, Sub(t) t.cmdCreditCard.PerformClick(), "41")
-            Assert.Equal("MC", Card(keyed, "CardType"))
-        End Using
     End Sub
 
     <Fact>

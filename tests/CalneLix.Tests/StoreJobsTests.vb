@@ -30,21 +30,27 @@ Public Class StoreJobsTests
         Assert.Equal("30", va.CustomerAge)
         va.Dispose()
         ' Read from a licence swiped into the scan screen: born in 1987.
-        va = New frmVerifyage
-        va.AgeToVerify = 21
-        va.Show()
-            closer.OnOpen(Of frmScanIDAge)(Function(f)
-                                               f.txtID.Text = "%CATESTER^PAT?;6360100462172082009=210119870908?"
-                                               GetType(frmScanIDAge).GetMethod("Timer1_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, New Object() {f, EventArgs.Empty})
-                                               Return False
-                                           End Function)
-            va.cmdScanID.PerformClick()
-        Assert.Equal("", String.Join(";", closer.Shown))
-        Assert.True(va.AgeVerified)
+        va = AgeFromSwipe(closer, "%CATESTER^PAT?;6360100462172082009=210119870908?")
         Assert.True(CInt(va.CustomerAge) >= 38)
         va.Dispose()
         End Using
     End Sub
+
+    ''' <summary>Verifies an age of 21 from the licence swiped into the scan screen, with no message shown.</summary>
+    Private Shared Function AgeFromSwipe(closer As DialogCloser, stripe As String) As frmVerifyage
+        Dim va As New frmVerifyage
+        va.AgeToVerify = 21
+        va.Show()
+        closer.OnOpen(Of frmScanIDAge)(Function(f)
+                                           f.txtID.Text = stripe
+                                           GetType(frmScanIDAge).GetMethod("Timer1_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, New Object() {f, EventArgs.Empty})
+                                           Return False
+                                       End Function)
+        va.cmdScanID.PerformClick()
+        Assert.Equal("", String.Join(";", closer.Shown))
+        Assert.True(va.AgeVerified)
+        Return va
+    End Function
 
     <Fact>
     Public Sub ACustomerTwoMonthsShortOfTheAgeIsRecordedAtTheYearsCompleted()
@@ -93,18 +99,8 @@ Public Class StoreJobsTests
     <Fact>
     Public Sub ASwipedLicenceIsReadByItsBirthDateNotItsExpiryMonth()
         Using closer As New DialogCloser()
-            Dim va As New frmVerifyage
-            va.AgeToVerify = 21
-            va.Show()
             ' Born 31 January 1987; the licence expires in February 2028.
-            closer.OnOpen(Of frmScanIDAge)(Function(f)
-                                               f.txtID.Text = "%CATESTER^PAT?;6360100462172082009=280219870131?"
-                                               GetType(frmScanIDAge).GetMethod("Timer1_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, New Object() {f, EventArgs.Empty})
-                                               Return False
-                                           End Function)
-            va.cmdScanID.PerformClick()
-            Assert.Equal("", String.Join(";", closer.Shown))
-            Assert.True(va.AgeVerified)
+            Dim va = AgeFromSwipe(closer, "%CATESTER^PAT?;6360100462172082009=280219870131?")
             Assert.True(CInt(va.CustomerAge) >= 39)
             va.Dispose()
         End Using
