@@ -41,8 +41,9 @@ Partial Public Class ucReports
                     For i = 0 To DeptTable.Rows.Count - 1
                         Itemname = DeptTable.Rows(i)(("Name"))
                         ' Each department's Name is matched against DepartmentID in the sales
-                        ' rows. A department with no rows gives DBNull and gets no point.
-                        value = mytable.Compute("Sum(TOTAL)", "DepartmentID='" & Itemname & "'")
+                        ' rows, an apostrophe in it doubled for the filter. A department with no
+                        ' rows gives DBNull and gets no point.
+                        value = mytable.Compute("Sum(TOTAL)", "DepartmentID='" & Itemname.ToString.Replace("'", "''") & "'")
                         '*** Calculating the sum(total) for the particular items from purchasedItems Table
                         If Not IsDBNull(value) Then
                             If value > 0 Then

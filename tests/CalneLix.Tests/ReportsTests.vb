@@ -129,11 +129,14 @@ Public Class ReportsTests
     <Fact>
     Public Sub TheReportsChartShowsTheDaysSalesByDepartment()
         SaleOf("CHARTDEPT", 12)
+        SaleOf("JOE'S DEPT", 5)
         Dim uc = OpenReports()
         Dim chart = CType(uc.Controls.Find("ChartDepartment", True)(0), DevExpress.XtraCharts.ChartControl)
         WaitFor(uc, Function() chart.Series.Count = 0)
         Dim point = chart.Series(0).Points.Cast(Of DevExpress.XtraCharts.SeriesPoint)().Single(Function(p) p.Argument = "CHARTDEPT")
         Assert.Equal(12.0, point.Values(0))
+        ' A name with an apostrophe gets its point too.
+        Assert.Equal(5.0, chart.Series(0).Points.Cast(Of DevExpress.XtraCharts.SeriesPoint)().Single(Function(p) p.Argument = "JOE'S DEPT").Values(0))
         Assert.Empty(errors)
     End Sub
 
