@@ -208,6 +208,11 @@ Public Class ucTimeCardMain
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        ' A record is added for one employee; "all" or no pick is no employee.
+        If String.IsNullOrEmpty(UserID) OrElse UserID = "all" Then
+            dialogs.ShowError("No Employee Selected", "Wrong Employee")
+            Exit Sub
+        End If
         ' This runs first so the regular, OT1 and total boxes hold freshly calculated values
         ' before they are saved.
         CalcTotalHoursAddTime()

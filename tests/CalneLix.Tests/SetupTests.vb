@@ -183,6 +183,11 @@ Public Class SetupTests
         Click(uc.cmdUpdateEdit)
         Assert.Empty(errors)
         Assert.Equal(TimeSpan.FromHours(7), db.Scalar("SELECT RegularHours FROM TimeClock WHERE ID = @id", id))
+        ' Select All picks no one employee, so no record is added for it.
+        Click(uc.cmdselall)
+        Click(uc.cmdAdd)
+        Click(uc.Button3)
+        Assert.Equal({"No Employee Selected"}, errors)
     End Sub
 
     <Fact>
