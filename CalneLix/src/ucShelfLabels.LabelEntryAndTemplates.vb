@@ -311,6 +311,7 @@ Partial Public Class ucShelfLabels
                 dbConnection.UpdateLabels(l_id, 0)
             Next
         Catch ex As Exception
+            mainform.closeWaitingForm()
             dialogs.ShowError(ex.Message, "Software Error")
         End Try
     End Sub
