@@ -240,7 +240,7 @@ Public Class CardPaymentsTests
         CalneLix.My.MySettings.Default.TenderSetting_EBTCash_UseTender = True
         DSICLIENTXLib.DSICLientX.Balances("4111111111111111") = 50D
         VER1000XLib.Ver1000X.Pin = "1234"
-        Dim food, cash As Integer
+        Dim food, cash, partPaid As Integer
         Using dialogs As New DialogCloser()
             OnCardScreen(Of frmCreditCardMercury)(dialogs, AddressOf SwipeCard)
             food = Sale(dialogs, Sub(t) t.cmdFoodStamp.PerformClick(), "42")
@@ -249,7 +249,16 @@ Public Class CardPaymentsTests
                                      t.txtAmount.Text = "20.00"
                                      t.cmdEBTCash.PerformClick()
                                  End Sub, "41")
+            ' After 5.00 on the credit card, 10.00 keyed is over the 7.50 left: the 2.50 over it is cash back.
+            partPaid = Sale(dialogs, Sub(t)
+                                        t.txtAmount.Text = "5.00"
+                                        t.cmdCreditCard.PerformClick()
+                                        t.txtAmount.Text = "10.00"
+                                        t.cmdEBTCash.PerformClick()
+                                    End Sub, "41")
         End Using
+        Assert.Equal(7.5D, CDec(Invoice(partPaid, "EBTCash")))
+        Assert.Equal(2.5D, CDec(Invoice(partPaid, "CashBack")))
         Assert.Equal(4D, CDec(Invoice(food, "FoodStamp")))
         Assert.Equal(46.0, CDbl(Card(food, "EBTBalance")))
         Assert.Equal(12.5D, CDec(Invoice(cash, "EBTCash")))

@@ -118,9 +118,9 @@ Partial Public Class frmTender
                 If My.Settings.RegisterSetupUseMercuryPay Then
                     Dim fcred As New frmCreditCardMercury
                     fcred.txtTicket.Text = InvoiceNumber
-                    ' A typed amount no larger than the invoice total is charged as is, with no
-                    ' cash back.
-                    If isEBTcashInsert And amountDue <= InvoiceTotal Then
+                    ' A typed amount no larger than the invoice total and the remaining balance
+                    ' is charged as is, with no cash back.
+                    If isEBTcashInsert And amountDue <= InvoiceTotal And amountDue <= CDbl(Me.txtRemaining.Text) Then
                         fcred.cashback = 0.0
                         fcred.txtAmount.Text = amountDue
                     Else
