@@ -133,11 +133,6 @@ Public Class Updating
             End If
 
         Catch ex As Exception
-            Dim xml As New XmlDocument()
-            xml.Load(FilePathSettings)
-            Dim node As XmlNode = xml.SelectSingleNode("/updates/update")
-            node.ChildNodes(0).InnerText = SSPOSupdateVerion
-            xml.Save(FilePathSettings)
             ErrMsg(ex.Message.ToString, "Line:120")
         End Try
     End Sub
@@ -177,11 +172,6 @@ Public Class Updating
             End If
 
         Catch ex As Exception
-            Dim xml As New XmlDocument()
-            xml.Load(FilePathSettings)
-            Dim node As XmlNode = xml.SelectSingleNode("/updates/update")
-            node.ChildNodes(1).InnerText = DevexpressupdateVerion
-            xml.Save(FilePathSettings)
             ErrMsg(ex.Message.ToString, "Line:166")
         End Try
     End Sub
@@ -221,11 +211,6 @@ Public Class Updating
             End If
 
         Catch ex As Exception
-            Dim xml As New XmlDocument()
-            xml.Load(FilePathSettings)
-            Dim node As XmlNode = xml.SelectSingleNode("/updates/update")
-            node.ChildNodes(2).InnerText = C1updateVerion
-            xml.Save(FilePathSettings)
             ErrMsg(ex.Message.ToString, "Line:203")
         End Try
     End Sub
@@ -265,11 +250,6 @@ Public Class Updating
             End If
 
         Catch ex As Exception
-            Dim xml As New XmlDocument()
-            xml.Load(FilePathSettings)
-            Dim node As XmlNode = xml.SelectSingleNode("/updates/update")
-            node.ChildNodes(4).InnerText = RefrencesupdateVerion
-            xml.Save(FilePathSettings)
             ErrMsg(ex.Message.ToString, "Line:246")
         End Try
     End Sub
@@ -290,11 +270,6 @@ Public Class Updating
             End If
 
         Catch ex As Exception
-            Dim xml As New XmlDocument()
-            xml.Load(FilePathSettings)
-            Dim node As XmlNode = xml.SelectSingleNode("/updates/update")
-            node.ChildNodes(3).InnerText = ReportsupdateVerion
-            xml.Save(FilePathSettings)
             ErrMsg(ex.Message.ToString, "Line:268")
         End Try
     End Sub
@@ -336,11 +311,6 @@ Public Class Updating
             End If
 
         Catch ex As Exception
-            Dim xml As New XmlDocument()
-            xml.Load(FilePathSettings)
-            Dim node As XmlNode = xml.SelectSingleNode("/updates/update")
-            node.ChildNodes(5).InnerText = SQLupdateVerion
-            xml.Save(FilePathSettings)
             ErrMsg(ex.Message.ToString, "Line:316")
         End Try
     End Sub
