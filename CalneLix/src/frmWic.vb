@@ -95,13 +95,13 @@ Partial Public Class frmWic
                     Me.dialogs.ShowError("Error occurred during initialization.", "Program05") 'Error occured in initialization.
                 Else
 
-                    ReadMICR()
-
                     AddHandler m_objAPI.StatusCallback, AddressOf Me.StatusMonitoringCallback 'Set the callback function for the problem/clogging check.
                     Me.isFinish = False
                     Me.cancelErr = False
 
                     Dim ret As com.epson.pos.driver.ErrorCode = m_objAPI.SetStatusBack() 'Set the printer status monitoring.
+                    ' The read runs with the status monitoring on, so a jam or open cover ends its wait.
+                    ReadMICR()
                     If ret = com.epson.pos.driver.ErrorCode.SUCCESS Then
                         ret = m_objAPI.CloseMonPrinter() 'Close the printer.
                         If ret <> com.epson.pos.driver.ErrorCode.SUCCESS Then
