@@ -20,7 +20,7 @@ Public Class TouchRegisterTests
         Me.db = db
         openBefore.AddRange(Application.OpenForms.Cast(Of Form)())
         For Each name In {"RegisterSetupClassicMode", "RegisterSetup_LastUserID", "RegisterSetup_LastUserPassword", "ShowOrderType", "TouchServer_Show_DineIn", "TouchServer_Show_TakeOut",
-                          "TouchServe_Setup_PageRow", "TouchServe_Setup_PageColumn", "TouchServe_Setup_MenuRow", "TouchServe_Setup_MenuColumn", "UseOPOS", "ReceiptSetup_UseReport1", "PrinterSetupPrinter1", "RegisterSetup_UseSearchForInvoice", "InvoiceSetupTemplate", "TenderSetting_FoodStamp_UseTender"}
+                          "TouchServe_Setup_PageRow", "TouchServe_Setup_PageColumn", "TouchServe_Setup_MenuRow", "TouchServe_Setup_MenuColumn", "UseOPOS", "ReceiptSetup_UseReport1", "PrinterSetupPrinter1", "RegisterSetup_UseSearchForInvoice", "InvoiceSetupTemplate", "TenderSetting_FoodStamp_UseTender", "ReceiptSetup_UseReport15", "PrinterSetupPrinter15"}
             saved(name) = CalneLix.My.MySettings.Default(name)
         Next
         CalneLix.My.MySettings.Default.RegisterSetupClassicMode = False
@@ -133,12 +133,14 @@ Public Class TouchRegisterTests
         Dim started = Date.Now
         Dim f = OpenRegister()
         Scan(f, "T2")
-        Answer(Of frmTender)(Function(t)
-                                 t.cmd5.PerformClick()
-                                 If Not t.txtChange.Visible Then Return False
-                                 t.cmdOK.PerformClick()
-                                 Return True
-                             End Function)
+        ' Each tender is paid with the $5 key and its change page closed.
+        Dim payFive = Function(t As frmTender)
+                          t.cmd5.PerformClick()
+                          If Not t.txtChange.Visible Then Return False
+                          t.cmdOK.PerformClick()
+                          Return True
+                      End Function
+        Answer(Of frmTender)(payFive)
         ' A printing error's message boxes are closed, so the test fails below instead of waiting on them.
         Answer(Of Form)(Function(m)
                             If m.GetType().Name = "MessageBoxForm" Then m.Close()
@@ -150,6 +152,19 @@ Public Class TouchRegisterTests
         Dim receipt = PrintedText(started)
         Assert.Contains("DailyNumber: ", receipt)
         Assert.Contains("Change: 3.00", receipt)
+        ' The drinks slip of receipt setup 15 prints with only its first department set.
+        db.Scalar("INSERT INTO ReceiptSetup (ReportID, ReportName, DepartmentSortFrom) VALUES (15, 'Drinks', 'Cafe')")
+        CalneLix.My.MySettings.Default.ReceiptSetup_UseReport1 = False
+        CalneLix.My.MySettings.Default.ReceiptSetup_UseReport15 = True
+        CalneLix.My.MySettings.Default.PrinterSetupPrinter15 = "PDF"
+        started = Date.Now
+        f = OpenRegister()
+        f.chkOverideKitchen.EditValue = False
+        Scan(f, "T2")
+        Answer(Of frmTender)(payFive)
+        f.cmdTender.PerformClick()
+        f.Close()
+        Assert.Contains("Muffin", PrintedText(started))
     End Sub
 
     <Fact>

@@ -542,13 +542,13 @@ Partial Public Class frmTender
                 Dim Department1 As String = String.Empty
                 Dim Department2 As String = String.Empty
                 Dim InputBlank As Boolean = False
-                ' When DepartmentSortFrom is DBNull, Dother is left as it was. When From is set
-                ' but DepartmentSortTO is DBNull, the cast throws.
+                ' When DepartmentSortFrom is DBNull, Dother is left as it was. A DBNull
+                ' DepartmentSortTO gives an empty second department.
                 If IsDBNull(ds.Rows(0).Item("DepartmentSortFrom")) Then
                     InputBlank = True
                 Else
                     Department1 = CType(ds.Rows(0).Item("DepartmentSortFrom"), String)
-                    Department2 = CType(ds.Rows(0).Item("DepartmentSortTO"), String)
+                    Department2 = ds.Rows(0).Item("DepartmentSortTO").ToString
                 End If
 
                 Dim DepartmentEntered1 As Boolean = False

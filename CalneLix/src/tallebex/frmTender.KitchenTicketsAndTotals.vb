@@ -150,7 +150,7 @@ Partial Public Class frmTender
                     skip = True
                 Else
                     DepartmentFrom = CStr(dttable.Rows(0)("DepartmentSortFrom"))
-                    DepartmentTo = CStr(dttable.Rows(0)("DepartmentSortTO"))
+                    DepartmentTo = dttable.Rows(0)("DepartmentSortTO").ToString
 
                 End If
                 Dim bfrom As Boolean = False
@@ -255,7 +255,7 @@ Partial Public Class frmTender
                         If (My.Settings.ReceiptSetup_UseReport15) Then
 
                             Dim DepartmentSortFrom As String = CStr(dttable.Rows(0)("DepartmentSortFrom"))
-                            Dim DepartmentSortTo As String = CStr(dttable.Rows(0)("DepartmentSortTo"))
+                            Dim DepartmentSortTo As String = dttable.Rows(0)("DepartmentSortTo").ToString
 
                             ' The report is loaded again here so that the "?" placeholder is
                             ' present for Replace.
