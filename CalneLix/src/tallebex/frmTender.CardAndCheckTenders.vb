@@ -302,8 +302,9 @@ Partial Public Class frmTender
             If txtAmount.Text = "0.00" Then
                 ' The default EBT amount is the eligible total less everything tendered so far,
                 ' not only earlier EBT payments. For example, 20.00 eligible with 5.00 tendered
-                ' gives 15.
-                str = txtFoodStampTotal.Text - txtTenderedAmount.Text
+                ' gives 15. Captured EBT payments already came off the eligible total, so they are
+                ' added back.
+                str = txtFoodStampTotal.Text - txtTenderedAmount.Text + Tender_EBTFood
                 txtAmount.Text = str
                 dblamount = str
             ElseIf txtAmount.Text.Contains("(") Then
