@@ -280,7 +280,7 @@ Partial Public Class ucBank
         End If
 
         ' The criteria begins with ">=", so SelectBank must put the date column in front of it.
-        Dim criteria As String = ">='" & transactionsDate & "' AND Date <='" & Now() & "'"
+        Dim criteria As String = ">='" & transactionsDate.ToString("s") & "' AND Date <='" & Now().ToString("s") & "'"
         dt = tallebex.dbConnection.SelectBank(criteria)
         If dt.Rows.Count > 0 Then
             CashFromBank = dt.Compute("Sum(CashFromBank)", "")
@@ -299,7 +299,7 @@ Partial Public Class ucBank
         AmountInDrawer = Format(cashgiven - paip, "0.00")
 
 
-        criteria = "OrderDate >= '" & transactionsDate & "' And OrderDate <= '" & Date.Now & "'"
+        criteria = "OrderDate >= '" & transactionsDate.ToString("s") & "' And OrderDate <= '" & Date.Now.ToString("s") & "'"
 
         dt = tallebex.dbConnection.CloseDayOPOSTender(criteria)
 
@@ -370,7 +370,7 @@ Partial Public Class ucBank
             ' Every "?" in the subreport's record source is replaced with a filter on the selected
             ' reconciliation ID.
             Me.C1Report1.Fields("Field1").Subreport.DataSource.RecordSource = Me.C1Report1.Fields("Field1").Subreport.DataSource.RecordSource.Replace("?", "ID=" & recondate)
-            criteria = "Date >= '" & fromdate & "' And Date <= '" & todate & "'"
+            criteria = "Date >= '" & fromdate.ToString("s") & "' And Date <= '" & todate.ToString("s") & "'"
             ' The main report's "?" placeholder is replaced with the date range.
             Me.C1Report1.DataSource.RecordSource = Me.C1Report1.DataSource.RecordSource.Replace("?", criteria)
 

@@ -25,9 +25,9 @@ Partial Class ucBank
             PreviBalance = CDbl(dt.Rows(0).Item(3))
         End If
         ' The window runs from the last reconciliation's date, or from now when none exists, to
-        ' the picked date and time. The dates are joined as text, so the filter relies on the
-        ' current culture's date format.
-        StrBuilder = ">='" & dt1 & "' AND Date <='" & DateTimePicker1.Text & " " & DateTimePicker2.Text & "'"
+        ' the picked date and time. The dates are joined as text in the sortable form, which
+        ' reads the same whatever the culture.
+        StrBuilder = ">='" & dt1.ToString("s") & "' AND Date <='" & (DateTimePicker1.Value.Date + DateTimePicker2.Value.TimeOfDay).ToString("s") & "'"
         dt = tallebex.dbConnection.SelectBank(StrBuilder)
         If dt.Rows.Count > 0 Then
             CashFromBank = dt.Compute("Sum(CashFromBank)", "")
@@ -39,7 +39,7 @@ Partial Class ucBank
             CashTakeAway = Format(CashTakeAway, "0.00")
             TodayCashBalance = Format(TodayCashBalance - CashTakeAway, "0.00")
         End If
-        Strbuilder1 = "OrderDate >= '" & dt1 & "' And OrderDate <= '" & DateTimePicker1.Text & " " & DateTimePicker2.Text & "'"
+        Strbuilder1 = "OrderDate >= '" & dt1.ToString("s") & "' And OrderDate <= '" & (DateTimePicker1.Value.Date + DateTimePicker2.Value.TimeOfDay).ToString("s") & "'"
 
         dt = tallebex.dbConnection.CloseDayOPOSTender(Strbuilder1)
         Cash = dt.Compute("Sum(Cash)", "")
@@ -98,7 +98,7 @@ Partial Class ucBank
         Dim dt1 As Date = MonthCalendar1.SelectionStart
         Dim dt1st As Date = dt1.Date
         ' The stored reconciliation for the picked day is adjusted by the same amount.
-        tallebex.dbConnection.UpdateBankRecon(dt1st.ToShortDateString, Price)
+        tallebex.dbConnection.UpdateBankRecon(dt1st.ToString("s"), Price)
         updatetotal()
     End Sub
 
@@ -137,7 +137,7 @@ Partial Class ucBank
         GroupDatePaidOut.Visible = False
         Dim dt1 As Date = MonthCalendar2.SelectionStart
         Dim dt1st As Date = dt1.Date
-        tallebex.dbConnection.UpdateBankReconTakeaway(dt1st.ToShortDateString, Price)
+        tallebex.dbConnection.UpdateBankReconTakeaway(dt1st.ToString("s"), Price)
         updatetotal()
     End Sub
 
