@@ -47,8 +47,14 @@ Public Class ucTimeCardMain
 
     End Sub
     Private Sub TimerUpdate_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerUpdate.Tick
-
-        UpdateScreen()
+        Try
+            UpdateScreen()
+        Catch ex As Exception
+            ' The timer waits while the message is shown, so a lasting fault shows one at a time.
+            TimerUpdate.Stop()
+            dialogs.ShowError(ex.Message, "Software Error")
+            TimerUpdate.Start()
+        End Try
     End Sub
 
     Private Sub UpdateScreen()
@@ -181,8 +187,9 @@ Public Class ucTimeCardMain
             C1Report1.DataSource.CommandTimeOut = 99999999
 
             ' The "?" placeholder in the stored record source becomes the period's date range. The
-            ' Date values are turned into text with the current culture's format.
-            C1Report1.DataSource.RecordSource = C1Report1.DataSource.RecordSource.Replace("?", "date_timein >= '" & startdatetime & "' AND  date_timein  < = '" & enddatedate & "'")
+            ' Date values are turned into text in the sortable form, which reads the same whatever
+            ' the culture.
+            C1Report1.DataSource.RecordSource = C1Report1.DataSource.RecordSource.Replace("?", "date_timein >= '" & startdatetime.ToString("s") & "' AND  date_timein  < = '" & enddatedate.ToString("s") & "'")
 
             C1Report1.Fields("DateFrom").Value = startdatetime & " - " & enddatedate
             C1PrintPreviewControl1.Document = C1Report1
