@@ -117,8 +117,12 @@ Public Class ucDashBoard
     ''' </summary>
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         mainform.closeWaitingForm()
-        SetSelection()
-        BindChart()
+        If e.Error IsNot Nothing Then
+            dialogs.ShowError(e.Error.Message, "Software Error")
+        Else
+            SetSelection()
+            BindChart()
+        End If
         If reloadWhenDone Then
             reloadWhenDone = False
             Me.BackgroundWorker1.RunWorkerAsync()
