@@ -57,6 +57,7 @@ Public Class ucDandH_Main
 
             Dim reader As New IO.StreamReader(localpath)
             Dim OutPut As String = reader.ReadToEnd
+            reader.Close()
 
             Dim stringSeparators() As String = New String() {vbCrLf}
             ' Records split only on CR LF and blank lines are dropped. A file with bare LF endings
@@ -142,7 +143,7 @@ Public Class ucDandH_Main
             ''"XML to send to the server.
             Dim postString As String = String.Empty
             ''Building the order number from the current date and time.
-            Dim OrderNumber As String = Now.Month.ToString() & Now.Day.ToString() & Now.Year.ToString() & Now.Hour.ToString() & Now.Minute.ToString()
+            Dim OrderNumber As String = Now.Month.ToString("00") & Now.Day.ToString("00") & Now.Year.ToString() & Now.Hour.ToString("00") & Now.Minute.ToString("00")
             ''Starting the xml
             postString = "<?xml version=""1.0""?>" & vbCrLf
             postString &= "<XMLFORMPOST>" & vbCrLf
@@ -339,7 +340,7 @@ Public Class ucDandH_Main
     ''' </summary>
     Private Sub SaveOrder()
         ''Building the order number from the current date.
-        Dim OrderNumber As String = Now.Month.ToString() & Now.Day.ToString() & Now.Year.ToString()
+        Dim OrderNumber As String = Now.Month.ToString("00") & Now.Day.ToString("00") & Now.Year.ToString()
         Dim OrderItemID As String = String.Empty
         Dim QTY As String = String.Empty
         Dim NewCost As Double = 0.0
