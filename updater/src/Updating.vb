@@ -375,7 +375,7 @@ Public Class Updating
         strSqlFile = sqlFile
         ' The command object also implements the IDisposable interface,
         ' which will ensure the release of unmanaged resources.
-        Dim regexp As System.Text.RegularExpressions.Regex = New System.Text.RegularExpressions.Regex("^GO", RegexOptions.IgnoreCase Or RegexOptions.Multiline)
+        Dim regexp As System.Text.RegularExpressions.Regex = New System.Text.RegularExpressions.Regex("^\s*GO\s*$", RegexOptions.IgnoreCase Or RegexOptions.Multiline)
         Dim SqlCommands() As String = regexp.Split(strSqlFile)
         connection.Open()
         Dim tran As SqlTransaction = connection.BeginTransaction()
