@@ -240,7 +240,7 @@ Public Class CardPaymentsTests
         CalneLix.My.MySettings.Default.TenderSetting_EBTCash_UseTender = True
         DSICLIENTXLib.DSICLientX.Balances("4111111111111111") = 50D
         VER1000XLib.Ver1000X.Pin = "1234"
-        Dim food, cash, partPaid As Integer
+        Dim food, cash, partPaid, twice As Integer
         Using dialogs As New DialogCloser()
             OnCardScreen(Of frmCreditCardMercury)(dialogs, AddressOf SwipeCard)
             food = Sale(dialogs, Sub(t) t.cmdFoodStamp.PerformClick(), "42")
@@ -256,7 +256,15 @@ Public Class CardPaymentsTests
                                         t.txtAmount.Text = "10.00"
                                         t.cmdEBTCash.PerformClick()
                                     End Sub, "41")
+            ' 8.00 of bread: after 3.00 keyed on the EBT card, the key with no amount pays the 5.00 left; the card pays the rest.
+            twice = Sale(dialogs, Sub(t)
+                                      t.txtAmount.Text = "3.00"
+                                      t.cmdFoodStamp.PerformClick()
+                                      t.cmdFoodStamp.PerformClick()
+                                      t.cmdCreditCard.PerformClick()
+                                  End Sub, "41", "42", "42")
         End Using
+        Assert.Equal(8D, CDec(Invoice(twice, "FoodStamp")))
         Assert.Equal(7.5D, CDec(Invoice(partPaid, "EBTCash")))
         Assert.Equal(2.5D, CDec(Invoice(partPaid, "CashBack")))
         Assert.Equal(4D, CDec(Invoice(food, "FoodStamp")))
