@@ -155,6 +155,16 @@ Public Class ReportsJobsTests
         clock()
         Assert.Equal(0, whosIn())
         Assert.Empty(dialogs.Shown)
+        ' A tick on which the database fails shows its error, and the timer goes on.
+        Dim connection = CalneLix.tallebex.dbConnection.SqlConn
+        CalneLix.tallebex.dbConnection.SqlConn = New SqlConnection("Data Source=127.0.0.1,1;Connect Timeout=1")
+        Try
+            GetType(Timer).GetMethod("OnTick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(main.TimerUpdate, {EventArgs.Empty})
+        Finally
+            CalneLix.tallebex.dbConnection.SqlConn = connection
+        End Try
+        Assert.Single(dialogs.Shown)
+        Assert.True(main.TimerUpdate.Enabled)
     End Sub
 
     <Fact>
@@ -358,6 +368,27 @@ Public Class ReportsJobsTests
         Assert.Contains("60.25", text)
         Assert.Contains("15.5", text)
         Assert.Contains("144.75", text)
+        ' On a day-first machine (en-GB) the same goes to the day picked, a 13th, and to its report.
+        Dim day = New Date(Date.Today.Year - 1, 1, 13)
+        db.Scalar("INSERT INTO Bank_Recon (ReconDate, StartingCash, EndingCash, ReconStartDateTime, ReconEndDateTime) VALUES (@d, 0, 100, @d, @e)", New SqlParameter("@d", day), New SqlParameter("@e", day.AddDays(1).AddSeconds(-1)))
+        uc.MonthCalendar1.SetDate(day)
+        uc.MonthCalendar2.SetDate(day)
+        amounts.Enqueue("7.25")
+        amounts.Enqueue("3.5")
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        Try
+            For Each button In {uc.Button4, uc.C1Button3, uc.Button5, uc.C1Button4, uc.cmdReport}
+                Click(button)
+            Next
+            uc.cmboReconDate.SelectedIndex = uc.cmboReconDate.Items.Count - 1
+            Click(uc.cmdPrint)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+        Assert.Equal("103.75", uc.txtTodayCashBalance.Text)
+        uc.C1Report1.RenderToFile(file, C1.C1Report.FileFormatEnum.Text)
+        Assert.Contains("7.25", IO.File.ReadAllText(file))
         Assert.Empty(dialogs.Shown)
     End Sub
     <Fact>
@@ -374,5 +405,21 @@ Public Class ReportsJobsTests
         Dim ending = CDec(db.Scalar("SELECT EndingCash FROM Bank_Recon WHERE ID = (SELECT MAX(ID) FROM Bank_Recon)"))
         db.Scalar("DELETE FROM Bank_Recon; DELETE FROM Invoices WHERE OrderDate = @o", New SqlParameter("@o", ended.AddMinutes(1)))
         Assert.Equal(15D, ending)
+        ' On a day-first machine (en-GB) the window holds the same rows: one ended on a 13th, then 40.00 from the bank and the same sale.
+        ended = New Date(Date.Today.Year - 1, 1, 13, 3, 0, 0)
+        db.Scalar("INSERT INTO Bank_Recon (ReconDate, StartingCash, EndingCash, ReconStartDateTime, ReconEndDateTime) VALUES (@d, 0, 0, @d, @e); INSERT INTO Bank (Date, CashFromBank, CashLoanFromOther, PaidOutAmount) VALUES (@o, 40, 0, 0); " &
+                  "INSERT INTO Invoices (UserID, OrderDate, OrderSubTotal, OrderTax, OrderTotal, Cash, Change, Discount, ReturnAmount, Type, OnHold) VALUES (1, @o, 15, 0, 15, 20, 5, 0, 0, 'Sale', 0)", New SqlParameter("@d", ended.Date), New SqlParameter("@e", ended), New SqlParameter("@o", ended.AddMinutes(1)))
+        uc.DateTimePicker1.Value = ended.AddMinutes(10)
+        uc.DateTimePicker2.Value = ended.AddMinutes(10)
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        Try
+            Click(uc.C1Button1)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+        ending = CDec(db.Scalar("SELECT EndingCash FROM Bank_Recon WHERE ID = (SELECT MAX(ID) FROM Bank_Recon)"))
+        db.Scalar("DELETE FROM Bank_Recon; DELETE FROM Bank WHERE Date = @o; DELETE FROM Invoices WHERE OrderDate = @o", New SqlParameter("@o", ended.AddMinutes(1)))
+        Assert.Equal(55D, ending)
     End Sub
 End Class
