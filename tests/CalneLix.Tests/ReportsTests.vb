@@ -167,10 +167,23 @@ Public Class ReportsTests
         Dim row = grid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells(0).Value) = "DASHDEPT")
         Assert.Equal(7.5, CDbl(row.Cells("Grand Total").Value))
         Assert.Empty(errors)
+        ' A load that can't reach the database shows its error instead of binding the chart to the old data.
+        Dim conn = CalneLix.tallebex.dbConnection.SqlConn
+        CalneLix.tallebex.dbConnection.SqlConn = New SqlConnection("Data Source=127.0.0.1,1;Initial Catalog=POS;User ID=sa;Password=sa")
+        Try
+            uc.Chkyr2.Checked = Not uc.Chkyr2.Checked
+            WaitFor(uc)
+        Finally
+            CalneLix.tallebex.dbConnection.SqlConn = conn
+        End Try
+        Assert.NotEmpty(errors)
     End Sub
 
     <Fact>
     Public Sub TheTimeCardReportShowsThePunchesOfThePeriod()
+        ' A period that a day-first culture writes as 10/03/2024 - 20/03/2024.
+        Dim march = CalneLix.tallebex.dbConnection.NewReportDates(#3/10/2024#, #3/20/2024#)
+        db.Scalar("INSERT INTO TimeClock (IDNumber, date_timein, time_timein, time_timeout) VALUES (1, @d, @d, @o)", New SqlParameter("@d", #3/15/2024 8:00AM#), New SqlParameter("@o", #3/15/2024 4:00PM#))
         Dim period = CalneLix.tallebex.dbConnection.NewReportDates(Date.Today.AddDays(-7), Date.Today.AddDays(7))
         db.Scalar("INSERT INTO TimeClock (IDNumber, date_timein, time_timein, time_timeout) VALUES (1, @d, @d, @o)", New SqlParameter("@d", Date.Today.AddHours(8)), New SqlParameter("@o", Date.Today.AddHours(16)))
         Dim uc As New ucTimeCardMain With {.mainform = New MainScreen()}
@@ -187,5 +200,20 @@ Public Class ReportsTests
         Assert.Empty(errors)
         Assert.Contains("Manager", text)
         Assert.Contains(Date.Today.AddHours(16).ToString("g"), text)
+        ' Under a day-first culture (en-GB) the period's punch shows too.
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        Try
+            uc.MetroTabControl1.SelectedTab = uc.MetroTabPage3
+            uc.cmboPeriod.SelectedIndex = uc.ReportDatesBindingSource.Find("Id", march)
+            uc.MetroTabControl1.SelectedTab = uc.MetroTabPage4
+            Application.DoEvents()
+            uc.cmdPreviewReport.PerformClick()
+            uc.C1Report1.RenderToFile(file, C1.C1Report.FileFormatEnum.Text)
+            Assert.Contains(#3/15/2024 4:00PM#.ToString("g"), IO.File.ReadAllText(file))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+        Assert.Empty(errors)
     End Sub
 End Class
