@@ -52,8 +52,9 @@ Public Class SqlUpdateTests
 
     <Fact>
     Public Sub SqlPackageCreatesItsTableAndRecordsTheVersion()
-        ApplySqlPackage("CREATE TABLE Promo (ID int IDENTITY(1,1) PRIMARY KEY, Name nvarchar(50))" & vbLf & "GO" & vbLf & "INSERT INTO Promo (Name) VALUES ('Spring')" & vbLf, "7")
+        ApplySqlPackage("CREATE TABLE Promo (ID int IDENTITY(1,1) PRIMARY KEY, Name nvarchar(50)," & vbLf & "GoodsCount int)" & vbLf & "GO" & vbLf & "INSERT INTO Promo (Name, GoodsCount) VALUES ('Spring', 12)" & vbLf, "7")
         Assert.Equal("Spring", Scalar("SELECT Name FROM Promo"))
+        Assert.Equal(12, CInt(Scalar("SELECT GoodsCount FROM Promo")))
         Assert.Equal("7", RecordedSqlVersion())
         Assert.False(File.Exists(Path.Combine(docs, "TALLEBEXNet", "SQL.zip")))
     End Sub
