@@ -51,9 +51,13 @@ Public Class ucDashBoard
         ' Use the BeginUpdate and EndUpdate method to speed up options and field customization. 
         pivotGridControl.BeginUpdate()
 
-        ' Initialize a dataset and bind it to the grid. 
-        pivotGridControl.DataSource = tallebex.dbConnection.GetDashBoard(start, endstr)
-        pivotGridControl.EndUpdate()
+        ' Initialize a dataset and bind it to the grid. A load that fails still ends the update,
+        ' so the next one is shown.
+        Try
+            pivotGridControl.DataSource = tallebex.dbConnection.GetDashBoard(start, endstr)
+        Finally
+            pivotGridControl.EndUpdate()
+        End Try
 
     End Sub
     Public Sub SetSelection()

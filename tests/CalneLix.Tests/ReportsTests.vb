@@ -177,6 +177,11 @@ Public Class ReportsTests
             CalneLix.tallebex.dbConnection.SqlConn = conn
         End Try
         Assert.NotEmpty(errors)
+        ' Once the database answers again, the next load is shown.
+        SaleOf("DASHLATER", 2.5)
+        uc.Chkyr2.Checked = Not uc.Chkyr2.Checked
+        WaitFor(uc)
+        Assert.Contains(grid.Rows.Cast(Of DataGridViewRow)(), Function(r) CStr(r.Cells(0).Value) = "DASHLATER")
     End Sub
 
     <Fact>
